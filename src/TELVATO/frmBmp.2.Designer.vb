@@ -1,0 +1,77 @@
+Namespace TELVATO
+Partial Class frmBmp
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents trkbarBlue1 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblBlue1 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents trkbarGreen1 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblGreen1 As System.Windows.Forms.Label
+    Friend WithEvents lblNameLine As System.Windows.Forms.Label
+    Friend WithEvents trkbarRed1 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblRed1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picImage1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnColor12 As System.Windows.Forms.Button
+    Friend WithEvents btnColor18 As System.Windows.Forms.Button
+    Friend WithEvents btnColor10 As System.Windows.Forms.Button
+    Friend WithEvents btnColor17 As System.Windows.Forms.Button
+    Friend WithEvents btnColor11 As System.Windows.Forms.Button
+    Friend WithEvents btnColor16 As System.Windows.Forms.Button
+    Friend WithEvents btnColor13 As System.Windows.Forms.Button
+    Friend WithEvents btnColor15 As System.Windows.Forms.Button
+    Friend WithEvents btnColor14 As System.Windows.Forms.Button
+    Friend WithEvents pageMem As System.Windows.Forms.TabPage
+    Friend WithEvents grpBmp As System.Windows.Forms.GroupBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents lblSecterSize4 As System.Windows.Forms.Label
+    Friend WithEvents lblSecterSize3 As System.Windows.Forms.Label
+    Friend WithEvents lblSecterSize2 As System.Windows.Forms.Label
+    Friend WithEvents lblSecterSize1 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents numSecterSize1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents numSecterSize2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents numSecterSize3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents numSecterSize4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numSecter As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents cmbSecterMode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents btnSetSecter As System.Windows.Forms.Button
+    Friend WithEvents pageSend As System.Windows.Forms.TabPage
+    Friend WithEvents numBitmapNo0 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents btnSend As System.Windows.Forms.Button
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents txFileName As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents btnFolder As System.Windows.Forms.Button
+    Friend WithEvents PnlStatus As System.Windows.Forms.Panel
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents pageBackColor As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents trkbarBlue As System.Windows.Forms.TrackBar
+    Friend WithEvents lblBlue As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents trkbarGreen As System.Windows.Forms.TrackBar
+    Friend WithEvents lblGreen As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents trkbarRed As System.Windows.Forms.TrackBar
+    Friend WithEvents lblRed As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents pic2 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnColor2 As System.Windows.Forms.Button
+    Friend WithEvents btnColor8 As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,71 @@
+Namespace TELVATO
+Partial Class frmCmdRecv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnKey39 As System.Windows.Forms.Button
+    Friend WithEvents btnKey5 As System.Windows.Forms.Button
+    Friend WithEvents btnKey24 As System.Windows.Forms.Button
+    Friend WithEvents btnKey41 As System.Windows.Forms.Button
+    Friend WithEvents btnKey40 As System.Windows.Forms.Button
+    Friend WithEvents btnKey11 As System.Windows.Forms.Button
+    Friend WithEvents pnlAscii As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents btnAscii128 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii127 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii126 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii125 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii124 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii123 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii122 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii121 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii120 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii119 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii118 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii117 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii116 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii115 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii114 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii113 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii112 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii111 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii110 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii109 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii108 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii107 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii106 As System.Windows.Forms.Button
+End Class
+End Namespace

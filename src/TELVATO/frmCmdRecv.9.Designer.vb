@@ -1,0 +1,55 @@
+Namespace TELVATO
+Partial Class frmCmdRecv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnAscii56 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii55 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii54 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii53 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii52 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii51 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii50 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii49 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii48 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii47 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii46 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii45 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii44 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii43 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii42 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii41 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii40 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii39 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii38 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii37 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii36 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii35 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii34 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii33 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii32 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii31 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii30 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii29 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii28 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii27 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii26 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii25 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii24 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii23 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii22 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii21 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii20 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii19 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii18 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii17 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii16 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii15 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii14 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii13 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii12 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii11 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii10 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii9 As System.Windows.Forms.Button
+    Friend WithEvents btnAscii8 As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,73 @@
+Namespace TELVATO
+Partial Class frmMainPanel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblCHOffOut3 As System.Windows.Forms.Label
+    Friend WithEvents lblCH8Out3 As System.Windows.Forms.Label
+    Friend WithEvents lblCH7Out3 As System.Windows.Forms.Label
+    Friend WithEvents lblCH6Out3 As System.Windows.Forms.Label
+    Friend WithEvents lblCH5Out3 As System.Windows.Forms.Label
+    Friend WithEvents lblCH4Out3 As System.Windows.Forms.Label
+    Friend WithEvents lblCH3Out3 As System.Windows.Forms.Label
+    Friend WithEvents lblCH2Out3 As System.Windows.Forms.Label
+    Friend WithEvents lblCH1Out3 As System.Windows.Forms.Label
+    Friend WithEvents picACh1OFFOut3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh1OFFOut3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh18Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh18Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh17Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh17Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh16Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh16Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh15Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh15Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh14Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh14Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh13Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh13Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh12Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh12Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh11Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh11Out3 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnOut3Ch8 As System.Windows.Forms.Button
+    Friend WithEvents btnOut3Ch7 As System.Windows.Forms.Button
+    Friend WithEvents btnOut3Ch6 As System.Windows.Forms.Button
+    Friend WithEvents btnOut3Ch5 As System.Windows.Forms.Button
+    Friend WithEvents btnOut3Ch4 As System.Windows.Forms.Button
+    Friend WithEvents btnOut3Ch1 As System.Windows.Forms.Button
+    Friend WithEvents btnOut3Ch3 As System.Windows.Forms.Button
+    Friend WithEvents btnOut3Ch2 As System.Windows.Forms.Button
+    Friend WithEvents btnOut3OFF As System.Windows.Forms.Button
+    Friend WithEvents pnlDisplay2 As System.Windows.Forms.Panel
+    Friend WithEvents picDisplay3 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlDisplay3 As System.Windows.Forms.Panel
+    Friend WithEvents btnDisplay3OFF As System.Windows.Forms.Button
+    Friend WithEvents btnDisplay3ON As System.Windows.Forms.Button
+    Friend WithEvents lblCrossPoint As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents picMute3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picMute2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblOut1Name As System.Windows.Forms.Label
+    Friend WithEvents lblOut2Name As System.Windows.Forms.Label
+    Friend WithEvents tabAudio As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab0 As System.Windows.Forms.TabPage
+    Friend WithEvents picCmd9 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCmd9 As System.Windows.Forms.Button
+    Friend WithEvents picCmd8 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCmd1 As System.Windows.Forms.Button
+    Friend WithEvents picCmd7 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCmd2 As System.Windows.Forms.Button
+    Friend WithEvents picCmd6 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCmd3 As System.Windows.Forms.Button
+    Friend WithEvents picCmd5 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCmd4 As System.Windows.Forms.Button
+    Friend WithEvents picCmd4 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCmd8 As System.Windows.Forms.Button
+    Friend WithEvents picCmd3 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCmd6 As System.Windows.Forms.Button
+    Friend WithEvents picCmd2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCmd5 As System.Windows.Forms.Button
+End Class
+End Namespace

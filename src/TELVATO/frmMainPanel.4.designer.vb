@@ -1,0 +1,72 @@
+Namespace TELVATO
+Partial Class frmMainPanel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnOut1Ch3 As System.Windows.Forms.Button
+    Friend WithEvents lblCHOffOut1 As System.Windows.Forms.Label
+    Friend WithEvents btnOut1Ch1 As System.Windows.Forms.Button
+    Friend WithEvents lblCH8Out1 As System.Windows.Forms.Label
+    Friend WithEvents btnOut1Ch4 As System.Windows.Forms.Button
+    Friend WithEvents lblCH7Out1 As System.Windows.Forms.Label
+    Friend WithEvents btnOut1Ch5 As System.Windows.Forms.Button
+    Friend WithEvents lblCH6Out1 As System.Windows.Forms.Label
+    Friend WithEvents btnOut1Ch6 As System.Windows.Forms.Button
+    Friend WithEvents lblCH5Out1 As System.Windows.Forms.Label
+    Friend WithEvents btnOut1Ch7 As System.Windows.Forms.Button
+    Friend WithEvents lblCH4Out1 As System.Windows.Forms.Label
+    Friend WithEvents btnOut1Ch8 As System.Windows.Forms.Button
+    Friend WithEvents lblCH3Out1 As System.Windows.Forms.Label
+    Friend WithEvents picVCh11Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCH2Out1 As System.Windows.Forms.Label
+    Friend WithEvents picACh11Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCH1Out1 As System.Windows.Forms.Label
+    Friend WithEvents picVCh12Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh1OFFOut1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh12Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh1OFFOut1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh13Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh18Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh13Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh18Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh14Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh17Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh14Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh17Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh16Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh15Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh16Out1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlOut4BG As System.Windows.Forms.Panel
+    Friend WithEvents lblCH9Out4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4Ch9 As System.Windows.Forms.Button
+    Friend WithEvents picACh19Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh19Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCH3Out4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4Ch5 As System.Windows.Forms.Button
+    Friend WithEvents lblCHOffOut4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4OFF As System.Windows.Forms.Button
+    Friend WithEvents lblCH8Out4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4Ch2 As System.Windows.Forms.Button
+    Friend WithEvents lblCH7Out4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4Ch3 As System.Windows.Forms.Button
+    Friend WithEvents lblCH6Out4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4Ch1 As System.Windows.Forms.Button
+    Friend WithEvents lblCH5Out4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4Ch4 As System.Windows.Forms.Button
+    Friend WithEvents lblCH4Out4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4Ch6 As System.Windows.Forms.Button
+    Friend WithEvents btnOut4Ch7 As System.Windows.Forms.Button
+    Friend WithEvents lblCH2Out4 As System.Windows.Forms.Label
+    Friend WithEvents btnOut4Ch8 As System.Windows.Forms.Button
+    Friend WithEvents lblCH1Out4 As System.Windows.Forms.Label
+    Friend WithEvents picVCh11Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh1OFFOut4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh11Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh1OFFOut4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh12Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh18Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh12Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh18Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVCh13Out4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picACh17Out4 As System.Windows.Forms.PictureBox
+End Class
+End Namespace

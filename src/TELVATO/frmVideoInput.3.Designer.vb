@@ -1,0 +1,69 @@
+Namespace TELVATO
+Partial Class frmVideoInput
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents numSetup2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents numSat2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents numContBlue2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numContGreen2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numHue2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label187 As System.Windows.Forms.Label
+    Friend WithEvents numContRed2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents cmbSyncOff3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblInputOffCheck3 As System.Windows.Forms.Label
+    Friend WithEvents btnTiming3 As System.Windows.Forms.Button
+    Friend WithEvents grpDegital3 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbEqu3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbHDCP3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents optOff3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optOn3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents numCount3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents grpDisplay As System.Windows.Forms.GroupBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents numBright3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumSetup3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents NumSat3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents NumContBlue3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumContGreen3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumHue3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents NumContRed3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents cmbSyncOff4 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblInputOffCheck4 As System.Windows.Forms.Label
+    Friend WithEvents btnTiming4 As System.Windows.Forms.Button
+    Friend WithEvents grpDegital4 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbEqu4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbHDCP4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents optOff4 As System.Windows.Forms.RadioButton
+    Friend WithEvents optOn4 As System.Windows.Forms.RadioButton
+End Class
+End Namespace

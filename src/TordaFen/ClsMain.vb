@@ -1,0 +1,28 @@
+Namespace TordaFen
+Public Class ClsMain
+
+    ''' <summary>
+    ''' アプリケーションのメイン エントリ ポイントです。
+    ''' </summary>
+    <STAThread()> _
+    Public Shared Sub Main()
+        Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
+
+        Dim temp As String
+        ' A setting of 0 selects English; any other value selects Japanese.
+        If (My.Settings.Language = 0) Then
+            temp = "en"
+        Else
+            temp = "ja"
+        End If
+
+        System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.CreateSpecificCulture(temp)
+        ' UI culture follows the culture so resources and formatting match; both must be set
+        ' before the main form is created.
+        System.Threading.Thread.CurrentThread.CurrentUICulture = System.Threading.Thread.CurrentThread.CurrentCulture
+        Application.Run(New frmMainPanel)
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,53 @@
+Namespace TordaFen
+Partial Class frmCmdRecv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnKey112 As Button
+    Friend WithEvents btnKey113 As Button
+    Friend WithEvents btnKey62 As Button
+    Friend WithEvents btnKey60 As Button
+    Friend WithEvents btnKey59 As Button
+    Friend WithEvents btnKey58 As Button
+    Friend WithEvents btnKey61 As Button
+    Friend WithEvents btnKey57 As Button
+    Friend WithEvents btnKey56 As Button
+    Friend WithEvents btnKey55 As Button
+    Friend WithEvents btnKey54 As Button
+    Friend WithEvents btnKey53 As Button
+    Friend WithEvents btnKey36 As Button
+    Friend WithEvents btnKey1 As Button
+    Friend WithEvents btnKey23 As Button
+    Friend WithEvents btnKey34 As Button
+    Friend WithEvents btnKey21 As Button
+    Friend WithEvents btnKey12 As Button
+    Friend WithEvents btnKey33 As Button
+    Friend WithEvents btnKey20 As Button
+    Friend WithEvents btnKey6 As Button
+    Friend WithEvents btnKey46 As Button
+    Friend WithEvents btnKey7 As Button
+    Friend WithEvents btnKey9 As Button
+    Friend WithEvents btnKey47 As Button
+    Friend WithEvents btnKey8 As Button
+    Friend WithEvents btnKey25 As Button
+    Friend WithEvents btnKey49 As Button
+    Friend WithEvents btnKey10 As Button
+    Friend WithEvents btnKey26 As Button
+    Friend WithEvents btnKey38 As Button
+    Friend WithEvents btnKey27 As Button
+    Friend WithEvents btnKey19 As Button
+    Friend WithEvents btnKey32 As Button
+    Friend WithEvents btnKey28 As Button
+    Friend WithEvents btnKey18 As Button
+    Friend WithEvents btnKey35 As Button
+    Friend WithEvents btnKey29 As Button
+    Friend WithEvents btnKey17 As Button
+    Friend WithEvents btnKey51 As Button
+    Friend WithEvents btnKey30 As Button
+    Friend WithEvents btnKey16 As Button
+    Friend WithEvents btnKey52 As Button
+    Friend WithEvents btnKey31 As Button
+    Friend WithEvents btnKey15 As Button
+    Friend WithEvents btnKey45 As Button
+    Friend WithEvents btnKey37 As Button
+End Class
+End Namespace

@@ -1,0 +1,701 @@
+Namespace TordaFen
+Partial Public Class frmCmd元
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Field that the character buttons write into. It stays Nothing until a field gets focus, and
+    ''' btnAsciiClick then fails inside its Try, so a click does nothing.
+    ''' </summary>
+    Dim stActiveControl As TextBox
+    ''' <summary>
+    ''' cmbSize is raised automatically by btnAsciiClick as higher-tagged fields are filled. Nothing
+    ''' shown here ever lowers it.
+    ''' </summary>
+    Friend WithEvents cmbSize As NumericUpDown
+
+    ''' <summary>
+    ''' TextChanged also fires when btnAsciiClick sets Text, so the name beside the field is
+    ''' refreshed before focus moves on.
+    ''' </summary>
+    Private Sub txAscii25_TextChanged(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii25, txAscii25, 0)
+    End Sub
+
+    Private Sub txAscii26_GotFocus(sender As Object, e As EventArgs)
+        txAsciiGotFoucus(txAscii26)
+    End Sub
+
+    ''' <summary>
+    ''' Replacing KeyChar upper-cases typed keys only. Pasted text and text set from a button Tag
+    ''' reach the field unchanged. Char.ToUpper follows the current culture.
+    ''' </summary>
+    Private Sub txAscii26_KeyPress(sender As Object, e As KeyPressEventArgs)
+        e.KeyChar = Char.ToUpper(e.KeyChar)
+    End Sub
+
+    ''' <summary>
+    ''' The LostFocus handlers pass 1 where the TextChanged handlers pass 0. SelectNextControl in
+    ''' btnAsciiClick raises this handler as well, right after the text was set.
+    ''' </summary>
+    Private Sub txAscii26_LostFocus(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii26, txAscii26, 1)
+    End Sub
+
+    ''' <summary>
+    ''' Runs on every keystroke and every programmatic change, so the helper must cope with the
+    ''' field being empty or half typed.
+    ''' </summary>
+    Private Sub txAscii26_TextChanged(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii26, txAscii26, 0)
+    End Sub
+
+    Private Sub txAscii27_GotFocus(sender As Object, e As EventArgs)
+        txAsciiGotFoucus(txAscii27)
+    End Sub
+
+    Private Sub txAscii27_KeyPress(sender As Object, e As KeyPressEventArgs)
+        e.KeyChar = Char.ToUpper(e.KeyChar)
+    End Sub
+
+    Private Sub txAscii27_LostFocus(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii27, txAscii27, 1)
+    End Sub
+
+    Private Sub txAscii27_TextChanged(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii27, txAscii27, 0)
+    End Sub
+
+
+    Private Sub txAscii28_GotFocus(sender As Object, e As EventArgs)
+        txAsciiGotFoucus(txAscii28)
+    End Sub
+
+    Private Sub txAscii28_KeyPress(sender As Object, e As KeyPressEventArgs)
+        e.KeyChar = Char.ToUpper(e.KeyChar)
+    End Sub
+
+    Private Sub txAscii28_LostFocus(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii28, txAscii28, 1)
+    End Sub
+
+    Private Sub txAscii28_TextChanged(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii28, txAscii28, 0)
+    End Sub
+
+    Private Sub txAscii29_GotFocus(sender As Object, e As EventArgs)
+        txAsciiGotFoucus(txAscii29)
+    End Sub
+
+    Private Sub txAscii29_KeyPress(sender As Object, e As KeyPressEventArgs)
+        e.KeyChar = Char.ToUpper(e.KeyChar)
+    End Sub
+
+    Private Sub txAscii29_LostFocus(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii29, txAscii29, 1)
+    End Sub
+
+    Private Sub txAscii29_TextChanged(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii29, txAscii29, 0)
+    End Sub
+
+    Private Sub txAscii30_GotFocus(sender As Object, e As EventArgs)
+        txAsciiGotFoucus(txAscii30)
+    End Sub
+
+    Private Sub txAscii30_KeyPress(sender As Object, e As KeyPressEventArgs)
+        e.KeyChar = Char.ToUpper(e.KeyChar)
+    End Sub
+
+    Private Sub txAscii30_LostFocus(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii30, txAscii30, 1)
+    End Sub
+
+    Private Sub txAscii30_TextChanged(sender As Object, e As EventArgs)
+        txAsciiLostFoucus(lblAscii30, txAscii30, 0)
+    End Sub
+    ''' <summary>
+    ''' Shared body of every character button. It puts that button's Tag into the active field, may
+    ''' enlarge cmbSize, then moves on to the next field. Every step sits in one Try, so a failure
+    ''' at any step skips the steps after it.
+    ''' </summary>
+    Private Sub btnAsciiClick(pButton As Button)
+        Try
+            ' Tag is an Object converted late to String. The field is replaced, not appended to,
+            ' so each field holds the text of one button.
+            stActiveControl.Text = pButton.Tag
+
+            ' Exact, case-sensitive name comparison. The last field keeps focus so repeated clicks
+            ' overwrite it instead of wrapping round.
+            If stActiveControl.Name <> "txAscii31" Then
+                ' Size only grows, and only while it is below 30. For example, with size 26,
+                ' filling a field tagged 28 sets size to 28. Filling a field tagged 25 leaves it
+                ' at 26. Once size is 30 or more it is never changed here. Tag is compared
+                ' late-bound against the Decimal Value, so each field's Tag must convert to a
+                ' number or the rest of the click is skipped.
+                If stActiveControl.Tag > cmbSize.Value AndAlso cmbSize.Value < 30 Then
+                    ' Setting Value outside cmbSize's Minimum to Maximum range throws
+                    ' ArgumentOutOfRangeException. The Catch takes it and focus then does not
+                    ' advance.
+                    cmbSize.Value = stActiveControl.Tag
+                End If
+                ' Arguments are forward, tab stops only, nested controls, wrap. Focus follows the
+                ' TabIndex order, so the field order depends on the tab order in the designer.
+                ' After the last tab stop it wraps to the first. Any tab-stop control, not only a
+                ' field, can receive focus next.
+                Me.SelectNextControl(stActiveControl, True, True, True, True)
+            End If
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Each button handler passes its own button, so the Tag of that button alone decides the text
+    ''' entered. Several buttons with equal Tags enter the same text.
+    ''' </summary>
+    Private Sub btnAscii1_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii1)
+    End Sub
+
+    Private Sub btnAscii2_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii2)
+    End Sub
+
+    Private Sub btnAscii3_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii3)
+    End Sub
+
+    Private Sub btnAscii4_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii4)
+    End Sub
+
+    Private Sub btnAscii5_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii5)
+    End Sub
+
+    Private Sub btnAscii6_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii6)
+    End Sub
+
+    Private Sub btnAscii7_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii7)
+    End Sub
+
+    Private Sub btnAscii8_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii8)
+    End Sub
+
+    Private Sub btnAscii9_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii9)
+    End Sub
+
+    Private Sub btnAscii10_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii10)
+    End Sub
+
+    Private Sub btnAscii11_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii11)
+    End Sub
+
+    Private Sub btnAscii12_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii12)
+    End Sub
+
+    Private Sub btnAscii13_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii13)
+    End Sub
+
+    Private Sub btnAscii14_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii14)
+    End Sub
+
+    Private Sub btnAscii15_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii15)
+    End Sub
+
+    Private Sub btnAscii16_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii16)
+    End Sub
+
+    Private Sub btnAscii17_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii17)
+    End Sub
+
+    Private Sub btnAscii18_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii18)
+    End Sub
+
+    Private Sub btnAscii19_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii19)
+    End Sub
+
+    Private Sub btnAscii20_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii20)
+    End Sub
+
+    Private Sub btnAscii21_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii21)
+    End Sub
+
+    Private Sub btnAscii22_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii22)
+    End Sub
+
+    Private Sub btnAscii23_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii23)
+    End Sub
+
+    Private Sub btnAscii24_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii24)
+    End Sub
+
+    Private Sub btnAscii25_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii25)
+    End Sub
+
+    Private Sub btnAscii26_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii26)
+    End Sub
+
+    Private Sub btnAscii27_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii27)
+    End Sub
+
+    Private Sub btnAscii28_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii28)
+    End Sub
+
+    Private Sub btnAscii29_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii29)
+    End Sub
+
+    Private Sub btnAscii30_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii30)
+    End Sub
+
+    Private Sub btnAscii31_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii31)
+    End Sub
+
+    Private Sub btnAscii32_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii32)
+    End Sub
+
+    Private Sub btnAscii33_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii33)
+    End Sub
+
+    Private Sub btnAscii34_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii34)
+    End Sub
+
+    Private Sub btnAscii35_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii35)
+    End Sub
+
+    Private Sub btnAscii36_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii36)
+    End Sub
+
+    Private Sub btnAscii37_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii37)
+    End Sub
+
+    Private Sub btnAscii38_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii38)
+    End Sub
+
+    Private Sub btnAscii39_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii39)
+    End Sub
+
+    Private Sub btnAscii40_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii40)
+    End Sub
+
+    Private Sub btnAscii41_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii41)
+    End Sub
+
+    Private Sub btnAscii42_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii42)
+    End Sub
+
+    Private Sub btnAscii43_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii43)
+    End Sub
+
+    Private Sub btnAscii44_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii44)
+    End Sub
+
+    Private Sub btnAscii45_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii45)
+    End Sub
+
+    Private Sub btnAscii46_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii46)
+    End Sub
+
+    Private Sub btnAscii47_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii47)
+    End Sub
+
+    Private Sub btnAscii48_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii48)
+    End Sub
+
+    Private Sub btnAscii49_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii49)
+    End Sub
+
+    Private Sub btnAscii50_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii50)
+    End Sub
+
+    Private Sub btnAscii51_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii51)
+    End Sub
+
+    Private Sub btnAscii52_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii52)
+    End Sub
+
+    Private Sub btnAscii53_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii53)
+    End Sub
+
+    Private Sub btnAscii54_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii54)
+    End Sub
+
+    Private Sub btnAscii55_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii55)
+    End Sub
+
+    Private Sub btnAscii56_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii56)
+    End Sub
+
+    Private Sub btnAscii57_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii57)
+    End Sub
+
+    Private Sub btnAscii58_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii58)
+    End Sub
+
+    Private Sub btnAscii59_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii59)
+    End Sub
+
+    Private Sub btnAscii60_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii60)
+    End Sub
+
+    Private Sub btnAscii61_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii61)
+    End Sub
+
+    Private Sub btnAscii62_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii62)
+    End Sub
+
+    Private Sub btnAscii63_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii63)
+    End Sub
+
+    Private Sub btnAscii64_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii64)
+    End Sub
+
+    Private Sub btnAscii65_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii65)
+    End Sub
+
+    Private Sub btnAscii66_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii66)
+    End Sub
+
+    Private Sub btnAscii67_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii67)
+    End Sub
+
+    Private Sub btnAscii68_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii68)
+    End Sub
+
+    Private Sub btnAscii69_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii69)
+    End Sub
+
+    Private Sub btnAscii70_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii70)
+    End Sub
+
+    Private Sub btnAscii71_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii71)
+    End Sub
+
+    Private Sub btnAscii72_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii72)
+    End Sub
+
+    Private Sub btnAscii73_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii73)
+    End Sub
+
+    Private Sub btnAscii74_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii74)
+    End Sub
+
+    Private Sub btnAscii75_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii75)
+    End Sub
+
+    Private Sub btnAscii76_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii76)
+    End Sub
+
+    Private Sub btnAscii77_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii77)
+    End Sub
+
+    Private Sub btnAscii78_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii78)
+    End Sub
+
+    Private Sub btnAscii79_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii79)
+    End Sub
+
+    Private Sub btnAscii80_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii80)
+    End Sub
+
+    Private Sub btnAscii81_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii81)
+    End Sub
+
+    Private Sub btnAscii82_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii82)
+    End Sub
+
+    Private Sub btnAscii83_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii83)
+    End Sub
+
+    Private Sub btnAscii84_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii84)
+    End Sub
+
+    Private Sub btnAscii85_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii85)
+    End Sub
+
+    Private Sub btnAscii86_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii86)
+    End Sub
+
+    Private Sub btnAscii87_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii87)
+    End Sub
+
+    Private Sub btnAscii88_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii88)
+    End Sub
+
+    Private Sub btnAscii89_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii89)
+    End Sub
+
+    Private Sub btnAscii90_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii90)
+    End Sub
+
+    Private Sub btnAscii91_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii91)
+    End Sub
+
+    Private Sub btnAscii92_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii92)
+    End Sub
+
+    Private Sub btnAscii93_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii93)
+    End Sub
+
+    Private Sub btnAscii94_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii94)
+    End Sub
+
+    Private Sub btnAscii95_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii95)
+    End Sub
+
+    Private Sub btnAscii96_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii96)
+    End Sub
+
+    Private Sub btnAscii97_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii97)
+    End Sub
+
+    Private Sub btnAscii98_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii98)
+    End Sub
+
+    Private Sub btnAscii99_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii99)
+    End Sub
+
+    Private Sub btnAscii100_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii100)
+    End Sub
+
+    Private Sub btnAscii101_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii101)
+    End Sub
+
+    Private Sub btnAscii102_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii102)
+    End Sub
+
+    Private Sub btnAscii103_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii103)
+    End Sub
+
+    Private Sub btnAscii104_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii104)
+    End Sub
+
+    Private Sub btnAscii105_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii105)
+    End Sub
+
+    Private Sub btnAscii106_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii106)
+    End Sub
+
+    Private Sub btnAscii107_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii107)
+    End Sub
+
+    Private Sub btnAscii108_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii108)
+    End Sub
+
+    Private Sub btnAscii109_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii109)
+    End Sub
+
+    Private Sub btnAscii110_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii110)
+    End Sub
+
+    Private Sub btnAscii111_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii111)
+    End Sub
+
+    Private Sub btnAscii112_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii112)
+    End Sub
+
+    Private Sub btnAscii113_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii113)
+    End Sub
+
+    Private Sub btnAscii114_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii114)
+    End Sub
+
+    Private Sub btnAscii115_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii115)
+    End Sub
+
+    Private Sub btnAscii116_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii116)
+    End Sub
+
+    Private Sub btnAscii117_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii117)
+    End Sub
+
+    Private Sub btnAscii118_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii118)
+    End Sub
+
+    Private Sub btnAscii119_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii119)
+    End Sub
+
+    Private Sub btnAscii120_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii120)
+    End Sub
+
+    Private Sub btnAscii121_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii121)
+    End Sub
+
+    Private Sub btnAscii122_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii122)
+    End Sub
+
+    Private Sub btnAscii123_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii123)
+    End Sub
+
+    Private Sub btnAscii124_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii124)
+    End Sub
+
+    Private Sub btnAscii125_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii125)
+    End Sub
+
+    Private Sub btnAscii126_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii126)
+    End Sub
+
+    Private Sub btnAscii127_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii127)
+    End Sub
+
+    Private Sub btnAscii128_Click(sender As Object, e As EventArgs)
+        btnAsciiClick(btnAscii128)
+    End Sub
+    ''' <summary>
+    ''' Clears the task flag when the form is disposed, not when it closes. A modeless form shown
+    ''' with Show is disposed on Close. One shown with ShowDialog is not, so the flag stays set
+    ''' until Dispose is called.
+    ''' </summary>
+    Private Sub frmCmd_Disposed(sender As Object, e As EventArgs)
+        gTaskFlag(3) = False
+    End Sub
+    ''' <summary>
+    ''' Looks the field's text up in column 0 of stAsciiCode and shows column 1 beside it. "NUL" is
+    ''' written first and stays whenever no row matches.
+    ''' </summary>
+    Private Sub SetLabelAscii(pLabel As TextBox, pTextbox As TextBox)
+        Dim i As Integer
+
+        pLabel.Text = "NUL"
+        ' Scans rows 0 to 127, so stAsciiCode must have at least 128 rows, or an
+        ' IndexOutOfRangeException is thrown here. Rows past 127 are never checked.
+        For i = 0 To 127
+            ' String equality is binary and case-sensitive by default, which is why the fields are
+            ' upper-cased on entry. Lower-case text that reaches the field by paste finds no
+            ' match.
+            If stAsciiCode(i, 0) = pTextbox.Text Then
+                pLabel.Text = stAsciiCode(i, 1)
+
+                ' First match wins. If two rows share the same column 0 text, the later row's name
+                ' is never shown.
+                Exit Sub
+            End If
+        Next
+
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,75 @@
+Namespace TordaFen
+Partial Class frmMainPanel2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents 設定SToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuConnect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 終了ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuVideo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuVideoOutput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuVideoInput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuVideoEDID As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuVideoStatus As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuAudio As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuAudioOutput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuAudioInput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuMemory As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuCrs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuCRSSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuCRSEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuAllSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuPower As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuCmd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuCmdEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuCmdRecv2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuCmdLink As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuCmdButton As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripManuTally2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuFunctionAssign As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuFunctionInitalize As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuParallelSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuBmp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuBmpDisp2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuBmpSet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuBmpCap As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuSet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuIP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuKey As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuBackup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuRestore As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuName As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuUserCommon As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuUserInit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem46 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ヘルプHToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents バージョン情報VToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PnlInput As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblAudio As System.Windows.Forms.Label
+    Friend WithEvents optAudio As System.Windows.Forms.RadioButton
+    Friend WithEvents lblVideo As System.Windows.Forms.Label
+    Friend WithEvents optVideo As System.Windows.Forms.RadioButton
+    Friend WithEvents optVA As System.Windows.Forms.RadioButton
+    Friend WithEvents lblVA As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents btnWin4In5 As System.Windows.Forms.Button
+    Friend WithEvents btnWin4In2 As System.Windows.Forms.Button
+    Friend WithEvents btnWin4In3 As System.Windows.Forms.Button
+    Friend WithEvents btnWin4In4 As System.Windows.Forms.Button
+    Friend WithEvents btnWin4In6 As System.Windows.Forms.Button
+    Friend WithEvents btnWin4In7 As System.Windows.Forms.Button
+    Friend WithEvents btnWin4In8 As System.Windows.Forms.Button
+    Friend WithEvents btnWin4In0 As System.Windows.Forms.Button
+    Friend WithEvents btnWin4In1 As System.Windows.Forms.Button
+    Friend WithEvents btnWin3In5 As System.Windows.Forms.Button
+    Friend WithEvents btnWin3In2 As System.Windows.Forms.Button
+    Friend WithEvents btnWin3In3 As System.Windows.Forms.Button
+End Class
+End Namespace

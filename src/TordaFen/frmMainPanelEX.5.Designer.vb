@@ -1,0 +1,6 @@
+Namespace TordaFen
+Partial Class frmMainPanelEX
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace
