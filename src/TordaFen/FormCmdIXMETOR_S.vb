@@ -2,7 +2,6 @@ Namespace TordaFen
 Partial Public Class frmCmd元
     Inherits System.Windows.Forms.Form
 
-    Private Property CommunicationPortCheckBoxTable As Dictionary(Of Integer, CheckBox)
 
     ''' <summary>
     ''' The last selected row wins. With no selection, sRowIdx stays 0 and row 0 is shown. Column 0

@@ -25,9 +25,9 @@ Public Class IXMETOR701AMPOutputImagePanel
     ''' </summary>
     Sub SelectTabPage(pinpWindow As PinPWindow)
         Select Case pinpWindow
-            Case Module1.PinPWindow.Main
+            Case PinPWindow.Main
                 Me.tabPinP.SelectedIndex = 0
-            Case Module1.PinPWindow.PinP
+            Case PinPWindow.PinP
                 Me.tabPinP.SelectedIndex = 1
         End Select
     End Sub

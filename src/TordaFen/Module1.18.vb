@@ -1,7 +1,6 @@
 Namespace TordaFen
 Partial Module Module1
 
-    Public Const NAME_FN2_B_UP = 564
 
     Public Sub mCopyCommand(ByVal pSrc As Integer, ByVal pDec As Integer)
         ' A bad index or unallocated array stops the copy partway. Fields copied before the

@@ -7,7 +7,6 @@ Namespace TordaFen
 Partial Module Module1
 
     Public Property gAnalogOutput As Integer
-    Public Property stWindowMax As Integer
     Public Property OfflineFlag As Boolean = False
 
 

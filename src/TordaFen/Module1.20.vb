@@ -5,17 +5,14 @@ Imports System.Text
 
 Namespace TordaFen
 Partial Module Module1
-    Public Const NAME_SLAVE3_CH4_DOWN As Integer = 128
     Public Const NAME_SLAVE7_CH5_UP As Integer = 201
     ''' <summary>
     ''' NAME_MEM8_DOWN, NAME_DISPLAY4_DOWN and NAME_FN2_B_UP are the block boundaries of stName in
     ''' the settings file; changing one shifts every later line of that file.
     ''' </summary>
-    Public Const NAME_FN2_B_UP As Integer = 564
     Public Const NAME_DISPLAY4_DOWN As Integer = 278
     Public Const NAME_MEM8_DOWN As Integer = 268
     Public Const NAME_MEM2_UP As Integer = 255
-    Public Const NAME_MEM2_DOWN As Integer = 256
 
 
     Public Function mSendMessageBackup(pMsg As String) As String

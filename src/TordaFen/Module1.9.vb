@@ -9,7 +9,6 @@ Namespace TordaFen
 Partial Module Module1
 
     '//スレーブ３ch5up
-    Public Const NAME_SLAVE3_CH5_UP As Integer = &H81
 
     '//TCP用
     '//TCP設定用データ

@@ -10,7 +10,6 @@ Partial Module Module1
 
     Public Const NAME_SLAVE6_CH3_DOWN As Integer = 180
 
-    Public Const NAME_VIDEO_OUT2_UP As Integer = 239
     Public stIXMETOR804FDOpt As Integer
     Public stMachineType As Integer
     Public stOutputMax As Integer

@@ -403,8 +403,6 @@ Partial Module Module1
     Public Const NAME_SLAVE3_CH3_UP = 125
     Public Const NAME_SLAVE3_CH3_DOWN = 126
     Public Const NAME_SLAVE3_CH4_UP = 127
-    Public Const NAME_SLAVE3_CH4_DOWN = 128
-    Public Const NAME_SLAVE3_CH5_UP = 129
     Public Const NAME_SLAVE3_CH5_DOWN = 130
     Public Const NAME_SLAVE3_CH6_UP = 131
     Public Const NAME_SLAVE3_CH6_DOWN = 132
@@ -540,7 +538,6 @@ Partial Module Module1
     ''' </summary>
     Public Const NAME_MEM1_UP = 253
     Public Const NAME_MEM1_DOWN = 254
-    Public Const NAME_MEM2_DOWN = 256
     Public Const NAME_MEM3_DOWN = 258
     Public Const NAME_MEM4_UP = 259
     Public Const NAME_MEM4_DOWN = 260
@@ -625,7 +622,6 @@ Partial Module Module1
 
     Public Const NAME_FN2_A_UP = 562
     Public Const NAME_FN2_A_DOWN = 563
-    Public Const NAME_FN2_B_UP = 564
     Public Const NAME_FN2_B_DOWN = 565
 
 
@@ -1351,7 +1347,6 @@ Partial Module Module1
     ''' <summary>
     ''' 2048 * 4 = 8192.
     ''' </summary>
-    Private Const TCP_SEND_BUFFER_SIZE = 2048 * 4
 
 #Region "ビデオ入力設定"
 

@@ -33,7 +33,7 @@ Public Class PanelInputSetting
 
     End Sub
 
-    Private Property Channel As Channel Implements IFromChannel.Channel
+    Public Property Channel As Channel Implements IFromChannel.Channel
         Get
             Return _Channel
         End Get

@@ -11,7 +11,6 @@ Partial Public Class frmBmp
     Dim wBitmapNo(4) As Integer
     Dim wBitmapNo2(4) As Integer
     Dim wCmboboxPower(31) As ComboBox  'the Power for Bitmapping
-    Private Property OutputChannelSwitchingStatus As Integer = 0
 
     Public Sub New()
         InitializeComponent()

@@ -7,7 +7,6 @@ Partial Public Class frmBmp
     ''' to hold info.  This means that parameters (even though temporary) must go to Flash
     ''' to be stored. (ie, there is no separate RAM on these boards)
     ''' </summary>
-    Private Property OutputChannelSwitchingStatus() As Integer
 
 End Class
 End Namespace

@@ -45,5 +45,19 @@ Partial Class frmCmd元
     Friend WithEvents btnKey57 As Button
     Friend WithEvents btnKey56 As Button
     Friend WithEvents btnKey55 As Button
+    Friend WithEvents btnKey54 As Button
+    Friend WithEvents btnKey53 As Button
+    Friend WithEvents btnKey36 As Button
+    Friend WithEvents btnKey34 As Button
+    Friend WithEvents btnKey33 As Button
+    Friend WithEvents btnKey46 As Button
+    Friend WithEvents btnKey47 As Button
+    Friend WithEvents btnKey49 As Button
+    Friend WithEvents btnKey38 As Button
+    Friend WithEvents btnKey32 As Button
+    Friend WithEvents btnKey35 As Button
+    Friend WithEvents btnKey51 As Button
+    Friend WithEvents btnKey52 As Button
+    Friend WithEvents btnKey45 As Button
 End Class
 End Namespace

@@ -16,7 +16,6 @@ Partial Public Class frmCmd元
     Friend WithEvents Label6 As Label
     Friend WithEvents DataGridViewCheckBoxColumn1 As DataGridViewCheckBoxColumn
 
-    Private Property CommunicationPortCheckBoxTable As Dictionary(Of Integer, CheckBox)
 
     ''' <summary>
     ''' Form上のButtonがフォーカスを持ってない場合、デフォルトButtonのClickが発生しないを回避する

@@ -27,9 +27,6 @@ Partial Public Class frmMainPanel
     Dim wDisplayOutputFlag(63) As Boolean
     Dim stGSSCntInput As Integer = 0
     Dim stGSSCntOutput As Integer = 0
-    Private Property OutputChannelSwitchingStatus As Integer = 0
-    Private Property DisplayPowerSwitchingStatus As Integer = 0
-    Private Property AudioOutputSwitchingStatus As Integer = 0
 
     Public Sub New()
         InitializeComponent()

@@ -2,9 +2,6 @@ Namespace TordaFen
 Partial Public Class frmMainPanel
     Inherits System.Windows.Forms.Form
 
-    Private Property OutputChannelSwitchingStatus As Integer
-    Private Property DisplayPowerSwitchingStatus As Integer
-    Private Property AudioOutputSwitchingStatus As Integer
     ''' <summary>
     ''' Finds a tab page by its Name, built as "Tab" followed by the number, rather than by its
     ''' position.

@@ -7,7 +7,6 @@ Partial Public Class frmMainPanel
     ''' ArgumentOutOfRangeException.
     ''' </summary>
     Public Const TRACKBAR_OFFSET As Integer = 60
-    Private Property AudioOutputSwitchingStatus As Integer
     ''' <summary>
     ''' Sets every indicator of outputs 1 to 4 to gray, including the OFF one, so none keeps showing
     ''' an earlier selection.
