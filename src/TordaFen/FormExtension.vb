@@ -1,12 +1,13 @@
 Imports System.ComponentModel
 
 Namespace TordaFen
-Public Class FormExtension
+Public Module FormExtension
     ''' <summary>
     ''' All Inner Control List
     ''' </summary>
     ''' <param name="Parent">Target Control</param>
-    Public Shared Function GetInnerControllAll(Parent As Control) As List(Of Control)
+    <Runtime.CompilerServices.Extension>
+    Public Function GetInnerControllAll(Parent As Control) As List(Of Control)
         Dim result As New List(Of Control)
         For Each childcontrol As Control In Parent.Controls
             result.Add(childcontrol)
@@ -19,7 +20,8 @@ Public Class FormExtension
     ''' All Inner Control Blind
     ''' </summary>
     ''' <param name="Parent"></param>
-    Public Shared Sub BlindControl(Parent As Control)
+    <Runtime.CompilerServices.Extension>
+    Public Sub BlindControl(Parent As Control)
         For Each child As Control In GetInnerControllAll(Parent).ToArray
             ' Parents are matched by Name, not by reference, so only controls whose parent has
             ' Parent's Name are hidden.
@@ -32,7 +34,7 @@ Public Class FormExtension
     ''' All Inner Control Visible
     ''' </summary>
     ''' <param name="Parent"></param>
-    Public Shared Sub VisibleAll(Parent As Control)
+    Public Sub VisibleAll(Parent As Control)
         For Each child As Control In GetInnerControllAll(Parent).ToArray
             child.Visible = True
         Next
@@ -42,7 +44,7 @@ Public Class FormExtension
     ''' </summary>
     ''' <typeparam name="T">All Inner Control Class T control find</typeparam>
     ''' <param name="Parent">All Inner Control ScrollablePanel</param>
-    Public Shared Function ContainControl(Of T As Control)(Parent As Control) As List(Of T)
+    Public Function ContainControl(Of T As Control)(Parent As Control) As List(Of T)
         Dim ChildAll As List(Of Control) = GetInnerControllAll(Parent)
         Dim result As New List(Of T)
         For Each child As Control In ChildAll
@@ -54,7 +56,8 @@ Public Class FormExtension
         Return result
     End Function
 
-    Public Shared Sub RunActionInInvaliding(target As Control, action As Action)
+    <Runtime.CompilerServices.Extension>
+    Public Sub RunActionInInvaliding(target As Control, action As Action)
         Dim RegistoryList As List(Of RegistoryEventHandler) = InvalidControlEvent(target)
         Try
             action.Invoke()
@@ -66,7 +69,7 @@ Public Class FormExtension
     End Sub
 
     '//All Controls event Invalid.
-    Private Shared Function InvalidControlEvent(target As Control) As List(Of RegistoryEventHandler)
+    Private Function InvalidControlEvent(target As Control) As List(Of RegistoryEventHandler)
         ' The target itself is included because GetInnerControllAll returns only descendants.
         Dim EventAll As List(Of Control) = New List(Of Control) From {target}
         EventAll.AddRange(GetInnerControllAll(target))
@@ -89,7 +92,7 @@ Public Class FormExtension
         Return RegistoryList
     End Function
 
-    Private Shared Function GetEventAll(target As Control) As List(Of Object)
+    Private Function GetEventAll(target As Control) As List(Of Object)
         ' DeclaredOnly limits the keys to static fields declared on the control's own runtime
         ' type, not on its base classes.
         Dim LstEvents As Reflection.FieldInfo() = target.GetType().GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly)
@@ -101,7 +104,7 @@ Public Class FormExtension
     ''' </summary>
     ''' <param name="target"></param>
     ''' <returns></returns>
-    Private Shared Function GetEventHandlerList(target As Control) As EventHandlerList
+    Private Function GetEventHandlerList(target As Control) As EventHandlerList
         ' IgnoreCase lets "EVENTS" match the protected Events property that holds the control's
         ' handlers.
         Return CType(target.GetType().GetProperty("EVENTS", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase).GetValue(target, Nothing), System.ComponentModel.EventHandlerList)
@@ -111,7 +114,7 @@ Public Class FormExtension
     ''' Registor Event Handler
     ''' </summary>
     ''' <param name="registorhandler"></param>
-    Public Shared Sub RegistorEventHandler(registorhandler As List(Of RegistoryEventHandler))
+    Public Sub RegistorEventHandler(registorhandler As List(Of RegistoryEventHandler))
         For Each Handler As RegistoryEventHandler In registorhandler
             Handler.RegistoryList.AddHandler(Handler.RegistoryKey, Handler.RegistoryDelegate)
         Next
@@ -122,7 +125,8 @@ Public Class FormExtension
     ''' </summary>
     ''' <param name="Parent">Parent that scrollablecontrol</param>
     ''' <param name="Additinals">Additional control</param>
-    Public Shared Sub AddVertical(Parent As ScrollableControl, Additinals() As Control)
+    <Runtime.CompilerServices.Extension>
+    Public Sub AddVertical(Parent As ScrollableControl, Additinals() As Control)
         For index As Integer = 0 To Additinals.Count - 1
             ' Example: index 2, Height 30, Margin.Top 3 gives y = 63 before the scroll offset.
             Dim location As New Point(Additinals(index).Left, (index * Additinals(index).Height) + Additinals(index).Margin.Top)
@@ -141,7 +145,7 @@ Public Class FormExtension
     ''' <typeparam name="T">Control</typeparam>
     ''' <param name="action">Run action</param>
     ''' <param name="sender"></param>
-    Public Shared Sub EventLock(Of T As Control)(action As Action, sender As Object)
+    Public Sub EventLock(Of T As Control)(action As Action, sender As Object)
         ' Throws before disabling anything if sender is not a T.
         Dim senderControl As T = CType(sender, T)
         senderControl.Enabled = False
@@ -158,14 +162,15 @@ Public Class FormExtension
     ''' <summary>
     ''' Disable MouseWheel Event
     ''' </summary>
-    Public Shared Sub DisableMouseWheel(control As Control)
+    <Runtime.CompilerServices.Extension>
+    Public Sub DisableMouseWheel(control As Control)
         AddHandler control.MouseWheel, AddressOf DisableMouseWheelEvent
     End Sub
 
-    Private Shared Sub DisableMouseWheelEvent(sender As Object, e As MouseEventArgs)
+    Private Sub DisableMouseWheelEvent(sender As Object, e As MouseEventArgs)
         ' Handled = True stops the default wheel scrolling; the cast throws if e is not
         ' HandledMouseEventArgs.
         DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
-End Class
+End Module
 End Namespace

@@ -16,7 +16,7 @@ Public Class IXMETOR701AMPAudioInputForm
         LoadToControl()
     End Sub
     Public Sub GetAudioInputFromUnit()
-        Dim reg As AudioInputQuery = AudioInputQuery.GetQuery()
+        Dim reg As IAudioInputQuery = AudioInputQuery.GetQuery()
 
         reg.GetAudioInputFromUnit()
     End Sub

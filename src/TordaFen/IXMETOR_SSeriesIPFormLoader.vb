@@ -57,11 +57,11 @@ Public Class IXMETOR_SSeriesIPFormLoader
         ' more entry past 13, so gPortConfigTBL must be long enough to hold them.
         For i = 0 To 8 + stIXMETOR804FDOpt - 1
 
-            sRet = "@SLF," & i + 1 & "," & gPortConfigTBL(6 + i).Mode()
+            sRet = "@SLF," & i + 1 & "," & gPortConfigTBL(6 + i).Mode
 
             ' Only mode 1 carries a target. That target is four address octets and a PJLink flag,
             ' then either the send port (flag 0) or the password (any other flag).
-            If gPortConfigTBL(6 + i).Mode() = 1 Then
+            If gPortConfigTBL(6 + i).Mode = 1 Then
                 sRet &= "," & gPortConfigTBL(6 + i).SendIP(0)
                 sRet &= "," & gPortConfigTBL(6 + i).SendIP(1)
                 sRet &= "," & gPortConfigTBL(6 + i).SendIP(2)
@@ -209,86 +209,86 @@ Public Class IXMETOR_SSeriesIPFormLoader
         form.cmbStopBit2B.SelectedIndex = tempFORRS2B.StopBit
 
         ' TCP1
-        form.cmbLAN_Func1.SelectedIndex = gPortConfigTBL(6).Mode()
-        form.cmbPJLink1.SelectedIndex = gPortConfigTBL(6).PJLink()
-        form.txPort1.Text = gPortConfigTBL(6).Port()
+        form.cmbLAN_Func1.SelectedIndex = gPortConfigTBL(6).Mode
+        form.cmbPJLink1.SelectedIndex = gPortConfigTBL(6).PJLink
+        form.txPort1.Text = gPortConfigTBL(6).Port
 
         form.txSendIp11.Text = gPortConfigTBL(6).SendIP(0)
         form.txSendIp12.Text = gPortConfigTBL(6).SendIP(1)
         form.txSendIp13.Text = gPortConfigTBL(6).SendIP(2)
         form.txSendIp14.Text = gPortConfigTBL(6).SendIP(3)
-        form.txSendPort1.Text = gPortConfigTBL(6).SendPort()
+        form.txSendPort1.Text = gPortConfigTBL(6).SendPort
 
         ' The stored password goes through mMemoSpaceCute before display. SaveMe writes the box
         ' text back unchanged.
-        form.txPass1.Text = mMemoSpaceCute(gPortConfigTBL(6).Pass())
+        form.txPass1.Text = mMemoSpaceCute(gPortConfigTBL(6).Pass)
 
         ' TCP2
-        form.cmbLAN_Func2.SelectedIndex = gPortConfigTBL(7).Mode()
-        form.cmbPJLink2.SelectedIndex = gPortConfigTBL(7).PJLink()
-        form.txPort2.Text = gPortConfigTBL(7).Port()
+        form.cmbLAN_Func2.SelectedIndex = gPortConfigTBL(7).Mode
+        form.cmbPJLink2.SelectedIndex = gPortConfigTBL(7).PJLink
+        form.txPort2.Text = gPortConfigTBL(7).Port
 
         form.txSendIp21.Text = gPortConfigTBL(7).SendIP(0)
         form.txSendIp22.Text = gPortConfigTBL(7).SendIP(1)
         form.txSendIp23.Text = gPortConfigTBL(7).SendIP(2)
         form.txSendIp24.Text = gPortConfigTBL(7).SendIP(3)
-        form.txSendPort2.Text = gPortConfigTBL(7).SendPort()
+        form.txSendPort2.Text = gPortConfigTBL(7).SendPort
 
-        form.txPass2.Text = mMemoSpaceCute(gPortConfigTBL(7).Pass())
+        form.txPass2.Text = mMemoSpaceCute(gPortConfigTBL(7).Pass)
 
         ' TCP3
-        form.cmbLAN_Func3.SelectedIndex = gPortConfigTBL(8).Mode()
-        form.cmbPJLink3.SelectedIndex = gPortConfigTBL(8).PJLink()
-        form.txPort3.Text = gPortConfigTBL(8).Port()
+        form.cmbLAN_Func3.SelectedIndex = gPortConfigTBL(8).Mode
+        form.cmbPJLink3.SelectedIndex = gPortConfigTBL(8).PJLink
+        form.txPort3.Text = gPortConfigTBL(8).Port
 
         form.txSendIp31.Text = gPortConfigTBL(8).SendIP(0)
         form.txSendIp32.Text = gPortConfigTBL(8).SendIP(1)
         form.txSendIp33.Text = gPortConfigTBL(8).SendIP(2)
         form.txSendIp34.Text = gPortConfigTBL(8).SendIP(3)
-        form.txSendPort3.Text = gPortConfigTBL(8).SendPort()
+        form.txSendPort3.Text = gPortConfigTBL(8).SendPort
 
-        form.txPass3.Text = mMemoSpaceCute(gPortConfigTBL(8).Pass())
+        form.txPass3.Text = mMemoSpaceCute(gPortConfigTBL(8).Pass)
 
         ' TCP4
-        form.cmbLAN_Func4.SelectedIndex = gPortConfigTBL(9).Mode()
+        form.cmbLAN_Func4.SelectedIndex = gPortConfigTBL(9).Mode
 
-        form.cmbPJLink4.SelectedIndex = gPortConfigTBL(9).PJLink()
-        form.txPort4.Text = gPortConfigTBL(9).Port()
+        form.cmbPJLink4.SelectedIndex = gPortConfigTBL(9).PJLink
+        form.txPort4.Text = gPortConfigTBL(9).Port
 
         form.txSendIp41.Text = gPortConfigTBL(9).SendIP(0)
         form.txSendIp42.Text = gPortConfigTBL(9).SendIP(1)
         form.txSendIp43.Text = gPortConfigTBL(9).SendIP(2)
         form.txSendIp44.Text = gPortConfigTBL(9).SendIP(3)
-        form.txSendPort4.Text = gPortConfigTBL(9).SendPort()
+        form.txSendPort4.Text = gPortConfigTBL(9).SendPort
 
-        form.txPass4.Text = mMemoSpaceCute(gPortConfigTBL(9).Pass())
+        form.txPass4.Text = mMemoSpaceCute(gPortConfigTBL(9).Pass)
 
         ' TCP5
 
-        form.cmbLAN_Func5.SelectedIndex = gPortConfigTBL(10).Mode()
-        form.cmbPJLink5.SelectedIndex = gPortConfigTBL(10).PJLink()
+        form.cmbLAN_Func5.SelectedIndex = gPortConfigTBL(10).Mode
+        form.cmbPJLink5.SelectedIndex = gPortConfigTBL(10).PJLink
         form.txPort5.Text = gPortConfigTBL(10).Port
 
         form.txSendIp51.Text = gPortConfigTBL(10).SendIP(0)
         form.txSendIp52.Text = gPortConfigTBL(10).SendIP(1)
         form.txSendIp53.Text = gPortConfigTBL(10).SendIP(2)
         form.txSendIp54.Text = gPortConfigTBL(10).SendIP(3)
-        form.txSendPort5.Text = gPortConfigTBL(10).SendPort()
+        form.txSendPort5.Text = gPortConfigTBL(10).SendPort
 
-        form.txPass5.Text = mMemoSpaceCute(gPortConfigTBL(10).Pass())
+        form.txPass5.Text = mMemoSpaceCute(gPortConfigTBL(10).Pass)
 
         ' TCP6
-        form.cmbLAN_Func6.SelectedIndex = gPortConfigTBL(11).Mode()
-        form.cmbPJLink6.SelectedIndex = gPortConfigTBL(11).PJLink()
+        form.cmbLAN_Func6.SelectedIndex = gPortConfigTBL(11).Mode
+        form.cmbPJLink6.SelectedIndex = gPortConfigTBL(11).PJLink
         form.txPort6.Text = gPortConfigTBL(11).Port
 
         form.txSendIp61.Text = gPortConfigTBL(11).SendIP(0)
         form.txSendIp62.Text = gPortConfigTBL(11).SendIP(1)
         form.txSendIp63.Text = gPortConfigTBL(11).SendIP(2)
         form.txSendIp64.Text = gPortConfigTBL(11).SendIP(3)
-        form.txSendPort6.Text = gPortConfigTBL(11).SendPort()
+        form.txSendPort6.Text = gPortConfigTBL(11).SendPort
 
-        form.txPass6.Text = mMemoSpaceCute(gPortConfigTBL(11).Pass())
+        form.txPass6.Text = mMemoSpaceCute(gPortConfigTBL(11).Pass)
 
         ' TCP7
         form.cmbLAN_Func7.SelectedIndex = gPortConfigTBL(12).Mode
@@ -299,9 +299,9 @@ Public Class IXMETOR_SSeriesIPFormLoader
         form.txSendIp72.Text = gPortConfigTBL(12).SendIP(1)
         form.txSendIp73.Text = gPortConfigTBL(12).SendIP(2)
         form.txSendIp74.Text = gPortConfigTBL(12).SendIP(3)
-        form.txSendPort7.Text = gPortConfigTBL(12).SendPort()
+        form.txSendPort7.Text = gPortConfigTBL(12).SendPort
 
-        form.txPass7.Text = mMemoSpaceCute(gPortConfigTBL(12).Pass())
+        form.txPass7.Text = mMemoSpaceCute(gPortConfigTBL(12).Pass)
 
         'TCP8
         form.cmbLAN_Func8.SelectedIndex = gPortConfigTBL(13).Mode
@@ -312,9 +312,9 @@ Public Class IXMETOR_SSeriesIPFormLoader
         form.txSendIp82.Text = gPortConfigTBL(13).SendIP(1)
         form.txSendIp83.Text = gPortConfigTBL(13).SendIP(2)
         form.txSendIp84.Text = gPortConfigTBL(13).SendIP(3)
-        form.txSendPort8.Text = gPortConfigTBL(13).SendPort()
+        form.txSendPort8.Text = gPortConfigTBL(13).SendPort
 
-        form.txPass8.Text = mMemoSpaceCute(gPortConfigTBL(13).Pass())
+        form.txPass8.Text = mMemoSpaceCute(gPortConfigTBL(13).Pass)
     End Sub
 
     ''' <summary>
@@ -346,14 +346,14 @@ Public Class IXMETOR_SSeriesIPFormLoader
         gPortConfigTBL(7).SendIP(1) = form.txSendIp22.Text
         gPortConfigTBL(7).SendIP(2) = form.txSendIp23.Text
         gPortConfigTBL(7).SendIP(3) = form.txSendIp24.Text
-        gPortConfigTBL(7).SendPort() = form.txSendPort2.Text
+        gPortConfigTBL(7).SendPort = form.txSendPort2.Text
 
-        gPortConfigTBL(7).Pass() = form.txPass2.Text
+        gPortConfigTBL(7).Pass = form.txPass2.Text
 
         ' TCP3
-        gPortConfigTBL(8).Mode() = form.cmbLAN_Func3.SelectedIndex()
-        gPortConfigTBL(8).PJLink() = form.cmbPJLink3.SelectedIndex()
-        gPortConfigTBL(8).Port() = form.txPort3.Text
+        gPortConfigTBL(8).Mode = form.cmbLAN_Func3.SelectedIndex()
+        gPortConfigTBL(8).PJLink = form.cmbPJLink3.SelectedIndex()
+        gPortConfigTBL(8).Port = form.txPort3.Text
 
         gPortConfigTBL(8).SendIP(0) = form.txSendIp31.Text
         gPortConfigTBL(8).SendIP(1) = form.txSendIp32.Text
@@ -364,69 +364,69 @@ Public Class IXMETOR_SSeriesIPFormLoader
         gPortConfigTBL(8).Pass = form.txPass3.Text
 
         ' TCP4
-        gPortConfigTBL(9).Mode() = form.cmbLAN_Func4.SelectedIndex()
-        gPortConfigTBL(9).PJLink() = form.cmbPJLink4.SelectedIndex()
-        gPortConfigTBL(9).Port() = form.txPort4.Text
+        gPortConfigTBL(9).Mode = form.cmbLAN_Func4.SelectedIndex()
+        gPortConfigTBL(9).PJLink = form.cmbPJLink4.SelectedIndex()
+        gPortConfigTBL(9).Port = form.txPort4.Text
 
         gPortConfigTBL(9).SendIP(0) = form.txSendIp41.Text
         gPortConfigTBL(9).SendIP(1) = form.txSendIp42.Text
         gPortConfigTBL(9).SendIP(2) = form.txSendIp43.Text
         gPortConfigTBL(9).SendIP(3) = form.txSendIp44.Text
-        gPortConfigTBL(9).SendPort() = form.txSendPort4.Text
+        gPortConfigTBL(9).SendPort = form.txSendPort4.Text
 
-        gPortConfigTBL(9).Pass() = form.txPass4.Text
+        gPortConfigTBL(9).Pass = form.txPass4.Text
 
         ' TCP5
-        gPortConfigTBL(10).Mode() = form.cmbLAN_Func5.SelectedIndex
-        gPortConfigTBL(10).PJLink() = form.cmbPJLink5.SelectedIndex
-        gPortConfigTBL(10).Port() = form.txPort5.Text
+        gPortConfigTBL(10).Mode = form.cmbLAN_Func5.SelectedIndex
+        gPortConfigTBL(10).PJLink = form.cmbPJLink5.SelectedIndex
+        gPortConfigTBL(10).Port = form.txPort5.Text
 
         gPortConfigTBL(10).SendIP(0) = form.txSendIp51.Text
         gPortConfigTBL(10).SendIP(1) = form.txSendIp52.Text
         gPortConfigTBL(10).SendIP(2) = form.txSendIp53.Text
         gPortConfigTBL(10).SendIP(3) = form.txSendIp54.Text
-        gPortConfigTBL(10).SendPort() = form.txSendPort5.Text
+        gPortConfigTBL(10).SendPort = form.txSendPort5.Text
 
-        gPortConfigTBL(10).Pass() = form.txPass5.Text
+        gPortConfigTBL(10).Pass = form.txPass5.Text
 
         ' TCP6
-        gPortConfigTBL(11).Mode() = form.cmbLAN_Func6.SelectedIndex
-        gPortConfigTBL(11).PJLink() = form.cmbPJLink6.SelectedIndex
-        gPortConfigTBL(11).Port() = form.txPort6.Text
+        gPortConfigTBL(11).Mode = form.cmbLAN_Func6.SelectedIndex
+        gPortConfigTBL(11).PJLink = form.cmbPJLink6.SelectedIndex
+        gPortConfigTBL(11).Port = form.txPort6.Text
 
         gPortConfigTBL(11).SendIP(0) = form.txSendIp61.Text
         gPortConfigTBL(11).SendIP(1) = form.txSendIp62.Text
         gPortConfigTBL(11).SendIP(2) = form.txSendIp63.Text
         gPortConfigTBL(11).SendIP(3) = form.txSendIp64.Text
-        gPortConfigTBL(11).SendPort() = form.txSendPort6.Text
+        gPortConfigTBL(11).SendPort = form.txSendPort6.Text
 
-        gPortConfigTBL(11).Pass() = form.txPass6.Text
+        gPortConfigTBL(11).Pass = form.txPass6.Text
 
         ' TCP7
-        gPortConfigTBL(12).Mode() = form.cmbLAN_Func7.SelectedIndex
-        gPortConfigTBL(12).PJLink() = form.cmbPJLink7.SelectedIndex
-        gPortConfigTBL(12).Port() = form.txPort7.Text
+        gPortConfigTBL(12).Mode = form.cmbLAN_Func7.SelectedIndex
+        gPortConfigTBL(12).PJLink = form.cmbPJLink7.SelectedIndex
+        gPortConfigTBL(12).Port = form.txPort7.Text
 
         gPortConfigTBL(12).SendIP(0) = form.txSendIp71.Text
         gPortConfigTBL(12).SendIP(1) = form.txSendIp72.Text
         gPortConfigTBL(12).SendIP(2) = form.txSendIp73.Text
         gPortConfigTBL(12).SendIP(3) = form.txSendIp74.Text
-        gPortConfigTBL(12).SendPort() = form.txSendPort7.Text
+        gPortConfigTBL(12).SendPort = form.txSendPort7.Text
 
-        gPortConfigTBL(12).Pass() = form.txPass7.Text
+        gPortConfigTBL(12).Pass = form.txPass7.Text
 
         ' TCP8
-        gPortConfigTBL(13).Mode() = form.cmbLAN_Func8.SelectedIndex
-        gPortConfigTBL(13).PJLink() = form.cmbPJLink8.SelectedIndex()
-        gPortConfigTBL(13).Port() = form.txPort8.Text
+        gPortConfigTBL(13).Mode = form.cmbLAN_Func8.SelectedIndex
+        gPortConfigTBL(13).PJLink = form.cmbPJLink8.SelectedIndex()
+        gPortConfigTBL(13).Port = form.txPort8.Text
 
         gPortConfigTBL(13).SendIP(0) = form.txSendIp81.Text
         gPortConfigTBL(13).SendIP(1) = form.txSendIp82.Text
         gPortConfigTBL(13).SendIP(2) = form.txSendIp83.Text
         gPortConfigTBL(13).SendIP(3) = form.txSendIp84.Text
-        gPortConfigTBL(13).SendPort() = form.txSendPort8.Text
+        gPortConfigTBL(13).SendPort = form.txSendPort8.Text
 
-        gPortConfigTBL(13).Pass() = form.txPass8.Text
+        gPortConfigTBL(13).Pass = form.txPass8.Text
 
         ' RS 1
         gPortConfigTBL(0).Format = mGetBaudRate(form.cmbBps1.SelectedIndex(), form.cmbDataBit1.SelectedIndex(), form.cmbParity1.SelectedIndex(), form.cmbStopBit1.SelectedIndex())

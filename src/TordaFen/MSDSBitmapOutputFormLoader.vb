@@ -57,13 +57,13 @@ Public Class MSDSBitmapOutputFormLoader
     Private Shared Sub DisplayMe()
         Dim box(,) As PictureBox = GetPrivateField("wPicBox")
 
-        For Output = 0 To (stOutputMax * 2 - 1) Step 1
+        For Output As Integer = 0 To (stOutputMax * 2 - 1) Step 1
             For p = 0 To 4 Step 1
                 box(Output, p).BackColor = Color.Gray
             Next p
         Next Output
 
-        For Output = 0 To (stOutputMax * 2 - 1) Step 1
+        For Output As Integer = 0 To (stOutputMax * 2 - 1) Step 1
             ' Status selects the column that is highlighted and must be 0 to 4.
             box(Output, gBitmapConfig(Output, 0).Status).BackColor = Color.Blue
         Next Output
@@ -114,7 +114,7 @@ Public Class MSDSBitmapOutputFormLoader
         Next
 
         'BMPのボタンは全てDisabledにする
-        For Output = 0 To stOutputMax * 2 - 1
+        For Output As Integer = 0 To stOutputMax * 2 - 1
             ' Column 0 is never disabled here.
             For sw = 1 To 4
                 button(Output, sw).Enabled = False
@@ -122,7 +122,7 @@ Public Class MSDSBitmapOutputFormLoader
         Next
 
         'BMPが登録してあればEnableにする
-        For Output = 0 To (stOutputMax * 2 - 1)
+        For Output As Integer = 0 To (stOutputMax * 2 - 1)
             ' Registration entry j maps to column j+1, so GBDCount must not exceed 4.
             For j = 0 To GBDCount - 1
                 If BitmapRegistedStatus(j) = 1 Then
@@ -153,14 +153,14 @@ Public Class MSDSBitmapOutputFormLoader
         Next
 
         'BMPのピクチャボックスは全てDisabledにする
-        For Output = 0 To stOutputMax * 2 - 1
+        For Output As Integer = 0 To stOutputMax * 2 - 1
             For sw = 1 To 4
                 box(Output, sw).Enabled = False
             Next
         Next
 
         'BMPが登録してあればEnableにする
-        For Output = 0 To (stOutputMax * 2 - 1)
+        For Output As Integer = 0 To (stOutputMax * 2 - 1)
             For j = 0 To GBDCount - 1
                 If BitmapRegistedStatus(j) = 1 Then
                     box(Output, j + 1).Enabled = True

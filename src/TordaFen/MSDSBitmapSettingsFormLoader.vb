@@ -543,7 +543,7 @@ Public Class MSDSBitmapSettingsFormLoader
     ''' </summary>
     Private Shared Sub SetPrivateField(name As String, value As Object)
         Dim targetType = GetType(frmBmp)
-        Dim bindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim bindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim target = targetType.GetField(name, bindingFlags)
         target.SetValue(My.Forms.frmBmp, value)
     End Sub
@@ -555,7 +555,7 @@ Public Class MSDSBitmapSettingsFormLoader
     ''' </summary>
     Private Shared Function GetPrivateField(name As String) As Object
         Dim targetType = GetType(frmBmp)
-        Dim bindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim bindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
         Dim infs = targetType.GetFields(bindingFlags)
         For Each inf In infs
@@ -572,7 +572,7 @@ Public Class MSDSBitmapSettingsFormLoader
     ''' </summary>
     Private Shared Function InvokePrivateMethod(name As String, ParamArray parameters As Object()) As Object
         Dim targetType = GetType(frmBmp)
-        Dim bindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim bindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
         Dim infs = targetType.GetMethods(bindingFlags)
         For Each inf In infs
@@ -619,6 +619,21 @@ Public Class BitmapBackColorControlGroup
         Me.TrkbarGreen = trkbarGreen
         Me.TrkbarBlue = trkbarBlue
         Me.Image = image
+    End Sub
+
+    ''' <summary>
+    ''' Shows the stored background colour of bitmap pBitmapNo (from 1) on output pOutCh (from 1)
+    ''' on the panel, bars and labels. Nothing is sent.
+    ''' </summary>
+    Public Sub LoadBackColor(pBitmapNo As Integer, pOutCh As Integer)
+        Dim c As tagBitmapConfig = gBitmapConfig(pOutCh - 1, pBitmapNo - 1)
+        Image.BackColor = Color.FromArgb(c.Red, c.Green, c.Blue)
+        TrkbarRed.Value = c.Red
+        TrkbarGreen.Value = c.Green
+        TrkbarBlue.Value = c.Blue
+        lblRed.Text = CStr(c.Red)
+        lblGreen.Text = CStr(c.Green)
+        lblBlue.Text = CStr(c.Blue)
     End Sub
 End Class
 End Namespace

@@ -487,7 +487,7 @@ Partial Module Module1
         End Try
     End Function
 
-    Public Function mSendMessage(ByVal pMsg As String, ByVal pWaitFlag As Boolean, ByVal pTime As Integer, ByVal pChkFlag As Boolean, ByVal pMsgFlag As Boolean) As String
+    Public Function mSendMessage(ByVal pMsg As String, ByVal pWaitFlag As Boolean, ByVal pTime As Integer, Optional ByVal pChkFlag As Boolean = False, Optional ByVal pMsgFlag As Boolean = True) As String
         Dim rMsg(NAME_SLAVE3_CH5_UP - 1) As String
 
         Dim lRcvMsg2 As String

@@ -32,7 +32,7 @@ Public Class PanelAnalogInput
         ' Detached while SetControl fills cmbKind, so showing the device state sends no SAI
         ' command.
         Call RemoveEventHandler()
-        Call RunActionInInvaliding(Me, AddressOf SetControl)
+        Call FormExtension.RunActionInInvaliding(Me, AddressOf SetControl)
         Call SetEventHandler()
 
     End Sub

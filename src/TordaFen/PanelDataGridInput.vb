@@ -375,17 +375,17 @@ Public Class PanelDataGridInput
         Dim value As String = ""
         If gStatus.InWearing(i \ 4) = INPUT_ANALOG Then
             Select Case gVideoInput.VideoInput(i).Kind
-                Case InputSetting.InputType.AUTO
+                Case InputType.AUTO
                     value = My.Resources.STR_INPUT_TYPE_AUTO
-                Case InputSetting.InputType.RGB
+                Case InputType.RGB
                     value = My.Resources.STR_INPUT_TYPE_RGB
-                Case InputSetting.InputType.YPbPr
+                Case InputType.YPbPr
                     value = My.Resources.STR_INPUT_TYPE_YPbPr
-                Case InputSetting.InputType.VIDEO_AUTO
+                Case InputType.VIDEO_AUTO
                     value = My.Resources.STR_INPUT_TYPE_VIDEO_AUTO
-                Case InputSetting.InputType.VIDEO
+                Case InputType.VIDEO
                     value = My.Resources.STR_INPUT_TYPE_VIDEO
-                Case InputSetting.InputType.S_VIDEO
+                Case InputType.S_VIDEO
                     value = My.Resources.STR_INPUT_TYPE_S_VIDEO
             End Select
         Else

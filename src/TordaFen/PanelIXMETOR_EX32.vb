@@ -41,7 +41,7 @@ Public Class PanelIXMETOR_EX32
         ' The tab control is set to OwnerDrawFixed, so without this handler the tab captions are
         ' not drawn.
         AddHandler TabFrontPanel.DrawItem, AddressOf TabControl_DrawItem
-        RunActionInInvaliding(Me, AddressOf SetControl)
+        FormExtension.RunActionInInvaliding(Me, AddressOf SetControl)
 
     End Sub
 

@@ -50,8 +50,8 @@ Public Class PanelOutputTimingCanTestPatternScroll
     Protected Sub SetControl()
         ' Stored values must fit the item lists: test pattern 0 to 17, scroll 0 to 10. Other
         ' values make SelectedIndex throw.
-        Me.cmbTestPattern1.SelectedIndex = Output(ChannelIndex).TestPattern()
-        Me.cmbScroll1.SelectedIndex = Output(ChannelIndex).TestPatternScroll()
+        Me.cmbTestPattern1.SelectedIndex = Output(ChannelIndex).TestPattern
+        Me.cmbScroll1.SelectedIndex = Output(ChannelIndex).TestPatternScroll
         SetScroll(Me.cmbTestPattern1.SelectedIndex, cmbScroll1)
     End Sub
     Private Sub ChangeEnableControls()

@@ -37,8 +37,8 @@ Class IXMETOR_SSeriesControlHiddener
 
             ' Controls are matched by name anywhere in the form. Hiding GroupBox14 also hides the
             ' colour button and swatch inside it.
-            Dim IsMatch As Boolean = ((ctrl.Name = NameOf(IXMETOR701AMPVideoOutputForm.lblWipEffectColor) Or
-                ctrl.Name = NameOf(IXMETOR701AMPVideoOutputForm.GroupBox14)))
+            Dim IsMatch As Boolean = ((ctrl.Name = NameOf(IXMETOR701AMPOutputSettingPanel.lblWipEffectColor) Or
+                ctrl.Name = NameOf(IXMETOR701AMPOutputSettingPanel.GroupBox14)))
 
             If IsMatch Then
                 ctrl.Visible = False

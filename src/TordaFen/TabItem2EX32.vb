@@ -60,7 +60,7 @@ Public Class TabItem2EX32
         Next
         PanelNameCrossPoint = GetPanelList(LabelName, ModuleName.CrossPointTable).ToArray
         SetPanelLocation(PanelNameCrossPoint)
-        AddVertical(PanelCrossPoint, PanelNameCrossPoint)
+        FormExtension.AddVertical(PanelCrossPoint, PanelNameCrossPoint)
     End Sub
 
     Private Sub SetPanelAllSetting()
@@ -72,7 +72,7 @@ Public Class TabItem2EX32
         Next
         PanelNameAllSetting = GetPanelList(LabelName, ModuleName.PresetMemoryTable).ToArray
         SetPanelLocation(PanelNameAllSetting)
-        AddVertical(PanelAllSetting, PanelNameAllSetting)
+        FormExtension.AddVertical(PanelAllSetting, PanelNameAllSetting)
     End Sub
 
     ''' <summary>

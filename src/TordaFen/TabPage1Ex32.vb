@@ -60,7 +60,7 @@ Public Class TabPage1Ex32
         Next
         PanelNameIN = GetPanelNameList(LabelName, ModuleName.InputTable).ToArray
         SetPanelLocation(PanelNameIN)
-        AddVertical(PanelInput, PanelNameIN)
+        FormExtension.AddVertical(PanelInput, PanelNameIN)
     End Sub
 
 
@@ -73,7 +73,7 @@ Public Class TabPage1Ex32
         Next
         PanelNameVideoOUT = GetPanelNameList(LabelName, ModuleName.VideoOutputTable).ToArray
         SetPanelLocation(PanelNameVideoOUT)
-        AddVertical(PanelVideoOutput, PanelNameVideoOUT)
+        FormExtension.AddVertical(PanelVideoOutput, PanelNameVideoOUT)
     End Sub
 
     Private Sub SetPanelAudioOut()
@@ -88,7 +88,7 @@ Public Class TabPage1Ex32
         Next
         PanelNameAudioOUT = GetPanelNameUpDownList(LabelName, ModuleName.AudioOutputTable).ToArray
         SetPanelLocation(PanelNameAudioOUT)
-        AddVertical(PanelAudioOutput, PanelNameAudioOUT)
+        FormExtension.AddVertical(PanelAudioOutput, PanelNameAudioOUT)
     End Sub
     ''' <summary>
     ''' labelList needs at least NUMBER_OF_OPTION entries, or labelList(i) throws. Rows get Index 1

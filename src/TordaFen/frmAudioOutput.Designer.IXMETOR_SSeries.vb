@@ -150,11 +150,11 @@ Public Class IXMETOR_SSeriesAudioOutputFormLoader
         SamplingFrequencies = DirectCast(GetPrivateField("wSamplingFreq"), Integer())
         SamplingFrequencies(0) = enumSamplingFreq.ASREF
         SamplingFrequencies(1) = enumSamplingFreq.SDI
-        SamplingFrequencies(2) = enumSamplingFreq.f48k
+        SamplingFrequencies(2) = enumSamplingFreq.f32k
         SamplingFrequencies(3) = enumSamplingFreq.f44p1k
-        SamplingFrequencies(4) = enumSamplingFreq.f32k
-        SamplingFrequencies(5) = enumSamplingFreq.f96k
-        SamplingFrequencies(6) = enumSamplingFreq.f88p2k
+        SamplingFrequencies(4) = enumSamplingFreq.f48k
+        SamplingFrequencies(5) = enumSamplingFreq.f88p2k
+        SamplingFrequencies(6) = enumSamplingFreq.f96k
         SamplingFrequencies(7) = enumSamplingFreq.f19k
     End Sub
 

@@ -21,7 +21,7 @@ Public Class BitmapAspectControlGroup
     ''' Modes 0 and 2 use the base size and mode 1 fills the panel. The picture is then repositioned
     ''' from cmbPosition.
     ''' </summary>
-    Private Sub SetZoom(pMode As Integer)
+    Friend Sub SetZoom(pMode As Integer)
         Select Case pMode
             Case 0
                 picBitmap.Size = Me.BaseBitmapPictureBoxSize
@@ -32,10 +32,21 @@ Public Class BitmapAspectControlGroup
         End Select
         SetEfect(cmbPosition.SelectedIndex)
     End Sub
+
+    ''' <summary>
+    ''' Selects the stored position and aspect of bitmap pBitmapNo (from 1) on output pOutCh (from
+    ''' 1) and sizes and places the picture to match. Nothing is sent.
+    ''' </summary>
+    Public Sub LoadAspect(pOutCh As Integer, pBitmapNo As Integer)
+        Dim c As tagBitmapConfig = gBitmapConfig(pOutCh - 1, pBitmapNo - 1)
+        cmbPosition.SelectedIndex = c.Position
+        cmbAspect.SelectedIndex = c.Aspect
+        SetZoom(c.Aspect)
+    End Sub
     ''' <summary>
     ''' An index outside 0 to 4 leaves the position unchanged.
     ''' </summary>
-    Private Sub SetEfect(pMode As Integer)
+    Friend Sub SetEfect(pMode As Integer)
         Select Case pMode
             Case 0 'Center
                 ' The halves are rounded to even. For example, (100 - 51) / 2 = 24.5 gives 24.

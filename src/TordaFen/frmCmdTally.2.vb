@@ -228,7 +228,7 @@ UserError:
         GrpOn.Visible = False
         mPanel.Location = p
         AddHandler mPanel.RefreshToggleStartupStatus, AddressOf Me.mSetDiffFlagEX32
-        For Each mControl As Control In GetInnerControllAll(Me)
+        For Each mControl As Control In FormExtension.GetInnerControllAll(Me)
             ' Controls anchored to the bottom are skipped, since resizing the form already moves
             ' them.
             If (mControl.Anchor And AnchorStyles.Bottom) = False Then

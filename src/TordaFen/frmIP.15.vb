@@ -670,10 +670,10 @@ Partial Public Class frmIP
     Private Sub AddEventHandlerInIXMETOR6203()
         ' Each call adds another subscription to these four events, so calling it twice runs the
         ' handler twice for every change. Only the 1B combo boxes are hooked here.
-        AddHandler cmbBps1B.SelectedIndexChanged, AddressOf EqualizeDisplayToIN6ControlsEventHandler
-        AddHandler cmbDataBit1B.SelectedIndexChanged, AddressOf EqualizeDisplayToIN6ControlsEventHandler
-        AddHandler cmbParity1B.SelectedIndexChanged, AddressOf EqualizeDisplayToIN6ControlsEventHandler
-        AddHandler cmbStopBit1B.SelectedIndexChanged, AddressOf EqualizeDisplayToIN6ControlsEventHandler
+        AddHandler cmbBps1B.SelectedIndexChanged, EqualizeDisplayToIN6ControlsEventHandler
+        AddHandler cmbDataBit1B.SelectedIndexChanged, EqualizeDisplayToIN6ControlsEventHandler
+        AddHandler cmbParity1B.SelectedIndexChanged, EqualizeDisplayToIN6ControlsEventHandler
+        AddHandler cmbStopBit1B.SelectedIndexChanged, EqualizeDisplayToIN6ControlsEventHandler
     End Sub
     Private Sub EqualizeDisplayToIN6Controls()
         Select Case stMachineType

@@ -42,12 +42,12 @@ Partial Public Class frmMainPanel
     ''' </summary>
     Private Sub ChangeDisplayInAudioOutputSwitching()
         Select Case AudioOutputSwitchingStatus
-            Case AudioOutputSwitching.OneToFour
+            Case AudioOutputSwitchingStatusEnum.displayOneToFourAudioOutput
                 DisplayFiveToEightAudioOutput()
-                AudioOutputSwitchingStatus = AudioOutputSwitching.FiveToEight
-            Case AudioOutputSwitching.FiveToEight
+                AudioOutputSwitchingStatus = AudioOutputSwitchingStatusEnum.displayFiveToEightAudioOutput
+            Case AudioOutputSwitchingStatusEnum.displayFiveToEightAudioOutput
                 DisplayOneToFourAudioOutput()
-                AudioOutputSwitchingStatus = AudioOutputSwitching.OneToFour
+                AudioOutputSwitchingStatus = AudioOutputSwitchingStatusEnum.displayOneToFourAudioOutput
         End Select
     End Sub
 
@@ -56,9 +56,9 @@ Partial Public Class frmMainPanel
     ''' </summary>
     Private Sub DisplayInAudioOutputSwitching()
         Select Case AudioOutputSwitchingStatus
-            Case AudioOutputSwitching.OneToFour
+            Case AudioOutputSwitchingStatusEnum.displayOneToFourAudioOutput
                 DisplayOneToFourAudioOutput()
-            Case AudioOutputSwitching.FiveToEight
+            Case AudioOutputSwitchingStatusEnum.displayFiveToEightAudioOutput
                 DisplayFiveToEightAudioOutput()
         End Select
     End Sub
@@ -189,7 +189,7 @@ Partial Public Class frmMainPanel
     ''' </summary>
     Private Function IsDisplayedChannelInIXMETOR6203(channelNumber As Integer) As Boolean
         Select Case OutputChannelSwitchingStatus
-            Case ConstOutputChannelSwitching.BasicChannel
+            Case OutputChannelSwitchingStatusEnum.displayOneToFourOutputChannel
                 ' And evaluates both sides here, but both are plain comparisons, so that has no
                 ' side effect.
                 If gVideoFunction.ModeSelect = VideoMode.YPbPr50 And (channelNumber = 2 Or channelNumber = 4) Then
@@ -197,7 +197,7 @@ Partial Public Class frmMainPanel
                 ElseIf 1 <= channelNumber And channelNumber <= 4 Then
                     Return True
                 End If
-            Case ConstOutputChannelSwitching.ExtensionsChannel
+            Case OutputChannelSwitchingStatusEnum.displayFiveToEightOutputChannel
                 If gVideoFunction.ModeSelect = VideoMode.YPbPr50 And (channelNumber = 6 Or channelNumber = 8) Then
                     Return False
                 ElseIf 5 <= channelNumber And channelNumber <= 8 Then

@@ -5,9 +5,9 @@ Partial Public Class frmVideoOutput
     Private Sub GetVideoFunctionModeCommand()
 
         Select Case stMachineType
-            ' A To range in Select Case compares the numeric enum values. Any MACHINENAME member
+            ' A To range in Select Case compares the numeric enum values. Any MACHINENAME_TYPE member
             ' whose value falls between these two also takes this branch.
-            Case MACHINENAME.IXMETOR700ULTRA To MACHINENAME.IXMETOR500DVI
+            Case MACHINENAME_TYPE.IXMETOR700ULTRA To MACHINENAME_TYPE.IXMETOR500DVI
                 '----- Get Current Video Scaling Mode -----
 
                 rMsg = mSendMessage("@GOR", True, 10, True, True)    '@GOR;DCH;mstep,lbstep,rbstep,clstep,crstep
@@ -144,7 +144,7 @@ Partial Public Class frmVideoOutput
     ''' <param name="pComboBox">target combobox</param>
     Private Sub LoadVideoSwitching(ByVal pComboBox As ComboBox)
         Select Case stMachineType
-            Case MACHINENAME.IXMETOR500S, MACHINENAME.IXMETOR700S
+            Case MACHINENAME_TYPE.IXMETOR500S, MACHINENAME_TYPE.IXMETOR700S
                 ' Both branches add exactly seven entries, so an index from 0 to 6 stays in range
                 ' whichever model is active.
                 With pComboBox
@@ -188,14 +188,14 @@ Partial Public Class frmVideoOutput
         With pCmb
             .Items.Clear()
             Select Case stMachineType
-                Case MACHINENAME.IXMETOR808S, MACHINENAME.IXMETOR304SDI, MACHINENAME.IXMETOR502, MACHINENAME.IXMETOR808X, MACHINENAME.IXMETOR301SDI
+                Case MACHINENAME_TYPE.IXMETOR808S, MACHINENAME_TYPE.IXMETOR304SDI, MACHINENAME_TYPE.IXMETOR502, MACHINENAME_TYPE.IXMETOR808X, MACHINENAME_TYPE.IXMETOR301SDI
                     ' Each item's device code is stored at the same index in wResolution, because
                     ' the index and the code can differ. For example, on an IXMETOR808S with
                     ' stIXMETOR804FDOpt = 0 the STR124 entry is skipped, so index 1 shows STR125 but
                     ' holds code 2. Read the selection through wResolution rather than using
                     ' SelectedIndex as the code.
                     .Items.Add(My.Resources.STR123) : wResolution(cnt) = 0 : cnt += 1
-                    If stMachineType = MACHINENAME.IXMETOR808S Then
+                    If stMachineType = MACHINENAME_TYPE.IXMETOR808S Then
                         ' The STR124 entry appears on an IXMETOR808S only when stIXMETOR804FDOpt is
                         ' non-zero. Every later entry on that model moves up one index when it is
                         ' absent, while its code stays the same.
@@ -235,7 +235,7 @@ Partial Public Class frmVideoOutput
                     .Items.Add(My.Resources.STR152) : wResolution(cnt) = 29 : cnt += 1
                     .Items.Add(My.Resources.STR153) : wResolution(cnt) = 30 : cnt += 1
                     .Items.Add(My.Resources.STR154) : wResolution(cnt) = 31 : cnt += 1
-                Case MACHINENAME.XDIPRO, MACHINENAME.GE4, MACHINENAME.IXMETOR202SDI, MACHINENAME.IXMETOR1600AV
+                Case MACHINENAME_TYPE.XDIPRO, MACHINENAME_TYPE.GE4, MACHINENAME_TYPE.IXMETOR202SDI, MACHINENAME_TYPE.IXMETOR1600AV
                     .Items.Add(My.Resources.STR123) : wResolution(cnt) = 0 : cnt += 1
                     .Items.Add(My.Resources.STR124) : wResolution(cnt) = 1 : cnt += 1
                     .Items.Add(My.Resources.STR125) : wResolution(cnt) = 2 : cnt += 1
@@ -341,26 +341,26 @@ Partial Public Class frmVideoOutput
             .Items.Add(My.Resources.STR_NotConnected) '"Not connected"
             .Items.Add(My.Resources.STR_SelectedChannel)
             Select Case stMachineType
-                Case MACHINENAME.IXMETOR808S
+                Case MACHINENAME_TYPE.IXMETOR808S
                     ' The count comes from stInputMax. When it is 0, max is -1 and no input
                     ' entries are added.
                     Dim max As Integer = stInputMax - 1
                     For i = 0 To max
                         .Items.Add(My.Resources.STR_IN & CStr(i + 1))
                     Next
-                Case MACHINENAME.IXMETOR304V, MACHINENAME.IXMETOR500S, MACHINENAME.IXMETOR302V, MACHINENAME.IXMETOR700S, MACHINENAME.GE2, MACHINENAME.GE3
+                Case MACHINENAME_TYPE.IXMETOR304V, MACHINENAME_TYPE.IXMETOR500S, MACHINENAME_TYPE.IXMETOR302V, MACHINENAME_TYPE.IXMETOR700S, MACHINENAME_TYPE.GE2, MACHINENAME_TYPE.GE3
                     ' The input counts are fixed for these groups: five inputs here, three for
                     ' IXMETOR808X and IXMETOR301SDI, and four for IXMETOR304SDI and IXMETOR502. They do not follow
                     ' stInputMax.
                     For i = 0 To 4 : .Items.Add(My.Resources.STR_IN & CStr(i + 1)) : Next
-                Case MACHINENAME.IXMETOR808X, MACHINENAME.IXMETOR301SDI
+                Case MACHINENAME_TYPE.IXMETOR808X, MACHINENAME_TYPE.IXMETOR301SDI
                     For i = 0 To 2 : .Items.Add(My.Resources.STR_IN & CStr(i + 1)) : Next
-                Case MACHINENAME.IXMETOR304SDI, MACHINENAME.IXMETOR502
+                Case MACHINENAME_TYPE.IXMETOR304SDI, MACHINENAME_TYPE.IXMETOR502
                     For i = 0 To 3 : .Items.Add(My.Resources.STR_IN & CStr(i + 1)) : Next
                 ' Inputs 6 and 7 are never listed for these models. With 8 inputs the entries run
                 ' Not connected, Selected channel, IN1 to IN5, IN8, so IN8 sits at index 7 and not
                 ' index 9.
-                Case MACHINENAME.XDIPRO, MACHINENAME.GE4, MACHINENAME.IXMETOR202SDI, MACHINENAME.IXMETOR1600AV
+                Case MACHINENAME_TYPE.XDIPRO, MACHINENAME_TYPE.GE4, MACHINENAME_TYPE.IXMETOR202SDI, MACHINENAME_TYPE.IXMETOR1600AV
                     Dim max As Integer = stInputMax - 1
                     For i = 0 To max
                         If Not (i + 1 = 6 Or i + 1 = 7) Then

@@ -449,7 +449,7 @@ Public Class frmVideoStatusEX32
             Dim vRpm As String
 
             For i As Integer = 0 To gFanMax - 1
-                Select Case gStatus.Fan(i).Status()
+                Select Case gStatus.Fan(i).Status
                     Case 0
                         vStatus = My.Resources.STR_OK
                         vRpm = gStatus.Fan(i).rpm & " rpm"

@@ -56,7 +56,7 @@ Public Class panelOutputMasking
 
     End Sub
 
-    Private Sub ChangeOutputMasking()
+    Private Sub ChangeOutputMasking(sender As Object, e As EventArgs)
 
         If Not gGIVFlag Then Exit Sub
         If gTimeOutFlag Then MsgBox(My.Resources.STR003, vbCritical) : Exit Sub

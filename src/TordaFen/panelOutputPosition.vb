@@ -48,7 +48,7 @@ Public Class PanelOutputPosition
 
     End Sub
 
-    Private Sub ChangeOutputPosition()
+    Private Sub ChangeOutputPosition(sender As Object, e As EventArgs)
 
         If Not gGIVFlag Then Exit Sub
         If gTimeOutFlag Then MsgBox(My.Resources.STR003, vbCritical) : Exit Sub

@@ -47,7 +47,7 @@ Public Class PanelOutputSize
 
     End Sub
 
-    Private Sub ChangeOutputSize()
+    Private Sub ChangeOutputSize(sender As Object, e As EventArgs)
 
         If Not gGIVFlag Then Exit Sub
         If gTimeOutFlag Then MsgBox(My.Resources.STR003, vbCritical) : Exit Sub

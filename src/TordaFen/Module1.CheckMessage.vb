@@ -1,0 +1,969 @@
+Namespace TordaFen
+Partial Module Module1
+
+    ''' <summary>
+    ''' Decodes one reply of the device (or a command echoed back) into the program's state. The
+    ''' first four characters from the first "@" pick the branch; the fields follow the layout of
+    ''' the matching @Sxx command, so a set echo and the query reply share one branch.
+    ''' </summary>
+    Public Sub mCheckMessage(ByVal pMsg As String, ByVal pMsgFlag As Boolean)
+        Dim lCount As Integer
+        Dim bParam(256) As Integer
+        Dim sParam(256) As String
+        Dim work_ch1(128) As Integer
+        Dim work_ch2(128) As Integer
+        Dim i_work As Integer
+        Dim work_str As String
+        Dim lLoop As Integer
+        Dim lCount_ch As Integer
+        Dim lScn As Integer
+
+        Try
+            work_str = Mid(pMsg, InStr(pMsg, "@"), 4)
+            For lCount = 0 To 255
+                bParam(lCount) = 0
+                sParam(lCount) = ""
+            Next
+            lCount = mGetParam(pMsg, bParam)
+
+            Select Case work_str
+                Case "@GIV"
+                    ' @GIV,<type>,<name>,<version>,<outputs>,<inputs>,<crosspoints>,<presets>,<windows>,<parallel 0|1>,<command 0|1>
+                    ' type = stMachineType (4..30, Module1.vb), then the counts of the model.
+                    If mGetParamString(pMsg, sParam) < 10 Then Exit Sub
+                    stMachineType = Val(sParam(0))
+                    stMachineName = sParam(1)
+                    stMachineVersion = sParam(2)
+                    stOutputMax = Val(sParam(3))
+                    stInputMax = Val(sParam(4))
+                    stCrossPointMax = Val(sParam(5))
+                    stPresetMax = Val(sParam(6))
+                    stWindowMax = Val(sParam(7))
+                    stParallelFlag = (Val(sParam(8)) = 1)
+                    stCommandFlag = (Val(sParam(9)) = 1)
+                    gGIVFlag = True
+                    ' The model's aspect tables, as the model profiles of Demo set them.
+                    Select Case stMachineType
+                        Case 17, 18, 19, 20
+                            Call InitstAspectInIXMETOR801UHDSeries()
+                            Call InitstAspectStringInIXMETOR801UHDSeries()
+                        Case 21, 22, 23, 24
+                            Call InitstAspectInIXMETOR6203UHDSeries()
+                            Call InitstAspectStringInIXMETOR6203Series()
+                            For lLoop = 0 To 31
+                                Output(lLoop).ResolutionStatus = 26
+                                Output(lLoop).Calculation()
+                            Next
+                    End Select
+
+                Case "@ERR"
+                    mCheckErrorMessage(pMsg, pMsgFlag)
+
+                Case "@EXC"
+                    mCheckExcMessage(pMsg)
+
+                Case "@SDS", "@GDS"
+                    ' @GDS,out,power,out,power,... as the @SDS echo.
+                    mCheckSDSMessage(Replace(pMsg, "@GDS", "@SDS"))
+
+                Case "@GSW", "@GPW"
+                    ' @GSW (@GPW on the S series),<video input of output 1..n>,<audio input of output 1..n>; 0 = off.
+                    For lLoop = 0 To stOutputMax - 1
+                        work_ch1(lLoop) = stVideoCh(lLoop)
+                        work_ch2(lLoop) = stAudioCh(lLoop)
+                        stVideoCh(lLoop) = bParam(lLoop)
+                        stAudioCh(lLoop) = bParam(lLoop + stOutputMax)
+                    Next
+                    For lLoop = 0 To stOutputMax - 1
+                        If work_ch1(lLoop) <> stVideoCh(lLoop) Then frmMainPanel.DisplayVideo(lLoop + 1, work_ch1(lLoop), stVideoCh(lLoop))
+                        If work_ch2(lLoop) <> stAudioCh(lLoop) Then frmMainPanel.DisplayAudio(lLoop + 1, work_ch2(lLoop), stAudioCh(lLoop))
+                    Next
+
+                Case "@SSW"
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+
+                    If bParam(0) < 10 Then
+                        For lLoop = 0 To lCount_ch - 1
+                            frmMainPanel.DisplayVideo(work_ch2(lLoop), stVideoCh(work_ch2(lLoop) - 1), work_ch1(lLoop))
+                            stVideoCh(work_ch2(lLoop) - 1) = work_ch1(lLoop)
+                        Next
+
+                        For lLoop = 0 To lCount_ch - 1
+                            frmMainPanel.DisplayAudio(work_ch2(lLoop), stAudioCh(work_ch2(lLoop) - 1), work_ch1(lLoop))
+                            stAudioCh(work_ch2(lLoop) - 1) = work_ch1(lLoop)
+                        Next
+                    End If
+
+                    Call mClearInfoMessage()
+                    frmMainPanel.tmExec.Enabled = False
+
+                Case "@SSV"
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+
+                    If bParam(0) < 10 Then
+                        For lLoop = 0 To lCount_ch - 1
+                            frmMainPanel.DisplayVideo(work_ch2(lLoop), stVideoCh(work_ch2(lLoop) - 1), work_ch1(lLoop))
+                        Next
+                    End If
+                    Call mClearInfoMessage()
+                    frmMainPanel.tmExec.Enabled = False
+
+                Case "@SSA"
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+
+                    If bParam(0) < 10 Then
+                        For lLoop = 0 To lCount_ch - 1
+                            frmMainPanel.DisplayAudio(work_ch2(lLoop), stAudioCh(work_ch2(lLoop) - 1), work_ch1(lLoop))
+                        Next
+                    End If
+                    Call mClearInfoMessage()
+                    frmMainPanel.tmExec.Enabled = False
+
+                Case "@GIQ"
+                    For lLoop = 0 To lCount - 1
+                        gVideoInput.VideoInput(lLoop).Equlaizer = bParam(lLoop)
+                    Next
+
+                Case "@SIQ"
+                    If lCount Mod 2 <> 0 Then
+                        GoTo Error_Msg
+                    End If
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+                    For lLoop = 0 To lCount_ch - 1
+                        gVideoInput.VideoInput(work_ch1(lLoop) - 1).Equlaizer = work_ch2(lLoop)
+                    Next
+
+                Case "@GAI"
+                    Select Case stMachineType
+                        Case 4 To 9
+                            For lLoop = 0 To lCount - 1
+                                gVideoInput.VideoInput(lLoop + 5).Kind = bParam(lLoop)
+                            Next
+
+                        Case 14, 15
+                            For lLoop = 0 To lCount - 1
+                                gVideoInput.VideoInput(lLoop + 3).Kind = bParam(lLoop)
+                            Next
+
+                        Case 12, 13
+                            If lCount = 3 Then
+                                For lLoop = 0 To lCount - 1
+                                    gVideoInput.VideoInput(lLoop + 4).Kind = bParam(lLoop)
+                                Next
+                            ElseIf lCount = 2 Then
+                                For lLoop = 0 To lCount - 1
+                                    gVideoInput.VideoInput(lLoop + 5).Kind = bParam(lLoop)
+                                Next
+                            End If
+                    End Select
+
+                Case "@GID"
+                    For lLoop = 0 To lCount - 1
+                        gVideoInput.VideoInput(lLoop).InputSurveillance = bParam(lLoop)
+                    Next
+
+                Case "@GIN", "@SIN"
+                    ' One value: input 5 (types 12, 13); else groups input,digital.
+                    If lCount = 1 Then
+                        gVideoInput.VideoInput(4).Digital = bParam(0)
+                    Else
+                        For lLoop = 0 To lCount - 2 Step 2
+                            gVideoInput.VideoInput(bParam(lLoop) - 1).Digital = bParam(lLoop + 1)
+                        Next
+                    End If
+
+                Case "@SSL", "@GSL"
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+
+                    For lLoop = 0 To lCount_ch - 1
+                        If stAudioLevel(work_ch1(lLoop) - 1) <> work_ch2(lLoop) Then
+                            stAudioLevel(work_ch1(lLoop) - 1) = work_ch2(lLoop)
+                            frmMainPanel.DisplayAudioMain(work_ch1(lLoop))
+                        End If
+                    Next
+
+                    Call mClearInfoMessage()
+
+                Case "@SAM", "@GAM"
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+
+                    For lLoop = 0 To lCount_ch - 1
+                        frmMainPanel.DisplayMute(work_ch1(lLoop), work_ch2(lLoop))
+                        stMute(work_ch1(lLoop) - 1) = work_ch2(lLoop)
+                    Next
+
+                    Call mClearInfoMessage()
+
+                Case "@SMD", "@GMD"
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            i_work = bParam(lLoop)
+                        Else
+                            If i_work >= 1 Then
+                                gAudioOutput(i_work - 1).MultiAudio = bParam(lLoop)
+                            End If
+                        End If
+                    Next
+
+                Case "@SAT", "@GAT"
+                    lCount_ch = 0
+                    For lLoop = 0 To CInt((lCount / 3 - 1))
+                        i_work = bParam(lCount_ch)
+                        lCount_ch = lCount_ch + 1
+                        If i_work >= 1 Then
+                            gAudioOutput(lLoop).TestTone = bParam(lCount_ch)
+                            lCount_ch = lCount_ch + 1
+                            gAudioOutput(lLoop).Speeker = bParam(lCount_ch)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+
+                Case "@SDO", "@GDO"
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            i_work = bParam(lLoop)
+                        Else
+                            If i_work >= 1 Then
+                                gAudioOutput(i_work - 1).Connecter = bParam(lLoop)
+                            End If
+                        End If
+                    Next
+
+                Case "@SLO", "@GLO"
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            i_work = bParam(lLoop)
+                        Else
+                            If i_work >= 1 Then
+                                gAudioOutput(i_work - 1).LipSync = bParam(lLoop)
+                            End If
+                        End If
+                    Next
+
+                Case "@SSF", "@GSF"
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            i_work = bParam(lLoop)
+                        Else
+                            If i_work >= 1 Then
+                                gAudioOutput(i_work - 1).SamplingFreq = bParam(lLoop)
+                            End If
+                        End If
+                    Next
+
+                Case "@SFD", "@GFD"
+                    Select Case stMachineType
+                        Case 4 To 10
+                            For lLoop = 0 To lCount - 1
+                                gAudioOutput(lLoop).SamplingFreqStatus = bParam(lLoop)
+                            Next
+
+                        Case 13, 15
+                            gAudioOutput(0).SamplingFreqStatus = bParam(0)
+
+                        Case 12, 14
+                            gAudioOutput(0).SamplingFreqStatus = bParam(0)
+                            gAudioOutput(1).SamplingFreqStatus = bParam(1)
+                        Case 16
+                            For lLoop = 0 To lCount - 1
+                                If lLoop Mod 2 = 0 Then
+                                    i_work = bParam(lLoop)
+                                Else
+                                    If i_work >= 1 Then
+                                        gAudioOutput(i_work - 1).SamplingFreqStatus = bParam(lLoop)
+                                    End If
+                                End If
+                            Next
+                    End Select
+
+                Case "@SSO", "@GSO"
+                    If lCount Mod 2 <> 0 Then
+                        GoTo Error_Msg
+                    End If
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+                    For lLoop = 0 To lCount_ch - 1
+                        gAudioInput(work_ch1(lLoop) - 1).Level = work_ch2(lLoop)
+                    Next
+                    Call mClearInfoMessage()
+
+                Case "@SAS", "@GAS"
+                    If lCount Mod 2 <> 0 Then
+                        GoTo Error_Msg
+                    End If
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+                    For lLoop = 0 To lCount_ch - 1
+                        gAudioInput(work_ch1(lLoop) - 1).InputSource = work_ch2(lLoop)
+                    Next
+                    Call mClearInfoMessage()
+
+                Case "@SSD", "@GSD"
+                    For lLoop = 0 To lCount - 1
+                        gAudioInput(lLoop).InputSourceStatus = bParam(lLoop)
+                    Next
+                    Call mClearInfoMessage()
+
+                Case "@SLY", "@GLY"
+                    If lCount Mod 2 <> 0 Then
+                        GoTo Error_Msg
+                    End If
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+                    For lLoop = 0 To lCount_ch - 1
+                        gAudioInput(work_ch1(lLoop) - 1).LipSync = work_ch2(lLoop)
+                    Next
+                    Call mClearInfoMessage()
+
+                Case "@SED", "@GED"
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+
+                    For lLoop = 0 To lCount_ch - 1
+                        gVideoInput.VideoInput(work_ch1(lLoop) - 1).EDID = work_ch2(lLoop)
+                    Next
+
+                Case "@SVF", "@GVF"
+                    If lCount Mod 2 <> 0 Then
+                        GoTo Error_Msg
+                    End If
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+                    For lLoop = 0 To lCount_ch - 1
+                        gVideoInput.VideoInput(work_ch1(lLoop) - 1).PC = work_ch2(lLoop)
+                    Next
+
+                Case "@SHF", "@GHF"
+                    If lCount Mod 2 <> 0 Then
+                        GoTo Error_Msg
+                    End If
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+                    For lLoop = 0 To lCount_ch - 1
+                        gVideoInput.VideoInput(work_ch1(lLoop) - 1).AV = work_ch2(lLoop)
+                    Next
+
+                Case "@SDI", "@GDI"
+                    If lCount Mod 2 <> 0 Then
+                        GoTo Error_Msg
+                    End If
+                    lCount_ch = 0
+                    For lLoop = 0 To lCount - 1
+                        If lLoop Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                    Next
+                    For lLoop = 0 To lCount_ch - 1
+                        gVideoInput.VideoInput(work_ch1(lLoop) - 1).DeepColor = work_ch2(lLoop)
+                    Next
+
+                Case "@SAF", "@GAF"
+                    For lLoop = 0 To 6
+                        gVideoInput.VideoInput(bParam(0) - 1).Audio(lLoop) = -1
+                        gVideoInput.VideoInput(bParam(0) - 1).Freq(lLoop) = -1
+                    Next
+                    lCount_ch = 0
+                    lScn = 0
+                    For lLoop = 1 To lCount - 1
+                        If lScn Mod 2 = 0 Then
+                            work_ch1(lCount_ch) = bParam(lLoop)
+                        Else
+                            work_ch2(lCount_ch) = bParam(lLoop)
+                            lCount_ch = lCount_ch + 1
+                        End If
+                        lScn = lScn + 1
+                    Next
+                    For lLoop = 0 To lCount_ch - 1
+                        gVideoInput.VideoInput(bParam(0) - 1).Audio(lLoop) = work_ch1(lLoop)
+                        gVideoInput.VideoInput(bParam(0) - 1).Freq(lLoop) = work_ch2(lLoop)
+                    Next
+
+                Case "@SSP", "@GSP"
+                    gVideoInput.VideoInput(bParam(0) - 1).SpeakerCount = bParam(1)
+                    gVideoInput.VideoInput(bParam(0) - 1).SpeakerPositionCount = lCount - 2
+                    For lLoop = 2 To lCount - 1
+                        gVideoInput.VideoInput(bParam(0) - 1).SpeakerPosition(lLoop - 2) = bParam(lLoop)
+                    Next
+
+                Case "@SES", "@GES"
+                    lCount = mGetParamString(pMsg, sParam)
+
+                    Output(Val(sParam(0)) - 1).EdidMoniterStatus(0) = ""
+                    Output(Val(sParam(0)) - 1).EdidMoniterStatus(1) = ""
+                    Output(Val(sParam(0)) - 1).EdidMoniterStatus(2) = ""
+                    Output(Val(sParam(0)) - 1).EdidMoniterStatus(3) = ""
+                    Output(Val(sParam(0)) - 1).EdidMoniterStatus(4) = ""
+                    Output(Val(sParam(0)) - 1).EdidMoniterStatus(5) = ""
+
+                    For lLoop = 2 To lCount - 1
+                        Output(Val(sParam(0)) - 1).EdidMoniterStatus(lLoop - 2) = sParam(lLoop)
+                    Next
+                Case "@SAV", "@GAV"
+                    ' @SAV,1,out,dB per output (type 26).
+                    For lLoop = 0 To lCount - 3 Step 3
+                        stAudioLevel(bParam(lLoop + 1) - 1) = bParam(lLoop + 2)
+                        frmMainPanel.DisplayAudioMain(bParam(lLoop + 1))
+                    Next
+
+                Case "@OPT"
+                    stIXMETOR804FDOpt = bParam(0)
+
+                ' Output video: each reply holds groups "output,value(s)" as the @Sxx it mirrors.
+                Case "@SOT", "@GOT"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        Output(bParam(lLoop) - 1).Resolution = bParam(lLoop + 1)
+                    Next
+
+                Case "@GTD"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        Output(bParam(lLoop) - 1).ResolutionStatus = bParam(lLoop + 1)
+                        Output(bParam(lLoop) - 1).Calculation()
+                    Next
+
+                Case "@SUM", "@GUM"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        Output(bParam(lLoop) - 1).MonitorAspect = bParam(lLoop + 1)
+                    Next
+
+                Case "@SOP", "@GOP"
+                    For lLoop = 0 To lCount - 3 Step 3
+                        Output(bParam(lLoop) - 1).PosH = bParam(lLoop + 1)
+                        Output(bParam(lLoop) - 1).PosV = bParam(lLoop + 2)
+                    Next
+
+                Case "@SOS", "@GOS"
+                    For lLoop = 0 To lCount - 3 Step 3
+                        Output(bParam(lLoop) - 1).SizeH = bParam(lLoop + 1)
+                        Output(bParam(lLoop) - 1).SizeV = bParam(lLoop + 2)
+                    Next
+
+                Case "@SOM", "@GOM"
+                    For lLoop = 0 To lCount - 5 Step 5
+                        Output(bParam(lLoop) - 1).MaskLeft = bParam(lLoop + 1)
+                        Output(bParam(lLoop) - 1).MaskRight = bParam(lLoop + 2)
+                        Output(bParam(lLoop) - 1).MaskTop = bParam(lLoop + 3)
+                        Output(bParam(lLoop) - 1).MaskBottom = bParam(lLoop + 4)
+                    Next
+
+                Case "@SBC", "@GBC"
+                    For lLoop = 0 To lCount - 4 Step 4
+                        Output(bParam(lLoop) - 1).BackColor.Red = bParam(lLoop + 1)
+                        Output(bParam(lLoop) - 1).BackColor.Green = bParam(lLoop + 2)
+                        Output(bParam(lLoop) - 1).BackColor.Blue = bParam(lLoop + 3)
+                    Next
+
+                Case "@STP", "@GTP"
+                    For lLoop = 0 To lCount - 2 Step 3
+                        Output(bParam(lLoop) - 1).TestPattern = bParam(lLoop + 1)
+                        Output(bParam(lLoop) - 1).TestPatternScroll = bParam(lLoop + 2)
+                    Next
+
+                Case "@SWC", "@GWC"
+                    For lLoop = 0 To lCount - 4 Step 4
+                        Output(bParam(lLoop) - 1).WipeColor.Red = bParam(lLoop + 1)
+                        Output(bParam(lLoop) - 1).WipeColor.Green = bParam(lLoop + 2)
+                        Output(bParam(lLoop) - 1).WipeColor.Blue = bParam(lLoop + 3)
+                    Next
+
+                Case "@SOC", "@GOC"
+                    For lLoop = 0 To lCount - 4 Step 4
+                        Output(bParam(lLoop) - 1).ContrastR = bParam(lLoop + 1)
+                        Output(bParam(lLoop) - 1).ContrastG = bParam(lLoop + 2)
+                        Output(bParam(lLoop) - 1).ContrastB = bParam(lLoop + 3)
+                    Next
+
+                Case "@SOB", "@GOB", "@SGM", "@GGM", "@SEQ", "@GEQ", "@SDM", "@GDM", "@SUY", "@GUY", "@SBO", "@GBO", "@SFF", "@GFF", "@SFT", "@GFT",
+                     "@SEN", "@GEN", "@SHR", "@GHR", "@SDC", "@GDC", "@SCE", "@GCE", "@SVO", "@GVO", "@SOA", "@GOA"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        With Output(bParam(lLoop) - 1)
+                            Select Case Mid(work_str, 3)
+                                Case "OB" : .Brightness = bParam(lLoop + 1)
+                                Case "GM" : .Gamma = bParam(lLoop + 1)
+                                Case "EQ" : .Equalizer = bParam(lLoop + 1)
+                                Case "DM" : .OutputMode = bParam(lLoop + 1)
+                                Case "UY" : .SyncOutput = bParam(lLoop + 1)
+                                Case "BO" : .VideoOutput = bParam(lLoop + 1)
+                                Case "FF" : .VideoSwitching = bParam(lLoop + 1)
+                                Case "FT" : .SwitchingSpeed = bParam(lLoop + 1)
+                                Case "EN" : .HDCPOutputMode = bParam(lLoop + 1)
+                                Case "HR" : .HDCPRetryCount = bParam(lLoop + 1)
+                                Case "DC" : .DeepColorOutput = bParam(lLoop + 1)
+                                Case "CE" : .CECConnect = bParam(lLoop + 1)
+                                Case "VO" : .OutputConnector = bParam(lLoop + 1)
+                                Case "OA" : .HDBaseTOutputLongRearchMode = bParam(lLoop + 1)
+                            End Select
+                        End With
+                    Next
+
+                ' Input video: groups "input,value(s)".
+                Case "@SAP", "@GAP", "@SAR", "@GAR", "@SOV", "@GOV", "@SBR", "@GBR", "@SHU", "@GHU", "@SST", "@GST", "@SSU", "@GSU",
+                     "@SDT", "@GDT", "@SHE", "@GHE", "@SIB", "@GIB",
+                     "@SAI", "@SID", "@SHT", "@GHT", "@SHS", "@GHS", "@SHD", "@GHD", "@SVS", "@GVS", "@SVD", "@GVD", "@SIS", "@GIS", "@STK", "@GTK",
+                     "@SIA", "@GIA", "@SIE", "@GIE", "@SHL", "@GHL", "@SHZ", "@GHZ"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        With gVideoInput.VideoInput(bParam(lLoop) - 1)
+                            Select Case Mid(work_str, 3)
+                                Case "AP" : .Aspect = bParam(lLoop + 1)
+                                Case "AR" : .AspectRecover = bParam(lLoop + 1)
+                                Case "OV" : .OverScan = bParam(lLoop + 1)
+                                Case "BR", "IB" : .Britness = bParam(lLoop + 1)
+                                Case "HU" : .Hue = bParam(lLoop + 1)
+                                Case "ST" : .Saturation = bParam(lLoop + 1)
+                                Case "SU" : .SetupLevel = bParam(lLoop + 1)
+                                Case "DT" : .DegitalInputSurveillance = bParam(lLoop + 1)
+                                Case "HE" : .HDCP = bParam(lLoop + 1)
+                                Case "AI" : .Kind = bParam(lLoop + 1)
+                                Case "ID" : .InputSurveillance = bParam(lLoop + 1)
+                                Case "HT" : .HTotal = bParam(lLoop + 1)
+                                Case "HS" : .HStart = bParam(lLoop + 1)
+                                Case "HD" : .HDisplay = bParam(lLoop + 1)
+                                Case "VS" : .VStart = bParam(lLoop + 1)
+                                Case "VD" : .VDisplay = bParam(lLoop + 1)
+                                Case "IS" : .AutoStart = bParam(lLoop + 1)
+                                Case "TK" : .Trak = bParam(lLoop + 1)
+                                Case "IA" : .HDBaseTLongReachMode = bParam(lLoop + 1)
+                                Case "IE" : .Connector = bParam(lLoop + 1)
+                                Case "HL" : .EDIDSignalFormat = bParam(lLoop + 1)
+                                Case "HZ" : .EDIDFrameRate = bParam(lLoop + 1)
+                            End Select
+                        End With
+                    Next
+
+                Case "@SNP", "@GNP"
+                    For lLoop = 0 To lCount - 3 Step 3
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).PosH = bParam(lLoop + 1)
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).PosV = bParam(lLoop + 2)
+                    Next
+
+                Case "@SNS", "@GNS"
+                    For lLoop = 0 To lCount - 3 Step 3
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).SizeH = bParam(lLoop + 1)
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).SizeV = bParam(lLoop + 2)
+                    Next
+
+                Case "@SNM", "@GNM"
+                    For lLoop = 0 To lCount - 5 Step 5
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).MaskLeft = bParam(lLoop + 1)
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).MaskRight = bParam(lLoop + 2)
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).MaskTop = bParam(lLoop + 3)
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).MaskBottom = bParam(lLoop + 4)
+                    Next
+
+                Case "@SCO", "@GCO", "@SIC", "@GIC"
+                    For lLoop = 0 To lCount - 4 Step 4
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).ContrastRed = bParam(lLoop + 1)
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).ContrastGreen = bParam(lLoop + 2)
+                        gVideoInput.VideoInput(bParam(lLoop) - 1).ContrastBlue = bParam(lLoop + 3)
+                    Next
+
+                Case "@SSM", "@GSM"
+                    gVideoInput.AutoSignalCalc = bParam(0)
+
+                Case "@SFL", "@GFL"
+                    ' Type 10: front panel lock, one value; others: input,sharpness groups.
+                    If stMachineType = 10 Then
+                        Output(0).FrameLock = bParam(0)
+                    Else
+                        For lLoop = 0 To lCount - 2 Step 2
+                            gVideoInput.VideoInput(bParam(lLoop) - 1).Sharpness = bParam(lLoop + 1)
+                        Next
+                    End If
+
+                Case "@GSS"
+                    ' @GSS,<channel>,<mode>,<state>,<format>,<audio>,<hdcp>; outputs are channels 11..
+                    lCount = mGetParamString(pMsg, sParam)
+                    For lLoop = 2 To lCount - 1
+                        gGSS(Val(sParam(0)) - 1, lLoop - 2) = sParam(lLoop)
+                    Next
+
+                ' Network: four address fields.
+                Case "@SIP", "@GIP", "@SSB", "@GSB", "@SGW", "@GGW", "@SBI", "@GBI", "@SBS", "@GBS", "@SBG", "@GBG"
+                    If lCount <> 4 Then Exit Sub
+                    For lLoop = 0 To 3
+                        Select Case Mid(work_str, 3)
+                            Case "IP" : stIP(lLoop) = bParam(lLoop)
+                            Case "SB" : stSub(lLoop) = bParam(lLoop)
+                            Case "GW" : stGwa(lLoop) = bParam(lLoop)
+                            Case "BI" : stIPOpt(lLoop) = bParam(lLoop)
+                            Case "BS" : stSubOpt(lLoop) = bParam(lLoop)
+                            Case "BG" : stGwaOpt(lLoop) = bParam(lLoop)
+                        End Select
+                    Next
+
+                Case "@SLP", "@GLP"
+                    ' @GLP,1,port1,...,8,port8: LAN control ports, gPortConfigTBL(6..13).
+                    For lLoop = 0 To lCount - 2 Step 2
+                        gPortConfigTBL(5 + bParam(lLoop)).Port = bParam(lLoop + 1)
+                    Next
+
+                Case "@SLF", "@GLF"
+                    ' @GLF,n,mode[,ip1,ip2,ip3,ip4,pjlink,port or password]: gPortConfigTBL(5 + n).
+                    mGetParamString(pMsg, sParam)
+                    i_work = 5 + bParam(0)
+                    gPortConfigTBL(i_work).Mode = bParam(1)
+                    If bParam(1) = 1 Then
+                        For lLoop = 0 To 3
+                            gPortConfigTBL(i_work).SendIP(lLoop) = bParam(2 + lLoop)
+                        Next
+                        gPortConfigTBL(i_work).PJLink = bParam(6)
+                        If bParam(6) = 0 Then
+                            gPortConfigTBL(i_work).SendPort = bParam(7)
+                        Else
+                            gPortConfigTBL(i_work).Pass = sParam(7)
+                        End If
+                    End If
+
+                Case "@SCF", "@GCF"
+                    ' @GCF,port,mode,... ; types 12-16 carry the mode of port 1 alone.
+                    If lCount = 1 Then
+                        gPortConfigTBL(0).Mode = bParam(0)
+                    Else
+                        For lLoop = 0 To lCount - 2 Step 2
+                            gPortConfigTBL(bParam(lLoop) - 1).Mode = bParam(lLoop + 1)
+                        Next
+                    End If
+
+                Case "@SCT", "@GCT"
+                    ' @GCT,port,format,... (format = bps*12+databits*6+parity*2+stop); type 16 sends
+                    ' the format of port 1 alone; type 26 and the S series send port,bps,databits,parity,stop.
+                    If lCount = 1 Then
+                        gPortConfigTBL(0).Format = bParam(0)
+                    ElseIf stMachineType = 26 Or IsIXMETOR_SSeries() Then
+                        gPortConfigTBL(bParam(0) - 1).Format = bParam(1) * 12 + bParam(2) * 6 + bParam(3) * 2 + bParam(4)
+                    Else
+                        For lLoop = 0 To lCount - 2 Step 2
+                            gPortConfigTBL(bParam(lLoop) - 1).Format = bParam(lLoop + 1)
+                        Next
+                    End If
+
+                Case "@SCD", "@GCD"
+                    gPortConfigTBL(0).OutBSCIConnect = bParam(0)
+
+                ' Command tables.
+                Case "@SEC", "@GEC"
+                    Select Case stMachineType
+                        Case 10 : mGetParamCommand804FD(pMsg)
+                        Case 12 To 15 : mGetParamCommand702(pMsg)
+                        Case 16 : mGetParamCommandEX32(pMsg)
+                        Case 17 To 20 : mGetParamCommand801UHD(pMsg)
+                        Case 21 To 24 : mGetParamCommand6203(pMsg)
+                        Case 26 : mGetParamCommand701AMP(pMsg)
+                        Case 27 To 30 : mGetParamCommandMSDS(pMsg)
+                        Case Else : mGetParamCommand(pMsg)
+                    End Select
+
+                Case "@SRC", "@GRC"
+                    mGetParamRecvCommand(pMsg)
+
+                Case "@SCC", "@GCC"
+                    ' @GCC,id,s1,...,s10: the chain of the command link with that id.
+                    For lLoop = 0 To gCmdLinkTBL.Length - 1
+                        If gCmdLinkTBL(lLoop).id = bParam(0) Then
+                            For lScn = 0 To 9
+                                gCmdLinkTBL(lLoop).dt(lScn) = bParam(lScn + 1)
+                            Next
+                        End If
+                    Next
+
+                ' Command keys: groups "key,value".
+                Case "@STG", "@GTG", "@SUP", "@GUP", "@STL", "@GTL", "@STF", "@GTF", "@SPE", "@GPE", "@STE", "@GTE"
+                    ' A query with key 0 (all) is answered with that 0 first.
+                    For lLoop = IIf(bParam(0) = 0, 1, 0) To lCount - 2 Step 2
+                        If bParam(lLoop) >= 1 Then
+                            Select Case Mid(work_str, 3)
+                                Case "TG" : gToggle(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                                Case "UP" : gToggleStartupStatus(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                                Case "TL" : gToggleLight(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                                Case "TF" : gToggleBlink(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                                Case "PE" : gParallel(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                                Case "TE" : gTally(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                            End Select
+                        End If
+                    Next
+                Case "@SMU", "@GMU"
+                    gStartupMemoryNo = bParam(0)
+
+                Case "@SLM", "@GLM"
+                    For lLoop = 0 To lCount - 1
+                        gEtc.KeyLock(lLoop) = bParam(lLoop)
+                    Next
+
+                Case "@SLS", "@GLS"
+                    gEtc.KeyLockState = bParam(0)
+
+                Case "@SBZ", "@GBZ"
+                    gEtc.Buzzer = bParam(0)
+
+                Case "@ECM", "@GCM"
+                    ' @GCM,n,video1,audio1,video2,audio2,...; -1 = unassigned.
+                    For lLoop = 1 To lCount - 2 Step 2
+                        gCrossPoint(bParam(0) - 1).Video(lLoop \ 2) = bParam(lLoop)
+                        gCrossPoint(bParam(0) - 1).Audio(lLoop \ 2) = bParam(lLoop + 1)
+                    Next
+                ' Parallel / tally settings: one value each; @GFP holds both filters.
+                Case "@SPV", "@GPV"
+                    gParallelSettings.AudioVolumeSwitch = bParam(0)
+                Case "@SPP", "@GPP"
+                    gParallelSettings.RotalyEncoder = bParam(0)
+                Case "@SPL", "@GPL"
+                    gParallelSettings.LockSetting = bParam(0)
+                Case "@SPN", "@GPN"
+                    gParallelSettings.SwitchingMode = bParam(0)
+                Case "@SPT", "@GPT"
+                    gParallelSettings.ChannelToggle = bParam(0)
+                Case "@SFP", "@GFP"
+                    gParallelSettings.SwitchFilter = bParam(0)
+                    gParallelSettings.RotaryEncoderFilter = bParam(1)
+
+                ' Windows and video wall.
+                Case "@SOR", "@GOR"
+                    gVideoFunction.ModeSelect = bParam(0)
+                Case "@SPR", "@GPR"
+                    For lLoop = 0 To lCount - 1
+                        gVideoFunction.WindowPriority(lLoop) = bParam(lLoop)
+                    Next
+                Case "@SWV", "@GWV", "@SOI", "@GOI"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        If work_str = "@SWV" Or work_str = "@GWV" Then
+                            gVideoFunction.WindowInvisible(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                        Else
+                            gVideoFunction.WindowFlipH(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                        End If
+                    Next
+                Case "@SVT", "@GVT"
+                    gVideoWall.ChangeType(bParam(0), bParam(1))
+                Case "@SVP", "@GVP"
+                    gVideoWall.ChangePosition(bParam(0), bParam(1))
+
+                ' Bitmaps. @GBD,<bitmap>,<sectors>,... (GBDCount = the number of bitmaps);
+                ' @GBV,<bitmap>,<used sectors>,...
+                Case "@GBD"
+                    GBDCount = lCount \ 2
+                    For lLoop = 0 To lCount - 2 Step 2
+                        GBDSecter(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                    Next
+                Case "@GBV"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        GBVSecter(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                    Next
+                Case "@SBM", "@GBM"
+                    ' output,bitmap shown (0 = none).
+                    For lLoop = 0 To lCount - 2 Step 2
+                        gBitmapConfig(bParam(lLoop) - 1, 0).Status = bParam(lLoop + 1)
+                    Next
+                Case "@SBB", "@GBB"
+                    ' output,bitmap,red,green,blue: background colour of that bitmap.
+                    For lLoop = 0 To lCount - 5 Step 5
+                        gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Red = bParam(lLoop + 2)
+                        gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Green = bParam(lLoop + 3)
+                        gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Blue = bParam(lLoop + 4)
+                    Next
+                Case "@SBT", "@GBT"
+                    ' output,bitmap,aspect.
+                    For lLoop = 0 To lCount - 3 Step 3
+                        gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Aspect = bParam(lLoop + 2)
+                    Next
+                ' Audio output (types 12-20, 26): groups "output,value(s)".
+                Case "@SAO", "@GAO", "@SCH", "@GCH"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        If Mid(work_str, 3) = "AO" Then
+                            gAudioOutput(bParam(lLoop) - 1).DigitalOutput = bParam(lLoop + 1)
+                        Else
+                            gAudioOutput(bParam(lLoop) - 1).OutAudioPriority = bParam(lLoop + 1)
+                        End If
+                    Next
+                Case "@STR", "@GTR"
+                    For lLoop = 0 To lCount - 3 Step 3
+                        gAudioOutput(bParam(lLoop) - 1).ToneControlTreble = bParam(lLoop + 1)
+                        gAudioOutput(bParam(lLoop) - 1).ToneControlBass = bParam(lLoop + 2)
+                    Next
+
+                ' Audio input (type 26): compressor, howling suppressor, stable wait.
+                Case "@SCS", "@GCS"
+                    For lLoop = 0 To lCount - 6 Step 6
+                        With gAudioInput(bParam(lLoop) - 1).Compressor
+                            .Threshold = bParam(lLoop + 1)
+                            .CompressorRatio = bParam(lLoop + 2)
+                            .CompressorRelease = bParam(lLoop + 3)
+                            .ExpanderRatio = bParam(lLoop + 4)
+                            .ExpanderRelease = bParam(lLoop + 5)
+                        End With
+                    Next
+                Case "@SHW", "@GHW"
+                    For lLoop = 0 To lCount - 4 Step 4
+                        gAudioInput(bParam(lLoop) - 1).HowllingSuppressor.Mode = bParam(lLoop + 1)
+                        gAudioInput(bParam(lLoop) - 1).HowllingSuppressor.Gain = bParam(lLoop + 2)
+                        gAudioInput(bParam(lLoop) - 1).HowllingSuppressor.Peak = bParam(lLoop + 3)
+                    Next
+                Case "@GHO"
+                    ' @GHO,input,<detected frequencies>.
+                    gAudioInput(bParam(0) - 1).HowllingSuppressor.DetectFrequency = bParam.Skip(1).Take(lCount - 1).ToList()
+                Case "@SAW", "@GAW"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        gAudioInput(bParam(lLoop) - 1).AudioStableWait = bParam(lLoop + 1)
+                    Next
+
+                ' Overlay bitmaps: output,bitmap[,values].
+                Case "@SZM", "@GZM"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        gOverlayBitmapConfig(bParam(lLoop) - 1, 0).Output = bParam(lLoop + 1)
+                    Next
+                Case "@SZO", "@GZO"
+                    For lLoop = 0 To lCount - 3 Step 3
+                        gOverlayBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Position = bParam(lLoop + 2)
+                    Next
+                Case "@SZT", "@GZT"
+                    For lLoop = 0 To lCount - 6 Step 6
+                        With gOverlayBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1)
+                            .Transparency = bParam(lLoop + 2)
+                            .Red = bParam(lLoop + 3)
+                            .Green = bParam(lLoop + 4)
+                            .Blue = bParam(lLoop + 5)
+                        End With
+                    Next
+                Case "@SBL", "@GBL"
+                    For lLoop = 0 To lCount - 3 Step 3
+                        gOverlayBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Blending = bParam(lLoop + 2)
+                    Next
+                Case "@GBY"
+                    ' @GBY,<bitmap>,<registered status>,...
+                    For lLoop = 0 To lCount - 2 Step 2
+                        BitmapRegistedStatus(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                    Next
+
+                ' Other per-channel values: groups "channel,value".
+                Case "@SPI", "@GPI", "@SFA", "@GFA", "@SMT", "@GMT"
+                    For lLoop = 0 To lCount - 2 Step 2
+                        Select Case Mid(work_str, 3)
+                            Case "PI" : PinPPattern(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                            Case "FA" : gFunctionAssign(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                            Case "MT" : gAutoSwitchingTime(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                        End Select
+                    Next
+                Case "@SFX", "@GFX"
+                    ' input,setting mode,aspect,analog type,audio level.
+                    For lLoop = 0 To lCount - 5 Step 5
+                        With gVideoInput.VideoInputTableFixed(bParam(lLoop) - 1)
+                            .SettingMode = bParam(lLoop + 1)
+                            .Aspect = bParam(lLoop + 2)
+                            .AnalogType = bParam(lLoop + 3)
+                            .AudioLevel = bParam(lLoop + 4)
+                        End With
+                    Next
+
+                ' Unit status (type 16): @GFS,<fan>,<status>,<rpm>,...; @GPS,<power>,<status>,...
+                Case "@GFS"
+                    gFanMax = lCount \ 3
+                    For lLoop = 0 To lCount - 3 Step 3
+                        gStatus.Fan(bParam(lLoop) - 1).Status = bParam(lLoop + 1)
+                        gStatus.Fan(bParam(lLoop) - 1).rpm = bParam(lLoop + 2)
+                    Next
+                Case "@GPS"
+                    gPowerMax = lCount \ 2
+                    For lLoop = 0 To lCount - 2 Step 2
+                        gStatus.Power(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                    Next
+            End Select
+            Exit Sub
+
+Error_Msg:
+            Call MsgBox("Test_Error")
+        Catch ex As Exception
+            Console.WriteLine("mCheckMessage " & ex.Message)
+        End Try
+    End Sub
+
+End Module
+End Namespace

@@ -1,0 +1,16 @@
+Namespace TordaFen
+''' <summary>
+''' Model groups of frmCmdTally's tally groups F-I (frmCmdTally.4 sends them for 17-24 and 26).
+''' </summary>
+Public Enum SeriesMachine
+    IXMETOR801UHDLT = IXMETOR_701UHD
+    IXMETOR801UHDS = IXMETOR_702UHD
+    IXMETOR801UHD = IXMETOR_801UHD
+    IXMETOR801UHDST = IXMETOR_802UHD
+    IXMETOR6208LT = IXMETOR_6203
+    IXMETOR6208S = IXMETOR_6204
+    IXMETOR6208ST = IXMETOR_6206
+    IXMETOR6208 = IXMETOR_6208
+    IXMETOR701AMP = IXMETOR_701AMP
+End Enum
+End Namespace

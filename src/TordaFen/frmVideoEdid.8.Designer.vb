@@ -1,0 +1,70 @@
+Namespace TordaFen
+Partial Class frmVideoEdid
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown27 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown28 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown29 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents grpEDID As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbDeepColor1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents cmbAV1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents cmbPC1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEDID1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbPC6 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label330 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbPC7 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label320 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbPC8 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label321 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox45 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbPC9 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label322 As System.Windows.Forms.Label
+    Friend WithEvents numCopyNo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btnCopy As System.Windows.Forms.Button
+    Friend WithEvents txName As System.Windows.Forms.TextBox
+    Friend WithEvents lblMemoComment As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btnGet1 As System.Windows.Forms.Button
+    Friend WithEvents lblEDIDInfo1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TabOutput As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents btnGet2 As System.Windows.Forms.Button
+    Friend WithEvents lblEDIDInfo2 As System.Windows.Forms.Label
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents btnGet3 As System.Windows.Forms.Button
+    Friend WithEvents lblEDIDInfo3 As System.Windows.Forms.Label
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents btnGet4 As System.Windows.Forms.Button
+    Friend WithEvents lblEDIDInfo4 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents numSpeekers1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkSp01_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSp00_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSp10_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSp09_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSp08_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSp07_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSp06_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSp05_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSp03_1 As System.Windows.Forms.CheckBox
+End Class
+End Namespace

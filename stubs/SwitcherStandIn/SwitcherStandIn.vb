@@ -1,0 +1,345 @@
+' SwitcherStandIn: a stand-in for the switcher device, for running and testing the program without
+' the device. It is not the device and not part of the program: a console program that listens on
+' 127.0.0.1:<port> and answers the program's LAN protocol (lines "@XXX[,p1,...]" CR LF, one reply
+' line per command) from a state table that the program's own set commands fill.
+'   mono SwitcherStandIn.exe <port: 23, 1100 or 6000-6999> <model type 4..30, Module1.vb>
+' It prints "listening" once it accepts connections. RS-232C is not stood in for.
+'
+' Replies
+'  @GIV -> @GIV,<type>,<name>,<version>,<outputs>,<inputs>,<crosspoints>,<presets>,<windows>,<parallel 0|1>,<command 0|1>
+'  @Sxx,... and the actions in ACTIONS -> stored, and the line echoed. A set line is stored as
+'    records keyed by its first field (two for KEYS2), in groups of n fields for the codes in
+'    SIZES (e.g. @SSL,out,dB,out,dB); a code in GLOBALS (e.g. @SIP,a,b,c,d) is one record.
+'  @Gxx,k -> @Gxx,k,<fields of @Sxx,k> (all records whose key starts with k for KEYS2 codes);
+'    what nothing has set yet is k (k,1 for KEYS2) and zeros up to the size in SIZES. A channel,value
+'    code takes a key list (@GUP,1,2,3 -> 1,v,2,v,3,v); other queries of several fields are one
+'    key (@GMI,1,3 -> @GMI,1,3,...).
+'  @Gxx or @Gxx,0 -> [0,]the records of channels 1..N (N = outputs; inputs for the codes in
+'    INPUTS); the codes in LISTS (@GIQ @GID @GAI @GFD @GSD) give only the values, channel 1..N.
+'  @GSW (@GPW on S-series) -> @GSW,<video input of output 1..n>,<audio input of output 1..n>, 0 = off.
+'  @GCM,n -> @GCM,n,v1,a1,v2,a2,... as @ECM wrote it; @CPS,n stores the routing there and @RCM,n
+'    recalls it (-1 = leave as is). @PMS,n / @RPM,n save / recall all but the memories.
+'  @MRW,m1,m2 -> @MRW,m1,m2,L0..L3,<state bytes>[,0 on type 26 and S-series],crcL,crcH (mCrcCalc);
+'    the bytes are the table and the presets as UTF-8 lines "key=fields". @MRW,<dump> replaces
+'    the state and is echoed; a wrong length or CRC answers @ERR,1.
+'  @SBN,n -> echoed, then the BMP bytes are read by the size in their header -> "Bitmap update
+'    complete" ("File format error" when they don't start with "BM", "File size error").
+'  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
+'    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
+'  Any other code -> @ERR,1
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text
+Imports System.Threading
+
+Namespace TordaFen
+Module SwitcherStandIn
+    ' type:name:outputs,inputs,windows (crosspoints 9, presets 8)
+    Const PROFILES = " 4:5401:4,9,4 5:5401SL:4,9,4 6:5402:4,9,4 7:5402SL:4,9,4 8:5403:4,9,4 9:5404:4,9,4 10:804FD:4,8,4 11:601:1,6,4 12:702:2,7,4 13:701:1,7,4 14:502:2,5,4 15:501:1,5,4 16:EX32:32,32,8 17:701UHD:1,7,8 18:702UHD:2,7,8 19:801UHD:1,8,8 20:802UHD:2,8,8 21:6203:3,8,4 22:6204:4,8,4 23:6206:6,8,8 24:6208:8,8,8 25:DFS-01UHD:1,1,1 26:701AMP:1,7,4 27:S72:2,7,4 28:S71:1,7,4 29:S52:2,5,4 30:S51:1,5,4 "
+    ' Record sizes (key included) of the codes whose lines hold groups "channel,value(s)".
+    Const SIZES = " SSL2 SAM2 SSO2 SAS2 SLY2 SED2 SVF2 SHF2 SDI2 SMD2 SDO2 SLO2 SSF2 SIQ2 SID2 SDS2 SSK2 SUP2 STL2 STF2 STG2 SLP2 SUM2 SBO2 SFF2 SFT2 SMT2 SOB2 SGM2 SBM2 SPB2 SAD2 SOT2 SEQ2 SDM2 SUY2 SEN2 SHR2 SDC2 SCE2 SVO2 SOA2 SAP2 SAR2 SOV2 SBR2 SHU2 SST2 SSU2 SDT2 SHE2 SIB2 SAI2 SHT2 SHS2 SHD2 SVS2 SVD2 SIS2 STK2 SIA2 SIE2 SHL2 SHZ2 SFL2 SCF2 SCT2 SAO2 SCH2 SAW2 SZM2 SPI2 SFA2 SPE2 STE2 SWV2 SOI2 SIN2 SAT3 SOP3 SOS3 SBT3 SBA3 STP3 SNP3 SNS3 STR3 SZO3 SBL3 SAV3 SOC4 SBC4 SWC4 SCO4 SIC4 SHW4 SOM5 SNM5 SBB5 SFX5 SCS6 SZT6 SMI6 "
+    ' Codes without channel key, with their field counts.
+    Const GLOBALS = " SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 "
+    ' Codes keyed by their first two fields.
+    Const KEYS2 = " SMI SAV SES SBB SBT SZO SZT SBL "
+    Const LISTS = " SIQ SID SAI SFD SSD "
+    Const INPUTS = " SBR SCO SHU SST SSU SDT SHE SIQ SAI SID SIB SIC SFX SFL SAU SMT SIN SED SVF SHF SHL SHZ SDI SAF SSP SSO SAS SSD SLY SHT SHS SHD SVS SVD SIS SSM STK SIO SLR SMR SCS SAQ SHW SAW SAP SAR SOV SNP SNS SNM SIA SIE "
+    Const POSITIONS = " GFF GFT GMT GOB GGM GBM GBO GOP GOU GOS GUM GPB "
+    Const ACTIONS = " RCM RPM ECM CPS PMS DEC EXC CAP ODC OAS IAS IDC HAU PDE TDE AIS AIT IOS RME OPT "
+    Const MEMORIES = " ECM SCM SPM SEC SRC SCC "
+
+    Private mType, mOut, mIn, mWin As Integer
+    Private mName As String
+    ' "SCO|3" -> {"3","10","20","30"}; "RV|o" / "RA|o" -> video / audio input routed to output o
+    Private mTable As New Dictionary(Of String, String())
+    Private ReadOnly mPresets As New Dictionary(Of String, Dictionary(Of String, String()))
+    Private ReadOnly mLock As New Object
+
+    Sub Main(args() As String)
+        Dim port As Integer, p As Integer = -1
+        If args.Length = 2 AndAlso Integer.TryParse(args(0), port) AndAlso Integer.TryParse(args(1), mType) Then p = PROFILES.IndexOf(" " & mType & ":")
+        If p < 0 OrElse Not (port = 23 OrElse port = 1100 OrElse (port >= 6000 AndAlso port <= 6999)) Then
+            Console.Error.WriteLine("usage: SwitcherStandIn.exe <port: 23, 1100, 6000-6999> <model type 4-30>")
+            Environment.Exit(2)
+        End If
+        Dim f = PROFILES.Substring(p + 1).Split(" "c)(0).Split(":"c)
+        mName = If(mType = 25, f(1), "IXMETOR-" & f(1))
+        Dim c = f(2).Split(","c)
+        mOut = c(0) : mIn = c(1) : mWin = c(2)
+        Dim listener As New TcpListener(IPAddress.Loopback, port)
+        listener.Start()
+        Console.WriteLine("listening")
+        Console.Out.Flush()
+        Do
+            Dim client = listener.AcceptTcpClient()
+            Dim t As New Thread(Sub() Serve(client)) With {.IsBackground = True}
+            t.Start()
+        Loop
+    End Sub
+
+    Private Sub Serve(client As TcpClient)
+        client.NoDelay = True
+        Dim s = client.GetStream()
+        Dim buf As New List(Of Byte)
+        Try
+            Do
+                Dim lf = buf.IndexOf(10)
+                If lf < 0 Then
+                    If Not Fill(s, buf) Then Exit Do
+                    Continue Do
+                End If
+                Dim line = Encoding.Default.GetString(buf.ToArray(), 0, lf).Trim()
+                buf.RemoveRange(0, lf + 1)
+                If line = "" Then Continue Do
+                Dim reply As String
+                SyncLock mLock
+                    reply = Answer(line)
+                End SyncLock
+                Send(s, reply)
+                If reply.StartsWith("@SBN") Then Send(s, TakeBitmap(s, buf, reply))
+            Loop
+        Catch ex As Exception
+            Console.Error.WriteLine("connection closed: " & ex.Message)
+        End Try
+        client.Close()
+    End Sub
+
+    Private Function Fill(s As NetworkStream, buf As List(Of Byte)) As Boolean
+        Dim b(65535) As Byte
+        Dim n = s.Read(b, 0, b.Length)
+        If n <= 0 Then Return False
+        buf.AddRange(b.Take(n))
+        Return True
+    End Function
+
+    Private Sub Send(s As NetworkStream, text As String)
+        Dim b = Encoding.Default.GetBytes(text & vbCrLf)
+        s.Write(b, 0, b.Length)
+    End Sub
+
+    ' The BMP follows @SBN,n with no framing; its size is the 32-bit value at bytes 2-5.
+    Private Function TakeBitmap(s As NetworkStream, buf As List(Of Byte), line As String) As String
+        If Not Need(s, buf, 2) Then Return ""
+        If buf(0) <> 66 OrElse buf(1) <> 77 Then Return Drain(s, buf, "File format error")
+        If Not Need(s, buf, 6) Then Return ""
+        Dim size = BitConverter.ToInt32(buf.ToArray(), 2)
+        If size < 26 OrElse size > 64 * 1024 * 1024 Then Return Drain(s, buf, "File size error")
+        If Not Need(s, buf, size) Then Return ""
+        buf.RemoveRange(0, size)
+        SyncLock mLock
+            mTable("SBN|" & Mid(line, 6)) = {Mid(line, 6), size}
+        End SyncLock
+        Return "Bitmap update complete"
+    End Function
+
+    Private Function Need(s As NetworkStream, buf As List(Of Byte), n As Integer) As Boolean
+        Do While buf.Count < n
+            If Not Fill(s, buf) Then Return False
+        Loop
+        Return True
+    End Function
+
+    ' Drops the rest of a refused file: whatever arrives until the line is quiet for half a second.
+    Private Function Drain(s As NetworkStream, buf As List(Of Byte), msg As String) As String
+        Do
+            buf.Clear()
+            Thread.Sleep(500)
+            If Not s.DataAvailable Then Return msg
+            Fill(s, buf)
+        Loop
+    End Function
+
+    Private Function IsS() As Boolean
+        Return mType >= 27 AndAlso mType <= 30
+    End Function
+
+    ' Output o as the program numbers it on the wire.
+    Private Function Dev(o As Integer) As Integer
+        If Not IsS() Then Return o
+        Return If(o Mod 2 = 1, (o + 1) \ 2, o \ 2 + 200)
+    End Function
+
+    Private Function SizeOf(table As String, code As String) As Integer
+        Dim p = table.IndexOf(" " & code)
+        Return If(p < 0, 0, Val(table.Substring(p + 4, 1)))
+    End Function
+
+    ' The record of key k (or all records whose key starts with k), else k and zeros.
+    Private Function Rec(code As String, k As String) As String()
+        Dim r As String() = Nothing
+        If mTable.TryGetValue(code & "|" & k, r) Then Return r
+        r = mTable.Where(Function(e) e.Key.StartsWith(code & "|" & k & ",")).SelectMany(Function(e) e.Value).ToArray()
+        If r.Length > 0 Then Return r
+        Dim d = k.Split(","c).ToList()
+        If d.Count = 1 AndAlso KEYS2.Contains(" " & code & " ") Then d.Add("1")
+        Do
+            d.Add("0")
+        Loop While d.Count < SizeOf(SIZES, code)
+        Return d.ToArray()
+    End Function
+
+    ' The input routed to output o (0 = off until something routes it).
+    Private Function Routed(kind As String, o As Integer) As String
+        Dim r As String() = Nothing
+        Return If(mTable.TryGetValue(kind & Dev(o), r), r(0), "0")
+    End Function
+
+    Private Function Answer(line As String) As String
+        If line.Length < 4 OrElse line(0) <> "@"c OrElse (line.Length > 4 AndAlso line(4) <> ","c) Then Return "@ERR,1"
+        Dim code = line.Substring(1, 3)
+        Dim f = If(line.Length > 5, line.Substring(5).Split(","c), New String() {})
+        Try
+            Select Case code
+                Case "GIV"
+                    Return String.Join(",", "@GIV", mType, mName, "1.00", mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1)
+                Case "GSW", "GPW"
+                    Dim v As New List(Of String), a As New List(Of String)
+                    For o = 1 To mOut
+                        v.Add(Routed("RV|", o))
+                        a.Add(Routed("RA|", o))
+                    Next
+                    Return "@" & code & "," & String.Join(",", v.Concat(a))
+                Case "SSW", "SPW", "SSV", "SSA"
+                    For i = 0 To f.Length - 2 Step 2
+                        If code <> "SSA" Then mTable("RV|" & f(i + 1)) = {f(i)}
+                        If code <> "SSV" Then mTable("RA|" & f(i + 1)) = {f(i)}
+                    Next
+                Case "CPS"
+                    Dim m As New List(Of String) From {f(0)}
+                    For o = 1 To mOut
+                        m.Add(Routed("RV|", o))
+                        m.Add(Routed("RA|", o))
+                    Next
+                    mTable("ECM|" & f(0)) = m.ToArray()
+                Case "RCM"
+                    Dim m = Rec("ECM", f(0))
+                    For o = 1 To Math.Min(mOut, (m.Length - 1) \ 2)
+                        If m(2 * o - 1) <> "-1" Then mTable("RV|" & Dev(o)) = {m(2 * o - 1)}
+                        If m(2 * o) <> "-1" Then mTable("RA|" & Dev(o)) = {m(2 * o)}
+                    Next
+                Case "PMS"
+                    mPresets(f(0)) = mTable.Where(Function(e) Not IsMemory(e.Key)).ToDictionary(Function(e) e.Key, Function(e) e.Value)
+                Case "RPM"
+                    Dim p As Dictionary(Of String, String()) = Nothing
+                    If mPresets.TryGetValue(f(0), p) Then
+                        For Each k In mTable.Keys.Where(Function(x) Not IsMemory(x)).ToList() : mTable.Remove(k) : Next
+                        For Each e In p : mTable(e.Key) = e.Value : Next
+                    End If
+                Case "DEC"
+                    mTable.Remove(If(Val(f(0)) > 100, "SRC|" & (Val(f(0)) - 100), "SEC|" & f(0)))
+                Case "MRW"
+                    Return If(f.Length = 2, Dump(f), Restore(line, f))
+                Case Else
+                    If code(0) = "G"c Then Return Query(code, f)
+                    If code(0) <> "S"c AndAlso Not ACTIONS.Contains(" " & code & " ") Then Return "@ERR,1"
+                    Store(code, f)
+            End Select
+        Catch ex As Exception
+            Return "@ERR,1"
+        End Try
+        Return line
+    End Function
+
+    Private Function IsMemory(key As String) As Boolean
+        Return MEMORIES.Contains(" " & key.Substring(0, 3) & " ")
+    End Function
+
+    Private Sub Store(code As String, f() As String)
+        If f.Length = 0 OrElse SizeOf(GLOBALS, code) > 0 Then
+            mTable(code & "|") = f
+            Return
+        End If
+        Dim g = SizeOf(SIZES, code)
+        If g = 0 OrElse f.Length Mod g <> 0 Then g = f.Length
+        Dim w = If(KEYS2.Contains(" " & code & " "), 2, 1)
+        For i = 0 To f.Length - 1 Step g
+            mTable(code & "|" & String.Join(",", f.Skip(i).Take(w))) = f.Skip(i).Take(g).ToArray()
+        Next
+    End Sub
+
+    Private Function Query(code As String, f() As String) As String
+        Dim sc = If(code = "GCM", "ECM", "S" & code.Substring(1))
+        Dim r As New List(Of String)
+        If f.Length > 1 AndAlso SizeOf(SIZES, sc) = 2 Then
+            For Each k In f : r.AddRange(Rec(sc, k)) : Next
+        ElseIf f.Length > 0 AndAlso (f(0) <> "0" OrElse f.Length > 1 OrElse mTable.ContainsKey(sc & "|0")) Then
+            r.AddRange(Rec(sc, String.Join(",", f)))
+        ElseIf mTable.ContainsKey(sc & "|") OrElse SizeOf(GLOBALS, sc) > 0 Then
+            r.AddRange(f)
+            r.AddRange(If(mTable.ContainsKey(sc & "|"), mTable(sc & "|"), Enumerable.Repeat("0", SizeOf(GLOBALS, sc))))
+        Else
+            r.AddRange(f)
+            Dim pos = IsS() AndAlso POSITIONS.Contains(" " & code & " ")
+            Dim keys = Enumerable.Range(1, If(INPUTS.Contains(" " & sc & " "), mIn, mOut)).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
+            keys.AddRange(mTable.Keys.Where(Function(k) k.StartsWith(sc & "|")).Select(Function(k) k.Substring(4).Split(","c)(0)).Distinct().Except(keys).OrderBy(Function(k) Val(k)).ToList())
+            Dim body As New List(Of String)
+            For Each k In keys
+                Dim one = Rec(sc, k)
+                If LISTS.Contains(" " & sc & " ") Then body.Add(If(one.Length > 1, one(1), "0")) Else body.AddRange(one)
+            Next
+            If pos AndAlso body.Count Mod (2 * mOut) = 0 Then
+                ' All first halves of the per-output groups, then all second halves.
+                Dim n = body.Count \ (2 * mOut)
+                Dim h As New List(Of String), v As New List(Of String)
+                For o = 0 To mOut - 1
+                    h.AddRange(body.Skip(o * 2 * n).Take(n))
+                    v.AddRange(body.Skip(o * 2 * n + n).Take(n))
+                Next
+                body = h.Concat(v).ToList()
+            End If
+            r.AddRange(body)
+        End If
+        Return "@" & code & If(r.Count > 0, "," & String.Join(",", r), "")
+    End Function
+
+    ' CRC-16 as Module1.20.vb mCrcCalc: poly &H1021, start 0, each data bit (MSB first) enters the
+    ' low bit after the polynomial step.
+    Private Function Crc(p As List(Of Integer)) As Integer
+        Dim c = 0
+        For Each d In p
+            For i = 0 To 7
+                Dim top = (c And &H8000) <> 0
+                c = (c << 1) And &HFFFF
+                If top Then c = c Xor &H1021
+                If ((d << i) And &H80) <> 0 Then c = c Xor 1
+            Next
+        Next
+        Return c
+    End Function
+
+    ' Backup: the whole table as text lines "key=fields", sent as decimal bytes with length and CRC.
+    Private Function Dump(f() As String) As String
+        ' Preset n's entries are lines "#n key=fields".
+        Dim lines = mTable.Select(Function(e) e.Key & "=" & String.Join(",", e.Value)).Concat(
+            mPresets.SelectMany(Function(pr) pr.Value.Select(Function(e) "#" & pr.Key & " " & e.Key & "=" & String.Join(",", e.Value))))
+        Dim data = Encoding.UTF8.GetBytes(String.Join(vbLf, lines))
+        Dim p = BitConverter.GetBytes(data.Length).Concat(data).Select(Function(b) CInt(b)).ToList()
+        If mType = 26 OrElse IsS() Then p.Add(0)
+        Dim c = Crc(p)
+        Return "@MRW," & f(0) & "," & f(1) & "," & String.Join(",", p) & "," & (c And 255) & "," & (c >> 8)
+    End Function
+
+    Private Function Restore(line As String, f() As String) As String
+        Dim n = CLng(f(2)) + CLng(f(3)) * 256 + CLng(f(4)) * 65536 + CLng(f(5)) * 16777216
+        If f.Length <> n + 8 + If(mType = 26 OrElse IsS(), 1, 0) Then Return "@ERR,1"
+        Dim p = f.Skip(2).Take(f.Length - 4).Select(Function(x) CInt(x)).ToList()
+        If Crc(p) <> CInt(f(f.Length - 2)) + 256 * CInt(f(f.Length - 1)) Then Return "@ERR,1"
+        Dim text = Encoding.UTF8.GetString(p.Skip(4).Take(CInt(n)).Select(Function(x) CByte(x)).ToArray())
+        mTable = New Dictionary(Of String, String())
+        mPresets.Clear()
+        For Each l In text.Split(ChrW(10))
+            Dim eq = l.IndexOf("="c), sp = l.IndexOf(" "c)
+            If eq <= 0 Then Continue For
+            Dim t = mTable
+            If l.StartsWith("#") AndAlso sp > 0 AndAlso sp < eq Then
+                If Not mPresets.ContainsKey(l.Substring(1, sp - 1)) Then mPresets(l.Substring(1, sp - 1)) = New Dictionary(Of String, String())
+                t = mPresets(l.Substring(1, sp - 1))
+            Else
+                sp = -1
+            End If
+            t(l.Substring(sp + 1, eq - sp - 1)) = l.Substring(eq + 1).Split(","c)
+        Next
+        Return line
+    End Function
+End Module
+End Namespace

@@ -1,0 +1,68 @@
+Imports TordaFen
+
+' Replies of the device go through Module1.mCheckMessage, as mSendMessage hands them on.
+Public Class CheckMessageTests
+
+    Public Sub New()
+        gGIVFlag = False
+        stMachineType = 9
+        stOutputMax = 4
+        ReDim stVideoCh(31), stAudioCh(31), Output(35), stAspect(47), stAspectString(47)
+        For i As Integer = 0 To 35
+            Output(i) = New tagOutput
+        Next
+        gStatus = New tagStatus
+        gVideoInput = New tagVideoInput
+    End Sub
+
+    <Fact>
+    Public Sub IdentityReplySetsModelAndCounts()
+        mCheckMessage("@GIV,9", True)
+        Assert.False(gGIVFlag)
+
+        mCheckMessage("@GIV,22,IXMETOR-6204,1.02,4,8,9,8,4,0,1" & vbCrLf, True)
+        Assert.True(gGIVFlag)
+        Assert.Equal(22, stMachineType)
+        Assert.Equal("IXMETOR-6204", stMachineName)
+        Assert.Equal("1.02", stMachineVersion)
+        Assert.Equal({4, 8, 9, 8, 4}, {stOutputMax, stInputMax, stCrossPointMax, stPresetMax, stWindowMax})
+        Assert.False(stParallelFlag)
+        Assert.True(stCommandFlag)
+        Assert.Equal(26, Output(31).ResolutionStatus)
+    End Sub
+
+    <Fact>
+    Public Sub RoutingRepliesSetVideoAndAudioInputs()
+        mCheckMessage("@GSW,2,3,0,1,4,4,0,1", False)
+        Assert.Equal({2, 3, 0, 1}, stVideoCh.Take(4))
+        Assert.Equal({4, 4, 0, 1}, stAudioCh.Take(4))
+
+        mCheckMessage("@SSW,5,2", False)
+        Assert.Equal(5, stVideoCh(1))
+        Assert.Equal(5, stAudioCh(1))
+    End Sub
+
+    <Fact>
+    Public Sub VideoSettingRepliesFillInputsAndOutputs()
+        mCheckMessage("@GBR,1,70,2,90", False)
+        mCheckMessage("@GNM,2,10,1900,20,1060", False)
+        Assert.Equal(70, gVideoInput.VideoInput(0).Britness)
+        Assert.Equal(90, gVideoInput.VideoInput(1).Britness)
+        Assert.Equal({10, 1900, 20, 1060}, {gVideoInput.VideoInput(1).MaskLeft, gVideoInput.VideoInput(1).MaskRight,
+                                            gVideoInput.VideoInput(1).MaskTop, gVideoInput.VideoInput(1).MaskBottom})
+
+        mCheckMessage("@GOT,1,15,2,22", False)
+        mCheckMessage("@GEQ,2,3", False)
+        Assert.Equal(15, Output(0).Resolution)
+        Assert.Equal(22, Output(1).Resolution)
+        Assert.Equal(3, Output(1).Equalizer)
+    End Sub
+
+    <Fact>
+    Public Sub ErrorReplyShowsItsStatusText()
+        mCheckMessage("@ERR,1", True)
+        Assert.Equal(My.Resources.STR048, My.MyProject.Forms.frmMainPanel.ToolStripStatusLabel1.Text)
+        Assert.Equal(Color.Red, My.MyProject.Forms.frmMainPanel.ToolStripStatusLabel1.ForeColor)
+    End Sub
+
+End Class

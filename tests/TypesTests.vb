@@ -1,0 +1,33 @@
+Imports TordaFen
+
+Public Class TypesTests
+
+    ' Model 26 reads its audio inputs through the 701AMP query (MACHINE_TYPE.IXMETOR_701AMP_V2A);
+    ' a model with no query of its own throws.
+    <Fact>
+    Public Sub AudioInputQueryFollowsTheModel()
+        stMachineType = IXMETOR_701AMP
+        Assert.IsType(Of IXMETOR701AMPAudioInputQuery)(AudioInputQuery.GetQuery())
+        stMachineType = IXMETOR_6208
+        Assert.Throws(Of NotImplementedException)(Function() AudioInputQuery.GetQuery())
+    End Sub
+
+    ' PanelOutputTimingInput calls mSendMessage with three arguments; an overscan edit reaches the
+    ' device and the echoed reply is stored for input 1.
+    <Fact>
+    Public Sub OverScanEditIsSentToTheDevice()
+        Using dev As New StandInDevice(IXMETOR_EX32)
+            stDemoFlag = False : gTimeOutFlag = False : gGIVFlag = False
+            stInputMax = 1
+            gStatus = New tagStatus
+            gVideoInput = New tagVideoInput
+            Assert.True(mOpen())
+            Using p As New PanelOutputTimingInput
+                p.numOverScan.Value = 110
+            End Using
+            mClose()
+            Assert.Equal(110, gVideoInput.VideoInput(0).OverScan)
+        End Using
+    End Sub
+
+End Class
