@@ -22,7 +22,7 @@ Public NotInheritable Class StandInDevice
         Dim line As String = proc.StandardOutput.ReadLine()
         If line Is Nothing OrElse Not line.Contains("listening") Then Throw New InvalidOperationException("the stand-in did not start: " & line)
         TordaFen.Module1.stConnectFlag = False
-        TordaFen.Module1.stIP = New Integer() {127, 0, 0, 1}
+        TordaFen.Module1.stIP(0) = 127 : TordaFen.Module1.stIP(1) = 0 : TordaFen.Module1.stIP(2) = 0 : TordaFen.Module1.stIP(3) = 1
         TordaFen.Module1.stPort = Port
     End Sub
 

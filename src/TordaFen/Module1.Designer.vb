@@ -15,9 +15,9 @@ Partial Module Module1
     Public stOutputMax As Integer
     Public stInputMax As Integer
     Public gGIVFlag As Boolean
-    Public gCmdTBL() As tagCommand
-    Public gRecvCmdTBL() As tagRecvCommand
-    Public gCmdLinkTBL() As tagCommandLink
+    Public gCmdTBL(COMMAND_NO_MAX - 1) As tagCommand
+    Public gRecvCmdTBL(RECV_COMMAND_NO_MAX - 1) As tagRecvCommand
+    Public gCmdLinkTBL(COMMAND_LINK_MAX - 1) As tagCommandLink
     Public gReadFlag As Boolean
 
     Public Sub mCommandRead()

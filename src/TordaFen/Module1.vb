@@ -174,7 +174,7 @@ Partial Module Module1
 #End Region
 
 #Region "インポートフラグ"
-    Public gTaskFlag() As Boolean
+    Public gTaskFlag(TASK_MAX - 1) As Boolean
 
     Public gInportFlag As Boolean
 #End Region
@@ -249,11 +249,7 @@ Partial Module Module1
     ''' </summary>
     Public Const NAME_MAX = 269
     Public Const NAME_MAX2 = 279
-    ''' <summary>
-    ''' This array is Nothing until sized. To reach every NAME_* constant it needs an upper bound of
-    ''' at least NAME_MAX3.
-    ''' </summary>
-    Public stName() As String
+    Public stName(NAME_MAX3) As String
 
     '---------------------------------------------------
     '　ネーム定義
@@ -642,11 +638,7 @@ Partial Module Module1
     ''' </summary>
     Public Const CHECK_MAX = 83
     Public Const CHECK_MAX2 = 88
-    ''' <summary>
-    ''' This array is Nothing until sized. To reach every CHECK_* constant it needs an upper bound
-    ''' of at least CHECK_FN2 (232).
-    ''' </summary>
-    Public stCheck() As Boolean
+    Public stCheck(CHECK_FN2) As Boolean
 
     ''' <summary>
     ''' Values run from 0 upward without gaps. The index is the value on the left, not the numeral
@@ -777,9 +769,9 @@ Partial Module Module1
 #End Region
 
 #Region "オートスイッチング"
-    Public gAutoSwitchingMode() As Integer
-    Public gAutoSwitchingTime() As Integer
-    Public gAutoSwitchingPriority(,) As Integer
+    Public gAutoSwitchingMode(31) As Integer
+    Public gAutoSwitchingTime(31) As Integer
+    Public gAutoSwitchingPriority(31, 31) As Integer
 #End Region
 
 #Region "アナログオーディオアウトプット"
@@ -800,11 +792,12 @@ Partial Module Module1
     '---------------------------------------------------
     '　通信フォーマット
     '---------------------------------------------------
-    Public COMFORMAT_MAX As Integer
+    Public COMFORMAT_MAX As Integer = 48
     ''' <summary>
-    ''' COMFORMAT_MAX above is a variable, not a Const, and stays 0 until assigned.
+    ''' COMFORMAT_MAX above is a variable, not a Const; stComFormat takes its length from it once,
+    ''' at start-up, and mSetComFormat fills exactly that many rows.
     ''' </summary>
-    Public stComFormat() As tagComFormat
+    Public stComFormat(COMFORMAT_MAX - 1) As tagComFormat
 
 #End Region
 
@@ -814,22 +807,22 @@ Partial Module Module1
 
 
 #Region "Togle Button"
-    Public gToggleStartupStatus() As Integer    '電源投入時状態
-    Public gToggleBlink() As Integer        '点滅
-    Public gToggleLight() As Integer        '点灯
+    Public gToggleStartupStatus(21) As Integer    '電源投入時状態
+    Public gToggleBlink(21) As Integer        '点滅
+    Public gToggleLight(21) As Integer        '点灯
 #End Region
 
 #Region "機能アサイン"
-    Public gFunctionAssign() As Integer '機能アサインデータ
+    Public gFunctionAssign(10) As Integer '機能アサインデータ
     Public gStartupMemoryNo As Integer 'スタートアップデータ
-    Public GBVSecter() As Integer
+    Public GBVSecter(GBD_MAX - 1) As Integer
     Public gBitmapInputNo() As Integer
-    Public gBitmapInputNo5403(,) As Integer
+    Public gBitmapInputNo5403(31, 31) As Integer
 #End Region
 
 #Region "マスターコントロール"
 
-    Public gMasterControl() As Boolean 'IXMETOR-5403 ビットマップ入力設定
+    Public gMasterControl(31) As Boolean 'IXMETOR-5403 ビットマップ入力設定
 
 #End Region
 
@@ -839,18 +832,18 @@ Partial Module Module1
     '　パラレルタリー設定
     '------------------------------------------------------
     Public Const PARALLEL_MAX = 46
-    Public gParallel() As Integer
+    Public gParallel(PARALLEL_MAX - 1) As Integer
 #End Region
 
 #Region "タリー設定"
 
     Public Const TALLY_MAX = 46
-    Public gTally() As Integer
+    Public gTally(TALLY_MAX - 1) As Integer
 
 #End Region
 
 #Region "PinID Data"
-    Public gPinID() As Integer
+    Public gPinID(49) As Integer
     Public gPinCount As Integer
 #End Region
 
@@ -864,7 +857,7 @@ Partial Module Module1
     Public Const BITMAP_MAX = 4
     Public Const OVERLAY_BITMAP_MAX = 4
     Public gBackColorConfig() As tagBackColorConfig
-    Public gBitmapConfig(,) As tagBitmapConfig
+    Public gBitmapConfig(31, BITMAP_MAX - 1) As tagBitmapConfig
 
     '-----------------------------------------------
     '　スレーブポーリング設定
@@ -890,15 +883,15 @@ Partial Module Module1
     '-----------------------------------------------
     '　ビットマップアップロードデータセクター番号
     '-----------------------------------------------
-    Public GBDSecter() As Integer
+    Public GBDSecter(GBD_MAX - 1) As Integer
 
-    Public BitmapRegistedStatus() As Integer
+    Public BitmapRegistedStatus(GBD_MAX - 1) As Integer
 
     '-----------------------------------------------
     '　ビットマップ Freaze
     '-----------------------------------------------
     Public stFleaze() As Integer
-    Public gOverlayBitmapConfig(,) As tagOverlayBitmapConfig
+    Public gOverlayBitmapConfig(31, OVERLAY_BITMAP_MAX - 1) As tagOverlayBitmapConfig
 
 #End Region
 
@@ -954,7 +947,7 @@ Partial Module Module1
 #End Region
 
 #Region "タリーデータ(IXMETOR-5301)"
-    Public stTallyDataTBL() As tagTallyData
+    Public stTallyDataTBL(TALLY_DATA_MAX - 1) As tagTallyData
 #End Region
 
 #Region "シリアル設定"
@@ -1000,9 +993,9 @@ Partial Module Module1
     Public Const PORT_LAN_OUT7 = 27
     Public Const PORT_LAN_OUT8 = 28
     Public Const PORT_CONFIG_MAX = 29
-    Public gPortConfigTBL() As tagPortConfig
+    Public gPortConfigTBL(PORT_CONFIG_MAX - 1) As tagPortConfig
 
-    Public gRSTransmission As RSTransmission
+    Public gRSTransmission As New RSTransmission
 
 
 #End Region
@@ -1063,19 +1056,19 @@ Partial Module Module1
     '---------------------------------------------------
     '　トグル
     '---------------------------------------------------
-    Public gToggle() As Integer
+    Public gToggle(10) As Integer
 
 
-    Public gToggleStatus() As Integer
+    Public gToggleStatus(10) As Integer
 
     '-------------------------------------------------
     '  Ｇ、Ｓ、Ｓデータ
     '-------------------------------------------------
 
-    Public gGSS(,) As String
+    Public gGSS(63, 15) As String
 
 
-    Public Is4KSignals() As Integer
+    Public Is4KSignals(31) As Integer
 
 #End Region
 
@@ -1110,7 +1103,7 @@ Partial Module Module1
     '------------------------------------------------------------
     Public Const MAKER_MAX = 11
 
-    Public gMakerTBL() As tagMaker
+    Public gMakerTBL(MAKER_MAX - 1) As tagMaker
 
 
 #End Region
@@ -1119,7 +1112,7 @@ Partial Module Module1
 
     Public Const PJCOMMAND_MAX = 63
     Public Const PJRECVCOMMAND_MAX = 86
-    Public gPJCmdTBL() As tagPJCommand
+    Public gPJCmdTBL(PJCOMMAND_MAX - 1) As tagPJCommand
 
 
 #End Region
@@ -1131,12 +1124,12 @@ Partial Module Module1
     ''' <summary>
     ''' This table uses the same record type as gPJCmdTBL.
     ''' </summary>
-    Public gMKCmdTBL() As tagPJCommand
+    Public gMKCmdTBL(MKCOMMAND_MAX - 1) As tagPJCommand
 
     '------------------------------------------------------------
     '　プロジェクター用/受信用データテーブル
     '------------------------------------------------------------
-    Public gPJRecvCmdTBL() As tagPJRecvCommand
+    Public gPJRecvCmdTBL(PJRECVCOMMAND_MAX - 1) As tagPJRecvCommand
 
     '-------------------------------------------------------------
     '　制御装置用コマンドテーブル
@@ -1166,14 +1159,14 @@ Partial Module Module1
 
     Public Const PRESET_MEMORY_MAX = 32
 
-    Public gPresetMemoryName() As String
+    Public gPresetMemoryName(PRESET_MEMORY_MAX - 1) As String
 
 #End Region
 #Region "スレーブテーブル"
 
     Public Const SLAVE_MAX = 8
 
-    Public gSlaveTBL() As tagSlave
+    Public gSlaveTBL(SLAVE_MAX - 1) As tagSlave
 #End Region
 
 #Region "パワーマックス"
@@ -1187,7 +1180,7 @@ Partial Module Module1
 #End Region
 #Region "ビデオ出力設定"
 
-    Public gVideoFunction As VideoFunction
+    Public gVideoFunction As New VideoFunction(8)
 
 
 #End Region
@@ -1199,12 +1192,12 @@ Partial Module Module1
 
 #Region "ＰｉｎＰパターン設定"
 
-    Public PinPPattern() As Integer
+    Public PinPPattern(31) As Integer
 
 #End Region
 #Region "ステイタス情報"
 
-    Public gStatus As tagStatus
+    Public gStatus As New tagStatus
 
 
 #End Region
@@ -1231,12 +1224,12 @@ Partial Module Module1
     Public stComPort As Integer '１～３
     Public stBaudRate As Integer '０～５
 
-    Public stIP() As Integer
-    Public stSub() As Integer
-    Public stGwa() As Integer
-    Public stIPOpt() As Integer
-    Public stSubOpt() As Integer
-    Public stGwaOpt() As Integer
+    Public stIP(4) As Integer
+    Public stSub(4) As Integer
+    Public stGwa(4) As Integer
+    Public stIPOpt(4) As Integer
+    Public stSubOpt(4) As Integer
+    Public stGwaOpt(4) As Integer
 
     Public stPort As Long
     Public Const PASSWARD_DEF As String = "9999"
@@ -1259,13 +1252,13 @@ Partial Module Module1
     Public Const AUDIO_LEVEL_LINE = 4
     Public Const AUDIO_LEVEL_MIC1 = 5
     Public Const AUDIO_LEVEL_MIC2 = 6
-    Public stAudioLevel() As Integer
+    Public stAudioLevel(AUDIO_LEVEL_MAX - 1) As Integer
 
 #End Region
 #Region "オーディオミックス"
 
     Public Const AUDIOMIXFLAG_MAX = 3
-    Public stAudioMixFlag() As Integer
+    Public stAudioMixFlag(NAME_SLAVE1_CH6_UP) As Integer
 
 #End Region
 
@@ -1276,14 +1269,14 @@ Partial Module Module1
     '------------------------------------------------
     '　映像情報
     '------------------------------------------------
-    Public stVideoCh() As Integer
-    Public stAudioCh() As Integer
-    Public stSlaveVideoCh() As Integer
-    Public stSlaveAudioCh() As Integer
+    Public stVideoCh(31) As Integer
+    Public stAudioCh(31) As Integer
+    Public stSlaveVideoCh(SLAVE_MAX - 1) As Integer
+    Public stSlaveAudioCh(SLAVE_MAX - 1) As Integer
     Public stMix As Integer
-    Public stMute() As Integer
+    Public stMute(31) As Integer
     Public stSwitchingMode As Integer
-    Public stDisplay() As Integer
+    Public stDisplay(31) As Integer
     Public stBusy As Integer
 
     '-----------------------------------------------
@@ -1304,7 +1297,7 @@ Partial Module Module1
 
 #Region "ASCIIコード"
 
-    Public stAsciiCode(,) As String
+    Public stAsciiCode(127, 1) As String
 
 
 
@@ -1323,7 +1316,7 @@ Partial Module Module1
 
 #Region "リスト表示"
 
-    Public gLinkCmd() As Integer
+    Public gLinkCmd(COMMAND_LINK_COUNT - 1) As Integer
     Public gLinkCmdSetFlag As Boolean
     Public gLinkCmdName As String
     Public gLinkCmdMemo As String
@@ -1355,18 +1348,18 @@ Partial Module Module1
     Public gVideoInput As tagVideoInput
 
 
-    Public gVideoWall As VideoWall
+    Public gVideoWall As New VideoWall
 #End Region
 
 
-    Public gAudioInput() As tagAudioInput
+    Public gAudioInput(31) As tagAudioInput
 
-    Public gAudioOutput() As tagAudioOutput
+    Public gAudioOutput(31) As tagAudioOutput
 
-    Public gCrossPoint() As tagCrossPoint
+    Public gCrossPoint(CROSS_POINT_MAX - 1) As tagCrossPoint
 
     Public Const KEY_MAX = 18
-    Public gEtc As tagEtc
+    Public gEtc As New tagEtc
 
     ''' <summary>
     ''' Inside a Form, Name resolves to the form's own Name property, not to this field, because
@@ -1396,10 +1389,10 @@ Partial Module Module1
     Public ComPort As Short
     Public BaudRate As Short
     Public IP() As Short
-    Public Output() As tagOutput
+    Public Output(35) As tagOutput
     Public PortConfig As tagPortConfig
-    Public stAspect() As tagHV
-    Public stAspectString() As String
+    Public stAspect(47) As tagHV
+    Public stAspectString(47) As String
     Public stOutputSetFlag As Boolean
     Public gBusyFlag As Boolean
     Public gTiming_InputChannelNo As Integer

@@ -1,0 +1,46 @@
+Imports TordaFen
+
+' The preset-command editor (frmCmd元): keys of its ASCII table write their codes into the bytes in
+' turn, saving takes the bytes into gCmdTBL, and Apply sends them to the device as @SEC.
+Public Class CommandEditorTests
+
+    <Fact>
+    Public Sub AsciiKeysFillTheBytesAndApplySendsThem()
+        stMachineType = 9
+        gCmdEditNo = 1
+        ReDim gTaskFlag(49), gCmdTBL(31), gRecvCmdTBL(31), gPJCmdTBL(62), gMakerTBL(10), gMKCmdTBL(69), gPortConfigTBL(28), stAsciiCode(128, 2)
+        For i = 0 To 31 : gCmdTBL(i).Initialize() : gCmdTBL(i).Clear() : gRecvCmdTBL(i).Initialize() : Next
+        For i = 0 To 62 : gPJCmdTBL(i).Initialize() : Next
+        For i = 0 To 28 : gPortConfigTBL(i).Initialize() : Next
+        Using keys As New frmCmd元
+            ' the code table, as frmMainPanel takes it from the editor's keys
+            For i = 0 To 127
+                stAsciiCode(i, 0) = CStr(keys.pnlAscii.Controls("btnAscii" & (i + 1)).Tag)
+                stAsciiCode(i, 1) = keys.pnlAscii.Controls("btnAscii" & (i + 1)).Text.Replace("&&", "&")
+            Next
+        End Using
+
+        Using f As New frmCmd元
+            f.Show()
+            f.btnAscii66.PerformClick()
+            f.btnAscii67.PerformClick()
+            Assert.Equal({"41", "42"}, {f.txAscii1.Text, f.txAscii2.Text})
+            Assert.Equal({"A", "B"}, {f.lblAscii1.Text, f.lblAscii2.Text})
+            f.SaveMe(0)
+            Assert.Equal(2S, gCmdTBL(0).size)
+            Assert.Equal({"41", "42"}, gCmdTBL(0).dt.Take(2))
+
+            If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+            Using dev As New StandInDevice(9)
+                stDemoFlag = False : gTimeOutFlag = False
+                Assert.True(mOpen())
+                f.txMemo.Text = "KEYS"
+                f.chkPort1.Checked = True
+                f.btnApply.PerformClick()
+                Assert.StartsWith("@GEC,1,0,1,KEYS,2,4142,", mSendMessage("@GEC,1", True, 3, True, True))
+                mClose()
+            End Using
+        End Using
+    End Sub
+
+End Class
