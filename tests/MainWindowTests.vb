@@ -4,32 +4,41 @@ Public Class MainWindowTests
 
     ' The main window holds the menu items the jobs open from, the output rows in pnlCrossPoint and
     ' the tab pages in the order TabPageManager indexes them (0 command, 1 cross point, 2 memory).
+    ' The form is not disposed: its Disposed handler saves the user's settings.
     <Fact>
     Public Sub MainWindowHoldsItsMenusRowsAndTabs()
-        Using f As New frmMainPanel
-            For Each name In {"ToolStripMenuConnect", "ToolStripMenuSwitchingMode", "ToolStripMenuVideoOutput",
-                              "ToolStripMenuVideoInput", "ToolStripMenuVideoEDID", "ToolStripMenuVideoStatus",
-                              "ToolStripMenuAudioOutput", "ToolStripMenuAudioInput", "ToolStripMenuCRSSave",
-                              "ToolStripMenuCRSEdit", "ToolStripMenuAllSettings", "ToolStripMenuPower",
-                              "ToolStripMenuCmdEdit", "ToolStripMenuCmdRecv2", "ToolStripMenuCmdLink",
-                              "ToolStripMenuCmdButton", "FunctionAssignToolStripMenuItem", "ToolStripMenuFunctionAssign",
-                              "ToolStripMenuFunctionInitalize", "ToolStripMenuParallelSettings", "ToolStripMenuBmpSet",
-                              "ToolStripMenuBmpDisp2", "ToolStripMenuBmpCap", "ToolStripMenuOverlayBitmap",
-                              "映像機能ToolStripMenuItem", "ToolStripMenuIP", "ToolStripMenuKey", "ToolStripMenuBackup",
-                              "ToolStripMenuRestore", "ToolStripMenuName", "ToolStripMenuOption", "ToolStripMenuUserCommon",
-                              "ToolStripMenuUserInit", "ToolStripMenuItem46", "バージョン情報VToolStripMenuItem1",
-                              "終了ToolStripMenuItem"}
-                Dim found = f.MenuStrip1.Items.Find(name, True)
-                Assert.True(found.Length = 1 AndAlso found(0).Text <> "", name)
-            Next
-            Assert.Same(f.pnlCrossPoint, f.pnlOut4BG.Parent)
-            Assert.Same(f.pnlOut4BG, f.btnOut4OFF.Parent)
-            Assert.Same(f.pnlBG, f.TabControl1.Parent)
-            Assert.Equal({"Tab0", "Tab1", "Tab2"}, f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Name))
-            Assert.Same(f.Tab1, f.btnCrs9.Parent)
-            Assert.Same(f.Tab2, f.btnMem12.Parent)
-            Assert.Contains(f.ToolStripStatusLabel1, f.StatusStrip1.Items.Cast(Of ToolStripItem))
-        End Using
+        Dim f As New frmMainPanel
+        Dim shown = MenuItems(f.MenuStrip1.Items).Where(Function(i) i.Text <> "").Select(Function(i) i.Name).ToList()
+        For Each name In {"ToolStripMenuConnect", "ToolStripMenuSwitchingMode", "ToolStripMenuVideoOutput",
+                          "ToolStripMenuVideoInput", "ToolStripMenuVideoEDID", "ToolStripMenuVideoStatus",
+                          "ToolStripMenuAudioOutput", "ToolStripMenuAudioInput", "ToolStripMenuCRSSave",
+                          "ToolStripMenuCRSEdit", "ToolStripMenuAllSettings", "ToolStripMenuPower",
+                          "ToolStripMenuCmdEdit", "ToolStripMenuCmdRecv2", "ToolStripMenuCmdLink",
+                          "ToolStripMenuCmdButton", "FunctionAssignToolStripMenuItem", "ToolStripMenuFunctionAssign",
+                          "ToolStripMenuFunctionInitalize", "ToolStripMenuParallelSettings", "ToolStripMenuBmpSet",
+                          "ToolStripMenuBmpDisp2", "ToolStripMenuBmpCap", "ToolStripMenuOverlayBitmap",
+                          "映像機能ToolStripMenuItem", "ToolStripMenuIP", "ToolStripMenuKey", "ToolStripMenuBackup",
+                          "ToolStripMenuRestore", "ToolStripMenuName", "ToolStripMenuOption", "ToolStripMenuUserCommon",
+                          "ToolStripMenuUserInit", "ToolStripMenuItem46", "バージョン情報VToolStripMenuItem1",
+                          "終了ToolStripMenuItem"}
+            Assert.Contains(name, shown)
+        Next
+        Assert.Same(f.pnlCrossPoint, f.pnlOut4BG.Parent)
+        Assert.Same(f.pnlOut4BG, f.btnOut4OFF.Parent)
+        Assert.Same(f.pnlBG, f.TabControl1.Parent)
+        Assert.Equal({"Tab0", "Tab1", "Tab2"}, f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Name))
+        Assert.Same(f.Tab1, f.btnCrs9.Parent)
+        Assert.Same(f.Tab2, f.btnMem12.Parent)
+        Assert.Contains(f.ToolStripStatusLabel1, f.StatusStrip1.Items.Cast(Of ToolStripItem))
     End Sub
+
+    Private Shared Function MenuItems(items As ToolStripItemCollection) As List(Of ToolStripItem)
+        Dim all As New List(Of ToolStripItem)
+        For Each item As ToolStripItem In items
+            all.Add(item)
+            If TypeOf item Is ToolStripMenuItem Then all.AddRange(MenuItems(CType(item, ToolStripMenuItem).DropDownItems))
+        Next
+        Return all
+    End Function
 
 End Class

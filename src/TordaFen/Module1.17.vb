@@ -50,6 +50,7 @@ Partial Module Module1
             My.Settings.CommonAppDataFolder = stCommonAppDataFolder
             My.Settings.InitFlag = stInitFlag
             My.Settings.SwitchingMode = stSwitchingMode
+            My.Settings.Save()
 
         Catch ex As Exception
             MsgBox("mSaveMe Error !!! " & ex.Message, MsgBoxStyle.Critical)

@@ -730,6 +730,15 @@ Partial Module Module1
 
                 Case "@SCD", "@GCD"
                     gPortConfigTBL(0).OutBSCIConnect = bParam(0)
+                ' Transmission mode (21-24): @GCI,mode; @GCR,receive channel; @GCQ,send channels.
+                Case "@SCI", "@GCI"
+                    gRSTransmission.Mode = bParam(0)
+                Case "@SCR", "@GCR"
+                    gRSTransmission.ReceiveChannel = bParam(0)
+                Case "@SCQ", "@GCQ"
+                    For lLoop = 0 To gRSTransmission.SendChannel.Length - 1
+                        gRSTransmission.SendChannel(lLoop) = bParam(lLoop)
+                    Next
 
                 ' Command tables.
                 Case "@SEC", "@GEC"
@@ -774,6 +783,10 @@ Partial Module Module1
                     Next
                 Case "@SMU", "@GMU"
                     gStartupMemoryNo = bParam(0)
+                Case "@CPS", "@SCM", "@PMS", "@SPM"
+                    ' @CPS,n,name / @PMS,n,name: the name of crosspoint memory / preset n, as @SCM / @SPM set it.
+                    mGetParamStringMsg(pMsg, sParam)
+                    If work_str = "@CPS" Or work_str = "@SCM" Then gCrossPoint(bParam(0) - 1).Name = sParam(1) Else gPresetMemoryName(bParam(0) - 1) = sParam(1)
 
                 Case "@SLM", "@GLM"
                     For lLoop = 0 To lCount - 1

@@ -87,7 +87,7 @@ Public Class frmAudioInputEX32
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class
 End Namespace

@@ -438,7 +438,7 @@ Partial Public Class frmAudioOutput
 	''' LoadFlag is set to Start before any control is filled, so the change handlers cannot send
 	''' commands during setup.
 	''' </summary>
-	Private Sub frmAudioOutput_Load(sender As Object, e As EventArgs)
+	Private Sub frmAudioOutput_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		LoadFlag = eFormLoadStats.Start
 
 		' When gGIVFlag is False, nothing is queried and the tabs stay disabled. LoadFlag still

@@ -32,11 +32,7 @@ Partial Public Class frmAudioOutput
     Friend WithEvents cmbAnalogOutput As ComboBox
     Friend WithEvents PanelAnalogOutput As Panel
 
-    ''' <summary>
-    ''' This array is declared without bounds, so it stays Nothing until it is assigned or ReDim'd.
-    ''' Indexing it before then throws a NullReferenceException.
-    ''' </summary>
-    Dim wSamplingFreq() As Integer
+    Dim wSamplingFreq(7) As Integer
     ''' <summary>
     ''' Class-level Dim makes this field and wMsg Private, visible to every part of this partial
     ''' class. Each new form instance starts with LoadFlag at 0 and wMsg as Nothing.

@@ -63,7 +63,7 @@ Public Class frmAudioOutputEX32
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        Call Me.Dispose()
+        Me.Close()
     End Sub
 End Class
 End Namespace

@@ -145,7 +145,7 @@ Partial Public Class frmIP
         SendMeRs232c = False
 
         If IsIXMETOR_SSeries() Then
-            SendMeRs232c = IXMETOR_SSeriesIPFormLoader.SendMeTCP()
+            SendMeRs232c = IXMETOR_SSeriesIPFormLoader.SendMeRs232c()
             Exit Function
         End If
 

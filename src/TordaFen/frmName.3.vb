@@ -512,7 +512,7 @@ Partial Public Class frmName
     ''' Runs LoadMe first, then sets which fields are editable for the connected model's input,
     ''' output and cross-point counts.
     ''' </summary>
-    Private Sub frmName_Load(sender As Object, e As EventArgs)
+    Private Sub frmName_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         LoadMe()
         ' The unnumbered display flag is always editable, whatever the output count or machine

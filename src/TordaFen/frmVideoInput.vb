@@ -30,12 +30,12 @@ Partial Public Class frmVideoInput
     ''' Switching Dot
     ''' </summary>
     ''' <remarks></remarks>
-    Dim stH() As Integer
+    Dim stH(31) As Integer
     ''' <summary>
     ''' Switching Dot
     ''' </summary>
     ''' <remarks></remarks>
-    Dim stV() As Integer
+    Dim stV(31) As Integer
 
     ''' <summary>
     ''' PJから受け取ったメッセージ

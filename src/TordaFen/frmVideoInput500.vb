@@ -75,11 +75,10 @@ Partial Public Class frmVideoInput500
     Private LoadFlag As Integer
 
     ''' <summary>
-    ''' Declared without bounds, so both stay Nothing until an array is assigned. Indexing either
-    ''' one earlier throws NullReferenceException.
+    ''' One size per output, as Output holds.
     ''' </summary>
-    Private stH() As Integer
-    Private stV() As Integer
+    Private stH(31) As Integer
+    Private stV(31) As Integer
     ''' <summary>
     ''' Dim at class level is Private. Both strings start as Nothing, not as empty strings, so
     ''' String methods called on them before assignment throw.

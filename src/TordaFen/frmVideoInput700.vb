@@ -77,11 +77,10 @@ Partial Public Class frmVideoInput700
 
 
     ''' <summary>
-    ''' stH and stV are declared without bounds, so they are Nothing until assigned or ReDim'd.
-    ''' Indexing them earlier throws NullReferenceException.
+    ''' stH and stV hold one size per output, as Output does.
     ''' </summary>
-    Dim stH() As Integer
-    Dim stV() As Integer
+    Dim stH(31) As Integer
+    Dim stV(31) As Integer
     ''' <summary>
     ''' rMsg and wMsg start as Nothing. Visual Basic's Len and &amp; treat Nothing like an empty
     ''' string, but calling .Length on it throws.

@@ -134,10 +134,10 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Dim stAspactString() As String
     ''' <summary>
-    ''' wResolution is Nothing until assigned or ReDim'd, so indexing it first throws. The elements
-    ''' of a newly sized Integer array all start at 0, which cannot be told apart from a stored 0.
+    ''' wResolution holds 51 codes (GetResolutionCmbIndex reads 0 to 50). Its elements start at 0,
+    ''' which cannot be told apart from a stored 0.
     ''' </summary>
-    Dim wResolution() As Integer
+    Dim wResolution(50) As Integer
     ' TT #728
 End Class
 End Namespace

@@ -11,14 +11,17 @@
 '    records keyed by its first field (two for KEYS2), in groups of n fields for the codes in
 '    SIZES (e.g. @SSL,out,dB,out,dB); a code in GLOBALS (e.g. @SIP,a,b,c,d) is one record.
 '  @Gxx,k -> @Gxx,k,<fields of @Sxx,k> (all records whose key starts with k for KEYS2 codes);
-'    what nothing has set yet is k (k,1 for KEYS2) and zeros up to the size in SIZES. A channel,value
-'    code takes a key list (@GUP,1,2,3 -> 1,v,2,v,3,v); other queries of several fields are one
-'    key (@GMI,1,3 -> @GMI,1,3,...).
+'    what nothing has set yet is k (k,1 for KEYS2) and zeros (FACTORY values) up to the size in
+'    SIZES. A channel,value code takes a key list (@GUP,1,2,3 -> 1,v,2,v,3,v); other queries of
+'    several fields are one key (@GMI,1,3 -> @GMI,1,3,...).
 '  @Gxx or @Gxx,0 -> [0,]the records of channels 1..N (N = outputs; inputs for the codes in
 '    INPUTS); the codes in LISTS (@GIQ @GID @GAI @GFD @GSD) give only the values, channel 1..N.
+'  @GTD -> @GTD,<output>,<timing>,... (@SOT's timing; 2 while that is 0 = Auto, as no monitor is here).
 '  @GSW (@GPW on S-series) -> @GSW,<video input of output 1..n>,<audio input of output 1..n>, 0 = off.
-'  @GCM,n -> @GCM,n,v1,a1,v2,a2,... as @ECM wrote it; @CPS,n stores the routing there and @RCM,n
-'    recalls it (-1 = leave as is). @PMS,n / @RPM,n save / recall all but the memories.
+'  @GCM,n -> @GCM,n,v1,a1,v2,a2,... as @ECM wrote it; @SCM,n[,name] stores the routing there and
+'    @RCM,n recalls it (-1 = leave as is). @SPM,n[,name] / @RPM,n save / recall all but the memories.
+'    @CPS,n / @PMS,n -> @CPS,n,<name> / @PMS,n,<name> as @SCM,n / @SPM,n named it (empty if none).
+'  @GMU -> @GMU,<startup memory set by @SMU, else 1>.
 '  @MRW,m1,m2 -> @MRW,m1,m2,L0..L3,<state bytes>[,0 on type 26 and S-series],crcL,crcH (mCrcCalc);
 '    the bytes are the table and the presets as UTF-8 lines "key=fields". @MRW,<dump> replaces
 '    the state and is echoed; a wrong length or CRC answers @ERR,1.
@@ -39,7 +42,7 @@ Module SwitcherStandIn
     ' Record sizes (key included) of the codes whose lines hold groups "channel,value(s)".
     Const SIZES = " SSL2 SAM2 SSO2 SAS2 SLY2 SED2 SVF2 SHF2 SDI2 SMD2 SDO2 SLO2 SSF2 SIQ2 SID2 SDS2 SSK2 SUP2 STL2 STF2 STG2 SLP2 SUM2 SBO2 SFF2 SFT2 SMT2 SOB2 SGM2 SBM2 SPB2 SAD2 SOT2 SEQ2 SDM2 SUY2 SEN2 SHR2 SDC2 SCE2 SVO2 SOA2 SAP2 SAR2 SOV2 SBR2 SHU2 SST2 SSU2 SDT2 SHE2 SIB2 SAI2 SHT2 SHS2 SHD2 SVS2 SVD2 SIS2 STK2 SIA2 SIE2 SHL2 SHZ2 SFL2 SCF2 SCT2 SAO2 SCH2 SAW2 SZM2 SPI2 SFA2 SPE2 STE2 SWV2 SOI2 SIN2 SAT3 SOP3 SOS3 SBT3 SBA3 STP3 SNP3 SNS3 STR3 SZO3 SBL3 SAV3 SOC4 SBC4 SWC4 SCO4 SIC4 SHW4 SOM5 SNM5 SBB5 SFX5 SCS6 SZT6 SMI6 "
     ' Codes without channel key, with their field counts.
-    Const GLOBALS = " SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 "
+    Const GLOBALS = " SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 SCI1 SCR1 SCQ1 "
     ' Codes keyed by their first two fields.
     Const KEYS2 = " SMI SAV SES SBB SBT SZO SZT SBL "
     Const LISTS = " SIQ SID SAI SFD SSD "
@@ -47,6 +50,8 @@ Module SwitcherStandIn
     Const POSITIONS = " GFF GFT GMT GOB GGM GBM GBO GOP GOU GOS GUM GPB "
     Const ACTIONS = " RCM RPM ECM CPS PMS DEC EXC CAP ODC OAS IAS IDC HAU PDE TDE AIS AIT IOS RME OPT "
     Const MEMORIES = " ECM SCM SPM SEC SRC SCC "
+    ' Factory values of the codes whose 0 is out of range (brightness, overscan, switching speed, speakers).
+    Const FACTORY = " SBR100 SOV100 SFT100 SSP2 "
 
     Private mType, mOut, mIn, mWin As Integer
     Private mName As String
@@ -66,6 +71,8 @@ Module SwitcherStandIn
         mName = If(mType = 25, f(1), "IXMETOR-" & f(1))
         Dim c = f(2).Split(","c)
         mOut = c(0) : mIn = c(1) : mWin = c(2)
+        ' The unit's own address (@GIP) is the one it listens on until @SIP sets another.
+        mTable("SIP|") = {"127", "0", "0", "1"}
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Console.WriteLine("listening")
@@ -172,8 +179,9 @@ Module SwitcherStandIn
         If r.Length > 0 Then Return r
         Dim d = k.Split(","c).ToList()
         If d.Count = 1 AndAlso KEYS2.Contains(" " & code & " ") Then d.Add("1")
+        Dim p = FACTORY.IndexOf(" " & code)
         Do
-            d.Add("0")
+            d.Add(If(p < 0, "0", FACTORY.Substring(p + 4).Split(" "c)(0)))
         Loop While d.Count < SizeOf(SIZES, code)
         Return d.ToArray()
     End Function
@@ -192,6 +200,8 @@ Module SwitcherStandIn
             Select Case code
                 Case "GIV"
                     Return String.Join(",", "@GIV", mType, mName, "1.00", mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1)
+                Case "GTD"
+                    Return "@GTD," & String.Join(",", Enumerable.Range(1, mOut).Select(Function(o) Dev(o) & "," & Math.Max(2, Val(Rec("SOT", CStr(Dev(o)))(1)))))
                 Case "GSW", "GPW"
                     Dim v As New List(Of String), a As New List(Of String)
                     For o = 1 To mOut
@@ -204,7 +214,15 @@ Module SwitcherStandIn
                         If code <> "SSA" Then mTable("RV|" & f(i + 1)) = {f(i)}
                         If code <> "SSV" Then mTable("RA|" & f(i + 1)) = {f(i)}
                     Next
-                Case "CPS"
+                Case "GMU"
+                    ' The startup memory is 1 until @SMU sets another (memories count from 1).
+                    Return "@GMU," & If(mTable.ContainsKey("SMU|"), mTable("SMU|")(0), "1")
+                Case "CPS", "PMS"
+                    Dim r As String() = Nothing
+                    mTable.TryGetValue(If(code = "CPS", "SCM|", "SPM|") & f(0), r)
+                    Return "@" & code & "," & f(0) & "," & If(r Is Nothing, "", String.Join(",", r.Skip(1)))
+                Case "SCM"
+                    Store(code, f)
                     Dim m As New List(Of String) From {f(0)}
                     For o = 1 To mOut
                         m.Add(Routed("RV|", o))
@@ -217,7 +235,8 @@ Module SwitcherStandIn
                         If m(2 * o - 1) <> "-1" Then mTable("RV|" & Dev(o)) = {m(2 * o - 1)}
                         If m(2 * o) <> "-1" Then mTable("RA|" & Dev(o)) = {m(2 * o)}
                     Next
-                Case "PMS"
+                Case "SPM"
+                    Store(code, f)
                     mPresets(f(0)) = mTable.Where(Function(e) Not IsMemory(e.Key)).ToDictionary(Function(e) e.Key, Function(e) e.Value)
                 Case "RPM"
                     Dim p As Dictionary(Of String, String()) = Nothing

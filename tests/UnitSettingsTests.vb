@@ -1,0 +1,121 @@
+Imports System.Reflection
+Imports TordaFen
+
+' Main Unit Settings (communication settings, transmission mode, key lock) and Main Unit Data (backup,
+' restore) against the stand-in device: each form reads what the device holds, a change is sent and
+' read back. The OK buttons ask first (MsgBox), so the tests take Apply or the forms' own methods.
+Public Class UnitSettingsTests
+
+    Private Shared Function Connect(type As Integer, outputs As Integer, inputs As Integer) As Boolean
+        stMachineType = type : stOutputMax = outputs : stInputMax = inputs
+        gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
+        Return mOpen()
+    End Function
+
+    Private Shared Function Ask(ParamArray commands() As String) As String
+        Dim r = ""
+        For Each c In commands : r = mSendMessage(c, True, 3, False, True) : Next
+        Return r
+    End Function
+
+    Private Shared Function Run(o As Object, name As String, ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, args)
+    End Function
+
+    <Fact>
+    Public Sub CommunicationSettingsReadSendAndRefuseAnOctetOutOfRange()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(21)
+            Assert.True(Connect(21, 3, 8))
+            Ask("@SSB,255,255,0,0", "@SCI,1", "@SCQ,1,3", "@SCR,105")
+            Ask("@GIP", "@GSB", "@GGW", "@GLP", "@GLF,1", "@GLF,2", "@GLF,3", "@GLF,4", "@GLF,5", "@GLF,6", "@GLF,7", "@GLF,8", "@GCF", "@GCT", "@GCI", "@GCQ", "@GCR")
+            Using f As New frmIP
+                f.Show()
+                Assert.Equal({127D, 0D, 0D, 1D}, {f.txIp11.Value, f.txIp12.Value, f.txIp13.Value, f.txIp14.Value})
+                Assert.Equal({255D, 0D}, {f.txSub12.Value, f.txSub13.Value})
+                ' an octet left out of range is put back to the last value when the box loses focus
+                f.txIp14.Text = "300"
+                GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txIp14, {EventArgs.Empty})
+                Assert.Equal(1, CInt(Val(f.txIp14.Text)))
+                f.txPort1.Value = 5000
+                Assert.True(f.btnApply.Enabled)
+                f.txSub13.Value = 255
+                Assert.True(f.btnSet_Click())
+                Assert.False(f.btnApply.Enabled)
+                Assert.Equal("@GSB,255,255,255,0", Ask("@GSB"))
+                Assert.StartsWith("@GLP,1,5000,", Ask("@GLP"))
+            End Using
+            ' transmission mode shows what the device holds and sends the send channels ticked
+            Using t As New frmtransmissionmode
+                t.Show()
+                Assert.True(t.RadioTrandmissionMode.Checked)
+                Assert.Equal({True, True, True}, {CBool(t.grdTransmission.Item(1, 0).Value), CBool(t.grdTransmission.Item(1, 2).Value), CBool(t.grdTransmission.Item(2, 3).Value)})
+                t.grdTransmission.Item(1, 2).Value = False
+                Assert.True(CBool(Run(t, "sendme")))
+            End Using
+            Assert.True(mOpen())
+            Assert.Equal("@GCQ,1", Ask("@GCQ"))
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KeyLockReadsAndSendsLockKeysAndBuzzer()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(21)
+            Assert.True(Connect(21, 3, 8))
+            Ask("@SLS,1", "@SLM,0,1,0,0,0,0")
+            Using f As New frmKeyLock
+                f.Show()
+                Assert.True(f.chkKeyLock.Checked)
+                Assert.True(f.chkMenu.Checked)
+                Assert.False(f.chkBuzzer.Checked)
+                f.chkCh.Checked = True
+                f.chkBuzzer.Checked = True
+                f.btnApply.PerformClick()
+            End Using
+            Assert.Equal("@GLM,1,1,0,0,0,0", Ask("@GLM"))
+            Assert.Equal("@GBZ,1", Ask("@GBZ"))
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BackupSavesTheCheckedDumpAndRestoreRefusesACorruptedFile()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim file = IO.Path.GetTempFileName(), bad = IO.Path.GetTempFileName()
+        Using dev As New StandInDevice(12)
+            Assert.True(Connect(12, 2, 7))
+            Ask("@GIV", "@SBZ,1")
+            mClose()
+            Using f As New frmdataBackup
+                f.Show()
+                Dim dump = CStr(Run(f, "MyBackup", "@MRW,253,255", True))
+                Assert.StartsWith("@MRW,253,255,", dump)
+                Run(f, "SaveMe", file, dump)
+            End Using
+            Dim lines = IO.File.ReadAllLines(file)
+            Assert.Equal("IXMETOR-4402-A/4403-A V1.00,IXMETOR-702,1.00", lines(0))
+            ' one data byte changed: the CRC no longer fits and the device refuses it
+            Dim p = lines(1).Split(","c)
+            p(10) = CStr((CInt(p(10)) + 1) Mod 256)
+            IO.File.WriteAllLines(bad, {lines(0), String.Join(",", p)})
+            Assert.True(Connect(12, 2, 7))
+            Ask("@SBZ,0")
+            mClose()
+            Using r As New frmDataRestore
+                r.Show()
+                Assert.True(CBool(Run(r, "LoadMe", bad)))
+                Assert.False(CBool(Run(r, "MyRestoreALL", True)))
+                Assert.True(CBool(Run(r, "LoadMe", file)))
+                Assert.True(CBool(Run(r, "MyRestoreALL", True)))
+            End Using
+            Assert.True(mOpen())
+            Assert.Equal("@GBZ,1", Ask("@GBZ"))
+            mClose()
+        End Using
+        IO.File.Delete(file) : IO.File.Delete(bad)
+    End Sub
+
+End Class
