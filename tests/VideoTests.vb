@@ -1,0 +1,96 @@
+Imports TordaFen
+
+' Video › Output, Input (with its timing dialog), EDID and Status against the stand-in device: each form
+' reads the device at load, a change is sent, and a form opened afterwards shows what the device returns.
+Public Class VideoTests
+
+    Private Shared Function Connect(type As Integer, outputs As Integer, inputs As Integer) As Boolean
+        stMachineType = type : stOutputMax = outputs : stInputMax = inputs
+        gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
+        Return mOpen()
+    End Function
+
+    <Fact>
+    Public Sub VideoOutputSendsPositionAndShowsItOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            Using f As New frmVideoOutput
+                f.Show()
+                f.NumPosH1.Value = 7
+            End Using
+            Using f As New frmVideoOutput
+                f.Show()
+                Assert.Equal(7D, f.NumPosH1.Value)
+                ' @GTD gives the timing the output runs at, one-based in the aspect table
+                Assert.Equal(2, Output(0).ResolutionStatus)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VideoInputAndTimingSendAndShowTheValuesOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            Using f As New frmVideoInput
+                f.Show()
+                f.numHue1.Value = 12
+            End Using
+            ' the timing dialog of input 2, as the input form's Timing button opens it
+            gTiming_InputChannelNo = 2
+            Using t As New frmVideoTiming
+                t.Show()
+                t.numTrack.Value = 3
+            End Using
+            Using f As New frmVideoInput
+                f.Show()
+                Assert.Equal(12D, f.numHue1.Value)
+                Assert.Equal(0D, f.numHue2.Value)
+            End Using
+            Using t As New frmVideoTiming
+                t.Show()
+                Assert.Equal(3D, t.numTrack.Value)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EdidSendsDeepColorAndShowsItOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            Using f As New frmVideoEdid
+                f.Show()
+                f.cmbDeepColor1.SelectedIndex = 1
+            End Using
+            Using f As New frmVideoEdid
+                f.Show()
+                Assert.Equal(1, f.cmbDeepColor1.SelectedIndex)
+                Assert.Equal(0, f.cmbDeepColor2.SelectedIndex)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StatusListsEveryChannelAsTheDeviceReportsIt()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            Using f As New frmVideoStatus
+                f.Show()
+                Assert.True(gTaskFlag(28))
+                Assert.Equal(9, f.grdInput.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                Assert.Equal(4, f.grdMonitor.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                ' @GSS,11,0 (output 1) answers state 0
+                Assert.Equal("0", CStr(f.grdMonitor.Rows(0).Cells(2).Value))
+            End Using
+            Assert.False(gTaskFlag(28))
+            mClose()
+        End Using
+    End Sub
+
+End Class
