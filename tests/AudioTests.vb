@@ -44,4 +44,77 @@ Public Class AudioTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EX32AudioOutputSendsMultiAudioAndShowsItOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(16)
+            Assert.True(Connect(dev, 16, 32, 32))
+            gStatus.OutWearing(0) = 1
+            Using f As New frmAudioOutputEX32
+                f.Show()
+                f.GetInnerControllAll().OfType(Of PanelAudioOutputMenu)().First().cmbMultiAudio.SelectedIndex = 3
+            End Using
+            Using f As New frmAudioOutputEX32
+                f.Show()
+                Assert.Equal(3, f.GetInnerControllAll().OfType(Of PanelAudioOutputMenu)().First().cmbMultiAudio.SelectedIndex)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EX32AudioInputSendsLevelAndShowsItOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(16)
+            Assert.True(Connect(dev, 16, 32, 32))
+            gStatus.InWearing(0) = 1
+            Using f As New frmAudioInputEX32
+                f.Show()
+                f.GetInnerControllAll().OfType(Of PanelAudioInput)().First(Function(p) p.Channel = 1).trkAudioLevel.Value = -10
+            End Using
+            Using f As New frmAudioInputEX32
+                f.Show()
+                Assert.Equal(-10, f.GetInnerControllAll().OfType(Of PanelAudioInput)().First(Function(p) p.Channel = 1).trkAudioLevel.Value)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AMPAudioOutputSendsDownMixAndShowsItOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(26)
+            Assert.True(Connect(dev, 26, 1, 7))
+            Using f As New IXMETOR701AMPAudioOutputForm
+                f.UpdateDisplay()
+                f.Show()
+                f.IxmeTor701AMPAudioOutputPanelvb1.cmbDownMix.SelectedIndex = 4
+            End Using
+            Using f As New IXMETOR701AMPAudioOutputForm
+                f.Show()
+                Assert.Equal(4, f.IxmeTor701AMPAudioOutputPanelvb1.cmbDownMix.SelectedIndex)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AMPAudioInputSendsSourceAndShowsItOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(26)
+            Assert.True(Connect(dev, 26, 1, 7))
+            Using f As New IXMETOR701AMPAudioInputForm
+                f.UpdateDisplay()
+                f.Show()
+                f.IxmeTor701AMPConnectorAudioInputPanel1.cmbSource.SelectedIndex = 2
+            End Using
+            Using f As New IXMETOR701AMPAudioInputForm
+                f.UpdateDisplay()
+                f.Show()
+                Assert.Equal(2, f.IxmeTor701AMPConnectorAudioInputPanel1.cmbSource.SelectedIndex)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
 End Class

@@ -5,6 +5,7 @@ Imports TordaFen
 Public Class VideoTests
 
     Private Shared Function Connect(type As Integer, outputs As Integer, inputs As Integer) As Boolean
+        mWorkClearData()
         stMachineType = type : stOutputMax = outputs : stInputMax = inputs
         gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
         Return mOpen()

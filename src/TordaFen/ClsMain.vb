@@ -21,7 +21,8 @@ Public Class ClsMain
         ' UI culture follows the culture so resources and formatting match; both must be set
         ' before the main form is created.
         System.Threading.Thread.CurrentThread.CurrentUICulture = System.Threading.Thread.CurrentThread.CurrentCulture
-        Application.Run(New frmMainPanel)
+        ' The default instance: Module1 and the other forms reach the main window through it.
+        Application.Run(frmMainPanel)
     End Sub
 
 End Class

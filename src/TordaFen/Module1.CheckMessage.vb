@@ -507,9 +507,10 @@ Partial Module Module1
                     Next
 
                 Case "@GTD"
+                    ' Window outputs as the unit numbers them (S-series main n / PinP 200+n).
                     For lLoop = 0 To lCount - 2 Step 2
-                        Output(bParam(lLoop) - 1).ResolutionStatus = bParam(lLoop + 1)
-                        Output(bParam(lLoop) - 1).Calculation()
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).ResolutionStatus = bParam(lLoop + 1)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).Calculation()
                     Next
 
                 Case "@SUM", "@GUM"
@@ -519,14 +520,14 @@ Partial Module Module1
 
                 Case "@SOP", "@GOP"
                     For lLoop = 0 To lCount - 3 Step 3
-                        Output(bParam(lLoop) - 1).PosH = bParam(lLoop + 1)
-                        Output(bParam(lLoop) - 1).PosV = bParam(lLoop + 2)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).PosH = bParam(lLoop + 1)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).PosV = bParam(lLoop + 2)
                     Next
 
                 Case "@SOS", "@GOS"
                     For lLoop = 0 To lCount - 3 Step 3
-                        Output(bParam(lLoop) - 1).SizeH = bParam(lLoop + 1)
-                        Output(bParam(lLoop) - 1).SizeV = bParam(lLoop + 2)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).SizeH = bParam(lLoop + 1)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).SizeV = bParam(lLoop + 2)
                     Next
 
                 Case "@SOM", "@GOM"
@@ -781,6 +782,8 @@ Partial Module Module1
                             End Select
                         End If
                     Next
+                Case "@SIT", "@GIT"
+                    gNonOperateTime = bParam(0)
                 Case "@SMU", "@GMU"
                     gStartupMemoryNo = bParam(0)
                 Case "@CPS", "@SCM", "@PMS", "@SPM"
@@ -852,9 +855,9 @@ Partial Module Module1
                         GBVSecter(bParam(lLoop) - 1) = bParam(lLoop + 1)
                     Next
                 Case "@SBM", "@GBM"
-                    ' output,bitmap shown (0 = none).
+                    ' output,bitmap shown (0 = none); S-series outputs come as the unit numbers them.
                     For lLoop = 0 To lCount - 2 Step 2
-                        gBitmapConfig(bParam(lLoop) - 1, 0).Status = bParam(lLoop + 1)
+                        gBitmapConfig(ConvertSwitchingParameter(bParam(lLoop)) - 1, 0).Status = bParam(lLoop + 1)
                     Next
                 Case "@SBB", "@GBB"
                     ' output,bitmap,red,green,blue: background colour of that bitmap.

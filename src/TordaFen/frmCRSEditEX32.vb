@@ -247,24 +247,24 @@ Public Class frmCRSEditEX32
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub txCh1Up_Enter(sender As Object, e As EventArgs)
+    Private Sub txCh1Up_Enter(sender As Object, e As EventArgs) Handles txCh1Up.Enter
         MyControlSelect_Enter()
     End Sub
 
-    Private Sub txCh1Up_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txCh1Up_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txCh1Up.KeyPress
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
-    Private Sub txCh1Up_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txCh1Up_TextChanged(sender As Object, e As EventArgs) Handles txCh1Up.TextChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub txCh1Down_Enter(sender As Object, e As EventArgs)
+    Private Sub txCh1Down_Enter(sender As Object, e As EventArgs) Handles txCh1Down.Enter
         MyControlSelect_Enter()
     End Sub
 
-    Private Sub txCh1Down_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txCh1Down_TextChanged(sender As Object, e As EventArgs) Handles txCh1Down.TextChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
@@ -511,19 +511,19 @@ Public Class frmCRSEditEX32
         Return pStr
     End Function
 
-    Private Sub numIN1_Enter(sender As Object, e As EventArgs)
+    Private Sub numIN1_Enter(sender As Object, e As EventArgs) Handles numIN1.Enter
         MyControlSelect_Enter()
     End Sub
 
-    Private Sub numIN1_LostFocus(sender As Object, e As EventArgs)
+    Private Sub numIN1_LostFocus(sender As Object, e As EventArgs) Handles numIN1.LostFocus
         mNumericUpDownLostFocus(numIN1)
     End Sub
 
-    Private Sub numOUT1_Enter(sender As Object, e As EventArgs)
+    Private Sub numOUT1_Enter(sender As Object, e As EventArgs) Handles numOUT1.Enter
         MyControlSelect_Enter()
     End Sub
 
-    Private Sub numOUT1_LostFocus(sender As Object, e As EventArgs)
+    Private Sub numOUT1_LostFocus(sender As Object, e As EventArgs) Handles numOUT1.LostFocus
         mNumericUpDownLostFocus(numOUT1)
     End Sub
 
@@ -602,7 +602,7 @@ Public Class frmCRSEditEX32
         End Try
     End Sub
 
-    Private Sub Label21_Click(sender As Object, e As EventArgs)
+    Private Sub Label21_Click(sender As Object, e As EventArgs) Handles Label21.Click
 
     End Sub
 

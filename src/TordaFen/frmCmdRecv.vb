@@ -137,10 +137,7 @@ Partial Public Class frmCmdRecv
 #End Region
 
 #Region "Label Array"
-    ''' <summary>
-    ''' Like stLocation, this array stays Nothing until it is sized. Indexing it first throws.
-    ''' </summary>
-    Private stlblControl() As Label             'ラベル生成用配列
+    Private stlblControl(29) As Label             'ラベル生成用配列
     ''' <summary>
     ''' SET_SMALL and SET_BIG are 0 and 1, the same two values as SETBUTTON_MIN and SETBUTTON_MAX.
     ''' </summary>

@@ -48,10 +48,10 @@ try_go:
 
 #End Region
 
-    Private Sub frmCmdConf_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmCmdConf_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         gTaskFlag(34) = False
     End Sub
-    Private Sub frmCmdConf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmCmdConf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadFlag = 0
 
         If gGIVFlag Then Call GetCommandConfig()

@@ -33,7 +33,7 @@ Partial Public Class frmCmdTally
     ''' </summary>
     Dim DiffFlag As Boolean
     '---表示の開始Noと終了No---
-    Dim wDisplayPosition() As Integer
+    Dim wDisplayPosition(7) As Integer
     ''' <summary>
     ''' Unlike the other controls, this field lacks WithEvents, so no Handles clause can bind to it
     ''' and its events need AddHandler. It stays Nothing until code assigns it.

@@ -80,7 +80,7 @@ Partial Public Class frmMainPanel
             ' While tmExec runs, no poll commands are sent and pending reply data is read instead.
             If tmExec.Enabled = False Then
 
-                ct = mSendMessage("@GSW", True, 10, False, False) 'チェック
+                ct = mSendMessage("@GSW", True, 10) 'チェック
                 ' An empty reply marks the link dead and clears gGIVFlag. This also stops the poll
                 ' on later ticks until MyConnect sets the flag again.
                 If ct = "" Then '返事なし
@@ -111,12 +111,12 @@ Partial Public Class frmMainPanel
                 End If
                 ' The replies to these four commands are not inspected here, and ct is overwritten
                 ' each time.
-                ct = mSendMessage("@GAM", True, 10, False, False) 'チェック
-                ct = mSendMessage("@GSL", True, 10, False, False) 'チェック
-                ct = mSendMessage("@GTS,0", True, 10, False, False) 'チェック
-                ct = mSendMessage("@GDS", True, 10, False, False) 'チェック
+                ct = mSendMessage("@GAM", True, 10) 'チェック
+                ct = mSendMessage("@GSL", True, 10) 'チェック
+                ct = mSendMessage("@GTS,0", True, 10) 'チェック
+                ct = mSendMessage("@GDS", True, 10) 'チェック
 
-                ct = mSendMessage("@GTG,0", True, 10, False, False) 'チェック
+                ct = mSendMessage("@GTG,0", True, 10) 'チェック
                 If InStr(ct, "@GTG,0") Then
                     stMsgFlag = 0
                 End If

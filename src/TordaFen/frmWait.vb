@@ -45,6 +45,8 @@ Public Class frmWait
     Private Sub IfNeedClose()
         Select Case ProgressBar1.Value
             Case Is = ProgressBar1.Maximum
+                ' Mono ignores Close on a disabled form.
+                Me.Enabled = True
                 Me.Close()
         End Select
     End Sub

@@ -27,6 +27,11 @@
 '    the state and is echoed; a wrong length or CRC answers @ERR,1.
 '  @SBN,n -> echoed, then the BMP bytes are read by the size in their header -> "Bitmap update
 '    complete" ("File format error" when they don't start with "BM", "File size error").
+'  @GBD / @GBV / @GBY -> slot,value for the bitmap slots 1..n of @SBD,n,mode[,blocks...] (4 at
+'    first): the blocks of the slot (128 shared out unless given), the blocks its bitmap uses
+'    (64 KB each), 0 empty / 1 bitmap / 2 bitmap of 32 bits (an overlay). @SBN,n or @CAP,out,n
+'    (a 1920x1080 frame of 24 bits) fills slot n.
+'  Types 26-30 answer @GTD and the @GFF-type codes for 2 windows (main, PinP) per output.
 '  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
 '    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
 '  Any other code -> @ERR,1
@@ -42,7 +47,7 @@ Module SwitcherStandIn
     ' Record sizes (key included) of the codes whose lines hold groups "channel,value(s)".
     Const SIZES = " SSL2 SAM2 SSO2 SAS2 SLY2 SED2 SVF2 SHF2 SDI2 SMD2 SDO2 SLO2 SSF2 SIQ2 SID2 SDS2 SSK2 SUP2 STL2 STF2 STG2 SLP2 SUM2 SBO2 SFF2 SFT2 SMT2 SOB2 SGM2 SBM2 SPB2 SAD2 SOT2 SEQ2 SDM2 SUY2 SEN2 SHR2 SDC2 SCE2 SVO2 SOA2 SAP2 SAR2 SOV2 SBR2 SHU2 SST2 SSU2 SDT2 SHE2 SIB2 SAI2 SHT2 SHS2 SHD2 SVS2 SVD2 SIS2 STK2 SIA2 SIE2 SHL2 SHZ2 SFL2 SCF2 SCT2 SAO2 SCH2 SAW2 SZM2 SPI2 SFA2 SPE2 STE2 SWV2 SOI2 SIN2 SAT3 SOP3 SOS3 SBT3 SBA3 STP3 SNP3 SNS3 STR3 SZO3 SBL3 SAV3 SOC4 SBC4 SWC4 SCO4 SIC4 SHW4 SOM5 SNM5 SBB5 SFX5 SCS6 SZT6 SMI6 "
     ' Codes without channel key, with their field counts.
-    Const GLOBALS = " SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 SCI1 SCR1 SCQ1 "
+    Const GLOBALS = " SIT1 SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 SCI1 SCR1 SCQ1 SBD1 "
     ' Codes keyed by their first two fields.
     Const KEYS2 = " SMI SAV SES SBB SBT SZO SZT SBL "
     Const LISTS = " SIQ SID SAI SFD SSD "
@@ -73,6 +78,8 @@ Module SwitcherStandIn
         mOut = c(0) : mIn = c(1) : mWin = c(2)
         ' The unit's own address (@GIP) is the one it listens on until @SIP sets another.
         mTable("SIP|") = {"127", "0", "0", "1"}
+        ' The rotary encoder step (@GPP) runs 1..50; it starts at 1.
+        mTable("SPP|") = {"1"}
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Console.WriteLine("listening")
@@ -132,9 +139,10 @@ Module SwitcherStandIn
         Dim size = BitConverter.ToInt32(buf.ToArray(), 2)
         If size < 26 OrElse size > 64 * 1024 * 1024 Then Return Drain(s, buf, "File size error")
         If Not Need(s, buf, size) Then Return ""
+        Dim bits = If(size >= 30, BitConverter.ToInt16(buf.ToArray(), 28), 0)
         buf.RemoveRange(0, size)
         SyncLock mLock
-            mTable("SBN|" & Mid(line, 6)) = {Mid(line, 6), size}
+            mTable("SBN|" & Mid(line, 6)) = {Mid(line, 6), size, bits}
         End SyncLock
         Return "Bitmap update complete"
     End Function
@@ -201,7 +209,7 @@ Module SwitcherStandIn
                 Case "GIV"
                     Return String.Join(",", "@GIV", mType, mName, "1.00", mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1)
                 Case "GTD"
-                    Return "@GTD," & String.Join(",", Enumerable.Range(1, mOut).Select(Function(o) Dev(o) & "," & Math.Max(2, Val(Rec("SOT", CStr(Dev(o)))(1)))))
+                    Return "@GTD," & String.Join(",", Enumerable.Range(1, If(mType >= 26, 2 * mOut, mOut)).Select(Function(o) Dev(o) & "," & Math.Max(2, Val(Rec("SOT", CStr(Dev(o)))(1)))))
                 Case "GSW", "GPW"
                     Dim v As New List(Of String), a As New List(Of String)
                     For o = 1 To mOut
@@ -248,6 +256,18 @@ Module SwitcherStandIn
                     mTable.Remove(If(Val(f(0)) > 100, "SRC|" & (Val(f(0)) - 100), "SEC|" & f(0)))
                 Case "MRW"
                     Return If(f.Length = 2, Dump(f), Restore(line, f))
+                Case "CAP"
+                    mTable("SBN|" & f(1)) = {f(1), "6220854", "24"}
+                Case "GBD", "GBV", "GBY"
+                    Dim d = If(mTable.ContainsKey("SBD|"), mTable("SBD|"), {"4", "0"})
+                    Dim r As New List(Of String)
+                    For i = 1 To CInt(d(0))
+                        Dim b As String() = Nothing, blocks = If(d.Length > i + 1, CInt(d(i + 1)), 128 \ CInt(d(0)))
+                        mTable.TryGetValue("SBN|" & i, b)
+                        r.Add(i)
+                        r.Add(If(code = "GBD", blocks, If(b Is Nothing, 0, If(code = "GBV", Math.Min(blocks, (CInt(b(1)) + 65535) \ 65536), If(b(2) = "32", 2, 1)))))
+                    Next
+                    Return "@" & code & "," & String.Join(",", r)
                 Case Else
                     If code(0) = "G"c Then Return Query(code, f)
                     If code(0) <> "S"c AndAlso Not ACTIONS.Contains(" " & code & " ") Then Return "@ERR,1"
@@ -289,7 +309,7 @@ Module SwitcherStandIn
         Else
             r.AddRange(f)
             Dim pos = IsS() AndAlso POSITIONS.Contains(" " & code & " ")
-            Dim keys = Enumerable.Range(1, If(INPUTS.Contains(" " & sc & " "), mIn, mOut)).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
+            Dim keys = Enumerable.Range(1, If(INPUTS.Contains(" " & sc & " "), mIn, If(POSITIONS.Contains(" " & code & " ") AndAlso mType >= 26, 2 * mOut, mOut))).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
             keys.AddRange(mTable.Keys.Where(Function(k) k.StartsWith(sc & "|")).Select(Function(k) k.Substring(4).Split(","c)(0)).Distinct().Except(keys).OrderBy(Function(k) Val(k)).ToList())
             Dim body As New List(Of String)
             For Each k In keys
