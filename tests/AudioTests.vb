@@ -28,6 +28,23 @@ Public Class AudioTests
     End Sub
 
     <Fact>
+    Public Sub Output700SendsMultiAudioAndShowsItOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(13)
+            Assert.True(Connect(dev, 13, 1, 7))
+            Using f As New frmAudioOutput700
+                f.Show()
+                f.cmbMultiAudio1A.SelectedIndex = 3
+            End Using
+            Using f As New frmAudioOutput700
+                f.Show()
+                Assert.Equal(3, f.cmbMultiAudio1A.SelectedIndex)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AudioInputSendsSourceAndShowsItOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
         Using dev As New StandInDevice(9)
@@ -58,6 +75,7 @@ Public Class AudioTests
                 f.Show()
                 Assert.Equal(3, f.GetInnerControllAll().OfType(Of PanelAudioOutputMenu)().First().cmbMultiAudio.SelectedIndex)
             End Using
+            gStatus.OutWearing(0) = 0
             mClose()
         End Using
     End Sub
@@ -76,6 +94,7 @@ Public Class AudioTests
                 f.Show()
                 Assert.Equal(-10, f.GetInnerControllAll().OfType(Of PanelAudioInput)().First(Function(p) p.Channel = 1).trkAudioLevel.Value)
             End Using
+            gStatus.InWearing(0) = 0
             mClose()
         End Using
     End Sub

@@ -4,7 +4,7 @@ Public Class FormsTests
 
     ' Answers each message box the program opens with its first button and returns their texts
     ' (Mono's MessageBoxForm keeps the text in msgbox_text).
-    Private Shared Function AnswerMessageBoxes(action As Action) As List(Of String)
+    Friend Shared Function AnswerMessageBoxes(action As Action) As List(Of String)
         Dim texts As New List(Of String)
         Dim seen As New HashSet(Of Form)
         Using t As New Timer With {.Interval = 100}
@@ -23,7 +23,7 @@ Public Class FormsTests
     End Function
 
     ' Connects to the stand-in as model pType; the output and input tables start empty.
-    Private Shared Sub Connect(pType As Integer)
+    Friend Shared Sub Connect(pType As Integer)
         For i As Integer = 0 To 35
             If Output(i) Is Nothing Then Output(i) = New tagOutput
         Next

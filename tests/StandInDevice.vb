@@ -8,6 +8,25 @@ Public NotInheritable Class StandInDevice
     Implements IDisposable
 
     Private ReadOnly proc As Process
+
+    ' A message box that no test answers would block the whole run: after 15 s it is closed and its
+    ' text written to the output, so that test fails instead of hanging.
+    Private Shared ReadOnly boxesSeen As New Dictionary(Of Form, Date)
+    Private Shared ReadOnly watchdog As New Threading.Timer(AddressOf CloseUnansweredMessageBoxes, Nothing, 5000, 5000)
+
+    Private Shared Sub CloseUnansweredMessageBoxes(state As Object)
+        Try
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                If f.GetType().Name <> "MessageBoxForm" Then Continue For
+                If Not boxesSeen.ContainsKey(f) Then boxesSeen(f) = Date.Now
+                If (Date.Now - boxesSeen(f)).TotalSeconds > 15 Then
+                    Console.WriteLine("closing an unanswered message box: " & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                    f.BeginInvoke(New MethodInvoker(Sub() f.DialogResult = DialogResult.Cancel))
+                End If
+            Next
+        Catch ex As InvalidOperationException
+        End Try
+    End Sub
     Private Shared nextPort As Integer = 6100
 
     Public ReadOnly Property Port As Integer

@@ -5,7 +5,6 @@ Imports TordaFen
 Public Class VideoTests
 
     Private Shared Function Connect(type As Integer, outputs As Integer, inputs As Integer) As Boolean
-        mWorkClearData()
         stMachineType = type : stOutputMax = outputs : stInputMax = inputs
         gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
         Return mOpen()
@@ -14,6 +13,7 @@ Public Class VideoTests
     <Fact>
     Public Sub VideoOutputSendsPositionAndShowsItOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
         Using dev As New StandInDevice(9)
             Assert.True(Connect(9, 4, 9))
             Using f As New frmVideoOutput
@@ -33,6 +33,7 @@ Public Class VideoTests
     <Fact>
     Public Sub VideoInputAndTimingSendAndShowTheValuesOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
         Using dev As New StandInDevice(9)
             Assert.True(Connect(9, 4, 9))
             Using f As New frmVideoInput
@@ -61,6 +62,7 @@ Public Class VideoTests
     <Fact>
     Public Sub EdidSendsDeepColorAndShowsItOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
         Using dev As New StandInDevice(9)
             Assert.True(Connect(9, 4, 9))
             Using f As New frmVideoEdid
@@ -79,6 +81,7 @@ Public Class VideoTests
     <Fact>
     Public Sub StatusListsEveryChannelAsTheDeviceReportsIt()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
         Using dev As New StandInDevice(9)
             Assert.True(Connect(9, 4, 9))
             Using f As New frmVideoStatus

@@ -230,7 +230,6 @@ Namespace TordaFen
                     DrawingString(G, text, e, rf)
                     DrawingReactangle(G, e)
 
-                    G.Dispose()
                     MultiColumn = False
                 End SyncLock
             Catch expt As Exception

@@ -606,7 +606,7 @@ Public Class frmCRSEditEX32
 
     End Sub
 
-    Private Sub grdChannel_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub grdChannel_SelectionChanged(sender As Object, e As EventArgs) Handles grdChannel.SelectionChanged
         grdChannel.ClearSelection()
     End Sub
 

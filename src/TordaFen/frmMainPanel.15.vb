@@ -417,8 +417,8 @@ Partial Public Class frmMainPanel
     End Sub
 
     ''' <summary>
-    ''' The Finally block always leaves Timer1 disabled, for every machine type, whether or not the
-    ''' wait dialog was shown. Any caller that needs polling afterwards has to enable Timer1 again.
+    ''' The Finally block starts the poll (Timer1) again, for every machine type, whether or not the
+    ''' wait dialog was shown.
     ''' </summary>
     Private Sub IfNeedWaitMainPanel()
         Try
@@ -430,7 +430,7 @@ Partial Public Class frmMainPanel
                     frmWait.ShowDialog(15)
             End Select
         Finally
-            Timer1.Enabled = False
+            Timer1.Enabled = True
         End Try
     End Sub
 

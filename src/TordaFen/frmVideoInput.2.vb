@@ -421,7 +421,6 @@ Partial Public Class frmVideoInput
             LoadFlag = 2
             gTaskFlag(26) = True
         Catch ex As Exception
-Console.WriteLine("DBGVIDEO " & ex.ToString())
         End Try
     End Sub
 

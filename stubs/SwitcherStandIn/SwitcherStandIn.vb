@@ -21,6 +21,7 @@
 '  @GCM,n -> @GCM,n,v1,a1,v2,a2,... as @ECM wrote it; @SCM,n[,name] stores the routing there and
 '    @RCM,n recalls it (-1 = leave as is). @SPM,n[,name] / @RPM,n save / recall all but the memories.
 '    @CPS,n / @PMS,n -> @CPS,n,<name> / @PMS,n,<name> as @SCM,n / @SPM,n named it (empty if none).
+'  @GPR -> the window stacking order of @SPR, else 1..windows.
 '  @GMU -> @GMU,<startup memory set by @SMU, else 1>.
 '  @MRW,m1,m2 -> @MRW,m1,m2,L0..L3,<state bytes>[,0 on type 26 and S-series],crcL,crcH (mCrcCalc);
 '    the bytes are the table and the presets as UTF-8 lines "key=fields". @MRW,<dump> replaces
@@ -55,8 +56,10 @@ Module SwitcherStandIn
     Const POSITIONS = " GFF GFT GMT GOB GGM GBM GBO GOP GOU GOS GUM GPB "
     Const ACTIONS = " RCM RPM ECM CPS PMS DEC EXC CAP ODC OAS IAS IDC HAU PDE TDE AIS AIT IOS RME OPT "
     Const MEMORIES = " ECM SCM SPM SEC SRC SCC "
-    ' Factory values of the codes whose 0 is out of range (brightness, overscan, switching speed, speakers).
-    Const FACTORY = " SBR100 SOV100 SFT100 SSP2 "
+    ' Factory values of the codes whose 0 is out of range (brightness, overscan, switching speed,
+    ' speakers, output and input size and mask = the 800x600 timing @GTD reports), in turn for the
+    ' fields of a record.
+    Const FACTORY = " SBR100 SIB100 SOV100 SFT100 SSP2 SOS800/600 SNS800/600 SOM0/800/0/600 SNM0/800/0/600 "
 
     Private mType, mOut, mIn, mWin As Integer
     Private mName As String
@@ -187,9 +190,10 @@ Module SwitcherStandIn
         If r.Length > 0 Then Return r
         Dim d = k.Split(","c).ToList()
         If d.Count = 1 AndAlso KEYS2.Contains(" " & code & " ") Then d.Add("1")
-        Dim p = FACTORY.IndexOf(" " & code)
+        Dim p = FACTORY.IndexOf(" " & code), n = d.Count
+        Dim v = If(p < 0, {"0"}, FACTORY.Substring(p + 4).Split(" "c)(0).Split("/"c))
         Do
-            d.Add(If(p < 0, "0", FACTORY.Substring(p + 4).Split(" "c)(0)))
+            d.Add(v((d.Count - n) Mod v.Length))
         Loop While d.Count < SizeOf(SIZES, code)
         Return d.ToArray()
     End Function
@@ -256,6 +260,9 @@ Module SwitcherStandIn
                     mTable.Remove(If(Val(f(0)) > 100, "SRC|" & (Val(f(0)) - 100), "SEC|" & f(0)))
                 Case "MRW"
                     Return If(f.Length = 2, Dump(f), Restore(line, f))
+                Case "GPR"
+                    If Not mTable.ContainsKey("SPR|") Then Return "@GPR," & String.Join(",", Enumerable.Range(1, mWin))
+                    Return Query(code, f)
                 Case "CAP"
                     mTable("SBN|" & f(1)) = {f(1), "6220854", "24"}
                 Case "GBD", "GBV", "GBY"
@@ -265,7 +272,7 @@ Module SwitcherStandIn
                         Dim b As String() = Nothing, blocks = If(d.Length > i + 1, CInt(d(i + 1)), 128 \ CInt(d(0)))
                         mTable.TryGetValue("SBN|" & i, b)
                         r.Add(i)
-                        r.Add(If(code = "GBD", blocks, If(b Is Nothing, 0, If(code = "GBV", Math.Min(blocks, (CInt(b(1)) + 65535) \ 65536), If(b(2) = "32", 2, 1)))))
+                        r.Add(If(code = "GBD", blocks, If(b Is Nothing OrElse b.Length < 3, 0, If(code = "GBV", Math.Min(blocks, (CInt(b(1)) + 65535) \ 65536), If(b(2) = "32", 2, 1)))))
                     Next
                     Return "@" & code & "," & String.Join(",", r)
                 Case Else

@@ -1,0 +1,143 @@
+Imports TordaFen
+
+Public Class BitmapTests
+
+    ' Stores a bitmap of the given bit depth in slot n through the program's upload ("@SBN,n" and
+    ' the file's bytes); the unit answers with a text shown in a message box.
+    Private Shared Sub Upload(n As Integer, bits As Short)
+        Dim bmp(57) As Byte
+        bmp(0) = 66 : bmp(1) = 77 : bmp(2) = 58 : bmp(28) = CByte(bits)
+        FormsTests.AnswerMessageBoxes(Sub()
+                                          mSendMessage("@SBN," & n, True, 3, False, True)
+                                          mSendMessageBitmap(bmp, bmp.Length)
+                                      End Sub)
+    End Sub
+
+    ' S-series bitmap settings list the registered bitmaps; a file that is not a BMP is refused by
+    ' the unit, the program shows its "File format error" text and the slot stays empty.
+    <Fact>
+    Public Sub SettingsListRegisteredBitmapsAndRefuseOtherFiles()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "bitmaps-test.png")
+        IO.File.WriteAllText(file, New String("x"c, 100))
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            Upload(2, 24)
+            Dim f = My.MyProject.Forms.frmBmp
+            Dim texts = FormsTests.AnswerMessageBoxes(Sub()
+                                                          f.Show()
+                                                          f.TabControl1.SelectedTab = f.pageSend
+                                                          f.txFileName.Text = file
+                                                          f.btnSend.PerformClick()
+                                                      End Sub)
+            f.Dispose()
+            mClose()
+            Assert.Contains(My.Resources.STR026, texts)
+            Assert.Equal({2}, f.numBitmapNo1.Items.Cast(Of Object).Select(Function(o) CInt(o)))
+            Assert.Equal({0, 1}, BitmapRegistedStatus.Take(2))
+        End Using
+    End Sub
+
+    ' A slot button of the S-series bitmap output goes to the unit under its window number
+    ' (PinP of output 2 = 202) and reads back into that output's row.
+    <Fact>
+    Public Sub OutputButtonSetsTheBitmapOfItsWindow()
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            Upload(1, 24)
+            Dim f = My.MyProject.Forms.frmBmpOutput
+            f.Show()
+            f.TabControl1.SelectedIndex = 3
+            f.btn4On1.PerformClick()
+            f.Dispose()
+            gBitmapConfig(3, 0).Status = 0
+            mSendMessage("@GBM", True, 3, False, False)
+            mClose()
+            Assert.Equal({0, 0, 0, 1}, Enumerable.Range(0, 4).Select(Function(o) gBitmapConfig(o, 0).Status))
+        End Using
+    End Sub
+
+    ' Capture freezes the output, captures it to the chosen slot once confirmed and reports
+    ' success; the slot then holds a bitmap.
+    <Fact>
+    Public Sub CaptureFillsTheChosenSlot()
+        Using dev As New StandInDevice(9), f As New frmBmpCap
+            FormsTests.Connect(9)
+            Dim texts = FormsTests.AnswerMessageBoxes(Sub()
+                                                          f.Show()
+                                                          f.numBmpNo.Value = 3
+                                                          f.OK_Button.PerformClick()
+                                                      End Sub)
+            mSendMessage("@GBY", True, 3, True, False)
+            mClose()
+            Assert.Equal({My.Resources.STR033, My.Resources.STR002}, texts)
+            Assert.Equal(1, BitmapRegistedStatus(2))
+        End Using
+    End Sub
+
+    ' Overlay offers only the bitmaps of 32 bits; choosing one for the output is sent and read back.
+    <Fact>
+    Public Sub OverlayChoosesAnOverlayBitmap()
+        Using dev As New StandInDevice(28)
+            FormsTests.Connect(28)
+            Upload(1, 24)
+            Upload(3, 32)
+            Using f As New OverlayBitmapForm
+                f.UpdateDisplay()
+                f.Show()
+                Assert.Equal({3}, f.cmbBitmap.Items.Cast(Of Object).Select(Function(o) CInt(o)))
+                f.cmbOverlayBitmapOutput.SelectedValue = 3
+            End Using
+            gOverlayBitmapConfig(0, 0).Output = 0
+            mSendMessage("@GZM", True, 3, True, False)
+            mClose()
+            Assert.Equal(3, gOverlayBitmapConfig(0, 0).Output)
+        End Using
+    End Sub
+
+    ' The S-series PinP form opens with its window pictures; "quarter size" from the context menu
+    ' of the PinP window (selected by the right click) reaches the unit as window 201 and is read
+    ' back into that window only (half the main window's size).
+    <Fact>
+    Public Sub PinPWindowQuarterSizeIsSentForItsWindow()
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            mSendMessage("@SPI,1,1", True, 3, True, False)
+            Using f As New IXMETOR701AMPPinPForm
+                f.UpdateDisplay()
+                f.Show()
+                Assert.True(f.IxmeTor701AMPPinPPanel1.Visible)
+                Dim boxes As New List(Of WindowPictureBox)
+                Dim find As Action(Of Control) = Sub(c)
+                                                     If TypeOf c Is WindowPictureBox Then boxes.Add(CType(c, WindowPictureBox))
+                                                     For Each k As Control In c.Controls : find(k) : Next
+                                                 End Sub
+                find(f)
+                Dim pinp = boxes.First(Function(b) b.WindowNumber = 2)
+                pinp.Pic_MouseDown(pinp, New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0))
+                pinp.SetQuarterSizeToWindow()
+            End Using
+            Output(0).SizeH = 0 : Output(1).SizeH = 0
+            mSendMessage("@GOS", True, 3, True, False)
+            mClose()
+            Assert.True(Output(0).SizeH > 0)
+            Assert.Equal(Output(0).SizeH \ 2, Output(1).SizeH)
+        End Using
+    End Sub
+
+    ' The combination video form of the 62xx models opens on the unit's window stacking order.
+    <Fact>
+    Public Sub CombinationVideoOpensOnTheWindowOrder()
+        Using dev As New StandInDevice(24)
+            FormsTests.Connect(24)
+            mSendMessage("@SOR,1", True, 3, True, False)
+            mSendMessage("@SPR,2,1,3,4,5,6,7,8", True, 3, True, False)
+            Using f As New CombinationVideoForm
+                f.UpdateDisplay()
+                f.Show()
+                mClose()
+                Assert.True(f.CombinationVideoPanel1.Visible)
+            End Using
+            Assert.Equal({2, 1, 3, 4}, gVideoFunction.WindowPriority.Take(4))
+        End Using
+    End Sub
+End Class

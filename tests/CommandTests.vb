@@ -1,0 +1,131 @@
+Imports System.Reflection
+Imports TordaFen
+
+' Preset commands, reply commands, command links, the command buttons' flash/invalid time and the
+' function assignment, each against the stand-in device: the form reads what the device holds, a
+' change is sent and read back. Paths that ask first (MsgBox) are left out.
+Public Class CommandTests
+
+    Private Shared Function Connect(type As Integer, outputs As Integer, inputs As Integer) As Boolean
+        mWorkClearData()
+        stMachineType = type : stOutputMax = outputs : stInputMax = inputs
+        stCommandFlag = True : gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
+        Return mOpen()
+    End Function
+
+    Private Shared Function Ask(ParamArray commands() As String) As String
+        Dim r = ""
+        For Each c In commands : r = mSendMessage(c, True, 3, False, True) : Next
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub FlashTimeDialogLoadsTheDeviceValuesAndApplySendsAChange()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            Ask("@SIT,2500")
+            Using f As New frmCmdTally
+                f.Show()
+                ' @GIT 2500 ms: 2 s and 500 ms
+                Assert.Equal({2D, 500D}, {f.numNonOperation.Value, f.numNonOperation1.Value})
+                Assert.False(f.btnApply.Enabled)
+                f.optBlinkA.Checked = True
+                Assert.True(f.btnApply.Enabled)
+                f.btnApply.PerformClick()
+                Assert.False(f.btnApply.Enabled)
+            End Using
+            Assert.Equal("@GTF,1,-1", Ask("@GTF,1"))
+            Assert.Equal("@GIT,2500", Ask("@GIT"))
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CommandListClearsTheSelectedCommandOnTheDevice()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            Using f As New frmCmdList
+                f.Show()
+                Ask("@SEC,2,0,1,KEYS,2,4142,0,0,0,0,0")
+                f.grdCmd.Rows(1).Selected = True
+                f.btnCmdDelete.PerformClick()
+            End Using
+            Assert.Equal("@GEC,2,0", Ask("@GEC,2"))
+            Assert.Equal(0S, gCmdTBL(1).size)
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReplyCommandIsSavedWithItsMaskAndClearedFromTheList()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            gRecvCmdEditNo = 1
+            Using lst As New frmCmdRecvList
+                lst.Show()
+                Using f As New frmCmdRecv
+                    f.Show()
+                    f.txMemo.Text = "RPLY"
+                    f.btnAscii66.PerformClick()
+                    Assert.Equal(1D, f.cmbSize.Value)
+                    f.txMask1.Text = "0F"
+                    f.btnApply.PerformClick()
+                End Using
+                Assert.Equal("@GRC,1,0,1,41,0F,RPLY", Ask("@GRC,1"))
+                lst.btnCmdDelete.PerformClick()
+            End Using
+            Assert.Equal("@GRC,1,0", Ask("@GRC,1"))
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CommandLinkDetailSendsTheChainAndTheToggleIsSent()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            gLinkCmdNo = 1 : gLinkCmdName = "Tgl 1" : gLinkCmdMemo = ""
+            For i = 0 To 9 : gLinkCmd(i) = 0 : Next
+            Using d As New frmCmdLinkDetail
+                d.Show()
+                d.btnAdd.PerformClick()
+                d.btnApply.PerformClick()
+            End Using
+            Assert.Equal("@GCC,1,1,0,0,0,0,0,0,0,0,0", Ask("@GCC,1"))
+            Using f As New frmCmdLink
+                f.Show()
+                f.chktgl1.Checked = True
+                f.GetType().GetMethod("SetToggle", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+            End Using
+            Assert.Equal("@GTG,1,1", Ask("@GTG,1"))
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FunctionAssignAndParallelSettingsSendWhatIsChosen()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(28)
+            Assert.True(Connect(28, 1, 7))
+            Using f As New FunctionAssignForm
+                f.Show()
+                f.cmbFunction.SelectedIndex = 2
+                Assert.Equal("@GFA,1," & f.cmbFunction.SelectedValue, Ask("@GFA,1"))
+            End Using
+            mClose()
+        End Using
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            Using p As New frmParallelSettings
+                p.Show()
+                p.numRotaryEncoder.Value = 7
+            End Using
+            Assert.Equal("@GPP,7", Ask("@GPP"))
+            mClose()
+        End Using
+    End Sub
+
+End Class
