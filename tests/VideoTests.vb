@@ -4,6 +4,13 @@ Imports TordaFen
 ' reads the device at load, a change is sent, and a form opened afterwards shows what the device returns.
 Public Class VideoTests
 
+    ' The work area, as the main window sets it up at load (before the connection settings are given).
+    Private Shared Sub Prepare()
+        For i = 0 To 35 : Output(i) = New tagOutput : Next
+        gVideoInput = New tagVideoInput
+        mWorkClearData()
+    End Sub
+
     Private Shared Function Connect(type As Integer, outputs As Integer, inputs As Integer) As Boolean
         stMachineType = type : stOutputMax = outputs : stInputMax = inputs
         gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
@@ -13,7 +20,7 @@ Public Class VideoTests
     <Fact>
     Public Sub VideoOutputSendsPositionAndShowsItOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        mWorkClearData()
+        Prepare()
         Using dev As New StandInDevice(9)
             Assert.True(Connect(9, 4, 9))
             Using f As New frmVideoOutput
@@ -30,10 +37,33 @@ Public Class VideoTests
         End Using
     End Sub
 
+    ' Type 26: the window panels of IXMETOR701AMPVideoOutputForm bound their fields by the timing and
+    ' the size the device reports, and a moved window is read back.
+    <Fact>
+    Public Sub VideoOutput701AMPSendsPositionAndShowsItOnTheNextRead()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Prepare()
+        Using dev As New StandInDevice(26)
+            Assert.True(Connect(26, 1, 7))
+            Using f As New IXMETOR701AMPVideoOutputForm
+                f.UpdateDisplay()
+                f.Show()
+                Dim posH = CType(f.Controls.Find("NumPosH", True)(0), NumericUpDown)
+                Assert.Equal(800D, posH.Maximum)
+                posH.Value = 5
+            End Using
+            Using f As New IXMETOR701AMPVideoOutputForm
+                f.Show()
+                Assert.Equal(5D, CType(f.Controls.Find("NumPosH", True)(0), NumericUpDown).Value)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub VideoInputAndTimingSendAndShowTheValuesOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        mWorkClearData()
+        Prepare()
         Using dev As New StandInDevice(9)
             Assert.True(Connect(9, 4, 9))
             Using f As New frmVideoInput
@@ -62,7 +92,7 @@ Public Class VideoTests
     <Fact>
     Public Sub EdidSendsDeepColorAndShowsItOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        mWorkClearData()
+        Prepare()
         Using dev As New StandInDevice(9)
             Assert.True(Connect(9, 4, 9))
             Using f As New frmVideoEdid
@@ -81,7 +111,7 @@ Public Class VideoTests
     <Fact>
     Public Sub StatusListsEveryChannelAsTheDeviceReportsIt()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        mWorkClearData()
+        Prepare()
         Using dev As New StandInDevice(9)
             Assert.True(Connect(9, 4, 9))
             Using f As New frmVideoStatus
