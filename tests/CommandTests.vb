@@ -6,11 +6,14 @@ Imports TordaFen
 ' change is sent and read back. Paths that ask first (MsgBox) are left out.
 Public Class CommandTests
 
-    Private Shared Function Connect(type As Integer, outputs As Integer, inputs As Integer) As Boolean
+    ' Starts the stand-in and connects as the Connections dialog does: open, then @GIV sets the model,
+    ' its counts and the command flag.
+    Private Shared Function Device(type As Integer) As StandInDevice
         mWorkClearData()
-        stMachineType = type : stOutputMax = outputs : stInputMax = inputs
-        stCommandFlag = True : gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
-        Return mOpen()
+        Dim d As New StandInDevice(type)
+        gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
+        Assert.True(mOpen() AndAlso mSendMessage("@GIV", True, 10, True, False) <> "" AndAlso stMachineType = type)
+        Return d
     End Function
 
     Private Shared Function Ask(ParamArray commands() As String) As String
@@ -22,8 +25,7 @@ Public Class CommandTests
     <Fact>
     Public Sub FlashTimeDialogLoadsTheDeviceValuesAndApplySendsAChange()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        Using dev As New StandInDevice(9)
-            Assert.True(Connect(9, 4, 9))
+        Using dev = Device(9)
             Ask("@SIT,2500")
             Using f As New frmCmdTally
                 f.Show()
@@ -44,11 +46,11 @@ Public Class CommandTests
     <Fact>
     Public Sub CommandListClearsTheSelectedCommandOnTheDevice()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        Using dev As New StandInDevice(9)
-            Assert.True(Connect(9, 4, 9))
+        Using dev = Device(9)
             Using f As New frmCmdList
                 f.Show()
                 Ask("@SEC,2,0,1,KEYS,2,4142,0,0,0,0,0")
+                f.grdCmd.ClearSelection()
                 f.grdCmd.Rows(1).Selected = True
                 f.btnCmdDelete.PerformClick()
             End Using
@@ -61,8 +63,7 @@ Public Class CommandTests
     <Fact>
     Public Sub ReplyCommandIsSavedWithItsMaskAndClearedFromTheList()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        Using dev As New StandInDevice(9)
-            Assert.True(Connect(9, 4, 9))
+        Using dev = Device(9)
             gRecvCmdEditNo = 1
             Using lst As New frmCmdRecvList
                 lst.Show()
@@ -73,8 +74,8 @@ Public Class CommandTests
                     Assert.Equal(1D, f.cmbSize.Value)
                     f.txMask1.Text = "0F"
                     f.btnApply.PerformClick()
+                    Assert.Equal("@GRC,1," & f.cmbJudeg.SelectedIndex & ",1,41,0F,RPLY", Ask("@GRC,1"))
                 End Using
-                Assert.Equal("@GRC,1,0,1,41,0F,RPLY", Ask("@GRC,1"))
                 lst.btnCmdDelete.PerformClick()
             End Using
             Assert.Equal("@GRC,1,0", Ask("@GRC,1"))
@@ -85,8 +86,7 @@ Public Class CommandTests
     <Fact>
     Public Sub CommandLinkDetailSendsTheChainAndTheToggleIsSent()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        Using dev As New StandInDevice(9)
-            Assert.True(Connect(9, 4, 9))
+        Using dev = Device(9)
             gLinkCmdNo = 1 : gLinkCmdName = "Tgl 1" : gLinkCmdMemo = ""
             For i = 0 To 9 : gLinkCmd(i) = 0 : Next
             Using d As New frmCmdLinkDetail
@@ -108,8 +108,7 @@ Public Class CommandTests
     <Fact>
     Public Sub FunctionAssignAndParallelSettingsSendWhatIsChosen()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
-        Using dev As New StandInDevice(28)
-            Assert.True(Connect(28, 1, 7))
+        Using dev = Device(28)
             Using f As New FunctionAssignForm
                 f.Show()
                 f.cmbFunction.SelectedIndex = 2
@@ -117,8 +116,7 @@ Public Class CommandTests
             End Using
             mClose()
         End Using
-        Using dev As New StandInDevice(9)
-            Assert.True(Connect(9, 4, 9))
+        Using dev = Device(9)
             Using p As New frmParallelSettings
                 p.Show()
                 p.numRotaryEncoder.Value = 7

@@ -5,9 +5,10 @@ Imports TordaFen
 ' in My.Settings) against the stand-in device that each test starts.
 Public Class ConnectTests
 
-    ' Load reads the connection from My.Settings; the first Paint allows the buttons (LoadFlag 2) and
-    ' the first Timer1 tick runs the read-out (mCommandRead).
+    ' Load reads the connection from My.Settings (the others as at first start); the first Paint allows
+    ' the buttons (LoadFlag 2) and the first Timer1 tick runs the read-out (mCommandRead).
     Private Shared Function Start(dev As StandInDevice) As frmMainPanel
+        My.Settings.Reset()
         My.Settings.ConnectFlag = False
         My.Settings.IP1 = 127 : My.Settings.IP2 = 0 : My.Settings.IP3 = 0 : My.Settings.IP4 = 1
         My.Settings.PortNo = dev.Port
@@ -15,6 +16,7 @@ Public Class ConnectTests
         Dim f = My.MyProject.Forms.frmMainPanel
         f.Show()
         Assert.True(Pump(Function() gReadFlag))
+        f.Refresh()
         Return f
     End Function
 
@@ -89,12 +91,11 @@ Public Class ConnectTests
         End Using
     End Sub
 
-    ' RS-232C with COM port 0: Load asks for the connection; left as it is (Cancel) the program runs in
+    ' RS-232C with COM port 0 (as at first start): Load asks for the connection; left as it is (Cancel) the program runs in
     ' demo mode with the fixed profile and sends nothing (gTimeOutFlag).
     <Fact>
     Public Sub ComPortZeroStartsInDemoModeWithoutADevice()
-        My.Settings.ConnectFlag = True
-        My.Settings.ComPortNo = 0
+        My.Settings.Reset()
         Dim f = My.MyProject.Forms.frmMainPanel
         Try
             Answering(Sub(w) If TypeOf w Is frmConnect Then CType(w, frmConnect).Cancel_Button.PerformClick(),
@@ -159,10 +160,12 @@ Public Class ConnectTests
             Ask(dev, "@SSW,0,1") : Ask(dev, "@SSW,0,2") : Ask(dev, "@SAM,2,0")
             Dim f = Start(dev)
             Try
+                f.TabControl1.SelectedTab = f.Tab1
                 f.btnCrs1.PerformClick()
                 Assert.Equal(3, stVideoCh(0))
                 Assert.Equal(f.picDefV.BackColor, f.picVCh13Out1.BackColor)
 
+                f.TabControl1.SelectedTab = f.Tab2
                 f.btnMem2.PerformClick()
                 Assert.Equal({3, 6}, stVideoCh.Take(2))
                 Assert.Equal(1, stMute(1))
