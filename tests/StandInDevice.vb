@@ -32,7 +32,9 @@ Public NotInheritable Class StandInDevice
     Public ReadOnly Property Port As Integer
 
     Public Sub New(machineType As Integer)
-        nextPort += 1
+        Do
+            nextPort += 1
+        Loop Until PortIsFree(nextPort)
         Port = nextPort
         Dim psi As New ProcessStartInfo("mono", """" & Environment.GetEnvironmentVariable("STANDIN_EXE") & """ " & Port & " " & machineType)
         psi.UseShellExecute = False
@@ -44,6 +46,19 @@ Public NotInheritable Class StandInDevice
         TordaFen.Module1.stIP(0) = 127 : TordaFen.Module1.stIP(1) = 0 : TordaFen.Module1.stIP(2) = 0 : TordaFen.Module1.stIP(3) = 1
         TordaFen.Module1.stPort = Port
     End Sub
+
+    ' A stand-in left over from an earlier, aborted run may still hold a port.
+    Private Shared Function PortIsFree(port As Integer) As Boolean
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, port)
+        Try
+            l.Start()
+            Return True
+        Catch ex As Net.Sockets.SocketException
+            Return False
+        Finally
+            l.Stop()
+        End Try
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not proc.HasExited Then proc.Kill()
