@@ -515,7 +515,7 @@ Partial Module Module1
 
                 Case "@SUM", "@GUM"
                     For lLoop = 0 To lCount - 2 Step 2
-                        Output(bParam(lLoop) - 1).MonitorAspect = bParam(lLoop + 1)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MonitorAspect = bParam(lLoop + 1)
                     Next
 
                 Case "@SOP", "@GOP"
@@ -568,7 +568,8 @@ Partial Module Module1
                 Case "@SOB", "@GOB", "@SGM", "@GGM", "@SEQ", "@GEQ", "@SDM", "@GDM", "@SUY", "@GUY", "@SBO", "@GBO", "@SFF", "@GFF", "@SFT", "@GFT",
                      "@SEN", "@GEN", "@SHR", "@GHR", "@SDC", "@GDC", "@SCE", "@GCE", "@SVO", "@GVO", "@SOA", "@GOA"
                     For lLoop = 0 To lCount - 2 Step 2
-                        With Output(bParam(lLoop) - 1)
+                        ' The window codes (also renumbered when sent) come as the unit numbers them, as @GOS.
+                        With Output(If(InStr(" OB GM BO FF FT ", " " & Mid(work_str, 3) & " ") > 0, CInt(ConvertSwitchingParameter(bParam(lLoop))), bParam(lLoop)) - 1)
                             Select Case Mid(work_str, 3)
                                 Case "OB" : .Brightness = bParam(lLoop + 1)
                                 Case "GM" : .Gamma = bParam(lLoop + 1)

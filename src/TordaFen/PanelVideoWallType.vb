@@ -15,8 +15,8 @@ Public Class PanelVideoWallType
     End Sub
 
     Private Sub LoadVideoWallTypeControls()
-        NumTypeV.Value = gVideoWall.HType
-        NumTypeH.Value = gVideoWall.VType
+        NumTypeV.Value = gVideoWall.VType
+        NumTypeH.Value = gVideoWall.HType
     End Sub
     Private Sub RequestVideoWallTypeToUnit()
 

@@ -189,6 +189,9 @@ Partial Public Class frmMainPanel
             Case 16
                 Call DisplayMeEX32()
 
+            Case 25
+                Call DisplayMeInDFS_UHD()
+
             Case 21 To 24
                 '18-3以外
 

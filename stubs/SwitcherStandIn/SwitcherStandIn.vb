@@ -57,9 +57,9 @@ Module SwitcherStandIn
     Const ACTIONS = " RCM RPM ECM CPS PMS DEC EXC CAP ODC OAS IAS IDC HAU PDE TDE AIS AIT IOS RME OPT "
     Const MEMORIES = " ECM SCM SPM SEC SRC SCC "
     ' Factory values of the codes whose 0 is out of range (brightness, overscan, switching speed,
-    ' speakers, output and input size and mask = the 800x600 timing @GTD reports), in turn for the
-    ' fields of a record.
-    Const FACTORY = " SBR100 SIB100 SOV100 SFT100 SSP2 SOS800/600 SNS800/600 SOM0/800/0/600 SNM0/800/0/600 "
+    ' speakers, output and input size and mask = the 800x600 timing @GTD reports, video wall type and
+    ' position), in turn for the fields of a record.
+    Const FACTORY = " SBR100 SIB100 SOV100 SFT100 SSP2 SOS800/600 SNS800/600 SOM0/800/0/600 SNM0/800/0/600 SVT1 SVP1 "
 
     Private mType, mOut, mIn, mWin As Integer
     Private mName As String
@@ -312,7 +312,7 @@ Module SwitcherStandIn
             r.AddRange(Rec(sc, String.Join(",", f)))
         ElseIf mTable.ContainsKey(sc & "|") OrElse SizeOf(GLOBALS, sc) > 0 Then
             r.AddRange(f)
-            r.AddRange(If(mTable.ContainsKey(sc & "|"), mTable(sc & "|"), Enumerable.Repeat("0", SizeOf(GLOBALS, sc))))
+            r.AddRange(If(mTable.ContainsKey(sc & "|"), mTable(sc & "|"), Enumerable.Repeat(If(FACTORY.Contains(" " & sc), FACTORY.Split({" " & sc}, StringSplitOptions.None)(1).Split(" "c)(0), "0"), SizeOf(GLOBALS, sc))))
         Else
             r.AddRange(f)
             Dim pos = IsS() AndAlso POSITIONS.Contains(" " & code & " ")
