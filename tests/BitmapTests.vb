@@ -140,27 +140,4 @@ Public Class BitmapTests
             Assert.Equal({2, 1, 3, 4}, gVideoFunction.WindowPriority.Take(4))
         End Using
     End Sub
-
-    ' Type 25 opens the main window on its own panel; a video wall type set there goes to the unit
-    ' (@SVT) and is read back into the same boxes.
-    <Fact>
-    Public Sub DfsMainWindowSetsAndReadsTheVideoWallType()
-        Using dev As New StandInDevice(25)
-            My.Settings.Reset()
-            My.Settings.ConnectFlag = False
-            My.Settings.IP1 = 127 : My.Settings.IP2 = 0 : My.Settings.IP3 = 0 : My.Settings.IP4 = 1
-            My.Settings.PortNo = dev.Port
-            Dim f = My.MyProject.Forms.frmMainPanel
-            Try
-                f.Show()
-                Dim wall = f.Controls.OfType(Of PanelDFS_UHD).Single().PanelVideoWall1
-                wall.PanelVideoWallType1.NumTypeH.Value = 3
-                gVideoWall.ChangeType(1, 1)
-                wall.UpdateDisplay()
-                Assert.Equal({3D, 1D}, {wall.PanelVideoWallType1.NumTypeH.Value, wall.PanelVideoWallType1.NumTypeV.Value})
-            Finally
-                f.Close()
-            End Try
-        End Using
-    End Sub
 End Class

@@ -184,12 +184,13 @@ Partial Public Class frmMainPanel
 
         'EXシリーズ 場合 ver1.03
         Select Case stMachineType
-            ' Type 16 replaces the normal layout with the EX32 panel. Every other type detaches
-            ' any EX32 panel left from an earlier call.
+            ' Type 16 replaces the normal layout with the EX32 panel, type 25 with a new DFS-UHD
+            ' panel. Every other type detaches any EX32 panel left from an earlier call.
             Case 16
                 Call DisplayMeEX32()
 
             Case 25
+                DisposeControlDFS_UHD()
                 Call DisplayMeInDFS_UHD()
 
             Case 21 To 24
