@@ -75,6 +75,7 @@ Public Class BitmapTests
     End Sub
 
     ' Overlay offers only the bitmaps of 32 bits; choosing one for the output is sent and read back.
+    ' OK lowers the flag that holds the main window's poll.
     <Fact>
     Public Sub OverlayChoosesAnOverlayBitmap()
         Using dev As New StandInDevice(28)
@@ -86,7 +87,9 @@ Public Class BitmapTests
                 f.Show()
                 Assert.Equal({3}, f.cmbBitmap.Items.Cast(Of Object).Select(Function(o) CInt(o)))
                 f.cmbOverlayBitmapOutput.SelectedValue = 3
+                f.OK_Button.PerformClick()
             End Using
+            Assert.False(gTaskFlag(31))
             gOverlayBitmapConfig(0, 0).Output = 0
             mSendMessage("@GZM", True, 3, True, False)
             mClose()
@@ -96,11 +99,13 @@ Public Class BitmapTests
 
     ' The S-series PinP form opens with its window pictures; "quarter size" from the context menu
     ' of the PinP window (selected by the right click) reaches the unit as window 201 and is read
-    ' back into that window only (half the main window's size).
+    ' back into that window only (half the main window's size). The window sizes follow the output
+    ' timings (@GTD) that the main window reads once connected (mCommandRead).
     <Fact>
     Public Sub PinPWindowQuarterSizeIsSentForItsWindow()
         Using dev As New StandInDevice(27)
             FormsTests.Connect(27)
+            mVideoRead()
             mSendMessage("@SPI,1,1", True, 3, True, False)
             Using f As New IXMETOR701AMPPinPForm
                 f.UpdateDisplay()
@@ -138,6 +143,25 @@ Public Class BitmapTests
                 Assert.True(f.CombinationVideoPanel1.Visible)
             End Using
             Assert.Equal({2, 1, 3, 4}, gVideoFunction.WindowPriority.Take(4))
+        End Using
+    End Sub
+
+    ' Type 25 shows its own panel in the main window; a video wall type and position chosen there
+    ' go to the unit (@SVT, @SVP) and are read back (@GVT, @GVP) when the panel is shown again.
+    <Fact>
+    Public Sub DfsPanelSetsAndReadsTheVideoWall()
+        Using dev As New StandInDevice(25), host As New Form, p As New PanelDFS_UHD
+            FormsTests.Connect(25)
+            p.UpdateDisplay()
+            host.Controls.Add(p)
+            host.Show()
+            p.PanelVideoWall1.PanelVideoWallType1.NumTypeH.Value = 3
+            p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionH.Value = 2
+            gVideoWall.ChangeType(1, 1) : gVideoWall.ChangePosition(1, 1)
+            p.UpdateDisplay()
+            mClose()
+            Assert.Equal({3D, 1D, 2D, 1D}, {p.PanelVideoWall1.PanelVideoWallType1.NumTypeH.Value, p.PanelVideoWall1.PanelVideoWallType1.NumTypeV.Value,
+                                            p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionH.Value, p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionV.Value})
         End Using
     End Sub
 End Class

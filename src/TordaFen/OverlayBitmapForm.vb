@@ -202,5 +202,10 @@ Public Class OverlayBitmapForm
     Private Sub OverlayBitmapForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
+
+    ' Load raises flag 31 (the poll waits while it is up); the dialog is not disposed, so it is lowered on closing.
+    Private Sub OverlayBitmapForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        gTaskFlag(31) = False
+    End Sub
 End Class
 End Namespace

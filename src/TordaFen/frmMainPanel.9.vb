@@ -300,6 +300,9 @@ Partial Public Class frmMainPanel
             ' The form is sized to fit the panel plus chrome. For example, a 800x500 panel with
             ' ToolStripM.Bottom at 50 gives a form of 830x620.
             Size = New System.Drawing.Size(PanelDFS_UHD.Width + 30, PanelDFS_UHD.Height + ToolStripM.Bottom + 70)
+            ' The tool bar of text buttons wraps onto more lines in the narrower window: the panel goes under it.
+            Height += ToolStripM.Bottom - PanelDFS_UHD.Top
+            PanelDFS_UHD.Top = ToolStripM.Bottom
 
             ' Anchoring all four edges makes the panel stretch with the form after this initial
             ' sizing.
