@@ -59,8 +59,8 @@ Public Class frmVideoEdidEX32
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        ' Disposing raises Disposed, which clears task flag 27 set in Load.
-        MyBase.Dispose()
+        ' Closing ends ShowDialog; the menu then disposes the form, which clears task flag 27.
+        MyBase.Close()
     End Sub
 
     Private Sub btnChangeMode_Click(sender As Object, e As EventArgs) Handles btnChangeMode.Click

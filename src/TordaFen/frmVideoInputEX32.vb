@@ -372,8 +372,8 @@ Public Class frmVideoInputEX32
 
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        ' Disposing the form raises Disposed, which clears gTaskFlag(26).
-        Call Me.Dispose()
+        ' Closing ends ShowDialog; the menu then disposes the form, which clears gTaskFlag(26).
+        Call Me.Close()
 
     End Sub
 
