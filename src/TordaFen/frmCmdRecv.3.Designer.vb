@@ -846,7 +846,7 @@ Partial Class frmCmdRecv
         Me.btnKey27.Font = Nothing
         Me.btnKey27.Name = "btnKey27"
         Me.btnKey27.TabStop = False
-        Me.btnKey27.Tag = "70"
+        Me.btnKey27.Tag = "71"
         Me.btnKey27.UseVisualStyleBackColor = True
         '
         'btnKey19
