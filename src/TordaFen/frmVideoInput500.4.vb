@@ -153,9 +153,8 @@ Partial Public Class frmVideoInput500
 
     Private Sub numBright2_Enter(sender As Object, e As EventArgs) Handles numBright2.Enter
         ' Controls(1) of a NumericUpDown is its text box. Selecting all lets typed digits replace
-        ' the whole value. This reads ActiveControl rather than sender, so it relies on this
-        ' control already having focus.
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        ' the whole value.
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBright2_LostFocus(sender As Object, e As EventArgs) Handles numBright2.LostFocus
@@ -190,7 +189,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numBright3_Enter(sender As Object, e As EventArgs) Handles numBright3.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBright3_LostFocus(sender As Object, e As EventArgs) Handles numBright3.LostFocus
@@ -215,7 +214,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numBright4_Enter(sender As Object, e As EventArgs) Handles numBright4.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBright4_LostFocus(sender As Object, e As EventArgs) Handles numBright4.LostFocus
@@ -240,7 +239,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numBright5_Enter(sender As Object, e As EventArgs) Handles numBright5.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBright5_LostFocus(sender As Object, e As EventArgs) Handles numBright5.LostFocus
@@ -292,7 +291,7 @@ Partial Public Class frmVideoInput500
     End Function
 
     Private Sub numContRed2_Enter(sender As Object, e As EventArgs) Handles numContRed2.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContRed2_LostFocus(sender As Object, e As EventArgs) Handles numContRed2.LostFocus
@@ -319,7 +318,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numContGreen2_Enter(sender As Object, e As EventArgs) Handles numContGreen2.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContGreen2_LostFocus(sender As Object, e As EventArgs) Handles numContGreen2.LostFocus
@@ -344,7 +343,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numContBlue2_Enter(sender As Object, e As EventArgs) Handles numContBlue2.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContBlue2_LostFocus(sender As Object, e As EventArgs) Handles numContBlue2.LostFocus
@@ -369,7 +368,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub NumContRed3_Enter(sender As Object, e As EventArgs) Handles NumContRed3.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumContRed3_LostFocus(sender As Object, e As EventArgs) Handles NumContRed3.LostFocus
@@ -394,7 +393,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub NumContGreen3_Enter(sender As Object, e As EventArgs) Handles NumContGreen3.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumContGreen3_LostFocus(sender As Object, e As EventArgs) Handles NumContGreen3.LostFocus
@@ -419,7 +418,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub NumContBlue3_Enter(sender As Object, e As EventArgs) Handles NumContBlue3.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumContBlue3_LostFocus(sender As Object, e As EventArgs) Handles NumContBlue3.LostFocus
@@ -444,7 +443,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numContRed4_Enter(sender As Object, e As EventArgs) Handles numContRed4.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContRed4_LostFocus(sender As Object, e As EventArgs) Handles numContRed4.LostFocus
@@ -469,7 +468,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numContGreen4_Enter(sender As Object, e As EventArgs) Handles numContGreen4.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContGreen4_LostFocus(sender As Object, e As EventArgs) Handles numContGreen4.LostFocus
@@ -494,7 +493,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numContBlue4_Enter(sender As Object, e As EventArgs) Handles numContBlue4.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContBlue4_LostFocus(sender As Object, e As EventArgs) Handles numContBlue4.LostFocus
@@ -519,7 +518,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numContRed5_Enter(sender As Object, e As EventArgs) Handles numContRed5.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContRed5_LostFocus(sender As Object, e As EventArgs) Handles numContRed5.LostFocus
@@ -544,7 +543,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numContGreen5_Enter(sender As Object, e As EventArgs) Handles numContGreen5.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContGreen5_LostFocus(sender As Object, e As EventArgs) Handles numContGreen5.LostFocus
@@ -569,7 +568,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numContBlue5_Enter(sender As Object, e As EventArgs) Handles numContBlue5.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContBlue5_LostFocus(sender As Object, e As EventArgs) Handles numContBlue5.LostFocus
@@ -615,7 +614,7 @@ Partial Public Class frmVideoInput500
     End Function
 
     Private Sub numHue2_Enter(sender As Object, e As EventArgs) Handles numHue2.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numHue2_LostFocus(sender As Object, e As EventArgs) Handles numHue2.LostFocus
@@ -640,7 +639,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub NumHue3_Enter(sender As Object, e As EventArgs) Handles NumHue3.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumHue3_LostFocus(sender As Object, e As EventArgs) Handles NumHue3.LostFocus
@@ -665,7 +664,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numHue4_Enter(sender As Object, e As EventArgs) Handles numHue4.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numHue4_LostFocus(sender As Object, e As EventArgs) Handles numHue4.LostFocus
@@ -690,7 +689,7 @@ Partial Public Class frmVideoInput500
     End Sub
 
     Private Sub numHue5_Enter(sender As Object, e As EventArgs) Handles numHue5.Enter
-        If Me.LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numHue5_LostFocus(sender As Object, e As EventArgs) Handles numHue5.LostFocus

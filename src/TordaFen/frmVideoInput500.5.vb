@@ -26,7 +26,7 @@ Partial Public Class frmVideoInput500
 		If LoadFlag = 2 Then
 			' Item(1) of a NumericUpDown is its inner edit box. Selecting all its text lets typed
 			' digits replace the current value instead of being inserted into it.
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 
@@ -60,7 +60,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub NumSat3_Enter(sender As System.Object, e As System.EventArgs) Handles NumSat3.Enter
 		If LoadFlag = 2 Then
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 
@@ -88,7 +88,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numSat4_Enter(sender As System.Object, e As System.EventArgs) Handles numSat4.Enter
 		If LoadFlag = 2 Then
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 
@@ -156,7 +156,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numSetup2_Enter(sender As System.Object, e As System.EventArgs) Handles numSetup2.Enter
 		If LoadFlag = 2 Then
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 
@@ -186,7 +186,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub NumSetup3_Enter(sender As System.Object, e As System.EventArgs) Handles NumSetup3.Enter
 		If LoadFlag = 2 Then
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 
@@ -214,7 +214,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numSetup4_Enter(sender As System.Object, e As System.EventArgs) Handles numSetup4.Enter
 		If LoadFlag = 2 Then
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 
@@ -309,7 +309,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numCount1_Enter(sender As System.Object, e As System.EventArgs) Handles numCount1.Enter
 		If LoadFlag = 2 Then
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 
@@ -359,7 +359,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numCount2_Enter(sender As System.Object, e As System.EventArgs) Handles numCount2.Enter
 		If LoadFlag = 2 Then
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 
@@ -404,7 +404,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numCount3_Enter(sender As System.Object, e As System.EventArgs) Handles numCount3.Enter
 		If LoadFlag = 2 Then
-			CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
 

@@ -190,10 +190,8 @@ Partial Public Class frmVideoInput500
         If LoadFlag <> 2 Then Exit Sub
 
         ' Index 1 of a NumericUpDown's child controls is its edit box, which derives from TextBox.
-        ' Selecting its text lets typing replace the value instead of inserting into it. This
-        ' reads ActiveControl rather than sender, so it assumes the control raising Enter is the
-        ' form's active control.
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        ' Selecting its text lets typing replace the value instead of inserting into it.
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numBright1_LostFocus(sender As Object, e As EventArgs) Handles numBright1.LostFocus
         mNumericUpDownLostFocus(numBright1)
@@ -225,7 +223,7 @@ Partial Public Class frmVideoInput500
     Private Sub numContRed1_Enter(sender As Object, e As EventArgs) Handles numContRed1.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numContRed1_LostFocus(sender As Object, e As EventArgs) Handles numContRed1.LostFocus
         mNumericUpDownLostFocus(numContRed1)
@@ -250,7 +248,7 @@ Partial Public Class frmVideoInput500
     Private Sub numContGreen1_Enter(sender As Object, e As EventArgs) Handles numContGreen1.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numContGreen1_LostFocus(sender As Object, e As EventArgs) Handles numContGreen1.LostFocus
         mNumericUpDownLostFocus(numContGreen1)
@@ -273,7 +271,7 @@ Partial Public Class frmVideoInput500
     Private Sub numContBlue1_Enter(sender As Object, e As EventArgs) Handles numContBlue1.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numContBlue1_LostFocus(sender As Object, e As EventArgs) Handles numContBlue1.LostFocus
         mNumericUpDownLostFocus(numContBlue1)
@@ -295,7 +293,7 @@ Partial Public Class frmVideoInput500
     Private Sub numHue1_Enter(sender As Object, e As EventArgs) Handles numHue1.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numHue1_LostFocus(sender As Object, e As EventArgs) Handles numHue1.LostFocus
         mNumericUpDownLostFocus(numHue1)
@@ -317,7 +315,7 @@ Partial Public Class frmVideoInput500
     Private Sub numSat1_Enter(sender As Object, e As EventArgs) Handles numSat1.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numSat1_LostFocus(sender As Object, e As EventArgs) Handles numSat1.LostFocus
         mNumericUpDownLostFocus(numSat1)
@@ -339,7 +337,7 @@ Partial Public Class frmVideoInput500
     Private Sub numSetup1_Enter(sender As Object, e As EventArgs) Handles numSetup1.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup1_LostFocus(sender As Object, e As EventArgs) Handles numSetup1.LostFocus
         mNumericUpDownLostFocus(numSetup1)
@@ -394,7 +392,7 @@ Partial Public Class frmVideoInput500
     Private Sub numSharpness1_Enter(sender As Object, e As EventArgs) Handles numSharpness1.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numSharpness1_LostFocus(sender As Object, e As EventArgs) Handles numSharpness1.LostFocus
         mNumericUpDownLostFocus(numSharpness1)
@@ -418,7 +416,7 @@ Partial Public Class frmVideoInput500
     Private Sub numSharpness2_Enter(sender As Object, e As EventArgs) Handles numSharpness2.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numSharpness2_LostFocus(sender As Object, e As EventArgs) Handles numSharpness2.LostFocus
         mNumericUpDownLostFocus(numSharpness2)
@@ -441,7 +439,7 @@ Partial Public Class frmVideoInput500
     Private Sub numSharpness3_Enter(sender As Object, e As EventArgs) Handles numSharpness3.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numSharpness3_LostFocus(sender As Object, e As EventArgs) Handles numSharpness3.LostFocus
         mNumericUpDownLostFocus(numSharpness3)
@@ -463,7 +461,7 @@ Partial Public Class frmVideoInput500
     Private Sub numSharpness4_Enter(sender As Object, e As EventArgs) Handles numSharpness4.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numSharpness4_LostFocus(sender As Object, e As EventArgs) Handles numSharpness4.LostFocus
         mNumericUpDownLostFocus(numSharpness4)
@@ -485,7 +483,7 @@ Partial Public Class frmVideoInput500
     Private Sub numSharpness5_Enter(sender As Object, e As EventArgs) Handles numSharpness5.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numSharpness5_LostFocus(sender As Object, e As EventArgs) Handles numSharpness5.LostFocus
         mNumericUpDownLostFocus(numSharpness5)
@@ -514,7 +512,7 @@ Partial Public Class frmVideoInput500
     Private Sub numAutoSwitchingMaskTime1_Enter(sender As Object, e As EventArgs) Handles numMaskTime12.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numAutoSwitchingMaskTime1_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime12.LostFocus
         mNumericUpDownLostFocus(numMaskTime12)
@@ -538,7 +536,7 @@ Partial Public Class frmVideoInput500
     Private Sub numMaskTime2_Enter(sender As Object, e As EventArgs) Handles numMaskTime22.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numMaskTime2_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime22.LostFocus
         mNumericUpDownLostFocus(numMaskTime22)
@@ -574,7 +572,7 @@ Partial Public Class frmVideoInput500
         If LoadFlag <> 2 Then Exit Sub
 
         ' Selecting all text makes a typed priority replace the old one.
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     ''' <summary>
     ''' Output and input are both 1-based channel numbers. The result is typed Object and is empty
@@ -632,7 +630,7 @@ Partial Public Class frmVideoInput500
     Private Sub numOut1In2_Enter(sender As Object, e As EventArgs) Handles numOut1In2.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut1In2_LostFocus(sender As Object, e As EventArgs) Handles numOut1In2.LostFocus
         mNumericUpDownLostFocus(numOut1In2)
@@ -662,7 +660,7 @@ Partial Public Class frmVideoInput500
     Private Sub numOut1in3_Enter(sender As Object, e As EventArgs) Handles numOut1in3.Enter
         If LoadFlag <> 2 Then Exit Sub
 
-        DirectCast(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
 #End Region

@@ -48,12 +48,12 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     ''' <summary>
-    ''' Selects the whole text on entry so typing replaces the value. This relies on the
-    ''' NumericUpDown being the ActiveControl when Enter fires, with its text box at child index 1.
+    ''' Selects the whole text on entry so typing replaces the value; the text box is
+    ''' child 1 of the NumericUpDown.
     ''' </summary>
     Private Sub numOut1In4_Enter(sender As Object, e As EventArgs) Handles numOut1In4.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut1In4_LostFocus(sender As Object, e As EventArgs) Handles numOut1In4.LostFocus
         mNumericUpDownLostFocus(numOut1In4)
@@ -84,7 +84,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut1In5_Enter(sender As Object, e As EventArgs) Handles numOut1In5.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut1In5_LostFocus(sender As Object, e As EventArgs) Handles numOut1In5.LostFocus
         mNumericUpDownLostFocus(numOut1In5)
@@ -115,7 +115,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In1_Enter(sender As Object, e As EventArgs) Handles numOut2In1.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In1_LostFocus(sender As Object, e As EventArgs) Handles numOut2In1.LostFocus
         mNumericUpDownLostFocus(numOut2In1)
@@ -150,7 +150,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In2_Enter(sender As Object, e As EventArgs) Handles numOut2In2.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In2_LostFocus(sender As Object, e As EventArgs) Handles numOut2In2.LostFocus
         mNumericUpDownLostFocus(numOut2In2)
@@ -181,7 +181,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In3_Enter(sender As Object, e As EventArgs) Handles numOut2In3.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In3_LostFocus(sender As Object, e As EventArgs) Handles numOut2In3.LostFocus
         mNumericUpDownLostFocus(numOut2In3)
@@ -212,7 +212,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In4_Enter(sender As Object, e As EventArgs) Handles numOut2In4.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In4_LostFocus(sender As Object, e As EventArgs) Handles numOut2In4.LostFocus
         mNumericUpDownLostFocus(numOut2In4)
@@ -243,7 +243,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In5_Enter(sender As Object, e As EventArgs) Handles numOut2In5.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In5_LostFocus(sender As Object, e As EventArgs) Handles numOut2In5.LostFocus
         mNumericUpDownLostFocus(numOut2In5)
@@ -290,7 +290,7 @@ Partial Public Class frmVideoInput500
     End Function
     Private Sub numMaskTime11_Enter(sender As Object, e As EventArgs) Handles numMaskTime11.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numMaskTime11_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime11.LostFocus
         mNumericUpDownLostFocus(numMaskTime11)
@@ -330,7 +330,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numMaskTime21_Enter(sender As Object, e As EventArgs) Handles numMaskTime21.Enter
         If (LoadFlag <> 2) Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numMaskTime21_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime21.LostFocus
         mNumericUpDownLostFocus(numMaskTime21)

@@ -16,6 +16,10 @@
 '    several fields are one key (@GMI,1,3 -> @GMI,1,3,...).
 '  @Gxx or @Gxx,0 -> [0,]the records of channels 1..N (N = outputs; inputs for the codes in
 '    INPUTS); the codes in LISTS (@GIQ @GID @GAI @GFD @GSD) give only the values, channel 1..N.
+'    @GLP lists LAN ports 1..8, @GDS displays 1..8 at most, @GTG @GUP @GTF the command keys
+'    (10 on type 16, 9 on 17-26, 8 + outputs on S-series, else 8). Types 12-16 take @SCF,mode
+'    (type 16 also @SCT,format) for port 1 alone: one record, answered without a port number.
+'    @GAI lists the analog inputs only: from input 6 (types 4-9), 5 (12, 13), 4 (14, 15).
 '  @GTD -> @GTD,<output>,<timing>,... (@SOT's timing; 2 while that is 0 = Auto, as no monitor is here).
 '  @GSW (@GPW on S-series) -> @GSW,<video input of output 1..n>,<audio input of output 1..n>, 0 = off.
 '  @GCM,n -> @GCM,n,v1,a1,v2,a2,... as @ECM wrote it; @SCM,n[,name] stores the routing there and
@@ -35,6 +39,7 @@
 '  Types 26-30 answer @GTD and the @GFF-type codes for 2 windows (main, PinP) per output.
 '  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
 '    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
+'  @GFS / @GPS -> fan,0,0 for fans 1..18 / supply,0 for supplies 1..3 (status OK, 0 rpm).
 '  Any other code -> @ERR,1
 Imports System.Net
 Imports System.Net.Sockets
@@ -48,7 +53,7 @@ Module SwitcherStandIn
     ' Record sizes (key included) of the codes whose lines hold groups "channel,value(s)".
     Const SIZES = " SSL2 SAM2 SSO2 SAS2 SLY2 SED2 SVF2 SHF2 SDI2 SMD2 SDO2 SLO2 SSF2 SIQ2 SID2 SDS2 SSK2 SUP2 STL2 STF2 STG2 SLP2 SUM2 SBO2 SFF2 SFT2 SMT2 SOB2 SGM2 SBM2 SPB2 SAD2 SOT2 SEQ2 SDM2 SUY2 SEN2 SHR2 SDC2 SCE2 SVO2 SOA2 SAP2 SAR2 SOV2 SBR2 SHU2 SST2 SSU2 SDT2 SHE2 SIB2 SAI2 SHT2 SHS2 SHD2 SVS2 SVD2 SIS2 STK2 SIA2 SIE2 SHL2 SHZ2 SFL2 SCF2 SCT2 SAO2 SCH2 SAW2 SZM2 SPI2 SFA2 SPE2 STE2 SWV2 SOI2 SIN2 SAT3 SOP3 SOS3 SBT3 SBA3 STP3 SNP3 SNS3 STR3 SZO3 SBL3 SAV3 SOC4 SBC4 SWC4 SCO4 SIC4 SHW4 SOM5 SNM5 SBB5 SFX5 SCS6 SZT6 SMI6 "
     ' Codes without channel key, with their field counts.
-    Const GLOBALS = " SIT1 SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 SCI1 SCR1 SCQ1 SBD1 "
+    Private GLOBALS As String = " SIT1 SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 SCI1 SCR1 SCQ1 SBD1 "
     ' Codes keyed by their first two fields.
     Const KEYS2 = " SMI SAV SES SBB SBT SZO SZT SBL "
     Const LISTS = " SIQ SID SAI SFD SSD "
@@ -79,6 +84,7 @@ Module SwitcherStandIn
         mName = If(mType = 25, f(1), "IXMETOR-" & f(1))
         Dim c = f(2).Split(","c)
         mOut = c(0) : mIn = c(1) : mWin = c(2)
+        If mType >= 12 AndAlso mType <= 16 Then GLOBALS &= If(mType = 16, "SCF1 SCT1 ", "SCF1 ")
         ' The unit's own address (@GIP) is the one it listens on until @SIP sets another.
         mTable("SIP|") = {"127", "0", "0", "1"}
         ' The rotary encoder step (@GPP) runs 1..50; it starts at 1.
@@ -226,6 +232,10 @@ Module SwitcherStandIn
                         If code <> "SSA" Then mTable("RV|" & f(i + 1)) = {f(i)}
                         If code <> "SSV" Then mTable("RA|" & f(i + 1)) = {f(i)}
                     Next
+                Case "GFS", "GPS"
+                    ' Unit status as tagStatus holds it: fans 1..18 "fan,status,rpm", supplies 1..3
+                    ' "supply,status"; no fan or supply is here, so status 0 (OK) and 0 rpm.
+                    Return "@" & code & "," & String.Join(",", Enumerable.Range(1, If(code = "GFS", 18, 3)).Select(Function(i) i & If(code = "GFS", ",0,0", ",0")))
                 Case "GMU"
                     ' The startup memory is 1 until @SMU sets another (memories count from 1).
                     Return "@GMU," & If(mTable.ContainsKey("SMU|"), mTable("SMU|")(0), "1")
@@ -316,8 +326,10 @@ Module SwitcherStandIn
         Else
             r.AddRange(f)
             Dim pos = IsS() AndAlso POSITIONS.Contains(" " & code & " ")
-            Dim keys = Enumerable.Range(1, If(INPUTS.Contains(" " & sc & " "), mIn, If(POSITIONS.Contains(" " & code & " ") AndAlso mType >= 26, 2 * mOut, mOut))).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
+            Dim count = If(sc = "SLP", 8, If(sc = "SDS", Math.Min(mOut, 8), If(" STG SUP STF ".Contains(" " & sc & " "), If(mType = 16, 10, If(IsS(), 8 + mOut, If(mType >= 17, 9, 8))), 0)))
+            Dim keys = Enumerable.Range(1, If(count > 0, count, If(INPUTS.Contains(" " & sc & " "), mIn, If(POSITIONS.Contains(" " & code & " ") AndAlso mType >= 26, 2 * mOut, mOut)))).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
             keys.AddRange(mTable.Keys.Where(Function(k) k.StartsWith(sc & "|")).Select(Function(k) k.Substring(4).Split(","c)(0)).Distinct().Except(keys).OrderBy(Function(k) Val(k)).ToList())
+            If sc = "SAI" AndAlso mType <= 15 Then keys = keys.Where(Function(k) Val(k) > If(mType >= 14, 3, If(mType >= 12, 4, 5))).ToList()
             Dim body As New List(Of String)
             For Each k In keys
                 Dim one = Rec(sc, k)
