@@ -65,4 +65,31 @@ Public Class CheckMessageTests
         Assert.Equal(Color.Red, My.MyProject.Forms.frmMainPanel.ToolStripStatusLabel1.ForeColor)
     End Sub
 
+    ' Type 16 (32 outputs, 10 command keys) against the stand-in: the read-out and poll replies fit
+    ' the program's tables (no decode error), port 1's mode (sent without a port number) and display
+    ' 1's power come back as set.
+    <Fact>
+    Public Sub Ex32ReadOutRepliesFitTheTables()
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(16)
+            gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
+            Assert.True(mOpen() AndAlso mSendMessage("@GIV", True, 10, True, False) <> "" AndAlso stMachineType = 16)
+            mSendMessage("@SCF,1", True, 3, False, True)
+            mSendMessage("@SDS,1,1", True, 3, False, True)
+            gPortConfigTBL(0).Mode = 0 : stDisplay(0) = 0
+            Console.SetOut(log)
+            Try
+                For Each q In {"@GCF", "@GCT", "@GLP", "@GTG,0", "@GUP,0", "@GDS"}
+                    mSendMessage(q, True, 3, False, True)
+                Next
+            Finally
+                Console.SetOut(out)
+                mClose()
+            End Try
+        End Using
+        Assert.Equal(1, gPortConfigTBL(0).Mode)
+        Assert.Equal(1, stDisplay(0))
+        Assert.DoesNotContain("outside the bounds", log.ToString())
+    End Sub
+
 End Class

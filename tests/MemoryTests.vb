@@ -155,7 +155,7 @@ Public Class MemoryTests
     ' sharing the same folder again reads them back.
     <Fact>
     Public Sub SharedSettingsFileIsWrittenAndReadBack()
-        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "memory-share")
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "memory-share-" & Process.GetCurrentProcess().Id)
         IO.Directory.CreateDirectory(folder)
         IO.File.Delete(IO.Path.Combine(folder, "MSDV2Conf.txt"))
         Dim share = Sub()

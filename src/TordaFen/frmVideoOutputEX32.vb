@@ -290,8 +290,8 @@ Public Class frmVideoOutputEX32
 
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        ' Disposing raises Disposed, which clears gTaskFlag(25).
-        Me.Dispose()
+        ' Closing ends ShowDialog; the menu then disposes the form, which clears gTaskFlag(25).
+        Me.Close()
     End Sub
 
     Private Sub numIN_ValueChanged(sender As Object, e As EventArgs) Handles numIN.ValueChanged
