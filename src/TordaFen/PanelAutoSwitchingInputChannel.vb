@@ -18,7 +18,7 @@ Public Class PanelAutoSwitchingInputChannel
                                                                                     SendBRIVIRIOCommandSetAutoSwitchingPriorityToUnit()
                                                                                 End Sub
     Private SelectAllToActiveControlEvent As EventHandler = Sub(sender, e)
-                                                                SelectAllToActiveControl()
+                                                                SelectAllToActiveControl(sender)
                                                             End Sub
 
     Private Property ChannelNumber As Integer = 1
@@ -173,10 +173,9 @@ Public Class PanelAutoSwitchingInputChannel
         End If
     End Sub
 
-    Private Sub SelectAllToActiveControl()
-        ' This relies on the entered control being the active control, with its edit box as the
-        ' second child control. Any other control makes the cast fail.
-        Dim targetControl As TextBox = (CType(ActiveControl.Controls(1), TextBox))
+    Private Sub SelectAllToActiveControl(sender As Object)
+        ' The entered control's edit box is its second child control.
+        Dim targetControl As TextBox = (CType(CType(sender, Control).Controls(1), TextBox))
         targetControl.SelectAll()
     End Sub
 

@@ -28,7 +28,7 @@ Public Class PanelImageEffect
         End Sub
     Dim SelectAllToActiveControlEvent As EventHandler =
         Sub(sender As Object, e As EventArgs)
-            SelectAllToActiveControl()
+            SelectAllToActiveControl(sender)
         End Sub
     Dim SendBRIVIRIOCommandSetInputContrastToUnitEvent As EventHandler =
         Sub(sender As Object, e As EventArgs)
@@ -237,11 +237,10 @@ Public Class PanelImageEffect
         RemoveHandler btn1.Click, ApplyDefaultColorEvent
 
     End Sub
-    Private Sub SelectAllToActiveControl()
-        If Me.ActiveControl Is Nothing Then Exit Sub
+    Private Sub SelectAllToActiveControl(sender As Object)
         ' This is only attached to NumericUpDown Enter events and relies on the edit box being
         ' child index 1 of the NumericUpDown.
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Sub LostFocusToNumericUpDown(ByRef pNumericUpDown As NumericUpDown)
         If pNumericUpDown Is Nothing Then Exit Sub

@@ -92,10 +92,8 @@ Partial Public Class frmAudioOutput
     Private Sub numLipSync2_Enter(sender As System.Object, e As System.EventArgs) Handles numLipSync2.Enter
         If LoadFlag <> 2 Then Exit Sub
         ' Controls(1) of a NumericUpDown is its text edit box, and selecting all of its text lets
-        ' a typed value replace the old one. This works only while ActiveControl is this
-        ' NumericUpDown. There is no Catch here, so any other control at this point throws an
-        ' exception.
-        CType(Me.ActiveControl.Controls(1), System.Windows.Forms.TextBox).SelectAll()
+        ' a typed value replace the old one.
+        CType(CType(sender, Control).Controls(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
 
     Private Sub numLipSync2_LostFocus(sender As System.Object, e As System.EventArgs) Handles numLipSync2.LostFocus
@@ -143,9 +141,8 @@ Partial Public Class frmAudioOutput
 
     Private Sub numLipSync3_Enter(sender As System.Object, e As System.EventArgs) Handles numLipSync3.Enter
         If LoadFlag <> 2 Then Exit Sub
-        ' The same edit-box selection as for output 2. It depends on ActiveControl being this
-        ' NumericUpDown.
-        CType(Me.ActiveControl.Controls(1), System.Windows.Forms.TextBox).SelectAll()
+        ' The same edit-box selection as for output 2.
+        CType(CType(sender, Control).Controls(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
 
     Private Sub numLipSync3_LostFocus(sender As System.Object, e As System.EventArgs) Handles numLipSync3.LostFocus
@@ -185,9 +182,8 @@ Partial Public Class frmAudioOutput
 
     Private Sub numLipSync4_Enter(sender As System.Object, e As System.EventArgs) Handles numLipSync4.Enter
         If LoadFlag <> 2 Then Exit Sub
-        ' The same edit-box selection as for output 2. It depends on ActiveControl being this
-        ' NumericUpDown.
-        CType(Me.ActiveControl.Controls(1), System.Windows.Forms.TextBox).SelectAll()
+        ' The same edit-box selection as for output 2.
+        CType(CType(sender, Control).Controls(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
 
     Private Sub numLipSync4_LostFocus(sender As System.Object, e As System.EventArgs) Handles numLipSync4.LostFocus

@@ -30,7 +30,7 @@ Partial Public Class frmAudioOutput
     Private Sub numLipSync1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numLipSync1.Enter
         'LipSync
         '変更禁止　2002/2/5
-        If LoadFlag = 2 Then DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then DirectCast(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLipSync1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numLipSync1.LostFocus

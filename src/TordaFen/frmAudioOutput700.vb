@@ -503,8 +503,8 @@ EndProc:
     Private Sub numLipSync2A_Enter(sender As Object, e As EventArgs) Handles numLipSync2A.Enter
         If LoadFlag = 2 Then
             ' On Enter this selects all of the box's text. It relies on the edit box being the
-            ' second child control of the NumericUpDown that has just become the active control.
-            CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            ' second child control of the NumericUpDown.
+            CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
         End If
 
     End Sub
@@ -698,9 +698,9 @@ EndProc:
 
     Private Sub numLipSync1A_Enter(sender As Object, e As EventArgs) Handles numLipSync1A.Enter
         If LoadFlag = 2 Then
-            ' This selects all the text on entry. It casts the second child of the active
+            ' This selects all the text on entry. It casts the second child of the entered
             ' NumericUpDown to TextBox.
-            CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
         End If
 
     End Sub

@@ -687,12 +687,11 @@ Partial Public Class frmBmp
     End Sub
 
     Private Sub numSecterSize1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSecterSize1.Enter
-        ' Controls(1) of a NumericUpDown is its edit box. The cast relies on ActiveControl being
-        ' the control just entered.
+        ' Controls(1) of a NumericUpDown is its edit box.
         If LoadFlag <> 2 Then Exit Sub
 
         'これでテキストボックスを全選択状態にできます
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     ''' <summary>
@@ -714,7 +713,7 @@ Partial Public Class frmBmp
         If LoadFlag <> 2 Then Exit Sub
 
         'これでテキストボックスを全選択状態にできます
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numSecterSize2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSecterSize2.LostFocus
@@ -730,7 +729,7 @@ Partial Public Class frmBmp
         If LoadFlag <> 2 Then Exit Sub
 
         'これでテキストボックスを全選択状態にできます
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -746,7 +745,7 @@ Partial Public Class frmBmp
         If LoadFlag <> 2 Then Exit Sub
 
         'これでテキストボックスを全選択状態にできます
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numSecterSize4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSecterSize4.LostFocus
@@ -783,7 +782,7 @@ Partial Public Class frmBmp
         If LoadFlag <> 2 Then Exit Sub
 
         'これでテキストボックスを全選択状態にできます
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -798,7 +797,7 @@ Partial Public Class frmBmp
         If LoadFlag <> 2 Then Exit Sub
 
         'これでテキストボックスを全選択状態にできます
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBitmapNo0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numBitmapNo0.LostFocus

@@ -495,7 +495,7 @@ Partial Public Class frmBmp
         If LoadFlag <> 2 Then Exit Sub
 
         'これでテキストボックスを全選択状態にできます
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numOutCh_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numOutCh.LostFocus

@@ -246,7 +246,7 @@ Public Class frmBmpCap
 
     Private Sub numOutCh_Enter(sender As Object, e As System.EventArgs) Handles numOutCh.Enter
         ' The cast assumes child index 1 of the NumericUpDown is its edit TextBox.
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numOutCh_LostFocus(sender As System.Object, e As System.EventArgs) Handles numOutCh.LostFocus
@@ -254,7 +254,7 @@ Public Class frmBmpCap
     End Sub
 
     Private Sub numBmpNo_Enter(sender As Object, e As System.EventArgs) Handles numBmpNo.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numOutCh_ValueChanged(sender As Object, e As EventArgs) Handles numOutCh.ValueChanged

@@ -429,11 +429,9 @@ Partial Public Class frmCmdRecv
     ''' </summary>
     Private Sub cmbSize_Enter(sender As Object, e As EventArgs) Handles cmbSize.Enter
         If LoadFlag = 2 Then
-            ' This relies on ActiveControl being cmbSize when Enter fires, and on the
-            ' NumericUpDown keeping its edit box at child index 1. If either stops holding, the
-            ' lookup or the CType throws instead of selecting. Selecting all lets typed digits
-            ' replace the current value rather than being inserted into it.
-            CType(ActiveControl.Controls(1), TextBox).SelectAll()
+            ' This relies on the NumericUpDown keeping its edit box at child index 1. Selecting
+            ' all lets typed digits replace the current value rather than being inserted into it.
+            CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
         End If
     End Sub
 

@@ -6,9 +6,8 @@ Partial Public Class frmCmdTally
     Private Sub numDisplayTime1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numDisplayTime1.Enter
         If LoadFlag <> 2 Then Exit Sub
         ' A NumericUpDown keeps its edit box at Controls(1). Selecting all of its text lets typed
-        ' digits replace the value rather than insert into it. This relies on ActiveControl being
-        ' the NumericUpDown that was just entered.
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        ' digits replace the value rather than insert into it.
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     ''' <summary>
     ''' Typed text does not raise ValueChanged until it is committed, so any key press counts as a
@@ -42,7 +41,7 @@ Partial Public Class frmCmdTally
     '**************************************
     Private Sub numTimeA_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeA.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numTimeA_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeA.KeyDown
         If LoadFlag <> 2 Then Exit Sub
@@ -67,7 +66,7 @@ Partial Public Class frmCmdTally
     '**************************************
     Private Sub numTimeB_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeB.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numTimeB_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeB.KeyDown
         If LoadFlag <> 2 Then Exit Sub
@@ -88,7 +87,7 @@ Partial Public Class frmCmdTally
     '**************************************
     Private Sub numTimeC_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeC.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numTimeC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeC.KeyDown
         If LoadFlag <> 2 Then Exit Sub
@@ -109,7 +108,7 @@ Partial Public Class frmCmdTally
     '**************************************
     Private Sub numTimeD_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeD.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numTimeD_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeD.KeyDown
         If LoadFlag <> 2 Then Exit Sub
@@ -130,7 +129,7 @@ Partial Public Class frmCmdTally
     '**************************************
     Private Sub numTimeE_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeE.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numTimeE_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeE.KeyDown
         If LoadFlag <> 2 Then Exit Sub
@@ -750,7 +749,7 @@ Partial Public Class frmCmdTally
     ''' </summary>
     Private Sub numNonOperation_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numNonOperation.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 #End Region
 #Region "numNonOperation_KeyDown"
@@ -853,7 +852,7 @@ Partial Public Class frmCmdTally
 #Region "numDisplayTime_Enter"
     Private Sub numDisplayTime2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numDisplayTime2.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 #End Region
 #Region "numDisplayTime_KeyDown"
@@ -883,7 +882,7 @@ Partial Public Class frmCmdTally
 #Region "numDisplayTime_Enter"
     Private Sub numDisplayTime3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numDisplayTime3.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 #End Region
 #Region "numDisplayTime_KeyDown"
@@ -916,7 +915,7 @@ Partial Public Class frmCmdTally
     ''' </summary>
     Private Sub numDisplayTime4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numDisplayTime4.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 #End Region
 

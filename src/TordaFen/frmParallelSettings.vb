@@ -139,8 +139,8 @@ Public Class frmParallelSettings
     Private Sub numRotaryEncoder_Enter(sender As Object, e As EventArgs) Handles numRotaryEncoder.Enter
         If LoadFlag <> 2 Then Exit Sub
         ' Controls(1) of a NumericUpDown is its text box. Selecting all lets typed digits replace
-        ' the value. This relies on ActiveControl being this control.
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        ' the value.
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numRotaryEncoder_LostFocus(sender As Object, e As EventArgs) Handles numRotaryEncoder.LostFocus
@@ -238,7 +238,7 @@ Public Class frmParallelSettings
 
     Private Sub NumSwitchFilter_Enter(sender As Object, e As EventArgs) Handles NumSwitchFilter.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumSwitchFilter_LostFocus(sender As Object, e As EventArgs) Handles NumSwitchFilter.LostFocus
@@ -270,7 +270,7 @@ Public Class frmParallelSettings
 
     Private Sub NumRotaryEncoderFilter_Enter(sender As Object, e As EventArgs) Handles NumRotaryEncoderFilter.Enter
         If LoadFlag <> 2 Then Exit Sub
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumRotaryEncoderFilter_LostFocus(sender As Object, e As EventArgs) Handles NumRotaryEncoderFilter.LostFocus

@@ -101,9 +101,9 @@ Partial Public Class frmVideoInput
         If LoadFlag <> 2 Then Exit Sub
 
         ' Selects all of the text so that typing replaces the value instead of inserting into it.
-        ' The cast assumes the second child of the active control is its edit box; any other
+        ' The cast assumes the second child of the entered control is its edit box; any other
         ' control type there throws InvalidCastException.
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -163,7 +163,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -199,7 +199,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -235,7 +235,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -271,7 +271,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -307,7 +307,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -343,7 +343,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -379,7 +379,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -415,7 +415,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -477,7 +477,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -518,7 +518,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -557,7 +557,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -596,7 +596,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -636,7 +636,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -672,7 +672,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -712,7 +712,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -751,7 +751,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -788,7 +788,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -824,7 +824,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -864,7 +864,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -900,7 +900,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 
@@ -937,7 +937,7 @@ Partial Public Class frmVideoInput
 
         If LoadFlag <> 2 Then Exit Sub
 
-        CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
     End Sub
 

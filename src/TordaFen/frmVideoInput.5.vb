@@ -21,11 +21,11 @@ Partial Public Class frmVideoInput
     End Sub
 
     ''' <summary>
-    ''' Controls(1) is taken to be the text part of the NumericUpDown. This relies on ActiveControl
-    ''' being this box when Enter fires. Selecting all lets typed digits replace the old value.
+    ''' Controls(1) is taken to be the text part of the NumericUpDown. Selecting all lets
+    ''' typed digits replace the old value.
     ''' </summary>
     Private Sub NumSat3_Enter(sender As Object, e As EventArgs) Handles NumSat3.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub NumSat3_LostFocus(sender As Object, e As EventArgs) Handles NumSat3.LostFocus
         mNumericUpDownLostFocus(NumSat3)
@@ -53,7 +53,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSat4_Enter(sender As Object, e As EventArgs) Handles numSat4.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSat4_LostFocus(sender As Object, e As EventArgs) Handles numSat4.LostFocus
         mNumericUpDownLostFocus(numSat4)
@@ -73,7 +73,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSat5_Enter(sender As Object, e As EventArgs) Handles numSat5.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSat5_LostFocus(sender As Object, e As EventArgs) Handles numSat5.LostFocus
         mNumericUpDownLostFocus(numSat5)
@@ -93,7 +93,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSat6_Enter(sender As Object, e As EventArgs) Handles numSat6.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSat6_LostFocus(sender As Object, e As EventArgs) Handles numSat6.LostFocus
         mNumericUpDownLostFocus(numSat6)
@@ -113,7 +113,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSat7_Enter(sender As Object, e As EventArgs) Handles numSat7.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSat7_LostFocus(sender As Object, e As EventArgs) Handles numSat7.LostFocus
         mNumericUpDownLostFocus(numSat7)
@@ -133,7 +133,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSat8_Enter(sender As Object, e As EventArgs) Handles numSat8.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSat8_LostFocus(sender As Object, e As EventArgs) Handles numSat8.LostFocus
         mNumericUpDownLostFocus(numSat8)
@@ -153,7 +153,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSat9_Enter(sender As Object, e As EventArgs) Handles numSat9.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSat9_LostFocus(sender As Object, e As EventArgs) Handles numSat9.LostFocus
         mNumericUpDownLostFocus(numSat9)
@@ -195,7 +195,7 @@ Partial Public Class frmVideoInput
     End Function
 
     Private Sub numSetup1_Enter(sender As Object, e As EventArgs) Handles numSetup1.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup1_LostFocus(sender As Object, e As EventArgs) Handles numSetup1.LostFocus
         mNumericUpDownLostFocus(numSetup1)
@@ -222,7 +222,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSetup2_Enter(sender As Object, e As EventArgs) Handles numSetup2.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup2_LostFocus(sender As Object, e As EventArgs) Handles numSetup2.LostFocus
         mNumericUpDownLostFocus(numSetup2)
@@ -243,7 +243,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub NumSetup3_Enter(sender As Object, e As EventArgs) Handles NumSetup3.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub NumSetup3_LostFocus(sender As Object, e As EventArgs) Handles NumSetup3.LostFocus
         mNumericUpDownLostFocus(NumSetup3)
@@ -264,7 +264,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSetup4_Enter(sender As Object, e As EventArgs) Handles numSetup4.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup4_LostFocus(sender As Object, e As EventArgs) Handles numSetup4.LostFocus
         mNumericUpDownLostFocus(numSetup4)
@@ -285,7 +285,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSetup5_Enter(sender As Object, e As EventArgs) Handles numSetup5.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup5_LostFocus(sender As Object, e As EventArgs) Handles numSetup5.LostFocus
         mNumericUpDownLostFocus(numSetup5)
@@ -306,7 +306,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSetup6_Enter(sender As Object, e As EventArgs) Handles numSetup6.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup6_LostFocus(sender As Object, e As EventArgs) Handles numSetup6.LostFocus
         mNumericUpDownLostFocus(numSetup6)
@@ -327,7 +327,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSetup7_Enter(sender As Object, e As EventArgs) Handles numSetup7.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup7_LostFocus(sender As Object, e As EventArgs) Handles numSetup7.LostFocus
         mNumericUpDownLostFocus(numSetup7)
@@ -348,7 +348,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSetup8_Enter(sender As Object, e As EventArgs) Handles numSetup8.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup8_LostFocus(sender As Object, e As EventArgs) Handles numSetup8.LostFocus
         mNumericUpDownLostFocus(numSetup8)
@@ -369,7 +369,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSetup9_Enter(sender As Object, e As EventArgs) Handles numSetup9.Enter
-        If LoadFlag = 2 Then CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+        If LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numSetup9_LostFocus(sender As Object, e As EventArgs) Handles numSetup9.LostFocus
         mNumericUpDownLostFocus(numSetup9)

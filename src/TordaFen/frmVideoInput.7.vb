@@ -175,10 +175,9 @@ Partial Public Class frmVideoInput
 
     Private Sub numCount6_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numCount6.Enter
         If LoadFlag = 2 Then
-            ' This relies on the control at index 1 inside the NumericUpDown being its edit box
-            ' and on ActiveControl being the count just entered. Selecting all lets typing replace
-            ' the whole value.
-            CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            ' This relies on the control at index 1 inside the NumericUpDown being its edit box.
+            ' Selecting all lets typing replace the whole value.
+            CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
         End If
     End Sub
 
@@ -218,7 +217,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numCount7_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numCount7.Enter
         If LoadFlag = 2 Then
-            CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
         End If
     End Sub
 
@@ -248,7 +247,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numCount8_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numCount8.Enter
         If LoadFlag = 2 Then
-            CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
         End If
     End Sub
 
