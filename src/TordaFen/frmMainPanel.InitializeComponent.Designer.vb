@@ -217,6 +217,10 @@ Partial Class frmMainPanel
 
         ' Audio level and mute, beside the output rows (bar 0..70 = -60..+10 dB, as frmMainPanelEX)
         pnlAudio = Ct(Of Panel)("pnlAudio", Nothing, 914, 56, 330, 336)
+        ' Only as tall as its visible rows, so it covers pnlBG only where model 26 shows more audio
+        ' rows than output rows
+        pnlAudio.AutoSize = True
+        pnlAudio.AutoSizeMode = AutoSizeMode.GrowAndShrink
         Label2 = Ct(Of Label)("Label2", pnlAudio, 2, 6, 120, 18, "Audio")
         btnAudioOutputSwitching = Ct(Of Button)("btnAudioOutputSwitching", pnlAudio, 200, 2, 120, 26)
         PnlAudio1 = Ct(Of Panel)("PnlAudio1", pnlAudio, 0, 32, 325, 72)
@@ -496,9 +500,9 @@ Partial Class frmMainPanel
         ClientSize = New Size(1250, 546)
         KeyPreview = True
         MainMenuStrip = MenuStrip1
-        ' pnlBG first so that it lies above pnlDisplay/pnlAudio when LoadName moves it up;
+        ' pnlAudio above pnlBG, and pnlBG above pnlDisplay when LoadName moves it up;
         ' MenuStrip1 last so that it docks above ToolStripM
-        Controls.AddRange(New Control() {pnlBG, pnlCrossPoint, pnlDisplay, pnlAudio, StatusStrip1, ToolStripM, MenuStrip1})
+        Controls.AddRange(New Control() {pnlAudio, pnlBG, pnlCrossPoint, pnlDisplay, StatusStrip1, ToolStripM, MenuStrip1})
         ResumeLayout(False)
         PerformLayout()
         ' The tool bar wraps its text buttons onto more lines; the panels start under it
