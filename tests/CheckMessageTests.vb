@@ -92,4 +92,19 @@ Public Class CheckMessageTests
         Assert.DoesNotContain("outside the bounds", log.ToString())
     End Sub
 
+    ' Type 14 (2 outputs, 5 inputs): the bare @GAU (all outputs) gives each output's auto-switching
+    ' priorities as @SAU,out,p1..p5 set them, output 1 (never set) included.
+    <Fact>
+    Public Sub AutoSwitchingPrioritiesAreReadBackPerOutput()
+        Using dev As New StandInDevice(14)
+            FormsTests.Connect(14)
+            mSendMessage("@SAU,2,2,3,1,5,4", True, 3, False, True)
+            gAutoSwitchingPriority(0, 0) = 9 : gAutoSwitchingPriority(1, 0) = 9
+            mSendMessage("@GAU", True, 3, False, True)
+            mClose()
+        End Using
+        Assert.Equal({0, 0, 0, 0, 0}, Enumerable.Range(0, 5).Select(Function(i) gAutoSwitchingPriority(0, i)))
+        Assert.Equal({2, 3, 1, 5, 4}, Enumerable.Range(0, 5).Select(Function(i) gAutoSwitchingPriority(1, i)))
+    End Sub
+
 End Class

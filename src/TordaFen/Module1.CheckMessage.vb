@@ -531,11 +531,12 @@ Partial Module Module1
                     Next
 
                 Case "@SOM", "@GOM"
+                    ' Window outputs as the unit numbers them, as @GOS.
                     For lLoop = 0 To lCount - 5 Step 5
-                        Output(bParam(lLoop) - 1).MaskLeft = bParam(lLoop + 1)
-                        Output(bParam(lLoop) - 1).MaskRight = bParam(lLoop + 2)
-                        Output(bParam(lLoop) - 1).MaskTop = bParam(lLoop + 3)
-                        Output(bParam(lLoop) - 1).MaskBottom = bParam(lLoop + 4)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MaskLeft = bParam(lLoop + 1)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MaskRight = bParam(lLoop + 2)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MaskTop = bParam(lLoop + 3)
+                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MaskBottom = bParam(lLoop + 4)
                     Next
 
                 Case "@SBC", "@GBC"
@@ -940,14 +941,23 @@ Partial Module Module1
                         BitmapRegistedStatus(bParam(lLoop) - 1) = bParam(lLoop + 1)
                     Next
 
-                ' Other per-channel values: groups "channel,value".
+                ' Other per-channel values: groups "channel,value"; @GMT's window comes as the unit numbers it.
                 Case "@SPI", "@GPI", "@SFA", "@GFA", "@SMT", "@GMT"
                     For lLoop = 0 To lCount - 2 Step 2
                         Select Case Mid(work_str, 3)
                             Case "PI" : PinPPattern(bParam(lLoop) - 1) = bParam(lLoop + 1)
                             Case "FA" : gFunctionAssign(bParam(lLoop) - 1) = bParam(lLoop + 1)
-                            Case "MT" : gAutoSwitchingTime(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                            Case "MT" : gAutoSwitchingTime(ConvertSwitchingParameter(bParam(lLoop)) - 1) = bParam(lLoop + 1)
                         End Select
+                    Next
+                Case "@SAU", "@GAU"
+                    ' Groups "output,priority of input 1..stInputMax" as GetSwitchingPriorityParameterInVersion140 sends
+                    ' them; the S-series echo of @SAU numbers the output as the unit does (@GAU comes mapped back).
+                    For lLoop = 0 To lCount - stInputMax - 1 Step stInputMax + 1
+                        i_work = If(work_str = "@SAU", CInt(ConvertSwitchingParameter(bParam(lLoop))), bParam(lLoop))
+                        For lScn = 1 To stInputMax
+                            gAutoSwitchingPriority(i_work - 1, lScn - 1) = bParam(lLoop + lScn)
+                        Next
                     Next
                 Case "@SFX", "@GFX"
                     ' input,setting mode,aspect,analog type,audio level.

@@ -26,6 +26,8 @@
 '    @RCM,n recalls it (-1 = leave as is). @SPM,n[,name] / @RPM,n save / recall all but the memories.
 '    @CPS,n / @PMS,n -> @CPS,n,<name> / @PMS,n,<name> as @SCM,n / @SPM,n named it (empty if none).
 '  @GPR -> the window stacking order of @SPR, else 1..windows.
+'  @GAU[,out] and @GMT are keyed by output (window on S-series): @GAU -> out,<priority of input 1..n>
+'    per output as @SAU,out,p1,...,pn set it (0 = off at first).
 '  @GMU -> @GMU,<startup memory set by @SMU, else 1>.
 '  @MRW,m1,m2 -> @MRW,m1,m2,L0..L3,<state bytes>[,0 on type 26 and S-series],crcL,crcH (mCrcCalc);
 '    the bytes are the table and the presets as UTF-8 lines "key=fields". @MRW,<dump> replaces
@@ -57,7 +59,7 @@ Module SwitcherStandIn
     ' Codes keyed by their first two fields.
     Const KEYS2 = " SMI SAV SES SBB SBT SZO SZT SBL "
     Const LISTS = " SIQ SID SAI SFD SSD "
-    Const INPUTS = " SBR SCO SHU SST SSU SDT SHE SIQ SAI SID SIB SIC SFX SFL SAU SMT SIN SED SVF SHF SHL SHZ SDI SAF SSP SSO SAS SSD SLY SHT SHS SHD SVS SVD SIS SSM STK SIO SLR SMR SCS SAQ SHW SAW SAP SAR SOV SNP SNS SNM SIA SIE "
+    Const INPUTS = " SBR SCO SHU SST SSU SDT SHE SIQ SAI SID SIB SIC SFX SFL SIN SED SVF SHF SHL SHZ SDI SAF SSP SSO SAS SSD SLY SHT SHS SHD SVS SVD SIS SSM STK SIO SLR SMR SCS SAQ SHW SAW SAP SAR SOV SNP SNS SNM SIA SIE "
     Const POSITIONS = " GFF GFT GMT GOB GGM GBM GBO GOP GOU GOS GUM GPB "
     Const ACTIONS = " RCM RPM ECM CPS PMS DEC EXC CAP ODC OAS IAS IDC HAU PDE TDE AIS AIT IOS RME OPT "
     Const MEMORIES = " ECM SCM SPM SEC SRC SCC "
@@ -200,7 +202,7 @@ Module SwitcherStandIn
         Dim v = If(p < 0, {"0"}, FACTORY.Substring(p + 4).Split(" "c)(0).Split("/"c))
         Do
             d.Add(v((d.Count - n) Mod v.Length))
-        Loop While d.Count < SizeOf(SIZES, code)
+        Loop While d.Count < If(code = "SAU", mIn + 1, SizeOf(SIZES, code))
         Return d.ToArray()
     End Function
 
