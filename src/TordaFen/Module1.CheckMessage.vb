@@ -561,9 +561,11 @@ Partial Module Module1
 
                 Case "@SOC", "@GOC"
                     For lLoop = 0 To lCount - 4 Step 4
-                        Output(bParam(lLoop) - 1).ContrastR = bParam(lLoop + 1)
-                        Output(bParam(lLoop) - 1).ContrastG = bParam(lLoop + 2)
-                        Output(bParam(lLoop) - 1).ContrastB = bParam(lLoop + 3)
+                        ' The S-series echo of @SOC numbers the window as the unit does (@GOC comes mapped back).
+                        i_work = If(work_str = "@SOC", CInt(ConvertSwitchingParameter(bParam(lLoop))), bParam(lLoop))
+                        Output(i_work - 1).ContrastR = bParam(lLoop + 1)
+                        Output(i_work - 1).ContrastG = bParam(lLoop + 2)
+                        Output(i_work - 1).ContrastB = bParam(lLoop + 3)
                     Next
 
                 Case "@SOB", "@GOB", "@SGM", "@GGM", "@SEQ", "@GEQ", "@SDM", "@GDM", "@SUY", "@GUY", "@SBO", "@GBO", "@SFF", "@GFF", "@SFT", "@GFT",

@@ -11,9 +11,10 @@
 '    records keyed by its first field (two for KEYS2), in groups of n fields for the codes in
 '    SIZES (e.g. @SSL,out,dB,out,dB); a code in GLOBALS (e.g. @SIP,a,b,c,d) is one record.
 '  @Gxx,k -> @Gxx,k,<fields of @Sxx,k> (all records whose key starts with k for KEYS2 codes);
-'    what nothing has set yet is k (k,1 for KEYS2) and zeros (FACTORY values) up to the size in
-'    SIZES. A channel,value code takes a key list (@GUP,1,2,3 -> 1,v,2,v,3,v); other queries of
-'    several fields are one key (@GMI,1,3 -> @GMI,1,3,...).
+'    what nothing has set yet is k (k,1 for KEYS2) and zeros (FACTORY values where 0 is out of
+'    range, e.g. @GOB 100, @GGM 10 = gamma 1.0) up to the size in SIZES. A channel,value code
+'    takes a key list (@GUP,1,2,3 -> 1,v,2,v,3,v); other queries of several fields are one key
+'    (@GMI,1,3 -> @GMI,1,3,...).
 '  @Gxx or @Gxx,0 -> [0,]the records of channels 1..N (N = outputs; inputs for the codes in
 '    INPUTS); the codes in LISTS (@GIQ @GID @GAI @GFD @GSD) give only the values, channel 1..N.
 '    @GLP lists LAN ports 1..8, @GDS displays 1..8 at most, @GTG @GUP @GTF the command keys
@@ -63,10 +64,10 @@ Module SwitcherStandIn
     Const POSITIONS = " GFF GFT GMT GOB GGM GBM GBO GOP GOU GOS GUM GPB "
     Const ACTIONS = " RCM RPM ECM CPS PMS DEC EXC CAP ODC OAS IAS IDC HAU PDE TDE AIS AIT IOS RME OPT "
     Const MEMORIES = " ECM SCM SPM SEC SRC SCC "
-    ' Factory values of the codes whose 0 is out of range (brightness, overscan, switching speed,
-    ' speakers, output and input size and mask = the 800x600 timing @GTD reports, video wall type and
-    ' position), in turn for the fields of a record.
-    Const FACTORY = " SBR100 SIB100 SOV100 SFT100 SSP2 SOS800/600 SNS800/600 SOM0/800/0/600 SNM0/800/0/600 SVT1 SVP1 "
+    ' Factory values of the codes whose 0 is out of range (brightness, output brightness and gamma
+    ' 1.0, overscan, switching speed, speakers, output and input size and mask = the 800x600 timing
+    ' @GTD reports, video wall type and position), in turn for the fields of a record.
+    Const FACTORY = " SBR100 SIB100 SOB100 SGM10 SOV100 SFT100 SSP2 SOS800/600 SNS800/600 SOM0/800/0/600 SNM0/800/0/600 SVT1 SVP1 "
 
     Private mType, mOut, mIn, mWin As Integer
     Private mName As String
