@@ -509,8 +509,10 @@ Partial Module Module1
                 Case "@GTD"
                     ' Window outputs as the unit numbers them (S-series main n / PinP 200+n).
                     For lLoop = 0 To lCount - 2 Step 2
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).ResolutionStatus = bParam(lLoop + 1)
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).Calculation()
+                        With Output(ConvertSwitchingParameter(bParam(lLoop)) - 1)
+                            .ResolutionStatus = bParam(lLoop + 1)
+                            .Calculation()
+                        End With
                     Next
 
                 Case "@SUM", "@GUM"
@@ -520,23 +522,29 @@ Partial Module Module1
 
                 Case "@SOP", "@GOP"
                     For lLoop = 0 To lCount - 3 Step 3
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).PosH = bParam(lLoop + 1)
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).PosV = bParam(lLoop + 2)
+                        With Output(ConvertSwitchingParameter(bParam(lLoop)) - 1)
+                            .PosH = bParam(lLoop + 1)
+                            .PosV = bParam(lLoop + 2)
+                        End With
                     Next
 
                 Case "@SOS", "@GOS"
                     For lLoop = 0 To lCount - 3 Step 3
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).SizeH = bParam(lLoop + 1)
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).SizeV = bParam(lLoop + 2)
+                        With Output(ConvertSwitchingParameter(bParam(lLoop)) - 1)
+                            .SizeH = bParam(lLoop + 1)
+                            .SizeV = bParam(lLoop + 2)
+                        End With
                     Next
 
                 Case "@SOM", "@GOM"
                     ' Window outputs as the unit numbers them, as @GOS.
                     For lLoop = 0 To lCount - 5 Step 5
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MaskLeft = bParam(lLoop + 1)
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MaskRight = bParam(lLoop + 2)
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MaskTop = bParam(lLoop + 3)
-                        Output(ConvertSwitchingParameter(bParam(lLoop)) - 1).MaskBottom = bParam(lLoop + 4)
+                        With Output(ConvertSwitchingParameter(bParam(lLoop)) - 1)
+                            .MaskLeft = bParam(lLoop + 1)
+                            .MaskRight = bParam(lLoop + 2)
+                            .MaskTop = bParam(lLoop + 3)
+                            .MaskBottom = bParam(lLoop + 4)
+                        End With
                     Next
 
                 Case "@SBC", "@GBC"
