@@ -316,6 +316,18 @@ Module SwitcherStandIn
         Next
     End Sub
 
+    ' The records an "all" query lists: LAN ports 1..8, displays 1..8 at most, the command keys as the
+    ' program sends them, else one per input (INPUTS), window (POSITIONS on 26-30) or output.
+    Private Function KeyCount(sc As String, code As String) As Integer
+        Select Case sc
+            Case "SLP" : Return 8
+            Case "SDS" : Return Math.Min(mOut, 8)
+            Case "STG", "SUP", "STF" : Return If(mType = 16, 10, If(IsS(), 8 + mOut, If(mType >= 17, 9, 8)))
+        End Select
+        If INPUTS.Contains(" " & sc & " ") Then Return mIn
+        Return If(POSITIONS.Contains(" " & code & " ") AndAlso mType >= 26, 2 * mOut, mOut)
+    End Function
+
     Private Function Query(code As String, f() As String) As String
         Dim sc = If(code = "GCM", "ECM", "S" & code.Substring(1))
         Dim r As New List(Of String)
@@ -329,8 +341,7 @@ Module SwitcherStandIn
         Else
             r.AddRange(f)
             Dim pos = IsS() AndAlso POSITIONS.Contains(" " & code & " ")
-            Dim count = If(sc = "SLP", 8, If(sc = "SDS", Math.Min(mOut, 8), If(" STG SUP STF ".Contains(" " & sc & " "), If(mType = 16, 10, If(IsS(), 8 + mOut, If(mType >= 17, 9, 8))), 0)))
-            Dim keys = Enumerable.Range(1, If(count > 0, count, If(INPUTS.Contains(" " & sc & " "), mIn, If(POSITIONS.Contains(" " & code & " ") AndAlso mType >= 26, 2 * mOut, mOut)))).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
+            Dim keys = Enumerable.Range(1, KeyCount(sc, code)).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
             keys.AddRange(mTable.Keys.Where(Function(k) k.StartsWith(sc & "|")).Select(Function(k) k.Substring(4).Split(","c)(0)).Distinct().Except(keys).OrderBy(Function(k) Val(k)).ToList())
             If sc = "SAI" AndAlso mType <= 15 Then keys = keys.Where(Function(k) Val(k) > If(mType >= 14, 3, If(mType >= 12, 4, 5))).ToList()
             Dim body As New List(Of String)
