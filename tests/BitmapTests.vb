@@ -164,4 +164,29 @@ Public Class BitmapTests
                                             p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionH.Value, p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionV.Value})
         End Using
     End Sub
+
+    ' Type 16 (EX32) has no bitmap functions (its options dialog disables their boxes): once
+    ' connected, the main window hides the Bitmap menu and the bitmap tool buttons.
+    <Fact>
+    Public Sub Ex32MainWindowHidesTheBitmapMenus()
+        Using dev As New StandInDevice(16)
+            My.Settings.Reset()
+            My.Settings.ConnectFlag = False
+            My.Settings.IP1 = 127 : My.Settings.IP2 = 0 : My.Settings.IP3 = 0 : My.Settings.IP4 = 1
+            My.Settings.PortNo = dev.Port
+            gReadFlag = False
+            Dim f = My.MyProject.Forms.frmMainPanel
+            Try
+                f.Show()
+                Dim till = Now.AddSeconds(20)
+                Do Until gReadFlag OrElse Now > till
+                    Application.DoEvents()
+                Loop
+                Assert.Equal(16, stMachineType)
+                Assert.False(f.ToolStripMenuBmp.Visible Or f.ToolStripTBmpDisp2.Visible Or f.ToolStripTBmpEdit.Visible Or f.ToolStripTBmpCap.Visible)
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
 End Class

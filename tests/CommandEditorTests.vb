@@ -4,21 +4,26 @@ Imports TordaFen
 ' turn, saving takes the bytes into gCmdTBL, and Apply sends them to the device as @SEC.
 Public Class CommandEditorTests
 
-    <Fact>
-    Public Sub AsciiKeysFillTheBytesAndApplySendsThem()
-        stMachineType = 9
-        gCmdEditNo = 1
-        ReDim gTaskFlag(49), gCmdTBL(31), gRecvCmdTBL(31), gPJCmdTBL(62), gMakerTBL(10), gMKCmdTBL(69), gPortConfigTBL(28), stAsciiCode(128, 2)
-        For i = 0 To 31 : gCmdTBL(i).Initialize() : gCmdTBL(i).Clear() : gRecvCmdTBL(i).Initialize() : Next
-        For i = 0 To 62 : gPJCmdTBL(i).Initialize() : Next
-        For i = 0 To 28 : gPortConfigTBL(i).Initialize() : Next
+    ' The code table, as frmMainPanel takes it from the editor's keys.
+    Private Shared Sub AsciiTable()
+        ReDim stAsciiCode(128, 2)
         Using keys As New frmCmd元
-            ' the code table, as frmMainPanel takes it from the editor's keys
             For i = 0 To 127
                 stAsciiCode(i, 0) = CStr(keys.pnlAscii.Controls("btnAscii" & (i + 1)).Tag)
                 stAsciiCode(i, 1) = keys.pnlAscii.Controls("btnAscii" & (i + 1)).Text.Replace("&&", "&")
             Next
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub AsciiKeysFillTheBytesAndApplySendsThem()
+        stMachineType = 9
+        gCmdEditNo = 1
+        ReDim gTaskFlag(49), gCmdTBL(31), gRecvCmdTBL(31), gPJCmdTBL(62), gMakerTBL(10), gMKCmdTBL(69), gPortConfigTBL(28)
+        For i = 0 To 31 : gCmdTBL(i).Initialize() : gCmdTBL(i).Clear() : gRecvCmdTBL(i).Initialize() : Next
+        For i = 0 To 62 : gPJCmdTBL(i).Initialize() : Next
+        For i = 0 To 28 : gPortConfigTBL(i).Initialize() : Next
+        AsciiTable()
 
         Using f As New frmCmd元
             f.Show()
@@ -40,6 +45,31 @@ Public Class CommandEditorTests
                 Assert.StartsWith("@GEC,1,0,1,KEYS,2,4142,", mSendMessage("@GEC,1", True, 3, True, True))
                 mClose()
             End Using
+        End Using
+    End Sub
+
+    ' On the S-series (types 27-30) the editor hides RS2 and sends the output board's RS port (RS3)
+    ' as bit 2 of the port field, LAN1 as bit 8.
+    <Fact>
+    Public Sub SSeriesEditorSendsTheOutputBoardPortAsItsOwnBit()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(27)
+            gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
+            Assert.True(mOpen() AndAlso mSendMessage("@GIV", True, 10, True, False) <> "" AndAlso stMachineType = 27)
+            gCmdEditNo = 1
+            AsciiTable()
+            Using f As New frmCmd元
+                f.Show()
+                Assert.False(f.chkPort2.Visible)
+                f.txMemo.Text = "S72"
+                f.chkPort3.Checked = True
+                f.chkPort7.Checked = True
+                f.btnAscii74.PerformClick()
+                f.btnApply.PerformClick()
+            End Using
+            Assert.StartsWith("@GEC,1,0,10,S72,1,49,", mSendMessage("@GEC,1", True, 3, True, True))
+            mClose()
         End Using
     End Sub
 

@@ -71,10 +71,12 @@ Public Class CommandTests
                     f.Show()
                     f.txMemo.Text = "RPLY"
                     f.btnAscii66.PerformClick()
-                    Assert.Equal(1D, f.cmbSize.Value)
+                    f.btnAscii67.PerformClick()
+                    Assert.Equal(2D, f.cmbSize.Value)
+                    f.txMask1.Select()
                     f.txMask1.Text = "0F"
                     f.btnApply.PerformClick()
-                    Assert.Equal("@GRC,1," & f.cmbJudeg.SelectedIndex & ",1,41,0F,RPLY", Ask("@GRC,1"))
+                    Assert.Equal("@GRC,1," & f.cmbJudeg.SelectedIndex & ",2,4142,0FFF,RPLY", Ask("@GRC,1"))
                 End Using
                 lst.btnCmdDelete.PerformClick()
             End Using

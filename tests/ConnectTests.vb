@@ -196,7 +196,8 @@ Public Class ConnectTests
         End Using
     End Sub
 
-    ' A model with 8 outputs shows outputs 5-8 in the four rows after the page button.
+    ' A model with 8 outputs shows outputs 5-8 in the four rows after the page button; the display
+    ' page button names its page from the start. Function Assign (S-series only) is not offered.
     <Fact>
     Public Sub PageButtonShowsOutputsFiveToEight()
         Using dev As New StandInDevice(24)
@@ -204,6 +205,8 @@ Public Class ConnectTests
             Dim f = Start(dev)
             Try
                 Assert.True(f.btnOutputChannelSwitching.Visible)
+                Assert.Equal(My.Resources.STR_OUT & " 1 - 4", f.btnDisplayPowerSwitching.Text)
+                Assert.False(f.ToolStripTFunctionAssignCommand.Visible)
                 Assert.Equal(Color.Gray, f.picVCh15Out2.BackColor)
                 f.btnOutputChannelSwitching.PerformClick()
                 Assert.Equal(f.picDefV.BackColor, f.picVCh15Out2.BackColor)

@@ -124,6 +124,23 @@ Public Class FormsTests
         End Using
     End Sub
 
+    ' The type 12 EDID dialog offers the unit's 7 inputs and 2 outputs; copying the monitor EDID of
+    ' output 2 to memory 1 is echoed by the unit and reported.
+    <Fact>
+    Public Sub Edid700CopiesTheMonitorEdidOfAnOutput()
+        Using dev As New StandInDevice(12)
+            Connect(12)
+            Using f As New frmVideoEdid700
+                f.Show()
+                Assert.Equal({7, 2}, {f.tabEDID.TabCount, f.numOutputNo.Items.Count})
+                f.numOutputNo.SelectedIndex = 1
+                Dim texts = AnswerMessageBoxes(Sub() f.btnCopy.PerformClick())
+                mClose()
+                Assert.Equal({My.Resources.STR115, My.Resources.STR116}, texts)
+            End Using
+        End Using
+    End Sub
+
     ' Pasting one output's image effect onto another sends it and tells the form to reload.
     <Fact>
     Public Sub OutputGridPasteIsSentToTheUnit()

@@ -61,6 +61,43 @@ Public Class UnitSettingsTests
     End Sub
 
     <Fact>
+    Public Sub SSeriesCommunicationSettingsReadAndSendTheirPortFormat()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(27)
+            Assert.True(Connect(27, 2, 7))
+            Ask("@SSB,255,255,0,0", "@SCT,1,6,0,0,0", "@GSB", "@GGW", "@GLP", "@GCF", "@GCT,1", "@GCT,2", "@GCT,3")
+            For i = 1 To 8 : Ask("@GLF," & i) : Next
+            Using f As New frmIP
+                f.Show()
+                Assert.Equal("115200", f.cmbBps1.Text)
+                f.cmbBps1.SelectedIndex = 3
+                Assert.True(f.btnSet_Click())
+            End Using
+            Assert.Equal("@GCT,1,3,0,0,0", Ask("@GCT,1"))
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SSeriesKeyLockReadsBackTheFieldsItSends()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(27)
+            Assert.True(Connect(27, 2, 7))
+            Ask("@SLM,0,0,0,1,0")
+            Using f As New frmKeyLock
+                f.Show()
+                Assert.True(f.chkPresetLoad.Checked)
+                Assert.False(f.chkCommand.Checked)
+                f.chkCommand.Checked = True
+                f.btnApply.PerformClick()
+            End Using
+            Assert.Equal("@GLM,0,0,0,1,1", Ask("@GLM"))
+            mClose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KeyLockReadsAndSendsLockKeysAndBuzzer()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
         Using dev As New StandInDevice(21)

@@ -32,7 +32,7 @@ Class MSDSKeyLockFormLoader
 
             form.chkPresetLoad.Enabled = True
             form.chkPresetLoad.Text = "FN"
-            If gEtc.KeyLock(4) = 1 Then
+            If gEtc.KeyLock(3) = 1 Then
                 form.chkPresetLoad.Checked = True
             Else
                 form.chkPresetLoad.Checked = False
@@ -40,7 +40,7 @@ Class MSDSKeyLockFormLoader
 
             form.chkCommand.Enabled = True
             form.chkCommand.Text = My.Resources.STR_STANDBY
-            If gEtc.KeyLock(3) = 1 Then
+            If gEtc.KeyLock(4) = 1 Then
                 form.chkCommand.Checked = True
             Else
                 form.chkCommand.Checked = False

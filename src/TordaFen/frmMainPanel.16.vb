@@ -331,13 +331,18 @@ Partial Public Class frmMainPanel
             ToolStripMenuFunctionInitalize.Visible = stCheck(74)
             ToolStripMenuParallelSettings.Visible = stCheck(73)
 
-            ' Runs last so that machine type 10 hides these items whatever the options say.
+            ' Runs last so that machine types 10 and 16 hide these items whatever the options say.
             Select Case stMachineType
                 Case 10 'IXMETOR-0004-V2
                     ToolStripManuTally2.Visible = False
                     ToolStripTFunctionAssign.Visible = False
                     ToolStripTFunctionAssignInit.Visible = False
                     ToolStripTParallelInput.Visible = False
+                Case 16 'IXMETOR-EX32: no bitmap functions (frmOptions disables their boxes)
+                    ToolStripMenuBmp.Visible = False
+                    ToolStripTBmpDisp2.Visible = False
+                    ToolStripTBmpEdit.Visible = False
+                    ToolStripTBmpCap.Visible = False
             End Select
         Catch ex As Exception
             Console.WriteLine("DisplayMenuBar Error = " & ex.Message)

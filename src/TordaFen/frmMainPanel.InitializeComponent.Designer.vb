@@ -39,6 +39,7 @@ Partial Class frmMainPanel
         ToolStripMenuCmdLink = Ti(Of ToolStripMenuItem)("ToolStripMenuCmdLink", "Link")
         ToolStripMenuCmdButton = Ti(Of ToolStripMenuItem)("ToolStripMenuCmdButton", "Flash Time/Invalid Time/Startup")
         FunctionAssignToolStripMenuItem = Ti(Of ToolStripMenuItem)("FunctionAssignToolStripMenuItem", "Function Assign")
+        FunctionAssignToolStripMenuItem.Visible = False   ' S-series only: its loader shows it (stCheck(231))
         ToolStripMenuCmd.DropDownItems.AddRange(New ToolStripItem() {ToolStripMenuCmdEdit, ToolStripMenuCmdRecv2, ToolStripMenuCmdLink, ToolStripMenuCmdButton, FunctionAssignToolStripMenuItem})
         ToolStripMenuBmp = Ti(Of ToolStripMenuItem)("ToolStripMenuBmp", "Bitmap")
         ToolStripMenuBmpDisp2 = Ti(Of ToolStripMenuItem)("ToolStripMenuBmpDisp2", "Output")
@@ -103,6 +104,7 @@ Partial Class frmMainPanel
         ToolStripTCmdLink = Ti(Of ToolStripButton)("ToolStripTCmdLink", "Command Link")
         ToolStripTCmdButton = Ti(Of ToolStripButton)("ToolStripTCmdButton", "Flash Time/Invalid Time/Toggle Startup Status")
         ToolStripTFunctionAssignCommand = Ti(Of ToolStripButton)("ToolStripTFunctionAssignCommand", "Function Assign")
+        ToolStripTFunctionAssignCommand.Visible = False
         ToolStripTFunctionAssign = Ti(Of ToolStripButton)("ToolStripTFunctionAssign", "Parallel/Tally Function Assign")
         ToolStripTFunctionAssignInit = Ti(Of ToolStripButton)("ToolStripTFunctionAssignInit", "Parallel/Tally Function Assign Initialize")
         ToolStripTParallelInput = Ti(Of ToolStripButton)("ToolStripTParallelInput", "Parallel Settings")
@@ -185,7 +187,7 @@ Partial Class frmMainPanel
         ' Display power, beside the output rows
         pnlDisplay = Ct(Of Panel)("pnlDisplay", Nothing, 778, 56, 130, 336)
         lblDisplay = Ct(Of Label)("lblDisplay", pnlDisplay, 2, 6, 60, 18, "Display")
-        btnDisplayPowerSwitching = Ct(Of Button)("btnDisplayPowerSwitching", pnlDisplay, 64, 2, 64, 26)
+        btnDisplayPowerSwitching = Ct(Of Button)("btnDisplayPowerSwitching", pnlDisplay, 64, 2, 64, 26, My.Resources.STR_OUT & " 1 - 4")
         pnlDisplay1 = Ct(Of Panel)("pnlDisplay1", pnlDisplay, 0, 32, 128, 72)
         pnlDisplay1.BorderStyle = BorderStyle.FixedSingle
         lblDisplay1 = Ct(Of Label)("lblDisplay1", pnlDisplay1, 28, 4, 96, 28)
@@ -222,7 +224,7 @@ Partial Class frmMainPanel
         pnlAudio.AutoSize = True
         pnlAudio.AutoSizeMode = AutoSizeMode.GrowAndShrink
         Label2 = Ct(Of Label)("Label2", pnlAudio, 2, 6, 120, 18, "Audio")
-        btnAudioOutputSwitching = Ct(Of Button)("btnAudioOutputSwitching", pnlAudio, 200, 2, 120, 26)
+        btnAudioOutputSwitching = Ct(Of Button)("btnAudioOutputSwitching", pnlAudio, 200, 2, 120, 26, My.Resources.STR_OUT & " 1 - 4")
         PnlAudio1 = Ct(Of Panel)("PnlAudio1", pnlAudio, 0, 32, 325, 72)
         PnlAudio1.BorderStyle = BorderStyle.FixedSingle
         lblNameOut1 = Ct(Of Label)("lblNameOut1", PnlAudio1, 5, 12, 82, 33, "Audio 1")

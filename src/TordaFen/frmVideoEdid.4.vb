@@ -433,6 +433,10 @@ Partial Public Class frmVideoEdid
             tabEDID.TabPages.RemoveAt(11)
             tabEDID.TabPages.RemoveAt(10)
             tabEDID.TabPages.RemoveAt(9)
+            ' Units with fewer inputs (types 11-15) keep one page per input.
+            Do While tabEDID.TabPages.Count > stInputMax
+                tabEDID.TabPages.RemoveAt(tabEDID.TabPages.Count - 1)
+            Loop
             TabOutput.TabPages.RemoveAt(7)
             TabOutput.TabPages.RemoveAt(6)
             TabOutput.TabPages.RemoveAt(5)
@@ -649,7 +653,7 @@ Partial Public Class frmVideoEdid
 
         If (gGIVFlag = True) Then
             ' Model 10 lists outputs 1A-4A, plus 1B-2B for option 2 or 1B-4B for option 4. Other
-            ' models always list 1-4, whatever stOutputMax is.
+            ' models list outputs 1 to stOutputMax.
             numOutputNo.Items.Clear()
 
             If (stMachineType = 10) Then
@@ -670,13 +674,12 @@ Partial Public Class frmVideoEdid
 
                 End Select
             Else
-                numOutputNo.Items.Add("1")
-                numOutputNo.Items.Add("2")
-                numOutputNo.Items.Add("3")
-                numOutputNo.Items.Add("4")
+                For o As Integer = 1 To stOutputMax
+                    numOutputNo.Items.Add(CStr(o))
+                Next
             End If
 
-            ' There are always at least four items, so index 0 exists.
+            ' A unit has at least one output, so index 0 exists.
             numOutputNo.SelectedIndex = 0
 
             Select Case stOutputMax - 1
