@@ -42,6 +42,20 @@ Public Class CheckMessageTests
         Assert.Equal(5, stAudioCh(1))
     End Sub
 
+    ' Types 26-30 store a memory as their edit form sends it: main windows, PinP windows, PinP patterns.
+    <Fact>
+    Public Sub MemoryOfTheWindowedModelsFillsMainAndPinPSlots()
+        gCrossPoint(0) = New tagCrossPoint
+        mCheckMessage("@GCM,1,1,1,2,2,3,3,0,0", False)
+        Assert.Equal({1, 2, 3, 0}, gCrossPoint(0).Video.Take(4))
+
+        stMachineType = 27 : stOutputMax = 2
+        mCheckMessage("@GCM,1,1,1,2,2,3,3,4,5,1,2", False)
+        Assert.Equal({1, 3, 2, 4}, gCrossPoint(0).Video.Take(4))
+        Assert.Equal({1, 3, 2, 5}, gCrossPoint(0).Audio.Take(4))
+        Assert.Equal({1, 2}, gCrossPoint(0).PinPPattern.Take(2))
+    End Sub
+
     <Fact>
     Public Sub VideoSettingRepliesFillInputsAndOutputs()
         mCheckMessage("@GBR,1,70,2,90", False)

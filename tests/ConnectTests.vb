@@ -132,6 +132,27 @@ Public Class ConnectTests
         End Using
     End Sub
 
+    ' S series: the Main2 row's button goes out as @SPW,5,2 (main window of unit output 2) and lights
+    ' row 3; a PinP route taken from elsewhere (@SPW,3,202) reaches row 4 through the @GPW poll.
+    <Fact>
+    Public Sub SSeriesCrossPointButtonAndPollShowEveryWindowRow()
+        Using dev As New StandInDevice(27)
+            Dim f = Start(dev)
+            Try
+                stSwitchingMode = 1
+                f.btnOut3Ch5.PerformClick()
+                Assert.Equal("@GPW,0,0,5,0,0,0,5,0", Ask(dev, "@GPW"))
+                Assert.Equal(f.picDefV.BackColor, f.picVCh15Out3.BackColor)
+
+                Ask(dev, "@SPW,3,202")
+                Assert.True(Pump(Function() f.picVCh13Out4.BackColor = f.picDefV.BackColor))
+                Assert.Equal(3, stAudioCh(3))
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
     ' btnSwitchingMode turns V+A into video only: the button then sends @SSV (the audio stays) and
     ' the mode is kept in My.Settings when the window closes.
     <Fact>

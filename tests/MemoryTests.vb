@@ -128,6 +128,18 @@ Public Class MemoryTests
         Assert.Equal({cam, "DOC", "AB"}, {stName(1), stName(3), stName(39)})
     End Sub
 
+    ' Models 21-24 name their presets in their own panel, which saves after the memory boxes they hide.
+    <Fact>
+    Public Sub PresetNamesOfTheMultiScreenModelsAreKept()
+        stMachineType = 24 : stPresetMax = 8
+        Using f As New frmName
+            f.Show()
+            f.PanelNamePresetMemory1.GetInnerControllAll().OfType(Of PanelNameUpDown)().First().txChUp.Text = "PRE1"
+            f.OK_Button.PerformClick()
+        End Using
+        Assert.Equal("PRE1", stName(253))
+    End Sub
+
     ' A wrong password is refused and the right one passes; what the options dialog unticks is kept.
     <Fact>
     Public Sub WrongPasswordIsRefusedAndOptionsAreKept()

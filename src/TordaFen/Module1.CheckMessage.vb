@@ -67,25 +67,28 @@ Partial Module Module1
                     mCheckSDSMessage(Replace(pMsg, "@GDS", "@SDS"))
 
                 Case "@GSW", "@GPW"
-                    ' @GSW (@GPW on the S series),<video input of output 1..n>,<audio input of output 1..n>; 0 = off.
-                    For lLoop = 0 To stOutputMax - 1
+                    ' @GSW,<video input of output 1..n>,<audio input of output 1..n>; 0 = off. @GPW (S series)
+                    ' the same for program outputs 1..2n (main 1, PinP 1, main 2, PinP 2, ...).
+                    i_work = If(work_str = "@GPW", 2 * stOutputMax, stOutputMax)
+                    For lLoop = 0 To i_work - 1
                         work_ch1(lLoop) = stVideoCh(lLoop)
                         work_ch2(lLoop) = stAudioCh(lLoop)
                         stVideoCh(lLoop) = bParam(lLoop)
-                        stAudioCh(lLoop) = bParam(lLoop + stOutputMax)
+                        stAudioCh(lLoop) = bParam(lLoop + i_work)
                     Next
-                    For lLoop = 0 To stOutputMax - 1
+                    For lLoop = 0 To i_work - 1
                         If work_ch1(lLoop) <> stVideoCh(lLoop) Then frmMainPanel.DisplayVideo(lLoop + 1, work_ch1(lLoop), stVideoCh(lLoop))
                         If work_ch2(lLoop) <> stAudioCh(lLoop) Then frmMainPanel.DisplayAudio(lLoop + 1, work_ch2(lLoop), stAudioCh(lLoop))
                     Next
 
-                Case "@SSW"
+                Case "@SSW", "@SPW"
+                    ' @SPW (S series) numbers the outputs as ConvertSendCommand sent them.
                     lCount_ch = 0
                     For lLoop = 0 To lCount - 1
                         If lLoop Mod 2 = 0 Then
                             work_ch1(lCount_ch) = bParam(lLoop)
                         Else
-                            work_ch2(lCount_ch) = bParam(lLoop)
+                            work_ch2(lCount_ch) = If(work_str = "@SPW", CInt(ConvertSwitchingParameter(bParam(lLoop))), bParam(lLoop))
                             lCount_ch = lCount_ch + 1
                         End If
                     Next
@@ -815,10 +818,20 @@ Partial Module Module1
                     gEtc.Buzzer = bParam(0)
 
                 Case "@ECM", "@GCM"
-                    ' @GCM,n,video1,audio1,video2,audio2,...; -1 = unassigned.
+                    ' @GCM,n,video1,audio1,video2,audio2,...; -1 = unassigned. Types 26-30 hold, as their
+                    ' edit form's SaveMe sends them, the main windows (slots 0, 2, ..), then the PinP
+                    ' windows (slots 1, 3, ..), then a PinP pattern per output.
                     For lLoop = 1 To lCount - 2 Step 2
-                        gCrossPoint(bParam(0) - 1).Video(lLoop \ 2) = bParam(lLoop)
-                        gCrossPoint(bParam(0) - 1).Audio(lLoop \ 2) = bParam(lLoop + 1)
+                        i_work = lLoop \ 2
+                        If stMachineType >= 26 Then
+                            If i_work >= 2 * stOutputMax Then Exit For
+                            i_work = If(i_work < stOutputMax, 2 * i_work, 2 * (i_work - stOutputMax) + 1)
+                        End If
+                        gCrossPoint(bParam(0) - 1).Video(i_work) = bParam(lLoop)
+                        gCrossPoint(bParam(0) - 1).Audio(i_work) = bParam(lLoop + 1)
+                    Next
+                    For lLoop = 0 To If(stMachineType >= 26 AndAlso lCount >= 1 + 5 * stOutputMax, stOutputMax - 1, -1)
+                        gCrossPoint(bParam(0) - 1).PinPPattern(lLoop) = bParam(1 + 4 * stOutputMax + lLoop)
                     Next
                 ' Parallel / tally settings: one value each; @GFP holds both filters.
                 Case "@SPV", "@GPV"
@@ -882,6 +895,16 @@ Partial Module Module1
                     ' output,bitmap,aspect.
                     For lLoop = 0 To lCount - 3 Step 3
                         gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Aspect = bParam(lLoop + 2)
+                    Next
+                Case "@SPB", "@GPB"
+                    ' output,power-on bitmap; S-series outputs come as the unit numbers them, as @GBM.
+                    For lLoop = 0 To lCount - 2 Step 2
+                        gBitmapConfig(ConvertSwitchingParameter(bParam(lLoop)) - 1, 0).PowerOnBitmap = bParam(lLoop + 1)
+                    Next
+                Case "@SBA", "@GBA"
+                    ' output,input,bitmap.
+                    For lLoop = 0 To lCount - 3 Step 3
+                        gBitmapInputNo5403(bParam(lLoop) - 1, bParam(lLoop + 1) - 1) = bParam(lLoop + 2)
                     Next
                 ' Audio output (types 12-20, 26): groups "output,value(s)".
                 Case "@SAO", "@GAO", "@SCH", "@GCH"

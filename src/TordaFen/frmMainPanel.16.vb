@@ -105,7 +105,7 @@ Partial Public Class frmMainPanel
                 If InStr(ct, "@ERR,6") Then 'エラーなら以後更新なし
                     Exit Sub
                 End If
-                If InStr(ct, "@GSW") Then
+                If InStr(ct, "@GSW") > 0 OrElse InStr(ct, "@GPW") > 0 Then ' @GPW: the S-series reply
                     ToolStripStatusMsg(Color.Blue, My.Resources.STR000, 0)
                     gTimeOutFlag = False
                 End If

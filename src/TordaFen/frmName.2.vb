@@ -97,7 +97,6 @@ Partial Public Class frmName
             ' to 252 and 269 to 277 keep whatever they held before this save.
             Case 21 To 24
 
-                PanelNamePresetMemory1.DataSave()
                 PanelDisplayPowerName1.DataSave()
                 PanelAudioOutputNameIXMETOR6208.DataSave()
                 PanelVideoOutputName1.DataSave()
@@ -550,6 +549,11 @@ Partial Public Class frmName
         Else
             stName(83) = ""
             stName(84) = ""
+        End If
+
+        ' The preset panel saves after the memory boxes above, which models 21 to 24 hide.
+        If stMachineType >= 21 AndAlso stMachineType <= 24 Then
+            PanelNamePresetMemory1.DataSave()
         End If
 
         ' Runs last, after every stName and stCheck write above, and only for the S series.

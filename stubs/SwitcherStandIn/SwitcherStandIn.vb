@@ -22,8 +22,10 @@
 '    (type 16 also @SCT,format) for port 1 alone: one record, answered without a port number.
 '    @GAI lists the analog inputs only: from input 6 (types 4-9), 5 (12, 13), 4 (14, 15).
 '  @GTD -> @GTD,<output>,<timing>,... (@SOT's timing; 2 while that is 0 = Auto, as no monitor is here).
-'  @GSW (@GPW on S-series) -> @GSW,<video input of output 1..n>,<audio input of output 1..n>, 0 = off.
-'  @GCM,n -> @GCM,n,v1,a1,v2,a2,... as @ECM wrote it; @SCM,n[,name] stores the routing there and
+'  @GSW -> @GSW,<video input of output 1..n>,<audio input of output 1..n>, 0 = off; @GPW (S-series)
+'    the same for program outputs 1..2n (main 1, PinP 1, main 2, PinP 2, ...).
+'  @GCM,n -> @GCM,n,v1,a1,v2,a2,... as @ECM wrote it (26-30: main windows, PinP windows, then a
+'    PinP pattern per output, as their edit form sends it); @SCM,n[,name] stores the routing there and
 '    @RCM,n recalls it (-1 = leave as is). @SPM,n[,name] / @RPM,n save / recall all but the memories.
 '    @CPS,n / @PMS,n -> @CPS,n,<name> / @PMS,n,<name> as @SCM,n / @SPM,n named it (empty if none).
 '  @GPR -> the window stacking order of @SPR, else 1..windows.
@@ -58,7 +60,7 @@ Module SwitcherStandIn
     ' Codes without channel key, with their field counts.
     Private GLOBALS As String = " SIT1 SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 SCI1 SCR1 SCQ1 SBD1 "
     ' Codes keyed by their first two fields.
-    Const KEYS2 = " SMI SAV SES SBB SBT SZO SZT SBL "
+    Const KEYS2 = " SMI SAV SES SBB SBT SBA SZO SZT SBL "
     Const LISTS = " SIQ SID SAI SFD SSD "
     Const INPUTS = " SBR SCO SHU SST SSU SDT SHE SIQ SAI SID SIB SIC SFX SFL SIN SED SVF SHF SHL SHZ SDI SAF SSP SSO SAS SSD SLY SHT SHS SHD SVS SVD SIS SSM STK SIO SLR SMR SCS SAQ SHW SAW SAP SAR SOV SNP SNS SNM SIA SIE "
     Const POSITIONS = " GFF GFT GMT GOB GGM GBM GBO GOP GOU GOS GUM GPB "
@@ -88,6 +90,13 @@ Module SwitcherStandIn
         Dim c = f(2).Split(","c)
         mOut = c(0) : mIn = c(1) : mWin = c(2)
         If mType >= 12 AndAlso mType <= 16 Then GLOBALS &= If(mType = 16, "SCF1 SCT1 ", "SCF1 ")
+        ' @GLM answers as many keys as frmKeyLock sends for the model (6 on types 21-24).
+        Select Case mType
+            Case 12 To 15 : GLOBALS = GLOBALS.Replace(" SLM6 ", " SLM4 ")
+            Case 16 To 20, 27 To 30 : GLOBALS = GLOBALS.Replace(" SLM6 ", " SLM5 ")
+            Case 26 : GLOBALS = GLOBALS.Replace(" SLM6 ", " SLM8 ")
+            Case 4 To 11, 25 : GLOBALS = GLOBALS.Replace(" SLM6 ", " SLM7 ")
+        End Select
         ' The unit's own address (@GIP) is the one it listens on until @SIP sets another.
         mTable("SIP|") = {"127", "0", "0", "1"}
         ' The rotary encoder step (@GPP) runs 1..50; it starts at 1.
@@ -208,6 +217,16 @@ Module SwitcherStandIn
     End Function
 
     ' The input routed to output o (0 = off until something routes it).
+    ' A memory holds one video,audio pair per output; on types 26-30 the main windows, then the PinP
+    ' windows (program outputs 1, 3, .. then 2, 4, ..), then a PinP pattern per output.
+    Private Function MemoryWindows() As Integer
+        Return If(mType >= 26, 2 * mOut, mOut)
+    End Function
+
+    Private Function MemoryOutput(j As Integer) As Integer
+        Return If(mType < 26, j, If(j <= mOut, 2 * j - 1, 2 * (j - mOut)))
+    End Function
+
     Private Function Routed(kind As String, o As Integer) As String
         Dim r As String() = Nothing
         Return If(mTable.TryGetValue(kind & Dev(o), r), r(0), "0")
@@ -225,7 +244,7 @@ Module SwitcherStandIn
                     Return "@GTD," & String.Join(",", Enumerable.Range(1, If(mType >= 26, 2 * mOut, mOut)).Select(Function(o) Dev(o) & "," & Math.Max(2, Val(Rec("SOT", CStr(Dev(o)))(1)))))
                 Case "GSW", "GPW"
                     Dim v As New List(Of String), a As New List(Of String)
-                    For o = 1 To mOut
+                    For o = 1 To If(code = "GPW", 2 * mOut, mOut)
                         v.Add(Routed("RV|", o))
                         a.Add(Routed("RA|", o))
                     Next
@@ -249,16 +268,17 @@ Module SwitcherStandIn
                 Case "SCM"
                     Store(code, f)
                     Dim m As New List(Of String) From {f(0)}
-                    For o = 1 To mOut
-                        m.Add(Routed("RV|", o))
-                        m.Add(Routed("RA|", o))
+                    For j = 1 To MemoryWindows()
+                        m.Add(Routed("RV|", MemoryOutput(j)))
+                        m.Add(Routed("RA|", MemoryOutput(j)))
                     Next
+                    If mType >= 26 Then m.AddRange(Enumerable.Repeat("0", mOut))
                     mTable("ECM|" & f(0)) = m.ToArray()
                 Case "RCM"
                     Dim m = Rec("ECM", f(0))
-                    For o = 1 To Math.Min(mOut, (m.Length - 1) \ 2)
-                        If m(2 * o - 1) <> "-1" Then mTable("RV|" & Dev(o)) = {m(2 * o - 1)}
-                        If m(2 * o) <> "-1" Then mTable("RA|" & Dev(o)) = {m(2 * o)}
+                    For j = 1 To Math.Min(MemoryWindows(), (m.Length - 1) \ 2)
+                        If m(2 * j - 1) <> "-1" Then mTable("RV|" & Dev(MemoryOutput(j))) = {m(2 * j - 1)}
+                        If m(2 * j) <> "-1" Then mTable("RA|" & Dev(MemoryOutput(j))) = {m(2 * j)}
                     Next
                 Case "SPM"
                     Store(code, f)
