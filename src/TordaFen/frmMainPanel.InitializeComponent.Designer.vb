@@ -46,6 +46,7 @@ Partial Class frmMainPanel
         ToolStripMenuBmpSet = Ti(Of ToolStripMenuItem)("ToolStripMenuBmpSet", "Settings")
         ToolStripMenuBmpCap = Ti(Of ToolStripMenuItem)("ToolStripMenuBmpCap", "Capture")
         ToolStripMenuOverlayBitmap = Ti(Of ToolStripMenuItem)("ToolStripMenuOverlayBitmap", "Overlay Bitmap")
+        ToolStripMenuOverlayBitmap.Visible = False   ' S-series only: its loader shows it (stCheck(230))
         ToolStripMenuBmp.DropDownItems.AddRange(New ToolStripItem() {ToolStripMenuBmpDisp2, ToolStripMenuBmpSet, ToolStripMenuBmpCap, ToolStripMenuOverlayBitmap})
         ToolStripManuTally2 = Ti(Of ToolStripMenuItem)("ToolStripManuTally2", "Parallel/Tally")
         ToolStripMenuFunctionAssign = Ti(Of ToolStripMenuItem)("ToolStripMenuFunctionAssign", "Function Assign")
@@ -112,6 +113,7 @@ Partial Class frmMainPanel
         ToolStripTBmpEdit = Ti(Of ToolStripButton)("ToolStripTBmpEdit", "Bitmap Settings")
         ToolStripTBmpCap = Ti(Of ToolStripButton)("ToolStripTBmpCap", "Video Capture")
         ToolStripTOverlayBitmap = Ti(Of ToolStripButton)("ToolStripTOverlayBitmap", "Overlay Bitmap")
+        ToolStripTOverlayBitmap.Visible = False
         ToolStripM = New ToolStrip() With {.Name = "ToolStripM", .LayoutStyle = ToolStripLayoutStyle.Flow}
         ToolStripM.Items.AddRange(New ToolStripItem() {ToolStripTConnect, ToolStripVA, ToolStripTVideoOutput, ToolStripTVideoInput, ToolStripTVideoEdid, ToolStripTVideoStatus, ToolStripTVideoFunction, ToolStripTAudioOutput, ToolStripTAudioInput, ToolStripTCrsSave, ToolStripTCrsEdit, ToolStripTAllSettings, ToolStripTPower, ToolStripTCmdEdit, ToolStripTCmdRecv, ToolStripTCmdLink, ToolStripTCmdButton, ToolStripTFunctionAssignCommand, ToolStripTFunctionAssign, ToolStripTFunctionAssignInit, ToolStripTParallelInput, ToolStripTBmpDisp2, ToolStripTBmpEdit, ToolStripTBmpCap, ToolStripTOverlayBitmap})
         ToolStripStatusLabel1 = Ti(Of ToolStripStatusLabel)("ToolStripStatusLabel1")
