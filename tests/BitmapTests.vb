@@ -146,8 +146,9 @@ Public Class BitmapTests
         End Using
     End Sub
 
-    ' Type 25 shows its own panel in the main window; a video wall type and position chosen there
-    ' go to the unit (@SVT, @SVP) and are read back (@GVT, @GVP) when the panel is shown again.
+    ' Type 25 shows its own panel in the main window; a video wall type and position and an output
+    ' position chosen there go to the unit (@SVT, @SVP, @SMR) and are read back (@GVT, @GVP, @GMR)
+    ' when the panel is shown again.
     <Fact>
     Public Sub DfsPanelSetsAndReadsTheVideoWall()
         Using dev As New StandInDevice(25), host As New Form, p As New PanelDFS_UHD
@@ -157,11 +158,13 @@ Public Class BitmapTests
             host.Show()
             p.PanelVideoWall1.PanelVideoWallType1.NumTypeH.Value = 3
             p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionH.Value = 2
-            gVideoWall.ChangeType(1, 1) : gVideoWall.ChangePosition(1, 1)
+            p.PanelVideoWall1.PanelAngleOfView1.PanelOutputPosition1.NumPosH.Value = 100
+            gVideoWall.ChangeType(1, 1) : gVideoWall.ChangePosition(1, 1) : Output(0).PosH = 0
             p.UpdateDisplay()
             mClose()
-            Assert.Equal({3D, 1D, 2D, 1D}, {p.PanelVideoWall1.PanelVideoWallType1.NumTypeH.Value, p.PanelVideoWall1.PanelVideoWallType1.NumTypeV.Value,
-                                            p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionH.Value, p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionV.Value})
+            Assert.Equal({3D, 1D, 2D, 1D, 100D}, {p.PanelVideoWall1.PanelVideoWallType1.NumTypeH.Value, p.PanelVideoWall1.PanelVideoWallType1.NumTypeV.Value,
+                                            p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionH.Value, p.PanelVideoWall1.PanelVideoWallPosition1.NumPositionV.Value,
+                                            p.PanelVideoWall1.PanelAngleOfView1.PanelOutputPosition1.NumPosH.Value})
         End Using
     End Sub
 

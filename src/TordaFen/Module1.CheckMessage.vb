@@ -867,6 +867,13 @@ Partial Module Module1
                     gVideoWall.ChangeType(bParam(0), bParam(1))
                 Case "@SVP", "@GVP"
                     gVideoWall.ChangePosition(bParam(0), bParam(1))
+                Case "@SMR", "@GMR"
+                    ' Type 25 (PanelOutputPosition/PanelOutputSize): size H, V and position H, V of its one output.
+                    If stMachineType = 25 AndAlso lCount = 4 Then
+                        With Output(0)
+                            .SizeH = bParam(0) : .SizeV = bParam(1) : .PosH = bParam(2) : .PosV = bParam(3)
+                        End With
+                    End If
 
                 ' Bitmaps. @GBD,<bitmap>,<sectors>,... (GBDCount = the number of bitmaps);
                 ' @GBV,<bitmap>,<used sectors>,...

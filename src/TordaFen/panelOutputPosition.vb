@@ -19,8 +19,8 @@ Public Class PanelOutputPosition
     Private Sub LoadOutputPositionControls()
 
         ' Values outside -4096 to 4096 make this assignment throw.
-        NumPosH.Value = gVideoWall.HType 'NumPosH
-        NumPosV.Value = gVideoWall.VType 'NumPosV
+        NumPosH.Value = Output(0).PosH 'NumPosH
+        NumPosV.Value = Output(0).PosV 'NumPosV
 
     End Sub
 

@@ -19,8 +19,8 @@ Public Class PanelOutputSize
     Private Sub LoadOutputSizeControls()
 
         ' Values outside -4096 to 4096 make this assignment throw.
-        NumSizeH.Value = gVideoWall.HType
-        NumSizeV.Value = gVideoWall.VType
+        NumSizeH.Value = Output(0).SizeH
+        NumSizeV.Value = Output(0).SizeV
 
     End Sub
 

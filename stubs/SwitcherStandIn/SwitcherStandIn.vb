@@ -44,6 +44,8 @@
 '  Types 26-30 answer @GTD and the @GFF-type codes for 2 windows (main, PinP) per output.
 '  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
 '    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
+'  Type 25 (one output): @SOM,l,r,t,b is output 1's mask (@GOM[,1]); @SMR,sh,sv,ph,pv sets output 1's
+'    size (@GOS,1) and position (@GOP,1), and @GMR answers sh,sv,ph,pv from them.
 '  @GFS / @GPS -> fan,0,0 for fans 1..18 / supply,0 for supplies 1..3 (status OK, 0 rpm).
 '  Any other code -> @ERR,1
 Imports System.Net
@@ -254,6 +256,16 @@ Module SwitcherStandIn
                         If code <> "SSA" Then mTable("RV|" & f(i + 1)) = {f(i)}
                         If code <> "SSV" Then mTable("RA|" & f(i + 1)) = {f(i)}
                     Next
+                Case "SOM", "SMR", "GMR"
+                    If code = "GMR" Then Return If(mType = 25, "@GMR," & String.Join(",", Rec("SOS", "1").Skip(1).Concat(Rec("SOP", "1").Skip(1))), Query(code, f))
+                    If mType <> 25 Then
+                        Store(code, f)
+                    ElseIf code = "SOM" Then
+                        Store(code, If(f.Length = 4, {"1"}.Concat(f).ToArray(), f))
+                    Else
+                        Store("SOS", {"1", f(0), f(1)})
+                        Store("SOP", {"1", f(2), f(3)})
+                    End If
                 Case "GFS", "GPS"
                     ' Unit status as tagStatus holds it: fans 1..18 "fan,status,rpm", supplies 1..3
                     ' "supply,status"; no fan or supply is here, so status 0 (OK) and 0 rpm.
