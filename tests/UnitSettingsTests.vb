@@ -155,4 +155,30 @@ Public Class UnitSettingsTests
         IO.File.Delete(file) : IO.File.Delete(bad)
     End Sub
 
+    ' Type 10 reports its option board (@OPT): Communication Settings then shows the board's address
+    ' and LAN ports 9-12, sends them, and shows again what the device holds.
+    <Fact>
+    Public Sub OptionBoardAddressAndPort9AreSentAndReadBack()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(10)
+            Assert.True(Connect(10, 4, 8))
+            Ask("@OPT", "@GIP", "@GSB", "@GGW", "@GLP", "@GCF", "@GCT", "@GBI", "@GBS", "@GBG")
+            For i = 1 To 8 + stIXMETOR804FDOpt : Ask("@GLF," & i) : Next
+            Using f As New frmIP
+                f.Show()
+                f.txIp21.Value = 192 : f.txIp22.Value = 168 : f.txIp23.Value = 1 : f.txIp24.Value = 200
+                f.txSendIp94.Value = 50
+                Assert.True(f.btnSet_Click())
+            End Using
+            Ask("@GBI", "@GLF,9")
+            Using f As New frmIP
+                f.Show()
+                Assert.Equal({192D, 200D, 50D}, {f.txIp21.Value, f.txIp24.Value, f.txSendIp94.Value})
+            End Using
+            mClose()
+        End Using
+        stIXMETOR804FDOpt = 0
+    End Sub
+
 End Class

@@ -44,6 +44,9 @@
 '  Types 26-30 answer @GTD and the @GFF-type codes for 2 windows (main, PinP) per output.
 '  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
 '    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
+'  @OPT -> @OPT,<option board of the profile: 4 on type 10 = the B outputs 1B-4B and LAN ports 9-12>,
+'    else @OPT,0. @SBI/@SBS/@SBG (the board's address, subnet, gateway) and @SLF,9..12 are kept as
+'    any set command.
 '  Type 25 (one output): @SOM,l,r,t,b is output 1's mask (@GOM[,1]); @SMR,sh,sv,ph,pv sets output 1's
 '    size (@GOS,1) and position (@GOP,1), and @GMR answers sh,sv,ph,pv from them.
 '  @GFS / @GPS -> fan,0,0 for fans 1..18 / supply,0 for supplies 1..3 (status OK, 0 rpm).
@@ -55,8 +58,8 @@ Imports System.Threading
 
 Namespace TordaFen
 Module SwitcherStandIn
-    ' type:name:outputs,inputs,windows (crosspoints 9, presets 8)
-    Const PROFILES = " 4:5401:4,9,4 5:5401SL:4,9,4 6:5402:4,9,4 7:5402SL:4,9,4 8:5403:4,9,4 9:5404:4,9,4 10:804FD:4,8,4 11:601:1,6,4 12:702:2,7,4 13:701:1,7,4 14:502:2,5,4 15:501:1,5,4 16:EX32:32,32,8 17:701UHD:1,7,8 18:702UHD:2,7,8 19:801UHD:1,8,8 20:802UHD:2,8,8 21:6203:3,8,4 22:6204:4,8,4 23:6206:6,8,8 24:6208:8,8,8 25:DFS-01UHD:1,1,1 26:701AMP:1,7,4 27:S72:2,7,4 28:S71:1,7,4 29:S52:2,5,4 30:S51:1,5,4 "
+    ' type:name:outputs,inputs,windows[,option board] (crosspoints 9, presets 8)
+    Const PROFILES = " 4:5401:4,9,4 5:5401SL:4,9,4 6:5402:4,9,4 7:5402SL:4,9,4 8:5403:4,9,4 9:5404:4,9,4 10:804FD:4,8,4,4 11:601:1,6,4 12:702:2,7,4 13:701:1,7,4 14:502:2,5,4 15:501:1,5,4 16:EX32:32,32,8 17:701UHD:1,7,8 18:702UHD:2,7,8 19:801UHD:1,8,8 20:802UHD:2,8,8 21:6203:3,8,4 22:6204:4,8,4 23:6206:6,8,8 24:6208:8,8,8 25:DFS-01UHD:1,1,1 26:701AMP:1,7,4 27:S72:2,7,4 28:S71:1,7,4 29:S52:2,5,4 30:S51:1,5,4 "
     ' Record sizes (key included) of the codes whose lines hold groups "channel,value(s)".
     Const SIZES = " SSL2 SAM2 SSO2 SAS2 SLY2 SED2 SVF2 SHF2 SDI2 SMD2 SDO2 SLO2 SSF2 SIQ2 SID2 SDS2 SSK2 SUP2 STL2 STF2 STG2 SLP2 SUM2 SBO2 SFF2 SFT2 SMT2 SOB2 SGM2 SBM2 SPB2 SAD2 SOT2 SEQ2 SDM2 SUY2 SEN2 SHR2 SDC2 SCE2 SVO2 SOA2 SAP2 SAR2 SOV2 SBR2 SHU2 SST2 SSU2 SDT2 SHE2 SIB2 SAI2 SHT2 SHS2 SHD2 SVS2 SVD2 SIS2 STK2 SIA2 SIE2 SHL2 SHZ2 SFL2 SCF2 SCT2 SAO2 SCH2 SAW2 SZM2 SPI2 SFA2 SPE2 STE2 SWV2 SOI2 SIN2 SAT3 SOP3 SOS3 SBT3 SBA3 STP3 SNP3 SNS3 STR3 SZO3 SBL3 SAV3 SOC4 SBC4 SWC4 SCO4 SIC4 SHW4 SOM5 SNM5 SBB5 SFX5 SCS6 SZT6 SMI6 "
     ' Codes without channel key, with their field counts.
@@ -66,7 +69,7 @@ Module SwitcherStandIn
     Const LISTS = " SIQ SID SAI SFD SSD "
     Const INPUTS = " SBR SCO SHU SST SSU SDT SHE SIQ SAI SID SIB SIC SFX SFL SIN SED SVF SHF SHL SHZ SDI SAF SSP SSO SAS SSD SLY SHT SHS SHD SVS SVD SIS SSM STK SIO SLR SMR SCS SAQ SHW SAW SAP SAR SOV SNP SNS SNM SIA SIE "
     Const POSITIONS = " GFF GFT GMT GOB GGM GBM GBO GOP GOU GOS GUM GPB "
-    Const ACTIONS = " RCM RPM ECM CPS PMS DEC EXC CAP ODC OAS IAS IDC HAU PDE TDE AIS AIT IOS RME OPT "
+    Const ACTIONS = " RCM RPM ECM CPS PMS DEC EXC CAP ODC OAS IAS IDC HAU PDE TDE AIS AIT IOS RME "
     Const MEMORIES = " ECM SCM SPM SEC SRC SCC "
     ' Factory values of the codes whose 0 is out of range (brightness, output brightness and gamma
     ' 1.0, overscan, switching speed, speakers, output and input size and mask = the 800x600 timing
@@ -91,6 +94,7 @@ Module SwitcherStandIn
         mName = If(mType = 25, f(1), "IXMETOR-" & f(1))
         Dim c = f(2).Split(","c)
         mOut = c(0) : mIn = c(1) : mWin = c(2)
+        mTable("OPT|") = {If(c.Length > 3, c(3), "0")}
         If mType >= 12 AndAlso mType <= 16 Then GLOBALS &= If(mType = 16, "SCF1 SCT1 ", "SCF1 ")
         ' @GLM answers as many keys as frmKeyLock sends for the model (6 on types 21-24).
         Select Case mType
@@ -256,6 +260,8 @@ Module SwitcherStandIn
                         If code <> "SSA" Then mTable("RV|" & f(i + 1)) = {f(i)}
                         If code <> "SSV" Then mTable("RA|" & f(i + 1)) = {f(i)}
                     Next
+                Case "OPT"
+                    Return "@OPT," & mTable("OPT|")(0)
                 Case "SOM", "SMR", "GMR"
                     If code = "GMR" Then Return If(mType = 25, "@GMR," & String.Join(",", Rec("SOS", "1").Skip(1).Concat(Rec("SOP", "1").Skip(1))), Query(code, f))
                     If mType <> 25 Then
