@@ -121,4 +121,68 @@ Public Class CheckMessageTests
         Assert.Equal({2, 3, 1, 5, 4}, Enumerable.Range(0, 5).Select(Function(i) gAutoSwitchingPriority(1, i)))
     End Sub
 
+    ' issue 25: echoes, poll and lamps
+
+    ' S-series switching echoes number the output as the unit does (main n, PinP 200+n): @SSV,5,201
+    ' lights input 5 on PinP 1's row, @SSA,3,2 input 3 on Main 2's.
+    <Fact>
+    Public Sub SSeriesVideoAndAudioEchoesLightTheSentWindow()
+        stMachineType = 27 : stOutputMax = 2
+        Dim f = My.MyProject.Forms.frmMainPanel
+        f.picVCh15Out2.BackColor = Color.Gray : f.picACh13Out3.BackColor = Color.Gray
+        mCheckMessage("@SSV,5,201", False)
+        mCheckMessage("@SSA,3,2", False)
+        Assert.Equal(f.picDefV.BackColor, f.picVCh15Out2.BackColor)
+        Assert.Equal(f.picDefA.BackColor, f.picACh13Out3.BackColor)
+    End Sub
+
+    ' The S-series read-out asks the mask of every main and PinP window (@GOM,1 / 201 / 2 / 202) and
+    ' each reply fits its window.
+    <Fact>
+    Public Sub SSeriesReadOutReadsTheMaskOfEveryWindow()
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            mSendMessage("@SOM,4,12,780,6,590", True, 3, False, True)
+            Output(3).MaskLeft = 0
+            Console.SetOut(log)
+            Try
+                mVideoRead()
+            Finally
+                Console.SetOut(out)
+                mClose()
+            End Try
+        End Using
+        Assert.Equal(12, Output(3).MaskLeft)
+        Assert.DoesNotContain("outside the bounds", log.ToString())
+    End Sub
+
+    ' Type 26: the poll asks the output levels as the main window reads them (@GAV), so the level set
+    ' on the bar comes back instead of @GSL's 0 dB.
+    <Fact>
+    Public Sub PollOfType26ReadsBackTheLevelSet()
+        Using dev As New StandInDevice(26)
+            FormsTests.Connect(26)
+            mSendMessage("@SAV,1,1,-20", True, 3, False, True)
+            stAudioLevel(0) = 0 : gReadFlag = True : gSendFlag = False
+            Dim f = My.MyProject.Forms.frmMainPanel
+            f.GetType().GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Timer1, EventArgs.Empty})
+            mClose()
+        End Using
+        Assert.Equal(-20, stAudioLevel(0))
+    End Sub
+
+    ' Display lamps: @GDS of the 8-output models keeps displays 5-8; the @SSK echo (26, S-series) sets
+    ' its display as @SDS does.
+    <Fact>
+    Public Sub DisplayPowerRepliesReachEveryLamp()
+        stDisplay(0) = 0 : stDisplay(5) = 0
+        stMachineType = 24 : stOutputMax = 8
+        mCheckMessage("@GDS,1,0,2,0,3,0,4,0,5,0,6,1,7,0,8,0", False)
+        Assert.Equal(1, stDisplay(5))
+        stMachineType = 26 : stOutputMax = 1
+        mCheckMessage("@SSK,1,1", False)
+        Assert.Equal(1, stDisplay(0))
+    End Sub
+
 End Class

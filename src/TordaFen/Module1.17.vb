@@ -197,8 +197,8 @@ Partial Module Module1
                 Next i
 
                 For i = 0 To k - 1
-                    ' Only inputs 1 to 4 are stored; other pairs are read but dropped.
-                    If iInCh(i) >= 1 And iInCh(i) <= 4 Then
+                    ' Displays 1 to 8 are stored (the 8-output models show 5 to 8 on a second page); other pairs are read but dropped.
+                    If iInCh(i) >= 1 And iInCh(i) <= 8 Then
                         stDisplay(iInCh(i) - 1) = iOutCh(i)
                     End If
                 Next i

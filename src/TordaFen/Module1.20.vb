@@ -523,10 +523,12 @@ Partial Module Module1
                 Next
             Case Else
                 If IsIXMETOR_SSeries() Then
+                    ' Main n and PinP 200+n as the unit numbers them, handed on in the program's numbering
+                    ' that ConvertSendCommand maps to the unit's.
                     For aCnt As Integer = 0 To stOutputMax - 1
-                        If (mSendMessage("@GOM," & aCnt + 1, True, 10, False, True) = "" OrElse
+                        If (mSendMessage("@GOM," & ConvertSwitchingParameter(aCnt + 1), True, 10, False, True) = "" OrElse
                             mSendMessage("@GBC," & aCnt + 1, True, 10, False, True) = "" OrElse
-                            mSendMessage("@GOM," & aCnt + NAME_SLAVE7_CH5_UP, True, 10, False, True) = "") Then
+                            mSendMessage("@GOM," & ConvertSwitchingParameter(aCnt + NAME_SLAVE7_CH5_UP), True, 10, False, True) = "") Then
                             Exit Function
                         End If
                     Next

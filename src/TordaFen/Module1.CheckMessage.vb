@@ -62,9 +62,9 @@ Partial Module Module1
                 Case "@EXC"
                     mCheckExcMessage(pMsg)
 
-                Case "@SDS", "@GDS"
-                    ' @GDS,out,power,out,power,... as the @SDS echo.
-                    mCheckSDSMessage(Replace(pMsg, "@GDS", "@SDS"))
+                Case "@SDS", "@GDS", "@SSK"
+                    ' @GDS,out,power,out,power,... as the @SDS echo; @SSK,n,power (26, S-series) the same for display n.
+                    mCheckSDSMessage(Replace(Replace(pMsg, "@GDS", "@SDS"), "@SSK", "@SDS"))
 
                 Case "@GSW", "@GPW"
                     ' @GSW,<video input of output 1..n>,<audio input of output 1..n>; 0 = off. @GPW (S series)
@@ -109,12 +109,13 @@ Partial Module Module1
                     frmMainPanel.tmExec.Enabled = False
 
                 Case "@SSV"
+                    ' The output as ConvertSendCommand sent it, as @SPW.
                     lCount_ch = 0
                     For lLoop = 0 To lCount - 1
                         If lLoop Mod 2 = 0 Then
                             work_ch1(lCount_ch) = bParam(lLoop)
                         Else
-                            work_ch2(lCount_ch) = bParam(lLoop)
+                            work_ch2(lCount_ch) = CInt(ConvertSwitchingParameter(bParam(lLoop)))
                             lCount_ch = lCount_ch + 1
                         End If
                     Next
@@ -128,12 +129,13 @@ Partial Module Module1
                     frmMainPanel.tmExec.Enabled = False
 
                 Case "@SSA"
+                    ' The output as ConvertSendCommand sent it, as @SPW.
                     lCount_ch = 0
                     For lLoop = 0 To lCount - 1
                         If lLoop Mod 2 = 0 Then
                             work_ch1(lCount_ch) = bParam(lLoop)
                         Else
-                            work_ch2(lCount_ch) = bParam(lLoop)
+                            work_ch2(lCount_ch) = CInt(ConvertSwitchingParameter(bParam(lLoop)))
                             lCount_ch = lCount_ch + 1
                         End If
                     Next

@@ -45,6 +45,7 @@
 '  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
 '    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
 '  @GFS / @GPS -> fan,0,0 for fans 1..18 / supply,0 for supplies 1..3 (status OK, 0 rpm).
+'  @SSK,n,s (the display buttons of types 26-30) is stored and sets display n's power as @SDS,n,s.
 '  Any other code -> @ERR,1
 Imports System.Net
 Imports System.Net.Sockets
@@ -254,6 +255,9 @@ Module SwitcherStandIn
                         If code <> "SSA" Then mTable("RV|" & f(i + 1)) = {f(i)}
                         If code <> "SSV" Then mTable("RA|" & f(i + 1)) = {f(i)}
                     Next
+                Case "SSK"
+                    Store(code, f)
+                    If mType >= 26 Then Store("SDS", f)
                 Case "GFS", "GPS"
                     ' Unit status as tagStatus holds it: fans 1..18 "fan,status,rpm", supplies 1..3
                     ' "supply,status"; no fan or supply is here, so status 0 (OK) and 0 rpm.
