@@ -235,7 +235,7 @@ Partial Class frmMainPanel
         trkBarOut1.Maximum = 70
         trkBarOut1.TickFrequency = 10
         trkBarOut1.Value = 60
-        lblOut1 = Ct(Of Label)("lblOut1", PnlAudio1, 209, 28, 46, 12, "0dB")
+        lblOut1 = Ct(Of Label)("lblOut1", PnlAudio1, 209, 28, 46, 14, "0dB")
         lblOut1.TextAlign = ContentAlignment.MiddleRight
         picMute1 = Ct(Of PictureBox)("picMute1", PnlAudio1, 259, 14, 20, 10)
         picMute1.BackColor = Color.Gray
@@ -249,7 +249,7 @@ Partial Class frmMainPanel
         trkBarOut2.Maximum = 70
         trkBarOut2.TickFrequency = 10
         trkBarOut2.Value = 60
-        lblOut2 = Ct(Of Label)("lblOut2", pnlAudio2, 209, 28, 46, 12, "0dB")
+        lblOut2 = Ct(Of Label)("lblOut2", pnlAudio2, 209, 28, 46, 14, "0dB")
         lblOut2.TextAlign = ContentAlignment.MiddleRight
         picMute2 = Ct(Of PictureBox)("picMute2", pnlAudio2, 259, 14, 20, 10)
         picMute2.BackColor = Color.Gray
@@ -263,7 +263,7 @@ Partial Class frmMainPanel
         trkBarOut3.Maximum = 70
         trkBarOut3.TickFrequency = 10
         trkBarOut3.Value = 60
-        lblOut3 = Ct(Of Label)("lblOut3", pnlAudio3, 209, 28, 46, 12, "0dB")
+        lblOut3 = Ct(Of Label)("lblOut3", pnlAudio3, 209, 28, 46, 14, "0dB")
         lblOut3.TextAlign = ContentAlignment.MiddleRight
         picMute3 = Ct(Of PictureBox)("picMute3", pnlAudio3, 259, 14, 20, 10)
         picMute3.BackColor = Color.Gray
@@ -277,7 +277,7 @@ Partial Class frmMainPanel
         trkBarOut4.Maximum = 70
         trkBarOut4.TickFrequency = 10
         trkBarOut4.Value = 60
-        lblOut4 = Ct(Of Label)("lblOut4", pnlAudio4, 209, 28, 46, 12, "0dB")
+        lblOut4 = Ct(Of Label)("lblOut4", pnlAudio4, 209, 28, 46, 14, "0dB")
         lblOut4.TextAlign = ContentAlignment.MiddleRight
         picMute4 = Ct(Of PictureBox)("picMute4", pnlAudio4, 259, 14, 20, 10)
         picMute4.BackColor = Color.Gray
