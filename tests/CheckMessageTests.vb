@@ -185,4 +185,13 @@ Public Class CheckMessageTests
         Assert.Equal(1, stDisplay(0))
     End Sub
 
+    ' S-series @SAV/@GAV carry output,channel (1 digital, 2 analog): OUT2 digital is the third bar.
+    <Fact>
+    Public Sub SSeriesLevelRepliesMoveTheirOwnBar()
+        stMachineType = 27 : stOutputMax = 2
+        stAudioLevel(0) = 0 : stAudioLevel(2) = 0
+        mCheckMessage("@GAV,1,1,0,2,1,-5", False)
+        Assert.Equal({0, -5}, {stAudioLevel(0), stAudioLevel(2)})
+    End Sub
+
 End Class

@@ -496,10 +496,11 @@ Partial Module Module1
                         Output(Val(sParam(0)) - 1).EdidMoniterStatus(lLoop - 2) = sParam(lLoop)
                     Next
                 Case "@SAV", "@GAV"
-                    ' @SAV,1,out,dB per output (type 26).
+                    ' @SAV,1,out,dB per output (type 26); S-series @SAV,out,channel,dB, bar 2 * (out - 1) + channel.
                     For lLoop = 0 To lCount - 3 Step 3
-                        stAudioLevel(bParam(lLoop + 1) - 1) = bParam(lLoop + 2)
-                        frmMainPanel.DisplayAudioMain(bParam(lLoop + 1))
+                        i_work = 2 * bParam(lLoop) + bParam(lLoop + 1) - 2
+                        stAudioLevel(i_work - 1) = bParam(lLoop + 2)
+                        frmMainPanel.DisplayAudioMain(i_work)
                     Next
 
                 Case "@OPT"

@@ -112,8 +112,8 @@ Partial Public Class frmMainPanel
                 ' The replies to these four commands are not inspected here, and ct is overwritten
                 ' each time.
                 ct = mSendMessage("@GAM", True, 10) 'チェック
-                ' The output levels as RefreshMainPanel reads them: @GAV on type 26.
-                ct = mSendMessage(If(stMachineType = MACHINE_TYPE.IXMETOR_701A, "@GAV", "@GSL"), True, 10) 'チェック
+                ' The output levels as RefreshMainPanel reads them: @GAV on type 26 and the S-series.
+                ct = mSendMessage(If(stMachineType = MACHINE_TYPE.IXMETOR_701A OrElse IsIXMETOR_SSeries(), "@GAV", "@GSL"), True, 10) 'チェック
                 ct = mSendMessage("@GTS,0", True, 10) 'チェック
                 ct = mSendMessage("@GDS", True, 10) 'チェック
 
