@@ -50,6 +50,7 @@
 '  Type 25 (one output): @SOM,l,r,t,b is output 1's mask (@GOM[,1]); @SMR,sh,sv,ph,pv sets output 1's
 '    size (@GOS,1) and position (@GOP,1), and @GMR answers sh,sv,ph,pv from them.
 '  @GFS / @GPS -> fan,0,0 for fans 1..18 / supply,0 for supplies 1..3 (status OK, 0 rpm).
+'  @SSK,n,s (the display buttons of types 26-30) is stored and sets display n's power as @SDS,n,s.
 '  Any other code -> @ERR,1
 Imports System.Net
 Imports System.Net.Sockets
@@ -272,6 +273,9 @@ Module SwitcherStandIn
                         Store("SOS", {"1", f(0), f(1)})
                         Store("SOP", {"1", f(2), f(3)})
                     End If
+                Case "SSK"
+                    Store(code, f)
+                    If mType >= 26 Then Store("SDS", f)
                 Case "GFS", "GPS"
                     ' Unit status as tagStatus holds it: fans 1..18 "fan,status,rpm", supplies 1..3
                     ' "supply,status"; no fan or supply is here, so status 0 (OK) and 0 rpm.
