@@ -121,4 +121,50 @@ Public Class CheckMessageTests
         Assert.Equal({2, 3, 1, 5, 4}, Enumerable.Range(0, 5).Select(Function(i) gAutoSwitchingPriority(1, i)))
     End Sub
 
+    ' issue 25: settings read back
+    <Fact>
+    Public Sub BitmapPositionIsReadBack()
+        gBitmapConfig(1, 2).Position = 0
+        mCheckMessage("@GZP,2,3,4", False)
+        Assert.Equal(4, gBitmapConfig(1, 2).Position)
+    End Sub
+
+    ' Type 26 / S-series audio output: output signal, mixing and speaker 2, as the dialogs send them.
+    <Fact>
+    Public Sub AudioOutputRepliesFillConnectorsMixingAndSpeaker()
+        gAudioOutput(1).Connecter = 0 : gAudioOutput(0).Speaker2 = 0
+        gAudioOutput(0).Speaker1Mixing = New Mixing
+        mCheckMessage("@GUC,1,0,2,3", False)
+        mCheckMessage("@GMI,1,3,1,0,1,1", False)
+        mCheckMessage("@GPO,1,2", False)
+        Assert.Equal(3, gAudioOutput(1).Connecter)
+        Assert.Equal({1, 0, 1, 1}, {gAudioOutput(0).Speaker1Mixing.Digital, gAudioOutput(0).Speaker1Mixing.Analog,
+                                    gAudioOutput(0).Speaker1Mixing.Line, gAudioOutput(0).Speaker1Mixing.MIC})
+        Assert.Equal(2, gAudioOutput(0).Speaker2)
+    End Sub
+
+    ' Type 26 / S-series audio input: level offset, Line and MIC reference level, equalizer bands.
+    <Fact>
+    Public Sub AudioInputRepliesFillLevelReferenceAndEqualizer()
+        gAudioInput(11).Level = 0 : gAudioInput(0).ReferenceLevel = 0 : gAudioInput(1).ReferenceLevel = 0
+        gAudioInput(1).Equalizer3 = New AudioEqualizer
+        mCheckMessage("@GIO,1,0,12,-6", False)
+        mCheckMessage("@GLR,2", False)
+        mCheckMessage("@GMR,5", False)
+        mCheckMessage("@GAQ,2,1,0,0,2,3,5,2", False)
+        Assert.Equal(-6, gAudioInput(11).Level)
+        Assert.Equal({2, 5}, {gAudioInput(0).ReferenceLevel, gAudioInput(1).ReferenceLevel})
+        Assert.Equal({5, 2}, {gAudioInput(1).Equalizer3.Frequency, gAudioInput(1).Equalizer3.Gain})
+    End Sub
+
+    ' frmTally's rows are pins 2-24 and 27-49: each pin's value lands on its own row.
+    <Fact>
+    Public Sub ParallelAndTallyPinsLandOnTheirRows()
+        Array.Clear(gParallel, 0, gParallel.Length) : Array.Clear(gTally, 0, gTally.Length)
+        mCheckMessage("@GPE,0,2,5,27,7,49,3", False)
+        mCheckMessage("@GTE,0,24,6", False)
+        Assert.Equal({5, 7, 3}, {gParallel(0), gParallel(23), gParallel(45)})
+        Assert.Equal(6, gTally(22))
+    End Sub
+
 End Class

@@ -782,18 +782,19 @@ Partial Module Module1
                         End If
                     Next
 
-                ' Command keys: groups "key,value".
+                ' Command keys: groups "key,value"; parallel/tally pins 2-24 and 27-49 are frmTally's rows 0-45.
                 Case "@STG", "@GTG", "@SUP", "@GUP", "@STL", "@GTL", "@STF", "@GTF", "@SPE", "@GPE", "@STE", "@GTE"
                     ' A query with key 0 (all) is answered with that 0 first.
                     For lLoop = IIf(bParam(0) = 0, 1, 0) To lCount - 2 Step 2
                         If bParam(lLoop) >= 1 Then
+                            i_work = bParam(lLoop) - If(bParam(lLoop) >= 27, 4, 2)
                             Select Case Mid(work_str, 3)
                                 Case "TG" : gToggle(bParam(lLoop) - 1) = bParam(lLoop + 1)
                                 Case "UP" : gToggleStartupStatus(bParam(lLoop) - 1) = bParam(lLoop + 1)
                                 Case "TL" : gToggleLight(bParam(lLoop) - 1) = bParam(lLoop + 1)
                                 Case "TF" : gToggleBlink(bParam(lLoop) - 1) = bParam(lLoop + 1)
-                                Case "PE" : gParallel(bParam(lLoop) - 1) = bParam(lLoop + 1)
-                                Case "TE" : gTally(bParam(lLoop) - 1) = bParam(lLoop + 1)
+                                Case "PE" : gParallel(i_work) = bParam(lLoop + 1)
+                                Case "TE" : gTally(i_work) = bParam(lLoop + 1)
                             End Select
                         End If
                     Next
@@ -891,10 +892,14 @@ Partial Module Module1
                         gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Green = bParam(lLoop + 3)
                         gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Blue = bParam(lLoop + 4)
                     Next
-                Case "@SBT", "@GBT"
-                    ' output,bitmap,aspect.
+                Case "@SBT", "@GBT", "@SZP", "@GZP"
+                    ' output,bitmap,aspect (@SBT) or position (@SZP).
                     For lLoop = 0 To lCount - 3 Step 3
-                        gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Aspect = bParam(lLoop + 2)
+                        If Mid(work_str, 3) = "BT" Then
+                            gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Aspect = bParam(lLoop + 2)
+                        Else
+                            gBitmapConfig(bParam(lLoop) - 1, bParam(lLoop + 1) - 1).Position = bParam(lLoop + 2)
+                        End If
                     Next
                 Case "@SPB", "@GPB"
                     ' output,power-on bitmap; S-series outputs come as the unit numbers them, as @GBM.
@@ -920,6 +925,28 @@ Partial Module Module1
                         gAudioOutput(bParam(lLoop) - 1).ToneControlTreble = bParam(lLoop + 1)
                         gAudioOutput(bParam(lLoop) - 1).ToneControlBass = bParam(lLoop + 2)
                     Next
+                Case "@SUC", "@GUC", "@SPO", "@GPO"
+                    ' Type 26 and S-series: groups "connector,value": output signal, speaker 2 out.
+                    For lLoop = 0 To lCount - 2 Step 2
+                        If Mid(work_str, 3) = "UC" Then
+                            gAudioOutput(bParam(lLoop) - 1).Connecter = bParam(lLoop + 1)
+                        Else
+                            gAudioOutput(bParam(lLoop) - 1).Speaker2 = bParam(lLoop + 1)
+                        End If
+                    Next
+                Case "@SMI", "@GMI"
+                    ' 1,mixing output (1 digital, 2 analog, 3 speaker 1, 4 speaker 2),digital,analog,line,mic.
+                    For lLoop = 0 To lCount - 6 Step 6
+                        Dim mix As New Mixing With {.Digital = bParam(lLoop + 2), .Analog = bParam(lLoop + 3), .Line = bParam(lLoop + 4), .MIC = bParam(lLoop + 5)}
+                        With gAudioOutput(bParam(lLoop) - 1)
+                            Select Case bParam(lLoop + 1)
+                                Case 1 : .DigitalMixing = mix
+                                Case 2 : .AnalogOutputMixing = mix
+                                Case 3 : .Speaker1Mixing = mix
+                                Case 4 : .Speaker2Mixing = mix
+                            End Select
+                        End With
+                    Next
 
                 ' Audio input (type 26): compressor, howling suppressor, stable wait.
                 Case "@SCS", "@GCS"
@@ -944,6 +971,30 @@ Partial Module Module1
                 Case "@SAW", "@GAW"
                     For lLoop = 0 To lCount - 2 Step 2
                         gAudioInput(bParam(lLoop) - 1).AudioStableWait = bParam(lLoop + 1)
+                    Next
+                Case "@SIO", "@GIO"
+                    ' input (1-7, analog 8-10, Line 11, MIC 12),level.
+                    For lLoop = 0 To lCount - 2 Step 2
+                        gAudioInput(bParam(lLoop) - 1).Level = bParam(lLoop + 1)
+                    Next
+                Case "@SLR", "@GLR", "@SMR", "@GMR"
+                    ' The reference level of Line (@SLR) or MIC (@SMR), one value; not the video wall's @SMR.
+                    If lCount = 1 Then gAudioInput(If(Mid(work_str, 3) = "LR", 0, 1)).ReferenceLevel = bParam(0)
+                Case "@SAQ", "@GAQ"
+                    ' input (1 Line, 2 MIC),band 1-7,frequency,gain.
+                    For lLoop = 0 To lCount - 4 Step 4
+                        Dim eq As New AudioEqualizer With {.Frequency = bParam(lLoop + 2), .Gain = bParam(lLoop + 3)}
+                        With gAudioInput(bParam(lLoop) - 1)
+                            Select Case bParam(lLoop + 1)
+                                Case 1 : .Equalizer1 = eq
+                                Case 2 : .Equalizer2 = eq
+                                Case 3 : .Equalizer3 = eq
+                                Case 4 : .Equalizer4 = eq
+                                Case 5 : .Equalizer5 = eq
+                                Case 6 : .Equalizer6 = eq
+                                Case 7 : .Equalizer7 = eq
+                            End Select
+                        End With
                     Next
 
                 ' Overlay bitmaps: output,bitmap[,values].
