@@ -119,8 +119,9 @@ Public Class VideoTests
                 Assert.True(gTaskFlag(28))
                 Assert.Equal(9, f.grdInput.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
                 Assert.Equal(4, f.grdMonitor.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-                ' @GSS,11,0 (output 1) answers state 0
-                Assert.Equal("0", CStr(f.grdMonitor.Rows(0).Cells(2).Value))
+                ' Nothing is connected to the stand-in: input 1 has no signal, output 1 no monitor and no status.
+                Assert.Equal(My.Resources.STR098, CStr(f.grdInput.Rows(0).Cells(1).Value))
+                Assert.Equal({My.Resources.STR100, "---"}, {CStr(f.grdMonitor.Rows(0).Cells(1).Value), CStr(f.grdMonitor.Rows(0).Cells(2).Value)})
             End Using
             Assert.False(gTaskFlag(28))
             mClose()

@@ -7,6 +7,7 @@
 '
 ' Replies
 '  @GIV -> @GIV,<type>,<name>,<version>,<outputs>,<inputs>,<crosspoints>,<presets>,<windows>,<parallel 0|1>,<command 0|1>
+'    (version 1.00; 2.00 on type 26, whose audio input then shows the howling suppressor).
 '  @Sxx,... and the actions in ACTIONS -> stored, and the line echoed. A set line is stored as
 '    records keyed by its first field (two for KEYS2), in groups of n fields for the codes in
 '    SIZES (e.g. @SSL,out,dB,out,dB); a code in GLOBALS (e.g. @SIP,a,b,c,d) is one record.
@@ -18,7 +19,8 @@
 '  @Gxx or @Gxx,0 -> [0,]the records of channels 1..N (N = outputs; inputs for the codes in
 '    INPUTS); the codes in LISTS (@GIQ @GID @GAI @GFD @GSD) give only the values, channel 1..N.
 '    @GLP lists LAN ports 1..8, @GDS displays 1..8 at most, @GTG @GUP @GTF the command keys
-'    (10 on type 16, 9 on 17-26, 8 + outputs on S-series, else 8). Types 12-16 take @SCF,mode
+'    (10 on type 16, 9 on 17-26, 8 + outputs on S-series, else 8), @GPE @GTE the parallel / tally
+'    pins 2-24 and 27-49 (the pins frmTally sets). Types 12-16 take @SCF,mode
 '    (type 16 also @SCT,format) for port 1 alone: one record, answered without a port number.
 '    @GAI lists the analog inputs only: from input 6 (types 4-9), 5 (12, 13), 4 (14, 15).
 '  @GTD -> @GTD,<output>,<timing>,... (@SOT's timing; 2 while that is 0 = Auto, as no monitor is here).
@@ -44,6 +46,8 @@
 '  Types 26-30 answer @GTD and the @GFF-type codes for 2 windows (main, PinP) per output.
 '  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
 '    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
+'  @GSS,ch,mode -> @GSS,ch,mode,N (no signal) for an input; @GSS,ch,mode,,N (no format, not
+'    connected) for an output (channels 11.., 33.. on type 16), as nothing is connected here.
 '  @GFS / @GPS -> fan,0,0 for fans 1..18 / supply,0 for supplies 1..3 (status OK, 0 rpm).
 '  Any other code -> @ERR,1
 Imports System.Net
@@ -56,11 +60,11 @@ Module SwitcherStandIn
     ' type:name:outputs,inputs,windows (crosspoints 9, presets 8)
     Const PROFILES = " 4:5401:4,9,4 5:5401SL:4,9,4 6:5402:4,9,4 7:5402SL:4,9,4 8:5403:4,9,4 9:5404:4,9,4 10:804FD:4,8,4 11:601:1,6,4 12:702:2,7,4 13:701:1,7,4 14:502:2,5,4 15:501:1,5,4 16:EX32:32,32,8 17:701UHD:1,7,8 18:702UHD:2,7,8 19:801UHD:1,8,8 20:802UHD:2,8,8 21:6203:3,8,4 22:6204:4,8,4 23:6206:6,8,8 24:6208:8,8,8 25:DFS-01UHD:1,1,1 26:701AMP:1,7,4 27:S72:2,7,4 28:S71:1,7,4 29:S52:2,5,4 30:S51:1,5,4 "
     ' Record sizes (key included) of the codes whose lines hold groups "channel,value(s)".
-    Const SIZES = " SSL2 SAM2 SSO2 SAS2 SLY2 SED2 SVF2 SHF2 SDI2 SMD2 SDO2 SLO2 SSF2 SIQ2 SID2 SDS2 SSK2 SUP2 STL2 STF2 STG2 SLP2 SUM2 SBO2 SFF2 SFT2 SMT2 SOB2 SGM2 SBM2 SPB2 SAD2 SOT2 SEQ2 SDM2 SUY2 SEN2 SHR2 SDC2 SCE2 SVO2 SOA2 SAP2 SAR2 SOV2 SBR2 SHU2 SST2 SSU2 SDT2 SHE2 SIB2 SAI2 SHT2 SHS2 SHD2 SVS2 SVD2 SIS2 STK2 SIA2 SIE2 SHL2 SHZ2 SFL2 SCF2 SCT2 SAO2 SCH2 SAW2 SZM2 SPI2 SFA2 SPE2 STE2 SWV2 SOI2 SIN2 SAT3 SOP3 SOS3 SBT3 SBA3 STP3 SNP3 SNS3 STR3 SZO3 SBL3 SAV3 SOC4 SBC4 SWC4 SCO4 SIC4 SHW4 SOM5 SNM5 SBB5 SFX5 SCS6 SZT6 SMI6 "
+    Const SIZES = " SSL2 SAM2 SSO2 SAS2 SLY2 SED2 SVF2 SHF2 SDI2 SMD2 SDO2 SLO2 SSF2 SIQ2 SID2 SDS2 SSK2 SUP2 STL2 STF2 STG2 SLP2 SUM2 SBO2 SFF2 SFT2 SMT2 SOB2 SGM2 SBM2 SPB2 SAD2 SOT2 SEQ2 SDM2 SUY2 SEN2 SHR2 SDC2 SCE2 SVO2 SOA2 SAP2 SAR2 SOV2 SBR2 SHU2 SST2 SSU2 SDT2 SHE2 SIB2 SAI2 SHT2 SHS2 SHD2 SVS2 SVD2 SIS2 STK2 SIA2 SIE2 SHL2 SHZ2 SFL2 SCF2 SCT2 SAO2 SCH2 SAW2 SZM2 SPI2 SFA2 SPE2 STE2 SWV2 SOI2 SIN2 SAT3 SOP3 SOS3 SBT3 SBA3 STP3 SNP3 SNS3 STR3 SZO3 SBL3 SAV3 SZP3 SOC4 SBC4 SWC4 SCO4 SIC4 SHW4 SOM5 SNM5 SBB5 SFX5 SCS6 SZT6 SMI6 SAQ4 "
     ' Codes without channel key, with their field counts.
-    Private GLOBALS As String = " SIT1 SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 SCI1 SCR1 SCQ1 SBD1 "
+    Private GLOBALS As String = " SIT1 SIP4 SSB4 SGW4 SBI4 SBS4 SBG4 SMU1 SLS1 SBZ1 SPS1 SLM6 SCD1 SSM1 SOR1 SPV1 SPP1 SPL1 SPN1 SPT1 SFP2 SVT2 SVP2 SPR1 SCI1 SCR1 SCQ1 SBD1 SLR1 SMR1 "
     ' Codes keyed by their first two fields.
-    Const KEYS2 = " SMI SAV SES SBB SBT SBA SZO SZT SBL "
+    Const KEYS2 = " SMI SAV SES SBB SBT SBA SZO SZT SBL SZP SAQ "
     Const LISTS = " SIQ SID SAI SFD SSD "
     Const INPUTS = " SBR SCO SHU SST SSU SDT SHE SIQ SAI SID SIB SIC SFX SFL SIN SED SVF SHF SHL SHZ SDI SAF SSP SSO SAS SSD SLY SHT SHS SHD SVS SVD SIS SSM STK SIO SLR SMR SCS SAQ SHW SAW SAP SAR SOV SNP SNS SNM SIA SIE "
     Const POSITIONS = " GFF GFT GMT GOB GGM GBM GBO GOP GOU GOS GUM GPB "
@@ -239,7 +243,7 @@ Module SwitcherStandIn
         Try
             Select Case code
                 Case "GIV"
-                    Return String.Join(",", "@GIV", mType, mName, "1.00", mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1)
+                    Return String.Join(",", "@GIV", mType, mName, If(mType = 26, "2.00", "1.00"), mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1)
                 Case "GTD"
                     Return "@GTD," & String.Join(",", Enumerable.Range(1, If(mType >= 26, 2 * mOut, mOut)).Select(Function(o) Dev(o) & "," & Math.Max(2, Val(Rec("SOT", CStr(Dev(o)))(1)))))
                 Case "GSW", "GPW"
@@ -254,6 +258,8 @@ Module SwitcherStandIn
                         If code <> "SSA" Then mTable("RV|" & f(i + 1)) = {f(i)}
                         If code <> "SSV" Then mTable("RA|" & f(i + 1)) = {f(i)}
                     Next
+                Case "GSS"
+                    Return "@GSS," & f(0) & "," & f(1) & If(Val(f(0)) > If(mType = 16, 32, 10), ",,N", ",N")
                 Case "GFS", "GPS"
                     ' Unit status as tagStatus holds it: fans 1..18 "fan,status,rpm", supplies 1..3
                     ' "supply,status"; no fan or supply is here, so status 0 (OK) and 0 rpm.
@@ -337,12 +343,14 @@ Module SwitcherStandIn
     End Sub
 
     ' The records an "all" query lists: LAN ports 1..8, displays 1..8 at most, the command keys as the
-    ' program sends them, else one per input (INPUTS), window (POSITIONS on 26-30) or output.
+    ' program sends them, parallel / tally pins up to 49 (Query keeps 2-24, 27-49), else one per input
+    ' (INPUTS), window (POSITIONS on 26-30) or output.
     Private Function KeyCount(sc As String, code As String) As Integer
         Select Case sc
             Case "SLP" : Return 8
             Case "SDS" : Return Math.Min(mOut, 8)
             Case "STG", "SUP", "STF" : Return If(mType = 16, 10, If(IsS(), 8 + mOut, If(mType >= 17, 9, 8)))
+            Case "SPE", "STE" : Return 49
         End Select
         If INPUTS.Contains(" " & sc & " ") Then Return mIn
         Return If(POSITIONS.Contains(" " & code & " ") AndAlso mType >= 26, 2 * mOut, mOut)
@@ -363,6 +371,7 @@ Module SwitcherStandIn
             Dim pos = IsS() AndAlso POSITIONS.Contains(" " & code & " ")
             Dim keys = Enumerable.Range(1, KeyCount(sc, code)).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
             keys.AddRange(mTable.Keys.Where(Function(k) k.StartsWith(sc & "|")).Select(Function(k) k.Substring(4).Split(","c)(0)).Distinct().Except(keys).OrderBy(Function(k) Val(k)).ToList())
+            If sc = "SPE" OrElse sc = "STE" Then keys = keys.Where(Function(k) Val(k) >= 2 AndAlso Val(k) <> 25 AndAlso Val(k) <> 26).ToList()
             If sc = "SAI" AndAlso mType <= 15 Then keys = keys.Where(Function(k) Val(k) > If(mType >= 14, 3, If(mType >= 12, 4, 5))).ToList()
             Dim body As New List(Of String)
             For Each k In keys
