@@ -192,6 +192,9 @@ Public Class CheckMessageTests
         stAudioLevel(0) = 0 : stAudioLevel(2) = 0
         mCheckMessage("@GAV,1,1,0,2,1,-5", False)
         Assert.Equal({0, -5}, {stAudioLevel(0), stAudioLevel(2)})
+    End Sub
+
+
     ' issue 25: settings read back
     <Fact>
     Public Sub BitmapPositionIsReadBack()
