@@ -128,4 +128,26 @@ Public Class CommandTests
         End Using
     End Sub
 
+    ' Each judge the reply editor offers is the name the reply list shows for the index sent (@SRC).
+    <Fact>
+    Public Sub ReplyJudgeReadsAsTheListNamesIt()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev = Device(9)
+            gRecvCmdEditNo = 1
+            Using lst As New frmCmdRecvList, f As New frmCmdRecv
+                lst.Show()
+                f.Show()
+                f.txMemo.Text = "RPLY"
+                f.btnAscii66.PerformClick()
+                For j = 0 To 2
+                    f.cmbJudeg.SelectedIndex = j
+                    f.btnApply.PerformClick()
+                    lst.DisplayRecvCmdList()
+                    Assert.Equal(f.cmbJudeg.Text, lst.grdRecvCmd.Rows(0).Cells(2).Value)
+                Next
+            End Using
+            mClose()
+        End Using
+    End Sub
+
 End Class

@@ -5,6 +5,7 @@ Partial Class frmCmd元
     Private Sub InitializeComponent()
         Me.SuspendLayout()
         Me.ClientSize = New Size(974, 906)
+        Me.StartPosition = FormStartPosition.CenterScreen
         DataGridViewTextBoxColumn1 = New DataGridViewTextBoxColumn With {.Name = "DataGridViewTextBoxColumn1", .HeaderText = "No.", .Width = 40, .ReadOnly = True}
         Column4 = New DataGridViewTextBoxColumn With {.Name = "Column4", .HeaderText = "Command", .Width = 300, .ReadOnly = True}
         DataGridViewTextBoxColumn2 = New DataGridViewTextBoxColumn With {.Name = "DataGridViewTextBoxColumn2", .HeaderText = "No.", .Width = 40, .ReadOnly = True}
