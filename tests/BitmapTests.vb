@@ -189,4 +189,38 @@ Public Class BitmapTests
             End Try
         End Using
     End Sub
+
+    ' "Upper right" in the bitmap settings' position list draws the preview at the top right and
+    ' sends the position code that SetEfect reads as top right (3).
+    <Fact>
+    Public Sub PositionUpperRightIsSentAndDrawnTopRight()
+        Using dev As New StandInDevice(9), f As New frmBmp
+            FormsTests.Connect(9)
+            Upload(1, 24)
+            f.Show()
+            f.TabControl1.SelectedTab = f.pageBackColor
+            f.cmbPosition.SelectedIndex = f.cmbPosition.Items.IndexOf("Upper right")
+            Dim reply = mSendMessage("@GZP,1", True, 3, False, True)
+            mClose()
+            Assert.Equal({0, f.pnl0.Width}, {f.pic2.Top, f.pic2.Right})
+            Assert.EndsWith(",3", reply)
+        End Using
+    End Sub
+
+    ' Overlay's "Upper right" reaches the unit as the code SetEfect reads as top right (3).
+    <Fact>
+    Public Sub OverlayPositionUpperRightIsSentAsTopRight()
+        Using dev As New StandInDevice(28)
+            FormsTests.Connect(28)
+            Upload(3, 32)
+            Using f As New OverlayBitmapForm
+                f.UpdateDisplay()
+                f.Show()
+                f.cmbPosition.SelectedIndex = f.cmbPosition.Items.IndexOf("Upper right")
+            End Using
+            Dim reply = mSendMessage("@GZO,1,3", True, 3, False, True)
+            mClose()
+            Assert.Equal("@GZO,1,3,3", reply)
+        End Using
+    End Sub
 End Class
