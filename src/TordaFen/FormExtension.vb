@@ -168,9 +168,9 @@ Public Module FormExtension
     End Sub
 
     Private Sub DisableMouseWheelEvent(sender As Object, e As MouseEventArgs)
-        ' Handled = True stops the default wheel scrolling; the cast throws if e is not
-        ' HandledMouseEventArgs.
-        DirectCast(e, HandledMouseEventArgs).Handled = True
+        ' Handled = True stops the default wheel scrolling; Mono hands a plain MouseEventArgs,
+        ' which is left alone.
+        If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 End Module
 End Namespace

@@ -13,7 +13,7 @@ Public Class PanelInputSettingOnlyDigital
                                                                           SendBRIVIRIOCommandSetHDCPEnabledToUnit()
                                                                       End Sub
     Private SelectAllToActiveControlEvent As EventHandler = Sub(sender As Object, e As EventArgs)
-                                                                SelectAllToActiveControl()
+                                                                SelectAllToActiveControl(sender)
                                                             End Sub
     Private SendBRIVIRIOCommandSetInputEqualizerToUnitEvent As EventHandler = Sub(sender As Object, e As EventArgs)
                                                                              SendBRIVIRIOCommandSetInputEqualizerToUnit()
@@ -102,9 +102,9 @@ Public Class PanelInputSettingOnlyDigital
         End Select
     End Sub
 
-    Private Sub SelectAllToActiveControl()
-        ' Relies on child 1 of the active control being a TextBox, as inside a NumericUpDown.
-        CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+    Private Sub SelectAllToActiveControl(sender As Object)
+        ' Relies on child 1 of the entered control being a TextBox, as inside a NumericUpDown.
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Public Sub LostFocusToNumericUpDown(ByRef pNumericUpDown As NumericUpDown)

@@ -527,15 +527,14 @@ Public Class frmAudioInput
     End Sub
 
     ''' <summary>
-    ''' Selects the whole edit text on entry so a typed value replaces it. It assumes the active
-    ''' control is this NumericUpDown and that its child at index 1 is a TextBox. Otherwise the cast
-    ''' throws.
+    ''' Selects the whole edit text on entry so a typed value replaces it. It assumes the
+    ''' child at index 1 of the NumericUpDown that raised Enter is a TextBox.
     ''' </summary>
     Private Sub numLip1_Enter(sender As Object, e As EventArgs) Handles numLip1.Enter
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLip1_LostFocus(sender As Object, e As EventArgs) Handles numLip1.LostFocus
@@ -554,7 +553,7 @@ Public Class frmAudioInput
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLip2_LostFocus(sender As Object, e As EventArgs) Handles numLip2.LostFocus
@@ -573,7 +572,7 @@ Public Class frmAudioInput
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLip3_LostFocus(sender As Object, e As EventArgs) Handles numLip3.LostFocus
@@ -591,7 +590,7 @@ Public Class frmAudioInput
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLip4_LostFocus(sender As Object, e As EventArgs) Handles numLip4.LostFocus
@@ -609,7 +608,7 @@ Public Class frmAudioInput
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLip5_LostFocus(sender As Object, e As EventArgs) Handles numLip5.LostFocus
@@ -628,7 +627,7 @@ Public Class frmAudioInput
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLip6_LostFocus(sender As Object, e As EventArgs) Handles numLip6.LostFocus
@@ -646,7 +645,7 @@ Public Class frmAudioInput
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLip7_LostFocus(sender As Object, e As EventArgs) Handles numLip7.LostFocus
@@ -664,7 +663,7 @@ Public Class frmAudioInput
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLip8_LostFocus(sender As Object, e As EventArgs) Handles numLip8.LostFocus
@@ -682,7 +681,7 @@ Public Class frmAudioInput
         If LoadFlag <> 2 Then
             Exit Sub
         End If
-        CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
+        CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numCH9_LostFocus(sender As Object, e As EventArgs) Handles numLip9.LostFocus

@@ -106,7 +106,7 @@ Partial Public Class frmAudioOutput
         ' which sends it.
         If LoadFlag <> 2 Then
             'Disable Mouse Wheel
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -154,7 +154,7 @@ Partial Public Class frmAudioOutput
         ' it.
         If LoadFlag <> 2 Then
             'Disable Mouse Wheel
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -195,7 +195,7 @@ Partial Public Class frmAudioOutput
         ' it.
         If LoadFlag <> 2 Then
             'Disable Mouse Wheel
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 

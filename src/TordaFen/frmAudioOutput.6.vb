@@ -44,7 +44,7 @@ Partial Public Class frmAudioOutput
     Private Sub numLipSync1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numLipSync1.MouseWheel
         'LipSync
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>

@@ -517,7 +517,7 @@ EndProc:
         ' The wheel is blocked only until loading ends. After that, each wheel step changes the
         ' value and sends one @SLO.
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
 
     End Sub
@@ -713,7 +713,7 @@ EndProc:
         ' The wheel is blocked only before loading ends. Once LoadFlag is 2, each wheel step sends
         ' an @SLO.
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
 
     End Sub

@@ -622,7 +622,7 @@ Partial Public Class frmBmp
     ''' the bitmap group.
     ''' </summary>
     Private Sub cmbSecterMode_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbSecterMode.MouseWheel
-        CType(e, HandledMouseEventArgs).Handled = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>

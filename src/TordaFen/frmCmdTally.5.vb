@@ -506,11 +506,10 @@ Partial Public Class frmCmdTally
 #Region "cmbExcA_MouseWheel"
     ''' <summary>
     ''' There is no LoadFlag guard, so the wheel never changes the selection, even while loading.
-    ''' This depends on the event args being a HandledMouseEventArgs. Unlike the other combo boxes,
-    ''' no Try surrounds this cast.
+    ''' Mono hands a plain MouseEventArgs, which is left alone.
     ''' </summary>
     Private Sub cmbExcA_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbExcA.MouseWheel
-        CType(e, HandledMouseEventArgs).Handled = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 #End Region
 #Region "cmbExcA_SelectedIndexChanged"

@@ -108,13 +108,13 @@ Partial Public Class frmCmdTally
     End Sub
 
     ''' <summary>
-    ''' This relies on the focused control being the NumericUpDown itself, whose child at index 1 is
-    ''' its text edit. If that child order changes, DirectCast throws. Selecting the whole text lets
+    ''' This relies on the NumericUpDown that raised Enter keeping its text edit at child index
+    ''' 1. If that child order changes, DirectCast throws. Selecting the whole text lets
     ''' typing replace the value instead of being added to it.
     ''' </summary>
     Private Sub numTimeF_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeF.Enter
         If LoadFlag <> 2 Then Exit Sub
-        DirectCast(Me.ActiveControl.Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
 
     Private Sub numTimeF_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeF.KeyDown
@@ -138,7 +138,7 @@ Partial Public Class frmCmdTally
 
     Private Sub numTimeG_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeG.Enter
         If LoadFlag <> 2 Then Exit Sub
-        DirectCast(Me.ActiveControl.Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
 
     Private Sub numTimeG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeG.KeyDown
@@ -157,7 +157,7 @@ Partial Public Class frmCmdTally
 
     Private Sub numTimeH_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeH.Enter
         If LoadFlag <> 2 Then Exit Sub
-        DirectCast(Me.ActiveControl.Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
 
     Private Sub numTimeH_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeH.KeyDown
@@ -176,7 +176,7 @@ Partial Public Class frmCmdTally
 
     Private Sub numTimeI_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numTimeI.Enter
         If LoadFlag <> 2 Then Exit Sub
-        DirectCast(Me.ActiveControl.Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
 
     Private Sub numTimeI_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numTimeI.KeyDown
@@ -317,7 +317,7 @@ Partial Public Class frmCmdTally
     ''' </summary>
     Private Sub numNonOperation1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numNonOperation1.Enter
         If LoadFlag <> 2 Then Exit Sub
-        DirectCast(Me.ActiveControl.Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
+        DirectCast(CType(sender, Control).Controls.Item(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
 
     Private Sub numNonOperation1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numNonOperation1.LostFocus

@@ -650,7 +650,7 @@ Partial Public Class frmIP
     Private Sub cmbOutBSCIConnect_MouseWheel(sender As Object, e As MouseEventArgs) Handles cmbOutBSCIConnect.MouseWheel
         ' This is the same wheel blocking as the other combo boxes, but without a Try block an
         ' InvalidCastException would propagate from here.
-        CType(e, HandledMouseEventArgs).Handled = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub cmbOutBSCIConnect_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutBSCIConnect.SelectedIndexChanged

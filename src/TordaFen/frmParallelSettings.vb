@@ -151,7 +151,7 @@ Public Class frmParallelSettings
     Private Sub numRotaryEncoder_MouseWheel(sender As Object, e As MouseEventArgs) Handles numRotaryEncoder.MouseWheel
         ' The wheel is blocked only before the form is ready. After that it changes the value and
         ' sends it.
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True : Exit Sub
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True : Exit Sub
     End Sub
 
     Private Sub numRotaryEncoder_ValueChanged(sender As Object, e As EventArgs) Handles numRotaryEncoder.ValueChanged
@@ -247,7 +247,7 @@ Public Class frmParallelSettings
     End Sub
 
     Private Sub NumSwitchFilter_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumSwitchFilter.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True : Exit Sub
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True : Exit Sub
     End Sub
 
     Private Sub NumSwitchFilter_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumSwitchFilter.Validating
@@ -279,7 +279,7 @@ Public Class frmParallelSettings
     End Sub
 
     Private Sub NumRotaryEncoderFilter_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumRotaryEncoderFilter.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True : Exit Sub
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True : Exit Sub
     End Sub
 
     Private Sub NumRotaryEncoderFilter_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumRotaryEncoderFilter.Validating

@@ -123,7 +123,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numBright1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright1.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -175,7 +175,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright2.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -211,7 +211,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright3.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -247,7 +247,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright4.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -283,7 +283,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright5.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -319,7 +319,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright6.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -355,7 +355,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright7.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -391,7 +391,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright8.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -427,7 +427,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright9.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -489,7 +489,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed1.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -530,7 +530,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen1.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -569,7 +569,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue1.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -608,7 +608,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed2.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -648,7 +648,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen2.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -684,7 +684,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue2.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -724,7 +724,7 @@ Partial Public Class frmVideoInput
 
     Private Sub NumContRed3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContRed3.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -763,7 +763,7 @@ Partial Public Class frmVideoInput
 
     Private Sub NumContGreen3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContGreen3.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -800,7 +800,7 @@ Partial Public Class frmVideoInput
 
     Private Sub NumContBlue3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContBlue3.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -836,7 +836,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed4.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -876,7 +876,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen4.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -912,7 +912,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue4.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -949,7 +949,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed5.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 

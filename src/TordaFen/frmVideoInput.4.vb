@@ -35,14 +35,14 @@ Partial Public Class frmVideoInput
 
 #Region "   Video Outputs"
     ''' <summary>
-    ''' This assumes the form's ActiveControl is this up-down when Enter fires, with its edit box at
+    ''' The up-down that raised Enter keeps its edit box at
     ''' child index 1. Selecting the text lets typed digits replace the old value.
     ''' </summary>
     Private Sub numContGreen5_Enter(sender As Object, e As EventArgs) Handles numContGreen5.Enter
         ' Text is selected only in the idle state, so focus changes made while loading or sending
         ' leave the text untouched.
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -61,7 +61,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContGreen5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen5.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     ''' <summary>
@@ -108,7 +108,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue5_Enter(sender As Object, e As EventArgs) Handles numContBlue5.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -119,7 +119,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue5.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue5.Validating
@@ -149,7 +149,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed6_Enter(sender As Object, e As EventArgs) Handles numContRed6.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -160,7 +160,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed6.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContRed6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed6.Validating
@@ -191,7 +191,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen6_Enter(sender As Object, e As EventArgs) Handles numContGreen6.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -202,7 +202,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen6.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContGreen6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen6.Validating
@@ -229,7 +229,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue6_Enter(sender As Object, e As EventArgs) Handles numContBlue6.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -240,7 +240,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue6.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue6.Validating
@@ -270,7 +270,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContRed7_Enter(sender As Object, e As EventArgs) Handles numContRed7.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -281,7 +281,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed7.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContRed7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed7.Validating
@@ -311,7 +311,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen7_Enter(sender As Object, e As EventArgs) Handles numContGreen7.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -322,7 +322,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen7.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContGreen7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen7.Validating
@@ -349,7 +349,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue7_Enter(sender As Object, e As EventArgs) Handles numContBlue7.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -360,7 +360,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue7.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue7.Validating
@@ -387,7 +387,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed8_Enter(sender As Object, e As EventArgs) Handles numContRed8.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -398,7 +398,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed8.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContRed8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed8.Validating
@@ -428,7 +428,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen8_Enter(sender As Object, e As EventArgs) Handles numContGreen8.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -439,7 +439,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen8.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContGreen8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen8.Validating
@@ -466,7 +466,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue8_Enter(sender As Object, e As EventArgs) Handles numContBlue8.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -477,7 +477,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue8.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue8.Validating
@@ -504,7 +504,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed9_Enter(sender As Object, e As EventArgs) Handles numContRed9.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -515,7 +515,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed9.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContRed9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed9.Validating
@@ -545,7 +545,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen9_Enter(sender As Object, e As EventArgs) Handles numContGreen9.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -556,7 +556,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen9.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContGreen9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen9.Validating
@@ -583,7 +583,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue9_Enter(sender As Object, e As EventArgs) Handles numContBlue9.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -594,7 +594,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue9.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue9.Validating
@@ -654,7 +654,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue1_Enter(sender As Object, e As EventArgs) Handles numHue1.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -665,7 +665,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue1.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue1.Validating
@@ -690,7 +690,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue2_Enter(sender As Object, e As EventArgs) Handles numHue2.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -701,7 +701,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue2.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue2.Validating
@@ -724,7 +724,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub NumHue3_Enter(sender As Object, e As EventArgs) Handles NumHue3.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -735,7 +735,7 @@ Partial Public Class frmVideoInput
 
     Private Sub NumHue3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumHue3.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub NumHue3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumHue3.Validating
@@ -758,7 +758,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue4_Enter(sender As Object, e As EventArgs) Handles numHue4.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -769,7 +769,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue4.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue4.Validating
@@ -789,7 +789,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue5_Enter(sender As Object, e As EventArgs) Handles numHue5.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -800,7 +800,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue5.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue5.Validating
@@ -820,7 +820,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue6_Enter(sender As Object, e As EventArgs) Handles numHue6.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -831,7 +831,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue6.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue6.Validating
@@ -852,7 +852,7 @@ Partial Public Class frmVideoInput
     Private Sub numHue7_Enter(sender As Object, e As EventArgs) Handles numHue7.Enter
 
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -864,7 +864,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue7.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue7.Validating
@@ -885,7 +885,7 @@ Partial Public Class frmVideoInput
     Private Sub numHue8_Enter(sender As Object, e As EventArgs) Handles numHue8.Enter
 
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -897,7 +897,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue8.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue8.Validating
@@ -918,7 +918,7 @@ Partial Public Class frmVideoInput
     Private Sub numHue9_Enter(sender As Object, e As EventArgs) Handles numHue9.Enter
 
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -930,7 +930,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numHue9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue9.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue9.Validating
@@ -974,7 +974,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numSat1_Enter(sender As Object, e As EventArgs) Handles numSat1.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -985,7 +985,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numSat1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat1.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numSat1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSat1.Validating
@@ -1013,7 +1013,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numSat2_Enter(sender As Object, e As EventArgs) Handles numSat2.Enter
         If LoadFlag <> 2 Then Exit Sub
-        With ActiveControl
+        With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
     End Sub
@@ -1024,7 +1024,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numSat2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat2.MouseWheel
         If LoadFlag = 2 Then Exit Sub
-        CType(e, HandledMouseEventArgs).Handled() = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     ''' <summary>

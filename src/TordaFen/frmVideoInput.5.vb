@@ -35,7 +35,7 @@ Partial Public Class frmVideoInput
     ''' value mid-send or mid-load.
     ''' </summary>
     Private Sub NumSat3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumSat3.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     ''' <summary>
     ''' While a send is running (LoadFlag 1), validation is cancelled. This keeps focus in the box
@@ -59,7 +59,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSat4)
     End Sub
     Private Sub numSat4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSat4_Validating(sender As Object, e As CancelEventArgs) Handles numSat4.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -79,7 +79,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSat5)
     End Sub
     Private Sub numSat5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat5.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSat5_Validating(sender As Object, e As CancelEventArgs) Handles numSat5.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -99,7 +99,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSat6)
     End Sub
     Private Sub numSat6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat6.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSat6_Validating(sender As Object, e As CancelEventArgs) Handles numSat6.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -119,7 +119,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSat7)
     End Sub
     Private Sub numSat7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat7.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSat7_Validating(sender As Object, e As CancelEventArgs) Handles numSat7.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -139,7 +139,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSat8)
     End Sub
     Private Sub numSat8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat8.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSat8_Validating(sender As Object, e As CancelEventArgs) Handles numSat8.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -159,7 +159,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSat9)
     End Sub
     Private Sub numSat9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat9.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSat9_Validating(sender As Object, e As CancelEventArgs) Handles numSat9.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -201,7 +201,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSetup1)
     End Sub
     Private Sub numSetup1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup1_Validating(sender As Object, e As CancelEventArgs) Handles numSetup1.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -228,7 +228,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSetup2)
     End Sub
     Private Sub numSetup2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup2.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup2_Validating(sender As Object, e As CancelEventArgs) Handles numSetup2.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -249,7 +249,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(NumSetup3)
     End Sub
     Private Sub NumSetup3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumSetup3.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub NumSetup3_Validating(sender As Object, e As CancelEventArgs) Handles NumSetup3.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -270,7 +270,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSetup4)
     End Sub
     Private Sub numSetup4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup4_Validating(sender As Object, e As CancelEventArgs) Handles numSetup4.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -291,7 +291,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSetup5)
     End Sub
     Private Sub numSetup5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup5.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup5_Validating(sender As Object, e As CancelEventArgs) Handles numSetup5.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -312,7 +312,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSetup6)
     End Sub
     Private Sub numSetup6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup6.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup6_Validating(sender As Object, e As CancelEventArgs) Handles numSetup6.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -333,7 +333,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSetup7)
     End Sub
     Private Sub numSetup7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup7.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup7_Validating(sender As Object, e As CancelEventArgs) Handles numSetup7.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -354,7 +354,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSetup8)
     End Sub
     Private Sub numSetup8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup8.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup8_Validating(sender As Object, e As CancelEventArgs) Handles numSetup8.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -375,7 +375,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numSetup9)
     End Sub
     Private Sub numSetup9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup9.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup9_Validating(sender As Object, e As CancelEventArgs) Handles numSetup9.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -457,7 +457,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numCount1)
     End Sub
     Private Sub numCount1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numCount1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numCount1_Validating(sender As Object, e As CancelEventArgs) Handles numCount1.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -507,7 +507,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numCount2)
     End Sub
     Private Sub numCount2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numCount2.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numCount2_Validating(sender As Object, e As CancelEventArgs) Handles numCount2.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -553,7 +553,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numCount3)
     End Sub
     Private Sub numCount3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numCount3.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numCount3_Validating(sender As Object, e As CancelEventArgs) Handles numCount3.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -599,7 +599,7 @@ Partial Public Class frmVideoInput
         mNumericUpDownLostFocus(numCount4)
     End Sub
     Private Sub numCount4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numCount4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numCount4_Validating(sender As Object, e As CancelEventArgs) Handles numCount4.Validating
         If LoadFlag = 1 Then e.Cancel = True

@@ -15,7 +15,7 @@ Partial Public Class frmVideoInput
     Private Sub numCount5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numCount5.MouseWheel
         ' Unlike the combo boxes, the wheel is blocked here only outside state 2. In state 2 the
         ' wheel changes the value, and that change is rounded and sent like a typed one.
-        If LoadFlag <> 2 Then CType(e, Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is Windows.Forms.HandledMouseEventArgs Then CType(e, Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numCount5_Validating(sender As Object, e As CancelEventArgs) Handles numCount5.Validating

@@ -189,7 +189,7 @@ Partial Public Class frmVideoInput
         ' This is the reverse of the combo boxes: the wheel may change the count once ready, and
         ' each step then sends through ValueChanged. It is blocked only while loading or mid-send.
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -227,7 +227,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numCount7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numCount7.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -257,7 +257,7 @@ Partial Public Class frmVideoInput
 
     Private Sub numCount8_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numCount8.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 

@@ -167,7 +167,7 @@ Partial Public Class frmVideoInput500
         If LoadFlag <> 2 Then
             ' Marking the wheel event handled stops the NumericUpDown from stepping its value
             ' while sending is blocked.
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numBright3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright3.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -223,7 +223,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numBright4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright4.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -248,7 +248,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numBright5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright5.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -300,7 +300,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContRed2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed2.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -327,7 +327,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContGreen2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen2.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -352,7 +352,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContBlue2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue2.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -377,7 +377,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub NumContRed3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContRed3.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -402,7 +402,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub NumContGreen3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContGreen3.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -427,7 +427,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub NumContBlue3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContBlue3.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -452,7 +452,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContRed4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed4.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -477,7 +477,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContGreen4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen4.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -502,7 +502,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContBlue4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue4.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -527,7 +527,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContRed5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed5.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -552,7 +552,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContGreen5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen5.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -577,7 +577,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numContBlue5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue5.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -623,7 +623,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numHue2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue2.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -648,7 +648,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub NumHue3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumHue3.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -673,7 +673,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numHue4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue4.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
@@ -698,7 +698,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub numHue5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue5.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled() = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 

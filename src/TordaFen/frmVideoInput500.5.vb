@@ -38,7 +38,7 @@ Partial Public Class frmVideoInput500
 		If LoadFlag <> 2 Then
 			' Wheel input is ignored unless the page is live, so scrolling while loading or
 			' mid-send cannot change the value.
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -70,7 +70,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub NumSat3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSat3.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -98,7 +98,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numSat4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSat4.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -120,7 +120,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numSat5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSat5.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -166,7 +166,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numSetup2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSetup2.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -196,7 +196,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub NumSetup3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSetup3.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -224,7 +224,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numSetup4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSetup4.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -246,7 +246,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numSetup5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSetup5.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -319,7 +319,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numCount1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numCount1.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -369,7 +369,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numCount2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numCount2.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -414,7 +414,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub numCount3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numCount3.MouseWheel
 		If LoadFlag <> 2 Then
-			DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 

@@ -199,7 +199,7 @@ Partial Public Class frmVideoInput500
     Private Sub numBright1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright1.MouseWheel
         ' Unlike on the combo boxes, the wheel is blocked only while LoadFlag is not 2. After
         ' loading, each wheel step changes the value and sends a command.
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numBright1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright1.Validating
         ' LoadFlag is 1 only while a value is being sent. Cancelling validation then keeps focus
@@ -229,7 +229,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numContRed1)
     End Sub
     Private Sub numContRed1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numContRed1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed1.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -254,7 +254,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numContGreen1)
     End Sub
     Private Sub numContGreen1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numContGreen1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen1.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -277,7 +277,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numContBlue1)
     End Sub
     Private Sub numContBlue1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numContBlue1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue1.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -299,7 +299,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numHue1)
     End Sub
     Private Sub numHue1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numHue1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue1.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -321,7 +321,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSat1)
     End Sub
     Private Sub numSat1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSat1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSat1.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -343,7 +343,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSetup1)
     End Sub
     Private Sub numSetup1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSetup1.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -398,7 +398,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness1)
     End Sub
     Private Sub numSharpness1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness1.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -422,7 +422,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness2)
     End Sub
     Private Sub numSharpness2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness2.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness2.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -445,7 +445,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness3)
     End Sub
     Private Sub numSharpness3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness3.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness3.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -467,7 +467,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness4)
     End Sub
     Private Sub numSharpness4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness4.Validating
         If LoadFlag <> 1 Then Exit Sub
@@ -489,7 +489,7 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness5)
     End Sub
     Private Sub numSharpness5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness5.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness5.Validating
         If LoadFlag <> 1 Then Exit Sub

@@ -164,7 +164,7 @@ Public Class frmVideoInputEX32
     Private Sub Mouse_Cancel(sender As Object, e As EventArgs)
         ' Marking the wheel event handled keeps the wheel from changing the value while the user
         ' scrolls.
-        DirectCast(e, HandledMouseEventArgs).Handled = True
+        If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub GetVideoInputCommand()

@@ -111,7 +111,7 @@ Partial Public Class frmVideoOutput
         ' On numeric fields the wheel is blocked only while loading or sending. In normal use it
         ' still steps the value, and each step sends a command.
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -268,7 +268,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numInPosH1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles numInPosH1.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -341,7 +341,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numInPosV1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles numInPosV1.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 

@@ -118,7 +118,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numInSizeH1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInSizeH1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
@@ -241,7 +241,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInSizeV1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInSizeV1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
@@ -352,7 +352,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskLeft1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInMaskLeft1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
@@ -430,7 +430,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskTop1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInMaskTop1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
@@ -509,7 +509,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskRight1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInMaskRight1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
@@ -586,7 +586,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskBottom1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInMaskBottom1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here

@@ -391,7 +391,7 @@ Partial Public Class frmVideoOutput
         ' This is the reverse of the combo boxes: the wheel is blocked only while loading or
         ' sending, and works when LoadFlag is 2.
         If LoadFlag <> 2 Then
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -447,7 +447,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumPosH3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosH3.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -498,7 +498,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumPosH4_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosH4.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -549,7 +549,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumPosV2_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosV2.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -600,7 +600,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumPosV3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosV3.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -651,7 +651,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumPosV4_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosV4.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -706,7 +706,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumSizeH2_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumSizeH2.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
@@ -758,7 +758,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumSizeH3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumSizeH3.MouseWheel
         If LoadFlag <> 2 Then
-            CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 

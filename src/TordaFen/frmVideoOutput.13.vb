@@ -69,7 +69,7 @@ Partial Public Class frmVideoOutput
 		' Marking the wheel event handled stops the spin box from stepping its value while
 		' LoadFlag is not 2. Without this, scrolling during a send would change the value while
 		' the ValueChanged guard drops it, so the screen and the device would disagree.
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumSizeH4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeH4.Validating
@@ -110,7 +110,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumSizeV2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeV2.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumSizeV2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeV2.Validating
@@ -149,7 +149,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumSizeV3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeV3.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumSizeV3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeV3.Validating
@@ -189,7 +189,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumSizeV4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeV4.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumSizeV4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeV4.Validating
@@ -226,7 +226,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskLeft2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskLeft2.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskLeft2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskLeft2.Validating
@@ -268,7 +268,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskLeft3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskLeft3.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskLeft3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskLeft3.Validating
@@ -304,7 +304,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskLeft4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskLeft4.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskLeft4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskLeft4.Validating
@@ -340,7 +340,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskTop2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskTop2.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskTop2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskTop2.Validating
@@ -380,7 +380,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskTop3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskTop3.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskTop3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskTop3.Validating
@@ -416,7 +416,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskTop4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskTop4.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskTop4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskTop4.Validating
@@ -452,7 +452,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskRight2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskRight2.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskRight2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskRight2.Validating
@@ -488,7 +488,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskRight3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskRight3.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskRight3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskRight3.Validating
@@ -524,7 +524,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskRight4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskRight4.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskRight4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskRight4.Validating
@@ -560,7 +560,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskBottom2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskBottom2.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskBottom2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskBottom2.Validating
@@ -596,7 +596,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskBottom3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskBottom3.MouseWheel
-		If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskBottom3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskBottom3.Validating

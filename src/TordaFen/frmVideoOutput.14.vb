@@ -32,7 +32,7 @@ Partial Public Class frmVideoOutput
     Private Sub NumMaskBottom4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskBottom4.MouseWheel
         ' The wheel is blocked only while not idle, so it cannot change the value during a send or
         ' adjustment. While idle it steps the value, and each step sends to the device.
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumMaskBottom4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskBottom4.Validating
@@ -378,7 +378,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numOverScan2)
     End Sub
     Private Sub numOverScan2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan2.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numOverScan2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numOverScan2.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -409,7 +409,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numOverScan3)
     End Sub
     Private Sub numOverScan3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan3.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numOverScan3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numOverScan3.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -435,7 +435,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numOverScan4)
     End Sub
     Private Sub numOverScan4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numOverScan4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numOverScan4.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -467,7 +467,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInPosH2)
     End Sub
     Private Sub numInPosH2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInPosH2.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInPosH2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInPosH2.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -503,7 +503,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInPosH3)
     End Sub
     Private Sub numInPosH3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInPosH3.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInPosH3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInPosH3.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -534,7 +534,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInPosH4)
     End Sub
     Private Sub numInPosH4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInPosH4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInPosH4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInPosH4.Validating
         If LoadFlag = 1 Then e.Cancel = True

@@ -71,7 +71,7 @@ Partial Public Class frmVideoOutput
         ' unhandled after this event. Marking it handled here drops the step whenever LoadFlag is
         ' anything but 2. That covers a running send as well as any other state the screen may be
         ' in.
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosV2_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV2.Validating
@@ -113,7 +113,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosV3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosV3.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosV3_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV3.Validating
@@ -151,7 +151,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosV4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosV4.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosV4_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV4.Validating
@@ -191,7 +191,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInSizeH2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeH2.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInSizeH2_Validating(sender As Object, e As CancelEventArgs) Handles numInSizeH2.Validating
@@ -231,7 +231,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInSizeH3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeH3.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInSizeH3_Validating(sender As Object, e As CancelEventArgs) Handles numInSizeH3.Validating
@@ -269,7 +269,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInSizeH4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeH4.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInSizeH4_Validating(sender As Object, e As CancelEventArgs) Handles numInSizeH4.Validating
@@ -307,7 +307,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInSizeV2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeV2.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInSizeV2_Validating(sender As Object, e As CancelEventArgs) Handles numInSizeV2.Validating
@@ -345,7 +345,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInSizeV3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeV3.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInSizeV3_Validating(sender As Object, e As CancelEventArgs) Handles numInSizeV3.Validating
@@ -383,7 +383,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInSizeV4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeV4.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInSizeV4_Validating(sender As Object, e As CancelEventArgs) Handles numInSizeV4.Validating
@@ -421,7 +421,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskLeft2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskLeft2.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskLeft2_Validating(sender As Object, e As CancelEventArgs) Handles numInMaskLeft2.Validating
@@ -462,7 +462,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskLeft3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskLeft3.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskLeft3_Validating(sender As Object, e As CancelEventArgs) Handles numInMaskLeft3.Validating
@@ -500,7 +500,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskLeft4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskLeft4.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskLeft4_Validating(sender As Object, e As CancelEventArgs) Handles numInMaskLeft4.Validating
@@ -538,7 +538,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskTop2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskTop2.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskTop2_Validating(sender As Object, e As CancelEventArgs) Handles numInMaskTop2.Validating
@@ -578,7 +578,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskTop3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskTop3.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskTop3_Validating(sender As Object, e As CancelEventArgs) Handles numInMaskTop3.Validating
@@ -616,7 +616,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskTop4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskTop4.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskTop4_Validating(sender As Object, e As CancelEventArgs) Handles numInMaskTop4.Validating
@@ -654,7 +654,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskRight2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskRight2.MouseWheel
-        If LoadFlag <> 2 Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskRight2_Validating(sender As Object, e As CancelEventArgs) Handles numInMaskRight2.Validating

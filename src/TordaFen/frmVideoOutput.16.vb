@@ -29,7 +29,7 @@ Partial Public Class frmVideoOutput
         ' The wheel is swallowed unless LoadFlag is 2, so the value cannot step while a send or
         ' auto detection runs. Windows Forms raises MouseWheel with HandledMouseEventArgs, and
         ' setting Handled stops the up-down from stepping.
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskRight3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight3.Validating
@@ -81,7 +81,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskRight4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskRight4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskRight4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight4.Validating
@@ -121,7 +121,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskBottom2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom2.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskBottom2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom2.Validating
@@ -161,7 +161,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskBottom3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom3.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskBottom3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom3.Validating
@@ -201,7 +201,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskBottom4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskBottom4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom4.Validating
@@ -596,7 +596,7 @@ Partial Public Class frmVideoOutput
     ''' The wheel is swallowed unless LoadFlag is 2.
     ''' </summary>
     Private Sub numOverScan5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan5.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>
@@ -635,7 +635,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numOverScan6_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan6.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numOverScan6_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numOverScan6.Validating
@@ -670,7 +670,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numOverScan7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan7.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numOverScan7_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numOverScan7.Validating

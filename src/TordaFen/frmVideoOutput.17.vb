@@ -34,7 +34,7 @@ Partial Public Class frmVideoOutput
     Private Sub numOverScan8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOverScan8.MouseWheel
         ' Setting Handled on the HandledMouseEventArgs stops the NumericUpDown from applying the
         ' wheel step.
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>
@@ -83,7 +83,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numOverScan9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOverScan9.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numOverScan9_Validating(sender As Object, e As CancelEventArgs) Handles numOverScan9.Validating
@@ -238,7 +238,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosH5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosH5.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>
@@ -291,7 +291,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosH6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosH6.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosH6_Validating(sender As Object, e As CancelEventArgs) Handles numInPosH6.Validating
@@ -332,7 +332,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosH7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosH7.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosH7_Validating(sender As Object, e As CancelEventArgs) Handles numInPosH7.Validating
@@ -373,7 +373,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosH8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosH8.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosH8_Validating(sender As Object, e As CancelEventArgs) Handles numInPosH8.Validating
@@ -414,7 +414,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosH9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosH9.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosH9_Validating(sender As Object, e As CancelEventArgs) Handles numInPosH9.Validating
@@ -462,7 +462,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosV5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosV5.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosV5_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV5.Validating
@@ -507,7 +507,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosV6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosV6.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosV6_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV6.Validating
@@ -548,7 +548,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosV7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosV7.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosV7_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV7.Validating
@@ -589,7 +589,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosV8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosV8.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosV8_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV8.Validating
@@ -630,7 +630,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosV9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInPosV9.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInPosV9_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV9.Validating
@@ -678,7 +678,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInSizeH5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeH5.MouseWheel
-        If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInSizeH5_Validating(sender As Object, e As CancelEventArgs) Handles numInSizeH5.Validating

@@ -38,7 +38,7 @@ Partial Public Class frmVideoOutput
     Private Sub numInSizeH6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeH6.MouseWheel
         ' Setting Handled makes the control skip its own wheel step, so the value does not change.
         ' Handling is left alone only when LoadFlag is 2.
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     ''' <summary>
     ''' Validating is raised when focus leaves, including a move caused by disabling the field
@@ -95,7 +95,7 @@ Partial Public Class frmVideoOutput
     End Sub
     
     Private Sub numInSizeH7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeH7.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInSizeH7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInSizeH7.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -135,7 +135,7 @@ Partial Public Class frmVideoOutput
     End Sub
     
     Private Sub numInSizeH8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeH8.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInSizeH8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInSizeH8.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -174,7 +174,7 @@ Partial Public Class frmVideoOutput
     End Sub
     
     Private Sub numInSizeV9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInSizeV9.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInSizeV9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInSizeV9.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -214,7 +214,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskLeft5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskLeft5.MouseWheel
         ' Same wheel block as the size fields: no stepping unless LoadFlag is 2.
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskLeft5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskLeft5.Validating
         ' Cancelled only while a send is running.
@@ -259,7 +259,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskLeft6)
     End Sub
     Private Sub numInMaskLeft6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskLeft6.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskLeft6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskLeft6.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -295,7 +295,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskLeft7)
     End Sub
     Private Sub numInMaskLeft7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskLeft7.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskLeft7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskLeft7.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -331,7 +331,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskLeft8)
     End Sub
     Private Sub numInMaskLeft8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskLeft8.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskLeft8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskLeft8.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -367,7 +367,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskLeft9)
     End Sub
     Private Sub numInMaskLeft9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskLeft9.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskLeft9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskLeft9.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -404,7 +404,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskTop5)
     End Sub
     Private Sub numInMaskTop5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskTop5.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskTop5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskTop5.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -443,7 +443,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskTop6)
     End Sub
     Private Sub numInMaskTop6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskTop6.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskTop6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskTop6.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -479,7 +479,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskTop7)
     End Sub
     Private Sub numInMaskTop7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskTop7.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskTop7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskTop7.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -515,7 +515,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskTop8)
     End Sub
     Private Sub numInMaskTop8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskTop8.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskTop8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskTop8.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -551,7 +551,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskTop9)
     End Sub
     Private Sub numInMaskTop9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskTop9.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskTop9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskTop9.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -588,7 +588,7 @@ Partial Public Class frmVideoOutput
         Call mNumericUpDownLostFocus(numInMaskRight5)
     End Sub
     Private Sub numInMaskRight5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskRight5.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskRight5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight5.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -629,7 +629,7 @@ Partial Public Class frmVideoOutput
     End Sub
     
     Private Sub numInMaskRight6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numInMaskRight6.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numInMaskRight6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight6.Validating
         If LoadFlag = 1 Then e.Cancel = True

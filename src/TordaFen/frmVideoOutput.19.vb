@@ -65,7 +65,7 @@ Partial Public Class frmVideoOutput
         ' Marking the wheel event handled stops the wheel from changing the value unless the form
         ' is ready to send.
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskRight8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight8.Validating
@@ -104,7 +104,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskRight9_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskRight9.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskRight9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight9.Validating
@@ -144,7 +144,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskBottom5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom5.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom5.Validating
@@ -181,7 +181,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskBottom6_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom6.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom6.Validating
@@ -218,7 +218,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskBottom7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom7.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom7.Validating
@@ -255,7 +255,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskBottom8_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom8.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom8.Validating
@@ -292,7 +292,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskBottom9_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom9.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom9.Validating
@@ -341,7 +341,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numBri1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numBri1.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numBri1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBri1.Validating
@@ -377,7 +377,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numBri2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numBri2.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numBri2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBri2.Validating
@@ -412,7 +412,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numBri3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numBri3.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numBri3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBri3.Validating
@@ -469,7 +469,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numConR1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numConR1.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numConR1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numConR1.Validating
@@ -506,7 +506,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numConG1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numConG1.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numConG1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numConG1.Validating
@@ -543,7 +543,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numConB1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numConB1.MouseWheel
         If LoadFlag <> 2 Then
-            DirectCast(e, HandledMouseEventArgs).Handled = True
+            If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numConB1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numConB1.Validating

@@ -16,7 +16,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numBri4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBri4.MouseWheel
         '若不等于2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>
@@ -81,7 +81,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConR2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConR2.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConR2_Validating(sender As Object, e As CancelEventArgs) Handles numConR2.Validating
@@ -136,7 +136,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConR3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConR3.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConR3_Validating(sender As Object, e As CancelEventArgs) Handles numConR3.Validating
@@ -183,7 +183,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConR4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConR4.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConR4_Validating(sender As Object, e As CancelEventArgs) Handles numConR4.Validating
@@ -230,7 +230,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConB2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConB2.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConB2_Validating(sender As Object, e As CancelEventArgs) Handles numConB2.Validating
@@ -280,7 +280,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConB3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConB3.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConB3_Validating(sender As Object, e As CancelEventArgs) Handles numConB3.Validating
@@ -327,7 +327,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConB4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConB4.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConB4_Validating(sender As Object, e As CancelEventArgs) Handles numConB4.Validating
@@ -374,7 +374,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConG2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConG2.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConG2_Validating(sender As Object, e As CancelEventArgs) Handles numConG2.Validating
@@ -421,7 +421,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConG3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConG3.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConG3_Validating(sender As Object, e As CancelEventArgs) Handles numConG3.Validating
@@ -468,7 +468,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConG4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConG4.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConG4_Validating(sender As Object, e As CancelEventArgs) Handles numConG4.Validating
@@ -835,7 +835,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numSwitchingSpeed1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSwitchingSpeed1.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>

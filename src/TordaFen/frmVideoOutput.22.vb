@@ -80,7 +80,7 @@ Partial Public Class frmVideoOutput
     ''' and a send.
     ''' </summary>
     Private Sub numSwitchingSpeed2_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numSwitchingSpeed2.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     ''' <summary>
     ''' A send is running while LoadFlag is 1. Cancelling keeps focus from validating away from this
@@ -127,7 +127,7 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numSwitchingSpeed3)
     End Sub
     Private Sub numSwitchingSpeed3_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numSwitchingSpeed3.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSwitchingSpeed3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSwitchingSpeed3.Validating
         If LoadFlag = 1 Then e.Cancel = True
@@ -156,7 +156,7 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numSwitchingSpeed4)
     End Sub
     Private Sub numSwitchingSpeed4_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numSwitchingSpeed4.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSwitchingSpeed4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSwitchingSpeed4.Validating
         If LoadFlag = 1 Then e.Cancel = True

@@ -134,7 +134,7 @@ numInSizeV5_GotFocus_Error:
 		If LoadFlag <> FormLoadStatue.Done Then
 			' WinForms raises MouseWheel with HandledMouseEventArgs; marking it handled stops the
 			' wheel from stepping the value while the form is loading or a send is in progress.
-			DirectCast(e,System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e,System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -195,7 +195,7 @@ numInSizeV6_GotFocus_Error:
 
 	Private Sub numInSizeV6_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInSizeV6.MouseWheel
 		If LoadFlag <> FormLoadStatue.Done Then
-			DirectCast(e,System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e,System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -246,7 +246,7 @@ numInSizeV7_GotFocus_Error:
 
 	Private Sub numInSizeV7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInSizeV7.MouseWheel
 		If LoadFlag <> FormLoadStatue.Done Then
-			DirectCast(e,System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e,System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -297,7 +297,7 @@ numInSizeV8_GotFocus_Error:
 
 	Private Sub numInSizeV8_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInSizeV8.MouseWheel
 		If LoadFlag <> FormLoadStatue.Done Then
-			DirectCast(e,System.Windows.Forms.HandledMouseEventArgs).Handled = True
+			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e,System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
@@ -348,7 +348,7 @@ numInSizeH9_GotFocus_Error:
 
     Private Sub numInSizeH9_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInSizeH9.MouseWheel
         If LoadFlag <> FormLoadStatue.Done Then
-            DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+            If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 

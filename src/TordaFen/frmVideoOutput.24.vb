@@ -151,7 +151,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbOutputConnector8_MouseWheel(sender As Object, e As MouseEventArgs) Handles cmbOutputConnector8.MouseWheel
-        CType(e, HandledMouseEventArgs).Handled = True
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub cmbOutputConnector8_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbOutputConnector8.SelectedIndexChanged
         Try

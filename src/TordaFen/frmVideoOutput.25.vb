@@ -583,7 +583,7 @@ Partial Public Class frmVideoOutput
         ' Unlike the lists, the wheel is blocked here only while LoadFlag is not 2. Once settings
         ' have loaded, each wheel notch changes the speed and goes through ValueChanged, and so
         ' through a send.
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -640,7 +640,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numSwitchingSpeed2A_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSwitchingSpeed2A.MouseWheel
 
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 

@@ -161,7 +161,7 @@ Partial Public Class frmVideoOutput
     Private Sub NumPosH1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumPosH1.MouseWheel
         ' While LoadFlag is not 2, the wheel is marked handled so it cannot change the value and
         ' trigger a send.
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumPosH1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumPosH1.Validating
@@ -252,7 +252,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumPosV1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumPosV1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumPosV1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumPosV1.Validating
@@ -379,7 +379,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumSizeH1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeH1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumSizeH1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeH1.Validating
@@ -461,7 +461,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumSizeV1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeV1.MouseWheel
-        If LoadFlag <> 2 Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumSizeV1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeV1.Validating

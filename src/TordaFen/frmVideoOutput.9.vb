@@ -82,7 +82,7 @@ Partial Public Class frmVideoOutput
     Private Sub NumMaskLeft1_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumMaskLeft1.MouseWheel
         ' Wheel steps are blocked while loading or sending, so the value cannot change under a
         ' pending command.
-        If LoadFlag <> LoadF.done Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> LoadF.done AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
 
@@ -146,7 +146,7 @@ Partial Public Class frmVideoOutput
 
 
     Private Sub NumMaskTop1_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumMaskTop1.MouseWheel
-        If LoadFlag <> LoadF.done Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> LoadF.done AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
 
@@ -231,7 +231,7 @@ Partial Public Class frmVideoOutput
 		
 		
     Private Sub NumMaskRight1_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumMaskRight1.MouseWheel
-        If LoadFlag <> LoadF.done Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> LoadF.done AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
 
@@ -312,7 +312,7 @@ Partial Public Class frmVideoOutput
 		
 		
     Private Sub NumMaskBottom1_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumMaskBottom1.MouseWheel
-        If LoadFlag <> LoadF.done Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> LoadF.done AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
 

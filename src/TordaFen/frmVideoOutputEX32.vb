@@ -86,9 +86,9 @@ Public Class frmVideoOutputEX32
         Next
     End Sub
     Private Sub Mouse_Cancel(sender As Object, e As EventArgs)
-        ' Marking the wheel event handled stops a scroll over the form from changing a value. The
-        ' cast is valid because this handler is attached only to MouseWheel.
-        DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        ' Marking the wheel event handled stops a scroll over the form from changing a value. A
+        ' plain MouseEventArgs, as Mono hands it, is left alone.
+        If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub ChannelChanged()
         LoadTabOutput()

@@ -509,9 +509,9 @@ Public Class frmVideoTiming
 
     Private Sub numHTotal_Enter(sender As Object, e As EventArgs) Handles numHTotal.Enter
         If LoadFlag <> 2 Then Exit Sub
-        Dim ctr As Control = Me.ActiveControl
+        Dim ctr As Control = CType(sender, Control)
         ' Relies on the edit box being the second child of the NumericUpDown. Selecting its text
-        ' lets a typed value replace the old one. This uses the active control rather than sender.
+        ' lets a typed value replace the old one.
         Dim tb As TextBox = ctr.Controls(1)
         tb.SelectAll()
     End Sub
@@ -529,7 +529,7 @@ Public Class frmVideoTiming
     Private Sub numHTotal_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numHTotal.MouseWheel
         ' Wheel input is dropped during loading and while a command is being sent. At LoadFlag 2
         ' the wheel changes the value and the new value is sent.
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numHTotal_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numHTotal.Validating
@@ -572,7 +572,7 @@ Public Class frmVideoTiming
     End Sub
     Private Sub numHStart_Enter(sender As Object, e As EventArgs) Handles numHStart.Enter
         If LoadFlag <> 2 Then Exit Sub
-        Dim ctr As Control = Me.ActiveControl
+        Dim ctr As Control = CType(sender, Control)
         Dim tb As TextBox = ctr.Controls(1)
         tb.SelectAll()
 
@@ -589,7 +589,7 @@ Public Class frmVideoTiming
     End Sub
 
     Private Sub numHStart_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numHStart.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numHStart_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numHStart.Validating
@@ -619,7 +619,7 @@ Public Class frmVideoTiming
 
     Private Sub numHWide_Enter(sender As Object, e As EventArgs) Handles numHWide.Enter
         If LoadFlag <> 2 Then Exit Sub
-        Dim ctr As Control = Me.ActiveControl
+        Dim ctr As Control = CType(sender, Control)
         Dim tb As TextBox = ctr.Controls(1)
         tb.SelectAll()
 
@@ -637,7 +637,7 @@ Public Class frmVideoTiming
     End Sub
 
     Private Sub numHWide_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numHWide.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numHWide_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numHWide.Validating
@@ -661,7 +661,7 @@ Public Class frmVideoTiming
 
     Private Sub numVStart_Enter(sender As Object, e As EventArgs) Handles numVStart.Enter
         If LoadFlag <> 2 Then Exit Sub
-        Dim ctr As Control = Me.ActiveControl
+        Dim ctr As Control = CType(sender, Control)
         Dim tb As TextBox = ctr.Controls(1)
         tb.SelectAll()
 
@@ -677,7 +677,7 @@ Public Class frmVideoTiming
     End Sub
 
     Private Sub numVStart_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numVStart.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numVStart_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numVStart.Validating
@@ -706,7 +706,7 @@ Public Class frmVideoTiming
 
     Private Sub numVWide_Enter(sender As Object, e As EventArgs) Handles numVWide.Enter
         If LoadFlag <> 2 Then Exit Sub
-        Dim ctr As Control = Me.ActiveControl
+        Dim ctr As Control = CType(sender, Control)
         Dim tb As TextBox = ctr.Controls(1)
         tb.SelectAll()
 
@@ -726,7 +726,7 @@ Public Class frmVideoTiming
     End Sub
 
     Private Sub numVWide_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numVWide.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numVWide_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numVWide.Validating
@@ -846,7 +846,7 @@ Public Class frmVideoTiming
 
     Private Sub numTrack_Enter(sender As Object, e As EventArgs) Handles numTrack.Enter
         If LoadFlag <> 2 Then Exit Sub
-        Dim ctr As Control = Me.ActiveControl
+        Dim ctr As Control = CType(sender, Control)
         Dim tb As TextBox = ctr.Controls(1)
         tb.SelectAll()
 
@@ -858,7 +858,7 @@ Public Class frmVideoTiming
     End Sub
 
     Private Sub numTrack_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numTrack.MouseWheel
-        If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numTrack_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numTrack.Validating

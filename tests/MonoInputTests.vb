@@ -1,0 +1,29 @@
+Imports System.Reflection
+Imports TordaFen
+
+' Number boxes under Mono, against the stand-in device: entering a box selects its text from the box that
+' raised Enter (the form's ActiveControl is not yet that box), and a number typed into a box is the one
+' sent when the box is left.
+Public Class MonoInputTests
+
+    Private Shared Sub Raise(box As Control, name As String)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ' Video › Input of type 9: clicking into IN2's Hue box selects its text instead of ending the program.
+    <Fact>
+    Public Sub EnteringANumberBoxSelectsItsText()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(9)
+            FormsTests.Connect(9)
+            Using f As New frmVideoInput
+                f.Show()
+                Raise(f.numHue2, "OnEnter")
+                Dim edit = CType(f.numHue2.Controls(1), TextBox)
+                Assert.Equal(edit.Text.Length, edit.SelectionLength)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+End Class
