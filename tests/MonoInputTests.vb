@@ -26,4 +26,24 @@ Public Class MonoInputTests
         End Using
     End Sub
 
+    ' Video › Input of type 12: a digit typed into a box that is then left is sent and read back.
+    <Fact>
+    Public Sub ATypedNumberIsSentWhenTheBoxIsLeft()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(12)
+            FormsTests.Connect(12)
+            Using f As New frmVideoInput700
+                f.Show()
+                f.numHue1.Controls(1).Text = "5"
+                Raise(f.numHue1, "OnLostFocus")
+            End Using
+            gVideoInput = New tagVideoInput
+            Using f As New frmVideoInput700
+                f.Show()
+                mClose()
+                Assert.Equal(5D, f.numHue1.Value)
+            End Using
+        End Using
+    End Sub
+
 End Class

@@ -91,6 +91,11 @@ Partial Module Module1
                 pNumericUpDown.Text = Str(pNumericUpDown.Value)
             ElseIf CDec(pNumericUpDown.Text) < pNumericUpDown.Minimum Or pNumericUpDown.Maximum < CDec(pNumericUpDown.Text) Then
                 pNumericUpDown.Text = Str(pNumericUpDown.Value)
+            ElseIf CDec(pNumericUpDown.Text) <> pNumericUpDown.Value Then
+                ' Mono's box does not commit a first edit after it set its own text (the edit is not
+                ' marked as the user's), and it commits only after this handler: the shown value is
+                ' taken here, so ValueChanged sends it.
+                pNumericUpDown.Value = CDec(pNumericUpDown.Text)
             End If
         Catch ex As Exception
             Console.WriteLine("mNumericUpDownLostFocus Error !!! " & ex.Message)

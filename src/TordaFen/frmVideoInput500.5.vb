@@ -30,7 +30,7 @@ Partial Public Class frmVideoInput500
 		End If
 	End Sub
 
-	Private Sub numSat2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat2.GotFocus
+	Private Sub numSat2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat2.LostFocus
 		mNumericUpDownLostFocus(numSat2)
 	End Sub
 
