@@ -183,6 +183,8 @@ Public Class PanelAutoSwitchingInputChannel
         ' When the text is not numeric, for example after it was cleared, the shown text is reset
         ' from Value.
         If Not IsNumeric(pNumericUpDown.Text) Then pNumericUpDown.Text = Str(pNumericUpDown.Value)
+        ' The number shown is taken, as Mono's box may leave it uncommitted.
+        mNumericUpDownLostFocus(pNumericUpDown)
     End Sub
 
     Private Sub PanelAutoSwitchingInputChannel_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -251,6 +251,8 @@ Public Class PanelImageEffect
                 .Text = Str(.Value)
             End If
         End With
+        ' The number shown is taken, as Mono's box may leave it uncommitted.
+        mNumericUpDownLostFocus(pNumericUpDown)
     End Sub
     Private Function SendBRIVIRIOCommandSetInputSharpnessToUnit()
         Dim buffRet = String.Empty
