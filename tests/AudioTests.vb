@@ -136,4 +136,22 @@ Public Class AudioTests
         End Using
     End Sub
 
+    ' One-output S-series: the connector list is OUT1A, OUT1B, ANALOG1 (values 1, 2, 5); ANALOG1's
+    ' output signal is read at its value, the one @SUC sends, not at its place in the list.
+    <Fact>
+    Public Sub SSeriesOutputSignalIsReadAtItsConnector()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(28)
+            Assert.True(Connect(dev, 28, 1, 7))
+            mSendMessage("@SUC,5,1", True, 3, False, True)
+            Using f As New frmAudioOutput
+                f.Show()
+                Dim p = f.Controls.OfType(Of OutputSignalPanel)().Single()
+                p.Connector = 2
+                Assert.Equal(1, p.Audio)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
 End Class

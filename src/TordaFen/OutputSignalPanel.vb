@@ -59,7 +59,8 @@ Public Class OutputSignalPanel
     Private Sub SetAudio()
         ' An index of -1 means nothing is selected and cannot index gAudioOutput.
         If Connector < 0 Then Exit Sub
-        Audio = gAudioOutput(Connector).Connecter
+        ' Read at the connector's bound value, the one @SUC sends (OUT1A=1 ... ANALOG1=5).
+        Audio = gAudioOutput(Convert.ToInt32(cmbOutputConnector.SelectedValue) - 1).Connecter
     End Sub
     Private Sub ChangeOutputSignal(sender As Object, e As EventArgs)
         Dim audioIndex = DirectCast(sender, ComboBox).SelectedIndex
