@@ -127,4 +127,23 @@ Public Class VideoTests
         End Using
     End Sub
 
+    ' Model 9 sends no output gamma: LoadEffect hides the boxes first and shows them for types 17-20 only.
+    <Fact>
+    Public Sub VideoOutputHidesTheGammaBoxesOnModelsWithoutGamma()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Prepare()
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            Using f As New frmVideoOutput
+                f.Show()
+                f.TabControl1.SelectedTab = f.TabPage11
+                f.TabImageEffect.SelectedTab = f.TabEffectOut1
+                Assert.True(f.numBri1.Visible)
+                Assert.False(f.numOutputGamma1.Visible)
+                Assert.False(f.lblOutputGamma1.Visible)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
 End Class

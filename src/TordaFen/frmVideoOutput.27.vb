@@ -433,17 +433,17 @@ Partial Public Class frmVideoOutput
 #Region "Hide Output Gamma Controls"
 
     Private Sub HideOutputGammaControls()
-        lblOutputGamma1.Visible = True
-        numOutputGamma1.Visible = True
+        lblOutputGamma1.Visible = False
+        numOutputGamma1.Visible = False
 
-        lblOutputGamma2.Visible = True
-        numOutputGamma1.Visible = True
+        lblOutputGamma2.Visible = False
+        numOutputGamma2.Visible = False
 
-        lblOutputGamma3.Visible = True
-        numOutputGamma1.Visible = True
+        lblOutputGamma3.Visible = False
+        numOutputGamma3.Visible = False
 
-        lblOutputGamma4.Visible = True
-        numOutputGamma1.Visible = True
+        lblOutputGamma4.Visible = False
+        numOutputGamma4.Visible = False
     End Sub
 
 #End Region
