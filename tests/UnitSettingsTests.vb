@@ -155,4 +155,21 @@ Public Class UnitSettingsTests
         IO.File.Delete(file) : IO.File.Delete(bad)
     End Sub
 
+    ' After Apply nothing is left to save, so OK closes without asking or sending again.
+    <Fact>
+    Public Sub SSeriesKeyLockOkAfterApplyClosesAtOnce()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(27)
+            Assert.True(Connect(27, 2, 7))
+            Using f As New frmKeyLock
+                f.Show()
+                f.chkKeyLock.Checked = True
+                f.btnApply.PerformClick()
+                f.btnFOK.PerformClick()
+                Assert.True(f.IsDisposed)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
 End Class

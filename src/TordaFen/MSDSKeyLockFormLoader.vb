@@ -48,7 +48,7 @@ Class MSDSKeyLockFormLoader
         End If
     End Sub
 
-    Public Shared Function SaveMe(form As frmKeyLock, DiffFlag As Boolean, btnApply As Button) As Boolean
+    Public Shared Function SaveMe(form As frmKeyLock, ByRef DiffFlag As Boolean, btnApply As Button) As Boolean
         SaveMe = False
         ' Each slot holds 1 for checked and 0 for unchecked.
         Dim KeyLockTemp(7) As Integer
