@@ -210,11 +210,11 @@ Public Class CheckMessageTests
         gAudioOutput(0).Speaker1Mixing = New Mixing
         mCheckMessage("@GUC,1,0,2,3", False)
         mCheckMessage("@GMI,1,3,1,0,1,1", False)
-        mCheckMessage("@GPO,1,2", False)
+        mCheckMessage("@GPO,1,1", False)
         Assert.Equal(3, gAudioOutput(1).Connecter)
         Assert.Equal({1, 0, 1, 1}, {gAudioOutput(0).Speaker1Mixing.Digital, gAudioOutput(0).Speaker1Mixing.Analog,
                                     gAudioOutput(0).Speaker1Mixing.Line, gAudioOutput(0).Speaker1Mixing.MIC})
-        Assert.Equal(2, gAudioOutput(0).Speaker2)
+        Assert.Equal(1, gAudioOutput(0).Speaker2)
     End Sub
 
     ' Type 26 / S-series audio input: level offset, Line and MIC reference level, equalizer bands.
