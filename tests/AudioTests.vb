@@ -66,7 +66,7 @@ Public Class AudioTests
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
         Using dev As New StandInDevice(16)
             Assert.True(Connect(dev, 16, 32, 32))
-            gStatus.OutWearing(0) = 1
+            mSendMessage("@GIV", True, 10, True, False)
             Using f As New frmAudioOutputEX32
                 f.Show()
                 f.GetInnerControllAll().OfType(Of PanelAudioOutputMenu)().First().cmbMultiAudio.SelectedIndex = 3
@@ -75,7 +75,7 @@ Public Class AudioTests
                 f.Show()
                 Assert.Equal(3, f.GetInnerControllAll().OfType(Of PanelAudioOutputMenu)().First().cmbMultiAudio.SelectedIndex)
             End Using
-            gStatus.OutWearing(0) = 0
+            gStatus = New tagStatus
             mClose()
         End Using
     End Sub
@@ -85,7 +85,7 @@ Public Class AudioTests
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
         Using dev As New StandInDevice(16)
             Assert.True(Connect(dev, 16, 32, 32))
-            gStatus.InWearing(0) = 1
+            mSendMessage("@GIV", True, 10, True, False)
             Using f As New frmAudioInputEX32
                 f.Show()
                 f.GetInnerControllAll().OfType(Of PanelAudioInput)().First(Function(p) p.Channel = 1).trkAudioLevel.Value = -10
@@ -94,7 +94,7 @@ Public Class AudioTests
                 f.Show()
                 Assert.Equal(-10, f.GetInnerControllAll().OfType(Of PanelAudioInput)().First(Function(p) p.Channel = 1).trkAudioLevel.Value)
             End Using
-            gStatus.InWearing(0) = 0
+            gStatus = New tagStatus
             mClose()
         End Using
     End Sub

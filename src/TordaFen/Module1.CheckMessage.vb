@@ -29,7 +29,8 @@ Partial Module Module1
             Select Case work_str
                 Case "@GIV"
                     ' @GIV,<type>,<name>,<version>,<outputs>,<inputs>,<crosspoints>,<presets>,<windows>,<parallel 0|1>,<command 0|1>
-                    ' type = stMachineType (4..30, Module1.vb), then the counts of the model.
+                    ' type = stMachineType (4..30, Module1.vb), then the counts of the model; type 16
+                    ' adds the board of each group of four inputs (1..8), then of four outputs (1..8).
                     If mGetParamString(pMsg, sParam) < 10 Then Exit Sub
                     stMachineType = Val(sParam(0))
                     stMachineName = sParam(1)
@@ -44,6 +45,12 @@ Partial Module Module1
                     gGIVFlag = True
                     ' The model's aspect tables, as the model profiles of Demo set them.
                     Select Case stMachineType
+                        Case 16
+                            ' gStatus.InWearing / OutWearing: 1 digital, 2 analog, 0 none, below 0 disabled.
+                            For lLoop = 0 To 7
+                                gStatus.InWearing(lLoop) = Val(sParam(10 + lLoop))
+                                gStatus.OutWearing(lLoop) = Val(sParam(18 + lLoop))
+                            Next
                         Case 17, 18, 19, 20
                             Call InitstAspectInIXMETOR801UHDSeries()
                             Call InitstAspectStringInIXMETOR801UHDSeries()

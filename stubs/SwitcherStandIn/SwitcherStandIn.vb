@@ -6,7 +6,9 @@
 ' It prints "listening" once it accepts connections. RS-232C is not stood in for.
 '
 ' Replies
-'  @GIV -> @GIV,<type>,<name>,<version>,<outputs>,<inputs>,<crosspoints>,<presets>,<windows>,<parallel 0|1>,<command 0|1>
+'  @GIV -> @GIV,<type>,<name>,<version>,<outputs>,<inputs>,<crosspoints>,<presets>,<windows>,<parallel 0|1>,<command 0|1>;
+'    type 16 adds the board of each group of four inputs 1..8, then outputs 1..8 (EX32_BOARDS: 1 digital,
+'    2 analog, 0 none): digital and analog input boards, inputs 17-20 empty, outputs 29-32 analog.
 '  @Sxx,... and the actions in ACTIONS -> stored, and the line echoed. A set line is stored as
 '    records keyed by its first field (two for KEYS2), in groups of n fields for the codes in
 '    SIZES (e.g. @SSL,out,dB,out,dB); a code in GLOBALS (e.g. @SIP,a,b,c,d) is one record.
@@ -55,6 +57,8 @@ Namespace TordaFen
 Module SwitcherStandIn
     ' type:name:outputs,inputs,windows (crosspoints 9, presets 8)
     Const PROFILES = " 4:5401:4,9,4 5:5401SL:4,9,4 6:5402:4,9,4 7:5402SL:4,9,4 8:5403:4,9,4 9:5404:4,9,4 10:804FD:4,8,4 11:601:1,6,4 12:702:2,7,4 13:701:1,7,4 14:502:2,5,4 15:501:1,5,4 16:EX32:32,32,8 17:701UHD:1,7,8 18:702UHD:2,7,8 19:801UHD:1,8,8 20:802UHD:2,8,8 21:6203:3,8,4 22:6204:4,8,4 23:6206:6,8,8 24:6208:8,8,8 25:DFS-01UHD:1,1,1 26:701AMP:1,7,4 27:S72:2,7,4 28:S71:1,7,4 29:S52:2,5,4 30:S51:1,5,4 "
+    ' Type 16: the boards of the input groups 1..8, then of the output groups 1..8, as @GIV ends.
+    Const EX32_BOARDS = "1,2,1,2,0,1,2,1,1,1,1,1,1,1,1,2"
     ' Record sizes (key included) of the codes whose lines hold groups "channel,value(s)".
     Const SIZES = " SSL2 SAM2 SSO2 SAS2 SLY2 SED2 SVF2 SHF2 SDI2 SMD2 SDO2 SLO2 SSF2 SIQ2 SID2 SDS2 SSK2 SUP2 STL2 STF2 STG2 SLP2 SUM2 SBO2 SFF2 SFT2 SMT2 SOB2 SGM2 SBM2 SPB2 SAD2 SOT2 SEQ2 SDM2 SUY2 SEN2 SHR2 SDC2 SCE2 SVO2 SOA2 SAP2 SAR2 SOV2 SBR2 SHU2 SST2 SSU2 SDT2 SHE2 SIB2 SAI2 SHT2 SHS2 SHD2 SVS2 SVD2 SIS2 STK2 SIA2 SIE2 SHL2 SHZ2 SFL2 SCF2 SCT2 SAO2 SCH2 SAW2 SZM2 SPI2 SFA2 SPE2 STE2 SWV2 SOI2 SIN2 SAT3 SOP3 SOS3 SBT3 SBA3 STP3 SNP3 SNS3 STR3 SZO3 SBL3 SAV3 SOC4 SBC4 SWC4 SCO4 SIC4 SHW4 SOM5 SNM5 SBB5 SFX5 SCS6 SZT6 SMI6 "
     ' Codes without channel key, with their field counts.
@@ -239,7 +243,7 @@ Module SwitcherStandIn
         Try
             Select Case code
                 Case "GIV"
-                    Return String.Join(",", "@GIV", mType, mName, "1.00", mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1)
+                    Return String.Join(",", "@GIV", mType, mName, "1.00", mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1) & If(mType = 16, "," & EX32_BOARDS, "")
                 Case "GTD"
                     Return "@GTD," & String.Join(",", Enumerable.Range(1, If(mType >= 26, 2 * mOut, mOut)).Select(Function(o) Dev(o) & "," & Math.Max(2, Val(Rec("SOT", CStr(Dev(o)))(1)))))
                 Case "GSW", "GPW"
