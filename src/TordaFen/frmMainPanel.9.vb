@@ -224,7 +224,11 @@ Partial Public Class frmMainPanel
         Call DisplayControlEx32()
 
         Call SetPanelEx32()
-
+        ' The window takes the whole panel under the tool bar, above the status bar; the tool bar
+        ' may wrap onto fewer lines in a wider window.
+        ClientSize = New System.Drawing.Size(Math.Max(ClientSize.Width, Panel_EX32.Right), ClientSize.Height)
+        Panel_EX32.Top = ToolStripM.Bottom
+        ClientSize = New System.Drawing.Size(ClientSize.Width, Panel_EX32.Bottom + StatusStrip1.Height)
 
         For i As Integer = 0 To Output.Count - 1
             Output(i).Clear()
