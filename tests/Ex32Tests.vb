@@ -11,4 +11,32 @@ Public Class Ex32Tests
         Assert.Equal({1, 1, 1, 1, 1, 1, 1, 2}, gStatus.OutWearing)
         Assert.Equal({True, True, False, False}, {mChkInCh(1), mChkInCh(5), mChkInCh(17), mChkInCh(32)})
     End Sub
+
+    ' Connected as type 16, the main window holds its whole EX32 panel; a crosspoint Send of input 5
+    ' (an analog board) to output 2 comes back in the routing grid.
+    <Fact>
+    Public Sub MainWindowSendsACrosspointAndShowsItsWholePanel()
+        Using dev As New StandInDevice(16)
+            My.Settings.Reset()
+            My.Settings.ConnectFlag = False
+            My.Settings.IP1 = 127 : My.Settings.IP2 = 0 : My.Settings.IP3 = 0 : My.Settings.IP4 = 1
+            My.Settings.PortNo = dev.Port
+            gReadFlag = False
+            Dim f = My.MyProject.Forms.frmMainPanel
+            Try
+                f.Show()
+                Dim till = Now.AddSeconds(20)
+                Do Until gReadFlag OrElse Now > till
+                    Application.DoEvents()
+                Loop
+                Dim p = f.Controls.OfType(Of PanelIXMETOR_EX32)().Single(Function(x) x.Visible)
+                Assert.True(p.Bottom <= f.StatusStrip1.Top AndAlso p.Right <= f.ClientSize.Width AndAlso p.grdChannel.Bottom <= p.Height)
+                p.numIN1.Value = 5 : p.numOUT1.Value = 2
+                p.btnSend1.PerformClick()
+                Assert.Equal("IN5", p.grdChannel(1, 1).Value)
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
 End Class
