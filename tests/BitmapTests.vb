@@ -173,18 +173,8 @@ Public Class BitmapTests
     <Fact>
     Public Sub Ex32MainWindowHidesTheBitmapMenus()
         Using dev As New StandInDevice(16)
-            My.Settings.Reset()
-            My.Settings.ConnectFlag = False
-            My.Settings.IP1 = 127 : My.Settings.IP2 = 0 : My.Settings.IP3 = 0 : My.Settings.IP4 = 1
-            My.Settings.PortNo = dev.Port
-            gReadFlag = False
-            Dim f = My.MyProject.Forms.frmMainPanel
+            Dim f = ConnectTests.Start(dev)
             Try
-                f.Show()
-                Dim till = Now.AddSeconds(20)
-                Do Until gReadFlag OrElse Now > till
-                    Application.DoEvents()
-                Loop
                 Assert.Equal(16, stMachineType)
                 Assert.False(f.ToolStripMenuBmp.Visible Or f.ToolStripTBmpDisp2.Visible Or f.ToolStripTBmpEdit.Visible Or f.ToolStripTBmpCap.Visible)
             Finally

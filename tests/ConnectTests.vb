@@ -7,7 +7,7 @@ Public Class ConnectTests
 
     ' Load reads the connection from My.Settings (the others as at first start); the first Paint allows
     ' the buttons (LoadFlag 2) and the first Timer1 tick runs the read-out (mCommandRead).
-    Private Shared Function Start(dev As StandInDevice) As frmMainPanel
+    Friend Shared Function Start(dev As StandInDevice) As frmMainPanel
         My.Settings.Reset()
         My.Settings.ConnectFlag = False
         My.Settings.IP1 = 127 : My.Settings.IP2 = 0 : My.Settings.IP3 = 0 : My.Settings.IP4 = 1

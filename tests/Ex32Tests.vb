@@ -17,18 +17,8 @@ Public Class Ex32Tests
     <Fact>
     Public Sub MainWindowSendsACrosspointAndShowsItsWholePanel()
         Using dev As New StandInDevice(16)
-            My.Settings.Reset()
-            My.Settings.ConnectFlag = False
-            My.Settings.IP1 = 127 : My.Settings.IP2 = 0 : My.Settings.IP3 = 0 : My.Settings.IP4 = 1
-            My.Settings.PortNo = dev.Port
-            gReadFlag = False
-            Dim f = My.MyProject.Forms.frmMainPanel
+            Dim f = ConnectTests.Start(dev)
             Try
-                f.Show()
-                Dim till = Now.AddSeconds(20)
-                Do Until gReadFlag OrElse Now > till
-                    Application.DoEvents()
-                Loop
                 Dim p = f.Controls.OfType(Of PanelIXMETOR_EX32)().Single(Function(x) x.Visible)
                 Assert.True(p.Bottom <= f.StatusStrip1.Top AndAlso p.Right <= f.ClientSize.Width AndAlso p.grdChannel.Bottom <= p.Height)
                 p.numIN1.Value = 5 : p.numOUT1.Value = 2
