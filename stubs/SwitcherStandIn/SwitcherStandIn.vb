@@ -33,6 +33,7 @@
 '    @RCM,n recalls it (-1 = leave as is). @SPM,n[,name] / @RPM,n save / recall all but the memories.
 '    @CPS,n / @PMS,n -> @CPS,n,<name> / @PMS,n,<name> as @SCM,n / @SPM,n named it (empty if none).
 '  @GPR -> the window stacking order of @SPR, else 1..windows.
+'  @GAV -> out,channel,dB for each output's levels (channels 1..4 on type 26, 1..2 on the S-series).
 '  @GAU[,out] and @GMT are keyed by output (window on S-series): @GAU -> out,<priority of input 1..n>
 '    per output as @SAU,out,p1,...,pn set it (0 = off at first).
 '  @GMU -> @GMU,<startup memory set by @SMU, else 1>.
@@ -398,6 +399,8 @@ Module SwitcherStandIn
             Dim keys = Enumerable.Range(1, KeyCount(sc, code)).Select(Function(o) CStr(If(pos, Dev(o), o))).ToList()
             keys.AddRange(mTable.Keys.Where(Function(k) k.StartsWith(sc & "|")).Select(Function(k) k.Substring(4).Split(","c)(0)).Distinct().Except(keys).OrderBy(Function(k) Val(k)).ToList())
             If sc = "SPE" OrElse sc = "STE" Then keys = keys.Where(Function(k) Val(k) >= 2 AndAlso Val(k) <> 25 AndAlso Val(k) <> 26).ToList()
+            ' @GAV lists every level of each output: 4 on type 26 (digital, analog, speakers), else 2.
+            If sc = "SAV" Then keys = keys.SelectMany(Function(k) Enumerable.Range(1, If(mType = 26, 4, 2)).Select(Function(c) k & "," & c)).ToList()
             If sc = "SAI" AndAlso mType <= 15 Then keys = keys.Where(Function(k) Val(k) > If(mType >= 14, 3, If(mType >= 12, 4, 5))).ToList()
             Dim body As New List(Of String)
             For Each k In keys
