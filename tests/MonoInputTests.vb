@@ -46,4 +46,25 @@ Public Class MonoInputTests
         End Using
     End Sub
 
+    ' Audio › Input of type 26: a Lip Sync value typed into the box and left is sent and read back.
+    <Fact>
+    Public Sub ATypedLipSyncIsSentWhenTheBoxIsLeft()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(26)
+            FormsTests.Connect(26)
+            Using f As New IXMETOR701AMPAudioInputForm
+                f.UpdateDisplay()
+                f.Show()
+                f.IxmeTor701AMPConnectorAudioInputPanel1.numLip.Controls(1).Text = "5"
+                Raise(f.IxmeTor701AMPConnectorAudioInputPanel1.numLip, "OnLostFocus")
+            End Using
+            Using f As New IXMETOR701AMPAudioInputForm
+                f.UpdateDisplay()
+                f.Show()
+                mClose()
+                Assert.Equal(5D, f.IxmeTor701AMPConnectorAudioInputPanel1.numLip.Value)
+            End Using
+        End Using
+    End Sub
+
 End Class

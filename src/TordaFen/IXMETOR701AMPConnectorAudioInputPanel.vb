@@ -429,6 +429,11 @@ Public Class IXMETOR701AMPConnectorAudioInputPanel
 
     End Sub
 
+    ''' <summary>The number shown is taken when the box is left, as Mono's box may leave it uncommitted.</summary>
+    Private Sub numLip_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numLip.LostFocus
+        mNumericUpDownLostFocus(numLip)
+    End Sub
+
     Private Sub cmbReferenceLevel_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Dim nNumber As Integer = GetNumber()

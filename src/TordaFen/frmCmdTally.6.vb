@@ -516,6 +516,9 @@ Partial Public Class frmCmdTally
         numDisplayTime5.Enabled = True
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
+    Private Sub numDisplayTime5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numDisplayTime5.LostFocus, numDisplayTime6.LostFocus, numDisplayTime7.LostFocus, numDisplayTime8.LostFocus
+        mNumericUpDownLostFocus(CType(sender, NumericUpDown))
+    End Sub
     ''' <summary>
     ''' A value change here only marks the settings changed; it does not select optDisplayTime5.
     ''' </summary>

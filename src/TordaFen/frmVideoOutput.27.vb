@@ -491,6 +491,10 @@ Partial Public Class frmVideoOutput
         End Try
     End Sub
 
+    Private Sub numOutputGamma1_LostFocus(sender As Object, e As EventArgs) Handles numOutputGamma1.LostFocus, numOutputGamma2.LostFocus
+        mNumericUpDownLostFocus(CType(sender, NumericUpDown))
+    End Sub
+
     Private Function SendBRIVIRIOCommandSetOutputGammaToUnit(channelNumber As Integer, outputGammaNumericUpDown As NumericUpDown) As String
         rMsg = mSendMessage("@SGM," & channelNumber & "," & Convert.ToInt32(outputGammaNumericUpDown.Value * 10), True, 3, True, True)
         Return rMsg
