@@ -23,7 +23,9 @@ Public Class WindowSettingsPanel
     End Sub
 
     Private Sub WindowSettingsPanel_Load(sender As Object, e As EventArgs) Handles Me.Load
-
+        ' Mono docks a number box's text box (Fill) before its spin buttons (Right), which then cover the
+        ' right-aligned number; sent to the back, the buttons are docked first.
+        For Each n In {numLeft1, numTop1, numWidth1, numHeight1, lblPriority1} : n.Controls(0).SendToBack() : Next
     End Sub
 
     Public Sub UpdateDisplay()
