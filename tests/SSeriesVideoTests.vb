@@ -16,4 +16,18 @@ Public Class SSeriesVideoTests
             Assert.Equal(500, Output(1).SwitchingSpeed)
         End Using
     End Sub
+
+    ' Two outputs (type 27), four windows: opening Video › Output reads the mask of each, PinP 2 (202) too.
+    <Fact>
+    Public Sub PinP2MaskIsReadWhenVideoOutputOpens()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            Call New IXMETOR701AMPOutputImageCommand().UpdateOutputCropToUnit(4, 5, 800, 4, 600)
+            Output(3).MaskLeft = 0
+            Call New IXMETOR_SVideoOutputQuery().GetVideoOutputFromUnit()
+            mClose()
+            Assert.Equal(5, Output(3).MaskLeft)
+        End Using
+    End Sub
 End Class

@@ -27,8 +27,8 @@ Public Class IXMETOR_SVideoOutputQuery
         If (mSendMessage("@GOP", True, 3, True, True) = "") Then Exit Sub
         If (mSendMessage("@GOS", True, 3, True, True) = "") Then Exit Sub
         ' Every @GOM is sent before any @GBC, passing 10 and False where the other queries pass 3
-        ' and True.
-        For i = 0 To stOutputMax
+        ' and True. One @GOM per window, main and PinP of each output (1 to stOutputMax * 2, as @GOC).
+        For i = 0 To stOutputMax * 2 - 1
             If (mSendMessage("@GOM," & (i + 1), True, 10, False, True) = "") Then Exit Sub
         Next
         For i = 0 To stOutputMax - 1
