@@ -30,4 +30,21 @@ Public Class SSeriesVideoTests
             Assert.Equal(5, Output(3).MaskLeft)
         End Using
     End Sub
+
+    ' PinP 2's rectangle (size, position, mask) can be set while output 2 shows PinP, whatever output 1 shows.
+    <Fact>
+    Public Sub PinP2RectangleFollowsOutput2sPinP()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            mSendMessage("@SPI,2,1", True, 3, True, True)
+            Call New IXMETOR_SVideoOutputQuery().GetVideoOutputFromUnit()
+            mClose()
+            Using p As New IXMETOR701AMPMainAndPinPOutputImagePanel With {.ChannelNumber = 2, .PinPWindow = PinPWindow.PinP}
+                p.UpdateDisplay()
+                Assert.True(p.grpRectangle.Enabled)
+            End Using
+        End Using
+    End Sub
 End Class

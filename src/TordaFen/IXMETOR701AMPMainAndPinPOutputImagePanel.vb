@@ -159,8 +159,8 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
             Case PinPWindow.Main
                 grpRectangle.Enabled = True
             Case PinPWindow.PinP
-                ' The PinP rectangle settings are disabled while PinPPattern(0) is 0.
-                If PinPPattern(0) = 0 Then
+                ' The PinP rectangle settings are disabled while its output's PinP pattern is 0.
+                If PinPPattern(ChannelIndex) = 0 Then
                     grpRectangle.Enabled = False
                 Else
                     grpRectangle.Enabled = True
