@@ -16,4 +16,35 @@ Public Class SSeriesVideoTests
             Assert.Equal(500, Output(1).SwitchingSpeed)
         End Using
     End Sub
+
+    ' Two outputs (type 27), four windows: opening Video › Output reads the mask of each, PinP 2 (202) too.
+    <Fact>
+    Public Sub PinP2MaskIsReadWhenVideoOutputOpens()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            Call New IXMETOR701AMPOutputImageCommand().UpdateOutputCropToUnit(4, 5, 800, 4, 600)
+            Output(3).MaskLeft = 0
+            Call New IXMETOR_SVideoOutputQuery().GetVideoOutputFromUnit()
+            mClose()
+            Assert.Equal(5, Output(3).MaskLeft)
+        End Using
+    End Sub
+
+    ' PinP 2's rectangle (size, position, mask) can be set while output 2 shows PinP, whatever output 1 shows.
+    <Fact>
+    Public Sub PinP2RectangleFollowsOutput2sPinP()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            mSendMessage("@SPI,2,1", True, 3, True, True)
+            Call New IXMETOR_SVideoOutputQuery().GetVideoOutputFromUnit()
+            mClose()
+            Using p As New IXMETOR701AMPMainAndPinPOutputImagePanel With {.ChannelNumber = 2, .PinPWindow = PinPWindow.PinP}
+                p.UpdateDisplay()
+                Assert.True(p.grpRectangle.Enabled)
+            End Using
+        End Using
+    End Sub
 End Class
