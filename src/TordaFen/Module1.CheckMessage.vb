@@ -95,7 +95,7 @@ Partial Module Module1
                         If lLoop Mod 2 = 0 Then
                             work_ch1(lCount_ch) = bParam(lLoop)
                         Else
-                            work_ch2(lCount_ch) = If(work_str = "@SPW", CInt(ConvertSwitchingParameter(bParam(lLoop))), bParam(lLoop))
+                            work_ch2(lCount_ch) = CInt(ConvertSwitchingParameter(bParam(lLoop)))
                             lCount_ch = lCount_ch + 1
                         End If
                     Next
