@@ -181,9 +181,7 @@ Public Class PanelAutoSwitchingInputChannel
 
     Public Sub LostFocusToNumericUpDown(ByRef pNumericUpDown As NumericUpDown)
         ' When the text is not numeric, for example after it was cleared, the shown text is reset
-        ' from Value.
-        If Not IsNumeric(pNumericUpDown.Text) Then pNumericUpDown.Text = Str(pNumericUpDown.Value)
-        ' The number shown is taken, as Mono's box may leave it uncommitted.
+        ' from Value; else the number shown is taken, as Mono's box may leave it uncommitted.
         mNumericUpDownLostFocus(pNumericUpDown)
     End Sub
 

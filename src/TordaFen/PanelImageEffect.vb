@@ -244,14 +244,8 @@ Public Class PanelImageEffect
     End Sub
     Sub LostFocusToNumericUpDown(ByRef pNumericUpDown As NumericUpDown)
         If pNumericUpDown Is Nothing Then Exit Sub
-        With pNumericUpDown
-            ' Text that cannot be read as a number is replaced by the last accepted Value; Str
-            ' gives positive numbers a leading space, e.g. " 100".
-            If Not IsNumeric(.Text) Then
-                .Text = Str(.Value)
-            End If
-        End With
-        ' The number shown is taken, as Mono's box may leave it uncommitted.
+        ' Text that cannot be read as a number is replaced by the last accepted Value, and the number
+        ' shown is taken, as Mono's box may leave it uncommitted.
         mNumericUpDownLostFocus(pNumericUpDown)
     End Sub
     Private Function SendBRIVIRIOCommandSetInputSharpnessToUnit()

@@ -108,9 +108,8 @@ Public Class PanelInputSettingOnlyDigital
     End Sub
 
     Public Sub LostFocusToNumericUpDown(ByRef pNumericUpDown As NumericUpDown)
-        ' Text that is not a number is replaced by the current Value when focus leaves.
-        If Not IsNumeric(pNumericUpDown.Text) Then pNumericUpDown.Text = Str(pNumericUpDown.Value)
-        ' The number shown is taken, as Mono's box may leave it uncommitted.
+        ' Text that is not a number is replaced by the current Value when focus leaves; else the
+        ' number shown is taken, as Mono's box may leave it uncommitted.
         mNumericUpDownLostFocus(pNumericUpDown)
     End Sub
 
