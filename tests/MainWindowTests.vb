@@ -41,4 +41,21 @@ Public Class MainWindowTests
         Return all
     End Function
 
+    ' Model 25 (DFS): the window is sized from PanelDFS_UHD, and every top menu fits in its menu bar
+    ' rather than falling off its right end.
+    <Fact>
+    Public Sub DfsMainWindowShowsEveryTopMenu()
+        Using dev As New StandInDevice(25)
+            Dim f = ConnectTests.Start(dev)
+            Try
+                For Each item As ToolStripItem In f.MenuStrip1.Items
+                    If Not item.Available Then Continue For
+                    Assert.True(item.Placement = ToolStripItemPlacement.Main AndAlso item.Bounds.Right <= f.MenuStrip1.Width, item.Text)
+                Next
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class
