@@ -119,8 +119,8 @@ Public Class VideoTests
                 Assert.True(gTaskFlag(28))
                 Assert.Equal(9, f.grdInput.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
                 Assert.Equal(4, f.grdMonitor.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-                ' Nothing is connected to the stand-in: input 1 has no signal, output 1 no monitor and no status.
-                Assert.Equal(My.Resources.STR098, CStr(f.grdInput.Rows(0).Cells(1).Value))
+                ' The stand-in's input 1 has an HDMI source, input 3 no signal; output 1 no monitor and no status.
+                Assert.Equal({My.Resources.STR094, My.Resources.STR098}, {CStr(f.grdInput.Rows(0).Cells(1).Value), CStr(f.grdInput.Rows(2).Cells(1).Value)})
                 Assert.Equal({My.Resources.STR100, "---"}, {CStr(f.grdMonitor.Rows(0).Cells(1).Value), CStr(f.grdMonitor.Rows(0).Cells(2).Value)})
             End Using
             Assert.False(gTaskFlag(28))
@@ -144,6 +144,34 @@ Public Class VideoTests
                 Assert.False(f.lblOutputGamma1.Visible)
             End Using
             mClose()
+        End Using
+    End Sub
+
+    ' Input 1 has a source on the stand-in: its Timing button (GetInputStatus reads @GSS,1,1) opens the
+    ' timing dialog for input 1, whose OK closes it once its load has filled the aspect list.
+    <Fact>
+    Public Sub TimingButtonOpensTheTimingDialogOfAnInputWithASignal()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Prepare()
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            gTiming_InputChannelNo = 0
+            Dim title As String = Nothing
+            Using f As New frmVideoInput, t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       For Each d In Application.OpenForms.OfType(Of frmVideoTiming)().ToArray()
+                                           If d.cmbKeisoku.SelectedIndex <> 0 Then Continue For
+                                           title = d.Text
+                                           d.OK_Button.PerformClick()
+                                       Next
+                                   End Sub
+                f.Show()
+                t.Start()
+                f.btnTiming1.PerformClick()
+            End Using
+            mClose()
+            Assert.Equal(My.Resources.STR_INPUT_TIMMING & "(" & My.Resources.STR_IN & "1)", title)
+            Assert.True(gTiming_SetFlag)
         End Using
     End Sub
 

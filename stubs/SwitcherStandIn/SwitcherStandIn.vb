@@ -54,8 +54,10 @@
 '    any set command.
 '  Type 25 (one output): @SOM,l,r,t,b is output 1's mask (@GOM[,1]); @SMR,sh,sv,ph,pv sets output 1's
 '    size (@GOS,1) and position (@GOP,1), and @GMR answers sh,sv,ph,pv from them.
-'  @GSS,ch,mode -> @GSS,ch,mode,N (no signal) for an input; @GSS,ch,mode,,N (no format, not
-'    connected) for an output (channels 11.., 33.. on type 16), as nothing is connected here.
+'  @GSS,ch,mode -> @GSS,ch,mode,<signal>,<format>,<audio>,<hdcp> for an input: a source is on
+'    inputs 1 and 2 of every model (SOURCES: 1 HDMI 24 bit, 2 DVI, 1080p 60Hz), the other
+'    inputs answer N (no signal); @GSS,ch,mode,,N (no format, not connected) for an output
+'    (channels 11.., 33.. on type 16), as no monitor is connected here.
 '  @GFS / @GPS -> fan,0,0 for fans 1..18 / supply,0 for supplies 1..3 (status OK, 0 rpm).
 '  @SSK,n,s (the display buttons of types 26-30) is stored and sets display n's power as @SDS,n,s.
 '  Any other code -> @ERR,1
@@ -85,6 +87,8 @@ Module SwitcherStandIn
     ' 1.0, overscan, switching speed, speakers, output and input size and mask = the 800x600 timing
     ' @GTD reports, video wall type and position), in turn for the fields of a record.
     Const FACTORY = " SBR100 SIB100 SOB100 SGM10 SOV100 SFT100 SSP2 SOS800/600 SNS800/600 SOM0/800/0/600 SNM0/800/0/600 SVT1 SVP1 "
+    ' @GSS of the inputs with a source, from input 1: signal (H24 HDMI 24 bit, D DVI), format, audio, HDCP.
+    Private ReadOnly SOURCES As String() = {"H24,1080p 60Hz,48kHz,ON", "D,1080p 60Hz,---,OFF"}
 
     Private mType, mOut, mIn, mWin As Integer
     Private mName As String
@@ -286,7 +290,9 @@ Module SwitcherStandIn
                     Store(code, f)
                     If mType >= 26 Then Store("SDS", f)
                 Case "GSS"
-                    Return "@GSS," & f(0) & "," & f(1) & If(Val(f(0)) > If(mType = 16, 32, 10), ",,N", ",N")
+                    Dim ch = CInt(Val(f(0)))
+                    If ch > If(mType = 16, 32, 10) Then Return "@GSS," & f(0) & "," & f(1) & ",,N"
+                    Return "@GSS," & f(0) & "," & f(1) & "," & If(ch >= 1 AndAlso ch <= SOURCES.Length, SOURCES(ch - 1), "N")
                 Case "GFS", "GPS"
                     ' Unit status as tagStatus holds it: fans 1..18 "fan,status,rpm", supplies 1..3
                     ' "supply,status"; no fan or supply is here, so status 0 (OK) and 0 rpm.
