@@ -42,7 +42,6 @@ Partial Class PanelAngleOfView
     Me.GroupBox1.Size = New System.Drawing.Size(668, 111)
     Me.GroupBox1.TabIndex = 0
     Me.GroupBox1.TabStop = False
-    Me.GroupBox1.Text = "Angle of View"
     '
     'ButtonOutputSizing1
     '
