@@ -35,6 +35,7 @@ Public Class MonoInputTests
             Using f As New frmVideoInput700
                 f.Show()
                 f.numHue1.Controls(1).Text = "5"
+                DirectCast(f.numHue1.Controls(1), TextBox).Modified = True
                 Raise(f.numHue1, "OnLostFocus")
             End Using
             gVideoInput = New tagVideoInput
@@ -56,6 +57,7 @@ Public Class MonoInputTests
                 f.UpdateDisplay()
                 f.Show()
                 f.IxmeTor701AMPConnectorAudioInputPanel1.numLip.Controls(1).Text = "5"
+                DirectCast(f.IxmeTor701AMPConnectorAudioInputPanel1.numLip.Controls(1), TextBox).Modified = True
                 Raise(f.IxmeTor701AMPConnectorAudioInputPanel1.numLip, "OnLostFocus")
             End Using
             Using f As New IXMETOR701AMPAudioInputForm
@@ -64,6 +66,26 @@ Public Class MonoInputTests
                 mClose()
                 Assert.Equal(5D, f.IxmeTor701AMPConnectorAudioInputPanel1.numLip.Value)
             End Using
+        End Using
+    End Sub
+
+    ' Video › Output of type 12: after an arrow step Mono can leave the old number in the box (its
+    ' handler disables the box while it sends); leaving the box keeps the stepped value.
+    <Fact>
+    Public Sub AnArrowStepIsKeptWhenTheBoxIsLeft()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(12)
+            FormsTests.Connect(12)
+            Using f As New frmVideoOutput
+                f.Show()
+                f.numConR1.UpButton()
+                ' the old number shown as Mono leaves it: text the box set itself, not the user's edit
+                GetType(UpDownBase).GetProperty("ChangingText", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f.numConR1, True)
+                f.numConR1.Controls(1).Text = "0"
+                Raise(f.numConR1, "OnLostFocus")
+                Assert.Equal({"1", "1"}, {CStr(f.numConR1.Value), f.numConR1.Text.Trim()})
+            End Using
+            mClose()
         End Using
     End Sub
 

@@ -93,9 +93,16 @@ Partial Module Module1
                 pNumericUpDown.Text = Str(pNumericUpDown.Value)
             ElseIf CDec(pNumericUpDown.Text) <> pNumericUpDown.Value Then
                 ' Mono's box does not commit a first edit after it set its own text (the edit is not
-                ' marked as the user's), and it commits only after this handler: the shown value is
-                ' taken here, so ValueChanged sends it.
-                pNumericUpDown.Value = CDec(pNumericUpDown.Text)
+                ' marked as the user's), and it commits only after this handler: a typed value is
+                ' taken here, so ValueChanged sends it. A text the user did not type is one Mono left
+                ' behind after an arrow step (the box was disabled while it sent), so it shows the Value.
+                Dim box As TextBox = DirectCast(pNumericUpDown.Controls(1), TextBox)
+                If box.Modified Then
+                    box.Modified = False
+                    pNumericUpDown.Value = CDec(pNumericUpDown.Text)
+                Else
+                    pNumericUpDown.Text = Str(pNumericUpDown.Value)
+                End If
             End If
         Catch ex As Exception
             Console.WriteLine("mNumericUpDownLostFocus Error !!! " & ex.Message)
