@@ -259,7 +259,7 @@ Module SwitcherStandIn
         Try
             Select Case code
                 Case "GIV"
-                    Return String.Join(",", "@GIV", mType, mName, If(mType = 26, "2.00", "1.00"), mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1) & If(mType = 16, "," & EX32_BOARDS, "")
+                    Return String.Join(",", "@GIV", mType, mName, If(mType = 26, "2.00", "1.00"), mOut, mIn, 9, 8, mWin, 1, 1) & If(mType = 16, "," & EX32_BOARDS, "")
                 Case "GTD"
                     Return "@GTD," & String.Join(",", Enumerable.Range(1, If(mType >= 26, 2 * mOut, mOut)).Select(Function(o) Dev(o) & "," & Math.Max(2, Val(Rec("SOT", CStr(Dev(o)))(1)))))
                 Case "GSW", "GPW"
