@@ -45,7 +45,8 @@
 '  @GBD / @GBV / @GBY -> slot,value for the bitmap slots 1..n of @SBD,n,mode[,blocks...] (4 at
 '    first): the blocks of the slot (128 shared out unless given), the blocks its bitmap uses
 '    (64 KB each), 0 empty / 1 bitmap / 2 bitmap of 32 bits (an overlay). @SBN,n or @CAP,out,n
-'    (a 1920x1080 frame of 24 bits) fills slot n.
+'    (a 1920x1080 frame of 24 bits) fills slot n. @SBB @SBT @SZO @SZT @SBL @SZP with a bitmap outside
+'    the slots 1..n answer @ERR,1 and keep nothing.
 '  Types 26-30 answer @GTD and the @GFF-type codes for 2 windows (main, PinP) per output.
 '  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
 '    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
@@ -347,6 +348,11 @@ Module SwitcherStandIn
                         r.Add(If(code = "GBD", blocks, If(b Is Nothing OrElse b.Length < 3, 0, If(code = "GBV", Math.Min(blocks, (CInt(b(1)) + 65535) \ 65536), If(b(2) = "32", 2, 1)))))
                     Next
                     Return "@" & code & "," & String.Join(",", r)
+                Case "SBB", "SBT", "SZO", "SZT", "SBL", "SZP"
+                    ' Groups output,bitmap,...: a bitmap outside the unit's slots 1..n (@SBD) is wrong input, kept nowhere.
+                    Dim g = SizeOf(SIZES, code), n = Val(If(mTable.ContainsKey("SBD|"), mTable("SBD|")(0), "4"))
+                    If f.Where(Function(x, i) i Mod g = 1).Any(Function(b) Val(b) < 1 OrElse Val(b) > n) Then Return "@ERR,1"
+                    Store(code, f)
                 Case Else
                     If code(0) = "G"c Then Return Query(code, f)
                     If code(0) <> "S"c AndAlso Not ACTIONS.Contains(" " & code & " ") Then Return "@ERR,1"
