@@ -45,7 +45,8 @@
 '  @GBD / @GBV / @GBY -> slot,value for the bitmap slots 1..n of @SBD,n,mode[,blocks...] (4 at
 '    first): the blocks of the slot (128 shared out unless given), the blocks its bitmap uses
 '    (64 KB each), 0 empty / 1 bitmap / 2 bitmap of 32 bits (an overlay). @SBN,n or @CAP,out,n
-'    (a 1920x1080 frame of 24 bits) fills slot n.
+'    (a 1920x1080 frame of 24 bits) fills slot n. @SBB @SBT @SZO @SZT @SBL @SZP with a bitmap outside
+'    the slots 1..n answer @ERR,1 and keep nothing.
 '  Types 26-30 answer @GTD and the @GFF-type codes for 2 windows (main, PinP) per output.
 '  S-series (27-30): outputs are numbered as the program renumbers them (odd n -> (n+1)/2, even
 '    n -> n/2+200), and the @GFF-type replies give all first halves, then all second halves.
@@ -259,7 +260,7 @@ Module SwitcherStandIn
         Try
             Select Case code
                 Case "GIV"
-                    Return String.Join(",", "@GIV", mType, mName, If(mType = 26, "2.00", "1.00"), mOut, mIn, If(mType = 25, 0, 9), 8, mWin, 1, 1) & If(mType = 16, "," & EX32_BOARDS, "")
+                    Return String.Join(",", "@GIV", mType, mName, If(mType = 26, "2.00", "1.00"), mOut, mIn, 9, 8, mWin, 1, 1) & If(mType = 16, "," & EX32_BOARDS, "")
                 Case "GTD"
                     Return "@GTD," & String.Join(",", Enumerable.Range(1, If(mType >= 26, 2 * mOut, mOut)).Select(Function(o) Dev(o) & "," & Math.Max(2, Val(Rec("SOT", CStr(Dev(o)))(1)))))
                 Case "GSW", "GPW"
@@ -347,6 +348,11 @@ Module SwitcherStandIn
                         r.Add(If(code = "GBD", blocks, If(b Is Nothing OrElse b.Length < 3, 0, If(code = "GBV", Math.Min(blocks, (CInt(b(1)) + 65535) \ 65536), If(b(2) = "32", 2, 1)))))
                     Next
                     Return "@" & code & "," & String.Join(",", r)
+                Case "SBB", "SBT", "SZO", "SZT", "SBL", "SZP"
+                    ' Groups output,bitmap,...: a bitmap outside the unit's slots 1..n (@SBD) is wrong input, kept nowhere.
+                    Dim g = SizeOf(SIZES, code), n = Val(If(mTable.ContainsKey("SBD|"), mTable("SBD|")(0), "4"))
+                    If f.Where(Function(x, i) i Mod g = 1).Any(Function(b) Val(b) < 1 OrElse Val(b) > n) Then Return "@ERR,1"
+                    Store(code, f)
                 Case Else
                     If code(0) = "G"c Then Return Query(code, f)
                     If code(0) <> "S"c AndAlso Not ACTIONS.Contains(" " & code & " ") Then Return "@ERR,1"
