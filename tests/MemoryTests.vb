@@ -66,6 +66,28 @@ Public Class MemoryTests
         End Using
     End Sub
 
+    ' On a one-output model (type 25) the table lists every memory, so a name saved to memory 2 is shown.
+    <Fact>
+    Public Sub OneOutputTableListsEveryMemory()
+        Using dev As New StandInDevice(25)
+            stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
+            Assert.True(mOpen())
+            mSendMessage("@GIV", True, 10, True, False)
+            Using f As New frmCRSSaveName
+                f.Show()
+                f.numNo.Value = 2
+                f.txName.Text = "Wall"
+                Assert.True(Send(f))
+            End Using
+            Using f As New frmCRSList
+                f.Show()
+                Assert.Equal(stCrossPointMax, f.grdCRS.Rows.Count)
+                Assert.Equal("Wall", f.grdCRS.Rows(1).Cells(3).Value)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     ' All settings go to preset 3 with a name (@SPM); the dialog shows the name the unit gives back
     ' (@PMS) and recalling preset 3 brings the routing back.
     <Fact>

@@ -89,7 +89,7 @@ Public Class frmCRSList
                     For i = 0 To stCrossPointMax - 1 '指定数分
                         Select Case CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax))
                             Case 1
-                                .Add(1 + i, gCrossPoint(i).NameUP, gCrossPoint(i).NameDown, gCrossPoint(i).Name, gCrossPoint(i).Video(0), gCrossPoint(i).Audio(0), gCrossPoint(i).Video(1), gCrossPoint(i).Audio(1))
+                                .Add(1 + i, gCrossPoint(i).NameUP, gCrossPoint(i).NameDown, gCrossPoint(i).Name, gCrossPoint(i).Video(0), gCrossPoint(i).Audio(0))
                             Case 2
                                 .Add(1 + i, gCrossPoint(i).NameUP, gCrossPoint(i).NameDown, gCrossPoint(i).Name, gCrossPoint(i).Video(0), gCrossPoint(i).Audio(0), gCrossPoint(i).Video(1), gCrossPoint(i).Audio(1), gCrossPoint(i).Video(2), gCrossPoint(i).Audio(2))
                             Case 3
@@ -108,7 +108,7 @@ Public Class frmCRSList
                             Case 5
                             Case 7
                             Case 1
-                                .Add(1 + i, gCrossPoint(i).NameUP, gCrossPoint(i).NameDown, gCrossPoint(i).Name, gCrossPoint(i).Video(0), gCrossPoint(i).Audio(0), gCrossPoint(i).Video(1), gCrossPoint(i).Audio(1))
+                                .Add(1 + i, gCrossPoint(i).NameUP, gCrossPoint(i).NameDown, gCrossPoint(i).Name, gCrossPoint(i).Video(0), gCrossPoint(i).Audio(0))
                             Case 2
                                 .Add(1 + i, gCrossPoint(i).NameUP, gCrossPoint(i).NameDown, gCrossPoint(i).Name, gCrossPoint(i).Video(0), gCrossPoint(i).Audio(0), gCrossPoint(i).Video(1), gCrossPoint(i).Audio(1), gCrossPoint(i).Video(2), gCrossPoint(i).Audio(2))
                             Case 3
