@@ -70,9 +70,7 @@ Public Class MemoryTests
     <Fact>
     Public Sub OneOutputTableListsEveryMemory()
         Using dev As New StandInDevice(25)
-            stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
-            Assert.True(mOpen())
-            mSendMessage("@GIV", True, 10, True, False)
+            FormsTests.Connect(25)
             Using f As New frmCRSSaveName
                 f.Show()
                 f.numNo.Value = 2

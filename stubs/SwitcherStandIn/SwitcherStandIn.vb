@@ -216,6 +216,11 @@ Module SwitcherStandIn
         Return If(o Mod 2 = 1, (o + 1) \ 2, o \ 2 + 200)
     End Function
 
+    ' The @SBD record (slot count, mode, blocks...); 4 slots at first.
+    Private Function BitmapSlots() As String()
+        Return If(mTable.ContainsKey("SBD|"), mTable("SBD|"), {"4", "0"})
+    End Function
+
     Private Function SizeOf(table As String, code As String) As Integer
         Dim p = table.IndexOf(" " & code)
         Return If(p < 0, 0, Val(table.Substring(p + 4, 1)))
@@ -339,7 +344,7 @@ Module SwitcherStandIn
                 Case "CAP"
                     mTable("SBN|" & f(1)) = {f(1), "6220854", "24"}
                 Case "GBD", "GBV", "GBY"
-                    Dim d = If(mTable.ContainsKey("SBD|"), mTable("SBD|"), {"4", "0"})
+                    Dim d = BitmapSlots()
                     Dim r As New List(Of String)
                     For i = 1 To CInt(d(0))
                         Dim b As String() = Nothing, blocks = If(d.Length > i + 1, CInt(d(i + 1)), 128 \ CInt(d(0)))
@@ -350,7 +355,7 @@ Module SwitcherStandIn
                     Return "@" & code & "," & String.Join(",", r)
                 Case "SBB", "SBT", "SZO", "SZT", "SBL", "SZP"
                     ' Groups output,bitmap,...: a bitmap outside the unit's slots 1..n (@SBD) is wrong input, kept nowhere.
-                    Dim g = SizeOf(SIZES, code), n = Val(If(mTable.ContainsKey("SBD|"), mTable("SBD|")(0), "4"))
+                    Dim g = SizeOf(SIZES, code), n = Val(BitmapSlots()(0))
                     If f.Where(Function(x, i) i Mod g = 1).Any(Function(b) Val(b) < 1 OrElse Val(b) > n) Then Return "@ERR,1"
                     Store(code, f)
                 Case Else
