@@ -102,7 +102,7 @@ Partial Module Module1
                     End If
 
                     If frmMainPanel.SerialPort1.BytesToRead <> 0 Then
-                        recvlength = frmMainPanel.SerialPort1.BytesToRead - 1
+                        recvlength = frmMainPanel.SerialPort1.BytesToRead
                         ReDim myByte(recvlength - 1)
                         frmMainPanel.SerialPort1.Read(myByte, 0, recvlength) ' RS232Cポートからデータを読み取る。
                     End If
@@ -220,8 +220,8 @@ Partial Module Module1
 
                         ' A reply needs both an "@" and a CR. The result runs from the "@" up to
                         ' the CR.
-                        If InStr(sendStr, vbCr) <> 0 And InStr(sendStr, "@") <> 0 Then
-                            sendStr = Mid(sendStr, InStr(sendStr, "@"), InStr(sendStr, vbCr) - InStr(sendStr, "@"))
+                        If InStr(sendStr, "@") <> 0 AndAlso InStr(InStr(sendStr, "@"), sendStr, vbCr) <> 0 Then
+                            sendStr = Mid(sendStr, InStr(sendStr, "@"), InStr(InStr(sendStr, "@"), sendStr, vbCr) - InStr(sendStr, "@"))
                             Console.WriteLine("SendMessageTCPBackup Recv:" & sendStr & " " & Now)
                             Exit Do
                         End If
@@ -259,6 +259,7 @@ Partial Module Module1
         ' trailing machine-type line is not read here. stIP, stName, stCheck and gMasterControl
         ' must already be sized to hold these entries.
         buff = New StreamReader(pFileName, Encoding.GetEncoding(932))
+        Try
 
         strBuff = buff.ReadLine 'ヘッダー
 
@@ -307,7 +308,9 @@ Partial Module Module1
             End If
         Next
 
-        buff.Close()
+        Finally
+            buff.Close()
+        End Try
         vRet = True
         Return (vRet)
 
@@ -392,10 +395,10 @@ Partial Module Module1
         Dim slot As DateTime
         Dim now As DateTime
 
-        ' Spins on the clock for two seconds without DoEvents, so the window is not repainted
+        ' Spins on the clock for pSec seconds without DoEvents, so the window is not repainted
         ' during the wait.
         now = System.DateTime.Now
-        slot = now.AddSeconds(2)
+        slot = now.AddSeconds(pSec)
 
         Do
             now = System.DateTime.Now
