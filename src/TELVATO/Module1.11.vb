@@ -210,14 +210,19 @@ Partial Module Module1
         Return strTemp
     End Function
 
+    Private ReadOnly sRandom As New Random()
+
     Public Function GetRandom() As Integer
-        'Randomオブジェクトの作成
-        Dim r As New Random()
+        'Randomオブジェクトの取得
+        Dim r As Random = sRandom
         Try
 
             '1000から9999の範囲で、ランダムな数値を取得する
             'Next(1000, 9999)では9999は範囲に含まれないことに注意
-            Dim n As Integer = r.Next(1000, 9999)
+            Dim n As Integer
+            SyncLock r
+                n = r.Next(1000, 9999)
+            End SyncLock
             Return n
         Catch ex As System.Exception
             Console.WriteLine("GetRandom " + ex.Message)
