@@ -455,6 +455,7 @@ ErrorCatch:
 			mGetParamCommand = cnt
 		Catch ex As Exception
 			Console.WriteLine("mGetParamCommand(例外処理) " & ex.Message)
+			If (CommandNo >= 1) And (CommandNo <= 32) Then gCmdTBL(CommandNo - 1).Clear()
 		End Try
 		
 ErrorCatch: 
