@@ -129,6 +129,7 @@ Partial Module Module1
                 ' before giving up with False. An exception from Send is caught below and also
                 ' gives False.
                 pr = ping.Send(IPAddress, 1000 / 2)
+                ping.Dispose()
                 If pr.Status = System.Net.NetworkInformation.IPStatus.Success Then
                     Trace.WriteLine(IPAddress & ":○")
                     Exit Do
@@ -470,6 +471,9 @@ Partial Module Module1
         Dim RecvMessageTCP As String = ""
         Dim CurrentTimeDate As Date
         Dim sbuf() As Byte
+        Dim atPos As Integer
+        Dim crlfPos As Integer
+        Dim lineMsg As String = ""
         mSendMessageTCP = ""
         Try
 
@@ -517,25 +521,30 @@ Partial Module Module1
                     If RecvMessageTCP <> "" Then    ''プロンプト「," 」を受信した時
                         ''コマンドが複数の時、一番最後まで受信している事を確認
                         ''RS232Cのエコーバックは先頭に改行があるため以下のように対応
-                        If InStr(RecvMessageTCP, vbCrLf) <> 0 And _
-                            InStr(RecvMessageTCP, "@") <> 0 Then
+                        While InStr(RecvMessageTCP, "@") <> 0 AndAlso _
+                            InStr(InStr(RecvMessageTCP, "@"), RecvMessageTCP, vbCrLf) <> 0
 
                             ''エコーバックが先頭にあるため後半のみ抽出
-                            RecvMessageTCP = Mid(RecvMessageTCP, InStr(RecvMessageTCP, "@"), InStr(RecvMessageTCP, vbCrLf) - InStr(RecvMessageTCP, "@"))
+                            atPos = InStr(RecvMessageTCP, "@")
+                            crlfPos = InStr(atPos, RecvMessageTCP, vbCrLf)
+                            lineMsg = Mid(RecvMessageTCP, atPos, crlfPos - atPos)
 
                             '受信チェックが必要な時
                             If pChkFlag = True Then
                                 'パラメータメモリへは送信したメッセージと一致した時のみ受信する
-                                If InStr(RecvMessageTCP, pMsg) = 0 Then
+                                If InStr(lineMsg, pMsg) = 0 Then
+                                    RecvMessageTCP = Mid(RecvMessageTCP, crlfPos + 2)
                                 Else
+                                    RecvMessageTCP = lineMsg
                                     Console.WriteLine("SendMessageTCP Recv:" & RecvMessageTCP & " " & Now)
                                     Exit Do
                                 End If
                             Else    '受信チェック不要コマンドの時
+                                RecvMessageTCP = lineMsg
                                 Console.WriteLine("SendMessageTCP Recv:" & RecvMessageTCP & " " & Now)  '受信する
                                 Exit Do
                             End If
-                        End If
+                        End While
 
                     End If
 
@@ -573,10 +582,10 @@ Partial Module Module1
                 If RecvData <> "" Then    ''プロンプト「," 」を受信した時
                     ''コマンドが複数の時、一番最後まで受信している事を確認
                     ''RS232Cのエコーバックは先頭に改行があるため以下のように対応
-                    If InStr(RecvData, vbCrLf) <> 0 And _
-                                InStr(RecvData, "@") <> 0 Then
+                    If InStr(RecvData, "@") <> 0 AndAlso _
+                                InStr(InStr(RecvData, "@"), RecvData, vbCrLf) <> 0 Then
                         ''エコーバックが先頭にあるため後半のみ抽出
-                        RecvData = Mid(RecvData, InStr(RecvData, "@"), InStr(RecvData, vbCrLf) - InStr(RecvData, "@"))
+                        RecvData = Mid(RecvData, InStr(RecvData, "@"), InStr(InStr(RecvData, "@"), RecvData, vbCrLf) - InStr(RecvData, "@"))
                         RecvMessageTCP = RecvData
 
                     End If
