@@ -37,7 +37,7 @@ Partial Module Module1
                 End If
                 If frmMainPanel.SerialPort1.BytesToRead <> 0 Then
                     Dim rBuffer(frmMainPanel.SerialPort1.BytesToRead - 1) As Byte
-                    frmMainPanel.SerialPort1.Read(rBuffer, 0, frmMainPanel.SerialPort1.BytesToRead)
+                    frmMainPanel.SerialPort1.Read(rBuffer, 0, rBuffer.Length)
                     Dim wRecvFromByte() As Byte
                     ' Replies are decoded as Shift-JIS, while the command above is encoded with
                     ' Encoding.Default.
@@ -63,6 +63,7 @@ Partial Module Module1
                                         mSendMessageRS = wMsg
                                         Exit Do
                                     End If
+                                    wMsg = ""
                                 Else
                                     mSendMessageRS = wMsg
                                     Exit Do
@@ -97,7 +98,7 @@ Partial Module Module1
             ' "@...CRLF" frame it returns "", and those bytes are not kept.
             If frmMainPanel.SerialPort1.BytesToRead <> 0 Then
                 Dim rBuffer(frmMainPanel.SerialPort1.BytesToRead - 1) As Byte
-                frmMainPanel.SerialPort1.Read(rBuffer, 0, frmMainPanel.SerialPort1.BytesToRead)
+                frmMainPanel.SerialPort1.Read(rBuffer, 0, rBuffer.Length)
                 Dim wRecvFromByte() As Byte
                 wRecvFromByte = System.Text.Encoding.Convert(stHenkanMoto, stHenkanSaki, rBuffer)
                 wMsg += stHenkanSaki.GetString(wRecvFromByte)
@@ -209,7 +210,7 @@ Partial Module Module1
                     End If
                     If frmMainPanel.SerialPort1.BytesToRead <> 0 Then
                         Dim rBuffer(frmMainPanel.SerialPort1.BytesToRead - 1) As Byte
-                        frmMainPanel.SerialPort1.Read(rBuffer, 0, frmMainPanel.SerialPort1.BytesToRead)
+                        frmMainPanel.SerialPort1.Read(rBuffer, 0, rBuffer.Length)
                         wRecvFromByte = System.Text.Encoding.Convert(stHenkanMoto, stHenkanSaki, rBuffer)
                         wMsg += stHenkanSaki.GetString(wRecvFromByte)
                         ' A zero result keeps waiting, and any non-zero result ends the wait and
