@@ -1344,8 +1344,8 @@ Partial Module Module1
             gPJRecvCmdTBL(ID).dt(11) = "0D"
 
             ID = ID + 1
-            gPJRecvCmdTBL(ID).memo = "MAKER PJ ERR"
-            gPJRecvCmdTBL(ID).ascii = "MAKER PJ ERR"
+            gPJRecvCmdTBL(ID).memo = "MODEL PJ ERR"
+            gPJRecvCmdTBL(ID).ascii = "MODEL PJ ERR"
             gPJRecvCmdTBL(ID).size = 12
             gPJRecvCmdTBL(ID).dt(0) = "25"
             gPJRecvCmdTBL(ID).dt(1) = "31"
