@@ -521,7 +521,7 @@ Public Class frmAudioOutput
         ' Sends the device code, not the combo index. On type 10 without the FD option the two
         ' differ by one for every entry after the first, e.g. index 3 ("48kHz") sends code 4.
         wRtn = SSFSend(1, wSamplingFreq(cmbSamplingFreq1.SelectedIndex))
-        If wMsg = "" Then
+        If wRtn = "" Then
             Exit Sub
         End If
 
@@ -735,7 +735,7 @@ Public Class frmAudioOutput
         End If
 
         wRtn = SSFSend(2, wSamplingFreq(cmbSamplingFreq2.SelectedIndex))
-        If wMsg = "" Then
+        If wRtn = "" Then
             Exit Sub
         End If
 
@@ -752,7 +752,7 @@ Public Class frmAudioOutput
         End If
 
         wRtn = SSFSend(3, wSamplingFreq(cmbSamplingFreq3.SelectedIndex))
-        If wMsg = "" Then
+        If wRtn = "" Then
             Exit Sub
         End If
 
@@ -769,7 +769,7 @@ Public Class frmAudioOutput
         End If
 
         wRtn = SSFSend(4, wSamplingFreq(cmbSamplingFreq4.SelectedIndex))
-        If wMsg = "" Then
+        If wRtn = "" Then
             Exit Sub
         End If
 
