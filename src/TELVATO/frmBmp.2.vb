@@ -94,7 +94,9 @@ Partial Public Class frmBmp
         RFont.Dispose()
         PenBlack.Dispose()
         Gr.Dispose()
+        Dim oldImage As Image = picBlockImage.Image
         picBlockImage.Image = bmpTemp
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     ''' <summary>
