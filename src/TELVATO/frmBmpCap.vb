@@ -96,6 +96,7 @@ Partial Public Class frmBmpCap
                 MsgBox(My.Resources.STR032, MsgBoxStyle.Critical)
                 Exit Sub
             End If
+            Exit Sub
         End If
 
          '検測中の表示
