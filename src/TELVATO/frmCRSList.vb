@@ -310,7 +310,7 @@ Public Class frmCRSList
         CurCol = e.ColumnIndex
         ' Combo values arrive as text. The preset is marked changed only when the new value
         ' differs from the stored one.
-        Temp = grdCRS(CurCol, CurRow).Value
+        Temp = Convert.ToString(grdCRS(CurCol, CurRow).Value)
 
         ' Columns 0 and 3 are read-only, so they have no case. Columns 4 to 11 cover at most four
         ' outputs.
@@ -558,6 +558,7 @@ Public Class frmCRSList
             flg = SaveMe(I + 1)
 
             If flg = False Then
+                Call mSetDiffFlag(DiffFlag, btnApply)
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
                 Exit Sub
             End If
@@ -593,6 +594,7 @@ Public Class frmCRSList
             flg = SaveMe(I + 1)
 
             If flg = False Then
+                Call mSetDiffFlag(DiffFlag, btnApply)
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
                 Exit Sub
             End If
