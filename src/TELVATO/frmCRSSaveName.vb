@@ -72,7 +72,11 @@ Public Class frmCRSSaveName
         Try
             ' Select-all runs only after Load has finished.
             If Me.LoadFlag <> 2 Then Exit Sub
-            CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            If TypeOf Me.ActiveControl Is TextBox Then
+                CType(Me.ActiveControl, TextBox).SelectAll()
+            Else
+                CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            End If
         Catch ex As Exception
         End Try
     End Sub
