@@ -342,8 +342,8 @@ Partial Public Class frmCmd
 #Region " Ascii Control Code - Buttons"
     ''' <summary>
     ''' Fills the box recorded in stActiveControl with the pressed button's code, raises the command
-    ''' length when that box lies past it, then moves focus on. The empty Catch swallows every
-    ''' failure, so a press that throws just stops at that step with no message.
+    ''' length when that box lies past it, then moves focus on. The Catch shows the message of any
+    ''' failure, so a press that throws stops at that step and tells the user why.
     ''' </summary>
     Private Sub btnAsciiClick(ByVal pButton As Button)
         Dim myException As Exception
@@ -353,7 +353,7 @@ Partial Public Class frmCmd
             '选中对话框界面-------
             If cmbPort.SelectedIndex <> 1 Then
                 ' Index 1 must exist. With fewer than two entries, this throws
-                ' ArgumentOutOfRangeException, the Catch drops it, and no code is written to the
+                ' ArgumentOutOfRangeException, the Catch reports it, and no code is written to the
                 ' box.
                 cmbPort.SelectedIndex = 1    '选中对话框界面
             End If
@@ -386,6 +386,7 @@ Partial Public Class frmCmd
                 SelectNextControl(stActiveControl, True, True, True, True)  '焦点自动跳转
             End If
         Catch myException
+            MessageBox.Show(myException.Message)
         End Try
     End Sub
 #End Region
