@@ -174,9 +174,6 @@ Partial Public Class frmCmd
         SetLabelAscii(lblAscii28, txAscii28)
         SetLabelAscii(lblAscii29, txAscii29)
         SetLabelAscii(lblAscii30, txAscii30)
-        ' This label pairs with txAscii31, which holds the reply delimiter rather than command
-        ' data. That box is filled at the end of this method.
-        SetLabelAscii(lblAscii31, txAscii31)
         cmbCC1.SelectedIndex = gCmdTBL(pNo).cc(0)
         cmbCC2.SelectedIndex = gCmdTBL(pNo).cc(1)
         cmbCC3.SelectedIndex = gCmdTBL(pNo).cc(2)
@@ -264,6 +261,9 @@ Partial Public Class frmCmd
         cmbDisplay.SelectedIndex = gCmdTBL(pNo).DisplayFlag
         cmbDelimiter.SelectedIndex = gCmdTBL(pNo).DelimiterFlag
         txAscii31.Text = gCmdTBL(pNo).Delimiter
+        ' This label pairs with txAscii31, which holds the reply delimiter rather than command
+        ' data, so it is set once that box is filled.
+        SetLabelAscii(lblAscii31, txAscii31)
 
     End Sub
 
