@@ -614,6 +614,7 @@ Partial Public Class frmCmd
                 lblDaryComment.Visible = True
 
                 lblTimeOut.Visible = False
+                lblTimeOutMS.Visible = False
                 txTimeout.Visible = False
                 lblInterval.Visible = False
                 lblIntervalMS.Visible = False
