@@ -166,7 +166,7 @@ Partial Public Class frmCmd
                 If stMachineType = 10 Then
                     ' Refused when every CEC combo listed here is at index 0, so at least one must
                     ' be changed.
-                    If cmbCEC1.SelectedIndex = 0 And cmbCEC2.SelectedIndex = 0 And cmbCEC2.SelectedIndex = 0 And cmbCEC4.SelectedIndex = 0 And _
+                    If cmbCEC1.SelectedIndex = 0 And cmbCEC2.SelectedIndex = 0 And cmbCEC3.SelectedIndex = 0 And cmbCEC4.SelectedIndex = 0 And _
                        cmbCEC1B.SelectedIndex = 0 And cmbCEC2B.SelectedIndex = 0 And cmbCEC3B.SelectedIndex = 0 And cmbCEC4B.SelectedIndex = 0 Then
 
                         MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
@@ -221,7 +221,7 @@ Partial Public Class frmCmd
                 End If
             ' KVS macro applies the same CEC rule regardless of machine type.
             Case 3 'KVS macro
-                If cmbCEC1.SelectedIndex = 0 And cmbCEC2.SelectedIndex = 0 And cmbCEC2.SelectedIndex = 0 And cmbCEC4.SelectedIndex = 0 And _
+                If cmbCEC1.SelectedIndex = 0 And cmbCEC2.SelectedIndex = 0 And cmbCEC3.SelectedIndex = 0 And cmbCEC4.SelectedIndex = 0 And _
                        cmbCEC1B.SelectedIndex = 0 And cmbCEC2B.SelectedIndex = 0 And cmbCEC3B.SelectedIndex = 0 And cmbCEC4B.SelectedIndex = 0 Then
                     MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
                     cmbCEC1.Select()
