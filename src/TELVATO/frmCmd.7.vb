@@ -235,7 +235,7 @@ Partial Public Class frmCmd
     End Sub
 
     Private Sub lblAscii1_LostFocus(sender As Object, e As EventArgs) Handles lblAscii1.LostFocus
-        txAsciiLostFoucus(lblAscii1, txAscii1, 1)
+        lblAsciiLostFoucus(lblAscii1, txAscii1, 1)
 
     End Sub
 
