@@ -1426,6 +1426,11 @@ Public Class frmCmdLink
     Private Sub SetToggle()
         Dim wsndData As String
         Dim wrcvData As String
+        Dim wOldToggle(8) As Integer
+
+        For iz As Integer = 0 To 8
+            wOldToggle(iz) = gToggle(iz)
+        Next
 
         gToggle(0) = IIf(chktgl1.Checked, 1, 0)
         gToggle(1) = IIf(chktgl2.Checked, 1, 0)
@@ -1446,6 +1451,11 @@ Public Class frmCmdLink
 
         If InStr(wrcvData, wsndData) <> 0 Then
         Else
+            For iz As Integer = 0 To 8
+                gToggle(iz) = wOldToggle(iz)
+            Next
+            GetToggle()
+            MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
         End If
 
 
@@ -1691,11 +1701,9 @@ Public Class frmCmdLink
                     Exit For
                 ElseIf wID(ix) = wStackCmdLinkNo(iy) Then
                     For iz = 0 To 9
-                        ' Only non-zero saved values are written, so a saved blank never clears a
-                        ' value the redraw loaded from gCmdLinkTBL.
-                        If Val(wStackCmdLink(iy, iz)) <> 0 Then
-                            grdLink.Rows(ix).Cells(iz + 2).Value = Val(wStackCmdLink(iy, iz))
-                        End If
+                        ' Every saved value is written back, and a saved blank or zero is shown
+                        ' as a blank cell.
+                        grdLink.Rows(ix).Cells(iz + 2).Value = IIf(Val(wStackCmdLink(iy, iz)) <> 0, Val(wStackCmdLink(iy, iz)), "")
                     Next
                     Exit For
                 End If
@@ -1769,7 +1777,7 @@ Public Class frmCmdLink
 
     ''' <summary>
     ''' Sends only the rows whose cells differ from wCmdLink, which holds the values from the last
-    ''' GridLinkDraw or the last SaveMe. The new values are stored in wCmdLink before sending. Rows
+    ''' GridLinkDraw or the last SaveMe. The new values are stored in wCmdLink once a reply arrives. Rows
     ''' already sent by paste or delete still differ from wCmdLink, so they are sent again here.
     ''' </summary>
     Private Function SaveMe() As Boolean
@@ -1783,16 +1791,16 @@ Public Class frmCmdLink
 
         SaveMe = False
         wSendFlag = False
+        LoadFlag = 1
         For ix = 0 To stDisplayRowCount - 1
-            ' DoEvents keeps the dialog repainting between sends, and other handlers may run in
-            ' the middle of the loop.
+            ' DoEvents keeps the dialog repainting between sends. LoadFlag is held off 2 so the
+            ' button and menu handlers return in the middle of the loop.
             Application.DoEvents()
 
             wFlag = False
 
             For iy = 0 To 9
                 If wCmdLink(ix, iy) <> Val(grdLink.Rows(ix).Cells(iy + 2).Value) Then
-                    wCmdLink(ix, iy) = Val(grdLink.Rows(ix).Cells(iy + 2).Value)
                     wFlag = True
                 End If
 
@@ -1809,14 +1817,22 @@ Public Class frmCmdLink
                 Next
 
                 wrcv = mSendMessage(wsnd, True, 3, True)
-
+                If wrcv = "" Then
+                    LoadFlag = 2
+                    MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
+                    Return False
+                End If
+                For iy = 0 To 9
+                    wCmdLink(ix, iy) = Val(grdLink.Rows(ix).Cells(iy + 2).Value)
+                Next
 
             End If
 
         Next
 
-        ' The result is True once every changed row has been sent, whatever the replies, and
-        ' DiffFlag is cleared with it.
+        ' The result is True once every changed row has been sent and answered, and DiffFlag is
+        ' cleared with it.
+        LoadFlag = 2
         SaveMe = True
         DiffFlag = False
 
