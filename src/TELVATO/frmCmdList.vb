@@ -38,6 +38,7 @@ Public Class frmCmdList
         Dim s As Integer
         LoadFlag = 0
         DiffFlag = False
+        stCopyRow = -1
         '画面展開中フラグセット
         gTaskFlag(2) = True
         For s = 0 To 31
