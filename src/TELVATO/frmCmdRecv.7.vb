@@ -638,7 +638,11 @@ Partial Public Class frmCmdRecv
     ''' field second. The helpers depend on that order to know which field is which.
     ''' </summary>
     Private Sub lblAscii1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAscii1.LostFocus
-        Me.txAsciiLostFoucus(Me.lblAscii1, Me.txAscii1, 1)
+        If (LoadFlag <> 2) Then
+            Return
+        End If
+
+        Me.lblAsciiLostFoucus(Me.lblAscii1, Me.txAscii1, 1)
     End Sub
 
     Private Sub lblAscii1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAscii1.TextChanged
