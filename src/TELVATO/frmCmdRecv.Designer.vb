@@ -2894,7 +2894,7 @@ Partial Class frmCmdRecv
         resources.ApplyResources(Me.btnKey27, "btnKey27")
         Me.btnKey27.Name = "btnKey27"
         Me.btnKey27.TabStop = False
-        Me.btnKey27.Tag = "70"
+        Me.btnKey27.Tag = "71"
         Me.btnKey27.UseVisualStyleBackColor = True
         '
         'btnKey19
