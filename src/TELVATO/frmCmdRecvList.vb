@@ -272,7 +272,11 @@ Public Class frmCmdRecvList
                     Else
                         msgStr = mSetRecvCommandMessage(cnt)
                     End If
-                    ' The flag is cleared whatever the reply, and SaveMe always returns True.
+                    ' The flag is cleared only after a reply; an empty reply stops the save and returns False.
+                    If msgStr = "" Then
+                        MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
+                        Return False
+                    End If
                     stDiffFlag(cnt) = False
                 End If
             Next
