@@ -139,7 +139,7 @@ Public Class frmConnect
             Else
                 ' Text is parsed because typed digits may not yet be committed to Value.
                 I = CInt(Val(.txPortNo.Text))
-                If I < 0 Or 65535 < I Then
+                If I < 1 Or 65535 < I Then
                     .txPortNo.Select()
                     MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
 
