@@ -265,6 +265,8 @@ Partial Public Class frmDataRestore
             Exit Try
 
         Catch ex As Exception
+            pnl.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
