@@ -293,6 +293,7 @@ Partial Public Class frmIP
 
         ' タブのテキストを中央に描画する
         e.Graphics.DrawString(txt, e.Font, foreBrush, rectTab, sf)
+        sf.Dispose()
     End Sub
 
 End Class
