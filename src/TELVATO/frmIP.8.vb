@@ -541,7 +541,7 @@ Partial Public Class frmIP
         MyControlSelect_Enter()
     End Sub
 
-    Private Sub txSendIp23_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txSendIp23.GotFocus
+    Private Sub txSendIp23_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txSendIp23.KeyPress
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
