@@ -356,7 +356,7 @@ Partial Public Class frmMainPanel
         'タブページのテキストの取得
         Dim txt As String = tabctrl.TabPages(e.Index).Text
         'テキストを描画する文字列書式を決定する
-        Dim sf As StringFormat = New StringFormat()
+        Using sf As StringFormat = New StringFormat()
         '中央揃えにする
         sf.Alignment = StringAlignment.Center
         sf.LineAlignment = StringAlignment.Center
@@ -366,6 +366,7 @@ Partial Public Class frmMainPanel
 
         '描画する
         e.Graphics.DrawString(txt, e.Font, sb, rectF, sf)
+        End Using
     End Sub
 
     Private Sub TabControl2_DrawItem(ByVal sender As System.Object, _
