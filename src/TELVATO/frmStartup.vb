@@ -77,8 +77,13 @@ Public Class frmStartup
         wOpt(18) = opt19
 
         If gGIVFlag = True Then
-            ' gStartupMemoryNo is 1-based and must be 1 to 19, or the index falls outside wOpt.
-            wOpt(gStartupMemoryNo - 1).Checked = True
+            ' gStartupMemoryNo is 1-based and must be 1 to 19 (1 to 18 on machine type 10), or the
+            ' index falls outside wOpt. On machine type 10 the hidden ninth button is skipped.
+            If stMachineType = 10 AndAlso gStartupMemoryNo >= 9 Then
+                wOpt(gStartupMemoryNo).Checked = True
+            Else
+                wOpt(gStartupMemoryNo - 1).Checked = True
+            End If
         End If
 
         ' Done after the initial check so the state read from the device counts as matching it.
