@@ -263,9 +263,9 @@ Public Class frmTally
             ' already hold the new code before this call.
             message = "@SPE," & Val(Me.grdParallel.Rows(pNo).Cells(0).Value) & "," & stParallel(pNo)
             temp = mSendMessage(message, True, 3, True)
-            ' The reply counts as success when it appears within the sent command. Otherwise
-            ' STR003 is shown and an empty string is returned.
-            If InStr(message, temp) = 0 Then
+            ' The reply counts as success when it is not empty and appears within the sent
+            ' command. Otherwise STR003 is shown and an empty string is returned.
+            If temp = "" OrElse InStr(message, temp) = 0 Then
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
             Else
                 SendSPE = temp
@@ -288,7 +288,7 @@ Public Class frmTally
             ' "@STE,27,7".
             message = "@STE," & Val(Me.grdParallel.Rows(pNo).Cells(0).Value) & "," & stTally(pNo)
             temp = mSendMessage(message, True, 3, True)
-            If InStr(message, temp) = 0 Then
+            If temp = "" OrElse InStr(message, temp) = 0 Then
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
             Else
                 SendSTE = temp
