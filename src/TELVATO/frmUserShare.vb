@@ -51,7 +51,7 @@ Public Class frmUserShare
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim win As FolderBrowserDialog
+        Dim win As FolderBrowserDialog = Nothing
 
         Try
 
@@ -81,6 +81,8 @@ Public Class frmUserShare
         Catch ex As Exception
             Console.Write("lblSetFolder_Click Error " & ex.Message)
 
+        Finally
+            If win IsNot Nothing Then win.Dispose()
         End Try
 
     End Sub
@@ -89,6 +91,7 @@ Public Class frmUserShare
 
         Dim strDir As String
         Dim nRtn As Integer
+        Dim strOld As String
 
         Try
 
@@ -108,6 +111,7 @@ Public Class frmUserShare
                     Exit Sub
                 End If
                 strDir = lblFolder.Text
+                strOld = stCommonAppDataFolder
                 stCommonAppDataFolder = strDir & "\MSDENConf.txt"
 
                 mClose()
@@ -134,6 +138,7 @@ Public Class frmUserShare
                                 MsgBox(My.Resources.STR103, MsgBoxStyle.Information)
                         End Select
                     Else
+                        stCommonAppDataFolder = strOld
                         Exit Sub
                     End If
                 Else
@@ -141,6 +146,7 @@ Public Class frmUserShare
                     If nRtn = MsgBoxResult.Ok Then
                         mSaveFileMe(stCommonAppDataFolder)
                     Else
+                        stCommonAppDataFolder = strOld
                         Exit Sub
                     End If
                     MsgBox(My.Resources.STR120, MsgBoxStyle.Information)
@@ -162,6 +168,7 @@ Public Class frmUserShare
 
         Catch ex As Exception
             Console.Write("btnSet_Click Error !!! " & ex.Message)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
