@@ -472,6 +472,7 @@ Partial Public Class frmVideoEdid
     Private Sub cmbMode3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If LoadFlag <> 2 Then Exit Sub
         pnlSp3.Visible = True
+        numSpeekers3.Enabled = False
         SetTagCount(3)
         pnlSp3.Refresh()
     End Sub
