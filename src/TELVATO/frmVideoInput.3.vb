@@ -302,10 +302,12 @@ Partial Public Class frmVideoInput
                 ' a ResolutionStatus above 0 are updated, and the rest keep their earlier stH/stV.
                 ' ResolutionStatus is 1-based into stAspect.
                 If stMachineType = 7 Then
-                    For i = 0 To stOutputMax - 1
-                        stH(i) = stAspect(Output(0).ResolutionStatus - 1).H
-                        stV(i) = stAspect(Output(0).ResolutionStatus - 1).V
-                    Next i
+                    If Output(0).ResolutionStatus > 0 Then
+                        For i = 0 To stOutputMax - 1
+                            stH(i) = stAspect(Output(0).ResolutionStatus - 1).H
+                            stV(i) = stAspect(Output(0).ResolutionStatus - 1).V
+                        Next i
+                    End If
                 Else
                     For i = 0 To stOutputMax - 1
                         If Output(i).ResolutionStatus > 0 Then
@@ -378,9 +380,8 @@ Partial Public Class frmVideoInput
 
         LoadDefaultColor(pCh)
 
-        LoadFlag = 2
-
 SendEND:
+        LoadFlag = 2
         Return r
 
     End Function
