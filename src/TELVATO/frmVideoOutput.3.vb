@@ -737,14 +737,15 @@ Partial Public Class frmVideoOutput
 
         cmbTestPattern2.Enabled = False
 
-        ' STPSend sends the pattern and the scroll setting together. It uses the scroll selection
-        ' as it stands before SetScroll runs below.
-        rMsg = STPSend(2, cmbTestPattern2, cmbScroll2)
-
-        ' SetScroll runs after the send, with LoadFlag still at 2. If it changes the cmbScroll2
-        ' selection, cmbScroll2_SelectedIndexChanged sends STPSend a second time with the new
-        ' scroll value.
+        ' SetScroll runs first with LoadFlag cleared, so a change it makes to the cmbScroll2
+        ' selection does not send a command of its own.
+        LoadFlag = 0 'Don't overlap command
         Call SetScroll(cmbTestPattern2.SelectedIndex, cmbScroll2)
+        LoadFlag = 2
+
+        ' STPSend sends the pattern and the scroll setting together, using the scroll selection
+        ' set above.
+        rMsg = STPSend(2, cmbTestPattern2, cmbScroll2)
 
         cmbTestPattern2.Enabled = True
 
@@ -758,10 +759,12 @@ Partial Public Class frmVideoOutput
 
         cmbTestPattern3.Enabled = False
 
-        ' Same order as output 2: send first, then SetScroll on cmbScroll3.
-        rMsg = STPSend(3, cmbTestPattern3, cmbScroll3)
-
+        ' Same order as output 2: SetScroll on cmbScroll3 first, then send.
+        LoadFlag = 0 'Don't overlap command
         Call SetScroll(cmbTestPattern3.SelectedIndex, cmbScroll3)
+        LoadFlag = 2
+
+        rMsg = STPSend(3, cmbTestPattern3, cmbScroll3)
 
         cmbTestPattern3.Enabled = True
 
@@ -775,9 +778,11 @@ Partial Public Class frmVideoOutput
 
         cmbTestPattern4.Enabled = False
 
-        rMsg = STPSend(4, cmbTestPattern4, cmbScroll4)
-
+        LoadFlag = 0 'Don't overlap command
         Call SetScroll(cmbTestPattern4.SelectedIndex, cmbScroll4)
+        LoadFlag = 2
+
+        rMsg = STPSend(4, cmbTestPattern4, cmbScroll4)
 
         cmbTestPattern4.Enabled = True
 
