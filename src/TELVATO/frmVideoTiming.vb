@@ -56,8 +56,10 @@ lblExit:
   ''' </summary>
   Private Sub GetCommandMe()
     Dim rMsg As String
-    rMsg = mSendMessage("@GHT", True, 3, True)
-    If (rMsg = "") Then Exit Sub ' Transmission Timeout
+    If (stHDMIMode = False) Then
+      rMsg = mSendMessage("@GHT", True, 3, True)
+      If (rMsg = "") Then Exit Sub ' Transmission Timeout
+    End If
     rMsg = mSendMessage("@GHS", True, 3, True)
     If (rMsg = "") Then Exit Sub ' Transmission Timeout
     rMsg = mSendMessage("@GHD", True, 3, True)
