@@ -25,6 +25,7 @@ Public Class CombinationVideoForm
         gTaskFlag(40) = True
     End Sub
     Private Sub CombinationVideoForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        gTaskFlag(40) = True
         ' Attached at Load, after the first UpdateDisplay, so mode changes made while filling the
         ' panels don't re-enter UpdateDisplay.
         AddHandler Me.PanelModeSelect1.ModeSelectChanged, AddressOf ModeSelectChanged
