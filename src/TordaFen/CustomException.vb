@@ -16,7 +16,7 @@ Namespace TordaFen
 
         Public Sub New(msg As String, number As String)
             MyBase.New(msg)
-
+            Integer.TryParse(number, MismatchNumber)
         End Sub
 
         Public Property ErrorData As Integer
