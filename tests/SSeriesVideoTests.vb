@@ -47,4 +47,20 @@ Public Class SSeriesVideoTests
             End Using
         End Using
     End Sub
+
+    ' The EDID information tab of OUT1B shows that output's monitor status, not OUT1A's.
+    <Fact>
+    Public Sub EdidInformationOfOut1BShowsItsOwnStatus()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(28)
+            FormsTests.Connect(28)
+            Output(0).EdidMoniterStatus(0) = "OUT1A monitor"
+            Using p As New EDIDInformationPanel2 With {.Index = 1}
+                p.UpdateDisplay()
+                Assert.DoesNotContain("OUT1A monitor", p.lblEDIDInfo.Text)
+            End Using
+            Output(0).EdidMoniterStatus(0) = ""
+            mClose()
+        End Using
+    End Sub
 End Class

@@ -18,7 +18,7 @@ Public Class EDIDInformationPanel2
         Dim CurrentOutputNo As Integer
         Dim strBuf As String
 
-        CurrentOutputNo = CurrentOutputNo
+        CurrentOutputNo = Index
 
         ' Four status lines, each ending in vbCrLf, shown together in one label.
         strBuf = Output(CurrentOutputNo).EdidMoniterStatus(0) & vbCrLf
