@@ -152,7 +152,7 @@ Public Module FormExtension
         Try
             action.Invoke()
         Catch ex As Exception
-
+            Throw
         Finally
             ' Re-enabled in Finally, so the control never stays disabled after the action ends.
             senderControl.Enabled = True
