@@ -242,6 +242,9 @@ Public Class IXMETOR701AMPAudioInputQuery
             End If
             If (GetMacineVersion() >= 2) Then         'V2A or later
                 ret = mSendMessage("@GHW," & channel, True, 3, True, True)
+                If ret = "" Then
+                    Exit Sub
+                End If
                 ret = mSendMessage("@GHO," & channel, True, 3, True, True)
             End If
             If ret = "" Then
