@@ -2,11 +2,12 @@ Namespace TordaFen
 Public Class IXMETOR701AMPAudioInputForm
 
     Public Shared Function ShowDialogResult() As DialogResult
-        Dim form As IXMETOR701AMPAudioInputForm = New IXMETOR701AMPAudioInputForm()
-        ' Panels are filled before ShowDialog raises Load, so Load hides panels that already hold
-        ' data.
-        form.UpdateDisplay()
-        Return form.ShowDialog()
+        Using form As IXMETOR701AMPAudioInputForm = New IXMETOR701AMPAudioInputForm()
+            ' Panels are filled before ShowDialog raises Load, so Load hides panels that already hold
+            ' data.
+            form.UpdateDisplay()
+            Return form.ShowDialog()
+        End Using
     End Function
 
     Public Sub UpdateDisplay()
