@@ -2,9 +2,10 @@ Namespace TordaFen
 Public Class IXMETOR701AMPAudioOutputForm
 
     Public Shared Function ShowDialogResult() As DialogResult
-        Dim Ins As New IXMETOR701AMPAudioOutputForm
-        Ins.UpdateDisplay()
-        Return Ins.ShowDialog()
+        Using Ins As New IXMETOR701AMPAudioOutputForm
+            Ins.UpdateDisplay()
+            Return Ins.ShowDialog()
+        End Using
     End Function
     Public Sub UpdateDisplay()
         LoadToControl()
