@@ -237,7 +237,7 @@ Partial Class IXMETOR701AMPAudioOutputPanel
         '
         resources.ApplyResources(Me.ToneContolPanelSpeaker2, "ToneContolPanelSpeaker2")
         Me.ToneContolPanelSpeaker2.Name = "ToneContolPanelSpeaker2"
-        Me.ToneContolPanelSpeaker2.Speaker = TordaFen.ToneContolSpeaker.Speaker1
+        Me.ToneContolPanelSpeaker2.Speaker = TordaFen.ToneContolSpeaker.Speaker2
         '
         'IxmeTor701AMPMixingPanel4
         '

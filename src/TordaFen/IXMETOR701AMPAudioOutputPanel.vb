@@ -217,8 +217,8 @@ Public Class IXMETOR701AMPAudioOutputPanel
     End Sub
 
     ''' <summary>
-    ''' The designer leaves every mixing panel on Digital and both tone panels on Speaker1, so the
-    ''' real connectors are set here at run time.
+    ''' The designer leaves every mixing panel on Digital, so the real connectors are set here at
+    ''' run time.
     ''' </summary>
     Private Sub SetControl()
         IxmeTor701AMPMixingPanel1.Text = My.Resources.Mixing & " (" & My.Resources.OutAtoC & ")"
