@@ -33,10 +33,10 @@ Public Class IXMETOR701AMPAudioOutputPanel
     ''' does not send each value back to the unit.
     ''' </summary>
     Private Sub LoadSetting()
-        ' サンプリング周波数の初期化
-        InitcmbSamplingFreq()
         ' イベントハンドラの削除
         RemoveEventHandler()
+        ' サンプリング周波数の初期化
+        InitcmbSamplingFreq()
         ' 共通設定の読み込み
         LoadCommonSetting()
         ' 入力コネクタ・出力コネクタ設定の読み込み
