@@ -133,6 +133,7 @@ Partial Public Class IXMETOR701AMPChannelEDIDPanel
             ' If the stored EDID is not in EDIDSelects, the current selection is left unchanged.
             If EDIDSelects(_No) = gVideoInput.VideoInput(_Index).EDID Then
                 cmbEDIDSelection.SelectedIndex = _No
+                PreviousEDIDSelect = _No
             End If
         Next
     End Sub
