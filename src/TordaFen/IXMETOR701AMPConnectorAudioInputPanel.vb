@@ -82,9 +82,6 @@ Public Class IXMETOR701AMPConnectorAudioInputPanel
         '-- コントロールの表示を変更する
         ChangeVisibleToControls()
 
-        '-- リファレンスレベルを初期化する
-        InitReferenceLevel()
-
         Select Case Connector
             Case IXMETOR701AMPAudioInputConnector.Line
                 CompressorPanel1.Connector = IXMETOR701AMPCompressorConnector.Line
@@ -95,6 +92,9 @@ Public Class IXMETOR701AMPConnectorAudioInputPanel
                 AudioInputEqualizerGroupPanel1.Connector = IXMETOR701AMPCompressorConnector.MIC
                 HowllingSuppressorPanel1.Connector = IXMETOR701AMPHowllingSuppressorConnector.MIC
         End Select
+
+        '-- リファレンスレベルを初期化する
+        InitReferenceLevel()
 
         AudioStableWaitPanel1.Connector = Connector
 
@@ -214,6 +214,7 @@ Public Class IXMETOR701AMPConnectorAudioInputPanel
                 lblReferenceLevel.Visible = False
                 cmbReferenceLevel.Visible = False
                 LabelInputSelect.Visible = False
+                lblAudioSelect.Visible = False
 
                 cmbSource.Visible = False
 
