@@ -155,7 +155,7 @@ Public Class IXMETOR701AMPEDIDCommand
         If Response = "" Then
             Return False
         Else
-            If InStr(Command, Response) Then
+            If InStr(Response, Command) Then
                 MsgBox(My.Resources.STR116, MsgBoxStyle.Information)
                 Return True
             Else
