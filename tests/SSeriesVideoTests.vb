@@ -63,4 +63,27 @@ Public Class SSeriesVideoTests
             mClose()
         End Using
     End Sub
+
+    ' One output (type 28): the EDID list is default, OUT1A, OUT1B, then the built-in EDIDs; the first
+    ' built-in one goes out as code 101.
+    <Fact>
+    Public Sub EdidChoiceAfterTheOutputsSendsItsCode()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(28)
+            FormsTests.Connect(28)
+            Using f As New IXMETOR701AMPEDIDForm
+                f.UpdateDisplay()
+                f.Show()
+                Console.SetOut(log)
+                Try
+                    f.IxmeTor701AMPChannelEDIDPanel1.cmbEDIDSelection.SelectedIndex = 3
+                Finally
+                    Console.SetOut(out)
+                End Try
+            End Using
+            mClose()
+        End Using
+        Assert.Contains("@SED,1,101", log.ToString())
+    End Sub
 End Class

@@ -124,9 +124,14 @@ Public Class IXMETOR_SSeriesIXMETOR701AMPEDIDFormLoader
         Dim c As Control
         For Each c In control.GetInnerControllAll
             If c.Name.Contains("IxmeTor701AMPChannelEDIDPanel") Then
-                ' The 13 selection codes are written into the panel's non-public _EDIDSelects
-                ' field through reflection.
-                SetPrivateField(c, "_EDIDSelects", New List(Of Integer)({0, 1, 2, 3, 4, 101, 102, 103, 104, 105, 106, 107, 108}))
+                ' The selection codes, one per combo box item, are written into the panel's
+                ' non-public _EDIDSelects field through reflection.
+                Dim selects As New List(Of Integer)({0})
+                For n As Integer = 1 To stOutputMax * 2
+                    selects.Add(n)
+                Next
+                selects.AddRange({101, 102, 103, 104, 105, 106, 107, 108})
+                SetPrivateField(c, "_EDIDSelects", selects)
             End If
         Next
         For Each ctl As Control In control.GetInnerControllAll
