@@ -2,10 +2,11 @@ Namespace TordaFen
 Public Class IXMETOR701AMPEDIDForm
 
     Public Shared Function ShowDialogResult() As DialogResult
-        Dim form As New IXMETOR701AMPEDIDForm()
-        ' This runs before ShowDialog, so the panels are filled before Load starts the timer.
-        form.UpdateDisplay()
-        Return form.ShowDialog
+        Using form As New IXMETOR701AMPEDIDForm()
+            ' This runs before ShowDialog, so the panels are filled before Load starts the timer.
+            form.UpdateDisplay()
+            Return form.ShowDialog
+        End Using
     End Function
 
     Public Sub UpdateDisplay()
