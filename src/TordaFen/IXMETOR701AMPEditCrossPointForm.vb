@@ -285,6 +285,13 @@ Public Class IXMETOR701AMPEditCrossPointForm
         Dim sValue As String
         Dim EditChr As Integer = 0
 
+        ' The grid reuses its combo editing control, so the handler added in EditingControlShowing
+        ' is removed here. Otherwise each edit would add one more handler.
+        If dataGridViewComboBox IsNot Nothing Then
+            RemoveHandler dataGridViewComboBox.SelectedIndexChanged, New EventHandler(AddressOf column_SelectIndexChanged)
+            dataGridViewComboBox = Nothing
+        End If
+
         If LoadFlag <> 2 Then Exit Sub
         RRow = e.RowIndex
         CCol = e.ColumnIndex
@@ -332,12 +339,6 @@ Public Class IXMETOR701AMPEditCrossPointForm
                 gCrossPoint(RRow).PinPPattern(EditChr) = sValue
                 Call mSetDiffFlag(DiffFlag, btnApply)
             End If
-        End If
-        ' The grid reuses its combo editing control, so the handler added in EditingControlShowing
-        ' is removed here. Otherwise each edit would add one more handler.
-        If dataGridViewComboBox IsNot Nothing Then
-            RemoveHandler dataGridViewComboBox.SelectedIndexChanged, New EventHandler(AddressOf column_SelectIndexChanged)
-            dataGridViewComboBox = Nothing
         End If
 
     End Sub
@@ -522,7 +523,7 @@ Public Class IXMETOR701AMPEditCrossPointForm
     End Sub
     Private dataGridViewComboBox As DataGridViewComboBoxEditingControl = Nothing
     Private Sub IXMETOR701AMPEditCrossPointForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' If any step throws, the exception is dropped and LoadFlag stays 0, so every handler that
+        ' If any step throws, an error message is shown and LoadFlag stays 0, so every handler that
         ' checks for 2 does nothing.
         Try
             lblComment.Font = grdCRS.Font
@@ -546,6 +547,7 @@ Public Class IXMETOR701AMPEditCrossPointForm
             LoadFlag = 2
             gCrossPointSetFlag = False
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
