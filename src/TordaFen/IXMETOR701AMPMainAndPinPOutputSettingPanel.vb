@@ -44,11 +44,11 @@ Public Class IXMETOR701AMPMainAndPinPOutputSettingPanel
     ''' <remarks></remarks>
     Private Sub LoadtoControl()
         Dim index As Integer
-        InitNoSignalImageCombobox()
-        InitVideoSwitching()
         ' Handlers are detached before values are assigned, so loading stored settings does not
         ' send them back to the unit as changes.
         RemoveEventHandler()
+        InitNoSignalImageCombobox()
+        InitVideoSwitching()
 
         index = GetIndex()
         If IsIXMETOR_SSeries() Then
