@@ -501,6 +501,7 @@ Public Class IXMETOR701AMPPictureAdjustmentPanel
             ' Handlers stay detached while the reloaded values are written, so they are not resent
             ' as SOB, SOC or SGM commands.
             RemoveEventHandler()
+            Try
             '########################
             '#Search and set brightness
             '########################
@@ -524,12 +525,15 @@ Public Class IXMETOR701AMPPictureAdjustmentPanel
                         ' Gamma is held as an integer in tenths and shown with one decimal, so 22
                         ' becomes 2.2; the control accepts 0.1 to 3.0.
                         pGamma.Value = Output(pCh - 1).Gamma / 10
-                        ' Handlers are re-attached here only when the GOB, GOC and GGM replies are
-                        ' all non-empty.
-                        SetEventHandler()
                     End If
                 End If
             End If
+            Catch ex As Exception
+                'Ignore
+            Finally
+                ' Handlers are re-attached whether or not the reload completes.
+                SetEventHandler()
+            End Try
         End If
 
         'Function End
