@@ -129,6 +129,29 @@ Public Class BitmapTests
         End Using
     End Sub
 
+    ' Type 26: "quarter size" on the main window while no window is selected changes the window and
+    ' the PinP panel refreshes without a selection.
+    <Fact>
+    Public Sub PinPWindowChangesWithNoWindowSelected()
+        Using dev As New StandInDevice(26)
+            FormsTests.Connect(26)
+            mVideoRead()
+            Using f As New IXMETOR701AMPPinPForm
+                f.UpdateDisplay()
+                f.Show()
+                Dim boxes As New List(Of WindowPictureBox)
+                Dim find As Action(Of Control) = Sub(c)
+                                                     If TypeOf c Is WindowPictureBox Then boxes.Add(CType(c, WindowPictureBox))
+                                                     For Each k As Control In c.Controls : find(k) : Next
+                                                 End Sub
+                find(f)
+                Assert.DoesNotContain(boxes, Function(b) b.IsSelect)
+                boxes.First(Function(b) b.WindowNumber = 1).SetQuarterSizeToWindow()
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     ' The combination video form of the 62xx models opens on the unit's window stacking order.
     <Fact>
     Public Sub CombinationVideoOpensOnTheWindowOrder()

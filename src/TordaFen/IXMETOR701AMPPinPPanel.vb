@@ -131,9 +131,9 @@ Public Class IXMETOR701AMPPinPPanel
     Private Sub WindowsChanged(sender As Object, e As EventArgs)
 
         WindowPictureBoxes.UpdateDisplayWindowALL()
-        Dim selectedWidth As Integer = IIf(WindowPictureBoxes.SelectedWindow IsNot Nothing, WindowPictureBoxes.SelectedWindow.Width, 0)
+        Dim selectedWidth As Integer = If(WindowPictureBoxes.SelectedWindow IsNot Nothing, WindowPictureBoxes.SelectedWindow.Width, 0)
         PinPSettingAllPanel1.UpdateDisplayAll()
-        selectedWidth = IIf(WindowPictureBoxes.SelectedWindow IsNot Nothing, WindowPictureBoxes.SelectedWindow.Width, 0)
+        selectedWidth = If(WindowPictureBoxes.SelectedWindow IsNot Nothing, WindowPictureBoxes.SelectedWindow.Width, 0)
         If WindowPictureBoxes.SelectedWindow IsNot Nothing Then
             Console.WriteLine(WindowPictureBoxes.SelectedWindow.WindowNumber)
         End If
