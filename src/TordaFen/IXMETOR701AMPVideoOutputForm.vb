@@ -7,9 +7,10 @@ Public Class IXMETOR701AMPVideoOutputForm
 
     'FOR QuickAccessToolbar. AUG-16-2016
     Public Shared Function ShowDialogResult() As DialogResult
-        Dim OutputForm As New IXMETOR701AMPVideoOutputForm
-        OutputForm.UpdateDisplay()
-        Return OutputForm.ShowDialog
+        Using OutputForm As New IXMETOR701AMPVideoOutputForm
+            OutputForm.UpdateDisplay()
+            Return OutputForm.ShowDialog
+        End Using
 
     End Function
 
@@ -54,13 +55,14 @@ Public Class IXMETOR701AMPVideoOutputForm
 
     Public Overloads Function ShowDialog(ByVal index As Integer) As DialogResult
         ' A new form is built and shown, so this instance's own settings never reach the screen.
-        Dim OutputForm As New IXMETOR701AMPVideoOutputForm
-        OutputForm.IsInitSelect = True
-        ' The zero-based index is stored one-based, e.g. index 0 becomes InitOutput 1, and
-        ' SelectOutputImage subtracts one again to pick tab 0.
-        OutputForm.InitOutput = index + 1
-        OutputForm.UpdateDisplay()
-        OutputForm.ShowDialog()
+        Using OutputForm As New IXMETOR701AMPVideoOutputForm
+            OutputForm.IsInitSelect = True
+            ' The zero-based index is stored one-based, e.g. index 0 becomes InitOutput 1, and
+            ' SelectOutputImage subtracts one again to pick tab 0.
+            OutputForm.InitOutput = index + 1
+            OutputForm.UpdateDisplay()
+            Return OutputForm.ShowDialog()
+        End Using
     End Function
 
     Public Sub SelectOutputImage()
