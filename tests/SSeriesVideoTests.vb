@@ -86,4 +86,24 @@ Public Class SSeriesVideoTests
         End Using
         Assert.Contains("@SED,1,101", log.ToString())
     End Sub
+
+    ' Opening Video › Output shows each output's long-reach mode without sending it back (@SOA).
+    <Fact>
+    Public Sub OpeningVideoOutputSendsNoLongReachMode()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(28)
+            FormsTests.Connect(28)
+            Console.SetOut(log)
+            Try
+                Using f As New IXMETOR701AMPVideoOutputForm
+                    f.UpdateDisplay()
+                End Using
+            Finally
+                Console.SetOut(out)
+                mClose()
+            End Try
+        End Using
+        Assert.DoesNotContain("@SOA", log.ToString())
+    End Sub
 End Class

@@ -365,10 +365,11 @@ Public Class IXMETOR_SSeriesIXMETOR701AMPVideoOutputFormLoader
             Dim index As Integer = c - 1
             ' Output is zero-based, so channel 1 reads Output(0). The mode is used as a list
             ' position, so it must lie within the items copied from the template combo box, or an
-            ' ArgumentOutOfRangeException is thrown. Changing SelectedIndex raises
-            ' SelectedIndexChanged, so the change handler also sends each channel's mode to the
-            ' unit during load.
+            ' ArgumentOutOfRangeException is thrown. The change handler is detached while
+            ' SelectedIndex is set, so loading sends nothing to the unit.
+            RemoveHandler HDBaseTLongReachModeComboBoxes(index).SelectedIndexChanged, AddressOf ChangeHDBaseTOutputLongReachMode
             HDBaseTLongReachModeComboBoxes(index).SelectedIndex = Output(index).HDBaseTOutputLongRearchMode
+            AddHandler HDBaseTLongReachModeComboBoxes(index).SelectedIndexChanged, AddressOf ChangeHDBaseTOutputLongReachMode
         Next
     End Sub
     Private Shared Sub ChangeHDBaseTOutputLongReachMode(sender As Object, e As EventArgs)
