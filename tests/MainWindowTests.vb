@@ -58,4 +58,17 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    ' S-series with backup and restore on: the Data menu is shown although its dropdown was never opened.
+    <Fact>
+    Public Sub SSeriesMainWindowShowsTheDataMenu()
+        Using dev As New StandInDevice(28)
+            Dim f = ConnectTests.Start(dev)
+            Try
+                Assert.True(f.ToolStripMenuData.Available)
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class

@@ -202,8 +202,8 @@ Class IXMETOR_SSeriesMainFormLoader
             '-- Data ----------------------------------------------------------------(start)
             frmMainPanel.ToolStripMenuBackup.Visible = (stCheck(78) = True)
             frmMainPanel.ToolStripMenuRestore.Visible = (stCheck(79) = True)
-            If frmMainPanel.ToolStripMenuBackup.Visible = False And _
-                        frmMainPanel.ToolStripMenuRestore.Visible = False Then
+            If stCheck(78) = False And _
+                        stCheck(79) = False Then
                 'ParentのData非表示
                 frmMainPanel.ToolStripMenuData.Visible = False
             Else
