@@ -41,7 +41,7 @@ Public Class ListBoxInput
         Dim intNumber As Integer = ListChannel.SelectedIndex + 1
 
         ' Listeners hear only of a real change; picking the channel already held raises nothing.
-        If (SelectedChannel <> intNumber) Then
+        If (intNumber >= 1) AndAlso (SelectedChannel <> intNumber) Then
             SelectedChannel = intNumber
             RaiseEvent NotificationEvent(sender, e)
         End If
