@@ -75,7 +75,9 @@ Public Class ListBoxOutput
             SelectedChannel = Selected
             ' Raised only on a real change; the sender passed on is the inner list box, not this
             ' control.
-            RaiseEvent NotificationEvent(sender, e)
+            If SelectedChannel = Selected Then
+                RaiseEvent NotificationEvent(sender, e)
+            End If
         End If
     End Sub
 
