@@ -11,12 +11,12 @@ Public Class ListExtension
         End If
         Dim Count As Integer = 0
         Try
-            Do
+            Do While Count < list(0).Count
                 For Each ls In list
                     stack.Push(ls(Count))
                 Next
                 Count += 1
-            Loop While Count < list(0).Count
+            Loop
         Catch ex As System.IndexOutOfRangeException
             Console.WriteLine("ToStackTurn_Error!!" & ex.Message)
         End Try
