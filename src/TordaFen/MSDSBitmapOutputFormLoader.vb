@@ -16,7 +16,7 @@ Public Class MSDSBitmapOutputFormLoader
             InitBitmapOnButtons(form)
             InitBitmapOnPictureBoxes(form)
 
-            DisplayMe() ' ここで描く
+            DisplayMe(form) ' ここで描く
 
             'タブページを削除　TordaFenのTabPage7は削除
             form.TabControl1.TabPages.RemoveAt(7)
@@ -46,7 +46,7 @@ Public Class MSDSBitmapOutputFormLoader
                 form.TabControl1.TabPages.Item(PinPNum).Text = "PinP" & num
             Next
 
-            SetPrivateField("LoadFlag", 2)
+            SetPrivateField(form, "LoadFlag", 2)
             gTaskFlag(15) = True
 
         End If
@@ -54,8 +54,8 @@ Public Class MSDSBitmapOutputFormLoader
 
     End Sub
 
-    Private Shared Sub DisplayMe()
-        Dim box(,) As PictureBox = GetPrivateField("wPicBox")
+    Private Shared Sub DisplayMe(form As frmBmpOutput)
+        Dim box(,) As PictureBox = GetPrivateField(form, "wPicBox")
 
         For Output As Integer = 0 To (stOutputMax * 2 - 1) Step 1
             For p = 0 To 4 Step 1
@@ -98,7 +98,7 @@ Public Class MSDSBitmapOutputFormLoader
 
         Dim reg As New Regex("btn[0-9]+On[0-9]")
 
-        Dim button(,) As Button = GetPrivateField("wButton")
+        Dim button(,) As Button = GetPrivateField(form, "wButton")
 
         For Each item In form.GetInnerControllAll
             If reg.IsMatch(item.Name) Then
@@ -137,7 +137,7 @@ Public Class MSDSBitmapOutputFormLoader
 
         Dim reg As New Regex("pic[0-9]+Bmp[0-9]")
 
-        Dim box(,) As PictureBox = GetPrivateField("wPicBox")
+        Dim box(,) As PictureBox = GetPrivateField(form, "wPicBox")
 
         For Each item In form.GetInnerControllAll
             If reg.IsMatch(item.Name) Then
@@ -170,20 +170,19 @@ Public Class MSDSBitmapOutputFormLoader
 
     End Sub
 
-    Private Shared Sub SetPrivateField(name As String, value As Object)
+    Private Shared Sub SetPrivateField(form As frmBmpOutput, name As String, value As Object)
         Dim t As Type = GetType(frmBmpOutput)
-        ' frmBmpOutput here is the form's default instance, not the form passed to Load.
-        t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frmBmpOutput, value)
+        t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, value)
     End Sub
 
-    Private Shared Function GetPrivateField(name As String)
+    Private Shared Function GetPrivateField(form As frmBmpOutput, name As String)
         Dim t As Type = GetType(frmBmpOutput)
         '全てのPrivateフィールドを調べたいだけ
         Dim fields As FieldInfo() = t.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
         For Each f As FieldInfo In fields
             System.Console.WriteLine(f.Name)
         Next
-        Return t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frmBmpOutput)
+        Return t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
     End Function
 
 End Class
