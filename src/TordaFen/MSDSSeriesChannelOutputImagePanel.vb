@@ -159,10 +159,10 @@ Public Class MSDSSeriesChannelOutputImagePanel
     End Sub
 
     Private Sub ChangeEnableScrollCombobox()
-        If 1 <= cmbTestPattern.SelectedIndex & 6 <= cmbTestPattern.SelectedIndex Or cmbTestPattern.SelectedIndex = 16 Or cmbTestPattern.SelectedIndex = 17 Then
+        If (1 <= cmbTestPattern.SelectedIndex AndAlso cmbTestPattern.SelectedIndex <= 6) Or cmbTestPattern.SelectedIndex = 16 Or cmbTestPattern.SelectedIndex = 17 Then
             cmbScroll.Enabled = True
         Else
-            cmbScroll.Enabled = True
+            cmbScroll.Enabled = False
         End If
     End Sub
 End Class
