@@ -174,7 +174,7 @@ Public Class MSDSSeriesEDIDCommand
         If Response = "" Then
             Return False
         Else
-            If InStr(Command, Response) Then
+            If InStr(Response, Command) Then
                 MsgBox(My.Resources.STR116, MsgBoxStyle.Information)
                 Return True
             Else
