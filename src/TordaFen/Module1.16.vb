@@ -1500,10 +1500,10 @@ Partial Module Module1
             gPJRecvCmdTBL(n).dt(10) = "33"
             gPJRecvCmdTBL(n).dt(11) = "0D"
 
-            'MAKER PJ ERROR
+            'MODEL PJ ERROR
             n = n + 1
-            gPJRecvCmdTBL(n).memo = "MAKER PJ ERR"
-            gPJRecvCmdTBL(n).ascii = "MAKER PJ ERR"
+            gPJRecvCmdTBL(n).memo = "MODEL PJ ERR"
+            gPJRecvCmdTBL(n).ascii = "MODEL PJ ERR"
             gPJRecvCmdTBL(n).size = 12
             gPJRecvCmdTBL(n).dt(0) = "25"
             gPJRecvCmdTBL(n).dt(1) = "31"
@@ -1691,7 +1691,7 @@ Partial Module Module1
             gMKCmdTBL(n).MakerNo = 9
             gMKCmdTBL(n).memo = "RGB2"
             gMKCmdTBL(n).size = 14
-            gMKCmdTBL(n).ascii = "RGB1"
+            gMKCmdTBL(n).ascii = "RGB2"
             gMKCmdTBL(n).dt(0) = "02"
             gMKCmdTBL(n).dt(1) = "41"
             gMKCmdTBL(n).dt(2) = "44"
@@ -2171,7 +2171,7 @@ Partial Module Module1
             gMKCmdTBL(n).MakerNo = 11
             gMKCmdTBL(n).memo = "5BNC"
             gMKCmdTBL(n).size = 8
-            gMKCmdTBL(n).ascii = "POWER OFF"
+            gMKCmdTBL(n).ascii = "5BNC"
             gMKCmdTBL(n).dt(0) = "A9"
             gMKCmdTBL(n).dt(1) = "17"
             gMKCmdTBL(n).dt(2) = "70"
