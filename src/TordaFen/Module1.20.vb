@@ -98,7 +98,7 @@ Partial Module Module1
                         Exit Do
                     End If
                     If frmMainPanel.SerialPort1.BytesToRead <> 0 Then
-                        aDataCnt = frmMainPanel.SerialPort1.BytesToRead - 1
+                        aDataCnt = frmMainPanel.SerialPort1.BytesToRead
                         ReDim aData(0 To aDataCnt - 1)
                         frmMainPanel.SerialPort1.Read(aData, 0, aDataCnt)
                     End If
@@ -128,7 +128,7 @@ Partial Module Module1
                             If StartP > 0 Then
                                 EndP = InStr(Mid(aStr, StartP), vbCr)
                                 If EndP <> 0 Then
-                                    aStr = Mid(aStr, StartP, EndP - StartP)
+                                    aStr = Mid(aStr, StartP, EndP - 1)
 
                                     mSendMessageRSBackup = aStr
                                     Exit Do
@@ -190,10 +190,10 @@ Partial Module Module1
                     aSize = stns.Read(aData, 0, aData.Length)
                     aRecv = aRecv + System.Text.Encoding.Default.GetString(aData, 0, aSize)
                     If aRecv <> "" Then
-                        ' The reply is the text from the first "@" up to the first CR. For
+                        ' The reply is the text from the first "@" up to the first CR after it. For
                         ' example, "@ABC,1" & vbCrLf gives "@ABC,1".
-                        If InStr(aRecv, Chr(13)) <> 0 And InStr(aRecv, "@") <> 0 Then
-                            aRecv = Mid(aRecv, InStr(aRecv, "@"), InStr(aRecv, Chr(13)) - InStr(aRecv, "@"))
+                        If InStr(aRecv, "@") <> 0 AndAlso InStr(InStr(aRecv, "@"), aRecv, Chr(13)) <> 0 Then
+                            aRecv = Mid(aRecv, InStr(aRecv, "@"), InStr(InStr(aRecv, "@"), aRecv, Chr(13)) - InStr(aRecv, "@"))
                             Console.WriteLine("SendMessageTCPBackup Recv:" + aRecv + " " + Now)
                             Exit Do
                         End If
@@ -228,7 +228,7 @@ Partial Module Module1
             '------------------------------
             '初期設定
             '------------------------------
-            Dim sr As New System.IO.StreamReader(pFileName, System.Text.Encoding.GetEncoding(932))
+            Using sr As New System.IO.StreamReader(pFileName, System.Text.Encoding.GetEncoding(932))
 
 
             '見出しを読み込む
@@ -321,6 +321,7 @@ Partial Module Module1
                 End If
             Next
             sr.Close()
+            End Using
         Catch ex As Exception
             Console.Write("mLoadFileMe Error !!! filename=" + pFileName + " " + ex.Message)
         End Try
@@ -412,7 +413,7 @@ Partial Module Module1
     Public Sub mTime(ByVal pSec As Integer)
         Dim aTime As Date = Date.Now
 
-        aTime = aTime.AddSeconds(2)
+        aTime = aTime.AddSeconds(pSec)
         While Date.Now <= aTime
         End While
     End Sub
