@@ -185,6 +185,7 @@ Partial Module Module1
         flg = False
         mGetPortEX32 = sVal
         Try
+            gCmdTBL(pNo).portString = ""
             If (sVal And &H1) Then       'Bit0 - RS232C(無ければエラー)
                 gCmdTBL(pNo).portRS1 = 1
                 gCmdTBL(pNo).portString = gCmdTBL(pNo).portString & "RS1"
