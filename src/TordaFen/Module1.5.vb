@@ -36,7 +36,7 @@ Partial Module Module1
             If Len(lWork) > 4 Then
                 ' The first five characters are skipped, so scanning starts at position 6. A line
                 ' of exactly five characters yields no fields. Only commas split, and spaces stay
-                ' inside a field. CR or LF ends the scan, and the rest of the line is ignored.
+                ' inside a field. CR, LF or NUL ends the scan, and the rest of the line is ignored.
                 For I = 1 To (Len(lWork) - 5)
                     lstrWork = Mid(pMsg, (5 + I), 1)
                     Select Case lstrWork
@@ -45,7 +45,7 @@ Partial Module Module1
                             pParamString(mCount) = lstr
                             mCount = mCount + 1
                             lstr = ""
-                        Case vbCr, vbLf, vbNullString
+                        Case vbCr, vbLf, vbNullChar
                             '* 改行、NULL発見
                             '* NULL文字の場合でも、とりあえず格納
                             pParamString(mCount) = lstr
@@ -121,7 +121,7 @@ Partial Module Module1
                                 mCount = mCount + 1
                                 lstr = ""
                             End If
-                        Case vbCr, vbLf, vbNullString
+                        Case vbCr, vbLf, vbNullChar
                             '* 改行、NULL発見
                             '* NULL文字の場合でも、とりあえず格納
                             pParamString(mCount) = lstr
@@ -210,7 +210,7 @@ Partial Module Module1
                             ReadBuff(rCount) = lstr
                             rCount = rCount + 1
                             lstr = ""
-                        Case vbCr, vbLf, vbNullString
+                        Case vbCr, vbLf, vbNullChar
                             '* 改行、NULL発見
                             '* NULL文字の場合でも、とりあえず格納
                             ReadBuff(rCount) = lstr
@@ -475,7 +475,7 @@ Partial Module Module1
                             ReadBuff(rCount) = lstr
                             rCount = rCount + 1
                             lstr = ""
-                        Case vbCr, vbLf, vbNullString
+                        Case vbCr, vbLf, vbNullChar
                             '* 改行、NULL発見
                             '* NULL文字の場合でも、とりあえず格納
                             ReadBuff(rCount) = lstr
