@@ -264,7 +264,7 @@ Partial Module Module1
             ' This pings with a 500 ms timeout up to three times (i goes 0, 1, 2) and returns
             ' False if all fail. The TCP connection is made only after a ping succeeds.
             Do
-                Dim ping As New System.Net.NetworkInformation.Ping
+                Using ping As New System.Net.NetworkInformation.Ping
 
                 If ping.Send(Address, 500).Status = System.Net.NetworkInformation.IPStatus.Success Then
                     System.Diagnostics.Trace.WriteLine(Address & ":○")
@@ -276,6 +276,7 @@ Partial Module Module1
                     End If
                     i += 1
                 End If
+                End Using
             Loop
 
             ' ServerPort holds stPort narrowed to Integer.
@@ -661,9 +662,11 @@ Partial Module Module1
                         sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(sTmp, vbCrLf) - InStr(sTmp, "@"))
                         If pChkFlag = False Then Exit Do
                         ' With pChkFlag set, the reply must contain the sent text. Otherwise
-                        ' reading goes on, and new bytes are appended to the already trimmed
-                        ' reply.
-                        If InStr(sTmp, pMsg) = 0 Then GoTo Recv_OK
+                        ' the reply is discarded and reading goes on.
+                        If InStr(sTmp, pMsg) = 0 Then
+                            sTmp = ""
+                            GoTo Recv_OK
+                        End If
 
                         Exit Do
                     Else
