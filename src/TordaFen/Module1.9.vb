@@ -197,13 +197,13 @@ Partial Module Module1
                     Exit Function
                 End If
 
-                If frmMainPanel.SerialPort1.BytesToRead = 0 Then
+                If frmMainPanel.SerialPort1.BytesToRead = 0 AndAlso InStr(bMsg, vbCrLf) = 0 Then
                     Continue Do
                 End If
                 '-------------------------------------------------------------
                 bytes = frmMainPanel.SerialPort1.BytesToRead
                 ReDim recvBinary((bytes - 1))
-                frmMainPanel.SerialPort1.Read(recvBinary, 0, bytes)
+                If bytes <> 0 Then frmMainPanel.SerialPort1.Read(recvBinary, 0, bytes)
 
                 recvBinary2 = System.Text.Encoding.Convert(utf8_enc, unicode_enc, recvBinary)
                 bMsg = bMsg + unicode_enc.GetString(recvBinary2)
@@ -226,12 +226,14 @@ Partial Module Module1
                         Continue Do
                     End If
 
+                    Dim sRest As String = Mid(bMsg, nIdxAdr + nIdx + 1)
                     bMsg = Mid(bMsg, nIdxAdr, nIdx - 1)
 
                     ' With pChkFlag the reply must contain the sent text, which has no CRLF.
                     ' Without it, the first complete line is accepted.
                     If pChkFlag Then
                         If InStr(bMsg, pMsg) = 0 Then
+                            bMsg = sRest
                             Continue Do
                         Else
                             mSendMessageRS = bMsg
@@ -266,6 +268,7 @@ Partial Module Module1
         Dim unicode_enc As System.Text.Encoding = System.Text.Encoding.Unicode
 
         mRecvMessageRS = ""
+        Static sRecvRest As String = ""
         'しりあるやふぉると
         If stComPort = 0 Then
             Exit Function
@@ -278,24 +281,28 @@ Partial Module Module1
             If frmMainPanel.SerialPort1.IsOpen = False Then
                 frmMainPanel.SerialPort1.Open()
             End If
-            ' Reads only what is already buffered and never waits. Bytes that do not form a
-            ' complete "@...CRLF" line are consumed and lost, because bMsg is local.
-            If frmMainPanel.SerialPort1.BytesToRead <> 0 Then
+            ' Reads only what is already buffered and never waits. An incomplete "@..." line
+            ' and any text after a complete line are kept in sRecvRest for the next call.
+            If frmMainPanel.SerialPort1.BytesToRead <> 0 OrElse sRecvRest <> "" Then
                 bytes = frmMainPanel.SerialPort1.BytesToRead
                 ReDim recvBinary(bytes - 1)
-                frmMainPanel.SerialPort1.Read(recvBinary, 0, bytes)
+                If bytes <> 0 Then frmMainPanel.SerialPort1.Read(recvBinary, 0, bytes)
 
                 recvBinary2 = System.Text.Encoding.Convert(utf8_enc, unicode_enc, recvBinary)
-                bMsg = bMsg + unicode_enc.GetString(recvBinary2)
+                bMsg = sRecvRest + unicode_enc.GetString(recvBinary2)
+                sRecvRest = ""
 
                 If bMsg <> "" Then
                     nIdxAdr = InStr(bMsg, "@")
                     If nIdxAdr > 0 Then
                         nIdx = InStr(Mid(bMsg, nIdxAdr), vbCrLf)
                         If nIdx <> 0 Then
+                            sRecvRest = Mid(bMsg, nIdxAdr + nIdx + 1)
                             bMsg = Mid(bMsg, nIdxAdr, nIdx - 1)
 
                             mRecvMessageRS = bMsg
+                        Else
+                            sRecvRest = Mid(bMsg, nIdxAdr)
                         End If
                     End If
 
@@ -344,9 +351,9 @@ Partial Module Module1
             'フォーム操作部追加
             Dim lsize As Integer
             ' Chunk count for the progress bar, using the same CInt rounding as the TCP path.
-            ' Example: 13000 bytes gives 2.17, then 2; 12000 <> 13000, so 3.
+            ' Example: 13000 bytes gives 2.17, then 2; 12000 < 13000, so 3.
             lsize = CInt(pSize / 6000)
-            If lsize * 6000 <> pSize Then
+            If lsize * 6000 < pSize Then
                 lsize = lsize + 1
             End If
             'プログレスバーの初期化
@@ -364,13 +371,13 @@ Partial Module Module1
             ' and again in each Catch.
             frmMainPanel.SerialPort1.ReadTimeout = Int32.MaxValue
             frmMainPanel.SerialPort1.WriteTimeout = Int32.MaxValue
-            temFlg = frmMainPanel.SerialPort1.CtsHolding 'CTSの状態を一旦保存
 
             bMsg = ""
             Try
                 If frmMainPanel.SerialPort1.IsOpen = False Then
                     frmMainPanel.SerialPort1.Open()
                 End If
+                temFlg = frmMainPanel.SerialPort1.CtsHolding 'CTSの状態を一旦保存
 
                 sendSize = pSize
                 rIdx = 0: sIdx = 0
