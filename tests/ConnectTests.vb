@@ -258,4 +258,21 @@ Public Class ConnectTests
         End Try
     End Sub
 
+    ' A read-out that loses the device (as after a restore) gives the main window back instead of leaving it
+    ' disabled.
+    <Fact>
+    Public Sub ReadOutThatLosesTheDeviceEnablesTheWindowAgain()
+        Dim f As frmMainPanel = Nothing
+        Try
+            Using dev As New StandInDevice(9)
+                f = Start(dev)
+            End Using
+            mClose()
+            mCommandRead()
+            Assert.True(f.Enabled)
+        Finally
+            f?.Close()
+        End Try
+    End Sub
+
 End Class

@@ -35,7 +35,7 @@ Partial Module Module1
                     Case 10
                         Call mSetCommandlinkName804FD()
                         If mSendMessage("@OPT", True, 10, False, True) = "" Then
-                            Exit Sub
+                            GoTo Exit1
                         End If
                     Case 4, 5, 6, 7, 8, 9
                         Call mSetCommandlinkName5404()
@@ -45,14 +45,14 @@ Partial Module Module1
                     Case 13, 12
                         Call mSetCommandlinkName702()
                         If mSendMessage("@GIN", True, 10, False, True) = "" Then
-                            Exit Sub
+                            GoTo Exit1
                         End If
                     Case 16
                         Call mSetCommandlinkNameEX32()
                     Case 19, 20, 17, 18
                         mSendMessage("@GIN", True, 10, False, True)
                         Call mSetCommandlinkName802UHD()
-                    Case 26, IsIXMETOR_SSeries()
+                    Case 26
                         mSendMessage("@GIN", True, 10, False, True)
                         Call mSetCommandlinkName701AMP()
                     Case 21, 22, 23, 24
@@ -76,42 +76,42 @@ Partial Module Module1
 
             '外部IPアドレスを取得する
             If mSendMessage("@GIP", True, 10, False, True) = "" Then
-                Exit Sub
+                GoTo Exit1
             End If
 
             'サブネットを取得する
             If mSendMessage("@GSB", True, 10, False, True) = "" Then
-                Exit Sub
+                GoTo Exit1
             End If
 
             'ゲートウェイアドレスを取得する
             If mSendMessage("@GGW", True, 10, False, True) = "" Then
-                Exit Sub
+                GoTo Exit1
             End If
 
             'LCP IPアドレスを取得する
             If mSendMessage("@GLP", True, 10, False, True) = "" Then
-                Exit Sub
+                GoTo Exit1
             End If
 
             Dim i As Integer
             '36Kコマンドを取得する
             For i = 0 To 7
                 If mSendMessage("@GLF," & (i + 1), True, 10, False, True) = "" Then
-                    Exit Sub
+                    GoTo Exit1
                 End If
             Next i
 
             '命名規則、名前、短縮名称を取得する
             If mSendMessage("@GCF", True, 10, False, True) = "" Then
-                Exit Sub
+                GoTo Exit1
             End If
 
             Select Case stMachineType
                 Case 26
                     For i = 1 To 4
                         If mSendMessage("@GCT," & i, True, 10, False, True) = "" Then
-                            Exit Sub
+                            GoTo Exit1
                         End If
                     Next i
                 Case Else
@@ -119,13 +119,13 @@ Partial Module Module1
                     If IsIXMETOR_SSeries() Then
                         For i = 1 To 3
                             If mSendMessage("@GCT," & i, True, 10, False, True) = "" Then
-                                Exit Sub
+                                GoTo Exit1
                             End If
                         Next i
                     Else
                         '全てのチャンネルの端子名称を取得する
                         If mSendMessage("@GCT", True, 10, False, True) = "" Then
-                            Exit Sub
+                            GoTo Exit1
                         End If
                     End If
 
@@ -137,20 +137,20 @@ Partial Module Module1
             If (stMachineType = 10) And (stIXMETOR804FDOpt > 0) Then
                 '全てのボード状況を取得する
                 If mSendMessage("@GBI", True, 10, False, True) = "" Then
-                    Exit Sub
+                    GoTo Exit1
                 End If
                 '全てのボードタイプを取得する
                 If mSendMessage("@GBS", True, 10, False, True) = "" Then
-                    Exit Sub
+                    GoTo Exit1
                 End If
                 '全てのボードの端子グループ名を取得する
                 If mSendMessage("@GBG", True, 10, False, True) = "" Then
-                    Exit Sub
+                    GoTo Exit1
                 End If
                 For k = 0 To stIXMETOR804FDOpt - 1
                     '全てのボードの端子グループの定義を取得する
                     If mSendMessage("@GLF," & (9 + k), True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
                 Next k
             End If
@@ -168,30 +168,30 @@ Partial Module Module1
             Select Case stMachineType
                 Case 4, 5, 6, 7, 8, 9, 10, 16, 21, 22, 23, 24
                     If mSendMessage("@GTG,0", True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
                     If mSendMessage("@GTS,0", True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
                     If mSendMessage("@GUP,0", True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
                 Case 12, 13, 14, 15
                     If mSendMessage("@GCD", True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
                 Case 17, 18, 19, 20
                     If mSendMessage("@GTG,0", True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
                     If mSendMessage("@GTS,0", True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
                     If mSendMessage("@GUP,0", True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
                     If mSendMessage("@GCD", True, 10, False, True) = "" Then
-                        Exit Sub
+                        GoTo Exit1
                     End If
             End Select
 
@@ -250,7 +250,7 @@ Partial Module Module1
                     Case 18
                         boolOK = True
                         If gCmdLinkTBL(j).id > 59 Then boolOK = False
-                    Case 26, IsIXMETOR_SSeries() '20180201 
+                    Case 26 '20180201 
                         boolOK = True
                         If gCmdLinkTBL(j).id > 38 Then boolOK = False
                     Case 21
