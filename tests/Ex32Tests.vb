@@ -29,4 +29,25 @@ Public Class Ex32Tests
             End Try
         End Using
     End Sub
+
+    ' The EX32 panel's audio outputs show each output's level in dB as the unit holds it.
+    <Fact>
+    Public Sub AudioOutputsShowTheLevelsTheUnitHolds()
+        Using dev As New StandInDevice(16)
+            Using c As New Net.Sockets.TcpClient("127.0.0.1", dev.Port), r As New IO.StreamReader(c.GetStream())
+                Dim b = Text.Encoding.ASCII.GetBytes("@SSL,1,-20" & vbCrLf)
+                c.GetStream().Write(b, 0, b.Length)
+                r.ReadLine()
+            End Using
+            Dim f = ConnectTests.Start(dev)
+            Try
+                Dim p = f.Controls.OfType(Of PanelIXMETOR_EX32)().Single(Function(x) x.Visible)
+                Dim a = p.LayoutPanelAudioOutput.Controls.OfType(Of PanelAudioOutput)().First()
+                Assert.Equal({40, 1}, {a.trkBarOut1.Value, a.Channel})
+                Assert.Equal("-20dB", a.lblOut1.Text)
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
 End Class

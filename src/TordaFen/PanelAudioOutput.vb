@@ -21,7 +21,7 @@ Public Class PanelAudioOutput
             ' must be a valid index into stAudioLevel and stMute.
             If value < 1 Then Exit Property
             _Channel = value
-            ReLoad()
+            Initialize()
         End Set
     End Property
 
@@ -36,8 +36,9 @@ Public Class PanelAudioOutput
         'OutputNameとして表示するのは一番最初のChannelのデータ:この配列は仕様により、すべて同一の名前がセットされている
         lblNameOut1.Text = AudioOutputTable.GetNameUp(Channel) & vbCrLf & AudioOutputTable.GetNameDown(Channel)
         ' Level plus 60 must lie in 0..70 or the TrackBar throws. Via the Channel setter the
-        ' handler is attached, so a changed value sends @SSL.
+        ' handler is detached first, so a changed value sends no @SSL.
         trkBarOut1.Value = stAudioLevel(GetIndex(Channel)) + TRACKBAR_OFFSET
+        lblOut1.Text = stAudioLevel(GetIndex(Channel)) & "dB"
         DisplayMute()
     End Sub
 
