@@ -3,6 +3,7 @@ Public Class PanelAudioOutputMenu
     Dim wSamplingFreq(7) As Integer
     Private _Channel As Integer = 1
     Dim TestToneItemString As List(Of String)
+    Private mLoadingTone As Boolean = False
     Property Channel () As Integer
         Get
             Return _Channel
@@ -94,7 +95,9 @@ Public Class PanelAudioOutputMenu
                     cmbMultiAudio.SelectedIndex = gAudioOutput(index).MultiAudio
                     ' Test tone is set before the speaker so that the speaker combo's Enabled
                     ' state is already correct when its index is assigned.
+                    mLoadingTone = True
                     cmdTestTone.SelectedIndex = gAudioOutput(index).TestTone
+                    mLoadingTone = False
                     If cmdTestTone.SelectedIndex = 0 Then
                         cmbSpeeker.Enabled = False
                     Else
@@ -112,7 +115,9 @@ Public Class PanelAudioOutputMenu
                     cmdTestTone.Visible = True
                     numLipSync.Value = gAudioOutput(index).LipSync
                     cmbMultiAudio.SelectedIndex = gAudioOutput(index).MultiAudio
+                    mLoadingTone = True
                     cmdTestTone.SelectedIndex = gAudioOutput(index).TestTone
+                    mLoadingTone = False
                     If cmdTestTone.SelectedIndex = 0 Then
                         cmbSpeeker.Enabled = False
                     Else
@@ -129,6 +134,8 @@ Public Class PanelAudioOutputMenu
             End Select
         Catch ex As Exception
 
+        Finally
+            mLoadingTone = False
         End Try
     End Sub
     Private Sub LoadcmbSpeeker()
@@ -172,7 +179,9 @@ Public Class PanelAudioOutputMenu
             End If
             ' The device takes tone and speaker together in one @SAT command, so each handler
             ' sends the other combo's current index as well.
-            Dim ret As String = SATSend(Channel, .SelectedIndex, cmbSpeeker.SelectedIndex)
+            If Not mLoadingTone Then
+                Dim ret As String = SATSend(Channel, .SelectedIndex, cmbSpeeker.SelectedIndex)
+            End If
             .Enabled = True
             .Select()
         End With
