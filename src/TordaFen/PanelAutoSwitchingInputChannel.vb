@@ -254,7 +254,7 @@ Public Class PanelAutoSwitchingInputChannel
         strReceived = mSendMessage(strCommand, True, 3, False, True)
         ' A reply counts as accepted only when it starts with the command's first four characters.
         ' Otherwise a red status message shows for 3000 ms and the function returns "".
-        If InStr(strReceived.Substring(0, 4), strCommand.Substring(0, 4)) = 0 Then
+        If InStr(Strings.Left(strReceived, 4), strCommand.Substring(0, 4)) = 0 Then
             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
         Else
             Return strReceived
@@ -280,7 +280,7 @@ Public Class PanelAutoSwitchingInputChannel
         strReceived = mSendMessage(strCommand, True, 3, False, True)
         ' This uses the same acceptance rule as the mask command. On failure the function returns
         ' "".
-        If InStr(strReceived.Substring(0, 4), strCommand.Substring(0, 4)) = 0 Then
+        If InStr(Strings.Left(strReceived, 4), strCommand.Substring(0, 4)) = 0 Then
             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
         Else
             Return strReceived
@@ -296,7 +296,7 @@ Public Class PanelAutoSwitchingInputChannel
         strReceived = mSendMessage(strCommand, True, 3, False, True)
         ' This uses the same acceptance rule as the mask command. On failure the function returns
         ' "".
-        If InStr(strReceived.Substring(0, 4), strCommand.Substring(0, 4)) = 0 Then
+        If InStr(Strings.Left(strReceived, 4), strCommand.Substring(0, 4)) = 0 Then
             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
         Else
             Return strReceived
