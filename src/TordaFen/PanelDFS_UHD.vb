@@ -52,6 +52,7 @@ Public Class PanelDFS_UHD
     ' Text is centred both ways within the tab bounds.
     Dim textArea As New RectangleF(e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
     e.Graphics.DrawString(tabtext, e.Font, tabAreaBrush, textArea, sf)
+    sf.Dispose()
 
   End Sub
 End Class
