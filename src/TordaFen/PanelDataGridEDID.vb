@@ -372,9 +372,9 @@ Public Class PanelDataGridEDID
                 gVideoInput.CopyInputEDID(gVideoInput.VideoInput(stCopyRow), gVideoInput.VideoInput(Row))
 
                 ' SaveMe takes the 1-based input number.
-                Call SaveMe(Row + 1)
-
-                MsgBox(My.Resources.Resources.STR116, vbInformation)
+                If SaveMe(Row + 1) Then
+                    MsgBox(My.Resources.Resources.STR116, vbInformation)
+                End If
             End If
         End If
     End Sub
