@@ -62,7 +62,7 @@ Public Class PanelDisplayPowerName
     ''' パネルからデータの読み込み
     ''' </summary>
     Private Sub LoadPanel()
-        If PanelNames Is Nothing Then
+        If PanelNames Is Nothing OrElse Array.IndexOf(PanelNames, Nothing) >= 0 Then
             LacationPanelVideoOut()
         End If
 
@@ -75,7 +75,7 @@ Public Class PanelDisplayPowerName
     ''' パネルにデータの保存
     ''' </summary>
     Private Sub SavePanel()
-        If PanelNames Is Nothing Then
+        If PanelNames Is Nothing OrElse Array.IndexOf(PanelNames, Nothing) >= 0 Then
             LacationPanelVideoOut()
         End If
 
