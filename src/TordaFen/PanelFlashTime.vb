@@ -33,7 +33,7 @@ Public Class PanelFlashTime
 
         ' Returns without touching the controls when the switch index is out of range.
         If SwitchIndex < 0 Or SwitchIndex > gToggleBlink.Count - 1 Then Exit Sub
-        Select Case gToggleBlink(SwitchNumber)
+        Select Case gToggleBlink(SwitchIndex)
             Case -1
                 optBlink.Checked = True
                 numTime.Enabled = False : Exit Sub
@@ -45,7 +45,7 @@ Public Class PanelFlashTime
             Case Else : optBlinkTime.Checked = True
                 numTime.Enabled = True
                 ' NumericUpDown throws if the stored time lies outside 1 to 1000.
-                numTime.Value = gToggleBlink(SwitchNumber) : Exit Sub
+                numTime.Value = gToggleBlink(SwitchIndex) : Exit Sub
         End Select
     End Sub
 
