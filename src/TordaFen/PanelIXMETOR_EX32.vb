@@ -99,7 +99,7 @@ Public Class PanelIXMETOR_EX32
         lblCmd2.Text = My.Resources.STR_TEN_KEY & " 2 "
         lblCmd3.Text = My.Resources.STR_TEN_KEY & " 3 "
         lblCmd4.Text = My.Resources.STR_TEN_KEY & " 4 "
-        lblCmd5.Text = My.Resources.STR_TEN_KEY & "5 "
+        lblCmd5.Text = My.Resources.STR_TEN_KEY & " 5 "
         lblCmd6.Text = My.Resources.STR_TEN_KEY & " 6 "
         lblCmd7.Text = My.Resources.STR_TEN_KEY & " 7 "
         lblCmd8.Text = My.Resources.STR_TEN_KEY & " 8 "
@@ -346,10 +346,10 @@ Public Class PanelIXMETOR_EX32
             End Select
             stReceive = mSendMessage(stResult, True, 10, True, True)
 
-            ' The send counts as failed only when the reply text is not found inside the command
-            ' string. On failure the status bar turns red and the connection is closed and
-            ' reopened. On success the routing grid is rebuilt.
-            If InStr(stResult, stReceive) = 0 Then
+            ' The send counts as failed when the reply is empty or its text is not found inside
+            ' the command string. On failure the status bar turns red and the connection is closed
+            ' and reopened. On success the routing grid is rebuilt.
+            If Len(stReceive) = 0 OrElse InStr(stResult, stReceive) = 0 Then
                 frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR003, 0)
                 mClose()
                 mOpen()
@@ -663,11 +663,12 @@ Public Class PanelIXMETOR_EX32
         ' Only the centred black caption is drawn, with no tab background.
         Dim tabPage As String = CType(sender, TabControl).TabPages(e.Index).Text
         Dim textBrush As Brush = Brushes.Black
-        Dim stringFormat = New StringFormat()
+        Using stringFormat = New StringFormat()
         stringFormat.Alignment = StringAlignment.Center
         stringFormat.LineAlignment = StringAlignment.Center
         Dim tabTextArea As RectangleF = New RectangleF(e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
         e.Graphics.DrawString(tabPage, e.Font, textBrush, tabTextArea, stringFormat)
+        End Using
     End Sub
 
     ''' <summary>
