@@ -202,6 +202,7 @@ Public Class PanelInputEDID
             numIN.Enabled = True
             numIN.Focus()
         Catch ex As Exception
+            numIN.Enabled = True
             MsgBox(ex.Message)
         End Try
 
