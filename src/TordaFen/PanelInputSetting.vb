@@ -66,9 +66,9 @@ Public Class PanelInputSetting
     ''' <remarks></remarks>
     Public Sub Save()
 
-        ' Initialize runs SetControl, which for board values 1 and 2 refills the controls from
+        ' SetControl, for board values 1 and 2, refills the controls from
         ' gVideoInput. The values sent below are therefore those read back from there.
-        Initialize()
+        SetControl()
 
         SBRSend(OrdinaryNumber, Convert.ToInt32(numBright.Value))
         SCOSend(OrdinaryNumber, Convert.ToInt32(numContRed.Value), Convert.ToInt32(numContGreen.Value), Convert.ToInt32(numContBlue.Value))
@@ -239,6 +239,18 @@ Public Class PanelInputSetting
 
                 'グループImageEffect
                 SetGropeImageEffect()
+
+                'Input Table Fixed
+                Select Case gVideoInput.VideoInputTableFixed(Index).SettingMode
+                    Case SettingMode.SELECTED
+                        optSelected.Checked = True
+                    Case SettingMode.ALL_FIXED
+                        optAllFixed.Checked = True
+                End Select
+                InputTableFixed()
+                cmbAspect.SelectedIndex = gVideoInput.VideoInputTableFixed(Index).Aspect
+                cmbAnalogtype.SelectedIndex = gVideoInput.VideoInputTableFixed(Index).AnalogType
+                cmbAudioLevel.SelectedIndex = gVideoInput.VideoInputTableFixed(Index).AudioLevel
 
                 '各パネルの表示設定
                 For Each p In Me.pnlDegital.Controls
@@ -1044,13 +1056,13 @@ Public Class PanelInputSetting
         RemoveEventHandler()
 
         ' Handlers are detached, so these assignments are not sent back to the device.
-        numBright.Value = gVideoInput.VideoInput(OrdinaryNumber).Britness
-        numContRed.Value = gVideoInput.VideoInput(OrdinaryNumber).ContrastRed
-        numContGreen.Value = gVideoInput.VideoInput(OrdinaryNumber).ContrastGreen
-        numContBlue.Value = gVideoInput.VideoInput(OrdinaryNumber).ContrastBlue
-        numHue.Value = gVideoInput.VideoInput(OrdinaryNumber).Hue
-        numSat.Value = gVideoInput.VideoInput(OrdinaryNumber).Saturation
-        numSetup.Value = gVideoInput.VideoInput(OrdinaryNumber).SetupLevel / 2
+        numBright.Value = gVideoInput.VideoInput(Index).Britness
+        numContRed.Value = gVideoInput.VideoInput(Index).ContrastRed
+        numContGreen.Value = gVideoInput.VideoInput(Index).ContrastGreen
+        numContBlue.Value = gVideoInput.VideoInput(Index).ContrastBlue
+        numHue.Value = gVideoInput.VideoInput(Index).Hue
+        numSat.Value = gVideoInput.VideoInput(Index).Saturation
+        numSetup.Value = gVideoInput.VideoInput(Index).SetupLevel / 2
 
         'イベントハンドラー追加
         SetEventHandler()
