@@ -137,8 +137,8 @@ Public Class PanelInputSetting2
         If mSendMessage("@GID", True, 3, False, True) = "" Then Exit Sub
         '追加コマンドが必要な場合
         Select Case stMachineType
-            ' Machine types 17 to 24 also need the fixed input table query for this channel.
-            Case 17 To 24
+            ' Machine types 17 to 24 and 26 also need the fixed input table query for this channel.
+            Case 17 To 24, 26
                 If mSendMessage("@GFX," & ChannelNumber, True, 3, False, True) = "" Then Exit Sub
         End Select
         If HasHDBaseTLongReachMode Then
