@@ -57,14 +57,14 @@ Public Class PanelInputTiming
             cmbKeisoku.SelectedIndex = 0
 
             ' SelectedIndex outside the list throws: cmbStart has items 0 to 2 and cmbKnown 0 to
-            ' 1. The Catch below then skips SetEventHandler, so the handlers are re-added only
-            ' when every step succeeds.
+            ' 1. The Finally below still re-adds the handlers, even when a step fails.
             cmbStart.SelectedIndex = InputTimingStatus.AutoStart
             cmbKnown.SelectedIndex = gVideoInput.AutoSignalCalc
 
-            Call SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
+        Finally
+            Call SetEventHandler()
         End Try
     End Sub
     ''' <summary>
@@ -257,7 +257,7 @@ Public Class PanelInputTiming
     ''' </summary>
     Private Sub numVWide_ValueChangedEvent(sender As Object, e As EventArgs)
         Try
-            ' The box stays disabled until a non-empty reply to @GVS comes back, which blocks
+            ' The box stays disabled while the send and the @GVS read run, which blocks
             ' further edits while the device recalculates.
             numVWide.Enabled = False
 
@@ -276,6 +276,8 @@ Public Class PanelInputTiming
 
         Catch ex As Exception
             Console.WriteLine("numVWide_ValueChanged Error !!! = " & ex.Message)
+        Finally
+            numVWide.Enabled = True
         End Try
     End Sub
     ''' <summary>
