@@ -8,6 +8,7 @@ Public Class PanelModeSelect
         End Get
     End Property
     Private Property DiffFlag As Boolean
+    Private Property ModeSelectApplied As Boolean
 #End Region
 
 #Region "Event"
@@ -52,7 +53,7 @@ Public Class PanelModeSelect
     ''' The wait of 15 ticks, about 15 s, blocks before btnApply_Click raises ModeSelectChanged.
     ''' </summary>
     Private Sub ChangeModeSelect()
-        SendBRIVIRIOCommandSetModeSelectToUnit()
+        ModeSelectApplied = SendBRIVIRIOCommandSetModeSelectToUnit() <> ""
         frmWait.ShowDialog(15)
     End Sub
     Private Function SendBRIVIRIOCommandSetModeSelectToUnit() As String
@@ -75,6 +76,7 @@ Public Class PanelModeSelect
     Public OnModeSelectChanged As EventHandler = Sub(sender As Object, e As EventArgs) mSetDiffFlag(DiffFlag, btnApply)
     Private Sub btnApply_Click(sender As Object, e As EventArgs) Handles btnApply.Click
         ChangeModeSelect()
+        If Not ModeSelectApplied Then Exit Sub
         RaiseEvent ModeSelectChanged(sender, e)
         mClearDiffFlag(DiffFlag, btnApply)
     End Sub
