@@ -72,7 +72,7 @@ Public Class PanelOutputEDID
                 StatusTimer.Stop()
             Else
                 GetEdidStatus(Me.Channel)
-
+                SetlblEDIDInfo(Me.Channel, Me.lblEDIDInfo)
 
             End If
         End SyncLock
@@ -208,9 +208,9 @@ Public Class PanelOutputEDID
 
                     rtnStr = mSendMessage(cmd, True, 10, False, True)
 
-                    ' The copy counts as successful only if the reply contains the exact command
-                    ' text that was sent.
-                    If InStr(rtnStr, cmd) <> 0 Then
+                    ' The copy counts as successful only if the reply contains the command with its
+                    ' channel and slot, and the memory name when one was sent.
+                    If InStr(rtnStr, "@RME," & ch & "," & pNo) <> 0 AndAlso InStr(rtnStr, pNameString) <> 0 Then
                         MsgBox(My.Resources.STR116, MsgBoxStyle.Information) '// "コピーしました。"
                     Else
                         MsgBox(My.Resources.STR055, MsgBoxStyle.Critical)
