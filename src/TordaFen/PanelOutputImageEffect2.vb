@@ -109,6 +109,7 @@ Public Class PanelOutputImageEffect2
         numConR.Enabled = True
         numConG.Enabled = True
         numConB.Enabled = True
+        numOutputGamma1.Enabled = True
         btnEffect.Enabled = True
     End Sub
 
@@ -283,6 +284,7 @@ Public Class PanelOutputImageEffect2
             ' 画質調整データ読み込み
             '
             RemoveEventHandler()
+            Try
 
             '明るさ調整
             buf = mSendMessage("@GOB", True, 3, True, True)
@@ -303,9 +305,12 @@ Public Class PanelOutputImageEffect2
                     End If
                 End If
             End If
+            Catch ex As Exception
+            Finally
             ' Handlers are detached and reattached only in this branch, so the two calls always
             ' stay paired.
             SetEventHandler()
+            End Try
         End If
         Return receive
     End Function
