@@ -34,13 +34,16 @@ Public Class PanelOutputSetting
         ' Handlers are detached while the controls are filled, so that setting SelectedIndex or
         ' Value from stored settings does not send each value back to the device.
         RemoveEventHandler()
-        LoadOutputSetting()
-        SetEventHandler()
+        Try
+            LoadOutputSetting()
+        Finally
+            SetEventHandler()
+        End Try
     End Sub
 
     ''' <summary>
     ''' Errors are swallowed here. If a stored value is out of range for its control, loading stops
-    ''' part way and ReLoad never reattaches the handlers, so the panel stops sending changes.
+    ''' part way, but ReLoad still reattaches the handlers, so the panel keeps sending changes.
     ''' </summary>
     Private Sub Initialize()
         Try
@@ -92,7 +95,6 @@ Public Class PanelOutputSetting
         AddHandler cmbVideoSwitching.SelectedIndexChanged, AddressOf cmbVideoSwitching_SelectedIndexChangedEvent
         AddHandler numSwitchingSpeed.ValueChanged, AddressOf numSwitchingSpeed_ValueChangedEvent
         AddHandler cmbHDCPOutputMode.SelectedIndexChanged, AddressOf cmbHDCPOutputMode_SelectedIndexChangedEvent
-        AddHandler numHDCPRetryCount.ValueChanged, AddressOf numHDCPRetryCount_ValueChangedEvent
         AddHandler btnHDCP.Click, AddressOf btnHDCP_Click
     End Sub
 
@@ -259,9 +261,11 @@ Public Class PanelOutputSetting
         '選択不可にする
         Me.numSwitchingSpeed.Enabled = False
         ' This truncates to a multiple of 10 within the designer range of 100 to 2000, so a typed
-        ' 1237 becomes 1230 before it is sent. Assigning Value here raises ValueChanged again
-        ' while this handler is attached.
+        ' 1237 becomes 1230 before it is sent. This handler is detached while Value is assigned,
+        ' so the assignment does not raise ValueChanged into it again.
+        RemoveHandler numSwitchingSpeed.ValueChanged, AddressOf numSwitchingSpeed_ValueChangedEvent
         Me.numSwitchingSpeed.Value = Fix(Me.numSwitchingSpeed.Value / 10) * 10
+        AddHandler numSwitchingSpeed.ValueChanged, AddressOf numSwitchingSpeed_ValueChangedEvent
         SFTSend(Me.OrdinaryNumber, Me.numSwitchingSpeed)
         '選択不可を解除
         Me.numSwitchingSpeed.Enabled = True
@@ -437,32 +441,32 @@ Public Class PanelOutputSetting
 
     ''' <summary>
     ''' CheckedChanged fires both when this button is checked and when it is unchecked, and the
-    ''' command is sent in both cases.
+    ''' command is sent only when it is checked.
     ''' </summary>
     Private Sub optRetryAlways_CheckedChangedEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         If Me.optRetryAlways.Checked Then
             Me.numHDCPRetryCount.Enabled = False
+            SHRSend(Me.OrdinaryNumber, -1)
         End If
-        SHRSend(Me.OrdinaryNumber, -1)
     End Sub
 
     ''' <summary>
-    ''' This handler also sends on uncheck, using whatever count the spin box holds at that moment.
+    ''' This handler sends only on check, using whatever count the spin box holds at that moment.
     ''' </summary>
     Private Sub optRetryCount_CheckedChangedEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         If Me.optRetryCount.Checked Then
             Me.numHDCPRetryCount.Enabled = True
+            SHRSend(Me.OrdinaryNumber, CInt(Me.numHDCPRetryCount.Value))
         Else
             Me.numHDCPRetryCount.Enabled = False
         End If
-        SHRSend(Me.OrdinaryNumber, CInt(Me.numHDCPRetryCount.Value))
     End Sub
 
     Private Sub optRetryNone_CheckedChangedEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         If Me.optRetryNone.Checked Then
             Me.numHDCPRetryCount.Enabled = False
+            SHRSend(Me.OrdinaryNumber, 0)
         End If
-        SHRSend(Me.OrdinaryNumber, 0)
     End Sub
 
     Private Sub PanelOutputSetting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
