@@ -175,4 +175,26 @@ Public Class VideoTests
         End Using
     End Sub
 
+    ' Type 22: each output's settings tab shows the HDBaseT long reach mode the device holds for
+    ' that output.
+    <Fact>
+    Public Sub VideoOutput6208ShowsEachOutputsLongReachMode()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Prepare()
+        Using dev As New StandInDevice(22)
+            Assert.True(Connect(22, 8, 8))
+            mSendMessage("@SOA,1,1", True, 3, False, True)
+            Using f As New frmVideoOutput
+                f.Show()
+                Dim panels As New List(Of PanelOutputSetting2)
+                Dim find As Action(Of Control) = Sub(c)
+                                                     If TypeOf c Is PanelOutputSetting2 Then panels.Add(CType(c, PanelOutputSetting2))
+                                                     For Each k As Control In c.Controls : find(k) : Next
+                                                 End Sub
+                find(f)
+                Assert.Equal({1, 0}, panels.Where(Function(p) p.ChannelNumber <= 2).OrderBy(Function(p) p.ChannelNumber).Select(Function(p) p.cmbHDBaseTLongReachMode.SelectedIndex))
+            End Using
+            mClose()
+        End Using
+    End Sub
 End Class

@@ -48,11 +48,14 @@ Public Class PanelOutputSetting2
         ' nothing to the device. Because RemoveEventHandler always runs before SetEventHandler,
         ' each handler stays registered at most once.
         RemoveEventHandler() '登録されているコントロールイベントの解除
-        LoadOutputSetting() '出力設定データ読込み、コントロール内容への反映
-        ' This runs after LoadOutputSetting, so the Enabled values it sets are applied after those
-        ' set during loading, including Me.Enabled in the mode-select OFF case.
-        ChangeEnableControls() '機種・映像機能毎の利／不可へのコントロールの変更
-        SetEventHandler() '登録されていないコントロールイベントの登録
+        Try
+            LoadOutputSetting() '出力設定データ読込み、コントロール内容への反映
+        Finally
+            ' This runs after LoadOutputSetting, so the Enabled values it sets are applied after those
+            ' set during loading, including Me.Enabled in the mode-select OFF case.
+            ChangeEnableControls() '機種・映像機能毎の利／不可へのコントロールの変更
+            SetEventHandler() '登録されていないコントロールイベントの登録
+        End Try
     End Sub
 #End Region
 
@@ -60,8 +63,8 @@ Public Class PanelOutputSetting2
     '初期化
     Private Sub Initialize()
         ' Exceptions are swallowed here. If a stored value is outside a combo box's item range,
-        ' loading stops at that point and SetEventHandler is not reached. The panel then sends
-        ' nothing until the next ReLoad completes.
+        ' loading stops at that point, but the control states and event handlers are still
+        ' applied by ReLoad.
         Try
             InitControls() 'コントロールの初期値設定
             ReLoad() '再読込み
@@ -132,9 +135,9 @@ Public Class PanelOutputSetting2
 
     '機種・映像機能毎の利／不可へのコントロールの変更(IXMETOR-6208 Series モードセレクトOFF)
     Private Sub ChangeEnableControlsInIXMETOR6208SeriesModeSelectOff()
-        ' Only mode-select OFF enables the panel itself. It does not touch cmbEqualizer1 or
-        ' cmbHDBaseTLongReachMode.
-        Me.Enabled = True
+        ' Only mode-select OFF sets the panel's own Enabled state, from the output status entry.
+        ' It does not touch cmbEqualizer1 or cmbHDBaseTLongReachMode.
+        Me.Enabled = (gStatus.OutWearing(Index \ 4) >= 0)
         cmbOutputMode1.Enabled = True
         cmbDeepColorOutput1.Enabled = True
         cmbSyncOutput1.Enabled = True
@@ -297,9 +300,8 @@ Public Class PanelOutputSetting2
         End Select
         cmbCECConnect1.SelectedIndex = Output(Index).CECConnect
         cmbOutputConnector1.SelectedIndex = Output(Index).OutputConnector
-        ' The long reach mode is read from element Index * 2 + 1, not from Output(Index). For
-        ' example, Index 2 reads element 5.
-        cmbHDBaseTLongReachMode.SelectedIndex = Output(Index * 2 + 1).HDBaseTOutputLongRearchMode
+        ' The long reach mode is read from Output(Index) like the other values.
+        cmbHDBaseTLongReachMode.SelectedIndex = Output(Index).HDBaseTOutputLongRearchMode
 
         ' Integer division makes four consecutive indexes share one entry: Index 0 to 3 read entry
         ' 0 and Index 4 to 7 read entry 1. A negative entry disables the whole panel.
