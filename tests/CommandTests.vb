@@ -150,4 +150,28 @@ Public Class CommandTests
         End Using
     End Sub
 
+    ' The EX32 command tally shows a key's stored blink time on its tab and sends it back unchanged
+    ' when another key is changed.
+    <Fact>
+    Public Sub Ex32CommandTallyKeepsTheStoredBlinkTime()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev = Device(16)
+            Ask("@STF,1,500")
+            Using f As New frmCmdTally
+                f.Show()
+                Dim panels As New List(Of PanelTenKeyFlash)
+                Dim find As Action(Of Control) = Sub(c)
+                                                     If TypeOf c Is PanelTenKeyFlash Then panels.Add(CType(c, PanelTenKeyFlash))
+                                                     For Each k As Control In c.Controls : find(k) : Next
+                                                 End Sub
+                find(f)
+                Assert.Equal(500D, panels(0).numTime.Value)
+                panels(1).optBlink.Checked = True
+                f.btnApply.PerformClick()
+            End Using
+            Assert.Equal("@GTF,1,500", Ask("@GTF,1"))
+            mClose()
+        End Using
+    End Sub
+
 End Class

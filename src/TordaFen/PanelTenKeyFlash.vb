@@ -94,11 +94,11 @@ Public Class PanelTenKeyFlash
                 Me.numTime.Enabled = False
             Case Else
 
-                Me.optBlinkTime.Checked = True
-                Me.numTime.Enabled = True
                 ' The spinner accepts only 1 to 1000, so a stored duration outside that range
                 ' throws here.
                 Me.numTime.Value = CDec(Me.FlashTime)
+                Me.optBlinkTime.Checked = True
+                Me.numTime.Enabled = True
         End Select
     End Sub
 
@@ -127,13 +127,14 @@ Public Class PanelTenKeyFlash
         End Set
     End Property
 
+    Private _IsUsedCommandTallyCondition As Boolean = True
     Public Property IsUsedCommandTallyCondition As Boolean
         Get
-            ' Control.Visible reads False whenever this panel or a parent is hidden, so this can
-            ' return False even after being set True.
-            Return Me.grpCommandtally.Visible
+            ' Returns the stored setting, since Control.Visible reads False whenever this panel or a parent is hidden.
+            Return _IsUsedCommandTallyCondition
         End Get
         Set(value As Boolean)
+            _IsUsedCommandTallyCondition = value
             Me.grpCommandtally.Visible = value
         End Set
     End Property
