@@ -12,10 +12,10 @@ Public Class PanelVideoOutputName
     Private Const INNER_CONTROL_LEFT As Integer = 18
 
     ''' <summary>
-    ''' Until Initiarize runs, this holds 32 empty slots. Initiarize replaces it with exactly Count
+    ''' Until Initiarize runs, this is Nothing. Initiarize replaces it with exactly Count
     ''' panels.
     ''' </summary>
-    Private Property PanelNames As PanelName() = New PanelName(32 - 1) {}
+    Private Property PanelNames As PanelName() = Nothing
 
     Private Property _Count As Integer = 1
 
