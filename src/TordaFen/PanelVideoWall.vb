@@ -22,7 +22,10 @@ Public Class PanelVideoWall
         ChangeVisibleControlsInFirstRelease()
     End Sub
 
+    Private mEventHandlerAssigned As Boolean
     Private Sub AssignEventHandler()
+        If mEventHandlerAssigned Then Return
+        mEventHandlerAssigned = True
         AddHandler PanelVideoWallType1.VideoWallTypeChanged,
             Sub(sender As Object, e As EventArgs)
                 PictureBoxMultiDisplay1.HDivisionNumber = gVideoWall.HType
