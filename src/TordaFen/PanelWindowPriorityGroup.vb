@@ -61,6 +61,12 @@ Namespace TordaFen
         End Sub
 
         Private Sub InitControls()
+            If PanelWindowPrioritys IsNot Nothing Then
+                For Each oldItem In PanelWindowPrioritys
+                    GroupBox3.Controls.Remove(oldItem)
+                    oldItem.Dispose()
+                Next
+            End If
             PanelWindowPrioritys = New List(Of PanelWindowPriority)
             RayoutWindowsPriorityControls()
         End Sub
