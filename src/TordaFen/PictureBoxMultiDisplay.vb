@@ -28,6 +28,7 @@ Public Class PictureBoxMultiDisplay
                 _HDivisionNumber = value
                 ' Every set rebuilds the tile snapshot and repaints.
                 UpdateDisplay()
+                RaiseEvent ChangedDivisionNumber(Me, New EventArgs)
             End If
         End Set
     End Property
@@ -44,6 +45,7 @@ Public Class PictureBoxMultiDisplay
             Else
                 _VDivisionNumber = value
                 UpdateDisplay()
+                RaiseEvent ChangedDivisionNumber(Me, New EventArgs)
             End If
         End Set
     End Property
@@ -72,6 +74,8 @@ Public Class PictureBoxMultiDisplay
 #Region "ImageTargetPosition"
     '''Privateフィールド
     Private _ImageTargetPosition As Image
+    Private _SnapshotImage As Image
+    Private _SnapshotSize As Size
     '''Privateプロパティー
     Private Property ImageTargetPosition As Image
         Get
@@ -104,6 +108,11 @@ Public Class PictureBoxMultiDisplay
         ''段組ライン描画
         Me.DrawingLine(g)
         ''ターゲットの場所を塗りつぶす
+        If (Not Me.Image Is _SnapshotImage OrElse Me.Size <> _SnapshotSize) AndAlso
+            Me.GetRectangleSizeOfTargetPosition().Width > 0 AndAlso
+            Me.GetRectangleSizeOfTargetPosition().Height > 0 Then
+            Me.ChangeImageTargetPosition()
+        End If
         Me.ColoringReactangleOfTargetPosition(g)
     End Sub
 #End Region
@@ -231,7 +240,10 @@ Public Class PictureBoxMultiDisplay
         ' Each update allocates a new bitmap, so the previous one is disposed here.
         If ImageTargetPosition Is Nothing = False Then
             ImageTargetPosition.Dispose()
+            ImageTargetPosition = Nothing
         End If
+        _SnapshotImage = Me.Image
+        _SnapshotSize = Me.Size
         ImageTargetPosition = Me.GetImageTargetPosition()
     End Sub
 
@@ -242,22 +254,39 @@ Public Class PictureBoxMultiDisplay
         End If
 
         Dim rect As Rectangle = Me.GetRectangleOfTargetPosition()
-        ' rect is in control pixels but is used as the source rectangle in image pixels. A zero
-        ' tile width or height makes the Bitmap constructor throw, and an indexed PixelFormat
-        ' makes Graphics.FromImage throw.
-        Dim bitmap As New Bitmap(rect.Width, rect.Height, Me.Image.PixelFormat)
+        ' rect is in control pixels, so the image is drawn at its display rectangle shifted by
+        ' the tile origin. A zero tile width or height makes the Bitmap constructor throw.
+        Dim bitmap As New Bitmap(rect.Width, rect.Height)
 
         Using g As Graphics = Graphics.FromImage(bitmap)
-            Dim Rd As New Rectangle(
-                New Point(0, 0),
-                bitmap.Size
-            )
+            Dim Rd As Rectangle = Me.GetImageDisplayRectangle()
+            Rd.Offset(-rect.X, -rect.Y)
 
-            g.DrawImage(Me.Image, Rd, rect, GraphicsUnit.Pixel)
+            g.DrawImage(Me.Image, Rd)
         End Using
 
         Return bitmap
 
+    End Function
+
+    Private Function GetImageDisplayRectangle() As Rectangle
+        Dim area As New Rectangle(Me.Padding.Left, Me.Padding.Top,
+            Me.ClientSize.Width - Me.Padding.Horizontal, Me.ClientSize.Height - Me.Padding.Vertical)
+        Dim imageSize As Size = Me.Image.Size
+        Select Case Me.SizeMode
+            Case PictureBoxSizeMode.StretchImage
+                Return area
+            Case PictureBoxSizeMode.CenterImage
+                Return New Rectangle(area.X + (area.Width - imageSize.Width) \ 2,
+                    area.Y + (area.Height - imageSize.Height) \ 2, imageSize.Width, imageSize.Height)
+            Case PictureBoxSizeMode.Zoom
+                Dim ratio As Double = Math.Min(area.Width / imageSize.Width, area.Height / imageSize.Height)
+                Dim w As Integer = CInt(imageSize.Width * ratio)
+                Dim h As Integer = CInt(imageSize.Height * ratio)
+                Return New Rectangle(area.X + (area.Width - w) \ 2, area.Y + (area.Height - h) \ 2, w, h)
+            Case Else
+                Return New Rectangle(area.Location, imageSize)
+        End Select
     End Function
 
     Private Function GetRectangleOfTargetPosition() As Rectangle
@@ -298,12 +327,12 @@ Public Class PictureBoxMultiDisplay
         Dim ClientCursor As Double
         ClientCursor = Me.PointToClient(P).X
 
-        ' The first tile whose right edge is past the cursor wins. Past the last edge it stays 0:
-        ' Width 250 over 4 columns ends at 248, so X = 248 or more gives 0.
+        ' The first tile whose right edge is past the cursor wins. Past the last edge the last
+        ' tile is taken: Width 250 over 4 columns ends at 248, so X = 248 or more gives 4.
         For i = 0 To Me.VDivisionNumber - 1
             Dim gosub1 As Integer = i + 1
             Dim RectPosition As Integer = RectSize.Width * gosub1
-            If ClientCursor < RectPosition Then
+            If ClientCursor < RectPosition OrElse gosub1 = Me.VDivisionNumber Then
                 HPosition = gosub1
                 Exit For
             End If
@@ -324,7 +353,7 @@ Public Class PictureBoxMultiDisplay
         For i = 0 To Me.HDivisionNumber - 1
             Dim gosub1 As Integer = (i + 1)
             Dim RectPosition As Integer = (RectSize.Height * gosub1)
-            If ClientCursorY < RectPosition Then
+            If ClientCursorY < RectPosition OrElse gosub1 = Me.HDivisionNumber Then
                 VPosition = gosub1
                 Exit For
             End If
