@@ -181,6 +181,7 @@ Public Class PinPContextMenuStrip
         ' A "-" string adds a separator line to the top-level menu.
         Me.Items.Add("-")
         Me.Items.Add(VideoOutputToolStripMenu)
+        Me.Items.Add(WindowBackgroundColorToolStripMenu)
 
         Me.Items.Add("-")
         Me.Items.Add(VideoTimingToolStripMenu)
