@@ -241,10 +241,10 @@ Public Class PinPSettingPanel
             ' Left and top are always sent together, so a one-axis edit also resends the other
             ' axis.
             ApplyWindowPositionToUnit(numLeft1.Value(), numTop1.Value())
-            SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         Finally
+            SetEventHandler()
             numLeft1.Enabled = True
             Me.ParentForm.ActiveControl = numLeft1
         End Try
@@ -255,10 +255,10 @@ Public Class PinPSettingPanel
             numTop1.Enabled = False
             RemoveEventHandler()
             ApplyWindowPositionToUnit(numLeft1.Value(), numTop1.Value())
-            SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         Finally
+            SetEventHandler()
             numTop1.Enabled = True
             Me.ParentForm.ActiveControl = numTop1
         End Try
@@ -272,10 +272,10 @@ Public Class PinPSettingPanel
             ' Size changes move the position limits. Handlers stay detached here because narrowing
             ' a limit can shift Left or Top and raise ValueChanged.
             SetMaximumAndMinimumToControls()
-            SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         Finally
+            SetEventHandler()
             numWidth1.Enabled = True
             Me.ParentForm.ActiveControl = numWidth1
         End Try
@@ -287,10 +287,10 @@ Public Class PinPSettingPanel
             RemoveEventHandler()
             ApplyWindowSizeToUnit(numWidth1.Value(), numHeight1.Value())
             SetMaximumAndMinimumToControls()
-            SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         Finally
+            SetEventHandler()
             numHeight1.Enabled = True
             Me.ParentForm.ActiveControl = numHeight1
         End Try
