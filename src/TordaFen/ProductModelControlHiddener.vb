@@ -15,7 +15,7 @@ Class ProductModelControlHiddener
             Return False
         End If
 
-        Hiddener.Hidden(form)
+        Return Hiddener.Hidden(form)
 
 
     End Function
@@ -42,6 +42,7 @@ Class IXMETOR_SSeriesControlHiddener
 
             If IsMatch Then
                 ctrl.Visible = False
+                HiddenToControlsVideoOutputForm = True
             End If
         Next
 
