@@ -18,10 +18,10 @@ Friend Class TypeHelper
         Dim dImplementTypes = GetImplementTypes(Of T)()
         Dim dInstanses = New List(Of T)
         For Each dImplementType In dImplementTypes
-            ' T is skipped by name. Every other match must be concrete with a parameterless
-            ' constructor, or CreateInstance throws.
+            ' T is skipped by name. Every other match must be concrete with a constructor
+            ' matching args, or CreateInstance throws.
             If dImplementType.Name <> GetType(T).Name Then
-                Dim dInstance = Activator.CreateInstance(dImplementType)
+                Dim dInstance = Activator.CreateInstance(dImplementType, args)
                 dInstanses.Add(dInstance)
             End If
         Next
