@@ -174,7 +174,7 @@ Partial Class UserAutoSwitchingMask
         '
         'numIn7
         '
-        Me.numIn7.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.numIn7.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numIn7.Location = New System.Drawing.Point(31, 5)
         Me.numIn7.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.numIn7.Name = "numIn7"
@@ -203,7 +203,7 @@ Partial Class UserAutoSwitchingMask
         '
         'numIn6
         '
-        Me.numIn6.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.numIn6.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numIn6.Location = New System.Drawing.Point(31, 5)
         Me.numIn6.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.numIn6.Name = "numIn6"
@@ -232,7 +232,7 @@ Partial Class UserAutoSwitchingMask
         '
         'numIn5
         '
-        Me.numIn5.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.numIn5.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numIn5.Location = New System.Drawing.Point(31, 5)
         Me.numIn5.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.numIn5.Name = "numIn5"
@@ -261,7 +261,7 @@ Partial Class UserAutoSwitchingMask
         '
         'numIn4
         '
-        Me.numIn4.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.numIn4.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numIn4.Location = New System.Drawing.Point(31, 5)
         Me.numIn4.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.numIn4.Name = "numIn4"
@@ -290,7 +290,7 @@ Partial Class UserAutoSwitchingMask
         '
         'numIn3
         '
-        Me.numIn3.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.numIn3.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numIn3.Location = New System.Drawing.Point(31, 5)
         Me.numIn3.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.numIn3.Name = "numIn3"
@@ -319,7 +319,7 @@ Partial Class UserAutoSwitchingMask
         '
         'numIn2
         '
-        Me.numIn2.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.numIn2.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numIn2.Location = New System.Drawing.Point(31, 5)
         Me.numIn2.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.numIn2.Name = "numIn2"
@@ -348,7 +348,7 @@ Partial Class UserAutoSwitchingMask
         '
         'numIn1
         '
-        Me.numIn1.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.numIn1.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numIn1.Location = New System.Drawing.Point(31, 5)
         Me.numIn1.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.numIn1.Name = "numIn1"
@@ -398,7 +398,7 @@ Partial Class UserAutoSwitchingMask
         Me.TabPage7.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage7.Size = New System.Drawing.Size(616, 126)
         Me.TabPage7.TabIndex = 2
-        Me.TabPage7.Text = "OUT1"
+        Me.TabPage7.Text = "OUT2"
         Me.TabPage7.UseVisualStyleBackColor = True
         '
         'GroupBox2
@@ -438,7 +438,7 @@ Partial Class UserAutoSwitchingMask
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown1.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown1.Location = New System.Drawing.Point(31, 5)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown1.Name = "NumericUpDown1"
@@ -467,7 +467,7 @@ Partial Class UserAutoSwitchingMask
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown2.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown2.Location = New System.Drawing.Point(31, 5)
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown2.Name = "NumericUpDown2"
@@ -496,7 +496,7 @@ Partial Class UserAutoSwitchingMask
         '
         'NumericUpDown3
         '
-        Me.NumericUpDown3.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown3.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown3.Location = New System.Drawing.Point(31, 5)
         Me.NumericUpDown3.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown3.Name = "NumericUpDown3"
@@ -525,7 +525,7 @@ Partial Class UserAutoSwitchingMask
         '
         'NumericUpDown4
         '
-        Me.NumericUpDown4.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown4.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown4.Location = New System.Drawing.Point(31, 5)
         Me.NumericUpDown4.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown4.Name = "NumericUpDown4"
@@ -554,7 +554,7 @@ Partial Class UserAutoSwitchingMask
         '
         'NumericUpDown5
         '
-        Me.NumericUpDown5.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown5.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown5.Location = New System.Drawing.Point(31, 5)
         Me.NumericUpDown5.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown5.Name = "NumericUpDown5"
@@ -583,7 +583,7 @@ Partial Class UserAutoSwitchingMask
         '
         'NumericUpDown6
         '
-        Me.NumericUpDown6.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown6.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown6.Location = New System.Drawing.Point(31, 5)
         Me.NumericUpDown6.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown6.Name = "NumericUpDown6"
@@ -612,7 +612,7 @@ Partial Class UserAutoSwitchingMask
         '
         'NumericUpDown7
         '
-        Me.NumericUpDown7.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown7.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown7.Location = New System.Drawing.Point(31, 5)
         Me.NumericUpDown7.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown7.Name = "NumericUpDown7"
