@@ -10,7 +10,9 @@ Namespace TordaFen
         Private SetEnable As Boolean
 
         Public Overrides Function Clone() As Object
-            Return MyBase.Clone
+            Dim CloneCell As UserDataGridViewCheckBox = CType(MyBase.Clone, UserDataGridViewCheckBox)
+            CloneCell.SetEnable = SetEnable
+            Return CloneCell
         End Function
 
         Public Property Enabled As Object
