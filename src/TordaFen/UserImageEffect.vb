@@ -27,7 +27,7 @@ Public Class UserImageEffect
         numSetupLevel.Value = pSetupLevel / 2
     End Sub
     Public Function DefaultColorSend() As String
-        Dim rMsg As String = False
+        Dim rMsg As String = ""
         ' Cancel returns before anything is sent.
         If (MsgBox(My.Resources.STR062, MsgBoxStyle.OkCancel + MsgBoxStyle.Question)) = MsgBoxResult.Cancel Then
             Return rMsg
