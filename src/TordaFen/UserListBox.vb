@@ -174,7 +174,9 @@ Namespace TordaFen
                     LastSelectIndex = SelectedIndex
                 End If
                 ClearSelected()
-                SetSelected(LastSelectIndex, True)
+                If LastSelectIndex < Items.Count Then
+                    SetSelected(LastSelectIndex, True)
+                End If
                 RefreshItems()
                 SetEventHandler()
             End If
@@ -200,9 +202,12 @@ Namespace TordaFen
                 SyncLock object1
                     Dim bounds As Rectangle = e.Bounds
                     Dim G = e.Graphics
-                    Dim drawFormat As StringFormat = drawFormat.GenericDefault
+                    Dim drawFormat As New StringFormat(StringFormat.GenericDefault)
                     Dim text As String = GetItemText(Items(e.Index))
-                    Dim TextLength As Integer = CInt(G.MeasureString(text, e.Font).Width)
+                    Dim TextLength As Integer
+                    Using measureFont As New Font(e.Font, If(IsBold, FontStyle.Bold, FontStyle.Regular))
+                        TextLength = CInt(G.MeasureString(text, measureFont).Width)
+                    End Using
                     ClearBackGround(G, e)
 
                     '■ 文字列の描画.
@@ -216,18 +221,17 @@ Namespace TordaFen
                                 Dim Left As Integer = CInt((bounds.Width - TextLength) / 2)
                                 bounds = New Rectangle(Left + bounds.Left, bounds.Top + (ItemBorderWidth * 2), bounds.Width, bounds.Height)
                             End If
-
-                            drawFormat = drawFormat.GenericDefault
                         Case HorizontalAlignment.Right
                             bounds = e.Bounds
-                            drawFormat.GenericDefault.Alignment = StringAlignment.Far
+                            drawFormat.Alignment = StringAlignment.Far
                         Case HorizontalAlignment.Left
                             bounds = e.Bounds
-                            drawFormat.GenericDefault.Alignment = StringAlignment.Near
+                            drawFormat.Alignment = StringAlignment.Near
                     End Select
                     Dim rf As New RectangleF(bounds.X, bounds.Y, bounds.Width,
                                             bounds.Height)
-                    DrawingString(G, text, e, rf)
+                    DrawingString(G, text, e, rf, drawFormat)
+                    drawFormat.Dispose()
                     DrawingReactangle(G, e)
 
                     MultiColumn = False
@@ -275,7 +279,7 @@ Namespace TordaFen
             End If
         End Sub
 
-        Private Sub DrawingString(ByVal g As Graphics, text As String, e As DrawItemEventArgs, rectangle As RectangleF)
+        Private Sub DrawingString(ByVal g As Graphics, text As String, e As DrawItemEventArgs, rectangle As RectangleF, format As StringFormat)
             Dim sb As SolidBrush = New SolidBrush(e.ForeColor)
             Dim Font As Font
 
@@ -285,14 +289,16 @@ Namespace TordaFen
                 Font = New Font(e.Font, FontStyle.Regular)
             End If
 
-            g.DrawString(text, Font, sb, rectangle)
+            g.DrawString(text, Font, sb, rectangle, format)
             sb.Dispose()
+            Font.Dispose()
         End Sub
 
 
         Private Sub DrawingReactangle(g As Graphics, e As DrawItemEventArgs)
             Dim Pen As New Pen(Color.White, ItemBorderWidth)
             g.DrawRectangle(Pen, e.Bounds)
+            Pen.Dispose()
         End Sub
 
         Private Sub DrawingFocusedPattern(g As Graphics, e As DrawItemEventArgs)
