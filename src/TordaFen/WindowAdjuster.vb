@@ -165,7 +165,7 @@ Public Class WindowAdjuster
     Private Function GetHeight(ByVal windowPictureBox As WindowPictureBox) As Integer
         ' The bottom edge snaps to the end of the cell that holds it, and the height is measured
         ' from the snapped top edge.
-        Return Me.GetVideoWindowPixel(windowPictureBox).V * (Me.GetHeightBorderIndex(windowPictureBox) + 1) - Me.GetTop(windowPictureBox)
+        Return Me.GetVideoWindowToBorderHeights(windowPictureBox)(Me.GetHeightBorderIndex(windowPictureBox) + 1) - Me.GetTop(windowPictureBox)
     End Function
 
     ''' <summary>
@@ -176,7 +176,7 @@ Public Class WindowAdjuster
     Private Function GetWidth(ByVal windowPictureBox As WindowPictureBox) As Integer
         ' The right edge snaps to the end of the cell that holds it, and the width is measured
         ' from the snapped left edge.
-        Return Me.GetVideoWindowPixel(windowPictureBox).H * (Me.GetWidthBorderIndex(windowPictureBox) + 1) - Me.GetLeft(windowPictureBox)
+        Return Me.GetVideoWindowToBorderWidths(windowPictureBox)(Me.GetWidthBorderIndex(windowPictureBox) + 1) - Me.GetLeft(windowPictureBox)
     End Function
 
     ''' <summary>
