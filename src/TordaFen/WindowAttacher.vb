@@ -17,8 +17,14 @@ Public Class WindowAttacher
     End Sub
     Public Sub AttachPositionToBorder(windowPictureBox As WindowPictureBox)
         Dim iNeedSendInputPositionAndSize As Integer = 0
+        Dim iBeforeLeft As Integer = windowPictureBox.LeftInVideoPixel
+        Dim iBeforeTop As Integer = windowPictureBox.TopInVideoPixel
 
         IfNeedSendInputPositionAndSizeToUnit(windowPictureBox)
+
+        If iBeforeLeft <> windowPictureBox.LeftInVideoPixel OrElse iBeforeTop <> windowPictureBox.TopInVideoPixel Then
+            iNeedSendInputPositionAndSize = 1
+        End If
 
         If Not iNeedSendInputPositionAndSize = 0 Then
             gBusyFlag = True
