@@ -21,6 +21,7 @@ Public Class WindowAttacher2
     Public Function AttachPositionToBorder(windowPictureBox As WindowPictureBox)
         Dim UpdatedFlag As Boolean = False
         Dim result As Boolean = IfNeedSendInputPositionAndSizeToUnit(windowPictureBox)
+        UpdatedFlag = result
         If UpdatedFlag = True Then
             gBusyFlag = True
             windowPictureBox.UpdateDisplay()
