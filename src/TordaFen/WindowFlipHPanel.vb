@@ -1,6 +1,8 @@
 Namespace TordaFen
 Public Class WindowFlipHPanel
 
+    Private mUpdatingControls As Boolean = False
+
     Private Sub GroupBox1_Enter(sender As Object, e As EventArgs) Handles GroupBox1.Enter
 
     End Sub
@@ -30,6 +32,7 @@ Public Class WindowFlipHPanel
     End Sub
 
     Private Sub SetValueToControls()
+        mUpdatingControls = True
         chkWindowFlipH1.Checked = gVideoFunction.WindowFlipH(0)
         chkWindowFlipH2.Checked = gVideoFunction.WindowFlipH(1)
         chkWindowFlipH3.Checked = gVideoFunction.WindowFlipH(2)
@@ -38,6 +41,7 @@ Public Class WindowFlipHPanel
         chkWindowFlipH6.Checked = gVideoFunction.WindowFlipH(5)
         chkWindowFlipH7.Checked = gVideoFunction.WindowFlipH(6)
         chkWindowFlipH8.Checked = gVideoFunction.WindowFlipH(7)
+        mUpdatingControls = False
 
         ' Only 3, 4 and 6 hide boxes; any other value leaves all eight visible. Nothing here makes
         ' a hidden box visible again.
@@ -116,6 +120,7 @@ Public Class WindowFlipHPanel
     End Sub
 
     Private Sub chkWindowFlipH_CheckedChanged(sender As Object, e As EventArgs)
+        If mUpdatingControls Then Exit Sub
         Dim resStr As String = ""
         Dim CheckBox_ As CheckBox = sender
         ' The channel is the 1-based Tag, 1 to 8, set in SetTag.
