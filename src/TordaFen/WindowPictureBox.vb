@@ -940,14 +940,15 @@ Public Class WindowPictureBox
     End Sub
 
     Public Sub SetWindowBackColor()
+        Dim g As System.Drawing.Graphics = Nothing
+        Dim f As System.Drawing.Brush = Nothing
+        Dim p As Drawing.Pen = Nothing
         Try
 
-            Dim g As System.Drawing.Graphics
-            Dim f As System.Drawing.Brush
             Dim bc As Drawing.Color
 
             g = Me.CreateGraphics()
-            Dim p As New Drawing.Pen(Me.LineColor, 2)
+            p = New Drawing.Pen(Me.LineColor, 2)
 
             Dim nR As Integer = Output(Me.WindowIndex).BackColor.Red
             Dim nG As Integer = Output(Me.WindowIndex).BackColor.Green
@@ -964,10 +965,12 @@ Public Class WindowPictureBox
             f = New Drawing.Drawing2D.HatchBrush(Drawing.Drawing2D.HatchStyle.Percent05, Me.LineColor, ColorTranslator.FromOle(RGB(nR, nG, nB)))
 
             Me.BackColor = bc
-            Me.CreateGraphics.FillRectangle(f, 0, 0, Me.Width, Me.Height)
+            g.FillRectangle(f, 0, 0, Me.Width, Me.Height)
             g.DrawRectangle(p, 0, 0, Me.Width - 1, Me.Height - 1)
 
-
+        Catch ex As Exception
+            Console.Write("SetWindowBackColor Error !!! =" & ex.Message)
+        Finally
             If g IsNot Nothing Then
                 g.Dispose()
                 g = Nothing
@@ -978,8 +981,10 @@ Public Class WindowPictureBox
                 p = Nothing
             End If
 
-        Catch ex As Exception
-
+            If f IsNot Nothing Then
+                f.Dispose()
+                f = Nothing
+            End If
         End Try
     End Sub
 
