@@ -10,6 +10,7 @@ Public Class WindowPictureBoxGroup
     Private Property CombinationVideoFrontPanel As CombinationVideoFrontPanel2
     Private Property Client As WindowSettingClient
     Private Property CombinationVideoGrid As CombinationVideoGrid
+    Private mAttractIndex As Int32
 
     Property OperationMode As Int32
     Property stSelectColor As Color
@@ -93,8 +94,11 @@ Public Class WindowPictureBoxGroup
         Client.SendWindowPriority(dPriorities)
         ' gBusyFlag is held true only around the full redraw that follows sending the priorities.
         gBusyFlag = True
-        UpdateDisplayWindowALL()
-        gBusyFlag = False
+        Try
+            UpdateDisplayWindowALL()
+        Finally
+            gBusyFlag = False
+        End Try
 
 
         SetZOrder = Nothing
@@ -157,7 +161,7 @@ Public Class WindowPictureBoxGroup
         dWidth = CombinationVideoFrontPanel.Width / CombinationVideoGrid.GridH
         dHeigth = CombinationVideoFrontPanel.Height / CombinationVideoGrid.GridV
 
-        dLocationTop = CombinationVideoFrontPanel.Top
+        dLocationTop = 0
         dUbY = CombinationVideoFrontPanel.Height
         For dY = 0 To CombinationVideoGrid.GridH - 1
             dWey = dWidth * dY
@@ -166,7 +170,7 @@ Public Class WindowPictureBoxGroup
         Next
 
         ' from left to right
-        dLocationLeft = CombinationVideoFrontPanel.Left
+        dLocationLeft = 0
         dUbX = CombinationVideoFrontPanel.Width
         For dX = 0 To CombinationVideoGrid.GridV - 1
             dWex = dHeigth * dX
@@ -175,10 +179,12 @@ Public Class WindowPictureBoxGroup
         Next
 
         ' Draw a rectangle on the bitmap with size of the PANEL APPAREANCE SCREEN
-        dGraphics.DrawRectangle(distSelectPen, CombinationVideoFrontPanel.Left, CombinationVideoFrontPanel.Top, CombinationVideoFrontPanel.Width, CombinationVideoFrontPanel.Height)
+        dGraphics.DrawRectangle(distSelectPen, 0, 0, CombinationVideoFrontPanel.Width - 1, CombinationVideoFrontPanel.Height - 1)
         ' The panel now holds the bitmap, so it is not disposed below; only the graphics object
         ' and the pen are.
+        Dim dOldImage As Image = CombinationVideoFrontPanel.BackgroundImage
         CombinationVideoFrontPanel.BackgroundImage = dBitmap
+        If dOldImage IsNot Nothing Then dOldImage.Dispose()
 
         ' Dispose of objects
         If dGraphics IsNot Nothing Then
@@ -243,6 +249,7 @@ Public Class WindowPictureBoxGroup
             IfNeedAttractWindow = False
             For dSelect1 = 0 To WindowCount - 1
                 If dSelect1 <> windowPictureBox.WindowIndex Then
+                    mAttractIndex = dSelect1
                     Select Case pMode
                         Case 0
                             IfNeedAttractWindow = IfNeedAttractWindowTop(pMode, windowPictureBox)
@@ -263,7 +270,7 @@ Public Class WindowPictureBoxGroup
 
     Private Function IfNeedAttractWindowTop(pMode As Int32, windowPictureBox As WindowPictureBox) As Boolean
         Dim dSelected(1) As Boolean
-        Dim dSelect1 As Int32
+        Dim dSelect1 As Int32 = mAttractIndex
         Try
             dSelected(0) = False
             dSelected(1) = False
@@ -295,7 +302,7 @@ Public Class WindowPictureBoxGroup
 
     Private Function mCheckAttractWindowRight(pMode As Int32, windowPictureBox As WindowPictureBox) As Boolean
         Dim dSelected(1) As Boolean
-        Dim dSelect1 As Int32
+        Dim dSelect1 As Int32 = mAttractIndex
         Try
             dSelected(0) = False
             dSelected(1) = False
@@ -315,7 +322,7 @@ Public Class WindowPictureBoxGroup
             End If
 
             If dSelected(0) And dSelected(1) Then
-                windowPictureBox.Left = PictureBoxes(dSelect1).Right
+                windowPictureBox.Left = PictureBoxes(dSelect1).Left - windowPictureBox.Width
                 mCheckAttractWindowRight = True
             End If
 
@@ -327,7 +334,7 @@ Public Class WindowPictureBoxGroup
 
     Private Function mCheckAttractWindowBottom(pMode As Int32, windowPictureBox As WindowPictureBox) As Boolean
         Dim dSelected(1) As Boolean
-        Dim dSelect1 As Int32
+        Dim dSelect1 As Int32 = mAttractIndex
         Try
             dSelected(0) = False
             dSelected(1) = False
@@ -347,7 +354,7 @@ Public Class WindowPictureBoxGroup
             End If
 
             If dSelected(0) And dSelected(1) Then
-                windowPictureBox.Top = PictureBoxes(dSelect1).Bottom
+                windowPictureBox.Top = PictureBoxes(dSelect1).Top - windowPictureBox.Height
                 mCheckAttractWindowBottom = True
             End If
 
@@ -359,7 +366,7 @@ Public Class WindowPictureBoxGroup
 
     Private Function mCheckAttractWindowLeft(pMode As Int32, windowPictureBox As WindowPictureBox) As Boolean
         Dim dSelected(1) As Boolean
-        Dim dSelect1 As Int32
+        Dim dSelect1 As Int32 = mAttractIndex
         Try
             dSelected(0) = False
             dSelected(1) = False
