@@ -199,7 +199,7 @@ Public Class WindowPictureBoxResizer
             Console.Write("Label8_Left !!! =" & WindowPictureBox.Left)
             WindowPictureBox.Width += movedValue.X
 
-            Console.Write("Label8:WindowNumber:" & WindowPictureBox.WindowNumber & ":Width:WindowPictureBox.Width")
+            Console.Write("Label8:WindowNumber:" & WindowPictureBox.WindowNumber & ":Width:" & WindowPictureBox.Width)
         Catch ex As Exception
             Console.Write("Label8_MouseMove Error !!! =" + ex.Message)
         End Try
