@@ -43,7 +43,7 @@ Public Class WindowPriorityGroup
     ''' partway, and earlier windows stay changed.
     ''' </summary>
     Public Sub SetAllWindowPriority(ParamArray windowNumbers As Integer())
-        If windowNumbers.Length = PriorityCount Then
+        If windowNumbers.Length <> PriorityCount Then
             Throw New ArgumentException
         End If
         Dim priority = 1
@@ -58,7 +58,7 @@ Public Class WindowPriorityGroup
         Dim beChangedWindowPriority = SerchWindowPriority(windowNumber)
         ' A window already in front returns here, so no other window shifts.
         If beChangedWindowPriority.Priority = 1 Then Return
-        For i = 1 To beChangedWindowPriority.Priority - 1
+        For i = beChangedWindowPriority.Priority - 1 To 1 Step -1
             With SerchWindowPriorityFromPriority(i)
                 .Priority += 1
                 ' These checks only write to the console. The shifted value is kept.
