@@ -13,9 +13,9 @@ Public Class WindowPriorityUpdater
     Public Event WindowPriorityChanged(ByVal sender As Object, ByVal e As EventArgs)
     Public Sub New(initOutputCount As Integer, initPriorityCount As Integer)
         Dim initList = New List(Of WindowPriorityGroup)
-        For i As Integer = 0 To CInt(initOutputCount / initPriorityCount)
+        For i As Integer = 0 To (initOutputCount \ initPriorityCount) - 1
             Dim start As Integer = (i * initPriorityCount) + 1
-            initList.Add(New WindowPriorityGroup(1, initPriorityCount))
+            initList.Add(New WindowPriorityGroup(start, initPriorityCount))
         Next i
         Initialize(initList)
     End Sub
