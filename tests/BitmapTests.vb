@@ -169,6 +169,20 @@ Public Class BitmapTests
         End Using
     End Sub
 
+    ' A unit that no longer answers: the combination video form still opens, its window reads
+    ' taking the empty reply as a failed read.
+    <Fact>
+    Public Sub CombinationVideoOpensWhenTheUnitNoLongerAnswers()
+        Using dev As New StandInDevice(24)
+            FormsTests.Connect(24)
+            dev.Dispose()
+            Using f As New CombinationVideoForm
+                Assert.Null(Record.Exception(Sub() f.UpdateDisplay()))
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     ' Type 25 shows its own panel in the main window; a video wall type and position and an output
     ' position chosen there go to the unit (@SVT, @SVP, @SMR) and are read back (@GVT, @GVP, @GMR)
     ' when the panel is shown again.

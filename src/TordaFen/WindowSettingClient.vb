@@ -15,7 +15,7 @@ Namespace TordaFen
             Dim receivedMessage As String = mSendMessage(cmd, True, 3, False, True)
 
             'NULL出力対応
-            If InStr(receivedMessage.Substring(0, 4), cmd.Substring(0, 4)) = 0 Then
+            If InStr(Strings.Left(receivedMessage, 4), cmd.Substring(0, 4)) = 0 Then
                 frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
                 Return result
             End If
@@ -33,7 +33,7 @@ Namespace TordaFen
             Dim receivedMessage As String = mSendMessage(cmd, True, 3, False, True)
 
             'NULL出力対応
-            If InStr(receivedMessage.Substring(0, 4), cmd.Substring(0, 4)) = 0 Then
+            If InStr(Strings.Left(receivedMessage, 4), cmd.Substring(0, 4)) = 0 Then
                 frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
                 Return result
             End If
@@ -50,7 +50,7 @@ Namespace TordaFen
             Dim receivedMessage As String = mSendMessage(cmd, True, 3, False, True)
 
             'NULL出力対応
-            If InStr(receivedMessage.Substring(0, 4), cmd.Substring(0, 4)) = 0 Then
+            If InStr(Strings.Left(receivedMessage, 4), cmd.Substring(0, 4)) = 0 Then
                 frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
                 Return result
             End If
@@ -64,7 +64,7 @@ Namespace TordaFen
             Dim receivedMessage As String = mSendMessage(cmd, True, 3, False, True)
 
             'NULL出力対応
-            If InStr(receivedMessage.Substring(0, 4), cmd.Substring(0, 4)) = 0 Then
+            If InStr(Strings.Left(receivedMessage, 4), cmd.Substring(0, 4)) = 0 Then
                 frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
                 Return result
             End If
@@ -79,7 +79,7 @@ Namespace TordaFen
             Dim receivedMessage As String = mSendMessage(cmd, True, 3, False, True)
 
             'NULL出力対応
-            If InStr(receivedMessage.Substring(0, 4), cmd.Substring(0, 4)) = 0 Then
+            If InStr(Strings.Left(receivedMessage, 4), cmd.Substring(0, 4)) = 0 Then
                 frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
                 Return result
             End If
