@@ -243,10 +243,10 @@ Public Class WindowSettingsPanel
             ' Position is always sent as a pair, so the unchanged top value goes with the new left
             ' value.
             Me.ApplyWindowPositionToUnit(Me.numLeft1.Value, Me.numTop1.Value)
-            Me.SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         Finally
+            Me.SetEventHandler()
             ' Disabling the control moved focus away, so it is re-enabled and given focus back.
             numLeft1.Enabled = True
             Me.ParentForm.ActiveControl = numLeft1
@@ -258,10 +258,10 @@ Public Class WindowSettingsPanel
             Me.numTop1.Enabled = False
             Me.RemoveEventHandler()
             Me.ApplyWindowPositionToUnit(Me.numLeft1.Value, Me.numTop1.Value)
-            Me.SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         Finally
+            Me.SetEventHandler()
             numTop1.Enabled = True
             Me.ParentForm.ActiveControl = numTop1
         End Try
@@ -276,10 +276,10 @@ Public Class WindowSettingsPanel
             ' change. Handlers are still off at this point, so a value clamped by the new limits
             ' is not sent.
             Me.SetMaximumAndMinimumToControls()
-            Me.SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         Finally
+            Me.SetEventHandler()
             numWidth1.Enabled = True
             Me.ParentForm.ActiveControl = numWidth1
         End Try
@@ -291,10 +291,10 @@ Public Class WindowSettingsPanel
             Me.RemoveEventHandler()
             Me.ApplyWindowSizeToUnit(Me.numWidth1.Value, Me.numHeight1.Value)
             Me.SetMaximumAndMinimumToControls()
-            Me.SetEventHandler()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         Finally
+            Me.SetEventHandler()
             numHeight1.Enabled = True
             Me.ParentForm.ActiveControl = numHeight1
         End Try
@@ -307,10 +307,10 @@ Public Class WindowSettingsPanel
                 Me.lblPriority1.Enabled = False
                 Me.RemoveEventHandler()
                 Me.WindowPriorityUpdater.ChangeWindowPriority(Me.WindowNumber, Me.lblPriority1.Value)
-                Me.SetEventHandler()
             Catch ex As Exception
                 Console.WriteLine(ex.Message)
             Finally
+                Me.SetEventHandler()
                 lblPriority1.Enabled = True
                 Me.ParentForm.ActiveControl = lblPriority1
             End Try
@@ -322,7 +322,7 @@ Public Class WindowSettingsPanel
         ctrl = CType(sender, Control)
         ' Only the disabling transition moves focus; re-enabling leaves focus where it is.
         If ctrl.Enabled = False Then
-            ctrl.Focus()
+            ctrl.Parent.Focus()
         End If
     End Sub
 End Class
