@@ -43,9 +43,9 @@ Public Class CommandKey
 
 
         If pStatus = 1 Then
-            pict.Image = Nothing
+            pict.Visible = True
         Else
-            pict.Image = Nothing
+            pict.Visible = False
         End If
         pict.Refresh()
         ' The caption is refreshed with every status update because it depends on the current
