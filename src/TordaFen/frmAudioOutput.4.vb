@@ -559,7 +559,7 @@ Partial Public Class frmAudioOutput
 
 			' The sampling rate is sent as a value looked up by the list index, not as the index
 			' itself.
-			Call SSFSend(1, wSamplingFreq(cmbSamplingFreq1.SelectedIndex))
+			wMsg = SSFSend(1, wSamplingFreq(cmbSamplingFreq1.SelectedIndex))
 			If wMsg = "" Then Exit Sub
 
 			' pFlag True queries @GFD again so the label shows the rate the device reports after
