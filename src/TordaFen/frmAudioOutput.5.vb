@@ -44,6 +44,7 @@ Partial Public Class frmAudioOutput
                 wCom.Select()
             End With
         Catch ex As Exception
+            cmbMultiAudio1.Enabled = True
 
         End Try
     End Sub
@@ -133,8 +134,11 @@ Partial Public Class frmAudioOutput
             ' selection change raised during the send does not start a second send. The Validating
             ' handler also keeps focus in this box until LoadFlag returns to 2.
             LoadFlag = 1
-            ret = SLOSend(2, numLipSync2)
-            LoadFlag = 2
+            Try
+                ret = SLOSend(2, numLipSync2)
+            Finally
+                LoadFlag = 2
+            End Try
 
         End With
     End Sub
@@ -174,8 +178,11 @@ Partial Public Class frmAudioOutput
 
             LoadFlag = 1
             ' Raising the flag blocks re-entry while the value for output 3 is sent.
-            ret = SLOSend(3, numLipSync3)
-            LoadFlag = 2
+            Try
+                ret = SLOSend(3, numLipSync3)
+            Finally
+                LoadFlag = 2
+            End Try
 
         End With
     End Sub
@@ -606,6 +613,7 @@ Partial Public Class frmAudioOutput
                 wCom.Select()
             End With
         Catch ex As Exception
+            cmdTestTone2.Enabled = True
 
         End Try
     End Sub
