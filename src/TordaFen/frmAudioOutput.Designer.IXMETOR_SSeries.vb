@@ -163,10 +163,10 @@ Public Class IXMETOR_SSeriesAudioOutputFormLoader
         Dim tErr As Object = ""
 
         Dim tIndex As Integer
-        ' With a single output, an index of 3 or more is sent two higher, e.g. 3 becomes 5.
+        ' With a single output, an index of 2 or more is sent two higher, e.g. 2 becomes 4.
         ' Otherwise the index is sent unchanged.
         tIndex = IIf(
-            stOutputMax = 1 And 3 <= pValue.SelectedIndex,
+            stOutputMax = 1 And 2 <= pValue.SelectedIndex,
             pValue.SelectedIndex + 2,
             pValue.SelectedIndex
         )
