@@ -44,6 +44,22 @@ Public Class AudioTests
         End Using
     End Sub
 
+    ' A unit that does not answer while the form loads leaves its tabs disabled, so the designer's
+    ' values shown there cannot be sent as settings.
+    <Fact>
+    Public Sub Output700WithoutRepliesKeepsItsTabsDisabled()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(13)
+            Assert.True(Connect(dev, 13, 1, 7))
+            dev.Dispose()
+            Using f As New frmAudioOutput700
+                f.Show()
+                Assert.False(f.TabControl1.Enabled)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AudioInputSendsSourceAndShowsItOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return

@@ -225,9 +225,13 @@ EndProc:
             Exit Sub
         End If
 
-        ' The result of LoadMe is not checked. From the next line on, every control change is sent
-        ' to the device.
-        LoadMe()
+        ' When LoadMe fails, the tabs are disabled as when no initial data is available. Otherwise,
+        ' from here on every control change is sent to the device.
+        If Not LoadMe() Then
+            TabControl1.Enabled = False
+            LoadFlag = 2
+            Exit Sub
+        End If
         LoadFlag = 2
         ' This flag is cleared in the Disposed handler.
         gTaskFlag(31) = True
@@ -567,7 +571,7 @@ EndProc:
             ' For example, index 5 sends "@SSF,2,5", which is the "88.2kHz" entry.
             wRc = SSFSend(2, wSamplingFreq(cmbSamplingFreq2A.SelectedIndex))
 
-            If wMsg = "" Then Exit Sub
+            If wRc = "" Then Exit Sub
             SetGFDSamplingFreq(2, cmbSamplingFreq2A, lblSampling2, True)
         Catch ex As Exception
         End Try
@@ -871,7 +875,7 @@ EndProc:
             ' device code, not the raw index.
             wRc = SSFSend(1, wSamplingFreq(cmbSamplingFreq1A.SelectedIndex))
 
-            If wMsg = "" Then Exit Sub
+            If wRc = "" Then Exit Sub
             SetGFDSamplingFreq(1, cmbSamplingFreq1A, lblSampling1, True)
         Catch ex As Exception
         End Try
