@@ -148,9 +148,12 @@ Partial Public Class frmBmp
         End If
 
         fnt.Dispose()
+        sf.Dispose()
         bPen.Dispose()
         Gra.Dispose()
+        Dim oldImage As Image = picBlockImage.Image
         picBlockImage.Image = Bmp
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
 
     End Sub
