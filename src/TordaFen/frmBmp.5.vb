@@ -9,8 +9,8 @@ Partial Public Class frmBmp
     ''' made to all of them.
     ''' </summary>
     Private Sub cmbO1I3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbO1I3.SelectedIndexChanged
-        ' Any exception, including one raised by SBASend or by the wBitmapNo lookup, is dropped
-        ' here without a message.
+        ' Any exception, including one raised by SBASend or by the wBitmapNo lookup, re-enables
+        ' the drop-down and is shown in a message.
         Try
             ' While LoadFlag holds any value other than 2, a selection change sends nothing. This
             ' is what keeps selections made before the screen is fully loaded from reaching the
@@ -31,7 +31,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO1I3.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -46,7 +47,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO1I4.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -61,7 +63,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO1I5.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -76,7 +79,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO1I6.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -91,7 +95,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO1I7.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -106,7 +111,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO1I8.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -121,7 +127,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO1I9.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -139,7 +146,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I1.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -154,7 +162,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I2.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -169,7 +178,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I3.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -184,7 +194,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I4.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -199,7 +210,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I5.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -214,7 +226,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I6.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -229,7 +242,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I7.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -244,7 +258,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I8.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -259,7 +274,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO2I9.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -277,7 +293,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO3I1.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -292,7 +309,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO3I2.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -307,7 +325,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO3I3.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -322,7 +341,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO3I4.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -337,7 +357,8 @@ Partial Public Class frmBmp
                 End With
             End If
         Catch ex As Exception
-
+            cmbO3I5.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
