@@ -24,6 +24,8 @@ Partial Public Class frmBmp
             cs.Select()
 
         Catch ex As Exception
+            cs.Enabled = True
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -587,7 +589,7 @@ Partial Public Class frmBmp
 
             ' LoadFlag is set to 1 while the two loads run, so every handler in this form that
             ' tests for 2 returns at once instead of acting on controls the loads change. It goes
-            ' back to 2 only after both loads have finished.
+            ' back to 2 once both loads have finished or one of them has failed.
             LoadFlag = 1
 
             ' 背景色の読込
@@ -597,6 +599,8 @@ Partial Public Class frmBmp
 
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
