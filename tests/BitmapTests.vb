@@ -74,6 +74,21 @@ Public Class BitmapTests
         End Using
     End Sub
 
+    ' Once the capture is done the frozen output runs again (@SFZ,out,0), as it does on Cancel.
+    <Fact>
+    Public Sub CaptureResumesTheFrozenOutput()
+        Using dev As New StandInDevice(9), f As New frmBmpCap
+            FormsTests.Connect(9)
+            FormsTests.AnswerMessageBoxes(Sub()
+                                              f.Show()
+                                              f.OK_Button.PerformClick()
+                                          End Sub)
+            Dim reply = mSendMessage("@GFZ,1", True, 3, False, False)
+            mClose()
+            Assert.Equal("@GFZ,1,0", reply)
+        End Using
+    End Sub
+
     ' Overlay offers only the bitmaps of 32 bits; choosing one for the output is sent and read back.
     ' OK lowers the flag that holds the main window's poll.
     <Fact>

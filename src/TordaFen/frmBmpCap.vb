@@ -234,6 +234,11 @@ Public Class frmBmpCap
             Else
                 MsgBox(My.Resources.STR002, MsgBoxStyle.Information)
             End If
+            sendMsg = "@SFZ," & CStr(numOutCh.Value) & ",0"
+            rMsg = mSendMessage(sendMsg, True, 3, False, True)
+            If InStr(rMsg, "@SFZ") = False Then
+                MsgBox(My.Resources.STR032, MsgBoxStyle.Critical)
+            End If
             lblInfo.Visible = False
             Me.Enabled = True
 
