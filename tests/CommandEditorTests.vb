@@ -48,6 +48,30 @@ Public Class CommandEditorTests
         End Using
     End Sub
 
+    Private Shared Sub EmptyTables()
+        stMachineType = 9
+        gCmdEditNo = 1
+        ReDim gTaskFlag(49), gCmdTBL(31), gRecvCmdTBL(31), gPJCmdTBL(62), gMakerTBL(10), gMKCmdTBL(69), gPortConfigTBL(28)
+        For i = 0 To 31 : gCmdTBL(i).Initialize() : gCmdTBL(i).Clear() : gRecvCmdTBL(i).Initialize() : Next
+        For i = 0 To 62 : gPJCmdTBL(i).Initialize() : Next
+        For i = 0 To 28 : gPortConfigTBL(i).Initialize() : Next
+        AsciiTable()
+    End Sub
+
+    ' Insert with no preset row chosen leaves the fields as they are.
+    <Fact>
+    Public Sub InsertWithNoPresetRowChosenChangesNothing()
+        EmptyTables()
+        Using f As New frmCmd元
+            f.Show()
+            f.txMemo.Text = "KEEP"
+            f.cmbPJLink.SelectedIndex = 3
+            f.grdMakerCommand.ClearSelection()
+            f.btnInsert2.PerformClick()
+            Assert.Equal("KEEP", f.txMemo.Text)
+        End Using
+    End Sub
+
     ' On the S-series (types 27-30) the editor hides RS2 and sends the output board's RS port (RS3)
     ' as bit 2 of the port field, LAN1 as bit 8.
     <Fact>

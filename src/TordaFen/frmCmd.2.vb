@@ -920,8 +920,8 @@ Partial Public Class frmCmd元
 		Dim row As DataGridViewRow
 
 
-		' With several rows selected, the row visited last wins. With none, SNO stays 0 and the
-		' table lookup below uses index -1.
+		' With several rows selected, the row visited last wins. With none, nothing is filled in.
+		If Me.grdMakerCommand.SelectedRows.Count = 0 Then Exit Sub
 		For Each row In Me.grdMakerCommand.SelectedRows
 			SNO = CInt(grdMakerCommand(0, row.Index).Value)
 		Next
