@@ -377,14 +377,14 @@ Partial Public Class frmCmdLink
         End Using
 
         For cnt = 0 To lst.Count - 1
-            Dim bmp As New Bitmap(lst(cnt).Width, lst(cnt).Height)
-            Dim g As Graphics = Graphics.FromImage(bmp)
+            Using bmp As New Bitmap(lst(cnt).Width, lst(cnt).Height), g As Graphics = Graphics.FromImage(bmp)
             Dim str As String = My.Resources.STR_TEN_KEY & CStr(cnt)
             ' Width is the label text plus one and a half glyph widths, and never below the
             ' designer width. For example, 40 px of text with a 13 px glyph gives 59.5, stored as
             ' 60.
             w1 = g.MeasureString(str, lst(cnt).Font).Width + chk * 1.5
             If w < w1 Then w = w1
+            End Using
         Next
         For cnt = 0 To lst.Count - 1
             lst(cnt).Width = w
@@ -430,11 +430,11 @@ Partial Public Class frmCmdLink
 
         ' Widths come from the ten-key labels, not from the F labels set below.
         For cnt = 0 To lst.Count - 1
-            Dim bmp As New Bitmap(lst(cnt).Width, lst(cnt).Height)
-            Dim g As Graphics = Graphics.FromImage(bmp)
+            Using bmp As New Bitmap(lst(cnt).Width, lst(cnt).Height), g As Graphics = Graphics.FromImage(bmp)
             Dim str As String = My.Resources.STR_TEN_KEY & CStr(cnt)
             w1 = g.MeasureString(str, lst(cnt).Font).Width + chk * 1.5
             If w < w1 Then w = w1
+            End Using
         Next
         For cnt = 0 To 8
             lst(cnt).Width = w
