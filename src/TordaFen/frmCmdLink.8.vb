@@ -347,15 +347,14 @@ Partial Public Class frmCmdLink
 
 
         ' Rows are compared against the wCmdLink snapshot, and only rows with a changed slot are
-        ' sent. The snapshot is updated before the send, and the reply is not checked, so SaveMe
-        ' returns True once every row has been compared.
+        ' sent. The snapshot is updated after a successful send, and a communication error ends
+        ' the save with False, so SaveMe returns True only once every changed row has been sent.
         For wNo = 0 To stDisplayRowCount - 1
             ' Keeps the form responsive while each changed row is sent in turn.
             Application.DoEvents()
             wDiffFlag = False
             For i = 0 To 9
                 If wCmdLink(wNo, i) <> Val(grdLink.Rows(wNo).Cells(i + 2).Value) Then    'Cell属性上をKeyPressで判断しようとするとそのまま入力出来てしまうため
-                    wCmdLink(wNo, i) = Val(grdLink.Rows(wNo).Cells(i + 2).Value)
                     wDiffFlag = True
                 End If
             Next i
@@ -369,7 +368,14 @@ Partial Public Class frmCmdLink
                         wCmd = wCmd & ",0"
                     End If
                 Next i
-                mSendMessage(wCmd, True, 3, True, True)
+                If mSendMessage(wCmd, True, 3, True, True) = "" Then 'エラーが発生
+                    'ERR033 通信エラー
+                    MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
+                    Exit Function
+                End If
+                For i = 0 To 9
+                    wCmdLink(wNo, i) = Val(grdLink.Rows(wNo).Cells(i + 2).Value)
+                Next i
             End If
         Next wNo
 
