@@ -157,13 +157,22 @@ Public Class frmCmdList
                 ' Runs to ColumnCount - 2 so that only columns 1 to 3 are copied and the No.
                 ' column keeps this row's own number.
                 For i = 0 To grdCmd.ColumnCount - 2
+                    stData(i) = grdCmd.Rows(line).Cells(1 + i).Value
                     grdCmd.Rows(line).Cells(1 + i).Value = grdCmd.Rows(stCopyRow).Cells(1 + i).Value   '内容をコピー
                 Next i
+                Dim stOldDiff As Boolean = stDiffFlag(line)
+                Dim stOldCmd = gCmdTBL(line)
+                gCmdTBL(line).Initialize()   ' new arrays for the copy, so stOldCmd keeps the old ones
                 stDiffFlag(line) = True   'フォーム表示の変更フラグ
                 ' The grid cells and stDiffFlag are updated before the send. If mSetCommandMessage
-                ' returns "", the grid keeps the pasted values.
+                ' returns "", the earlier grid values, table entry and flag are put back.
                 Call mCopyCommand(stCopyRow, line)
                 If mSetCommandMessage(line) = "" Then   'gCmdTBL(line)のデータを実働データへコピーしてくれる
+                    gCmdTBL(line) = stOldCmd
+                    stDiffFlag(line) = stOldDiff
+                    For i = 0 To grdCmd.ColumnCount - 2
+                        grdCmd.Rows(line).Cells(1 + i).Value = stData(i)
+                    Next i
                     MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
                     Exit Sub
                 Else
