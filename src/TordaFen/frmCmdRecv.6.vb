@@ -726,7 +726,9 @@ Partial Public Class frmCmdRecv
 
     End Sub
     Private Sub lblAscii1_LostFocus(sender As Object, e As EventArgs) Handles lblAscii1.LostFocus
-        txAsciiLostFoucus(lblAscii1, txAscii1, 1)
+        If (LoadFlag = 2) Then
+            lblAsciiLostFoucus(lblAscii1, txAscii1, 1)
+        End If
     End Sub
     ''' <summary>
     ''' TextChanged fires for Text assignments made in code as well as for typing. Without the
@@ -839,7 +841,7 @@ Partial Public Class frmCmdRecv
     End Sub
 
     Private Sub lblAscii7_GotFocus(sender As Object, e As EventArgs) Handles lblAscii7.GotFocus
-
+        lblAsciiGotFoucus(lblAscii7, txAscii7)
     End Sub
     ''' <summary>
     ''' Only lblAscii7 changes what is typed: letters are converted to upper case before the control
