@@ -338,6 +338,7 @@ Public Class frmCmdRecvList
         Dim i As Integer
 
         Dim fCnt As Boolean
+        Dim strRet As String
         SaveMe = False
 
         fCnt = False
@@ -351,12 +352,16 @@ Public Class frmCmdRecvList
                     ' A slot with an empty memo is sent as a delete, "@DEC," plus 100 + slot. For
                     ' example, i = 2 sends "@DEC,103".
                     If (Len(gRecvCmdTBL(i).memo) = 0) Then
-                        Call mSendMessage("@DEC," & (100 + (i + 1)), True, 3, True, True)
+                        strRet = mSendMessage("@DEC," & (100 + (i + 1)), True, 3, True, True)
                     Else
-                        Call mSetRecvCommandMessage(i)
+                        strRet = mSetRecvCommandMessage(i)
                     End If
-                    ' The flag is cleared whatever the send returned, and SaveMe returns True on
-                    ' every path.
+                    ' An empty reply counts as a failed send: the flag stays set and SaveMe
+                    ' returns False.
+                    If (strRet = "") Then
+                        MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
+                        Exit Function
+                    End If
                     stDiffFlag(i) = False
                 End If
             Next
