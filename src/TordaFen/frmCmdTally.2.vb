@@ -153,9 +153,11 @@ try_go:
                         Case 4
                             If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13", True, 3, False, True) = "" Then GoTo UserError
                         Case 5
+                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14", True, 3, False, True) = "" Then GoTo UserError
                         Case 6
                             If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15", True, 3, False, True) = "" Then GoTo UserError
                         Case 7
+                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15,16", True, 3, False, True) = "" Then GoTo UserError
                         Case 8
                             If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15,16,17", True, 3, False, True) = "" Then GoTo UserError
                     End Select
