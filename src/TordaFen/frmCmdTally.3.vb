@@ -779,7 +779,7 @@ SKIP_6:
             GrpOn.Enabled = stCommandFlag
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
