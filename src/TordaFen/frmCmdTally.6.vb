@@ -449,7 +449,7 @@ Partial Public Class frmCmdTally
             Throw New ArgumentException
         End If
 
-        AddedPanels = tabButton.TabPages(tabButton.TabPages.Count - 4 + displayPowerNumber)
+        AddedPanels = tabButton.TabPages(tabButton.TabPages.Count - 1 - stOutputMax + displayPowerNumber)
         ' Only the first PanelFlashTime on the page is read; any other controls on the page are
         ' skipped.
         For Each panel In AddedPanels.Controls
