@@ -458,6 +458,7 @@ Partial Public Class frmCmd元
                 txDary.Visible = True
                 lblDaryComment.Visible = True
                 lblTimeOut.Visible = False
+                lblTimeOutMS.Visible = False
                 txTimeout.Visible = False
                 lblInterval.Visible = False
                 lblIntervalMS.Visible = False
