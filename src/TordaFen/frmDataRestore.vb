@@ -193,6 +193,13 @@ ErrTrap:
             pnl.Visible = False
 
         Catch ex As Exception
+            Me.Enabled = True
+            txFileName.Enabled = True
+            btnOpen.Enabled = True
+            OK_Button.Enabled = True
+            chkIP.Enabled = True
+            MsgBox(My.Resources.STR023, vbCritical)
+            pnl.Visible = False
             Exit Sub
         End Try
 
