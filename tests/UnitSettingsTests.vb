@@ -181,6 +181,22 @@ Public Class UnitSettingsTests
         stIXMETOR804FDOpt = 0
     End Sub
 
+    ' A LAN port set to PJLink with Priority opens with its send port editable and the password shut.
+    <Fact>
+    Public Sub PJLinkPriorityPortOpensEditable()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(21)
+            Assert.True(Connect(21, 3, 8))
+            Ask("@SLF,1,1,192,168,1,10,0,5000", "@GLF,1")
+            Using f As New frmIP
+                f.Show()
+                Assert.Equal({True, False}, {f.txSendPort1.Enabled, f.txPass1.Enabled})
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     ' After Apply nothing is left to save, so OK closes without asking or sending again.
     <Fact>
     Public Sub SSeriesKeyLockOkAfterApplyClosesAtOnce()

@@ -551,8 +551,8 @@ Partial Public Class frmIP
                     txSendPort1.Enabled = False
                     txPass1.Enabled = True
                 Else
-                    txSendPort1.Enabled = False
-                    txPass1.Enabled = True
+                    txSendPort1.Enabled = True
+                    txPass1.Enabled = False
                 End If
         End Select
 
@@ -662,8 +662,8 @@ Partial Public Class frmIP
                     txSendPort12.Enabled = False
                     txPass12.Enabled = True
                 Else
-                    txSendPort12.Enabled = False
-                    txPass12.Enabled = True
+                    txSendPort12.Enabled = True
+                    txPass12.Enabled = False
                 End If
         End Select
     End Sub
@@ -715,8 +715,8 @@ Partial Public Class frmIP
                     txSendPort9.Enabled = False
                     txPass9.Enabled = True
                 Else
-                    txSendPort9.Enabled = False
-                    txPass9.Enabled = True
+                    txSendPort9.Enabled = True
+                    txPass9.Enabled = False
                 End If
 
         End Select
