@@ -30,15 +30,15 @@ Partial Public Class frmIP
                 txSendIp113.Enabled = True
                 txSendIp114.Enabled = True
                 cmbPJLink11.Enabled = True
-                ' In PJLink mode the port box stays disabled and the password box is enabled,
-                ' whatever cmbPJLink11 holds. Only cmbPJLink11's own handler makes the port
-                ' editable, when Priority is chosen.
+                ' In PJLink mode the port box stays disabled and the password box is enabled
+                ' when cmbPJLink11 is on Fix. Otherwise the port is editable and the password
+                ' disabled, as in cmbPJLink11's own handler when Priority is chosen.
                 If cmbPJLink11.SelectedIndex = 1 Then 'Fix
                     txSendPort11.Enabled = False
                     txPass11.Enabled = True
                 Else
-                    txSendPort11.Enabled = False
-                    txPass11.Enabled = True
+                    txSendPort11.Enabled = True
+                    txPass11.Enabled = False
                 End If
             Case Else
 
@@ -101,13 +101,13 @@ Partial Public Class frmIP
                 txSendIp104.Enabled = True
                 cmbPJLink10.Enabled = True
                 ' As in the 11 block, PJLink mode keeps the port disabled and enables the password
-                ' in both branches.
+                ' on Fix, and otherwise makes the port editable and disables the password.
                 If cmbPJLink10.SelectedIndex = 1 Then 'Fix
                     txSendPort10.Enabled = False
                     txPass10.Enabled = True
                 Else
-                    txSendPort10.Enabled = False
-                    txPass10.Enabled = True
+                    txSendPort10.Enabled = True
+                    txPass10.Enabled = False
                 End If
             Case Else
 
