@@ -197,6 +197,22 @@ Public Class UnitSettingsTests
         End Using
     End Sub
 
+    ' The 701AMP's second SCI B port shows its own stored mode, not the first port's.
+    <Fact>
+    Public Sub HDBaseTSecondPortShowsItsOwnMode()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(26)
+            Assert.True(Connect(26, 1, 7))
+            Ask("@SCF,3,0", "@SCF,4,1", "@GCF,3", "@GCF,4")
+            Using f As New frmIP
+                f.Show()
+                Assert.Equal({0, 1}, {f.cmbRS_Func1B.SelectedIndex, f.cmbRS_Func2B.SelectedIndex})
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     ' After Apply nothing is left to save, so OK closes without asking or sending again.
     <Fact>
     Public Sub SSeriesKeyLockOkAfterApplyClosesAtOnce()

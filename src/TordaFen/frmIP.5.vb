@@ -384,7 +384,7 @@ Partial Public Class frmIP
                 cmbStopBit1B.SelectedIndex = gcf.StopBit
 
                 gcf = GetComFormat(4)
-                cmbRS_Func2B.SelectedIndex = gPortConfigTBL(2).Mode
+                cmbRS_Func2B.SelectedIndex = gPortConfigTBL(3).Mode
                 cmbRS_Func2B.Enabled = True
                 cmbBps2B.SelectedIndex = gcf.Bps
                 cmbDataBit2B.SelectedIndex = gcf.DataBit
