@@ -27,6 +27,7 @@ Partial Public Class frmIP
 
         'タイトルを描画する
         e.Graphics.DrawString(stTabText, e.Font, objFore, objBounds, objSF)
+        objSF.Dispose()
     End Sub
 
     Private Sub frmIP_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
