@@ -495,11 +495,11 @@ Partial Public Class frmIP
                                 txPass11.Select()
                                 Exit Function
                             End If
-                        End If
-                        If Not (mIsMatch(txPass11.Text)) Then
-                            MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
-                            txPass11.Select()
-                            Exit Function
+                            If Not (mIsMatch(txPass11.Text)) Then
+                                MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
+                                txPass11.Select()
+                                Exit Function
+                            End If
                         End If
                     End If
 
