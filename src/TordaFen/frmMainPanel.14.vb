@@ -598,7 +598,7 @@ Partial Public Class frmMainPanel
             End If
         End If
 
-        If stOutputMax >= 7 Then
+        If stOutputMax >= 8 Then
             If gVideoFunction.ModeSelect = 2 Then
                 ' Audio Only - Video & Audio
                 lblOut4Name.Enabled = False
