@@ -50,4 +50,18 @@ Public Class Ex32Tests
             End Try
         End Using
     End Sub
+
+    ' Redrawing the main window (as after the options or names dialogs) keeps one EX32 panel.
+    <Fact>
+    Public Sub RedrawKeepsOneEx32Panel()
+        Using dev As New StandInDevice(16)
+            Dim f = ConnectTests.Start(dev)
+            Try
+                f.GetType().GetMethod("DisplayMe", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+                Assert.Single(f.Controls.OfType(Of PanelIXMETOR_EX32)())
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
 End Class

@@ -259,6 +259,11 @@ Partial Public Class frmMainPanel
 
     Private Sub SetPanelEx32()
 
+        If Panel_EX32 IsNot Nothing Then
+            Me.Controls.Remove(Panel_EX32)
+            Panel_EX32.Dispose()
+        End If
+
         ' A new panel is created on every call.
         Panel_EX32 = New PanelIXMETOR_EX32()
 
@@ -539,6 +544,7 @@ Partial Public Class frmMainPanel
 
             '文字列を描画
             e.Graphics.DrawString(tabText, e.Font, b, e.Bounds, sf)
+            sf.Dispose()
         End With
 
     End Sub
