@@ -62,7 +62,7 @@ Public Class frmPassward
                 Return
             End If
 
-            CType(ActiveControl.Controls.Item(1), TextBox).SelectAll()
+            Me.txPasswardNew.SelectAll()
         Catch ex As Exception
 
         End Try
