@@ -275,4 +275,29 @@ Public Class ConnectTests
         End Try
     End Sub
 
+    ' A reply that comes after a line ending (as a serial echo leaves one) is still read.
+    <Fact>
+    Public Sub ReplyAfterALineEndingIsRead()
+        Dim l As New TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Try
+            stConnectFlag = False
+            stIP(0) = 127 : stIP(1) = 0 : stIP(2) = 0 : stIP(3) = 1
+            stPort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+            Dim device = Threading.Tasks.Task.Run(Sub()
+                                                      Using c = l.AcceptTcpClient(), r As New IO.StreamReader(c.GetStream())
+                                                          r.ReadLine()
+                                                          Dim b = Text.Encoding.ASCII.GetBytes(vbCrLf & "@GIV,9" & vbCrLf)
+                                                          c.GetStream().Write(b, 0, b.Length)
+                                                          r.ReadLine()
+                                                      End Using
+                                                  End Sub)
+            Assert.True(mOpen())
+            Assert.Equal("@GIV,9", mSendMessageTCP("@GIV", True, 3, False))
+        Finally
+            mClose()
+            l.Stop()
+        End Try
+    End Sub
+
 End Class

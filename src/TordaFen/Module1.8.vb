@@ -612,6 +612,7 @@ Partial Module Module1
         Dim rsize As Integer
         Dim rdt As Date
         Dim sTmp As String
+        Dim sRest As String
         Dim byt(1024) As Byte
 
         mSendMessageTCP = ""
@@ -653,19 +654,21 @@ Partial Module Module1
                         rsize = stns.Read(byt, 0, byt.Length)
                         sTmp = sTmp & System.Text.Encoding.Default.GetString(byt, 0, rsize)
                         If sTmp = "" Then GoTo Recv_OK
-                        ' A reply counts only once both "@" and CrLf are in the buffer. Until then
-                        ' the loop reads again and appends to sTmp.
-                        If InStr(sTmp, vbCrLf) = 0 Or InStr(sTmp, "@") = 0 Then GoTo Recv_OK
+Recv_Line:
+                        ' A reply counts only once both "@" and a CrLf after it are in the buffer.
+                        ' Until then the loop reads again and appends to sTmp.
+                        If InStr(sTmp, "@") = 0 OrElse InStr(InStr(sTmp, "@"), sTmp, vbCrLf) = 0 Then GoTo Recv_OK
                         ' This keeps the text from the first "@" up to, but not including, the
-                        ' first CrLf. For example, "xx@R01,5" & vbCrLf & "yy" becomes "@R01,5",
-                        ' and anything after the CrLf is dropped.
-                        sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(sTmp, vbCrLf) - InStr(sTmp, "@"))
+                        ' next CrLf. For example, "xx@R01,5" & vbCrLf & "yy" becomes "@R01,5",
+                        ' and "yy" is kept in sRest for the check below.
+                        sRest = Mid(sTmp, InStr(InStr(sTmp, "@"), sTmp, vbCrLf) + 2)
+                        sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(InStr(sTmp, "@"), sTmp, vbCrLf) - InStr(sTmp, "@"))
                         If pChkFlag = False Then Exit Do
                         ' With pChkFlag set, the reply must contain the sent text. Otherwise
-                        ' the reply is discarded and reading goes on.
+                        ' the reply is discarded and the text after it is looked at next.
                         If InStr(sTmp, pMsg) = 0 Then
-                            sTmp = ""
-                            GoTo Recv_OK
+                            sTmp = sRest
+                            GoTo Recv_Line
                         End If
 
                         Exit Do
@@ -710,8 +713,8 @@ Recv_OK:
                 sTmp = sTmp & System.Text.Encoding.Default.GetString(byt, 0, rsize)
                 If sTmp = "" Then GoTo Recv_OK
 
-                If InStr(sTmp, vbCrLf) = 0 Or InStr(sTmp, "@") = 0 Then GoTo Recv_OK
-                sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(sTmp, vbCrLf) - InStr(sTmp, "@"))
+                If InStr(sTmp, "@") = 0 OrElse InStr(InStr(sTmp, "@"), sTmp, vbCrLf) = 0 Then GoTo Recv_OK
+                sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(InStr(sTmp, "@"), sTmp, vbCrLf) - InStr(sTmp, "@"))
                 mRecvMessageTCP = sTmp
             Else
                 GoTo Recv_OK
