@@ -230,10 +230,10 @@ Partial Module Module1
         ' updating gCmdTBL throws.
         mGetPort = lCheck
         Try
+            gCmdTBL(pNo).portString = ""
 
             ' Under Option Strict Off a nonzero And result counts as True, so each test checks one
-            ' bit. portString is not reset in this function, so the text is appended to whatever
-            ' the entry already holds.
+            ' bit.
             If (lCheck And 1) Then
                 gCmdTBL(pNo).portRS1 = 1
                 gCmdTBL(pNo).portString = gCmdTBL(pNo).portString & "RS1"
