@@ -223,14 +223,13 @@ Partial Module Module1
             Console.WriteLine("mMemoSpaceCute " & ex.Message)
         End Try
     End Function
+    Private ReadOnly sRandom As New Random()
     Public Function GetRandom() As Integer
-        Dim s As New Random()
         GetRandom = 0
         Try
-            ' The upper bound is exclusive, so results run from 1000 to 9998. A new Random is
-            ' seeded from the clock on each call, so calls close together can return the same
-            ' number.
-            GetRandom = s.Next(1000, 9999)
+            ' The upper bound is exclusive, so results run from 1000 to 9998. One Random, seeded
+            ' once, serves every call, so calls close together no longer share a clock seed.
+            GetRandom = sRandom.Next(1000, 9999)
         Catch ex As Exception
             Console.WriteLine("GetRandom " & ex.Message)
         End Try
