@@ -238,8 +238,8 @@ Partial Module Module1
                 Exit Function
             End If
 
-            ' Clear runs before any field is stored. An exception after this point leaves the slot
-            ' cleared and only partly filled.
+            ' Clear runs before any field is stored. An exception after this point clears the slot
+            ' again in the Catch, so it is not left partly filled.
             gCmdTBL(ival - 1).Clear()
             gCmdTBL(ival - 1).dray = Val(ReadBuff(1))
             ' drayString is set only for a nonzero delay. A zero delay leaves whatever Clear left.
@@ -418,6 +418,7 @@ Partial Module Module1
         Catch ex As Exception
             '* ｴﾗｰした場合の処理
             Console.WriteLine("mGetParamCommand(例外処理) " & ex.Message)
+            If (ival >= 1) And (ival <= 32) Then gCmdTBL(ival - 1).Clear()
         End Try
     End Function
 
@@ -648,6 +649,7 @@ Partial Module Module1
         Catch ex As Exception
             '* ｴﾗｰした場合の処理
             Console.WriteLine("mGetParamCommand(例外処理) " & ex.Message)
+            If (ival >= 1) And (ival <= 32) Then gCmdTBL(ival - 1).Clear()
         End Try
     End Function
 
