@@ -111,7 +111,7 @@ Partial Module Module1
             'コマンドテーブルの初期設定
             gCmdTBL(i - 1).Clear()
             ' The slot is cleared first, so fields not given keep their cleared value. An
-            ' exception after this point leaves the slot partly filled and returns 0.
+            ' exception after this point clears the slot again and returns 0.
             gCmdTBL(i - 1).dray = Val([ParamArray](1))
             ' drayString is set only for a non-zero delay, so a zero delay leaves what Clear gave
             ' it.
@@ -339,6 +339,7 @@ Partial Module Module1
 
         Catch ex As Exception
             Console.WriteLine("mGetParamCommand(例外処理) " + ex.Message)
+            If (i >= 1) And (i <= 32) Then gCmdTBL(i - 1).Clear()
         End Try
 
     End Function
@@ -592,6 +593,7 @@ Partial Module Module1
 
         Catch ex As Exception
             Console.WriteLine("mGetParamCommand(例外処理) " + ex.Message)
+            If (i >= 1) And (i <= 32) Then gCmdTBL(i - 1).Clear()
         End Try
 
     End Function
