@@ -29,8 +29,8 @@ Partial Module Module1
 
         Try
             ' Returns 0 when the command number is out of range or an exception is caught,
-            ' otherwise the number of fields parsed. After an exception the entry may already be
-            ' cleared and partly filled.
+            ' otherwise the number of fields parsed. After an exception the entry is cleared, not
+            ' left partly filled.
             mGetParamCommandMSDS = 0
 
             '配列初期化
@@ -261,6 +261,7 @@ Partial Module Module1
 
         Catch ex As Exception
             Console.WriteLine("mGetParamCommand(例外処理) " & ex.Message)
+            If (cmdnum >= 1) And (cmdnum <= 32) Then gCmdTBL(cmdnum - 1).Clear()
         End Try
 
     End Function
@@ -482,6 +483,7 @@ Partial Module Module1
 
         Catch ex As Exception
             Console.WriteLine("mGetParamCommand(例外処理) " & ex.Message)
+            If (cmdnum >= 1) And (cmdnum <= 32) Then gCmdTBL(cmdnum - 1).Clear()
         End Try
 
     End Function
@@ -672,6 +674,7 @@ Partial Module Module1
 
         Catch ex As Exception
             Console.WriteLine("mGetParamCommand(例外処理) " & ex.Message)
+            If (cmdnum >= 1) And (cmdnum <= 32) Then gCmdTBL(cmdnum - 1).Clear()
         End Try
 
     End Function
