@@ -85,8 +85,8 @@ Partial Module Module1
             mAddressNo = Val(mRecvSpaceStr(0))
 
             If mAddressNo >= 1 And mAddressNo <= 32 Then    'MCMD
-                ' The entry is cleared before filling, so an exception further down leaves it
-                ' partly filled.
+                ' The entry is cleared before filling, and again by the Catch on an exception
+                ' further down, so it is not left partly filled.
                 gCmdTBL(mAddressNo - 1).Clear()
                 gCmdTBL(mAddressNo - 1).dray = Val(mRecvSpaceStr(1))
                 If gCmdTBL(mAddressNo - 1).dray <> 0 Then
@@ -158,6 +158,7 @@ Partial Module Module1
             End If
         Catch ex As Exception
             Console.WriteLine("mGetParamCommand(例外処理) " & ex.Message)
+            If (mAddressNo >= 1) And (mAddressNo <= 32) Then gCmdTBL(mAddressNo - 1).Clear()
         End Try
     End Function
     'AIN/STSコマンド情報から設定
