@@ -261,11 +261,10 @@ Partial Public Class frmAudioOutput
             ' each combo item, in the same order. An index of -1 or an unset array throws, the
             ' Catch drops the exception, and nothing is sent.
             ret = SSFSend(2, wSamplingFreq(cmbSamplingFreq2.SelectedIndex))
-            ' SetGFDSamplingFreq refreshes the combo and label only when wMsg holds text. A
-            ' Nothing string also compares equal to "" in VB and exits here.
-            If wMsg = "" Then Exit Sub
+            ' SetGFDSamplingFreq refreshes the combo and label only when the send got a reply.
+            If ret = "" Then Exit Sub
 
-            ' The display for output 2 is refreshed after a send that leaves text in wMsg.
+            ' The display for output 2 is refreshed after a send that got a reply.
             SetGFDSamplingFreq(2, cmbSamplingFreq2, lblSampling2, True)
         Catch ex As Exception
 
@@ -300,7 +299,7 @@ Partial Public Class frmAudioOutput
             ' As for output 2, the index must be within wSamplingFreq. Otherwise the Catch drops
             ' the send.
             ret = SSFSend(3, wSamplingFreq(cmbSamplingFreq3.SelectedIndex))
-            If wMsg = "" Then Exit Sub
+            If ret = "" Then Exit Sub
 
             SetGFDSamplingFreq(3, cmbSamplingFreq3, lblSampling3, True)
         Catch ex As Exception
@@ -336,7 +335,7 @@ Partial Public Class frmAudioOutput
             ' As for output 2, the index must be within wSamplingFreq. Otherwise the Catch drops
             ' the send.
             ret = SSFSend(4, wSamplingFreq(cmbSamplingFreq4.SelectedIndex))
-            If wMsg = "" Then Exit Sub
+            If ret = "" Then Exit Sub
 
             SetGFDSamplingFreq(4, cmbSamplingFreq4, lblSampling4, True)
         Catch ex As Exception
