@@ -446,7 +446,8 @@ Partial Public Class frmAudioOutput
 		If gGIVFlag = True Then
 			InitAnalogOutputCombobox()
 
-			Call LoadMe()
+			' When LoadMe fails, the tabs are disabled as when no initial data is available.
+			If Not LoadMe() Then TabControl1.Enabled = False
 			LoadFlag = eFormLoadStats.Loaded
 			' This is set whether or not LoadMe got every reply.
 			gTaskFlag(eTaskFlags.eAudio_Output) = True
