@@ -92,6 +92,7 @@ Partial Public Class frmBmp
             Gr.DrawLine(PenBlack, pX, pY1, pX, pY2)
         End If
         RFont.Dispose()
+        RStringFormat.Dispose()
         PenBlack.Dispose()
         Gr.Dispose()
         Dim oldImage As Image = picBlockImage.Image
