@@ -54,10 +54,10 @@ Partial Public Class frmBmp
         ' The input-9 label and combos are reset before the model switch, so the type 10 branch is
         ' the only one that hides the label.
         lblIn9.Visible = True
-        cmbO1I9.Enabled = True
-        cmbO2I9.Enabled = True
-        cmbO3I9.Enabled = True
-        cmbO4I9.Enabled = True
+        cmbO1I9.Visible = True
+        cmbO2I9.Visible = True
+        cmbO3I9.Visible = True
+        cmbO4I9.Visible = True
         ' Types 4 and 5 show one output group, 6 and 7 show two, 8 shows three, and 9 and 10 show
         ' four. Any other type leaves the groups as they already are.
         Select Case stMachineType
