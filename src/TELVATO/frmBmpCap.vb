@@ -121,6 +121,11 @@ Partial Public Class frmBmpCap
         Else
             MsgBox(My.Resources.STR002, MsgBoxStyle.Information)
         End If
+        wMsg = "@SFZ," + numOutCh.Value.ToString + ",0"
+        ret = mSendMessage(wMsg, True, 3, False)
+        If InStr(ret, "@SFZ") = 0 Then
+            MsgBox(My.Resources.STR032, MsgBoxStyle.Critical)
+        End If
         lblInfo.Visible = False
 
     End Sub
