@@ -375,7 +375,7 @@ Public Class frmCRSList
         column = e.ColumnIndex
         ' For combo columns the cell holds the numeric Value from the channel table (-1, 0 or an
         ' input number), which is converted for comparison and storage.
-        st = grdCRS.Item(column, row).Value
+        st = Convert.ToString(grdCRS.Item(column, row).Value)
         ' Column 3 is read-only and columns above 19 are not mapped. Both leave without touching
         ' the model.
         Select Case column
@@ -706,6 +706,7 @@ Public Class frmCRSList
         '反映ボタン押下時発生
         For i = 0 To stCrossPointMax - 1
             If Not SaveMe(i + 1) Then
+                Call mSetDiffFlag(DiffFlag, btnApply)
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
                 Exit Sub
             End If
@@ -735,6 +736,7 @@ Public Class frmCRSList
         '反映ボタン押下時発生
         For i = 0 To stCrossPointMax - 1
             If Not SaveMe(i + 1) Then
+                Call mSetDiffFlag(DiffFlag, btnApply)
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
                 Exit Sub
             End If
