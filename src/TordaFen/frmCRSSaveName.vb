@@ -148,7 +148,11 @@ Public Class frmCRSSaveName
         Try
             ' Ignored until loading finishes, so focus changes during Load do not select text.
             If LoadFlag <> 2 Then Exit Sub
-            CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            If TypeOf Me.ActiveControl Is TextBox Then
+                CType(Me.ActiveControl, TextBox).SelectAll()
+            Else
+                CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
+            End If
         Catch ex As Exception
 
         End Try
