@@ -167,7 +167,11 @@ Public Class frmSaveAllSettingsName
         Try
             If LoadFlag <> 2 Then Exit Sub      '初期化中は操作を受け付けない。
             '他のコントロールに処理を書く時はこの処理を追加！
-            CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()    'テキストボックスの場合
+            If TypeOf Me.ActiveControl Is TextBox Then
+                CType(Me.ActiveControl, TextBox).SelectAll()
+            Else
+                CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()    'テキストボックスの場合
+            End If
         Catch ex As Exception
             Console.WriteLine("MyControlSelect Error !!! = " + ex.Message)
         End Try
