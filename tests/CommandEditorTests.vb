@@ -72,6 +72,19 @@ Public Class CommandEditorTests
         End Using
     End Sub
 
+    ' The first character box, emptied and left, holds NUL (code 00) like every other box.
+    <Fact>
+    Public Sub EmptiedFirstCharacterBoxIsLeftAsNul()
+        EmptyTables()
+        Using f As New frmCmd元
+            f.Show()
+            f.btnAscii66.PerformClick()
+            f.lblAscii1.Text = ""
+            GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.lblAscii1, {EventArgs.Empty})
+            Assert.Equal({"NUL", "00"}, {f.lblAscii1.Text, f.txAscii1.Text})
+        End Using
+    End Sub
+
     ' On the S-series (types 27-30) the editor hides RS2 and sends the output board's RS port (RS3)
     ' as bit 2 of the port field, LAN1 as bit 8.
     <Fact>

@@ -434,7 +434,7 @@ Partial Public Class frmCmd元
     End Sub
 
     Private Sub lblAscii1_LostFocus(sender As Object, e As EventArgs) Handles lblAscii1.LostFocus
-        Call txAsciiLostFoucus(lblAscii1, txAscii1, 1)
+        Call lblAsciiLostFoucus(lblAscii1, txAscii1, 1)
     End Sub
 
     ''' <summary>
