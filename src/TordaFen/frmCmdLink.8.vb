@@ -6,6 +6,7 @@ Partial Public Class frmCmdLink
         Dim wCmd As String
         Dim i As Integer
         Dim j As Integer
+        Dim wOldToggle() As Integer = gToggle.Clone()
         ' The command text is "@STG" followed by pairs of a 1-based slot number and 1 or 0. For
         ' example, three slots with only the second unchecked give "@STG,1,1,2,0,3,1". The number
         ' of pairs depends on the machine type: 10 for type 16, 9 for the listed types, 8 +
@@ -77,7 +78,12 @@ Partial Public Class frmCmdLink
             Next
         End If
 
-        InStr(mSendMessage(wCmd, True, 3, True, True), wCmd)
+        ' A reply without the command is a failure: the earlier toggles are put back and shown.
+        If InStr(mSendMessage(wCmd, True, 3, True, True), wCmd) = 0 Then
+            wOldToggle.CopyTo(gToggle, 0)
+            GetToggle()
+            MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
+        End If
     End Sub
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         Dim wNo As Integer
