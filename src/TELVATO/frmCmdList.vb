@@ -134,17 +134,26 @@ Public Class frmCmdList
         ' This loop skips column 0, which holds the command number. With 4 columns, i runs 0..2
         ' and copies cells 1, 2 and 3.
         For i = 0 To (grdCmd.ColumnCount - 2)
+            Args(i) = grdCmd.Rows(RowIndex).Cells(1 + i).Value
             grdCmd.Rows(RowIndex).Cells(1 + i).Value = grdCmd.Rows(stCopyRow).Cells(1 + i).Value
         Next i
 
+        Dim wOldDiff As Boolean = stDiffFlag(RowIndex)
+        Dim wOldCmd = gCmdTBL(RowIndex)
+        gCmdTBL(RowIndex).Initialize()   ' new arrays for the copy, so wOldCmd keeps the old ones
         stDiffFlag(RowIndex) = True     'フラグセット
 
         Call mCopyCommand(stCopyRow, RowIndex)
 
         sendStr = (mSetCommandMessage(RowIndex))
-        ' An empty reply is treated as a timeout. The grid and gCmdTBL already hold the pasted
-        ' values, and stDiffFlag stays True for this row.
+        ' An empty reply is treated as a timeout. The earlier grid values, gCmdTBL entry and
+        ' stDiffFlag are put back.
         If sendStr = "" Then            'メッセ－ジがタイムオ－バ－のときは、警告し中止する。
+            gCmdTBL(RowIndex) = wOldCmd
+            stDiffFlag(RowIndex) = wOldDiff
+            For i = 0 To (grdCmd.ColumnCount - 2)
+                grdCmd.Rows(RowIndex).Cells(1 + i).Value = Args(i)
+            Next i
             MsgBox(My.Resources.STR003, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
             Exit Sub
         End If
