@@ -782,7 +782,7 @@ Partial Public Class frmCmdRecv
     End Sub
 
     Private Sub lblAscii7_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAscii7.GotFocus
-
+        Me.lblAsciiGotFoucus(Me.lblAscii7, Me.txAscii7)
     End Sub
 
     ''' <summary>
