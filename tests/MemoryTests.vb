@@ -208,4 +208,27 @@ Public Class MemoryTests
         Assert.Equal("CAM", stName(1))
     End Sub
 
+    ' Share with a new folder, cancelled at the box that offers to write the file there: the shared
+    ' file stays the one in use before.
+    <Fact>
+    Public Sub CancelledShareKeepsTheSharedFileInUse()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "memory-cancel-" & Process.GetCurrentProcess().Id)
+        IO.Directory.CreateDirectory(folder)
+        IO.File.Delete(IO.Path.Combine(folder, "MSDV2Conf.txt"))
+        stCommonSettingFlag = False : stCommonAppDataFolder = ""
+        Using f As New frmUserShare, t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each b As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                       If b.GetType().Name = "MessageBoxForm" Then b.DialogResult = DialogResult.Cancel
+                                   Next
+                               End Sub
+            f.Show()
+            f.chkKyouyuu.Checked = True
+            f.lblFolder.Text = folder
+            t.Start()
+            f.OK_Button.PerformClick()
+        End Using
+        Assert.Equal("", stCommonAppDataFolder)
+    End Sub
+
 End Class

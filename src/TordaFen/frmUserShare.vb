@@ -53,7 +53,7 @@ Public Class frmUserShare
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            Dim newDlg As New FolderBrowserDialog
+            Using newDlg As New FolderBrowserDialog
 
             If LoadFlag <> 2 Then Exit Sub
             newDlg.Description = My.Resources.STR067
@@ -65,6 +65,7 @@ Public Class frmUserShare
                 lblFolder.Text = newDlg.SelectedPath
                 DiffFlag = True
             End If
+            End Using
 
         Catch ex As Exception
             Console.Write("lblSetFolder_Click Error " & ex.Message)
@@ -75,6 +76,7 @@ Public Class frmUserShare
     ''' 設定ファイルを保存
     ''' </summary>
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
+        Dim strOld As String = stCommonAppDataFolder
         Try
             ' Nothing changed: close without saving, leaving gSettingFileFlag False.
             If DiffFlag = False Then
@@ -114,12 +116,14 @@ Public Class frmUserShare
                                     MsgBox(My.Resources.STR103, MsgBoxStyle.Information)
                             End Select
                         Else
+                            stCommonAppDataFolder = strOld
                             Exit Sub
                         End If
                     Else
                         If MsgBox(My.Resources.STR068, vbOKCancel + vbQuestion) = MsgBoxResult.Ok Then
                             Call mSaveFileMe(stCommonAppDataFolder)
                         Else
+                            stCommonAppDataFolder = strOld
                             Exit Sub
                         End If
 
@@ -144,6 +148,7 @@ Public Class frmUserShare
 
         Catch ex As Exception
             Console.Write("btnSet_Click Error !!! " & ex.Message)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
