@@ -402,10 +402,12 @@ Partial Public Class frmVideoInput
                 ' Machine type 7 sizes every output from the first output's resolution.
                 ' ResolutionStatus is 1-based into stAspect: status 1 reads stAspect(0).
                 If stMachineType = 7 Then
-                    For I As Integer = 0 To stOutputMax - 1
-                        stH(I) = stAspect(Output(0).ResolutionStatus - 1).H
-                        stV(I) = stAspect(Output(0).ResolutionStatus - 1).V
-                    Next
+                    If Output(0).ResolutionStatus > 0 Then
+                        For I As Integer = 0 To stOutputMax - 1
+                            stH(I) = stAspect(Output(0).ResolutionStatus - 1).H
+                            stV(I) = stAspect(Output(0).ResolutionStatus - 1).V
+                        Next
+                    End If
                 Else
                     For I As Integer = 0 To stOutputMax - 1
                         ' A status of 0 leaves that output's stH/stV at their previous values.
@@ -429,8 +431,7 @@ Partial Public Class frmVideoInput
         intResFlg = False
         DefaultColorSend = False
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Function
-        ' LoadFlag is 1 during the reset and is set back to 2 only after every read-back
-        ' succeeded.
+        ' LoadFlag is 1 during the reset and is set back to 2 when the read-back ends.
         LoadFlag = 1
         DefaultColorSend = mSendMessage("@IDC," & CStr(pCh), True, 3, True, True)
         ' The success message depends on the @IDC reply alone; the controls are refreshed even if
@@ -443,8 +444,7 @@ Partial Public Class frmVideoInput
                 If StrWk = "" Then Exit For
             Next
             ' An empty reply from any channel ends the read-back before the controls are touched.
-            If StrWk = "" Then Exit Function
-            StrWk = mSendMessage("@GHU", True, 3, True, True)
+            If StrWk <> "" Then StrWk = mSendMessage("@GHU", True, 3, True, True)
             If StrWk <> "" Then
                 StrWk = mSendMessage("@GST", True, 3, True, True)
                 If StrWk <> "" Then
@@ -454,11 +454,11 @@ Partial Public Class frmVideoInput
                         If intResFlg Then
                             MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
                         End If
-                        LoadFlag = 2
                     End If
                 End If
             End If
         End If
+        LoadFlag = 2
     End Function
 
     Private Sub btn1_Click(sender As Object, e As System.EventArgs) Handles btn1.Click
