@@ -452,8 +452,7 @@ GetVideoInputCommand_Quit:
         LoadFlag = 1
         rMsg = mSendMessage("@IDC," & pCh, True, 3, False, True)
         If rMsg <> "" Then rFlag = True
-        ' On an empty reply from here on, the jump skips the reset below, so LoadFlag stays 1 and
-        ' later edits are not sent.
+        ' On an empty reply from here on, the jump skips LoadDefaultColor and the message below.
         If mSendMessage("@GBR", True, 3, False, True) = "" Then GoTo DefaultColorSend_Quit
         For Ch = 0 To stInputMax - 1
             If mSendMessage("@GCO," & Ch + 1, True, 3, False, True) = "" Then GoTo DefaultColorSend_Quit
@@ -467,8 +466,8 @@ GetVideoInputCommand_Quit:
         If rFlag = True Then
             MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
         End If
-        LoadFlag = 2
 DefaultColorSend_Quit:
+        LoadFlag = 2
         DefaultColorSend = rMsg
     End Function
 
