@@ -22,25 +22,26 @@ Partial Public Class frmVideoInput500
         ret = mSendMessage("@IDC," & pCh, True, 3, False, True)
         If ret <> "" Then msgDisp = True
 
-        ' The first empty reply in the following reads returns at once, skipping LoadDefaultColor
+        ' The first empty reply in the following reads ends them at once, skipping LoadDefaultColor
         ' and the completion message.
-        If mSendMessage("@GFL", True, 3, False, True) = "" Then Return ret
-        If mSendMessage("@GBR", True, 3, False, True) = "" Then Return ret
+        If mSendMessage("@GFL", True, 3, False, True) = "" Then GoTo ReadEnd
+        If mSendMessage("@GBR", True, 3, False, True) = "" Then GoTo ReadEnd
 
         ' One @GCO is sent per input, numbered 1 to stInputMax.
         For i As Integer = 0 To stInputMax - 1
-            If mSendMessage("@GCO," & i + 1, True, 3, False, True) = "" Then Return ret
+            If mSendMessage("@GCO," & i + 1, True, 3, False, True) = "" Then GoTo ReadEnd
         Next
 
-        If mSendMessage("@GHU", True, 3, False, True) = "" Then Return ret
-        If mSendMessage("@GST", True, 3, False, True) = "" Then Return ret
-        If mSendMessage("@GSU", True, 3, False, True) = "" Then Return ret
+        If mSendMessage("@GHU", True, 3, False, True) = "" Then GoTo ReadEnd
+        If mSendMessage("@GST", True, 3, False, True) = "" Then GoTo ReadEnd
+        If mSendMessage("@GSU", True, 3, False, True) = "" Then GoTo ReadEnd
 
         LoadDefaultColor(pCh)
 
         ' This message appears only when @IDC answered and every re-read returned a reply.
         If msgDisp Then MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
 
+ReadEnd:
         LoadFlag = 2
 
         Return ret
