@@ -658,8 +658,7 @@ Public Class PanelDataGridInput
                     gVideoInput.CopyInputTiming(gVideoInput.VideoInput(stCopyRow), gVideoInput.VideoInput(Row))
             End Select
             ' SaveMe expects the 1-based channel number.
-            Call SaveMe(Row + 1)
-            MsgBox(My.Resources.STR116, MsgBoxStyle.Information)
+            If SaveMe(Row + 1) Then MsgBox(My.Resources.STR116, MsgBoxStyle.Information)
         End If
     End Sub
 
