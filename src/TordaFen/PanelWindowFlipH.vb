@@ -125,8 +125,9 @@ Public Class PanelWindowFlipH
         ' A reply counts as accepted only if it contains the sent command text. An empty reply
         ' gives 0 and is treated as a failure.
         If (InStr(receipt, sendCommand) = 0) Then
-            ' The combo keeps the operator's choice even when the unit rejects it.
+            ' The combo is reloaded so it shows the unit's state again when the unit rejects it.
             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
+            LoadDisplayData()
         Else
 
             ret = receipt
