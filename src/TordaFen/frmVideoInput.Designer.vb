@@ -3120,7 +3120,7 @@ Partial Class frmVideoInput
         'NumericUpDown15
         '
         resources.ApplyResources(Me.NumericUpDown15, "NumericUpDown15")
-        Me.NumericUpDown15.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown15.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown15.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown15.Name = "NumericUpDown15"
         '
@@ -3137,7 +3137,7 @@ Partial Class frmVideoInput
         'NumericUpDown14
         '
         resources.ApplyResources(Me.NumericUpDown14, "NumericUpDown14")
-        Me.NumericUpDown14.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown14.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown14.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown14.Name = "NumericUpDown14"
         '
@@ -3154,7 +3154,7 @@ Partial Class frmVideoInput
         'NumericUpDown13
         '
         resources.ApplyResources(Me.NumericUpDown13, "NumericUpDown13")
-        Me.NumericUpDown13.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown13.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown13.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown13.Name = "NumericUpDown13"
         '
@@ -3171,7 +3171,7 @@ Partial Class frmVideoInput
         'NumericUpDown12
         '
         resources.ApplyResources(Me.NumericUpDown12, "NumericUpDown12")
-        Me.NumericUpDown12.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown12.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown12.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown12.Name = "NumericUpDown12"
         '
@@ -3188,7 +3188,7 @@ Partial Class frmVideoInput
         'NumericUpDown11
         '
         resources.ApplyResources(Me.NumericUpDown11, "NumericUpDown11")
-        Me.NumericUpDown11.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown11.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown11.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown11.Name = "NumericUpDown11"
         '
@@ -3205,7 +3205,7 @@ Partial Class frmVideoInput
         'NumericUpDown10
         '
         resources.ApplyResources(Me.NumericUpDown10, "NumericUpDown10")
-        Me.NumericUpDown10.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown10.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown10.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown10.Name = "NumericUpDown10"
         '
@@ -3222,7 +3222,7 @@ Partial Class frmVideoInput
         'NumericUpDown9
         '
         resources.ApplyResources(Me.NumericUpDown9, "NumericUpDown9")
-        Me.NumericUpDown9.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.NumericUpDown9.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown9.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.NumericUpDown9.Name = "NumericUpDown9"
         '
