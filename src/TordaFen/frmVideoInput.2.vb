@@ -429,7 +429,7 @@ Partial Public Class frmVideoInput
     Private Function DefaultColorSend(pCh As Integer) As String
         Dim StrWk As String, intResFlg As Boolean
         intResFlg = False
-        DefaultColorSend = False
+        DefaultColorSend = ""
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Function
         ' LoadFlag is 1 during the reset and is set back to 2 when the read-back ends.
         LoadFlag = 1
