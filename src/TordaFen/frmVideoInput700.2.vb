@@ -440,9 +440,9 @@ GetVideoInputCommand_Quit:
         Dim rMsg As String
         Dim rFlag As Boolean = False
 
-        ' The return value is the text "False" when the user cancels; otherwise it is the @IDC
-        ' reply, which may be empty.
-        rMsg = CStr(False)
+        ' The return value is empty when the user cancels; otherwise it is the @IDC reply, which
+        ' may be empty.
+        rMsg = ""
 
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
             GoTo DefaultColorSend_Quit
