@@ -6,9 +6,8 @@ Partial Public Class frmVideoInput500
 
         Dim ret As String
         Dim msgDisp As Boolean = False
-        ' ret is a String, so this stores the text "False". That text is what a cancelled
-        ' confirmation returns.
-        ret = False
+        ' A cancelled confirmation returns an empty string.
+        ret = ""
 
         If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Return ret
 
