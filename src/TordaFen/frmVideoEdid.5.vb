@@ -8,8 +8,8 @@ Partial Public Class frmVideoEdid
         Const ERR_NO As Integer = 10
         Dim rMsg As String, SendMSG As String
         SendMSG = ""
-        ' As in SSPSend, a timeout or Cancel returns the text "False" without sending anything.
-        EdidCopySend = False
+        ' As in SSPSend, a timeout or Cancel returns an empty string without sending anything.
+        EdidCopySend = ""
         rMsg = ""
 
         '■Timeoutフラグは下記で導入
@@ -80,9 +80,8 @@ Partial Public Class frmVideoEdid
         ' SSPSend does not test gTimeOutFlag itself, so every caller checks it before calling.
         Dim rMsg As String, SendMSG As String
         SendMSG = ""
-        ' Assigning False to the String result makes any early return, such as Cancel, yield the
-        ' text "False".
-        SSPSend = False
+        ' Any early return, such as Cancel, yields an empty string.
+        SSPSend = ""
         rMsg = ""
 
         If MsgBox(My.Resources.STR013, MsgBoxStyle.Question Or MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Function
