@@ -158,7 +158,7 @@ Public Class PanelOutputEDID
 
     Private Function EdidCopySend(ch As Integer, pNo As Integer, pNameString As String) As String
 
-        Dim rtnStr As String = False
+        Dim rtnStr As String = ""
 
         '== 確認画面
         If gTimeOutFlag = True Then
