@@ -373,7 +373,7 @@ Public Class PanelInputEDID
         Dim rMsgST As String = ""
 
         Dim wMsg As String = ""
-        SSPSend = False
+        SSPSend = ""
 
         Dim Answer As MsgBoxResult
         Answer = MsgBox(My.Resources.STR013, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question)
