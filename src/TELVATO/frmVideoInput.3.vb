@@ -341,7 +341,7 @@ Partial Public Class frmVideoInput
 
     Private Function DefaultColorSend(ByVal pCh As Integer) As String
 
-        Dim r As String = CStr(False)
+        Dim r As String = ""
         Dim wMsg As String
         Dim i As Integer
 
