@@ -299,7 +299,7 @@ Public Class PinPSettingPanel
     Private Sub EnabledChanged(sender As Object, e As EventArgs)
         Dim targetCtl As Control = sender
         If targetCtl.Enabled = False Then
-            targetCtl.Focus()
+            targetCtl.Parent.Focus()
         End If
     End Sub
 #End Region
