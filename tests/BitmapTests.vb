@@ -74,6 +74,21 @@ Public Class BitmapTests
         End Using
     End Sub
 
+    ' Once the capture is done the frozen output runs again (@SFZ,out,0), as it does on Cancel.
+    <Fact>
+    Public Sub CaptureResumesTheFrozenOutput()
+        Using dev As New StandInDevice(9), f As New frmBmpCap
+            FormsTests.Connect(9)
+            FormsTests.AnswerMessageBoxes(Sub()
+                                              f.Show()
+                                              f.OK_Button.PerformClick()
+                                          End Sub)
+            Dim reply = mSendMessage("@GFZ,1", True, 3, False, False)
+            mClose()
+            Assert.Equal("@GFZ,1,0", reply)
+        End Using
+    End Sub
+
     ' Overlay offers only the bitmaps of 32 bits; choosing one for the output is sent and read back.
     ' OK lowers the flag that holds the main window's poll.
     <Fact>
@@ -129,6 +144,29 @@ Public Class BitmapTests
         End Using
     End Sub
 
+    ' Type 26: "quarter size" on the main window while no window is selected changes the window and
+    ' the PinP panel refreshes without a selection.
+    <Fact>
+    Public Sub PinPWindowChangesWithNoWindowSelected()
+        Using dev As New StandInDevice(26)
+            FormsTests.Connect(26)
+            mVideoRead()
+            Using f As New IXMETOR701AMPPinPForm
+                f.UpdateDisplay()
+                f.Show()
+                Dim boxes As New List(Of WindowPictureBox)
+                Dim find As Action(Of Control) = Sub(c)
+                                                     If TypeOf c Is WindowPictureBox Then boxes.Add(CType(c, WindowPictureBox))
+                                                     For Each k As Control In c.Controls : find(k) : Next
+                                                 End Sub
+                find(f)
+                Assert.DoesNotContain(boxes, Function(b) b.IsSelect)
+                boxes.First(Function(b) b.WindowNumber = 1).SetQuarterSizeToWindow()
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     ' The combination video form of the 62xx models opens on the unit's window stacking order.
     <Fact>
     Public Sub CombinationVideoOpensOnTheWindowOrder()
@@ -143,6 +181,20 @@ Public Class BitmapTests
                 Assert.True(f.CombinationVideoPanel1.Visible)
             End Using
             Assert.Equal({2, 1, 3, 4}, gVideoFunction.WindowPriority.Take(4))
+        End Using
+    End Sub
+
+    ' A unit that no longer answers: the combination video form still opens, its window reads
+    ' taking the empty reply as a failed read.
+    <Fact>
+    Public Sub CombinationVideoOpensWhenTheUnitNoLongerAnswers()
+        Using dev As New StandInDevice(24)
+            FormsTests.Connect(24)
+            dev.Dispose()
+            Using f As New CombinationVideoForm
+                Assert.Null(Record.Exception(Sub() f.UpdateDisplay()))
+            End Using
+            mClose()
         End Using
     End Sub
 

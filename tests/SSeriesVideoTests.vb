@@ -47,4 +47,63 @@ Public Class SSeriesVideoTests
             End Using
         End Using
     End Sub
+
+    ' The EDID information tab of OUT1B shows that output's monitor status, not OUT1A's.
+    <Fact>
+    Public Sub EdidInformationOfOut1BShowsItsOwnStatus()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev As New StandInDevice(28)
+            FormsTests.Connect(28)
+            Output(0).EdidMoniterStatus(0) = "OUT1A monitor"
+            Using p As New EDIDInformationPanel2 With {.Index = 1}
+                p.UpdateDisplay()
+                Assert.DoesNotContain("OUT1A monitor", p.lblEDIDInfo.Text)
+            End Using
+            Output(0).EdidMoniterStatus(0) = ""
+            mClose()
+        End Using
+    End Sub
+
+    ' One output (type 28): the EDID list is default, OUT1A, OUT1B, then the built-in EDIDs; the first
+    ' built-in one goes out as code 101.
+    <Fact>
+    Public Sub EdidChoiceAfterTheOutputsSendsItsCode()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(28)
+            FormsTests.Connect(28)
+            Using f As New IXMETOR701AMPEDIDForm
+                f.UpdateDisplay()
+                f.Show()
+                Console.SetOut(log)
+                Try
+                    f.IxmeTor701AMPChannelEDIDPanel1.cmbEDIDSelection.SelectedIndex = 3
+                Finally
+                    Console.SetOut(out)
+                End Try
+            End Using
+            mClose()
+        End Using
+        Assert.Contains("@SED,1,101", log.ToString())
+    End Sub
+
+    ' Opening Video › Output shows each output's long-reach mode without sending it back (@SOA).
+    <Fact>
+    Public Sub OpeningVideoOutputSendsNoLongReachMode()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(28)
+            FormsTests.Connect(28)
+            Console.SetOut(log)
+            Try
+                Using f As New IXMETOR701AMPVideoOutputForm
+                    f.UpdateDisplay()
+                End Using
+            Finally
+                Console.SetOut(out)
+                mClose()
+            End Try
+        End Using
+        Assert.DoesNotContain("@SOA", log.ToString())
+    End Sub
 End Class

@@ -92,9 +92,12 @@ Partial Public Class frmBmp
             Gr.DrawLine(PenBlack, pX, pY1, pX, pY2)
         End If
         RFont.Dispose()
+        RStringFormat.Dispose()
         PenBlack.Dispose()
         Gr.Dispose()
+        Dim oldImage As Image = picBlockImage.Image
         picBlockImage.Image = bmpTemp
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     ''' <summary>

@@ -96,6 +96,7 @@ Partial Public Class frmBmpCap
                 MsgBox(My.Resources.STR032, MsgBoxStyle.Critical)
                 Exit Sub
             End If
+            Exit Sub
         End If
 
          '検測中の表示
@@ -119,6 +120,11 @@ Partial Public Class frmBmpCap
             'Catch bmp NG
         Else
             MsgBox(My.Resources.STR002, MsgBoxStyle.Information)
+        End If
+        wMsg = "@SFZ," + numOutCh.Value.ToString + ",0"
+        ret = mSendMessage(wMsg, True, 3, False)
+        If InStr(ret, "@SFZ") = 0 Then
+            MsgBox(My.Resources.STR032, MsgBoxStyle.Critical)
         End If
         lblInfo.Visible = False
 

@@ -33,10 +33,10 @@ Public Class IXMETOR701AMPAudioOutputPanel
     ''' does not send each value back to the unit.
     ''' </summary>
     Private Sub LoadSetting()
-        ' サンプリング周波数の初期化
-        InitcmbSamplingFreq()
         ' イベントハンドラの削除
         RemoveEventHandler()
+        ' サンプリング周波数の初期化
+        InitcmbSamplingFreq()
         ' 共通設定の読み込み
         LoadCommonSetting()
         ' 入力コネクタ・出力コネクタ設定の読み込み
@@ -217,8 +217,8 @@ Public Class IXMETOR701AMPAudioOutputPanel
     End Sub
 
     ''' <summary>
-    ''' The designer leaves every mixing panel on Digital and both tone panels on Speaker1, so the
-    ''' real connectors are set here at run time.
+    ''' The designer leaves every mixing panel on Digital, so the real connectors are set here at
+    ''' run time.
     ''' </summary>
     Private Sub SetControl()
         IxmeTor701AMPMixingPanel1.Text = My.Resources.Mixing & " (" & My.Resources.OutAtoC & ")"

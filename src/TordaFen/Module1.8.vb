@@ -85,8 +85,8 @@ Partial Module Module1
             mAddressNo = Val(mRecvSpaceStr(0))
 
             If mAddressNo >= 1 And mAddressNo <= 32 Then    'MCMD
-                ' The entry is cleared before filling, so an exception further down leaves it
-                ' partly filled.
+                ' The entry is cleared before filling, and again by the Catch on an exception
+                ' further down, so it is not left partly filled.
                 gCmdTBL(mAddressNo - 1).Clear()
                 gCmdTBL(mAddressNo - 1).dray = Val(mRecvSpaceStr(1))
                 If gCmdTBL(mAddressNo - 1).dray <> 0 Then
@@ -158,6 +158,7 @@ Partial Module Module1
             End If
         Catch ex As Exception
             Console.WriteLine("mGetParamCommand(例外処理) " & ex.Message)
+            If (mAddressNo >= 1) And (mAddressNo <= 32) Then gCmdTBL(mAddressNo - 1).Clear()
         End Try
     End Function
     'AIN/STSコマンド情報から設定
@@ -264,7 +265,7 @@ Partial Module Module1
             ' This pings with a 500 ms timeout up to three times (i goes 0, 1, 2) and returns
             ' False if all fail. The TCP connection is made only after a ping succeeds.
             Do
-                Dim ping As New System.Net.NetworkInformation.Ping
+                Using ping As New System.Net.NetworkInformation.Ping
 
                 If ping.Send(Address, 500).Status = System.Net.NetworkInformation.IPStatus.Success Then
                     System.Diagnostics.Trace.WriteLine(Address & ":○")
@@ -276,6 +277,7 @@ Partial Module Module1
                     End If
                     i += 1
                 End If
+                End Using
             Loop
 
             ' ServerPort holds stPort narrowed to Integer.
@@ -611,6 +613,7 @@ Partial Module Module1
         Dim rsize As Integer
         Dim rdt As Date
         Dim sTmp As String
+        Dim sRest As String
         Dim byt(1024) As Byte
 
         mSendMessageTCP = ""
@@ -652,18 +655,22 @@ Partial Module Module1
                         rsize = stns.Read(byt, 0, byt.Length)
                         sTmp = sTmp & System.Text.Encoding.Default.GetString(byt, 0, rsize)
                         If sTmp = "" Then GoTo Recv_OK
-                        ' A reply counts only once both "@" and CrLf are in the buffer. Until then
-                        ' the loop reads again and appends to sTmp.
-                        If InStr(sTmp, vbCrLf) = 0 Or InStr(sTmp, "@") = 0 Then GoTo Recv_OK
+Recv_Line:
+                        ' A reply counts only once both "@" and a CrLf after it are in the buffer.
+                        ' Until then the loop reads again and appends to sTmp.
+                        If InStr(sTmp, "@") = 0 OrElse InStr(InStr(sTmp, "@"), sTmp, vbCrLf) = 0 Then GoTo Recv_OK
                         ' This keeps the text from the first "@" up to, but not including, the
-                        ' first CrLf. For example, "xx@R01,5" & vbCrLf & "yy" becomes "@R01,5",
-                        ' and anything after the CrLf is dropped.
-                        sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(sTmp, vbCrLf) - InStr(sTmp, "@"))
+                        ' next CrLf. For example, "xx@R01,5" & vbCrLf & "yy" becomes "@R01,5",
+                        ' and "yy" is kept in sRest for the check below.
+                        sRest = Mid(sTmp, InStr(InStr(sTmp, "@"), sTmp, vbCrLf) + 2)
+                        sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(InStr(sTmp, "@"), sTmp, vbCrLf) - InStr(sTmp, "@"))
                         If pChkFlag = False Then Exit Do
                         ' With pChkFlag set, the reply must contain the sent text. Otherwise
-                        ' reading goes on, and new bytes are appended to the already trimmed
-                        ' reply.
-                        If InStr(sTmp, pMsg) = 0 Then GoTo Recv_OK
+                        ' the reply is discarded and the text after it is looked at next.
+                        If InStr(sTmp, pMsg) = 0 Then
+                            sTmp = sRest
+                            GoTo Recv_Line
+                        End If
 
                         Exit Do
                     Else
@@ -707,8 +714,8 @@ Recv_OK:
                 sTmp = sTmp & System.Text.Encoding.Default.GetString(byt, 0, rsize)
                 If sTmp = "" Then GoTo Recv_OK
 
-                If InStr(sTmp, vbCrLf) = 0 Or InStr(sTmp, "@") = 0 Then GoTo Recv_OK
-                sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(sTmp, vbCrLf) - InStr(sTmp, "@"))
+                If InStr(sTmp, "@") = 0 OrElse InStr(InStr(sTmp, "@"), sTmp, vbCrLf) = 0 Then GoTo Recv_OK
+                sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(InStr(sTmp, "@"), sTmp, vbCrLf) - InStr(sTmp, "@"))
                 mRecvMessageTCP = sTmp
             Else
                 GoTo Recv_OK

@@ -202,6 +202,7 @@ Public Class PanelInputEDID
             numIN.Enabled = True
             numIN.Focus()
         Catch ex As Exception
+            numIN.Enabled = True
             MsgBox(ex.Message)
         End Try
 
@@ -372,7 +373,7 @@ Public Class PanelInputEDID
         Dim rMsgST As String = ""
 
         Dim wMsg As String = ""
-        SSPSend = False
+        SSPSend = ""
 
         Dim Answer As MsgBoxResult
         Answer = MsgBox(My.Resources.STR013, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question)

@@ -446,7 +446,8 @@ Partial Public Class frmAudioOutput
 		If gGIVFlag = True Then
 			InitAnalogOutputCombobox()
 
-			Call LoadMe()
+			' When LoadMe fails, the tabs are disabled as when no initial data is available.
+			If Not LoadMe() Then TabControl1.Enabled = False
 			LoadFlag = eFormLoadStats.Loaded
 			' This is set whether or not LoadMe got every reply.
 			gTaskFlag(eTaskFlags.eAudio_Output) = True
@@ -559,7 +560,7 @@ Partial Public Class frmAudioOutput
 
 			' The sampling rate is sent as a value looked up by the list index, not as the index
 			' itself.
-			Call SSFSend(1, wSamplingFreq(cmbSamplingFreq1.SelectedIndex))
+			wMsg = SSFSend(1, wSamplingFreq(cmbSamplingFreq1.SelectedIndex))
 			If wMsg = "" Then Exit Sub
 
 			' pFlag True queries @GFD again so the label shows the rate the device reports after

@@ -44,6 +44,7 @@ Partial Public Class frmAudioOutput
                 wCom.Select()
             End With
         Catch ex As Exception
+            cmbMultiAudio1.Enabled = True
 
         End Try
     End Sub
@@ -133,8 +134,11 @@ Partial Public Class frmAudioOutput
             ' selection change raised during the send does not start a second send. The Validating
             ' handler also keeps focus in this box until LoadFlag returns to 2.
             LoadFlag = 1
-            ret = SLOSend(2, numLipSync2)
-            LoadFlag = 2
+            Try
+                ret = SLOSend(2, numLipSync2)
+            Finally
+                LoadFlag = 2
+            End Try
 
         End With
     End Sub
@@ -174,8 +178,11 @@ Partial Public Class frmAudioOutput
 
             LoadFlag = 1
             ' Raising the flag blocks re-entry while the value for output 3 is sent.
-            ret = SLOSend(3, numLipSync3)
-            LoadFlag = 2
+            Try
+                ret = SLOSend(3, numLipSync3)
+            Finally
+                LoadFlag = 2
+            End Try
 
         End With
     End Sub
@@ -254,11 +261,10 @@ Partial Public Class frmAudioOutput
             ' each combo item, in the same order. An index of -1 or an unset array throws, the
             ' Catch drops the exception, and nothing is sent.
             ret = SSFSend(2, wSamplingFreq(cmbSamplingFreq2.SelectedIndex))
-            ' SetGFDSamplingFreq refreshes the combo and label only when wMsg holds text. A
-            ' Nothing string also compares equal to "" in VB and exits here.
-            If wMsg = "" Then Exit Sub
+            ' SetGFDSamplingFreq refreshes the combo and label only when the send got a reply.
+            If ret = "" Then Exit Sub
 
-            ' The display for output 2 is refreshed after a send that leaves text in wMsg.
+            ' The display for output 2 is refreshed after a send that got a reply.
             SetGFDSamplingFreq(2, cmbSamplingFreq2, lblSampling2, True)
         Catch ex As Exception
 
@@ -293,7 +299,7 @@ Partial Public Class frmAudioOutput
             ' As for output 2, the index must be within wSamplingFreq. Otherwise the Catch drops
             ' the send.
             ret = SSFSend(3, wSamplingFreq(cmbSamplingFreq3.SelectedIndex))
-            If wMsg = "" Then Exit Sub
+            If ret = "" Then Exit Sub
 
             SetGFDSamplingFreq(3, cmbSamplingFreq3, lblSampling3, True)
         Catch ex As Exception
@@ -329,7 +335,7 @@ Partial Public Class frmAudioOutput
             ' As for output 2, the index must be within wSamplingFreq. Otherwise the Catch drops
             ' the send.
             ret = SSFSend(4, wSamplingFreq(cmbSamplingFreq4.SelectedIndex))
-            If wMsg = "" Then Exit Sub
+            If ret = "" Then Exit Sub
 
             SetGFDSamplingFreq(4, cmbSamplingFreq4, lblSampling4, True)
         Catch ex As Exception
@@ -606,6 +612,7 @@ Partial Public Class frmAudioOutput
                 wCom.Select()
             End With
         Catch ex As Exception
+            cmdTestTone2.Enabled = True
 
         End Try
     End Sub

@@ -6,6 +6,7 @@ Partial Public Class frmCmdLink
         Dim wCmd As String
         Dim i As Integer
         Dim j As Integer
+        Dim wOldToggle() As Integer = gToggle.Clone()
         ' The command text is "@STG" followed by pairs of a 1-based slot number and 1 or 0. For
         ' example, three slots with only the second unchecked give "@STG,1,1,2,0,3,1". The number
         ' of pairs depends on the machine type: 10 for type 16, 9 for the listed types, 8 +
@@ -77,7 +78,12 @@ Partial Public Class frmCmdLink
             Next
         End If
 
-        InStr(mSendMessage(wCmd, True, 3, True, True), wCmd)
+        ' A reply without the command is a failure: the earlier toggles are put back and shown.
+        If InStr(mSendMessage(wCmd, True, 3, True, True), wCmd) = 0 Then
+            wOldToggle.CopyTo(gToggle, 0)
+            GetToggle()
+            MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
+        End If
     End Sub
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         Dim wNo As Integer
@@ -347,15 +353,14 @@ Partial Public Class frmCmdLink
 
 
         ' Rows are compared against the wCmdLink snapshot, and only rows with a changed slot are
-        ' sent. The snapshot is updated before the send, and the reply is not checked, so SaveMe
-        ' returns True once every row has been compared.
+        ' sent. The snapshot is updated after a successful send, and a communication error ends
+        ' the save with False, so SaveMe returns True only once every changed row has been sent.
         For wNo = 0 To stDisplayRowCount - 1
             ' Keeps the form responsive while each changed row is sent in turn.
             Application.DoEvents()
             wDiffFlag = False
             For i = 0 To 9
                 If wCmdLink(wNo, i) <> Val(grdLink.Rows(wNo).Cells(i + 2).Value) Then    'Cell属性上をKeyPressで判断しようとするとそのまま入力出来てしまうため
-                    wCmdLink(wNo, i) = Val(grdLink.Rows(wNo).Cells(i + 2).Value)
                     wDiffFlag = True
                 End If
             Next i
@@ -369,7 +374,14 @@ Partial Public Class frmCmdLink
                         wCmd = wCmd & ",0"
                     End If
                 Next i
-                mSendMessage(wCmd, True, 3, True, True)
+                If mSendMessage(wCmd, True, 3, True, True) = "" Then 'エラーが発生
+                    'ERR033 通信エラー
+                    MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
+                    Exit Function
+                End If
+                For i = 0 To 9
+                    wCmdLink(wNo, i) = Val(grdLink.Rows(wNo).Cells(i + 2).Value)
+                Next i
             End If
         Next wNo
 

@@ -440,9 +440,9 @@ GetVideoInputCommand_Quit:
         Dim rMsg As String
         Dim rFlag As Boolean = False
 
-        ' The return value is the text "False" when the user cancels; otherwise it is the @IDC
-        ' reply, which may be empty.
-        rMsg = CStr(False)
+        ' The return value is empty when the user cancels; otherwise it is the @IDC reply, which
+        ' may be empty.
+        rMsg = ""
 
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
             GoTo DefaultColorSend_Quit
@@ -452,8 +452,7 @@ GetVideoInputCommand_Quit:
         LoadFlag = 1
         rMsg = mSendMessage("@IDC," & pCh, True, 3, False, True)
         If rMsg <> "" Then rFlag = True
-        ' On an empty reply from here on, the jump skips the reset below, so LoadFlag stays 1 and
-        ' later edits are not sent.
+        ' On an empty reply from here on, the jump skips LoadDefaultColor and the message below.
         If mSendMessage("@GBR", True, 3, False, True) = "" Then GoTo DefaultColorSend_Quit
         For Ch = 0 To stInputMax - 1
             If mSendMessage("@GCO," & Ch + 1, True, 3, False, True) = "" Then GoTo DefaultColorSend_Quit
@@ -467,8 +466,8 @@ GetVideoInputCommand_Quit:
         If rFlag = True Then
             MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
         End If
-        LoadFlag = 2
 DefaultColorSend_Quit:
+        LoadFlag = 2
         DefaultColorSend = rMsg
     End Function
 
