@@ -175,6 +175,14 @@ Public Class PanelInputSetting
         ' Each combo holds two items, so a stored index other than -1, 0 or 1 throws here. No Try
         ' surrounds these assignments.
         cmbEqu.SelectedIndex = InputStatus.Equlaizer
+        SetInputTableFixed()
+
+    End Sub
+
+    ''' <summary>
+    ''' Input Table Fixed のコントロールにデータを設定
+    ''' </summary>
+    Private Sub SetInputTableFixed()
         ' A mode other than these two leaves both radios as they were.
         Select Case gVideoInput.VideoInputTableFixed(Index).SettingMode
             Case SettingMode.SELECTED
@@ -241,16 +249,7 @@ Public Class PanelInputSetting
                 SetGropeImageEffect()
 
                 'Input Table Fixed
-                Select Case gVideoInput.VideoInputTableFixed(Index).SettingMode
-                    Case SettingMode.SELECTED
-                        optSelected.Checked = True
-                    Case SettingMode.ALL_FIXED
-                        optAllFixed.Checked = True
-                End Select
-                InputTableFixed()
-                cmbAspect.SelectedIndex = gVideoInput.VideoInputTableFixed(Index).Aspect
-                cmbAnalogtype.SelectedIndex = gVideoInput.VideoInputTableFixed(Index).AnalogType
-                cmbAudioLevel.SelectedIndex = gVideoInput.VideoInputTableFixed(Index).AudioLevel
+                SetInputTableFixed()
 
                 '各パネルの表示設定
                 For Each p In Me.pnlDegital.Controls
