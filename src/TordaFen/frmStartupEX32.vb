@@ -76,6 +76,7 @@ Public Class frmStartupEX32
         If gGIVFlag Then
             ' An empty reply to the query leaves the controls as the designer set them.
             If mSendMessage("@GMU", True, 3, True, True) = "" Then
+                SetEventHandler()
                 Exit Sub
             End If
         End If
@@ -84,13 +85,13 @@ Public Class frmStartupEX32
             ' fire for them.
             RemoveEventHandler()
             SetState()
-            SetEventHandler()
         End If
+        SetEventHandler()
     End Sub
 
     Private Sub SetEventHandler()
         AddHandler RadioCrossPoint.CheckedChanged, AddressOf RadioCrossPoint_CheckedChangedEvent
-        AddHandler RadioCrossPoint.CheckedChanged, AddressOf RadioCrossPoint_CheckedChangedEvent
+        AddHandler RadioPreset.CheckedChanged, AddressOf RadioPreset_CheckedChangedEvent
         AddHandler RadioOff.CheckedChanged, AddressOf RadioOff_CheckedChangedEvent
         AddHandler RadioLast.CheckedChanged, AddressOf RadioLast_CheckedChangedEvent
         AddHandler numCrossPoint.ValueChanged, AddressOf numCrossPoint_ValueChangedEvent
@@ -99,7 +100,7 @@ Public Class frmStartupEX32
 
     Private Sub RemoveEventHandler()
         RemoveHandler RadioCrossPoint.CheckedChanged, AddressOf RadioCrossPoint_CheckedChangedEvent
-        RemoveHandler RadioCrossPoint.CheckedChanged, AddressOf RadioCrossPoint_CheckedChangedEvent
+        RemoveHandler RadioPreset.CheckedChanged, AddressOf RadioPreset_CheckedChangedEvent
         RemoveHandler RadioOff.CheckedChanged, AddressOf RadioOff_CheckedChangedEvent
         RemoveHandler RadioLast.CheckedChanged, AddressOf RadioLast_CheckedChangedEvent
         RemoveHandler numCrossPoint.ValueChanged, AddressOf numCrossPoint_ValueChangedEvent
