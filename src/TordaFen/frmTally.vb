@@ -203,9 +203,9 @@ Public Class frmTally
             'パラレル入力からﾀｯｸ信号入力へ
             szSTQDataSTQ = "@SPE," & Val(grdParallel.Rows(pNo).Cells(0).Value) & "," & stParallel(pNo)
             szSTQDataREC = mSendMessage(szSTQDataSTQ, True, 3, True, True)
-            ' The reply counts as accepted only when it occurs inside the sent command text.
+            ' The reply counts as accepted only when it is not empty and occurs inside the sent command text.
             ' Otherwise an error box is shown and "" is returned.
-            If InStr(szSTQDataSTQ, szSTQDataREC) = 0 Then
+            If szSTQDataREC = "" OrElse InStr(szSTQDataSTQ, szSTQDataREC) = 0 Then
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
                 Exit Function
             End If
@@ -224,7 +224,7 @@ Public Class frmTally
             ' Same format as SendSPE, using the tally value. Row 23 holding 3 gives "@STE,27,3".
             szSTQDataSTQ = "@STE," & Val(grdParallel.Rows(pNo).Cells(0).Value) & "," & stTally(pNo)
             szSTQDataREC = mSendMessage(szSTQDataSTQ, True, 3, True, True)
-            If InStr(szSTQDataSTQ, szSTQDataREC) = 0 Then
+            If szSTQDataREC = "" OrElse InStr(szSTQDataSTQ, szSTQDataREC) = 0 Then
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
                 Exit Function
             End If
@@ -297,6 +297,7 @@ Public Class frmTally
         Dim bOPE As Boolean
         Dim Del_flag As Boolean = False
         Try
+            If LoadFlag <> 2 Then Exit Sub
             For Each cell As DataGridViewCell In grdParallel.SelectedCells
                 col = cell.ColumnIndex
                 row = cell.RowIndex
