@@ -11,7 +11,7 @@ Partial Public Class frmVideoInput
         rMsg = mSendMessage("@GSS," & pCh & ",1", True, 3, True, True)
         ' An empty reply means nothing usable came back, so the dialog is not opened.
         If rMsg = "" Then
-            MsgBox(My.Resources.STR082, vbInformation + vbOKOnly, True)
+            MsgBox(My.Resources.STR082, vbInformation + vbOKOnly)
             Exit Sub
         End If
 
