@@ -563,6 +563,7 @@ Partial Public Class frmVideoInput500
             rMsg = SMTSend(2, Convert.ToInt32(numMaskTime21.Value), Convert.ToInt32(numMaskTime22.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
 #End Region
@@ -624,6 +625,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(1, 1, Convert.ToInt32(numOut1In1.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -654,6 +656,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(1, 2, Convert.ToInt32(numOut1In2.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
