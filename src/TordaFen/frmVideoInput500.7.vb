@@ -45,6 +45,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(1, 3, numOut1in3.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     ''' <summary>
@@ -317,6 +318,7 @@ Partial Public Class frmVideoInput500
             rMsg = SMTSend(1, numMaskTime11.Value, numMaskTime12.Value)   'Ch=1段目,秒
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Sub numMaskTime12_ValueChanged(sender As Object, e As EventArgs) Handles numMaskTime12.ValueChanged
