@@ -1998,7 +1998,7 @@ Partial Class frmVideoInput500
         'numMaskTime22
         '
         resources.ApplyResources(Me.numMaskTime22, "numMaskTime22")
-        Me.numMaskTime22.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.numMaskTime22.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
         Me.numMaskTime22.Name = "numMaskTime22"
         '
         'Label27
