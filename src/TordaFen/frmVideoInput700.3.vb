@@ -211,6 +211,8 @@ Partial Public Class frmVideoInput700
             rMsg = SDTSend(1, optOff1.Checked, optOn1.Checked, numCount1.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
+            frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
         End Try
     End Sub
 
