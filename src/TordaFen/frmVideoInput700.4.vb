@@ -359,7 +359,7 @@ Partial Public Class frmVideoInput700
     End Sub
     Private Sub optAnalog_CheckedChanged(sender As Object, e As EventArgs) Handles optAnalog.CheckedChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> 2 OrElse Not optAnalog.Checked Then Exit Sub
 
         If SINSend(0) <> "" Then
             ' Same reload sequence as the digital branch, with the input switched by sending 0
