@@ -69,11 +69,14 @@ Partial Public Class frmVideoInput700
     Private Sub numSat2_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat2.ValueChanged
         If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
-        ' Convert.ToInt32 rounds a Decimal to the nearest integer, with halves going to the even
-        ' neighbour. For example, 2.5 sends 2 and 3.5 sends 4.
-        rMsg = SSTSend(2, Convert.ToInt32(numSat2.Value))
-        ' Reset only after SSTSend returns. If that call throws, nothing here restores Loaded.
-        LoadFlag = LoadControlStatus.Loaded
+        Try
+            ' Convert.ToInt32 rounds a Decimal to the nearest integer, with halves going to the even
+            ' neighbour. For example, 2.5 sends 2 and 3.5 sends 4.
+            rMsg = SSTSend(2, Convert.ToInt32(numSat2.Value))
+        Finally
+            ' Reset after SSTSend returns, and also if that call throws.
+            LoadFlag = LoadControlStatus.Loaded
+        End Try
     End Sub
 
 
@@ -442,7 +445,7 @@ Partial Public Class frmVideoInput700
     ''' </summary>
     Private Sub numMaskTime11_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numMaskTime11.ValueChanged
         ' Exceptions from the send are swallowed here. If one is raised after LoadFlag is set to
-        ' Loading, the flag stays at Loading and later changes on this form are not sent.
+        ' Loading, the flag is put back to Loaded so later changes on this form are still sent.
         Try
             If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             LoadFlag = LoadControlStatus.Loading
@@ -451,6 +454,7 @@ Partial Public Class frmVideoInput700
             rMsg = SMTSend(1, numMaskTime11.Value, numMaskTime12.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -593,6 +597,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(2, 1, numOut2In1.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
