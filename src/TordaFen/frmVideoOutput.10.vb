@@ -290,6 +290,8 @@ Partial Public Class frmVideoOutput
             numInPosH1.Enabled = True
             numInPosH1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosH1.Enabled = True
         End Try
     End Sub
 
@@ -361,6 +363,8 @@ Partial Public Class frmVideoOutput
             numInPosV1.Enabled = True
             numInPosV1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosV1.Enabled = True
         End Try
     End Sub
 
