@@ -141,13 +141,14 @@ Partial Public Class frmVideoOutput
             ' Horizontal and vertical sizes always go together, so changing either one resends
             ' both for channel 1.
             rMsg = SNSSend(1, numInSizeH1, numInSizeV1)
-            ' If SNSSend throws, the empty Catch skips these lines, which leaves LoadFlag at 1 and
-            ' this control disabled.
+            ' If SNSSend throws, the Catch skips these lines but still sets LoadFlag back to 2 and
+            ' re-enables this control.
             LoadFlag = 2
             numInSizeH1.Enabled = True
             numInSizeH1.Focus()
         Catch ex As Exception
-
+            LoadFlag = 2
+            numInSizeH1.Enabled = True
         End Try
     End Sub
 
@@ -372,7 +373,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft1.Enabled = True
             numInMaskLeft1.Focus()
         Catch ex As Exception
-
+            LoadFlag = 2
+            numInMaskLeft1.Enabled = True
         End Try
     End Sub
 
