@@ -32,6 +32,8 @@ Partial Public Class frmVideoOutput
 			' adjusting the same value.
 			NumSizeH3.Enabled = True : NumSizeH3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeH3.Enabled = True
 		End Try
 	End Sub
 	
@@ -90,6 +92,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumSizeH4.Enabled = True : NumSizeH4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeH4.Enabled = True
 		End Try
 	End Sub
 	
@@ -129,6 +133,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumSizeV2.Enabled = True : NumSizeV2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeV2.Enabled = True
 		End Try
 	End Sub
 	
@@ -169,6 +175,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumSizeV3.Enabled = True : NumSizeV3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeV3.Enabled = True
 		End Try
 	End Sub
 	
@@ -206,6 +214,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumSizeV4.Enabled = True : NumSizeV4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeV4.Enabled = True
 		End Try
 	End Sub
 	
@@ -248,6 +258,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskLeft2.Enabled = True : NumMaskLeft2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskLeft2.Enabled = True
 		End Try
 	End Sub
 	
@@ -284,6 +296,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskLeft3.Enabled = True : NumMaskLeft3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskLeft3.Enabled = True
 		End Try
 	End Sub
 	
@@ -320,6 +334,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskLeft4.Enabled = True : NumMaskLeft4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskLeft4.Enabled = True
 		End Try
 	End Sub
 	
@@ -612,6 +628,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskBottom3.Enabled = True : NumMaskBottom3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskBottom3.Enabled = True
 		End Try
 	End Sub
 End Class
