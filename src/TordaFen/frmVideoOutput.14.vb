@@ -61,6 +61,8 @@ Partial Public Class frmVideoOutput
             NumMaskBottom4.Enabled = True
             NumMaskBottom4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            NumMaskBottom4.Enabled = True
         End Try
     End Sub
     Private Sub btnAuto2_Click(sender As Object, e As EventArgs) Handles btnAuto2.Click
@@ -487,6 +489,8 @@ Partial Public Class frmVideoOutput
             numInPosH2.Enabled = True
             numInPosH2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosH2.Enabled = True
         End Try
     End Sub
     Private Sub numInPosH3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInPosH3.Enter
@@ -518,6 +522,8 @@ Partial Public Class frmVideoOutput
             numInPosH3.Enabled = True
             numInPosH3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosH3.Enabled = True
         End Try
     End Sub
     Private Sub numInPosH4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInPosH4.Enter
