@@ -10,9 +10,8 @@ Partial Public Class frmVideoOutput
     ''' lock the field, send, unlock, then refocus.
     ''' </summary>
     Private Sub numInPosH4_ValueChanged(sender As Object, e As EventArgs) Handles numInPosH4.ValueChanged
-        ' If SNPSend throws, the Catch ends the handler with LoadFlag still 1 and the field still
-        ' disabled. From then on every ValueChanged handler exits at its first check, wheel steps
-        ' are dropped and Validating is cancelled, until LoadFlag is 2 again.
+        ' If SNPSend throws, the Catch sets LoadFlag back to 2 and enables the field again, so the
+        ' other handlers on this screen keep responding to later edits.
         Try
             If LoadFlag <> 2 Then Exit Sub
             ' LoadFlag works as a busy state: 2 means ready and 1 means a send is running. Setting
@@ -34,6 +33,8 @@ Partial Public Class frmVideoOutput
             ' the user keeps editing the same field after each send.
             numInPosH4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosH4.Enabled = True
         End Try
     End Sub
 
