@@ -62,6 +62,8 @@ Partial Public Class frmVideoOutput
             ' on.
             numInMaskRight3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight3.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskRight4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInMaskRight4.Enter
