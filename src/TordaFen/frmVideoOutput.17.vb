@@ -265,6 +265,8 @@ Partial Public Class frmVideoOutput
             numInPosH5.Enabled = True
             numInPosH5.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosH5.Enabled = True
 
         End Try
     End Sub
@@ -310,6 +312,8 @@ Partial Public Class frmVideoOutput
             numInPosH6.Enabled = True
             numInPosH6.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosH6.Enabled = True
 
         End Try
     End Sub
@@ -351,6 +355,8 @@ Partial Public Class frmVideoOutput
             numInPosH7.Enabled = True
             numInPosH7.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosH7.Enabled = True
 
         End Try
     End Sub
@@ -392,6 +398,8 @@ Partial Public Class frmVideoOutput
             numInPosH8.Enabled = True
             numInPosH8.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosH8.Enabled = True
 
         End Try
     End Sub
@@ -433,6 +441,8 @@ Partial Public Class frmVideoOutput
             numInPosH9.Enabled = True
             numInPosH9.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosH9.Enabled = True
 
         End Try
     End Sub
@@ -485,6 +495,8 @@ Partial Public Class frmVideoOutput
             numInPosV5.Enabled = True
             numInPosV5.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosV5.Enabled = True
 
         End Try
     End Sub
@@ -526,6 +538,8 @@ Partial Public Class frmVideoOutput
             numInPosV6.Enabled = True
             numInPosV6.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosV6.Enabled = True
 
         End Try
     End Sub
@@ -567,6 +581,8 @@ Partial Public Class frmVideoOutput
             numInPosV7.Enabled = True
             numInPosV7.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosV7.Enabled = True
 
         End Try
     End Sub
@@ -608,6 +624,8 @@ Partial Public Class frmVideoOutput
             numInPosV8.Enabled = True
             numInPosV8.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosV8.Enabled = True
 
         End Try
     End Sub
@@ -649,6 +667,8 @@ Partial Public Class frmVideoOutput
             numInPosV9.Enabled = True
             numInPosV9.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInPosV9.Enabled = True
 
         End Try
     End Sub
@@ -701,6 +721,8 @@ Partial Public Class frmVideoOutput
             numInSizeH5.Enabled = True
             numInSizeH5.Focus()
         Catch ex As Exception
+            LoadFlag = EnumLoadFlag.noEvent
+            numInSizeH5.Enabled = True
 
         End Try
     End Sub
