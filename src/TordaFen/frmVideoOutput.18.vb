@@ -78,6 +78,8 @@ Partial Public Class frmVideoOutput
             numInSizeH6.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH6.Enabled = True
         End Try
     End Sub
     Private Sub numInSizeH7_Enter(sender As Object, e As EventArgs) Handles numInSizeH7.Enter
@@ -118,6 +120,8 @@ Partial Public Class frmVideoOutput
             numInSizeH7.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH7.Enabled = True
         End Try
     End Sub
     Private Sub numInSizeH8_Enter(sender As Object, e As EventArgs) Handles numInSizeH8.Enter
@@ -196,6 +200,8 @@ Partial Public Class frmVideoOutput
             numInSizeV9.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeV9.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskLeft5_Enter(sender As Object, e As EventArgs) Handles numInMaskLeft5.Enter
@@ -243,6 +249,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft5.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft5.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskLeft6_Enter(sender As Object, e As EventArgs) Handles numInMaskLeft6.Enter
