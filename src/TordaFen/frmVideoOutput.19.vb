@@ -45,6 +45,8 @@ Partial Public Class frmVideoOutput
             ' Disabling the control moved focus away, so focus is put back after the send.
             numInMaskRight7.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight7.Enabled = True
         End Try
     End Sub
 
@@ -362,6 +364,8 @@ Partial Public Class frmVideoOutput
             numBri1.Enabled = True
             numBri1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numBri1.Enabled = True
         End Try
     End Sub
 
@@ -491,6 +495,8 @@ Partial Public Class frmVideoOutput
             numConR1.Enabled = True
             numConR1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numConR1.Enabled = True
         End Try
     End Sub
 
@@ -635,19 +641,21 @@ Partial Public Class frmVideoOutput
         msClickedButton = btnEffect1
         msClickedButton.Enabled = False
 
-        ' The reset succeeded only if the returned text contains "@ODC". An error reply or an
-        ' empty read-back chain still leaves the controls with whatever values were already
-        ' written.
-        If InStr(ODCSend(1, numBri1, numConR1, numConG1, numConB1, numOutputGamma1), "@ODC") <> 0 Then
-            MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
-        End If
-
-        msClickedButton.Enabled = True
-        ' Focus returns to the button that was disabled during the reset.
-        msClickedButton.Select()
-        ' LoadFlag goes back to 2 last, so Select() on the button cannot start any value-change
-        ' sends.
-        LoadFlag = 2
+        Try
+            ' The reset succeeded only if the returned text contains "@ODC". An error reply or an
+            ' empty read-back chain still leaves the controls with whatever values were already
+            ' written.
+            If InStr(ODCSend(1, numBri1, numConR1, numConG1, numConB1, numOutputGamma1), "@ODC") <> 0 Then
+                MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
+            End If
+        Finally
+            msClickedButton.Enabled = True
+            ' Focus returns to the button that was disabled during the reset.
+            msClickedButton.Select()
+            ' LoadFlag goes back to 2 last, so Select() on the button cannot start any value-change
+            ' sends.
+            LoadFlag = 2
+        End Try
     End Sub
 #End Region
 
