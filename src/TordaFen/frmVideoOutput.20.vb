@@ -52,7 +52,8 @@ Partial Public Class frmVideoOutput
             numBri4.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numBri4.Enabled = True
         End Try
     End Sub
 
@@ -510,22 +511,26 @@ Partial Public Class frmVideoOutput
         ' With LoadFlag at 1, the spinners' ValueChanged handlers exit at their guard. Any value
         ' change during this send does not start a second command.
         LoadFlag = 1
-        With btnEffect2
-            .Enabled = False
-            ' InStr returns the position of "@ODC" in the reply, or 0 if it is absent. Any nonzero
-            ' position counts as True and shows the confirmation. A reply without that text shows
-            ' no message at all.
-            If InStr(ODCSend(2, numBri2, numConR2, numConG2, numConB2, numOutputGamma2), "@ODC") Then
-                MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
-            End If
-            ' The button is re-enabled before Select, because a disabled button cannot take focus.
-            .Enabled = True
-            .Select()
+        Try
+            With btnEffect2
+                .Enabled = False
+                ' InStr returns the position of "@ODC" in the reply, or 0 if it is absent. Any nonzero
+                ' position counts as True and shows the confirmation. A reply without that text shows
+                ' no message at all.
+                If InStr(ODCSend(2, numBri2, numConR2, numConG2, numConB2, numOutputGamma2), "@ODC") Then
+                    MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
+                End If
+                ' The button is re-enabled before Select, because a disabled button cannot take focus.
+                .Enabled = True
+                .Select()
 
-        End With
-        ' LoadFlag is restored to 2 only after the reply has been handled and the button is usable
-        ' again.
-        LoadFlag = 2
+            End With
+        Finally
+            btnEffect2.Enabled = True
+            ' LoadFlag is restored to 2 once the send has finished, even if it threw, and the button is
+            ' usable again.
+            LoadFlag = 2
+        End Try
     End Sub
 
     ''' <summary>
