@@ -65,6 +65,8 @@ numHDCPRetryCount3_GotFocus_Error:
 
 ' Errors raised after On Error jump here and the sub ends without any message.
 numHDCPRetryCount3_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numHDCPRetryCount3.Enabled = True
 
     End Sub
 	
@@ -169,6 +171,8 @@ numInSizeV5_GotFocus_Error:
 
 ' A failed send lands here and the sub ends silently.
 numInSizeV5_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeV5.Enabled = True
 
     End Sub
 	
