@@ -163,7 +163,8 @@ Partial Public Class frmVideoOutput
                 .Select()
             End With
         Catch ex As Exception
-
+            cmbOutputConnector8.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Function SFLSend(ByVal pValue As Integer) As String
@@ -717,7 +718,9 @@ Partial Public Class frmVideoOutput
             numHDCPRetryCount5.Enabled = True
             numHDCPRetryCount5.Focus()
         Catch ex As Exception
-
+            LoadFlag = 2
+            numHDCPRetryCount5.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -755,7 +758,9 @@ Partial Public Class frmVideoOutput
             numHDCPRetryCount6.Enabled = True
             numHDCPRetryCount6.Focus()
         Catch ex As Exception
-
+            LoadFlag = 2
+            numHDCPRetryCount6.Enabled = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
