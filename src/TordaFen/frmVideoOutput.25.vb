@@ -15,7 +15,7 @@ Partial Public Class frmVideoOutput
 
             If LoadFlag <> 2 Then Exit Sub
             ' Setting LoadFlag to 1 makes every handler that fires during the send leave at its
-            ' guard. The flag returns to 2 only after SHRSend returns.
+            ' guard. The flag returns to 2 after SHRSend returns or throws.
             LoadFlag = 1
             numHDCPRetryCount7.Enabled = False
             ' The retry count for this box is sent as 7. numHDCPRetryCount8 sends 8.
@@ -29,6 +29,8 @@ Partial Public Class frmVideoOutput
         Catch ex As Exception
             ' The exception is swallowed; nothing is reported.
             Dim ErrorDescription As Exception = ex
+            LoadFlag = 2
+            numHDCPRetryCount7.Enabled = True
         End Try
 
 
@@ -75,6 +77,8 @@ Partial Public Class frmVideoOutput
 
         Catch ex As Exception
             Dim ErrorDescription As Exception = ex
+            LoadFlag = 2
+            numHDCPRetryCount8.Enabled = True
         End Try
 
 
