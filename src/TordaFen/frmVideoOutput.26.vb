@@ -549,6 +549,8 @@ Partial Public Class frmVideoOutput
                 numHDCPRetryCount1A.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            numHDCPRetryCount1A.Enabled = True
 
         End Try
     End Sub
