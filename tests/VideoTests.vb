@@ -197,4 +197,30 @@ Public Class VideoTests
             mClose()
         End Using
     End Sub
+
+    ' Type 22: a window's menu opens the output form with ShowDialog(index) on that output's timing
+    ' tab. It hands back how the dialog was closed, and the closed dialog is disposed, which clears
+    ' the output task flag that holds off the main window's polling.
+    <Fact>
+    Public Sub VideoOutputOfAWindowReturnsTheDialogResultAndClearsTheTaskFlag()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Prepare()
+        Using dev As New StandInDevice(22)
+            Assert.True(Connect(22, 8, 8))
+            Dim result As DialogResult, ticks As Integer
+            Using menu As New frmVideoOutput, t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       ticks += 1
+                                       For Each d In Application.OpenForms.OfType(Of frmVideoOutput)().ToArray()
+                                           If d.tabOutputTiming1.SelectedIndex = 1 OrElse ticks > 200 Then d.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                result = menu.ShowDialog(1)
+                Assert.Equal(DialogResult.Cancel, result)
+                Assert.False(gTaskFlag(TASK_KIND.SET_OUTPUT))
+            End Using
+            mClose()
+        End Using
+    End Sub
 End Class

@@ -35,11 +35,12 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Public Overloads Function ShowDialog(ByVal index As Integer) As DialogResult
-        Dim dlg As New frmVideoOutput
-        dlg.IsInitSelect = True
-        ' InitOutput is stored one-based; SelectOutputTiming subtracts one to recover this index.
-        dlg.InitOutput = index + 1
-        dlg.ShowDialog()
+        Using dlg As New frmVideoOutput
+            dlg.IsInitSelect = True
+            ' InitOutput is stored one-based; SelectOutputTiming subtracts one to recover this index.
+            dlg.InitOutput = index + 1
+            Return dlg.ShowDialog()
+        End Using
     End Function
 
     Public Sub SelectOutputTiming()
