@@ -189,6 +189,8 @@ Partial Public Class frmVideoOutput
                 NumPosH1.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            NumPosH1.Enabled = True
 
         End Try
     End Sub
@@ -272,6 +274,8 @@ Partial Public Class frmVideoOutput
                 NumPosV1.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            NumPosV1.Enabled = True
 
         End Try
 
@@ -400,6 +404,8 @@ Partial Public Class frmVideoOutput
                 NumSizeH1.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            NumSizeH1.Enabled = True
 
         End Try
     End Sub
