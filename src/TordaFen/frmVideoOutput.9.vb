@@ -107,6 +107,8 @@ Partial Public Class frmVideoOutput
             ' GotFocus, which refreshes the limits.
             NumMaskLeft1.Focus()
         Catch ex As Exception
+            LoadFlag = LoadF.done
+            NumMaskLeft1.Enabled = True
         End Try
     End Sub
 		
