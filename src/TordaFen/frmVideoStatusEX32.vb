@@ -176,6 +176,7 @@ Public Class frmVideoStatusEX32
             For i As Integer = 0 To 31
                 Dim wCh As Integer = i + 1
                 If mChkInCh(wCh) = True Then
+                    vStatus = ""
                     Select Case GetStatus(wCh, INDEX_INPUT_STATUS_1)
                         Case "H24"
                             vStatus = My.Resources.STR094
@@ -199,12 +200,14 @@ Public Class frmVideoStatusEX32
                     ' i / 4 is floating division and Int floors it. For example, channels 1 to 4
                     ' use InWearing(0) and channel 6 (i = 5, 1.25) uses InWearing(1). A value of 1
                     ' fills all four detail columns, 2 fills only the first two, and any other
-                    ' value adds no row for that channel.
+                    ' value adds a dashed row for that channel.
                     If gStatus.InWearing(Int(i / 4)) = 1 Then
                         .Rows.Add(mDisplayInputLabel(wCh), vStatus, GetStatus(wCh, INDEX_INPUT_STATUS_2), GetStatus(wCh, INDEX_INPUT_STATUS_3), GetStatus(wCh, INDEX_INPUT_STATUS_4))
                     Else
                         If gStatus.InWearing(Int(i / 4)) = 2 Then
                             .Rows.Add(mDisplayInputLabel(wCh), vStatus, GetStatus(wCh, INDEX_INPUT_STATUS_2), "---", "---")
+                        Else
+                            .Rows.Add(mDisplayInputLabel(wCh), "---", "---", "---", "---")
                         End If
                     End If
                 Else
@@ -344,6 +347,7 @@ Public Class frmVideoStatusEX32
             If mChkInCh(i + 1) = True Then
                 Dim wCh As Integer = i + 1
                 With grdInput
+                    vStatus = ""
                     Select Case GetStatus(wCh, INDEX_INPUT_STATUS_1)
                         Case "H24"
                             vStatus = My.Resources.STR094
