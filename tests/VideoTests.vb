@@ -89,6 +89,25 @@ Public Class VideoTests
         End Using
     End Sub
 
+    ' A unit that stops answering while the vertical width is changed: the width box stays usable.
+    <Fact>
+    Public Sub TimingWidthBoxStaysUsableWhenTheUnitStopsAnswering()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Prepare()
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            gTiming_InputChannelNo = 2
+            Using t As New frmVideoTiming
+                t.Show()
+                t.numVWide.Select()
+                dev.Dispose()
+                t.numVWide.Value = 500
+                Assert.True(t.numVWide.Enabled)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub EdidSendsDeepColorAndShowsItOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return

@@ -754,6 +754,8 @@ Public Class frmVideoTiming
             ' numVStart; the dialog does not compute it locally.
             If mSendMessage("@GVS", True, 3, True, True) = "" Then
                 '2021/10/08
+                LoadFlag = 2
+                numVWide.Enabled = True
                 Exit Sub
             End If
 
