@@ -15,6 +15,7 @@ Public Class frmWait
             form.ShowDialog()
         Finally
             form.Enabled = True
+            form.Dispose()
         End Try
     End Sub
     Private Sub frmWait_Load(sender As Object, e As EventArgs) Handles MyBase.Load
