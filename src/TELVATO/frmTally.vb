@@ -386,6 +386,9 @@ Public Class frmTally
         Dim yesNo As Boolean
 
         Try
+            If LoadFlag <> 2 Then
+                Exit Sub
+            End If
 
             For Each cell As DataGridViewCell In Me.grdParallel.SelectedCells
                 col = cell.ColumnIndex
