@@ -47,4 +47,28 @@ Public Class Video700Tests
         End Using
     End Sub
 
+    ' Type 12: switching input 5 to digital and back sends @SIN,1 then @SIN,0, nothing for the button unchecked.
+    <Fact>
+    Public Sub VideoInput700SendsOnlyTheDigitalOrAnalogChoiceMade()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(12)
+            FormsTests.Connect(12)
+            Using f As New frmVideoInput700
+                f.Show()
+                Assert.True(f.optAnalog.Checked)
+                Console.SetOut(log)
+                Try
+                    f.optDigital.Checked = True
+                    f.optAnalog.Checked = True
+                Finally
+                    Console.SetOut(out)
+                End Try
+            End Using
+            mClose()
+        End Using
+        Dim sent = log.ToString().Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.StartsWith("mSendMessage Start pMsg=@SIN")).Select(Function(l) l.Split(" "c)(2))
+        Assert.Equal({"pMsg=@SIN,1", "pMsg=@SIN,0"}, sent)
+    End Sub
+
 End Class

@@ -338,7 +338,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub optDigital_CheckedChanged(sender As Object, e As EventArgs) Handles optDigital.CheckedChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> 2 OrElse Not optDigital.Checked Then Exit Sub
 
         ' The device is queried and the controls are reloaded only when SINSend returns a
         ' non-empty reply, so an empty reply leaves the controls as they were.
