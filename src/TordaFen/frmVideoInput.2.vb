@@ -423,6 +423,7 @@ Partial Public Class frmVideoInput
             LoadFlag = 2
             gTaskFlag(26) = True
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
