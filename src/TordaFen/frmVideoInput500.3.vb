@@ -353,6 +353,7 @@ Partial Public Class frmVideoInput500
             gTaskFlag(26) = True
         Catch ex As Exception
             ' If any step fails, gTaskFlag(26) is left unset.
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
     End Sub
