@@ -433,6 +433,7 @@ GetVideoInputCommand_Quit:
             ' This flag is set on load and cleared on Disposed.
             gTaskFlag(26) = True
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Function DefaultColorSend(ByVal pCh As Integer) As String
