@@ -333,7 +333,7 @@ Partial Public Class frmVideoInput
             numBright1.Select()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
