@@ -486,6 +486,8 @@ Partial Public Class frmVideoOutput
                 NumSizeV1.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            NumSizeV1.Enabled = True
 
         End Try
     End Sub
