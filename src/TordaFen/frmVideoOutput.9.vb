@@ -166,6 +166,8 @@ Partial Public Class frmVideoOutput
             NumMaskTop1.Enabled = True
             NumMaskTop1.Focus()
         Catch ex As Exception
+            LoadFlag = LoadF.done
+            NumMaskTop1.Enabled = True
         End Try
     End Sub
 		
@@ -252,6 +254,8 @@ Partial Public Class frmVideoOutput
             NumMaskRight1.Enabled = True
             NumMaskRight1.Focus()
         Catch ex As Exception
+            LoadFlag = LoadF.done
+            NumMaskRight1.Enabled = True
         End Try
     End Sub
 
@@ -333,6 +337,8 @@ Partial Public Class frmVideoOutput
             NumMaskBottom1.Enabled = True
             NumMaskBottom1.Focus()
         Catch ex As Exception
+            LoadFlag = LoadF.done
+            NumMaskBottom1.Enabled = True
         End Try
     End Sub
 		
