@@ -262,6 +262,8 @@ Partial Public Class frmVideoOutput
             numInSizeV1.Enabled = True
             numInSizeV1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeV1.Enabled = True
 
         End Try
     End Sub
@@ -452,6 +454,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop1.Enabled = True
             numInMaskTop1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop1.Enabled = True
 
         End Try
     End Sub
@@ -529,6 +533,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight1.Enabled = True
             numInMaskRight1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight1.Enabled = True
 
         End Try
     End Sub
