@@ -30,6 +30,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom1.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom1.Enabled = True
             Exit Sub
         End Try
     End Sub
@@ -425,6 +427,8 @@ Partial Public Class frmVideoOutput
             NumPosH2.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            NumPosH2.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
@@ -476,6 +480,8 @@ Partial Public Class frmVideoOutput
             NumPosH3.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            NumPosH3.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
@@ -527,6 +533,8 @@ Partial Public Class frmVideoOutput
             NumPosH4.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            NumPosH4.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
@@ -578,6 +586,8 @@ Partial Public Class frmVideoOutput
             NumPosV2.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            NumPosV2.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
@@ -629,6 +639,8 @@ Partial Public Class frmVideoOutput
             NumPosV3.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            NumPosV3.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
@@ -680,6 +692,8 @@ Partial Public Class frmVideoOutput
             NumPosV4.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            NumPosV4.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
@@ -736,6 +750,8 @@ Partial Public Class frmVideoOutput
             NumSizeH2.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            NumSizeH2.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
