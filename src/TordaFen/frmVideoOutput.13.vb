@@ -376,6 +376,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskTop2.Enabled = True : NumMaskTop2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskTop2.Enabled = True
 		End Try
 	End Sub
 	
@@ -412,6 +414,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskTop3.Enabled = True : NumMaskTop3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskTop3.Enabled = True
 		End Try
 	End Sub
 	
@@ -448,6 +452,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskTop4.Enabled = True : NumMaskTop4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskTop4.Enabled = True
 		End Try
 	End Sub
 	
@@ -484,6 +490,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskRight2.Enabled = True : NumMaskRight2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskRight2.Enabled = True
 		End Try
 	End Sub
 	
@@ -520,6 +528,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskRight3.Enabled = True : NumMaskRight3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskRight3.Enabled = True
 		End Try
 	End Sub
 	
@@ -556,6 +566,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskRight4.Enabled = True : NumMaskRight4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskRight4.Enabled = True
 		End Try
 	End Sub
 	
@@ -592,6 +604,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskBottom2.Enabled = True : NumMaskBottom2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskBottom2.Enabled = True
 		End Try
 	End Sub
 	
