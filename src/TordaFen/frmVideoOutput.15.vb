@@ -93,6 +93,8 @@ Partial Public Class frmVideoOutput
             numInPosV2.Enabled = True
             numInPosV2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosV2.Enabled = True
         End Try
     End Sub
 
@@ -131,6 +133,8 @@ Partial Public Class frmVideoOutput
             numInPosV3.Enabled = True
             numInPosV3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosV3.Enabled = True
         End Try
     End Sub
 
@@ -171,6 +175,8 @@ Partial Public Class frmVideoOutput
             numInPosV4.Enabled = True
             numInPosV4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosV4.Enabled = True
         End Try
     End Sub
 
@@ -211,6 +217,8 @@ Partial Public Class frmVideoOutput
             numInSizeH2.Enabled = True
             numInSizeH2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH2.Enabled = True
         End Try
     End Sub
 
@@ -249,6 +257,8 @@ Partial Public Class frmVideoOutput
             numInSizeH3.Enabled = True
             numInSizeH3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH3.Enabled = True
         End Try
     End Sub
 
@@ -287,6 +297,8 @@ Partial Public Class frmVideoOutput
             numInSizeH4.Enabled = True
             numInSizeH4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH4.Enabled = True
         End Try
     End Sub
 
@@ -325,6 +337,8 @@ Partial Public Class frmVideoOutput
             numInSizeV2.Enabled = True
             numInSizeV2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeV2.Enabled = True
         End Try
     End Sub
 
@@ -363,6 +377,8 @@ Partial Public Class frmVideoOutput
             numInSizeV3.Enabled = True
             numInSizeV3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeV3.Enabled = True
         End Try
     End Sub
 
@@ -401,6 +417,8 @@ Partial Public Class frmVideoOutput
             numInSizeV4.Enabled = True
             numInSizeV4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeV4.Enabled = True
         End Try
     End Sub
 
@@ -442,6 +460,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft2.Enabled = True
             numInMaskLeft2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft2.Enabled = True
         End Try
     End Sub
 
@@ -480,6 +500,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft3.Enabled = True
             numInMaskLeft3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft3.Enabled = True
         End Try
     End Sub
 
@@ -518,6 +540,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft4.Enabled = True
             numInMaskLeft4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft4.Enabled = True
         End Try
     End Sub
 
@@ -558,6 +582,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop2.Enabled = True
             numInMaskTop2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop2.Enabled = True
         End Try
     End Sub
 
@@ -596,6 +622,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop3.Enabled = True
             numInMaskTop3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop3.Enabled = True
         End Try
     End Sub
 
@@ -634,6 +662,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop4.Enabled = True
             numInMaskTop4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop4.Enabled = True
         End Try
     End Sub
 
@@ -674,6 +704,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight2.Enabled = True
             numInMaskRight2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight2.Enabled = True
         End Try
     End Sub
 
