@@ -104,6 +104,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight4.Enabled = True
             numInMaskRight4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight4.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskBottom2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInMaskBottom2.Enter
@@ -144,6 +146,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom2.Enabled = True
             numInMaskBottom2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom2.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskBottom3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInMaskBottom3.Enter
@@ -184,6 +188,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom3.Enabled = True
             numInMaskBottom3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom3.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskBottom4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInMaskBottom4.Enter
@@ -223,6 +229,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom4.Enabled = True
             numInMaskBottom4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom4.Enabled = True
         End Try
     End Sub
     ''' <summary>
