@@ -160,6 +160,8 @@ Partial Public Class frmVideoOutput
             numInSizeH8.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH8.Enabled = True
         End Try
     End Sub
     Private Sub numInSizeV9_Enter(sender As Object, e As EventArgs) Handles numInSizeV9.Enter
@@ -287,6 +289,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft6.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft6.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskLeft7_Enter(sender As Object, e As EventArgs) Handles numInMaskLeft7.Enter
@@ -323,6 +327,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft7.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft7.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskLeft8_Enter(sender As Object, e As EventArgs) Handles numInMaskLeft8.Enter
@@ -359,6 +365,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft8.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft8.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskLeft9_Enter(sender As Object, e As EventArgs) Handles numInMaskLeft9.Enter
@@ -395,6 +403,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft9.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft9.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskTop5_Enter(sender As Object, e As EventArgs) Handles numInMaskTop5.Enter
@@ -435,6 +445,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop5.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop5.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskTop6_Enter(sender As Object, e As EventArgs) Handles numInMaskTop6.Enter
@@ -471,6 +483,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop6.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop6.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskTop7_Enter(sender As Object, e As EventArgs) Handles numInMaskTop7.Enter
@@ -507,6 +521,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop7.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop7.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskTop8_Enter(sender As Object, e As EventArgs) Handles numInMaskTop8.Enter
@@ -543,6 +559,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop8.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop8.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskTop9_Enter(sender As Object, e As EventArgs) Handles numInMaskTop9.Enter
@@ -579,6 +597,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop9.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop9.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskRight5_Enter(sender As Object, e As EventArgs) Handles numInMaskRight5.Enter
@@ -619,6 +639,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight5.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight5.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskRight6_Enter(sender As Object, e As EventArgs) Handles numInMaskRight6.Enter
@@ -657,6 +679,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight6.Focus()
 
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight6.Enabled = True
         End Try
     End Sub
 End Class
