@@ -88,6 +88,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight8.Enabled = True
             numInMaskRight8.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight8.Enabled = True
         End Try
     End Sub
 
@@ -125,6 +127,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight9.Enabled = True
             numInMaskRight9.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight9.Enabled = True
         End Try
     End Sub
 
@@ -165,6 +169,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom5.Enabled = True
             numInMaskBottom5.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom5.Enabled = True
         End Try
     End Sub
 
@@ -202,6 +208,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom6.Enabled = True
             numInMaskBottom6.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom6.Enabled = True
         End Try
     End Sub
 
@@ -239,6 +247,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom7.Enabled = True
             numInMaskBottom7.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom7.Enabled = True
         End Try
     End Sub
 
@@ -276,6 +286,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom8.Enabled = True
             numInMaskBottom8.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom8.Enabled = True
         End Try
     End Sub
 
@@ -313,6 +325,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom9.Enabled = True
             numInMaskBottom9.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom9.Enabled = True
         End Try
     End Sub
 #End Region
@@ -401,6 +415,8 @@ Partial Public Class frmVideoOutput
             numBri2.Enabled = True
             numBri2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numBri2.Enabled = True
         End Try
     End Sub
 
@@ -436,6 +452,8 @@ Partial Public Class frmVideoOutput
             numBri3.Enabled = True
             numBri3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numBri3.Enabled = True
         End Try
     End Sub
 
@@ -534,6 +552,8 @@ Partial Public Class frmVideoOutput
             numConG1.Enabled = True
             numConG1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numConG1.Enabled = True
         End Try
     End Sub
 
@@ -571,6 +591,8 @@ Partial Public Class frmVideoOutput
             numConB1.Enabled = True
             numConB1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numConB1.Enabled = True
         End Try
     End Sub
 #End Region
