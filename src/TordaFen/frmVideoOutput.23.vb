@@ -104,6 +104,8 @@ numHDCPRetryCount4_GotFocus_Error:
         Exit Sub
 
 numHDCPRetryCount4_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numHDCPRetryCount4.Enabled = True
 
     End Sub
 	
@@ -224,6 +226,8 @@ numInSizeV6_GotFocus_Error:
         Exit Sub
 
 numInSizeV6_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeV6.Enabled = True
 
     End Sub
 	
@@ -275,6 +279,8 @@ numInSizeV7_GotFocus_Error:
         Exit Sub
 
 numInSizeV7_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeV7.Enabled = True
 
     End Sub
 	
@@ -326,6 +332,8 @@ numInSizeV8_GotFocus_Error:
         Exit Sub
 
 numInSizeV8_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeV8.Enabled = True
 
     End Sub
 	
@@ -379,6 +387,8 @@ numInSizeH9_GotFocus_Error:
         Exit Sub
 
 numInSizeH9_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeH9.Enabled = True
 
     End Sub
 	
