@@ -580,6 +580,8 @@ Partial Public Class frmVideoOutput
                 numHDCPRetryCount1B.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            numHDCPRetryCount1B.Enabled = True
 
         End Try
     End Sub
@@ -609,6 +611,8 @@ Partial Public Class frmVideoOutput
                 numHDCPRetryCount2A.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            numHDCPRetryCount2A.Enabled = True
 
         End Try
     End Sub
@@ -638,6 +642,8 @@ Partial Public Class frmVideoOutput
                 numHDCPRetryCount2B.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            numHDCPRetryCount2B.Enabled = True
 
         End Try
     End Sub
