@@ -641,6 +641,7 @@ Partial Public Class frmVideoOutput
                 LoadFlag = 2 : numHDCPRetryCount1.Enabled = True : numHDCPRetryCount1.Focus()
             End If
         Catch
+            LoadFlag = 2 : numHDCPRetryCount1.Enabled = True
         End Try
     End Sub
 
@@ -673,6 +674,7 @@ Partial Public Class frmVideoOutput
                 LoadFlag = 2 : numHDCPRetryCount2.Enabled = True : numHDCPRetryCount2.Focus()
             End If
         Catch
+            LoadFlag = 2 : numHDCPRetryCount2.Enabled = True
         End Try
     End Sub
 
