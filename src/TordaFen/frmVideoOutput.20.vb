@@ -112,7 +112,8 @@ Partial Public Class frmVideoOutput
             numConR2.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConR2.Enabled = True
         End Try
     End Sub
 
@@ -163,7 +164,8 @@ Partial Public Class frmVideoOutput
             numConR3.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConR3.Enabled = True
         End Try
     End Sub
 
@@ -210,7 +212,8 @@ Partial Public Class frmVideoOutput
             numConR4.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConR4.Enabled = True
         End Try
     End Sub
 
@@ -260,7 +263,8 @@ Partial Public Class frmVideoOutput
             numConB2.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConB2.Enabled = True
         End Try
     End Sub
 
@@ -307,7 +311,8 @@ Partial Public Class frmVideoOutput
             numConB3.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConB3.Enabled = True
         End Try
     End Sub
 
@@ -354,7 +359,8 @@ Partial Public Class frmVideoOutput
             numConB4.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConB4.Enabled = True
         End Try
     End Sub
 
@@ -401,7 +407,8 @@ Partial Public Class frmVideoOutput
             numConG2.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConG2.Enabled = True
         End Try
     End Sub
 
@@ -448,7 +455,8 @@ Partial Public Class frmVideoOutput
             numConG3.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConG3.Enabled = True
         End Try
     End Sub
 
@@ -495,7 +503,8 @@ Partial Public Class frmVideoOutput
             numConG4.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConG4.Enabled = True
         End Try
     End Sub
 
