@@ -549,15 +549,19 @@ Partial Public Class frmVideoOutput
         If (LoadFlag <> 2) Then Exit Sub
         If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
         LoadFlag = 1
-        With btnEffect3
-            .Enabled = False
-            If InStr(ODCSend(3, numBri3, numConR3, numConG3, numConB3, numOutputGamma3), "@ODC") Then
-                MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
-            End If
-            .Enabled = True
-            .Select()
-        End With
-        LoadFlag = 2
+        Try
+            With btnEffect3
+                .Enabled = False
+                If InStr(ODCSend(3, numBri3, numConR3, numConG3, numConB3, numOutputGamma3), "@ODC") Then
+                    MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
+                End If
+                .Enabled = True
+                .Select()
+            End With
+        Finally
+            btnEffect3.Enabled = True
+            LoadFlag = 2
+        End Try
     End Sub
 
     ''' <summary>
@@ -567,15 +571,19 @@ Partial Public Class frmVideoOutput
         If (LoadFlag <> 2) Then Exit Sub
         If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
         LoadFlag = 1
-        With btnEffect4
-            .Enabled = False
-            If InStr(ODCSend(4, numBri4, numConR4, numConG4, numConB4, numOutputGamma4), "@ODC") Then
-                MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
-            End If
-            .Enabled = True
-            .Select()
-        End With
-        LoadFlag = 2
+        Try
+            With btnEffect4
+                .Enabled = False
+                If InStr(ODCSend(4, numBri4, numConR4, numConG4, numConB4, numOutputGamma4), "@ODC") Then
+                    MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
+                End If
+                .Enabled = True
+                .Select()
+            End With
+        Finally
+            btnEffect4.Enabled = True
+            LoadFlag = 2
+        End Try
     End Sub
 #End Region
 
