@@ -341,6 +341,7 @@ Partial Public Class frmVideoInput500
 			LoadFlag = 2
 
 		Catch ex As Exception
+			LoadFlag = 2
 
 		End Try
 	End Sub
@@ -386,6 +387,7 @@ Partial Public Class frmVideoInput500
 			LoadFlag = 2
 
 		Catch ex As Exception
+			LoadFlag = 2
 
 		End Try
 	End Sub
@@ -431,6 +433,7 @@ Partial Public Class frmVideoInput500
 			LoadFlag = 2
 
 		Catch ex As Exception
+			LoadFlag = 2
 
 		End Try
 	End Sub
