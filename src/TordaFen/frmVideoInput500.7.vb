@@ -81,6 +81,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(1, 4, numOut1In4.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Sub numOut1In5_Enter(sender As Object, e As EventArgs) Handles numOut1In5.Enter
@@ -112,6 +113,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(1, 5, numOut1In5.Value)   '出力チャネル=1,入力チャネル=5
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Sub numOut2In1_Enter(sender As Object, e As EventArgs) Handles numOut2In1.Enter
@@ -147,6 +149,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(2, 1, numOut2In1.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Sub numOut2In2_Enter(sender As Object, e As EventArgs) Handles numOut2In2.Enter
@@ -178,6 +181,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(2, 2, numOut2In2.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Sub numOut2In3_Enter(sender As Object, e As EventArgs) Handles numOut2In3.Enter
@@ -209,6 +213,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(2, 3, numOut2In3.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Sub numOut2In4_Enter(sender As Object, e As EventArgs) Handles numOut2In4.Enter
@@ -240,6 +245,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(2, 4, numOut2In4.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Sub numOut2In5_Enter(sender As Object, e As EventArgs) Handles numOut2In5.Enter
@@ -271,6 +277,7 @@ Partial Public Class frmVideoInput500
             rMsg = SAUSend(2, 5, numOut2In5.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Function SMTSend(ByVal pCh As Integer, ByVal pValue1 As Integer, ByVal pValue2 As Integer)
@@ -328,6 +335,7 @@ Partial Public Class frmVideoInput500
             rMsg = SMTSend(1, numMaskTime11.Value, numMaskTime12.Value)   'Ch=1段目,秒
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Sub numMaskTime21_Enter(sender As Object, e As EventArgs) Handles numMaskTime21.Enter
@@ -361,6 +369,7 @@ Partial Public Class frmVideoInput500
             rMsg = SMTSend(2, numMaskTime21.Value, numMaskTime22.Value)   'Ch=2段目,秒
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     ''' <summary>
