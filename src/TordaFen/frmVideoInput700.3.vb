@@ -247,6 +247,7 @@ Partial Public Class frmVideoInput700
             rMsg = SDTSend(2, optOff2.Checked, optOn2.Checked, numCount2.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
 
@@ -281,6 +282,7 @@ Partial Public Class frmVideoInput700
             rMsg = SDTSend(3, optOff3.Checked, optOn3.Checked, numCount3.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
 
@@ -316,6 +318,7 @@ Partial Public Class frmVideoInput700
             rMsg = SDTSend(4, optOff4.Checked, optOn4.Checked, numCount4.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
 
@@ -350,6 +353,7 @@ Partial Public Class frmVideoInput700
             rMsg = SDTSend(5, optOff5.Checked, optOn5.Checked, numCount5.Value)
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
         End Try
     End Sub
     Private Function SHESend(pCh As Integer, pValue As Integer)
