@@ -411,6 +411,7 @@ Partial Public Class frmVideoInput700
             rMsg = SMTSend(2, numMaskTime21.Value, numMaskTime22.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
@@ -514,6 +515,7 @@ Partial Public Class frmVideoInput700
             rMsg = SMTSend(1, numMaskTime11.Value, numMaskTime12.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -550,6 +552,7 @@ Partial Public Class frmVideoInput700
             rMsg = SMTSend(2, numMaskTime21.Value, numMaskTime22.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
 
     End Sub
@@ -644,6 +647,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 1, numOut1In1.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -682,6 +686,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 2, numOut1In2.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
@@ -723,6 +728,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 3, numOut1in3.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -763,6 +769,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 4, numOut1In4.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 #End Region
