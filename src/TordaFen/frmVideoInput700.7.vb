@@ -47,6 +47,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 5, Convert.ToInt32(numOut1In5.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -88,6 +89,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 6, Convert.ToInt32(numOut1In6.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -124,6 +126,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 7, Convert.ToInt32(numOut1In7.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -160,6 +163,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(2, 2, Convert.ToInt32(numOut2In2.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -196,6 +200,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(2, 3, Convert.ToInt32(numOut2In3.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -232,6 +237,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(2, 4, Convert.ToInt32(numOut2In4.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -272,6 +278,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(2, 5, Convert.ToInt32(numOut2In5.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -313,6 +320,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(2, 6, Convert.ToInt32(numOut2In6.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
@@ -352,6 +360,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(2, 7, Convert.ToInt32(numOut2In7.Value))
             LoadFlag = 2
         Catch ex As Exception
+            LoadFlag = 2
 
         End Try
     End Sub
