@@ -468,6 +468,8 @@ Partial Public Class frmVideoOutput
             numOutputGamma1.Focus()
             Exit Sub
         Catch ex As Exception
+            LoadFlag = 2
+            numOutputGamma1.Enabled = True
 
         End Try
     End Sub
@@ -487,6 +489,8 @@ Partial Public Class frmVideoOutput
             numOutputGamma2.Focus()
             Exit Sub
         Catch ex As Exception
+            LoadFlag = 2
+            numOutputGamma2.Enabled = True
 
         End Try
     End Sub
