@@ -89,6 +89,25 @@ Public Class VideoTests
         End Using
     End Sub
 
+    ' A unit that stops answering while the vertical width is changed: the width box stays usable.
+    <Fact>
+    Public Sub TimingWidthBoxStaysUsableWhenTheUnitStopsAnswering()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Prepare()
+        Using dev As New StandInDevice(9)
+            Assert.True(Connect(9, 4, 9))
+            gTiming_InputChannelNo = 2
+            Using t As New frmVideoTiming
+                t.Show()
+                t.numVWide.Select()
+                dev.Dispose()
+                t.numVWide.Value = 500
+                Assert.True(t.numVWide.Enabled)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub EdidSendsDeepColorAndShowsItOnTheNextRead()
         If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
@@ -193,6 +212,32 @@ Public Class VideoTests
                                                  End Sub
                 find(f)
                 Assert.Equal({1, 0}, panels.Where(Function(p) p.ChannelNumber <= 2).OrderBy(Function(p) p.ChannelNumber).Select(Function(p) p.cmbHDBaseTLongReachMode.SelectedIndex))
+            End Using
+            mClose()
+        End Using
+    End Sub
+
+    ' Type 22: a window's menu opens the output form with ShowDialog(index) on that output's timing
+    ' tab. It hands back how the dialog was closed, and the closed dialog is disposed, which clears
+    ' the output task flag that holds off the main window's polling.
+    <Fact>
+    Public Sub VideoOutputOfAWindowReturnsTheDialogResultAndClearsTheTaskFlag()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Prepare()
+        Using dev As New StandInDevice(22)
+            Assert.True(Connect(22, 8, 8))
+            Dim result As DialogResult, ticks As Integer
+            Using menu As New frmVideoOutput, t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       ticks += 1
+                                       For Each d In Application.OpenForms.OfType(Of frmVideoOutput)().ToArray()
+                                           If d.tabOutputTiming1.SelectedIndex = 1 OrElse ticks > 200 Then d.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                result = menu.ShowDialog(1)
+                Assert.Equal(DialogResult.Cancel, result)
+                Assert.False(gTaskFlag(TASK_KIND.SET_OUTPUT))
             End Using
             mClose()
         End Using

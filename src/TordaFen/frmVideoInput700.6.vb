@@ -69,11 +69,14 @@ Partial Public Class frmVideoInput700
     Private Sub numSat2_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat2.ValueChanged
         If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
-        ' Convert.ToInt32 rounds a Decimal to the nearest integer, with halves going to the even
-        ' neighbour. For example, 2.5 sends 2 and 3.5 sends 4.
-        rMsg = SSTSend(2, Convert.ToInt32(numSat2.Value))
-        ' Reset only after SSTSend returns. If that call throws, nothing here restores Loaded.
-        LoadFlag = LoadControlStatus.Loaded
+        Try
+            ' Convert.ToInt32 rounds a Decimal to the nearest integer, with halves going to the even
+            ' neighbour. For example, 2.5 sends 2 and 3.5 sends 4.
+            rMsg = SSTSend(2, Convert.ToInt32(numSat2.Value))
+        Finally
+            ' Reset after SSTSend returns, and also if that call throws.
+            LoadFlag = LoadControlStatus.Loaded
+        End Try
     End Sub
 
 
@@ -408,6 +411,7 @@ Partial Public Class frmVideoInput700
             rMsg = SMTSend(2, numMaskTime21.Value, numMaskTime22.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
@@ -442,7 +446,7 @@ Partial Public Class frmVideoInput700
     ''' </summary>
     Private Sub numMaskTime11_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numMaskTime11.ValueChanged
         ' Exceptions from the send are swallowed here. If one is raised after LoadFlag is set to
-        ' Loading, the flag stays at Loading and later changes on this form are not sent.
+        ' Loading, the flag is put back to Loaded so later changes on this form are still sent.
         Try
             If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             LoadFlag = LoadControlStatus.Loading
@@ -451,6 +455,7 @@ Partial Public Class frmVideoInput700
             rMsg = SMTSend(1, numMaskTime11.Value, numMaskTime12.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -510,6 +515,7 @@ Partial Public Class frmVideoInput700
             rMsg = SMTSend(1, numMaskTime11.Value, numMaskTime12.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -546,6 +552,7 @@ Partial Public Class frmVideoInput700
             rMsg = SMTSend(2, numMaskTime21.Value, numMaskTime22.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
 
     End Sub
@@ -593,6 +600,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(2, 1, numOut2In1.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -639,6 +647,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 1, numOut1In1.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -677,6 +686,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 2, numOut1In2.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
@@ -718,6 +728,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 3, numOut1in3.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
@@ -758,6 +769,7 @@ Partial Public Class frmVideoInput700
             rMsg = SAUSend(1, 4, numOut1In4.Value)
             LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 #End Region

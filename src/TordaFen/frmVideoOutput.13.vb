@@ -32,6 +32,8 @@ Partial Public Class frmVideoOutput
 			' adjusting the same value.
 			NumSizeH3.Enabled = True : NumSizeH3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeH3.Enabled = True
 		End Try
 	End Sub
 	
@@ -90,6 +92,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumSizeH4.Enabled = True : NumSizeH4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeH4.Enabled = True
 		End Try
 	End Sub
 	
@@ -129,6 +133,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumSizeV2.Enabled = True : NumSizeV2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeV2.Enabled = True
 		End Try
 	End Sub
 	
@@ -169,6 +175,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumSizeV3.Enabled = True : NumSizeV3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeV3.Enabled = True
 		End Try
 	End Sub
 	
@@ -206,6 +214,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumSizeV4.Enabled = True : NumSizeV4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumSizeV4.Enabled = True
 		End Try
 	End Sub
 	
@@ -248,6 +258,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskLeft2.Enabled = True : NumMaskLeft2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskLeft2.Enabled = True
 		End Try
 	End Sub
 	
@@ -284,6 +296,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskLeft3.Enabled = True : NumMaskLeft3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskLeft3.Enabled = True
 		End Try
 	End Sub
 	
@@ -320,6 +334,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskLeft4.Enabled = True : NumMaskLeft4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskLeft4.Enabled = True
 		End Try
 	End Sub
 	
@@ -360,6 +376,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskTop2.Enabled = True : NumMaskTop2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskTop2.Enabled = True
 		End Try
 	End Sub
 	
@@ -396,6 +414,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskTop3.Enabled = True : NumMaskTop3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskTop3.Enabled = True
 		End Try
 	End Sub
 	
@@ -432,6 +452,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskTop4.Enabled = True : NumMaskTop4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskTop4.Enabled = True
 		End Try
 	End Sub
 	
@@ -468,6 +490,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskRight2.Enabled = True : NumMaskRight2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskRight2.Enabled = True
 		End Try
 	End Sub
 	
@@ -504,6 +528,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskRight3.Enabled = True : NumMaskRight3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskRight3.Enabled = True
 		End Try
 	End Sub
 	
@@ -540,6 +566,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskRight4.Enabled = True : NumMaskRight4.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskRight4.Enabled = True
 		End Try
 	End Sub
 	
@@ -576,6 +604,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskBottom2.Enabled = True : NumMaskBottom2.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskBottom2.Enabled = True
 		End Try
 	End Sub
 	
@@ -612,6 +642,8 @@ Partial Public Class frmVideoOutput
 			LoadFlag = 2
 			NumMaskBottom3.Enabled = True : NumMaskBottom3.Focus()
 		Catch ex As Exception
+			LoadFlag = 2
+			NumMaskBottom3.Enabled = True
 		End Try
 	End Sub
 End Class

@@ -10,9 +10,8 @@ Partial Public Class frmVideoOutput
     ''' lock the field, send, unlock, then refocus.
     ''' </summary>
     Private Sub numInPosH4_ValueChanged(sender As Object, e As EventArgs) Handles numInPosH4.ValueChanged
-        ' If SNPSend throws, the Catch ends the handler with LoadFlag still 1 and the field still
-        ' disabled. From then on every ValueChanged handler exits at its first check, wheel steps
-        ' are dropped and Validating is cancelled, until LoadFlag is 2 again.
+        ' If SNPSend throws, the Catch sets LoadFlag back to 2 and enables the field again, so the
+        ' other handlers on this screen keep responding to later edits.
         Try
             If LoadFlag <> 2 Then Exit Sub
             ' LoadFlag works as a busy state: 2 means ready and 1 means a send is running. Setting
@@ -34,6 +33,8 @@ Partial Public Class frmVideoOutput
             ' the user keeps editing the same field after each send.
             numInPosH4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosH4.Enabled = True
         End Try
     End Sub
 
@@ -92,6 +93,8 @@ Partial Public Class frmVideoOutput
             numInPosV2.Enabled = True
             numInPosV2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosV2.Enabled = True
         End Try
     End Sub
 
@@ -130,6 +133,8 @@ Partial Public Class frmVideoOutput
             numInPosV3.Enabled = True
             numInPosV3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosV3.Enabled = True
         End Try
     End Sub
 
@@ -170,6 +175,8 @@ Partial Public Class frmVideoOutput
             numInPosV4.Enabled = True
             numInPosV4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInPosV4.Enabled = True
         End Try
     End Sub
 
@@ -210,6 +217,8 @@ Partial Public Class frmVideoOutput
             numInSizeH2.Enabled = True
             numInSizeH2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH2.Enabled = True
         End Try
     End Sub
 
@@ -248,6 +257,8 @@ Partial Public Class frmVideoOutput
             numInSizeH3.Enabled = True
             numInSizeH3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH3.Enabled = True
         End Try
     End Sub
 
@@ -286,6 +297,8 @@ Partial Public Class frmVideoOutput
             numInSizeH4.Enabled = True
             numInSizeH4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeH4.Enabled = True
         End Try
     End Sub
 
@@ -324,6 +337,8 @@ Partial Public Class frmVideoOutput
             numInSizeV2.Enabled = True
             numInSizeV2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeV2.Enabled = True
         End Try
     End Sub
 
@@ -362,6 +377,8 @@ Partial Public Class frmVideoOutput
             numInSizeV3.Enabled = True
             numInSizeV3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeV3.Enabled = True
         End Try
     End Sub
 
@@ -400,6 +417,8 @@ Partial Public Class frmVideoOutput
             numInSizeV4.Enabled = True
             numInSizeV4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInSizeV4.Enabled = True
         End Try
     End Sub
 
@@ -441,6 +460,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft2.Enabled = True
             numInMaskLeft2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft2.Enabled = True
         End Try
     End Sub
 
@@ -479,6 +500,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft3.Enabled = True
             numInMaskLeft3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft3.Enabled = True
         End Try
     End Sub
 
@@ -517,6 +540,8 @@ Partial Public Class frmVideoOutput
             numInMaskLeft4.Enabled = True
             numInMaskLeft4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskLeft4.Enabled = True
         End Try
     End Sub
 
@@ -557,6 +582,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop2.Enabled = True
             numInMaskTop2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop2.Enabled = True
         End Try
     End Sub
 
@@ -595,6 +622,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop3.Enabled = True
             numInMaskTop3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop3.Enabled = True
         End Try
     End Sub
 
@@ -633,6 +662,8 @@ Partial Public Class frmVideoOutput
             numInMaskTop4.Enabled = True
             numInMaskTop4.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskTop4.Enabled = True
         End Try
     End Sub
 
@@ -673,6 +704,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight2.Enabled = True
             numInMaskRight2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight2.Enabled = True
         End Try
     End Sub
 

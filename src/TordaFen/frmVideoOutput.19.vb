@@ -45,6 +45,8 @@ Partial Public Class frmVideoOutput
             ' Disabling the control moved focus away, so focus is put back after the send.
             numInMaskRight7.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight7.Enabled = True
         End Try
     End Sub
 
@@ -86,6 +88,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight8.Enabled = True
             numInMaskRight8.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight8.Enabled = True
         End Try
     End Sub
 
@@ -123,6 +127,8 @@ Partial Public Class frmVideoOutput
             numInMaskRight9.Enabled = True
             numInMaskRight9.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskRight9.Enabled = True
         End Try
     End Sub
 
@@ -163,6 +169,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom5.Enabled = True
             numInMaskBottom5.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom5.Enabled = True
         End Try
     End Sub
 
@@ -200,6 +208,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom6.Enabled = True
             numInMaskBottom6.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom6.Enabled = True
         End Try
     End Sub
 
@@ -237,6 +247,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom7.Enabled = True
             numInMaskBottom7.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom7.Enabled = True
         End Try
     End Sub
 
@@ -274,6 +286,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom8.Enabled = True
             numInMaskBottom8.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom8.Enabled = True
         End Try
     End Sub
 
@@ -311,6 +325,8 @@ Partial Public Class frmVideoOutput
             numInMaskBottom9.Enabled = True
             numInMaskBottom9.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numInMaskBottom9.Enabled = True
         End Try
     End Sub
 #End Region
@@ -362,6 +378,8 @@ Partial Public Class frmVideoOutput
             numBri1.Enabled = True
             numBri1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numBri1.Enabled = True
         End Try
     End Sub
 
@@ -397,6 +415,8 @@ Partial Public Class frmVideoOutput
             numBri2.Enabled = True
             numBri2.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numBri2.Enabled = True
         End Try
     End Sub
 
@@ -432,6 +452,8 @@ Partial Public Class frmVideoOutput
             numBri3.Enabled = True
             numBri3.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numBri3.Enabled = True
         End Try
     End Sub
 
@@ -491,6 +513,8 @@ Partial Public Class frmVideoOutput
             numConR1.Enabled = True
             numConR1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numConR1.Enabled = True
         End Try
     End Sub
 
@@ -528,6 +552,8 @@ Partial Public Class frmVideoOutput
             numConG1.Enabled = True
             numConG1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numConG1.Enabled = True
         End Try
     End Sub
 
@@ -565,6 +591,8 @@ Partial Public Class frmVideoOutput
             numConB1.Enabled = True
             numConB1.Focus()
         Catch ex As Exception
+            LoadFlag = 2
+            numConB1.Enabled = True
         End Try
     End Sub
 #End Region
@@ -635,19 +663,21 @@ Partial Public Class frmVideoOutput
         msClickedButton = btnEffect1
         msClickedButton.Enabled = False
 
-        ' The reset succeeded only if the returned text contains "@ODC". An error reply or an
-        ' empty read-back chain still leaves the controls with whatever values were already
-        ' written.
-        If InStr(ODCSend(1, numBri1, numConR1, numConG1, numConB1, numOutputGamma1), "@ODC") <> 0 Then
-            MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
-        End If
-
-        msClickedButton.Enabled = True
-        ' Focus returns to the button that was disabled during the reset.
-        msClickedButton.Select()
-        ' LoadFlag goes back to 2 last, so Select() on the button cannot start any value-change
-        ' sends.
-        LoadFlag = 2
+        Try
+            ' The reset succeeded only if the returned text contains "@ODC". An error reply or an
+            ' empty read-back chain still leaves the controls with whatever values were already
+            ' written.
+            If InStr(ODCSend(1, numBri1, numConR1, numConG1, numConB1, numOutputGamma1), "@ODC") <> 0 Then
+                MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
+            End If
+        Finally
+            msClickedButton.Enabled = True
+            ' Focus returns to the button that was disabled during the reset.
+            msClickedButton.Select()
+            ' LoadFlag goes back to 2 last, so Select() on the button cannot start any value-change
+            ' sends.
+            LoadFlag = 2
+        End Try
     End Sub
 #End Region
 

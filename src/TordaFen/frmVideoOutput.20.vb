@@ -52,7 +52,8 @@ Partial Public Class frmVideoOutput
             numBri4.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numBri4.Enabled = True
         End Try
     End Sub
 
@@ -111,7 +112,8 @@ Partial Public Class frmVideoOutput
             numConR2.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConR2.Enabled = True
         End Try
     End Sub
 
@@ -162,7 +164,8 @@ Partial Public Class frmVideoOutput
             numConR3.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConR3.Enabled = True
         End Try
     End Sub
 
@@ -209,7 +212,8 @@ Partial Public Class frmVideoOutput
             numConR4.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConR4.Enabled = True
         End Try
     End Sub
 
@@ -259,7 +263,8 @@ Partial Public Class frmVideoOutput
             numConB2.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConB2.Enabled = True
         End Try
     End Sub
 
@@ -306,7 +311,8 @@ Partial Public Class frmVideoOutput
             numConB3.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConB3.Enabled = True
         End Try
     End Sub
 
@@ -353,7 +359,8 @@ Partial Public Class frmVideoOutput
             numConB4.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConB4.Enabled = True
         End Try
     End Sub
 
@@ -400,7 +407,8 @@ Partial Public Class frmVideoOutput
             numConG2.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConG2.Enabled = True
         End Try
     End Sub
 
@@ -447,7 +455,8 @@ Partial Public Class frmVideoOutput
             numConG3.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConG3.Enabled = True
         End Try
     End Sub
 
@@ -494,7 +503,8 @@ Partial Public Class frmVideoOutput
             numConG4.Focus()
 
         Catch ex As Exception
-
+            LoadFlag = 2
+            numConG4.Enabled = True
         End Try
     End Sub
 
@@ -510,22 +520,26 @@ Partial Public Class frmVideoOutput
         ' With LoadFlag at 1, the spinners' ValueChanged handlers exit at their guard. Any value
         ' change during this send does not start a second command.
         LoadFlag = 1
-        With btnEffect2
-            .Enabled = False
-            ' InStr returns the position of "@ODC" in the reply, or 0 if it is absent. Any nonzero
-            ' position counts as True and shows the confirmation. A reply without that text shows
-            ' no message at all.
-            If InStr(ODCSend(2, numBri2, numConR2, numConG2, numConB2, numOutputGamma2), "@ODC") Then
-                MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
-            End If
-            ' The button is re-enabled before Select, because a disabled button cannot take focus.
-            .Enabled = True
-            .Select()
+        Try
+            With btnEffect2
+                .Enabled = False
+                ' InStr returns the position of "@ODC" in the reply, or 0 if it is absent. Any nonzero
+                ' position counts as True and shows the confirmation. A reply without that text shows
+                ' no message at all.
+                If InStr(ODCSend(2, numBri2, numConR2, numConG2, numConB2, numOutputGamma2), "@ODC") Then
+                    MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
+                End If
+                ' The button is re-enabled before Select, because a disabled button cannot take focus.
+                .Enabled = True
+                .Select()
 
-        End With
-        ' LoadFlag is restored to 2 only after the reply has been handled and the button is usable
-        ' again.
-        LoadFlag = 2
+            End With
+        Finally
+            btnEffect2.Enabled = True
+            ' LoadFlag is restored to 2 once the send has finished, even if it threw, and the button is
+            ' usable again.
+            LoadFlag = 2
+        End Try
     End Sub
 
     ''' <summary>
@@ -535,15 +549,19 @@ Partial Public Class frmVideoOutput
         If (LoadFlag <> 2) Then Exit Sub
         If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
         LoadFlag = 1
-        With btnEffect3
-            .Enabled = False
-            If InStr(ODCSend(3, numBri3, numConR3, numConG3, numConB3, numOutputGamma3), "@ODC") Then
-                MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
-            End If
-            .Enabled = True
-            .Select()
-        End With
-        LoadFlag = 2
+        Try
+            With btnEffect3
+                .Enabled = False
+                If InStr(ODCSend(3, numBri3, numConR3, numConG3, numConB3, numOutputGamma3), "@ODC") Then
+                    MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
+                End If
+                .Enabled = True
+                .Select()
+            End With
+        Finally
+            btnEffect3.Enabled = True
+            LoadFlag = 2
+        End Try
     End Sub
 
     ''' <summary>
@@ -553,15 +571,19 @@ Partial Public Class frmVideoOutput
         If (LoadFlag <> 2) Then Exit Sub
         If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
         LoadFlag = 1
-        With btnEffect4
-            .Enabled = False
-            If InStr(ODCSend(4, numBri4, numConR4, numConG4, numConB4, numOutputGamma4), "@ODC") Then
-                MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
-            End If
-            .Enabled = True
-            .Select()
-        End With
-        LoadFlag = 2
+        Try
+            With btnEffect4
+                .Enabled = False
+                If InStr(ODCSend(4, numBri4, numConR4, numConG4, numConB4, numOutputGamma4), "@ODC") Then
+                    MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
+                End If
+                .Enabled = True
+                .Select()
+            End With
+        Finally
+            btnEffect4.Enabled = True
+            LoadFlag = 2
+        End Try
     End Sub
 #End Region
 

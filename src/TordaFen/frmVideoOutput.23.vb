@@ -65,6 +65,8 @@ numHDCPRetryCount3_GotFocus_Error:
 
 ' Errors raised after On Error jump here and the sub ends without any message.
 numHDCPRetryCount3_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numHDCPRetryCount3.Enabled = True
 
     End Sub
 	
@@ -102,6 +104,8 @@ numHDCPRetryCount4_GotFocus_Error:
         Exit Sub
 
 numHDCPRetryCount4_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numHDCPRetryCount4.Enabled = True
 
     End Sub
 	
@@ -169,6 +173,8 @@ numInSizeV5_GotFocus_Error:
 
 ' A failed send lands here and the sub ends silently.
 numInSizeV5_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeV5.Enabled = True
 
     End Sub
 	
@@ -220,6 +226,8 @@ numInSizeV6_GotFocus_Error:
         Exit Sub
 
 numInSizeV6_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeV6.Enabled = True
 
     End Sub
 	
@@ -271,6 +279,8 @@ numInSizeV7_GotFocus_Error:
         Exit Sub
 
 numInSizeV7_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeV7.Enabled = True
 
     End Sub
 	
@@ -322,6 +332,8 @@ numInSizeV8_GotFocus_Error:
         Exit Sub
 
 numInSizeV8_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeV8.Enabled = True
 
     End Sub
 	
@@ -375,6 +387,8 @@ numInSizeH9_GotFocus_Error:
         Exit Sub
 
 numInSizeH9_Change_Error:
+        LoadFlag = FormLoadStatue.Done
+        numInSizeH9.Enabled = True
 
     End Sub
 	

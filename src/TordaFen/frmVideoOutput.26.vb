@@ -549,6 +549,8 @@ Partial Public Class frmVideoOutput
                 numHDCPRetryCount1A.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            numHDCPRetryCount1A.Enabled = True
 
         End Try
     End Sub
@@ -578,6 +580,8 @@ Partial Public Class frmVideoOutput
                 numHDCPRetryCount1B.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            numHDCPRetryCount1B.Enabled = True
 
         End Try
     End Sub
@@ -607,6 +611,8 @@ Partial Public Class frmVideoOutput
                 numHDCPRetryCount2A.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            numHDCPRetryCount2A.Enabled = True
 
         End Try
     End Sub
@@ -636,6 +642,8 @@ Partial Public Class frmVideoOutput
                 numHDCPRetryCount2B.Focus()
             End If
         Catch ex As Exception
+            LoadFlag = 2
+            numHDCPRetryCount2B.Enabled = True
 
         End Try
     End Sub
