@@ -511,7 +511,7 @@ Partial Module Module1
             Exit Function
         End If
         Select Case stMachineType
-            Case 26, IsIXMETOR_SSeries
+            Case IXMETOR_701AMP, IsIXMETOR_SSeries
                 For aCnt As Integer = 0 To stOutputMax
                     If mSendMessage("@GOM," & aCnt + 1, True, 10, False, True) = "" Then
                         Exit Function
@@ -580,7 +580,7 @@ Partial Module Module1
 
     Public Function mGetBaudRate(pBps As Integer, pDataBit As Integer, pParity As Integer, StopBit As Integer) As Integer
         Dim aCnt As Integer
-        If stMachineType = 26 Or IsIXMETOR_SSeries() Then
+        If stMachineType = IXMETOR_701AMP Or IsIXMETOR_SSeries() Then
             Return mGetBaudRateInIXMETOR701AMP(pBps, pDataBit, pParity, StopBit)
         End If
         Return mGetBaudRateInIXMETOR54Series(pBps, pDataBit, pParity, StopBit)
@@ -679,7 +679,7 @@ Partial Module Module1
         mCheckBackupBufferSize = False
         ' The 9- or 8-byte count covers the framing bytes around the payload, including the 4
         ' length bytes and 2 CRC bytes.
-        aHeaderCnt = IIf(stMachineType = 26 Or IsIXMETOR_SSeries, 9, 8)
+        aHeaderCnt = IIf(stMachineType = IXMETOR_701AMP Or IsIXMETOR_SSeries, 9, 8)
 
         aSize = mGetParam(pRecvMsg, aParam)
         'データ長のチェック

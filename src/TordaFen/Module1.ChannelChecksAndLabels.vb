@@ -171,13 +171,13 @@ Partial Module Module1
         Dim i As Integer
         Try
             Select Case stMachineType
-                Case 4, 5, 6, 7, 8, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
                     For i = 0 To stOutputMax - 1
                         ' Each output is queried by its 1-based number plus 10, so output 1 is
                         ' "@GSS,11,0". If stOutputMax is 0 or less, no query is sent.
                         mSendMessage("@GSS," & CStr(i + 1 + 10) & ",0", True, 5, False, True)
                     Next
-                Case 10
+                Case IXMETOR_804FD
                     For i = 0 To stOutputMax - 1
                         mSendMessage("@GSS," & CStr(i + 1 + 10) & ",0", True, 5, False, True)
 
@@ -198,12 +198,12 @@ Partial Module Module1
                             mSendMessage("@GSS," & CStr(i + 7 + 10) & ",0", True, 5, False, True)
                             mSendMessage("@GSS," & CStr(i + 8 + 10) & ",0", True, 5, False, True)
                     End Select
-                Case 13, 15 '2系統
+                Case IXMETOR_701, IXMETOR_501 '2系統
                     ' In this branch i is still 0, so the queries are always for ports 11 and 12
                     ' (11 to 14 for types 12 and 14), whatever stOutputMax holds.
                     mSendMessage("@GSS," & CStr(i + 1 + 10) & ",0", True, 5, False, True)
                     mSendMessage("@GSS," & CStr(i + 2 + 10) & ",0", True, 5, False, True)
-                Case 12, 14 '4系統   2018.5.5
+                Case IXMETOR_702, IXMETOR_502 '4系統   2018.5.5
                     mSendMessage("@GSS," & CStr(i + 1 + 10) & ",0", True, 5, False, True)
                     mSendMessage("@GSS," & CStr(i + 2 + 10) & ",0", True, 5, False, True)
                     mSendMessage("@GSS," & CStr(i + 3 + 10) & ",0", True, 5, False, True)
@@ -725,7 +725,7 @@ Partial Module Module1
     ''' </summary>
     Function IsIXMETOR_SSeries() As Boolean
         Select Case Module1.stMachineType
-            Case 27, 28, 29, 30
+            Case IXMETOR_S72, IXMETOR_S71, IXMETOR_S52, IXMETOR_S51
                 Return True
             Case Else
                 Return False
@@ -752,7 +752,7 @@ Partial Module Module1
     Public Sub Demo(e As KeyEventArgs)
         If (e.KeyData = Keys.A) Then
             'SW5=ON
-            stMachineType = 21
+            stMachineType = IXMETOR_6203
             stOutputMax = 3
             stInputMax = 8
             stCrossPointMax = 9
@@ -765,7 +765,7 @@ Partial Module Module1
             stIXMETOR804FDOpt = 0
         ElseIf (e.KeyData = Keys.B) Then
             'SW5=ON
-            stMachineType = 22
+            stMachineType = IXMETOR_6204
             stOutputMax = 4
             stInputMax = 8
             stCrossPointMax = 9
@@ -778,7 +778,7 @@ Partial Module Module1
             stIXMETOR804FDOpt = 0
         ElseIf (e.KeyData = Keys.C) Then
             'SW5=ON
-            stMachineType = 23
+            stMachineType = IXMETOR_6206
             stOutputMax = 6
             stInputMax = 8
             stCrossPointMax = 9
@@ -790,7 +790,7 @@ Partial Module Module1
             stIXMETOR804FDOpt = 0
         ElseIf (e.KeyData = Keys.D) Then
             'SW5=ON
-            stMachineType = 24
+            stMachineType = IXMETOR_6208
             stOutputMax = 8
             stInputMax = 8
             stCrossPointMax = 9
@@ -802,7 +802,7 @@ Partial Module Module1
             stIXMETOR804FDOpt = 0
         ElseIf (e.KeyData = Keys.E) Then
             'SW5=ON
-            stMachineType = 17
+            stMachineType = IXMETOR_701UHD
             stOutputMax = 1
             stInputMax = 7
             stCrossPointMax = 9
@@ -814,7 +814,7 @@ Partial Module Module1
             stIXMETOR804FDOpt = 0
         ElseIf (e.KeyData = Keys.F) Then
             'SW5=ON
-            stMachineType = 13
+            stMachineType = IXMETOR_701
             stOutputMax = 1
             stInputMax = 7
             stCrossPointMax = 9
@@ -826,7 +826,7 @@ Partial Module Module1
             stIXMETOR804FDOpt = 0
         ElseIf (e.KeyData = Keys.G) Then
             'SW5=ON
-            stMachineType = 17 '2019.3.6
+            stMachineType = IXMETOR_701UHD '2019.3.6
             stOutputMax = 1
             stInputMax = 7
             stCrossPointMax = 9
@@ -838,7 +838,7 @@ Partial Module Module1
             stIXMETOR804FDOpt = 0
         ElseIf (e.KeyData = Keys.H) Then
             'SW5=ON
-            stMachineType = 19
+            stMachineType = IXMETOR_801UHD
             stOutputMax = 1
             stInputMax = 8
             stCrossPointMax = 9
@@ -850,7 +850,7 @@ Partial Module Module1
             stIXMETOR804FDOpt = 0
         ElseIf (e.KeyData = Keys.I) Then
             'SW5=ON
-            stMachineType = 18
+            stMachineType = IXMETOR_702UHD
             stOutputMax = 2
             stInputMax = 7
             stCrossPointMax = 9
@@ -865,10 +865,10 @@ Partial Module Module1
         ' profile key matched. Type 13 (key F) falls in neither case, so its tables are left
         ' untouched.
         Select Case Module1.stMachineType
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 Call InitstAspectInIXMETOR801UHDSeries() 'added 2017.8.2
                 Call InitstAspectStringInIXMETOR801UHDSeries()
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Call InitstAspectInIXMETOR6203UHDSeries() 'added 2017.8.2
                 Call InitstAspectStringInIXMETOR6203Series()
                 ' Output must have at least 32 elements. Every one of them gets ResolutionStatus

@@ -45,16 +45,16 @@ Partial Module Module1
                     gGIVFlag = True
                     ' The model's aspect tables, as the model profiles of Demo set them.
                     Select Case stMachineType
-                        Case 16
+                        Case IXMETOR_EX32
                             ' gStatus.InWearing / OutWearing: 1 digital, 2 analog, 0 none, below 0 disabled.
                             For lLoop = 0 To 7
                                 gStatus.InWearing(lLoop) = Val(sParam(10 + lLoop))
                                 gStatus.OutWearing(lLoop) = Val(sParam(18 + lLoop))
                             Next
-                        Case 17, 18, 19, 20
+                        Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                             Call InitstAspectInIXMETOR801UHDSeries()
                             Call InitstAspectStringInIXMETOR801UHDSeries()
-                        Case 21, 22, 23, 24
+                        Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                             Call InitstAspectInIXMETOR6203UHDSeries()
                             Call InitstAspectStringInIXMETOR6203Series()
                             For lLoop = 0 To 31
@@ -179,17 +179,17 @@ Partial Module Module1
 
                 Case "@GAI"
                     Select Case stMachineType
-                        Case 4 To 9
+                        Case IXMETOR_5401 To 9
                             For lLoop = 0 To lCount - 1
                                 gVideoInput.VideoInput(lLoop + 5).Kind = bParam(lLoop)
                             Next
 
-                        Case 14, 15
+                        Case IXMETOR_502, IXMETOR_501
                             For lLoop = 0 To lCount - 1
                                 gVideoInput.VideoInput(lLoop + 3).Kind = bParam(lLoop)
                             Next
 
-                        Case 12, 13
+                        Case IXMETOR_702, IXMETOR_701
                             If lCount = 3 Then
                                 For lLoop = 0 To lCount - 1
                                     gVideoInput.VideoInput(lLoop + 4).Kind = bParam(lLoop)
@@ -313,18 +313,18 @@ Partial Module Module1
 
                 Case "@SFD", "@GFD"
                     Select Case stMachineType
-                        Case 4 To 10
+                        Case IXMETOR_5401 To IXMETOR_804FD
                             For lLoop = 0 To lCount - 1
                                 gAudioOutput(lLoop).SamplingFreqStatus = bParam(lLoop)
                             Next
 
-                        Case 13, 15
+                        Case IXMETOR_701, IXMETOR_501
                             gAudioOutput(0).SamplingFreqStatus = bParam(0)
 
-                        Case 12, 14
+                        Case IXMETOR_702, IXMETOR_502
                             gAudioOutput(0).SamplingFreqStatus = bParam(0)
                             gAudioOutput(1).SamplingFreqStatus = bParam(1)
-                        Case 16
+                        Case IXMETOR_EX32
                             For lLoop = 0 To lCount - 1
                                 If lLoop Mod 2 = 0 Then
                                     i_work = bParam(lLoop)
@@ -679,7 +679,7 @@ Partial Module Module1
 
                 Case "@SFL", "@GFL"
                     ' Type 10: front panel lock, one value; others: input,sharpness groups.
-                    If stMachineType = 10 Then
+                    If stMachineType = IXMETOR_804FD Then
                         Output(0).FrameLock = bParam(0)
                     Else
                         For lLoop = 0 To lCount - 2 Step 2
@@ -746,7 +746,7 @@ Partial Module Module1
                     ' the format of port 1 alone; type 26 and the S series send port,bps,databits,parity,stop.
                     If lCount = 1 Then
                         gPortConfigTBL(0).Format = bParam(0)
-                    ElseIf stMachineType = 26 Or IsIXMETOR_SSeries() Then
+                    ElseIf stMachineType = IXMETOR_701AMP Or IsIXMETOR_SSeries() Then
                         gPortConfigTBL(bParam(0) - 1).Format = bParam(1) * 12 + bParam(2) * 6 + bParam(3) * 2 + bParam(4)
                     Else
                         For lLoop = 0 To lCount - 2 Step 2
@@ -769,13 +769,13 @@ Partial Module Module1
                 ' Command tables.
                 Case "@SEC", "@GEC"
                     Select Case stMachineType
-                        Case 10 : mGetParamCommand804FD(pMsg)
-                        Case 12 To 15 : mGetParamCommand702(pMsg)
-                        Case 16 : mGetParamCommandEX32(pMsg)
-                        Case 17 To 20 : mGetParamCommand801UHD(pMsg)
-                        Case 21 To 24 : mGetParamCommand6203(pMsg)
-                        Case 26 : mGetParamCommand701AMP(pMsg)
-                        Case 27 To 30 : mGetParamCommandMSDS(pMsg)
+                        Case IXMETOR_804FD : mGetParamCommand804FD(pMsg)
+                        Case IXMETOR_702 To IXMETOR_501 : mGetParamCommand702(pMsg)
+                        Case IXMETOR_EX32 : mGetParamCommandEX32(pMsg)
+                        Case IXMETOR_701UHD To IXMETOR_802UHD : mGetParamCommand801UHD(pMsg)
+                        Case IXMETOR_6203 To IXMETOR_6208 : mGetParamCommand6203(pMsg)
+                        Case IXMETOR_701AMP : mGetParamCommand701AMP(pMsg)
+                        Case IXMETOR_S72 To IXMETOR_S51 : mGetParamCommandMSDS(pMsg)
                         Case Else : mGetParamCommand(pMsg)
                     End Select
 
@@ -834,14 +834,14 @@ Partial Module Module1
                     ' windows (slots 1, 3, ..), then a PinP pattern per output.
                     For lLoop = 1 To lCount - 2 Step 2
                         i_work = lLoop \ 2
-                        If stMachineType >= 26 Then
+                        If stMachineType >= IXMETOR_701AMP Then
                             If i_work >= 2 * stOutputMax Then Exit For
                             i_work = If(i_work < stOutputMax, 2 * i_work, 2 * (i_work - stOutputMax) + 1)
                         End If
                         gCrossPoint(bParam(0) - 1).Video(i_work) = bParam(lLoop)
                         gCrossPoint(bParam(0) - 1).Audio(i_work) = bParam(lLoop + 1)
                     Next
-                    For lLoop = 0 To If(stMachineType >= 26 AndAlso lCount >= 1 + 5 * stOutputMax, stOutputMax - 1, -1)
+                    For lLoop = 0 To If(stMachineType >= IXMETOR_701AMP AndAlso lCount >= 1 + 5 * stOutputMax, stOutputMax - 1, -1)
                         gCrossPoint(bParam(0) - 1).PinPPattern(lLoop) = bParam(1 + 4 * stOutputMax + lLoop)
                     Next
                 ' Parallel / tally settings: one value each; @GFP holds both filters.

@@ -135,14 +135,14 @@ Partial Module Module1
 
         Next
         Select Case stMachineType
-            Case 4, 5, 11
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_601
                 pDisplayFlag(0) = True
 
-            Case 6, 7
+            Case IXMETOR_5402, IXMETOR_5402SL
                 pDisplayFlag(0) = True
                 pDisplayFlag(1) = True
 
-            Case 8
+            Case IXMETOR_5403
                 pDisplayFlag(0) = True
                 pDisplayFlag(1) = True
                 pDisplayFlag(2) = True
@@ -153,7 +153,7 @@ Partial Module Module1
                 pDisplayFlag(2) = True
                 pDisplayFlag(3) = True
 
-            Case 10
+            Case IXMETOR_804FD
                 pDisplayFlag(0) = True
                 pDisplayFlag(1) = True
                 pDisplayFlag(2) = True
@@ -164,27 +164,27 @@ Partial Module Module1
                 pDisplayFlag(7) = True
 
             ' These types show positions 0 and 4, not 0 and 1.
-            Case 13,
-                 15,
-                 17,
-                 19
+            Case IXMETOR_701,
+                 IXMETOR_501,
+                 IXMETOR_701UHD,
+                 IXMETOR_801UHD
                 pDisplayFlag(0) = True
                 pDisplayFlag(4) = True
 
-            Case 12,
-                 14,
-                 18,
-                 20
+            Case IXMETOR_702,
+                 IXMETOR_502,
+                 IXMETOR_702UHD,
+                 IXMETOR_802UHD
                 pDisplayFlag(0) = True
                 pDisplayFlag(1) = True
 
                 pDisplayFlag(4) = True
                 pDisplayFlag(5) = True
 
-            Case 21,
-                 22,
-                 23,
-                 24
+            Case IXMETOR_6203,
+                 IXMETOR_6204,
+                 IXMETOR_6206,
+                 IXMETOR_6208
                 pDisplayFlag(0) = True
                 pDisplayFlag(1) = True
                 pDisplayFlag(2) = True
@@ -195,7 +195,7 @@ Partial Module Module1
                 pDisplayFlag(6) = True
                 pDisplayFlag(7) = True
 
-            Case 26
+            Case IXMETOR_701AMP
                 pDisplayFlag(0) = True
                 pDisplayFlag(1) = True
 

@@ -32,30 +32,30 @@ Partial Module Module1
             '機器の種類を取得する
             If (gGIVFlag = True) Then
                 Select Case stMachineType
-                    Case 10
+                    Case IXMETOR_804FD
                         Call mSetCommandlinkName804FD()
                         If mSendMessage("@OPT", True, 10, False, True) = "" Then
                             GoTo Exit1
                         End If
-                    Case 4, 5, 6, 7, 8, 9
+                    Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
                         Call mSetCommandlinkName5404()
                         Call mSetTallyTBL5404()
-                    Case 15, 14
+                    Case IXMETOR_501, IXMETOR_502
                         Call mSetCommandlinkName502()
-                    Case 13, 12
+                    Case IXMETOR_701, IXMETOR_702
                         Call mSetCommandlinkName702()
                         If mSendMessage("@GIN", True, 10, False, True) = "" Then
                             GoTo Exit1
                         End If
-                    Case 16
+                    Case IXMETOR_EX32
                         Call mSetCommandlinkNameEX32()
-                    Case 19, 20, 17, 18
+                    Case IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_701UHD, IXMETOR_702UHD
                         mSendMessage("@GIN", True, 10, False, True)
                         Call mSetCommandlinkName802UHD()
-                    Case 26
+                    Case IXMETOR_701AMP
                         mSendMessage("@GIN", True, 10, False, True)
                         Call mSetCommandlinkName701AMP()
-                    Case 21, 22, 23, 24
+                    Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                         mSendMessage("@GIN", True, 10, False, True)
                         Call mSetCommandlinkName6208()
                 End Select
@@ -108,7 +108,7 @@ Partial Module Module1
             End If
 
             Select Case stMachineType
-                Case 26
+                Case IXMETOR_701AMP
                     For i = 1 To 4
                         If mSendMessage("@GCT," & i, True, 10, False, True) = "" Then
                             GoTo Exit1
@@ -134,7 +134,7 @@ Partial Module Module1
 
             Dim k As Integer
             '20180226 IXMETOR-804FD 追加
-            If (stMachineType = 10) And (stIXMETOR804FDOpt > 0) Then
+            If (stMachineType = IXMETOR_804FD) And (stIXMETOR804FDOpt > 0) Then
                 '全てのボード状況を取得する
                 If mSendMessage("@GBI", True, 10, False, True) = "" Then
                     GoTo Exit1
@@ -158,7 +158,7 @@ Partial Module Module1
 
             '入出力ボードのIPアドレス、RS-422ポート設定を取得する
             Select Case stMachineType
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     mSendMessage("@GCI", True, 10, False, True)
                     mSendMessage("@GCQ", True, 10, False, True)
                     mSendMessage("@GCR", True, 10, False, True)
@@ -166,7 +166,7 @@ Partial Module Module1
 
             'Guiコマンドデータを取得する
             Select Case stMachineType
-                Case 4, 5, 6, 7, 8, 9, 10, 16, 21, 22, 23, 24
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD, IXMETOR_EX32, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     If mSendMessage("@GTG,0", True, 10, False, True) = "" Then
                         GoTo Exit1
                     End If
@@ -176,11 +176,11 @@ Partial Module Module1
                     If mSendMessage("@GUP,0", True, 10, False, True) = "" Then
                         GoTo Exit1
                     End If
-                Case 12, 13, 14, 15
+                Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                     If mSendMessage("@GCD", True, 10, False, True) = "" Then
                         GoTo Exit1
                     End If
-                Case 17, 18, 19, 20
+                Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     If mSendMessage("@GTG,0", True, 10, False, True) = "" Then
                         GoTo Exit1
                     End If
@@ -204,71 +204,71 @@ Partial Module Module1
                     Case 9
                         boolOK = True
                         If gCmdLinkTBL(j).id > NAME_SLAVE2_CH3_UP Then boolOK = False
-                    Case 8
+                    Case IXMETOR_5403
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 26 And gCmdLinkTBL(j).id <= 27 Then boolOK = False
                         If gCmdLinkTBL(j).id > 87 Then boolOK = False
-                    Case 6, 7
+                    Case IXMETOR_5402, IXMETOR_5402SL
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 24 And gCmdLinkTBL(j).id <= 27 Then boolOK = False
                         If gCmdLinkTBL(j).id > 67 Then boolOK = False
-                    Case 4, 5
+                    Case IXMETOR_5401, IXMETOR_5401SL
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 22 And gCmdLinkTBL(j).id <= 27 Then boolOK = False
                         If gCmdLinkTBL(j).id > 47 Then boolOK = False
-                    Case 10
+                    Case IXMETOR_804FD
                         boolOK = True
                         If gCmdLinkTBL(j).id > NAME_SLAVE1_CH8_UP Then boolOK = False
-                    Case 15
+                    Case IXMETOR_501
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 4 And gCmdLinkTBL(j).id <= 5 Then boolOK = False
                         If gCmdLinkTBL(j).id > 17 Then boolOK = False
-                    Case 14
+                    Case IXMETOR_502
                         boolOK = True
                         If gCmdLinkTBL(j).id > 29 Then boolOK = False
-                    Case 13
+                    Case IXMETOR_701
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 4 And gCmdLinkTBL(j).id <= 5 Then boolOK = False
                         If gCmdLinkTBL(j).id > 21 Then boolOK = False
-                    Case 12
+                    Case IXMETOR_702
                         boolOK = True
                         If gCmdLinkTBL(j).id > 37 Then boolOK = False
-                    Case 16
+                    Case IXMETOR_EX32
                         boolOK = True
                         If gCmdLinkTBL(j).id > 21 Then boolOK = False
-                    Case 19
+                    Case IXMETOR_801UHD
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 22 And gCmdLinkTBL(j).id <= 23 Then boolOK = False
                         If gCmdLinkTBL(j).id > 41 Then boolOK = False
-                    Case 20
+                    Case IXMETOR_802UHD
                         boolOK = True
                         If gCmdLinkTBL(j).id > 59 Then boolOK = False
-                    Case 17
+                    Case IXMETOR_701UHD
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 22 And gCmdLinkTBL(j).id <= 23 Then boolOK = False
                         If gCmdLinkTBL(j).id > 41 Then boolOK = False
-                    Case 18
+                    Case IXMETOR_702UHD
                         boolOK = True
                         If gCmdLinkTBL(j).id > 59 Then boolOK = False
-                    Case 26 '20180201 
+                    Case IXMETOR_701AMP '20180201 
                         boolOK = True
                         If gCmdLinkTBL(j).id > 38 Then boolOK = False
-                    Case 21
+                    Case IXMETOR_6203
 
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 27 And gCmdLinkTBL(j).id <= 36 Then boolOK = False
                         If gCmdLinkTBL(j).id > NAME_SLAVE1_CH3_DOWN Then boolOK = False
-                    Case 22
+                    Case IXMETOR_6204
 
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 29 And gCmdLinkTBL(j).id <= 36 Then boolOK = False
                         If gCmdLinkTBL(j).id > NAME_SLAVE2_CH3_DOWN Then boolOK = False
-                    Case 23
+                    Case IXMETOR_6206
 
                         boolOK = True
                         If gCmdLinkTBL(j).id >= 33 And gCmdLinkTBL(j).id <= 36 Then boolOK = False
                         If gCmdLinkTBL(j).id > NAME_SLAVE4_CH3_DOWN Then boolOK = False
-                    Case 24
+                    Case IXMETOR_6208
                         boolOK = True
                         If gCmdLinkTBL(j).id > NAME_SLAVE6_CH3_DOWN Then boolOK = False
                     Case Else
@@ -369,7 +369,7 @@ Exit1:
 
             If gCmdTBL(pNo).portCC = 1 Then
                 Select Case stMachineType
-                    Case 17, 18, 19, 20
+                    Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                         For i = 0 To 2
                             Select Case i
                                 Case 0
@@ -382,13 +382,13 @@ Exit1:
                             stComMessage = stComMessage & "," & gCmdTBL(pNo).cc(i)
                             stComMessage = stComMessage & "," & gCmdTBL(pNo).palse(i)
                         Next i
-                    Case 26
+                    Case IXMETOR_701AMP
                         For i = 1 To 6
                             stComMessage = stComMessage & "," & i
                             stComMessage = stComMessage & "," & gCmdTBL(pNo).cc(IntegerExtension.OrdinaryNumberToIndex(i))
                             stComMessage = stComMessage & "," & gCmdTBL(pNo).palse(IntegerExtension.OrdinaryNumberToIndex(i))
                         Next i
-                    Case 21, 22, 23, 24
+                    Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                         For i = 1 To 9
                             stComMessage = stComMessage & "," & i
                             stComMessage = stComMessage & "," & gCmdTBL(pNo).cc(IntegerExtension.OrdinaryNumberToIndex(i))
@@ -433,7 +433,7 @@ Exit1:
                     stComMessage = stComMessage & "," & gCmdTBL(pNo).CECStop
 
                     Select Case stMachineType
-                        Case 4, 5, 6, 7, 8, 9, 10
+                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD
                             If True = Bit_true(0) Then
                                 stComMessage = stComMessage & "," & 1 & "," & gCmdTBL(pNo).CECCommand1
                             End If
@@ -449,7 +449,7 @@ Exit1:
                                 stComMessage = stComMessage & "," & 4 & "," & gCmdTBL(pNo).CECCommand4
                             End If
 
-                            If stMachineType = 10 Then
+                            If stMachineType = IXMETOR_804FD Then
                                 If stIXMETOR804FDOpt > 0 Then
                                     If True = Bit_true(4) Then
 
@@ -480,7 +480,7 @@ Exit1:
 
                             End If
 
-                        Case 12, 13, 14, 15, 17, 18, 19, 20
+                        Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
 
                             If True = Bit_true(0) Then
                                 stComMessage = stComMessage & "," & 1 & "," & gCmdTBL(pNo).CECCommand1
@@ -489,7 +489,7 @@ Exit1:
                             If True = Bit_true(4) Then
                                 stComMessage = stComMessage & "," & 2 & "," & gCmdTBL(pNo).CECCommand5
                             End If
-                            If stMachineType = 14 Or stMachineType = 12 Or stMachineType = 20 Or stMachineType = 18 Then
+                            If stMachineType = IXMETOR_502 Or stMachineType = IXMETOR_702 Or stMachineType = IXMETOR_802UHD Or stMachineType = IXMETOR_702UHD Then
                                 If True = Bit_true(1) Then
                                     stComMessage = stComMessage & "," & 3 & "," & gCmdTBL(pNo).CECCommand2
                                 End If
@@ -500,7 +500,7 @@ Exit1:
                             End If
 
 
-                        Case 21, 22, 23, 24
+                        Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
 
                             If True = Bit_true(0) Then
                                 stComMessage = stComMessage & "," & 1 & "," & gCmdTBL(pNo).CECCommand1
@@ -547,7 +547,7 @@ Exit1:
                                 End If
 
                             End If
-                        Case 26
+                        Case IXMETOR_701AMP
                             stComMessage = stComMessage & "," & 1 & "," & gCmdTBL(pNo).CECCommand1
                             stComMessage = stComMessage & "," & 2 & "," & gCmdTBL(pNo).CECCommand2
                             stComMessage = stComMessage & "," & 3 & "," & gCmdTBL(pNo).CECCommand3

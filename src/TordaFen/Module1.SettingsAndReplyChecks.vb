@@ -311,7 +311,7 @@ Partial Module Module1
             ' The ERR,3 message is held back while gTaskFlag(7) is set, and for machine types 17
             ' to 20 also while gTaskFlag(27) is set.
             Select Case stMachineType
-                Case 17 To 20
+                Case IXMETOR_701UHD To IXMETOR_802UHD
                     If gTaskFlag(27) = False And gTaskFlag(7) = False Then
                         If pMsgFlag Then
                             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR050, 3000)

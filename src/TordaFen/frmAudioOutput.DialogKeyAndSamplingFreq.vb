@@ -71,7 +71,7 @@ Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Fo
             .Items.Clear()
             ' Each model family uses its own code numbering. Here 88.2kHz takes code 4, which
             ' moves 96kHz to 5 and 192kHz to 6. Other models give 96kHz code 4.
-            If stMachineType = 21 Or stMachineType = 22 Or stMachineType = 23 Or stMachineType = 24 Then     'add 2018/04/25
+            If stMachineType = IXMETOR_6203 Or stMachineType = IXMETOR_6204 Or stMachineType = IXMETOR_6206 Or stMachineType = IXMETOR_6208 Then     'add 2018/04/25
                 .Items.Add(My.Resources.STR122)
                 wSamplingFreq(li) = 0
                 li = li + 1
@@ -99,7 +99,7 @@ Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Fo
                 .Items.Add("192kHz")
                 wSamplingFreq(li) = 6
                 li = li + 1
-            ElseIf stMachineType <> 10 Then   '1999.10.14
+            ElseIf stMachineType <> IXMETOR_804FD Then   '1999.10.14
                 '自動
                 .Items.Add(My.Resources.STR122)
                 wSamplingFreq(li) = 0

@@ -127,7 +127,7 @@ Public Class frmAudioOutput700
         ' @GCH is queried only for types 17 to 20. This is the same range that shows and fills the
         ' Out Audio priority controls.
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 'Out Audio設定(@GCH)
                 wMsg = mSendMessage("@GCH", True, 3, False, True)
                 If wMsg = "" Then GoTo EndProc
@@ -139,7 +139,7 @@ Public Class frmAudioOutput700
         'RP3はAudio Video Mix Mode,Output AES-3 1ch,Output AES-3 2chはないので、
         'TAb取り除く
         Select Case stMachineType
-            Case 13, 15, 17, 19
+            Case IXMETOR_701, IXMETOR_501, IXMETOR_701UHD, IXMETOR_801UHD
                 ' Index 3 is removed before index 2. Removing 2 first would shift the last page
                 ' down to index 2 and leave no index 3. With the page order TabPage1, TabPage5,
                 ' TabPage2, TabPage6, this removes TabPage6 and then TabPage2.
@@ -170,14 +170,14 @@ Public Class frmAudioOutput700
         End If
         cmbSpeeker1A.SelectedIndex = gAudioOutput(0).Speeker
         Select Case stMachineType
-            Case 12 To 15, 17 To 20
+            Case IXMETOR_702 To IXMETOR_501, IXMETOR_701UHD To IXMETOR_802UHD
                 ' The digital outputs use gAudioOutput entries 0 and 1 for channel 1. Other
                 ' channel-1 settings use entry 0.
                 cmbDigitalOutput1A.SelectedIndex = gAudioOutput(0).DigitalOutput
                 cmbDigitalOutput1B.SelectedIndex = gAudioOutput(1).DigitalOutput
         End Select
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 cmbOutAudioPriority1.SelectedIndex = gAudioOutput(0).OutAudioPriority
         End Select
 
@@ -197,14 +197,14 @@ Public Class frmAudioOutput700
         End If
         cmbSpeeker2A.SelectedIndex = gAudioOutput(1).Speeker
         Select Case stMachineType
-            Case 12 To 15, 17 To 20
+            Case IXMETOR_702 To IXMETOR_501, IXMETOR_701UHD To IXMETOR_802UHD
                 ' The channel-2 digital outputs come from gAudioOutput entries 2 and 3, not entry
                 ' 1.
                 cmbDigitalOutput2A.SelectedIndex = gAudioOutput(2).DigitalOutput
                 cmbDigitalOutput2B.SelectedIndex = gAudioOutput(3).DigitalOutput
         End Select
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 cmbOutAudioPriority2.SelectedIndex = gAudioOutput(1).OutAudioPriority
         End Select
 
@@ -924,7 +924,7 @@ EndProc:
         ' Only types 17 to 20 show the priority controls. LoadMe fills them and queries @GCH for
         ' the same range.
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 lblOutAudioPriority1.Visible = True
                 cmbOutAudioPriority1.Visible = True
                 lblOutAudioPriority2.Visible = True
