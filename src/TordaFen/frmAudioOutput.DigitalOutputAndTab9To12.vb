@@ -12,7 +12,7 @@ Partial Public Class frmAudioOutput
         'テストボイス
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             ' Disabling the combobox while the command is out keeps the operator from starting
             ' another change before the reply.
             With cmbSpeeker4
@@ -30,7 +30,7 @@ Partial Public Class frmAudioOutput
     Private Sub numLipSync1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numLipSync1.Enter
         'LipSync
         '変更禁止　2002/2/5
-        If LoadFlag = 2 Then DirectCast(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If LoadFlag = eFormLoadStats.Loaded Then DirectCast(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numLipSync1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numLipSync1.LostFocus
@@ -44,7 +44,7 @@ Partial Public Class frmAudioOutput
     Private Sub numLipSync1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numLipSync1.MouseWheel
         'LipSync
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> eFormLoadStats.Loaded AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>
@@ -62,7 +62,7 @@ Partial Public Class frmAudioOutput
     Private Sub numLipSync1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numLipSync1.ValueChanged
         'LipSync
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         With numLipSync1
             ' Setting 1 before SLOSend makes any ValueChanged raised during the send return at the
             ' guard above, so one change sends one SLO command. Validating also cancels while the
@@ -70,7 +70,7 @@ Partial Public Class frmAudioOutput
             LoadFlag = 1
             Dim msg As String = SLOSend(1, numLipSync1)
             ' Handlers send again only once the flag is back at 2.
-            LoadFlag = 2
+            LoadFlag = eFormLoadStats.Loaded
         End With
     End Sub
 
@@ -91,7 +91,7 @@ Partial Public Class frmAudioOutput
     ''' </summary>
     Private Sub cmbDigitalOutput1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDigitalOutput1.KeyDown
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         If e.KeyCode = System.Windows.Forms.Keys.Up Or e.KeyCode = System.Windows.Forms.Keys.Down Or e.KeyCode = System.Windows.Forms.Keys.Left Or e.KeyCode = System.Windows.Forms.Keys.Right Then
             e.Handled = True
         End If
@@ -104,7 +104,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbDigitalOutput1.MouseWheel
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             ' Windows Forms passes HandledMouseEventArgs to MouseWheel, and Handled = True stops
             ' the combobox from acting on the wheel. The Try catches a failed cast.
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
@@ -119,7 +119,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDigitalOutput1.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With cmbDigitalOutput1
                 ' Disabled for the length of the send so no second selection is made before the
                 ' reply.
@@ -133,7 +133,7 @@ Partial Public Class frmAudioOutput
     '================================================================================
     Private Sub cmbDigitalOutput2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDigitalOutput2.KeyDown
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         If e.KeyCode = System.Windows.Forms.Keys.Up Or e.KeyCode = System.Windows.Forms.Keys.Down Or e.KeyCode = System.Windows.Forms.Keys.Left Or e.KeyCode = System.Windows.Forms.Keys.Right Then
             e.Handled = True
         End If
@@ -142,7 +142,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbDigitalOutput2.MouseWheel
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -151,7 +151,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDigitalOutput2.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With cmbDigitalOutput2
                 .Enabled = False
                 Dim msg As String = SAOSend(2, .SelectedIndex)
@@ -163,7 +163,7 @@ Partial Public Class frmAudioOutput
     '================================================================================
     Private Sub cmbDigitalOutput3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDigitalOutput3.KeyDown
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         If e.KeyCode = System.Windows.Forms.Keys.Up Or e.KeyCode = System.Windows.Forms.Keys.Down Or e.KeyCode = System.Windows.Forms.Keys.Left Or e.KeyCode = System.Windows.Forms.Keys.Right Then
             e.Handled = True
         End If
@@ -172,7 +172,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbDigitalOutput3.MouseWheel
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -181,7 +181,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDigitalOutput3.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With cmbDigitalOutput3
                 .Enabled = False
                 Dim msg As String = SAOSend(3, .SelectedIndex)
@@ -193,7 +193,7 @@ Partial Public Class frmAudioOutput
     '================================================================================
     Private Sub cmbDigitalOutput4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDigitalOutput4.KeyDown
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         If e.KeyCode = System.Windows.Forms.Keys.Up Or e.KeyCode = System.Windows.Forms.Keys.Down Or e.KeyCode = System.Windows.Forms.Keys.Left Or e.KeyCode = System.Windows.Forms.Keys.Right Then
             e.Handled = True
         End If
@@ -202,7 +202,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbDigitalOutput4.MouseWheel
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -211,7 +211,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDigitalOutput4.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With cmbDigitalOutput4
                 .Enabled = False
                 Dim msg As String = SAOSend(4, .SelectedIndex)
@@ -223,7 +223,7 @@ Partial Public Class frmAudioOutput
     '================================================================================
     Private Sub cmbDigitalOutput5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDigitalOutput5.KeyDown
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         If e.KeyCode = System.Windows.Forms.Keys.Up Or e.KeyCode = System.Windows.Forms.Keys.Down Or e.KeyCode = System.Windows.Forms.Keys.Left Or e.KeyCode = System.Windows.Forms.Keys.Right Then
             e.Handled = True
         End If
@@ -232,7 +232,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbDigitalOutput5.MouseWheel
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -241,7 +241,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDigitalOutput5.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With cmbDigitalOutput5
                 .Enabled = False
                 Dim msg As String = SAOSend(5, .SelectedIndex)
@@ -253,7 +253,7 @@ Partial Public Class frmAudioOutput
     '================================================================================
     Private Sub cmbDigitalOutput6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDigitalOutput6.KeyDown
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         If e.KeyCode = System.Windows.Forms.Keys.Up Or e.KeyCode = System.Windows.Forms.Keys.Down Or e.KeyCode = System.Windows.Forms.Keys.Left Or e.KeyCode = System.Windows.Forms.Keys.Right Then
             e.Handled = True
         End If
@@ -262,7 +262,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput6_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbDigitalOutput6.MouseWheel
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -271,7 +271,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput6_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDigitalOutput6.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With cmbDigitalOutput6
                 .Enabled = False
                 Dim msg As String = SAOSend(6, .SelectedIndex)
@@ -283,7 +283,7 @@ Partial Public Class frmAudioOutput
     '================================================================================
     Private Sub cmbDigitalOutput7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDigitalOutput7.KeyDown
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         If e.KeyCode = System.Windows.Forms.Keys.Up Or e.KeyCode = System.Windows.Forms.Keys.Down Or e.KeyCode = System.Windows.Forms.Keys.Left Or e.KeyCode = System.Windows.Forms.Keys.Right Then
             e.Handled = True
         End If
@@ -292,7 +292,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbDigitalOutput7.MouseWheel
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -301,7 +301,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput7_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDigitalOutput7.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With cmbDigitalOutput7
                 .Enabled = False
                 Dim msg As String = SAOSend(7, .SelectedIndex)
@@ -313,7 +313,7 @@ Partial Public Class frmAudioOutput
     '================================================================================
     Private Sub cmbDigitalOutput8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDigitalOutput8.KeyDown
         'データロード中は、処理を行わない
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         If e.KeyCode = System.Windows.Forms.Keys.Up Or e.KeyCode = System.Windows.Forms.Keys.Down Or e.KeyCode = System.Windows.Forms.Keys.Left Or e.KeyCode = System.Windows.Forms.Keys.Right Then
             e.Handled = True
         End If
@@ -322,7 +322,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput8_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbDigitalOutput8.MouseWheel
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -331,7 +331,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbDigitalOutput8_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDigitalOutput8.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With cmbDigitalOutput8
                 .Enabled = False
                 Dim msg As String = SAOSend(8, .SelectedIndex)
@@ -348,13 +348,13 @@ Partial Public Class frmAudioOutput
     ''' </summary>
     Private Sub ChangedValueByNummericUpDownOfLipSync(numericUpDown As NumericUpDown, ByVal channelNumber As Integer) 'SLO Command
         'LipSync
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         With numericUpDown
             ' Same 1-then-2 bracketing as numLipSync1: a ValueChanged raised while SLOSend runs
             ' returns at the guard and sends nothing.
             LoadFlag = 1
             Dim msg As String = SLOSend(channelNumber, numericUpDown)
-            LoadFlag = 2
+            LoadFlag = eFormLoadStats.Loaded
         End With
     End Sub
 #End Region
@@ -369,7 +369,7 @@ Partial Public Class frmAudioOutput
         ' shown to the operator.
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             ' The frequency sent is looked up from wSamplingFreq by list position, not parsed from
             ' the item text. With nothing selected the index is -1, the lookup throws, the Catch
             ' swallows it and no command goes out.
@@ -396,7 +396,7 @@ Partial Public Class frmAudioOutput
     Private Sub ChangedSelectedIndexByMultiAudioCombobox(combobox As ComboBox, ByVal channelNumber As Integer)    'SMD command
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With combobox
                 .Enabled = False
                 Dim msg As String = SMDSend(channelNumber, .SelectedIndex)
@@ -413,7 +413,7 @@ Partial Public Class frmAudioOutput
     Private Sub ChangedSelectedIndexByOutputConnectorCombobox(combobox As ComboBox, ByVal channelNumber As Integer)    'SDO command
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             combobox.Enabled = False
             With combobox
                 Dim msg As String = SDOSend(channelNumber, combobox)
@@ -425,7 +425,7 @@ Partial Public Class frmAudioOutput
     Private Sub ChangedSelectedIndexByTestToneCombobox(testToneCombobox As ComboBox, speekerCombobox As ComboBox, ByVal channelNumber As Integer)   'SAT command
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With testToneCombobox
                 .Enabled = False
                 ' Index 0 of the test tone list disables the speaker choice, and any other index
@@ -453,7 +453,7 @@ Partial Public Class frmAudioOutput
     Private Sub ChangedSelectedIndexByDigitalOutputCombobox(combobox As ComboBox, ByVal channelNumber As Integer)
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             With combobox
                 .Enabled = False
                 Dim msg As String = SAOSend(channelNumber, .SelectedIndex)
@@ -632,7 +632,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbAnalogOutput_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbAnalogOutput.SelectedIndexChanged
         Try
             'データロード中は、処理を行わない
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             ' List position 0 is output 1, hence the +1: picking the third entry sends "@SCS,3".
             Dim msg As String = SCSSend(cmbAnalogOutput.SelectedIndex + 1)
         Catch ex As Exception

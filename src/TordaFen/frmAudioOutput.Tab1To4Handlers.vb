@@ -12,7 +12,7 @@ Partial Public Class frmAudioOutput
 
             ' Before the form is ready the wheel is left alone. Any resulting selection change is
             ' not sent, because SelectedIndexChanged makes the same check.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
@@ -30,7 +30,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmbMultiAudio1
                 wCom = cmbMultiAudio1
@@ -50,7 +50,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbOutputConnector1_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbOutputConnector1.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         ' Only the four arrow keys are consumed, so they cannot step the selection and trigger a
         ' send. Other keys reach the combo as usual.
@@ -63,7 +63,7 @@ Partial Public Class frmAudioOutput
     Private Sub cmbOutputConnector1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbOutputConnector1.MouseWheel
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
@@ -77,7 +77,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             wCom = cmbOutputConnector1
             wCom.Enabled = False
@@ -91,7 +91,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub numLipSync2_Enter(sender As System.Object, e As System.EventArgs) Handles numLipSync2.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         ' Controls(1) of a NumericUpDown is its text edit box, and selecting all of its text lets
         ' a typed value replace the old one.
         CType(CType(sender, Control).Controls(1), System.Windows.Forms.TextBox).SelectAll()
@@ -105,7 +105,7 @@ Partial Public Class frmAudioOutput
         ' The wheel test here is the reverse of the combo boxes. The wheel is blocked only while
         ' LoadFlag is not 2. At 2, each wheel step changes the value and reaches ValueChanged,
         ' which sends it.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> eFormLoadStats.Loaded Then
             'Disable Mouse Wheel
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
@@ -126,7 +126,7 @@ Partial Public Class frmAudioOutput
     ''' </summary>
     Private Sub numLipSync2_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numLipSync2.ValueChanged
         Dim ret As String
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         With numLipSync2
 
@@ -137,14 +137,14 @@ Partial Public Class frmAudioOutput
             Try
                 ret = SLOSend(2, numLipSync2)
             Finally
-                LoadFlag = 2
+                LoadFlag = eFormLoadStats.Loaded
             End Try
 
         End With
     End Sub
 
     Private Sub numLipSync3_Enter(sender As System.Object, e As System.EventArgs) Handles numLipSync3.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         ' The same edit-box selection as for output 2.
         CType(CType(sender, Control).Controls(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
@@ -156,7 +156,7 @@ Partial Public Class frmAudioOutput
     Private Sub numLipSync3_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles numLipSync3.MouseWheel
         ' The wheel is blocked only while LoadFlag is not 2. At 2 it changes the value and sends
         ' it.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> eFormLoadStats.Loaded Then
             'Disable Mouse Wheel
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
@@ -172,7 +172,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub numLipSync3_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numLipSync3.ValueChanged
         Dim ret As String
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         With numLipSync3
 
@@ -181,14 +181,14 @@ Partial Public Class frmAudioOutput
             Try
                 ret = SLOSend(3, numLipSync3)
             Finally
-                LoadFlag = 2
+                LoadFlag = eFormLoadStats.Loaded
             End Try
 
         End With
     End Sub
 
     Private Sub numLipSync4_Enter(sender As System.Object, e As System.EventArgs) Handles numLipSync4.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
         ' The same edit-box selection as for output 2.
         CType(CType(sender, Control).Controls(1), System.Windows.Forms.TextBox).SelectAll()
     End Sub
@@ -200,7 +200,7 @@ Partial Public Class frmAudioOutput
     Private Sub numLipSync4_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles numLipSync4.MouseWheel
         ' The wheel is blocked only while LoadFlag is not 2. At 2 it changes the value and sends
         ' it.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> eFormLoadStats.Loaded Then
             'Disable Mouse Wheel
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
@@ -216,20 +216,20 @@ Partial Public Class frmAudioOutput
 
     Private Sub numLipSync4_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numLipSync4.ValueChanged
         Dim ret As String
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         With numLipSync4
 
             LoadFlag = 1
             ' Raising the flag blocks re-entry while the value for output 4 is sent.
             ret = SLOSend(4, numLipSync4)
-            LoadFlag = 2
+            LoadFlag = eFormLoadStats.Loaded
 
         End With
     End Sub
 
     Private Sub cmbSamplingFreq2_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbSamplingFreq2.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -239,7 +239,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbSamplingFreq2_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbSamplingFreq2.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -255,7 +255,7 @@ Partial Public Class frmAudioOutput
         Try
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             ' The combo index selects an entry in wSamplingFreq. The array needs one entry for
             ' each combo item, in the same order. An index of -1 or an unset array throws, the
@@ -272,7 +272,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbSamplingFreq3_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbSamplingFreq3.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -282,7 +282,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbSamplingFreq3_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbSamplingFreq3.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -294,7 +294,7 @@ Partial Public Class frmAudioOutput
         Try
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             ' As for output 2, the index must be within wSamplingFreq. Otherwise the Catch drops
             ' the send.
@@ -308,7 +308,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbSamplingFreq4_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbSamplingFreq4.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -318,7 +318,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbSamplingFreq4_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbSamplingFreq4.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -330,7 +330,7 @@ Partial Public Class frmAudioOutput
         Try
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             ' As for output 2, the index must be within wSamplingFreq. Otherwise the Catch drops
             ' the send.
@@ -344,7 +344,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbOutputConnector2_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbOutputConnector2.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -354,7 +354,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbOutputConnector2_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbOutputConnector2.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -367,7 +367,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             wCom = cmbOutputConnector2
             ' Focus leaves the combo while it is disabled. Select returns focus after the send.
@@ -381,7 +381,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbOutputConnector3_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbOutputConnector3.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -391,7 +391,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbOutputConnector3_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbOutputConnector3.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -404,7 +404,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             wCom = cmbOutputConnector3
             wCom.Enabled = False
@@ -417,7 +417,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbOutputConnector4_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbOutputConnector4.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -427,7 +427,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbOutputConnector4_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbOutputConnector4.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -440,7 +440,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             wCom = cmbOutputConnector4
             wCom.Enabled = False
@@ -453,7 +453,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbMultiAudio2_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbMultiAudio2.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -463,7 +463,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbMultiAudio2_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbMultiAudio2.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -476,7 +476,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmbMultiAudio2
                 wCom = cmbMultiAudio2
@@ -492,7 +492,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbMultiAudio3_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbMultiAudio3.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -502,7 +502,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbMultiAudio3_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbMultiAudio3.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -515,7 +515,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmbMultiAudio3
                 wCom = cmbMultiAudio3
@@ -531,7 +531,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbMultiAudio4_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbMultiAudio4.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -541,7 +541,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbMultiAudio4_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbMultiAudio4.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -554,7 +554,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmbMultiAudio4
                 wCom = cmbMultiAudio4
@@ -570,7 +570,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmdTestTone2_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmdTestTone2.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -580,7 +580,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmdTestTone2_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmdTestTone2.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -593,7 +593,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmdTestTone2
                 wCom = cmdTestTone2
@@ -618,7 +618,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmdTestTone3_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmdTestTone3.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -628,7 +628,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmdTestTone3_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmdTestTone3.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -641,7 +641,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmdTestTone3
                 wCom = cmdTestTone3
@@ -663,7 +663,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmdTestTone4_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmdTestTone4.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -673,7 +673,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmdTestTone4_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmdTestTone4.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -686,7 +686,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmdTestTone4
                 wCom = cmdTestTone4
@@ -708,7 +708,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbSpeeker2_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbSpeeker2.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -718,7 +718,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbSpeeker2_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbSpeeker2.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -731,7 +731,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmbSpeeker2
                 wCom = cmbSpeeker2
@@ -748,7 +748,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbSpeeker3_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbSpeeker3.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -758,7 +758,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbSpeeker3_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbSpeeker3.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
@@ -771,7 +771,7 @@ Partial Public Class frmAudioOutput
             Dim wCom As System.Windows.Forms.ComboBox
             Dim ret As String
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
             With cmbSpeeker3
                 wCom = cmbSpeeker3
@@ -787,7 +787,7 @@ Partial Public Class frmAudioOutput
     End Sub
 
     Private Sub cmbSpeeker4_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbSpeeker4.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
 
         If e.KeyCode = System.Windows.Forms.Keys.Up _
             Or e.KeyCode = System.Windows.Forms.Keys.Down _
@@ -797,7 +797,7 @@ Partial Public Class frmAudioOutput
 
     Private Sub cmbSpeeker4_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbSpeeker4.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> eFormLoadStats.Loaded Then Exit Sub
             'Disable Mouse Wheel
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
