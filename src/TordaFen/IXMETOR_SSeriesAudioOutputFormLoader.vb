@@ -192,8 +192,7 @@ Public Class IXMETOR_SSeriesAudioOutputFormLoader
         ' Renaming the control changes the channel. Index 0 is 2CH and 1 is MULTI, following the
         ' order the items were added.
         Dim ch As Integer = CInt(Text.RegularExpressions.Regex.Match(cb.Name, "[0-9]+").Value)
-        Dim sl As Integer = cb.SelectedIndex
-        mSendMessage("@SCH," & ch & "," & sl, True, 3, False, True)
+        mSendMessage("@SCH," & ch & "," & cb.SelectedIndex, True, 3, False, True)
     End Sub
 
     Private Shared Function GetPrivateField(name As String) As Object

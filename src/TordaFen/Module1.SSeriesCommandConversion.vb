@@ -222,10 +222,10 @@ Partial Module Module1
         'stSlave構造体に格納されている切り替えIDを格納
         If parameter > NAME_SLAVE7_CH4_DOWN Then
             'スレーブ7（CH4)以降
-            result = CInt((parameter - NAME_SLAVE7_CH4_DOWN) * 2).ToString '切り替え系以外のコマンドに出力枚数分の値を加算(スレーブ7CH4より後のparameterでは2)
+            result = ((parameter - NAME_SLAVE7_CH4_DOWN) * 2).ToString '切り替え系以外のコマンドに出力枚数分の値を加算(スレーブ7CH4より後のparameterでは2)
         Else
             '基本台
-            result = CInt((parameter - 1) * 2 + 1).ToString '同上(スレーブ7CH4までは1)
+            result = ((parameter - 1) * 2 + 1).ToString '同上(スレーブ7CH4までは1)
         End If
 
         Return result

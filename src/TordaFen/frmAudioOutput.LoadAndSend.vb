@@ -422,7 +422,7 @@ Partial Public Class frmAudioOutput
 
         ' gAnalogOutput counts from 1 while the combo index counts from 0. For example, a value of
         ' 2 selects index 1.
-        cmbAnalogOutput.SelectedIndex = CInt(gAnalogOutput) - 1
+        cmbAnalogOutput.SelectedIndex = gAnalogOutput - 1
 
         Select Case stMachineType
             Case eType.IXMETOR_SHD_001, eType.IXMETOR_SHD_001_MR, eType.IXMETOR_SHD_002, eType.IXMETOR_SSD_001
@@ -473,8 +473,7 @@ Partial Public Class frmAudioOutput
         Else
             Dim wReturn As String
             Dim ret = ""
-            Dim wCommand As String = "@SDO," & pCh & "," & pValue.SelectedIndex
-            wReturn = mSendMessage(wCommand, True, 3, False, True)
+            wReturn = mSendMessage("@SDO," & pCh & "," & pValue.SelectedIndex, True, 3, False, True)
             If wReturn <> "" Then
                 ret = wReturn
             End If
@@ -498,8 +497,7 @@ Partial Public Class frmAudioOutput
     Function SSFSend(ByVal pCh As Integer, ByVal pValue As Integer)
         Dim wReturn As String
         Dim ret = ""
-        Dim wCommand As String = "@SSF," & pCh & "," & pValue
-        wReturn = mSendMessage(wCommand, True, 3, False, True)
+        wReturn = mSendMessage("@SSF," & pCh & "," & pValue, True, 3, False, True)
         If wReturn <> "" Then ret = wReturn
 
         Return ret
