@@ -60,20 +60,20 @@ Partial Module Module1
 
     Public Function mSendMessageRSBackup(ByVal pMsg As String) As String
         Dim aData() As Byte
-        Dim aUtf8Data() As Byte
+        Dim aUnicodeData() As Byte
         Dim StartP As Integer
         Dim EndP As Integer
         Dim cnt As Integer
         Dim aStr As String
         Dim sjisEnc As Encoding
-        Dim utf8Enc As Encoding
+        Dim unicodeEnc As Encoding
         Dim strStr As String
         Dim aDataCnt As Integer
         Dim MaxTime As Date
         cnt = 0
         Do
             sjisEnc = Encoding.GetEncoding("shift-jis")
-            utf8Enc = Encoding.Unicode
+            unicodeEnc = Encoding.Unicode
 
             mSendMessageRSBackup = ""
             If stComPort = 0 Then
@@ -119,8 +119,8 @@ Partial Module Module1
                         ReDim aData(0 To aDataCnt - 1)
                         frmMainPanel.SerialPort1.Read(aData, 0, aDataCnt)
                         ' Replies are decoded as Shift-JIS into a .NET string.
-                        aUtf8Data = Encoding.Convert(sjisEnc, utf8Enc, aData)
-                        aStr = aStr + utf8Enc.GetString(aUtf8Data)
+                        aUnicodeData = Encoding.Convert(sjisEnc, unicodeEnc, aData)
+                        aStr = aStr + unicodeEnc.GetString(aUnicodeData)
                         ' A reply counts only once both an "@" and a following CR have arrived,
                         ' since it may come split over several reads.
                         If aStr <> "" Then

@@ -158,7 +158,7 @@ Partial Module Module1
         Dim bMsg As String
         Dim rSize As Integer
 
-        Dim utf8_enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift-jis")
+        Dim sjis_enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift-jis")
         Dim unicode_enc As System.Text.Encoding = System.Text.Encoding.Unicode
 
         mSendMessageRS = ""
@@ -205,7 +205,7 @@ Partial Module Module1
                 ReDim recvBinary((bytes - 1))
                 If bytes <> 0 Then frmMainPanel.SerialPort1.Read(recvBinary, 0, bytes)
 
-                recvBinary2 = System.Text.Encoding.Convert(utf8_enc, unicode_enc, recvBinary)
+                recvBinary2 = System.Text.Encoding.Convert(sjis_enc, unicode_enc, recvBinary)
                 bMsg = bMsg + unicode_enc.GetString(recvBinary2)
 
                 If bMsg = "" Then
@@ -264,7 +264,7 @@ Partial Module Module1
         Dim nIdxAdr As Integer
         Dim rSize As Integer
 
-        Dim utf8_enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift-jis")
+        Dim sjis_enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift-jis")
         Dim unicode_enc As System.Text.Encoding = System.Text.Encoding.Unicode
 
         mRecvMessageRS = ""
@@ -288,7 +288,7 @@ Partial Module Module1
                 ReDim recvBinary(bytes - 1)
                 If bytes <> 0 Then frmMainPanel.SerialPort1.Read(recvBinary, 0, bytes)
 
-                recvBinary2 = System.Text.Encoding.Convert(utf8_enc, unicode_enc, recvBinary)
+                recvBinary2 = System.Text.Encoding.Convert(sjis_enc, unicode_enc, recvBinary)
                 bMsg = sRecvRest + unicode_enc.GetString(recvBinary2)
                 sRecvRest = ""
 
@@ -336,7 +336,7 @@ Partial Module Module1
         Dim flowX As Boolean
         Dim temFlg As Boolean
 
-        Dim utf8_enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift-jis")
+        Dim sjis_enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift-jis")
         Dim unicode_enc As System.Text.Encoding = System.Text.Encoding.Unicode
 
         Dim rtmTemp As Integer
@@ -455,7 +455,7 @@ Partial Module Module1
                         rcvBytes = frmMainPanel.SerialPort1.BytesToRead
                         ReDim rMsgBinary((rcvBytes - 1))
                         frmMainPanel.SerialPort1.Read(rMsgBinary, 0, rcvBytes)
-                        rMsgBinary2 = System.Text.Encoding.Convert(utf8_enc, unicode_enc, rMsgBinary)
+                        rMsgBinary2 = System.Text.Encoding.Convert(sjis_enc, unicode_enc, rMsgBinary)
                         bMsg = bMsg + unicode_enc.GetString(rMsgBinary2)
 
                         mSendMessageRSBinary = CheckMsgBitmap(bMsg)
