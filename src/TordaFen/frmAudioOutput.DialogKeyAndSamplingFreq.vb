@@ -46,7 +46,7 @@ Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Fo
         Return bResult
     End Function
 
-    Private Sub frmSetAudioOutput_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Disposed
+    Private Sub frmAudioOutput_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Disposed
         gTaskFlag(31) = False
     End Sub
 

@@ -22,7 +22,7 @@ Public Class frmAudioOutput700
     ''' </summary>
     Dim wMsg As String
 
-    Private Sub frmSetAudioOutput_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmAudioOutput700_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Clears the flag set at the end of a successful Load.
         gTaskFlag(31) = False
     End Sub
@@ -213,7 +213,7 @@ EndProc:
 
     End Function
 
-    Private Sub frmAudioOutput_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmAudioOutput700_Load(sender As Object, e As EventArgs) Handles Me.Load
         _tabPageManager = New TabPageManager(TabControl1)
 
         LoadFlag = 0
@@ -364,7 +364,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmdTestTone1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdTestTone1A.SelectedIndexChanged
+    Private Sub cmdTestTone1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdTestTone1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
 
@@ -405,7 +405,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbSpeeker1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSpeeker1A.SelectedIndexChanged
+    Private Sub cmbSpeeker1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSpeeker1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
 
@@ -455,7 +455,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbMultiAudio1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMultiAudio1A.SelectedIndexChanged
+    Private Sub cmbMultiAudio1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMultiAudio1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
 
@@ -484,7 +484,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbOutputConnector1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector1A.SelectedIndexChanged
+    Private Sub cmbOutputConnector1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -534,7 +534,7 @@ EndProc:
         End If
     End Sub
 
-    Private Sub numLipSync2_ValueChanged(sender As Object, e As EventArgs) Handles numLipSync2A.ValueChanged
+    Private Sub numLipSync2A_ValueChanged(sender As Object, e As EventArgs) Handles numLipSync2A.ValueChanged
         Dim num1 As NumericUpDown
         Dim wMsg As String
 
@@ -562,7 +562,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbSamplingFreq2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSamplingFreq2A.SelectedIndexChanged
+    Private Sub cmbSamplingFreq2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSamplingFreq2A.SelectedIndexChanged
         Dim wRc As String
         Try
             If LoadFlag <> 2 Then Exit Sub
@@ -590,7 +590,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbOutputConnector2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector2A.SelectedIndexChanged
+    Private Sub cmbOutputConnector2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -618,7 +618,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbMultiAudio2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMultiAudio2A.SelectedIndexChanged
+    Private Sub cmbMultiAudio2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMultiAudio2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -647,7 +647,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmdTestTone2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdTestTone2A.SelectedIndexChanged
+    Private Sub cmdTestTone2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdTestTone2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -681,7 +681,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbSpeeker2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSpeeker2A.SelectedIndexChanged
+    Private Sub cmbSpeeker2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSpeeker2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -728,7 +728,7 @@ EndProc:
         End If
     End Sub
 
-    Private Sub numLipSync1_ValueChanged(sender As Object, e As EventArgs) Handles numLipSync1A.ValueChanged
+    Private Sub numLipSync1A_ValueChanged(sender As Object, e As EventArgs) Handles numLipSync1A.ValueChanged
         Dim num1 As NumericUpDown
         Dim wMsg As String
 
@@ -775,7 +775,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbDigitalOutput1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput1A.SelectedIndexChanged
+    Private Sub cmbDigitalOutput1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -805,7 +805,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbDigitalOutput2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput2A.SelectedIndexChanged
+    Private Sub cmbDigitalOutput2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -835,7 +835,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbDigitalOutput5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput1B.SelectedIndexChanged
+    Private Sub cmbDigitalOutput1B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput1B.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
