@@ -331,7 +331,7 @@ Partial Module Module1
             ' Must come after the clearing loop above, or the default names would be wiped again.
             ' Saving comes last so the stored state includes the grid reset.
             mSetFormatName()
-            stSwitchingMode = 1
+            stSwitchingMode = SWITCHING_MODE_VA
             InitializeCombinationVideoGrid()
             mSaveMe()
         Catch ex As Exception

@@ -308,11 +308,11 @@ Partial Module Module1
                 frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR049, 3000)
             End If
         ElseIf InStr(pMsg, "@ERR,3") Then
-            ' The ERR,3 message is held back while gTaskFlag(7) is set, and for machine types 17
-            ' to 20 also while gTaskFlag(27) is set.
+            ' The ERR,3 message is held back while gTaskFlag(TASK_BACKUP) is set, and for machine types 17
+            ' to 20 also while gTaskFlag(TASK_VIDEO_EDID) is set.
             Select Case stMachineType
                 Case IXMETOR_701UHD To IXMETOR_802UHD
-                    If gTaskFlag(27) = False And gTaskFlag(7) = False Then
+                    If gTaskFlag(TASK_VIDEO_EDID) = False And gTaskFlag(TASK_BACKUP) = False Then
                         If pMsgFlag Then
                             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR050, 3000)
                         End If
@@ -320,7 +320,7 @@ Partial Module Module1
 
                 Case Else
                     'ERR,3 wait until complete
-                    If gTaskFlag(7) = False Then
+                    If gTaskFlag(TASK_BACKUP) = False Then
                         If pMsgFlag Then
                             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR050, 3000)
                         End If

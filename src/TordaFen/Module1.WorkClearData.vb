@@ -255,7 +255,7 @@ Partial Module Module1
 
             ' stBusy also starts at -1, not 0.
             stBusy = -1
-            stSwitchingMode = 1 'CONNECT MODE
+            stSwitchingMode = SWITCHING_MODE_VA 'CONNECT MODE
 
             ' Each entry is created, then Initialize runs, then Clear, in that order. The same
             ' three steps repeat for every table below.

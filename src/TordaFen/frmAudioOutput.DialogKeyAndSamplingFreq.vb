@@ -47,7 +47,7 @@ Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Fo
     End Function
 
     Private Sub frmAudioOutput_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Disposed
-        gTaskFlag(31) = False
+        gTaskFlag(TASK_AUDIO_OUTPUT) = False
     End Sub
 
     '----------------------------------------------------------------------------

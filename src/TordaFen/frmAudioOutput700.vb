@@ -24,7 +24,7 @@ Public Class frmAudioOutput700
 
     Private Sub frmAudioOutput700_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Clears the flag set at the end of a successful Load.
-        gTaskFlag(31) = False
+        gTaskFlag(TASK_AUDIO_OUTPUT) = False
     End Sub
 
     Private Sub LoadcmbSamplingFreq(ByVal pCmbobox As ComboBox)
@@ -234,7 +234,7 @@ EndProc:
         End If
         LoadFlag = 2
         ' This flag is cleared in the Disposed handler.
-        gTaskFlag(31) = True
+        gTaskFlag(TASK_AUDIO_OUTPUT) = True
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
