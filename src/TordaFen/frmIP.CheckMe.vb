@@ -27,7 +27,7 @@ Partial Public Class frmIP
         ' Other machine types skip it.
         Select Case stMachineType
             Case [MACHINE_TYPE].MED_IXMETOR201WX
-                If stIXMETOR804FDOpt > 0 Then
+                If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                     If mCheckIP(txIp21, txIp22, txIp23, txIp24) = False Then
                         MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
                         Exit Function
@@ -41,7 +41,7 @@ Partial Public Class frmIP
             MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
             Exit Function
         End If
-        If stIXMETOR804FDOpt > 0 Then
+        If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
             If mCheckSubNetMask(txSub21, txSub22, txsub23, txSub24) = False Then
                 MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
                 Exit Function
@@ -51,7 +51,7 @@ Partial Public Class frmIP
             MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
             Exit Function
         End If
-        If stIXMETOR804FDOpt > 0 Then
+        If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
             If mCheckGateway(txGwa21, txGwa22, txGwa23, txGwa24) = False Then
                 MsgBox(My.Resources.STR004, MsgBoxStyle.Critical)
                 Exit Function
@@ -388,7 +388,7 @@ Partial Public Class frmIP
             ' Ports 9 and 10 exist only on MED_IXMETOR201WX when stIXMETOR804FDOpt is above zero. A value
             ' of 1 or 2 validates 10 ports, and 3 or more validates 12.
             Case [MACHINE_TYPE].MED_IXMETOR201WX
-                If stIXMETOR804FDOpt > 0 Then
+                If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                     'Port9
                     IPtmp = Val(txPort9.Text)
                     ' Same port number rules as Ports 1 to 8. The allowed values have to stay in
@@ -470,7 +470,7 @@ Partial Public Class frmIP
                 End If
                 ' This test is separate from the one above, but a value above 2 is also above
                 ' zero. Ports 11 and 12 are therefore only ever checked together with 9 and 10.
-                If stIXMETOR804FDOpt > 2 Then
+                If stIXMETOR804FDOpt > IXMETOR804FD_OPT_KEY Then
                     'Port11
                     IPtmp = Val(txPort11.Text)
                     ' Same port number rules as the other ports.

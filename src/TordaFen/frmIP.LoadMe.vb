@@ -58,21 +58,21 @@ Partial Public Class frmIP
                             .TabPages.RemoveAt(5)
                             .TabPages.RemoveAt(4)
                     End Select
-                Case 13, 15, 17
+                Case IXMETOR_701, IXMETOR_501, IXMETOR_701UHD
                     .TabPages.RemoveAt(5)
                     .TabPages.RemoveAt(4)
                     .TabPages.RemoveAt(3)
                     .TabPages.RemoveAt(1)
-                Case 12, 14, 18
+                Case IXMETOR_702, IXMETOR_502, IXMETOR_702UHD
                     .TabPages.RemoveAt(5)
                     .TabPages.RemoveAt(4)
                     .TabPages.RemoveAt(1)
-                Case 4, 5, 6, 7, 8, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
                     .TabPages.RemoveAt(5)
                     .TabPages.RemoveAt(4)
                     .TabPages.RemoveAt(3)
                     .TabPages.RemoveAt(2)
-                Case 16
+                Case IXMETOR_EX32
                     .TabPages.RemoveAt(5)
                     .TabPages.RemoveAt(4)
                     .TabPages.RemoveAt(3)
@@ -241,7 +241,7 @@ Partial Public Class frmIP
         ' leave cmbRS_Func2 untouched. Models 12 to 18 use entry 1 for SCI B port 1 below instead.
         Select Case stMachineType
             ' 2019/09/06 IXMETOR Upgrade & IXMETOR Key追加
-            Case 4, 5, 6, 7, 8, 9, MACHINE_TYPE_IXMETOR804FD
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, MACHINE_TYPE_IXMETOR804FD
                 cmbRS_Func2.SelectedIndex = gPortConfigTBL(1).Mode
                 cmbBps2.SelectedIndex = stComFormat(gPortConfigTBL(1).Format).Bps
                 cmbDataBit2.SelectedIndex = stComFormat(gPortConfigTBL(1).Format).DataBit
@@ -301,7 +301,7 @@ Partial Public Class frmIP
             ' These models take SCI B ports from entries 1 and 2, one entry lower than the 804FD,
             ' and lock the mode at index 1. Port 2 is filled only when there is more than one
             ' output.
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 cmbOutBSCIConnect.SelectedIndex = gPortConfigTBL(0).OutBSCIConnect
 
                 cmbRS_Func1B.SelectedIndex = 1
@@ -320,7 +320,7 @@ Partial Public Class frmIP
                     cmbStopBit2B.SelectedIndex = stComFormat(gPortConfigTBL(2).Format).StopBit
                 End If
             ' Unlike models 12 to 15, the stored mode is shown and the mode combo stays enabled.
-            Case 17, 18
+            Case IXMETOR_701UHD, IXMETOR_702UHD
                 cmbOutBSCIConnect.SelectedIndex = gPortConfigTBL(0).OutBSCIConnect
 
                 cmbRS_Func1B.SelectedIndex = gPortConfigTBL(1).Mode

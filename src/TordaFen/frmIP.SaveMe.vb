@@ -108,8 +108,8 @@ Partial Public Class frmIP
             ' 10 only, and values above 2 also save ports 11 and 12. For all other types, entries
             ' 14 to 17 keep their previous contents.
             Select Case stMachineType
-                Case 10
-                    If stIXMETOR804FDOpt > 0 Then
+                Case IXMETOR_804FD
+                    If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                         '  eth_9
                         gPortConfigTBL(14).Mode = .cmbLAN_Func9.SelectedIndex
                         gPortConfigTBL(14).PJLink = .cmbPJLink9.SelectedIndex
@@ -132,7 +132,7 @@ Partial Public Class frmIP
                         gPortConfigTBL(15).Pass = .txPass10.Text
                     End If
                     'OutB
-                    If stIXMETOR804FDOpt > 2 Then
+                    If stIXMETOR804FDOpt > IXMETOR804FD_OPT_KEY Then
                         '  eth_11
                         gPortConfigTBL(16).Mode = .cmbLAN_Func11.SelectedIndex
                         gPortConfigTBL(16).PJLink = .cmbPJLink11.SelectedIndex
@@ -168,8 +168,8 @@ Partial Public Class frmIP
             ' on the machine type. The OutA 1 and OutA 2 formats above are written for every type
             ' before this Select runs.
             Select Case stMachineType
-                Case 10
-                    If stIXMETOR804FDOpt > 0 Then
+                Case IXMETOR_804FD
+                    If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                         'OutB 1
                         gPortConfigTBL(2).Format = mGetBaudRate(.cmbBps1B.SelectedIndex, .cmbDataBit1B.SelectedIndex, .cmbParity1B.SelectedIndex, .cmbStopBit1B.SelectedIndex)
                         'OutB 2
@@ -177,7 +177,7 @@ Partial Public Class frmIP
                     End If
                     ' OutB 3 and 4 follow the same option threshold as LAN ports 11 and 12, so the
                     ' serial and LAN option checks should change together.
-                    If (stIXMETOR804FDOpt > 2) Then
+                    If (stIXMETOR804FDOpt > IXMETOR804FD_OPT_KEY) Then
                         'OutB 3
                         gPortConfigTBL(4).Format = mGetBaudRate(.cmbBps3B.SelectedIndex, .cmbDataBit3B.SelectedIndex, .cmbParity3B.SelectedIndex, .cmbStopBit3B.SelectedIndex)
                         'OutB 4
@@ -187,7 +187,7 @@ Partial Public Class frmIP
                 ' written just above. Moving the OutA 2 line below this Select would swap which
                 ' port's settings end up in entry 1. Entry 0 also takes the OutBSCIConnect index
                 ' here.
-                Case 12, 13, 14, 15, 17, 18
+                Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501, IXMETOR_701UHD, IXMETOR_702UHD
                     gPortConfigTBL(0).OutBSCIConnect = .cmbOutBSCIConnect.SelectedIndex
                     'OutB 1
                     gPortConfigTBL(1).Format = mGetBaudRate(.cmbBps1B.SelectedIndex, .cmbDataBit1B.SelectedIndex, .cmbParity1B.SelectedIndex, .cmbStopBit1B.SelectedIndex)
@@ -195,14 +195,14 @@ Partial Public Class frmIP
                         'OutB 2
                         gPortConfigTBL(2).Format = mGetBaudRate(.cmbBps2B.SelectedIndex, .cmbDataBit2B.SelectedIndex, .cmbParity2B.SelectedIndex, .cmbStopBit2B.SelectedIndex)
                     End If
-                Case 26
+                Case IXMETOR_701AMP
                     'OutA 2
                     gPortConfigTBL(1).Format = mGetBaudRate(.cmbBps2.SelectedIndex, .cmbDataBit2.SelectedIndex, .cmbParity2.SelectedIndex, .cmbStopBit2.SelectedIndex)
                     'OutB 1
                     gPortConfigTBL(2).Format = mGetBaudRate(.cmbBps1B.SelectedIndex, .cmbDataBit1B.SelectedIndex, .cmbParity1B.SelectedIndex, .cmbStopBit1B.SelectedIndex)
                     'OutB 2
                     gPortConfigTBL(3).Format = mGetBaudRate(.cmbBps2B.SelectedIndex, .cmbDataBit2B.SelectedIndex, .cmbParity2B.SelectedIndex, .cmbStopBit2B.SelectedIndex)
-                Case 19, 20
+                Case IXMETOR_801UHD, IXMETOR_802UHD
                     ' Types 19 and 20 store the value looked up through SCIConnectParameters,
                     ' while types 12 to 18 store the raw combo index. Keep the two cases apart
                     ' when editing.
@@ -218,7 +218,7 @@ Partial Public Class frmIP
                 ' Types 21 to 24 leave entry 1 alone and keep OutB 1 in entry 2. Entry 21 takes
                 ' its format from the stored PanelRSCommunications(0) values rather than from
                 ' combo boxes on this form.
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     'OutB 1
                     gPortConfigTBL(2).Format = mGetBaudRate(.cmbBps1B.SelectedIndex, .cmbDataBit1B.SelectedIndex, .cmbParity1B.SelectedIndex, .cmbStopBit1B.SelectedIndex)
                     'IXMETOR SD H C
@@ -231,11 +231,11 @@ Partial Public Class frmIP
             Select Case stMachineType
                 ' Types 12 to 15 set no serial mode except entry 0 at the end. In this block,
                 ' entries 1 and 2 have modes only for types 17 to 26.
-                Case 4, 5, 6, 7, 8, 9, 10
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD
                     'OutA 2
                     gPortConfigTBL(1).Mode = .cmbRS_Func2.SelectedIndex
 
-                Case 17, 18
+                Case IXMETOR_701UHD, IXMETOR_702UHD
                     'OutB 1
                     gPortConfigTBL(1).Mode = .cmbRS_Func1B.SelectedIndex
                     If stOutputMax > 1 Then
@@ -245,7 +245,7 @@ Partial Public Class frmIP
 
                 ' Entry 3 takes OutB 3's mode whatever stOutputMax is, matching the format step
                 ' above.
-                Case 19, 20
+                Case IXMETOR_801UHD, IXMETOR_802UHD
                     'OutB 1
                     gPortConfigTBL(1).Mode = .cmbRS_Func1B.SelectedIndex
                     If stOutputMax > 1 Then
@@ -256,7 +256,7 @@ Partial Public Class frmIP
                     'OutB 3
                     gPortConfigTBL(3).Mode = .cmbRS_Func3B.SelectedIndex
 
-                Case 26
+                Case IXMETOR_701AMP
                     'OutA 2
                     gPortConfigTBL(1).Mode = .cmbRS_Func2.SelectedIndex
                     'OutB 1
@@ -264,7 +264,7 @@ Partial Public Class frmIP
                     'OutB 2
                     gPortConfigTBL(3).Mode = .cmbRS_Func2B.SelectedIndex
 
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     'OutB 1
                     gPortConfigTBL(2).Mode = .cmbRS_Func1B.SelectedIndex
                     'OutB 2
@@ -313,7 +313,7 @@ Partial Public Class frmIP
 
         With Me
             'OutB 5
-            If (stMachineType = 10) AndAlso (stIXMETOR804FDOpt > 0) Then
+            If (stMachineType = IXMETOR_804FD) AndAlso (stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS) Then
                 stGwaOpt(0) = CInt(.txGwa21.Text)
                 stGwaOpt(1) = CInt(.txGwa22.Text)
                 stGwaOpt(2) = CInt(.txGwa23.Text)
@@ -326,7 +326,7 @@ Partial Public Class frmIP
             stGwa(3) = CInt(.txGwa14.Text)
 
             'OutB5
-            If (stMachineType = 10) AndAlso (stIXMETOR804FDOpt > 0) Then
+            If (stMachineType = IXMETOR_804FD) AndAlso (stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS) Then
                 stSubOpt(0) = CInt(.txSub21.Text)
                 stSubOpt(1) = CInt(.txSub22.Text)
                 stSubOpt(2) = CInt(.txsub23.Text)
@@ -339,7 +339,7 @@ Partial Public Class frmIP
             stSub(3) = CInt(.txSub14.Text)
 
             'OutB5
-            If (stMachineType = 10) AndAlso (stIXMETOR804FDOpt > 0) Then
+            If (stMachineType = IXMETOR_804FD) AndAlso (stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS) Then
                 stIPOpt(0) = CInt(.txIp21.Text)
                 stIPOpt(1) = CInt(.txIp22.Text)
                 stIPOpt(2) = CInt(.txIp23.Text)
@@ -362,7 +362,7 @@ Partial Public Class frmIP
 
         With Me
             'OutB 5
-            If (stMachineType = 10) AndAlso (stIXMETOR804FDOpt > 0) Then
+            If (stMachineType = IXMETOR_804FD) AndAlso (stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS) Then
                 wGwaOpt(0) = CInt(.txGwa21.Text)
                 wGwaOpt(1) = CInt(.txGwa22.Text)
                 wGwaOpt(2) = CInt(.txGwa23.Text)
@@ -375,7 +375,7 @@ Partial Public Class frmIP
             wGwa(3) = CInt(.txGwa14.Text)
 
             'OutB5
-            If (stMachineType = 10) AndAlso (stIXMETOR804FDOpt > 0) Then
+            If (stMachineType = IXMETOR_804FD) AndAlso (stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS) Then
                 wSubOpt(0) = CInt(.txSub21.Text)
                 wSubOpt(1) = CInt(.txSub22.Text)
                 wSubOpt(2) = CInt(.txsub23.Text)
@@ -388,7 +388,7 @@ Partial Public Class frmIP
             wSub(3) = CInt(.txSub14.Text)
 
             'OutB5
-            If (stMachineType = 10) AndAlso (stIXMETOR804FDOpt > 0) Then
+            If (stMachineType = IXMETOR_804FD) AndAlso (stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS) Then
                 wIPOpt(0) = CInt(.txIp21.Text)
                 wIPOpt(1) = CInt(.txIp22.Text)
                 wIPOpt(2) = CInt(.txIp23.Text)

@@ -17,9 +17,9 @@ Partial Public Class frmIP
         Dim i As Integer
         Dim sw As Boolean
         Select Case stMachineType
-            Case 10
+            Case IXMETOR_804FD
                 ' Option-board addresses are sent only for machine type 10 with an option fitted.
-                If stIXMETOR804FDOpt > 0 Then
+                If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
 
                     'Gwa Opt
                     sw = False
@@ -153,12 +153,12 @@ Partial Public Class frmIP
 
         Select Case stMachineType
             ' Port 1 mode: types 12 to 16 send it without a port number.
-            Case 4, 5, 6, 7, 8, 9, 10, 17, 18, 19, 20, 21, 22, 23, 24, 26
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208, IXMETOR_701AMP
                 'Port Mode
                 strCom = "@SCF," & 1 & "," & gPortConfigTBL(0).Mode
                 Call mSendMessage(strCom, True, 3, False, True)
 
-            Case 12, 13, 14, 15, 16
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501, IXMETOR_EX32
                 'Port Mode
                 strCom = "@SCF," & gPortConfigTBL(0).Mode
                 Call mSendMessage(strCom, True, 3, False, True)
@@ -168,9 +168,9 @@ Partial Public Class frmIP
         Dim mm As tagComFormat
         ' Port 1 format: type 16 has no port number. Type 26 builds it from GetComFormat(1)
         ' fields, e.g. "@SCT,1,bps,databit,parity,stopbit".
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             strCom = "@SCT," & gPortConfigTBL(0).Format
-        ElseIf stMachineType = 26 Then
+        ElseIf stMachineType = IXMETOR_701AMP Then
             mm = GetComFormat(1)
             strCom = "@SCT," & 1 & "," & mm.Bps & "," & mm.DataBit & "," & mm.Parity & "," & mm.StopBit
         Else
@@ -180,7 +180,7 @@ Partial Public Class frmIP
 
 
         Select Case stMachineType
-            Case 4, 5, 6, 7, 8, 9, 10 'IXMETOR-501,515,508,608HD-MK2,1617,1616FD,804FD
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD 'IXMETOR-501,515,508,608HD-MK2,1617,1616FD,804FD
                 'Port Mode
                 strCom = "@SCF," & 2 & "," & gPortConfigTBL(1).Mode
                 Call mSendMessage(strCom, True, 3, False, True)
@@ -190,7 +190,7 @@ Partial Public Class frmIP
 
                 ' An option value above 0 adds ports 3 and 4, and a value above 2 also adds ports
                 ' 5 and 6.
-                If stIXMETOR804FDOpt > 0 Then
+                If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                     'Port Format
                     strCom = "@SCT," & 3 & "," & gPortConfigTBL(2).Format
                     Call mSendMessage(strCom, True, 3, False, True)
@@ -199,7 +199,7 @@ Partial Public Class frmIP
                     Call mSendMessage(strCom, True, 3, False, True)
                 End If
 
-                If stIXMETOR804FDOpt > 2 Then
+                If stIXMETOR804FDOpt > IXMETOR804FD_OPT_KEY Then
                     'Port Format(PC1)
                     strCom = "@SCT," & 5 & "," & gPortConfigTBL(4).Format
                     Call mSendMessage(strCom, True, 3, False, True)
@@ -208,7 +208,7 @@ Partial Public Class frmIP
                     Call mSendMessage(strCom, True, 3, False, True)
                 End If
 
-            Case 12, 13, 14, 15 'IXMETOR-2002,202LITEA,402,803
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501 'IXMETOR-2002,202LITEA,402,803
                 'OutBSCIConnect
                 strCom = "@SCD," & gPortConfigTBL(0).OutBSCIConnect
                 Call mSendMessage(strCom, True, 3, False, True)
@@ -223,7 +223,7 @@ Partial Public Class frmIP
                     Call mSendMessage(strCom, True, 3, False, True)
                 End If
 
-            Case 17, 18 'IXMETOR-1600DP,1600W
+            Case IXMETOR_701UHD, IXMETOR_702UHD 'IXMETOR-1600DP,1600W
                 'OutBSCIConnect
                 strCom = "@SCD," & gPortConfigTBL(0).OutBSCIConnect
                 Call mSendMessage(strCom, True, 3, False, True)
@@ -246,7 +246,7 @@ Partial Public Class frmIP
                     Call mSendMessage(strCom, True, 3, False, True)
                 End If
 
-            Case 19, 20 'IXMETOR-3200UC,5200UC
+            Case IXMETOR_801UHD, IXMETOR_802UHD 'IXMETOR-3200UC,5200UC
                 'OutBSCIConnect
                 strCom = "@SCD," & gPortConfigTBL(0).OutBSCIConnect
                 Call mSendMessage(strCom, True, 3, False, True)
@@ -275,7 +275,7 @@ Partial Public Class frmIP
                 strCom = "@SCT," & 4 & "," & gPortConfigTBL(3).Format
                 Call mSendMessage(strCom, True, 3, False, True)
 
-            Case 26
+            Case IXMETOR_701AMP
                 ' The table row is the port number minus one. The loop includes port 1, so for
                 ' type 26 its mode and format go out again after the commands sent above.
                 For i As Integer = 1 To 4
@@ -289,7 +289,7 @@ Partial Public Class frmIP
             ' Device ports do not map one to one onto table rows here. Ports 2 and 3 use rows 2
             ' and 3, and ports 4 to 11 use rows 21 to 28. The format commands take port 2 from row
             ' 2 and port 3 from row 21.
-            Case 21, 22, 23, 24 'IXMETOR-3200DS,5200DS,7200DS,3280DS
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208 'IXMETOR-3200DS,5200DS,7200DS,3280DS
                 'Port Mode
                 strCom = "@SCF," & 2 & "," & gPortConfigTBL(2).Mode
                 Call mSendMessage(strCom, True, 3, False, True)

@@ -62,10 +62,10 @@ Partial Public Class frmIP
         ' -グループ内ID(9または99)(NSID)
         Select Case stMachineType
             ' Type 10 hides the connection choice just as unlisted types do.
-            Case 10
+            Case IXMETOR_804FD
                 lblOutBSCIConnect.Visible = False
                 cmbOutBSCIConnect.Visible = False
-            Case 13, 15, 17
+            Case IXMETOR_701, IXMETOR_501, IXMETOR_701UHD
                 With cmbOutBSCIConnect
                     ' Clearing first means the list holds exactly the items added here.
                     .Items.Clear()
@@ -74,7 +74,7 @@ Partial Public Class frmIP
                 End With
                 lblOutBSCIConnect.Visible = True
                 cmbOutBSCIConnect.Visible = True
-            Case 12, 14, 18
+            Case IXMETOR_702, IXMETOR_502, IXMETOR_702UHD
                 With cmbOutBSCIConnect
                     .Items.Clear()
                     .Items.Add(My.Resources.STR181)
@@ -83,7 +83,7 @@ Partial Public Class frmIP
                 End With
                 lblOutBSCIConnect.Visible = True
                 cmbOutBSCIConnect.Visible = True
-            Case 19
+            Case IXMETOR_801UHD
                 With cmbOutBSCIConnect
                     .Items.Clear()
                     .Items.Add(My.Resources.STR181)
@@ -94,7 +94,7 @@ Partial Public Class frmIP
                 End With
                 lblOutBSCIConnect.Visible = True
                 cmbOutBSCIConnect.Visible = True
-            Case 20
+            Case IXMETOR_802UHD
                 With cmbOutBSCIConnect
                     .Items.Clear()
                     .Items.Add(My.Resources.STR181)
@@ -110,7 +110,7 @@ Partial Public Class frmIP
         End Select
 
         ' IXMETOR-1604用(RS-232C)
-        If stMachineType = 26 Then
+        If stMachineType = IXMETOR_701AMP Then
             SetBaudrateComboBox(cmbBps1)
             SetBaudrateComboBox(cmbBps2)
             SetBaudrateComboBox(cmbBps1B)
@@ -137,14 +137,14 @@ Partial Public Class frmIP
 
         ' IXMETOR-6203
         ' SCI-B接続タイプ追加
-        If stMachineType = 21 OrElse stMachineType = 22 OrElse stMachineType = 23 OrElse stMachineType = 24 Then
+        If stMachineType = IXMETOR_6203 OrElse stMachineType = IXMETOR_6204 OrElse stMachineType = IXMETOR_6206 OrElse stMachineType = IXMETOR_6208 Then
             ' Only types 21 to 24 get these handlers, and they are also the only types that show
             ' Button1.
             AddEventHandlerInIXMETOR6203()
         End If
 
         '=== 詳細設定 ===
-        If stMachineType = 21 OrElse stMachineType = 22 OrElse stMachineType = 23 OrElse stMachineType = 24 Then
+        If stMachineType = IXMETOR_6203 OrElse stMachineType = IXMETOR_6204 OrElse stMachineType = IXMETOR_6206 OrElse stMachineType = IXMETOR_6208 Then
             Button1.Visible = True
         Else
             Button1.Visible = False
@@ -167,12 +167,12 @@ Partial Public Class frmIP
         cmbPJLink8_SelectedIndexChanged(sender, e)  'cmbPJLink8
         ' Entries 9 and 10 exist only for type 10 with option above 0, and entries 11 and 12 only
         ' with option above 2.
-        If stMachineType = 10 Then
-            If stIXMETOR804FDOpt > 0 Then
+        If stMachineType = IXMETOR_804FD Then
+            If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                 cmbPJLink9_SelectedIndexChanged(sender, e)  'cmbPJLink9
                 cmbPJLink10_SelectedIndexChanged(sender, e) 'cmbPJLink10
             End If
-            If stIXMETOR804FDOpt > 2 Then
+            If stIXMETOR804FDOpt > IXMETOR804FD_OPT_KEY Then
                 cmbPJLink11_SelectedIndexChanged(sender, e) 'cmbPJLink11
                 cmbPJLink12_SelectedIndexChanged(sender, e) 'cmbPJLink12
             End If
@@ -187,14 +187,14 @@ Partial Public Class frmIP
         cmbMode9_SelectedIndexChanged(sender, e)        '(MODE9接続先)
         cmbMode10_SelectedIndexChanged(sender, e)       '(MODE10接続先)
 
-        If stMachineType = 10 Then
-            If stIXMETOR804FDOpt > 0 Then
+        If stMachineType = IXMETOR_804FD Then
+            If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                 '(LAN接続機能割当9)
                 cmbLAN_Func9_SelectedIndexChanged(sender, e)
                 '(LAN接続機能割当10)
                 cmbLAN_Func10_SelectedIndexChanged(sender, e)
             End If
-            If stIXMETOR804FDOpt > 2 Then
+            If stIXMETOR804FDOpt > IXMETOR804FD_OPT_KEY Then
                 '(LAN接続機能割当11)
                 cmbLAN_Func11_SelectedIndexChanged(sender, e)
                 '(LAN接続機能割当12)
@@ -204,12 +204,12 @@ Partial Public Class frmIP
 
         ' The PJLink 9 to 12 handlers run a second time here, after the LAN function handlers for
         ' the same entries.
-        If stMachineType = 10 Then
-            If stIXMETOR804FDOpt > 0 Then
+        If stMachineType = IXMETOR_804FD Then
+            If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                 cmbPJLink9_SelectedIndexChanged(sender, e)  'cmbPJLink9
                 cmbPJLink10_SelectedIndexChanged(sender, e) 'cmbPJLink10
             End If
-            If stIXMETOR804FDOpt > 2 Then
+            If stIXMETOR804FDOpt > IXMETOR804FD_OPT_KEY Then
                 cmbPJLink11_SelectedIndexChanged(sender, e) 'cmbPJLink11
                 cmbPJLink12_SelectedIndexChanged(sender, e) 'cmbPJLink12
             End If
