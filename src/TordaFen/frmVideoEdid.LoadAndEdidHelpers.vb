@@ -147,7 +147,7 @@ Partial Public Class frmVideoEdid
         pCombobox.Items.Add(My.Resources.STR156)
         wEdidNo(cnt) = 0
         cnt += 1
-        If (stMachineType = 10) Then
+        If (stMachineType = IXMETOR_804FD) Then
             pCombobox.Items.Add(My.Resources.STR169)
             wEdidNo(cnt) = 1
             cnt += 1
@@ -163,8 +163,8 @@ Partial Public Class frmVideoEdid
 
             ' An option other than 2 or 4 adds nothing, the same as 0.
             Select Case stIXMETOR804FDOpt
-                Case 0
-                Case 2
+                Case IXMETOR804FD_OPT_PASS
+                Case IXMETOR804FD_OPT_KEY
                     pCombobox.Items.Add(My.Resources.STR173)
                     wEdidNo(cnt) = 5
                     cnt += 1
@@ -402,7 +402,7 @@ Partial Public Class frmVideoEdid
         SetEDID(cmbEDID7)
         SetEDID(cmbEDID8)
 
-        If (stMachineType = 10) Then
+        If (stMachineType = IXMETOR_804FD) Then
             ' Pages are removed from the highest index down. RemoveAt shifts the later pages left,
             ' so removing upward would take the wrong pages. Model 10 keeps pages 0-4 and the
             ' former pages 9-11.
@@ -415,13 +415,13 @@ Partial Public Class frmVideoEdid
             ' Model 10 keeps 4 output pages for option 0, 6 for option 2, and all 8 for option 4
             ' or any other value. This matches the entries added to numOutputNo below.
             Select Case stIXMETOR804FDOpt
-                Case 0
+                Case IXMETOR804FD_OPT_PASS
                     TabOutput.TabPages.RemoveAt(7)
                     TabOutput.TabPages.RemoveAt(6)
                     TabOutput.TabPages.RemoveAt(5)
                     TabOutput.TabPages.RemoveAt(4)
 
-                Case 2
+                Case IXMETOR804FD_OPT_KEY
                     TabOutput.TabPages.RemoveAt(7)
                     TabOutput.TabPages.RemoveAt(6)
 
@@ -462,15 +462,15 @@ Partial Public Class frmVideoEdid
 
         If (gGIVFlag = True) Then
 
-            If (stMachineType = 10) Then
+            If (stMachineType = IXMETOR_804FD) Then
                 SetEdidStatus(1, lblEDIDInfo1)
                 SetEdidStatus(2, lblEDIDInfo2)
                 SetEdidStatus(3, lblEDIDInfo3)
                 SetEdidStatus(4, lblEDIDInfo4)
 
                 Select Case stIXMETOR804FDOpt
-                    Case 0
-                    Case 2
+                    Case IXMETOR804FD_OPT_PASS
+                    Case IXMETOR804FD_OPT_KEY
                         SetEdidStatus(5, lblEDIDInfo5)
                         SetEdidStatus(6, lblEDIDInfo6)
                     Case 4
@@ -585,7 +585,7 @@ Partial Public Class frmVideoEdid
 
             ' Other models show only the PC timing for inputs 6-9. Model 10 sets the full settings
             ' for inputs 6-8 on the F-suffixed PC combos and does not read input 9.
-            If (stMachineType <> 10) Then
+            If (stMachineType <> IXMETOR_804FD) Then
                 cmbPC6.SelectedIndex = gVideoInput.VideoInput(5).PC
             Else
                 cmbEDID6.SelectedIndex = GetEDID(gVideoInput.VideoInput(5).EDID)
@@ -604,7 +604,7 @@ Partial Public Class frmVideoEdid
 
             End If
 
-            If (stMachineType <> 10) Then
+            If (stMachineType <> IXMETOR_804FD) Then
                 cmbPC7.SelectedIndex = gVideoInput.VideoInput(6).PC
             Else
                 cmbEDID7.SelectedIndex = GetEDID(gVideoInput.VideoInput(6).EDID)
@@ -625,7 +625,7 @@ Partial Public Class frmVideoEdid
 
 
 
-            If (stMachineType <> 10) Then
+            If (stMachineType <> IXMETOR_804FD) Then
                 cmbPC8.SelectedIndex = gVideoInput.VideoInput(7).PC
             Else
                 cmbEDID8.SelectedIndex = GetEDID(gVideoInput.VideoInput(7).EDID)
@@ -645,7 +645,7 @@ Partial Public Class frmVideoEdid
 
             End If
 
-            If (stMachineType <> 10) Then
+            If (stMachineType <> IXMETOR_804FD) Then
                 cmbPC9.SelectedIndex = gVideoInput.VideoInput(8).PC
             End If
 
@@ -656,14 +656,14 @@ Partial Public Class frmVideoEdid
             ' models list outputs 1 to stOutputMax.
             numOutputNo.Items.Clear()
 
-            If (stMachineType = 10) Then
+            If (stMachineType = IXMETOR_804FD) Then
                 numOutputNo.Items.Add("1A")
                 numOutputNo.Items.Add("2A")
                 numOutputNo.Items.Add("3A")
                 numOutputNo.Items.Add("4A")
                 Select Case stIXMETOR804FDOpt
-                    Case 0
-                    Case 2
+                    Case IXMETOR804FD_OPT_PASS
+                    Case IXMETOR804FD_OPT_KEY
                         numOutputNo.Items.Add("1B")
                         numOutputNo.Items.Add("2B")
                     Case 4

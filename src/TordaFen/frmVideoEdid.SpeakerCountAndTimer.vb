@@ -156,14 +156,14 @@ Partial Public Class frmVideoEdid
             Case 5
                 ' Outputs 5 and 6 depend on the machine type and option, not on stOutputMax. They
                 ' are reached only after case 4 has passed in the same cycle.
-                If stMachineType = 10 And stIXMETOR804FDOpt >= 2 Then
+                If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt >= IXMETOR804FD_OPT_KEY Then
                     SetEdidStatus(5, lblEDIDInfo5)
                 Else
                     stCounter = 0
                 End If
             Case 6
 
-                If stMachineType = 10 And stIXMETOR804FDOpt >= 2 Then
+                If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt >= IXMETOR804FD_OPT_KEY Then
                     SetEdidStatus(6, lblEDIDInfo6)
                 Else
                     stCounter = 0
@@ -171,13 +171,13 @@ Partial Public Class frmVideoEdid
             Case 7
                 ' Outputs 7 and 8 need an option value of at least 4, compared with 2 for outputs
                 ' 5 and 6.
-                If stMachineType = 10 And stIXMETOR804FDOpt >= 4 Then
+                If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt >= 4 Then
                     SetEdidStatus(7, lblEDIDInfo7)
                 Else
                     stCounter = 0
                 End If
             Case 8
-                If stMachineType = 10 And stIXMETOR804FDOpt >= 4 Then
+                If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt >= 4 Then
                     SetEdidStatus(8, lblEDIDInfo8)
                 Else
                     stCounter = 0
