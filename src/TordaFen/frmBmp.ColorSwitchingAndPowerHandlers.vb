@@ -163,7 +163,7 @@ Partial Public Class frmBmp
         End If
 
         Select Case stMachineType
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' For machine types 21 and 23 in ModeSelect 1, the window count decides whether
                 ' group 4 is shown, not the output count.
                 If CType(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax), Integer) >= 4 Then
@@ -192,7 +192,7 @@ Partial Public Class frmBmp
             grpOut2.Visible = False
         End If
         Select Case stMachineType
-            Case 23
+            Case IXMETOR_6206
                 ' Only type 23 uses the window count for output 7. Type 21 does so only for output
                 ' 8.
                 If CType(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax), Integer) >= 7 Then
@@ -209,7 +209,7 @@ Partial Public Class frmBmp
         End Select
 
         Select Case stMachineType
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 If CType(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax), Integer) >= 8 Then
                     grpOut4.Visible = True
                 Else
@@ -289,7 +289,7 @@ Partial Public Class frmBmp
 
     Private Sub RequestBitmapAssignToUnit()
         Select Case stMachineType
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' In ModeSelect 1, types 21 and 23 count windows instead of outputs, the same rule
                 ' the page visibility uses.
                 For i As Integer = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
@@ -387,7 +387,7 @@ Partial Public Class frmBmp
     ''' </summary>
     Private Function IsCanOutput(outputNumber As Object) As Boolean
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return IsCanOutputInIXMETOR6208Series(outputNumber)
             Case Else
                 Return True
@@ -439,7 +439,7 @@ Partial Public Class frmBmp
         End If
 
         Select Case stMachineType
-            Case 26
+            Case IXMETOR_701AMP
                 lblpinPAspect.Visible = True
                 cmbPinPAspect.Visible = True
             Case Else

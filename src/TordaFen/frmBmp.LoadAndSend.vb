@@ -61,17 +61,17 @@ Partial Public Class frmBmp
         ' Types 4 and 5 show one output group, 6 and 7 show two, 8 shows three, and 9 and 10 show
         ' four. Any other type leaves the groups as they already are.
         Select Case stMachineType
-            Case 4, 5
+            Case IXMETOR_5401, IXMETOR_5401SL
                 grpOut1.Visible = True
                 grpOut2.Visible = False
                 grpOut3.Visible = False
                 grpOut4.Visible = False
-            Case 6, 7
+            Case IXMETOR_5402, IXMETOR_5402SL
                 grpOut1.Visible = True
                 grpOut2.Visible = True
                 grpOut3.Visible = False
                 grpOut4.Visible = False
-            Case 8
+            Case IXMETOR_5403
                 grpOut1.Visible = True
                 grpOut2.Visible = True
                 grpOut3.Visible = True
@@ -83,7 +83,7 @@ Partial Public Class frmBmp
                 grpOut4.Visible = True
             ' Type 10 has four outputs but no ninth input, so the input-9 controls are hidden for
             ' every output.
-            Case 10
+            Case IXMETOR_804FD
                 grpOut1.Visible = True
                 grpOut2.Visible = True
                 grpOut3.Visible = True

@@ -193,7 +193,7 @@ Partial Public Class frmBmp
                         End If
                         Dim i As Integer
                         Select Case stMachineType
-                            Case 21, 23
+                            Case IXMETOR_6203, IXMETOR_6206
                                 ' Types 21 and 23 loop over windows when ModeSelect is 1 and over
                                 ' outputs otherwise. IIf evaluates both limits either way.
                                 For i = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
@@ -218,7 +218,7 @@ Partial Public Class frmBmp
                                         Exit Function
                                     End If
                                 Next
-                            Case 26
+                            Case IXMETOR_701AMP
                                 For i = 0 To stOutputMax - 1
                                     rMsg = mSendMessage("@GBM," + (i + 1).ToString, True, 3, False, True)
                                     If rMsg = "" Then
