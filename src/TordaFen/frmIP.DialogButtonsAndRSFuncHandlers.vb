@@ -51,7 +51,7 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub cmbLAN_Func10_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbLAN_Func10.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -117,7 +117,7 @@ Partial Public Class frmIP
     'PJLink①設定コントロール
     Private Sub cmbPJLink9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink9.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -171,7 +171,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink10_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink10.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -220,7 +220,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink11_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink11.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -268,7 +268,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink12_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink12.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -323,7 +323,7 @@ Partial Public Class frmIP
         ' Edits to the first port's address, mask or gateway set stResetFlag as well as the change
         ' flag. The second port's handlers further down set only the change flag. Nothing happens
         ' unless LoadFlag is 2, so values written while it holds another value stay unflagged.
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -332,7 +332,7 @@ Partial Public Class frmIP
 
     '内部IPアドレス2
     Private Sub txIP12_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -341,7 +341,7 @@ Partial Public Class frmIP
 
     '内部IPアドレス3
     Private Sub txIP13_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -350,7 +350,7 @@ Partial Public Class frmIP
 
     '内部IPアドレス4
     Private Sub txIP14_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -359,7 +359,7 @@ Partial Public Class frmIP
 
     'サブネットマスク1
     Private Sub txSub11_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -368,7 +368,7 @@ Partial Public Class frmIP
 
     'サブネットマスク2
     Private Sub txSub12_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -377,7 +377,7 @@ Partial Public Class frmIP
 
     'サブネットマスク3
     Private Sub txSub13_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -386,7 +386,7 @@ Partial Public Class frmIP
 
     'サブネットマスク4
     Private Sub txSub14_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -395,7 +395,7 @@ Partial Public Class frmIP
 
     'デフォルトゲートウエイ1
     Private Sub txGwa11_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -404,7 +404,7 @@ Partial Public Class frmIP
 
     'デフォルトゲートウエイ2
     Private Sub txGwa12_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -413,7 +413,7 @@ Partial Public Class frmIP
 
     'デフォルトゲートウエイ3
     Private Sub txGwa13_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -422,7 +422,7 @@ Partial Public Class frmIP
 
     'デフォルトゲートウエイ4
     Private Sub txGwa14_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             stResetFlag = True  'PC取得IPリセットフラグ
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -445,7 +445,7 @@ Partial Public Class frmIP
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
         ' Nothing happens until LoadFlag is 2. The serial timeout check comes first, so a
         ' timed-out link blocks both saving and closing through OK.
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             If gTimeOutFlag Then
                 'RS232タイムアウト
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
@@ -477,7 +477,7 @@ Partial Public Class frmIP
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
         ' This closes without checking DiffFlag or prompting. The button does nothing unless
         ' LoadFlag is 2.
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Me.Close()
         End If
     End Sub
@@ -485,7 +485,7 @@ Partial Public Class frmIP
     'Applyボタンクリックイベント
     Private Sub btnApply_Click(sender As Object, e As EventArgs) Handles btnApply.Click
         ' Apply shares the timeout check with OK but skips the confirmation prompt.
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             If gTimeOutFlag Then
                 'RS232タイムアウト
                 MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
@@ -504,7 +504,7 @@ Partial Public Class frmIP
     '内部IPアドレス1
     Private Sub txIP21_TextChanged(sender As Object, e As EventArgs)
         ' For the second port only the change flag is set here, not stResetFlag.
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -512,7 +512,7 @@ Partial Public Class frmIP
 
     '内部IPアドレス2
     Private Sub txIP22_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -520,7 +520,7 @@ Partial Public Class frmIP
 
     '内部IPアドレス3
     Private Sub txIP23_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -528,7 +528,7 @@ Partial Public Class frmIP
 
     '内部IPアドレス4
     Private Sub txIP24_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -536,7 +536,7 @@ Partial Public Class frmIP
 
     'サブネットマスク1
     Private Sub txSub21_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -544,7 +544,7 @@ Partial Public Class frmIP
 
     'サブネットマスク2
     Private Sub txSub22_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -552,7 +552,7 @@ Partial Public Class frmIP
 
     'サブネットマスク3
     Private Sub txSub23_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -560,7 +560,7 @@ Partial Public Class frmIP
 
     'サブネットマスク4
     Private Sub txSub24_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -568,7 +568,7 @@ Partial Public Class frmIP
 
     'デフォルトゲートウエイ1
     Private Sub txGwa21_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -576,7 +576,7 @@ Partial Public Class frmIP
 
     'デフォルトゲートウエイ2
     Private Sub txGwa22_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -584,7 +584,7 @@ Partial Public Class frmIP
 
     'デフォルトゲートウエイ3
     Private Sub txGwa23_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -592,7 +592,7 @@ Partial Public Class frmIP
 
     'デフォルトゲートウエイ4
     Private Sub txGwa24_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -603,7 +603,7 @@ Partial Public Class frmIP
     Private Sub cmbRS_Func1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbRS_Func1.KeyDown
         ' Same arrow-key blocking as the LAN and PJLink combos, active only once LoadFlag is 2.
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -632,14 +632,14 @@ Partial Public Class frmIP
     ''' flag.
     ''' </summary>
     Private Sub cmbRS_Func1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func1.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub cmbRS_Para1_SelectedIndexChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -647,7 +647,7 @@ Partial Public Class frmIP
 
     Private Sub cmbRS_Func2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbRS_Func2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -669,14 +669,14 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub cmbRS_Func2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func2.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub cmbRS_Para2_SelectedIndexChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -684,7 +684,7 @@ Partial Public Class frmIP
 
     Private Sub cmbRS_Func1B_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbRS_Func1B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -710,14 +710,14 @@ Partial Public Class frmIP
     ''' below likewise serve the 2B, 3B and 4B combos.
     ''' </summary>
     Private Sub cmbRS_Func3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func1B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub cmbRS_Para3_SelectedIndexChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -725,7 +725,7 @@ Partial Public Class frmIP
 
     Private Sub cmbRS_Func2B_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbRS_Func2B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -747,14 +747,14 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub cmbRS_Func4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func2B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub cmbRS_Para4_SelectedIndexChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -762,7 +762,7 @@ Partial Public Class frmIP
 
     Private Sub cmbRS_Func3B_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbRS_Func3B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -784,14 +784,14 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub cmbRS_Func5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func3B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub cmbRS_Para5_SelectedIndexChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -799,7 +799,7 @@ Partial Public Class frmIP
 
     Private Sub cmbRS_Func4B_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbRS_Func4B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             'コントロールまでキャンセルさせないようにする
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
@@ -821,14 +821,14 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub cmbRS_Func6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func4B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub cmbRS_Para6_SelectedIndexChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -841,7 +841,7 @@ Partial Public Class frmIP
     Private Sub txPort1_TextChanged(sender As Object, e As EventArgs)
         ' All PJLink text handlers share one rule: they raise the change flag only when LoadFlag
         ' is 2.
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -849,7 +849,7 @@ Partial Public Class frmIP
 
     '外部IPアドレス1
     Private Sub txSendIP11_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -857,7 +857,7 @@ Partial Public Class frmIP
 
     '外部IPアドレス2
     Private Sub txSendIP12_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -865,7 +865,7 @@ Partial Public Class frmIP
 
     '外部IPアドレス3
     Private Sub txSendIP13_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -873,14 +873,14 @@ Partial Public Class frmIP
 
     '外部IPアドレス4
     Private Sub txSendIP14_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort1_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -896,21 +896,21 @@ Partial Public Class frmIP
     ''' from the context menu.
     ''' </summary>
     Private Sub txPass1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass1.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass1_TextChanged(sender As Object, e As EventArgs) Handles txPass1.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort2_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -918,7 +918,7 @@ Partial Public Class frmIP
 
     '外部IPアドレス1
     Private Sub txSendIP21_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -926,7 +926,7 @@ Partial Public Class frmIP
 
     '外部IPアドレス2
     Private Sub txSendIP22_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -934,7 +934,7 @@ Partial Public Class frmIP
 
     '外部IPアドレス3
     Private Sub txSendIP23_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -942,14 +942,14 @@ Partial Public Class frmIP
 
     '外部IPアドレス4
     Private Sub txSendIP24_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort2_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -960,28 +960,28 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass2.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass2_TextChanged(sender As Object, e As EventArgs) Handles txPass2.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort3_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP31_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If

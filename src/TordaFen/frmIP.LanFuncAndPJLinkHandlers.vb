@@ -46,7 +46,7 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub cmbLAN_Func7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbLAN_Func7.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             ' Setting Handled keeps the ComboBox from acting on the key. All other keys are left
             ' alone.
@@ -100,7 +100,7 @@ Partial Public Class frmIP
 
     Private Sub cmbLAN_Func8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbLAN_Func8.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -150,7 +150,7 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub cmbPJLink1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -206,7 +206,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -248,7 +248,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -291,7 +291,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -333,7 +333,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -375,7 +375,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink6.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -419,7 +419,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink7.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -462,7 +462,7 @@ Partial Public Class frmIP
 
     Private Sub cmbPJLink8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPJLink8.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -505,7 +505,7 @@ Partial Public Class frmIP
 
     Private Sub cmbLAN_Func1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbLAN_Func1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -560,7 +560,7 @@ Partial Public Class frmIP
 
     Private Sub cmbLAN_Func2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbLAN_Func2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -620,7 +620,7 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub cmbLAN_Func12_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbLAN_Func12.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -673,7 +673,7 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub cmbLAN_Func9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbLAN_Func9.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True
@@ -728,7 +728,7 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub cmbLAN_Func11_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbLAN_Func11.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             If ((e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Or (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right)) Then
                 e.Handled = True

@@ -121,7 +121,7 @@ Partial Public Class frmIP
                         ' values during this load does not go through mSetDiffFlag.
                         AddHandler pt.PropertyChanged, Sub(sender, e)
 
-                                                           If LoadFlag <> 2 Then Exit Sub
+                                                           If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
                                                            mSetDiffFlag(DiffFlag, Me.btnApply)
 
                                                        End Sub

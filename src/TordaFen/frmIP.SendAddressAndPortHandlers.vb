@@ -11,7 +11,7 @@ Partial Class frmIP
     Private Sub txSendIp42_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp42.ValueChanged
         ' An edit counts only when LoadFlag is 2. At any other LoadFlag, this handler leaves
         ' DiffFlag and btnApply as they are.
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -33,13 +33,13 @@ Partial Class frmIP
     ''' Unlike the address and mask boxes, typing here does not set stResetFlag.
     ''' </summary>
     Private Sub txSendIp41_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp41.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIp41_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp41.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -49,7 +49,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp34_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp34.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -59,7 +59,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp34_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp34.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -69,7 +69,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp33_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp33.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -79,7 +79,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp33_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp33.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -89,7 +89,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp32_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp32.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -99,7 +99,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp32_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp32.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -109,7 +109,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp31_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp31.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -119,7 +119,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp31_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp31.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -129,7 +129,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp24_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp24.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -139,7 +139,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp24_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp24.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -149,7 +149,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp23_GotFocus(sender As Object, e As EventArgs) Handles txSendIp23.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -159,7 +159,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp23_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp23.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -169,7 +169,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp22_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp22.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -179,7 +179,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp22_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp22.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -189,7 +189,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp21_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp21.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -199,7 +199,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp21_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp21.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -209,7 +209,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp11.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -219,7 +219,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp11_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp11.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -229,7 +229,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp12_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp12.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -239,7 +239,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp12_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp12.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -249,7 +249,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp13_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp13.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -259,7 +259,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp13_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp13.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -269,7 +269,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp14_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendIp14.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -279,7 +279,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendIp14_ValueChanged(sender As Object, e As EventArgs) Handles txSendIp14.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -293,7 +293,7 @@ Partial Class frmIP
     ''' settings as changed, and stResetFlag is left alone.
     ''' </summary>
     Private Sub txPort1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort1.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -307,7 +307,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort1_ValueChanged(sender As Object, e As EventArgs) Handles txPort1.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -317,7 +317,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort1.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -327,7 +327,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort1_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort1.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -337,7 +337,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort2.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -347,7 +347,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort2_ValueChanged(sender As Object, e As EventArgs) Handles txPort2.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -357,7 +357,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort2.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -367,7 +367,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort2_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort2.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -377,7 +377,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort3.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -387,7 +387,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort3_ValueChanged(sender As Object, e As EventArgs) Handles txPort3.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -397,7 +397,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort3.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -407,7 +407,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort3_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort3.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -417,7 +417,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort4.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -427,7 +427,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort4_ValueChanged(sender As Object, e As EventArgs) Handles txPort4.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -437,7 +437,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort4.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -447,7 +447,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort4_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort4.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -457,7 +457,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort5.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -467,7 +467,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort5_ValueChanged(sender As Object, e As EventArgs) Handles txPort5.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -477,7 +477,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort5.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -487,7 +487,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort5_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort5.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -497,7 +497,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort6.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -507,7 +507,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort6_ValueChanged(sender As Object, e As EventArgs) Handles txPort6.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -517,7 +517,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort6.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -527,7 +527,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort6_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort6.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -537,7 +537,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort7.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -547,7 +547,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort7_ValueChanged(sender As Object, e As EventArgs) Handles txPort7.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -557,7 +557,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort7.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -567,7 +567,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort7_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort7.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -577,7 +577,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort8_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort8.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -587,7 +587,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort8_ValueChanged(sender As Object, e As EventArgs) Handles txPort8.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -597,7 +597,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort8_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort8.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -607,7 +607,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort8_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort8.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -617,7 +617,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort9.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -627,7 +627,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort9_ValueChanged(sender As Object, e As EventArgs) Handles txPort9.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -637,7 +637,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort9.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -647,7 +647,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort9_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort9.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -657,7 +657,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPort10.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -667,7 +667,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort10_ValueChanged(sender As Object, e As EventArgs) Handles txPort10.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -677,7 +677,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSendPort10.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -687,7 +687,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort10_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort10.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -705,7 +705,7 @@ Partial Class frmIP
     ''' boxes.
     ''' </summary>
     Private Sub txPort11_ValueChanged(sender As Object, e As EventArgs) Handles txPort11.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -719,7 +719,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort11_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort11.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -733,7 +733,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txPort12_ValueChanged(sender As Object, e As EventArgs) Handles txPort12.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -747,7 +747,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txSendPort12_ValueChanged(sender As Object, e As EventArgs) Handles txSendPort12.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -763,7 +763,7 @@ Partial Class frmIP
         Try
             ' The text is selected only when LoadFlag is 2. At any other LoadFlag, entering a box
             ' leaves the caret and selection as they were.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
             ' A NumericUpDown holds two child controls: index 0 is the spin buttons and index 1 is
             ' the edit box, which derives from TextBox. Selecting all of its text lets the first
             ' keystroke replace the whole value. For example, typing 8 into a box showing 192
@@ -788,7 +788,7 @@ Partial Class frmIP
     ''' btnApply unchanged until the box lost focus or Enter was pressed.
     ''' </summary>
     Private Sub txIp11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txIp11.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             ' stResetFlag is set only from a key press in the address and mask boxes, never from
             ' ValueChanged. Changes made with the spin buttons, arrow keys or mouse wheel raise no
             ' KeyPress, so they leave stResetFlag as it was.
@@ -813,7 +813,7 @@ Partial Class frmIP
     ''' check, such assignments made while LoadFlag is not 2 do not mark the settings as changed.
     ''' </summary>
     Private Sub txIp11_ValueChanged(sender As Object, e As EventArgs) Handles txIp11.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -823,7 +823,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txIp12_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txIp12.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             stResetFlag = True
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -834,7 +834,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txIp12_ValueChanged(sender As Object, e As EventArgs) Handles txIp12.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -844,7 +844,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txIp13_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txIp13.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             stResetFlag = True
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -855,7 +855,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txIp13_ValueChanged(sender As Object, e As EventArgs) Handles txIp13.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -865,7 +865,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txIp14_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txIp14.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             stResetFlag = True
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -876,7 +876,7 @@ Partial Class frmIP
     End Sub
 
     Private Sub txIp14_ValueChanged(sender As Object, e As EventArgs) Handles txIp14.ValueChanged
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -890,7 +890,7 @@ Partial Class frmIP
     ''' as well as marking the settings as changed.
     ''' </summary>
     Private Sub txSub11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txSub11.KeyPress
-        If (LoadFlag = 2) Then
+        If (LoadFlag = LoadStatus.CompleteMakeControl) Then
             stResetFlag = True
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If

@@ -447,7 +447,7 @@ Partial Public Class frmIP
 
             ' Arrow keys are swallowed only when LoadFlag is 2; otherwise they change the
             ' selection as usual.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             Select Case e.KeyCode
                 Case Keys.Up, Keys.Down, Keys.Left, Keys.Right
@@ -517,7 +517,7 @@ Partial Public Class frmIP
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             Select Case e.KeyCode
                 Case Keys.Up, Keys.Down, Keys.Left, Keys.Right
@@ -573,7 +573,7 @@ Partial Public Class frmIP
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             Select Case e.KeyCode
                 Case Keys.Up, Keys.Down, Keys.Left, Keys.Right
@@ -630,7 +630,7 @@ Partial Public Class frmIP
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then Exit Sub
 
             Select Case e.KeyCode
                 Case Keys.Up, Keys.Down, Keys.Left, Keys.Right

@@ -34,7 +34,7 @@ Partial Public Class frmIP
         Try
             ' Arrow keys are blocked only while LoadFlag is 2. With any other value this returns
             ' first, so the keys reach the combo box and can still move its selection.
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Return
             End If
             ' Only these four keys are blocked. Every other key goes to the combo box unchanged.
@@ -94,7 +94,7 @@ Partial Public Class frmIP
         ' gate keeps such changes from reaching mSetDiffFlag while LoadFlag is not 2. Code that
         ' fills or selects these lists must finish before LoadFlag becomes 2, or the fill counts
         ' as an edit.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         ' The Handles clause, not the method name, ties this handler to cmbStopBit2B. Renaming the
@@ -118,7 +118,7 @@ Partial Public Class frmIP
         Try
             ' Same gate as the stop-bit list. Before LoadFlag is 2, the arrow keys can still
             ' change the speed selection.
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Return
             End If
             If e.KeyCode = System.Windows.Forms.Keys.Up Or
@@ -169,7 +169,7 @@ Partial Public Class frmIP
                                              ByVal e As System.EventArgs) Handles cmbBps1B.SelectedIndexChanged
         ' Setting the speed list in code fires this handler too. The gate keeps that from counting
         ' as an edit unless LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         ' The Handles clause binds this handler to cmbBps1B, whatever the method name says.
@@ -190,7 +190,7 @@ Partial Public Class frmIP
                                      ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbDataBit1B.KeyDown
         Try
             ' Arrow keys on the data-bit list pass through until LoadFlag is 2.
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Return
             End If
             If e.KeyCode = System.Windows.Forms.Keys.Up Or
@@ -240,7 +240,7 @@ Partial Public Class frmIP
     Private Sub cmbDataBit3_SelectedIndexChanged(ByVal sender As System.Object,
                                                  ByVal e As System.EventArgs) Handles cmbDataBit1B.SelectedIndexChanged
         ' Selections made in code while LoadFlag is not 2 do not reach mSetDiffFlag.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         ' The Handles clause binds this handler to cmbDataBit1B.
@@ -261,7 +261,7 @@ Partial Public Class frmIP
                                     ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbParity1B.KeyDown
         Try
             ' Arrow keys on the parity list pass through until LoadFlag is 2.
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Return
             End If
             If e.KeyCode = System.Windows.Forms.Keys.Up Or
@@ -309,7 +309,7 @@ Partial Public Class frmIP
     Private Sub cmbParity3_SelectedIndexChanged(ByVal sender As System.Object,
                                                 ByVal e As System.EventArgs) Handles cmbParity1B.SelectedIndexChanged
         ' Selections made in code while LoadFlag is not 2 do not reach mSetDiffFlag.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         ' The Handles clause binds this handler to cmbParity1B.
@@ -330,7 +330,7 @@ Partial Public Class frmIP
                                      ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbStopBit1B.KeyDown
         Try
             ' Arrow keys on this stop-bit list pass through until LoadFlag is 2.
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Return
             End If
             If e.KeyCode = System.Windows.Forms.Keys.Up Or
@@ -378,7 +378,7 @@ Partial Public Class frmIP
     Private Sub cmbStopBit3_SelectedIndexChanged(ByVal sender As System.Object,
                                                  ByVal e As System.EventArgs) Handles cmbStopBit1B.SelectedIndexChanged
         ' Selections made in code while LoadFlag is not 2 do not reach mSetDiffFlag.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         ' The Handles clause binds this handler to cmbStopBit1B.
@@ -405,7 +405,7 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub txSendIp121_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp121.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         ' Every edit path on this form ends in this same call with DiffFlag and btnApply. Changes
@@ -424,7 +424,7 @@ Partial Public Class frmIP
     Private Sub txSendIp122_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp122.ValueChanged
         ' Values set in code while LoadFlag is not 2 are not counted as edits.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -441,7 +441,7 @@ Partial Public Class frmIP
     Private Sub txSendIp123_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp123.ValueChanged
         ' This field has no KeyPress handler, so only ValueChanged marks it changed.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -459,7 +459,7 @@ Partial Public Class frmIP
     Private Sub txSendIp124_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp124.ValueChanged
         ' This field has no KeyPress handler, so only ValueChanged marks it changed.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -475,7 +475,7 @@ Partial Public Class frmIP
     Private Sub txSendIp114_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp114.ValueChanged
         ' This field has no KeyPress handler, so only ValueChanged marks it changed.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -491,7 +491,7 @@ Partial Public Class frmIP
     Private Sub txSendIp113_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp113.ValueChanged
         ' This field has no KeyPress handler, so only ValueChanged marks it changed.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -507,7 +507,7 @@ Partial Public Class frmIP
     Private Sub txSendIp112_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp112.ValueChanged
         ' This field has no KeyPress handler, so only ValueChanged marks it changed.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -523,7 +523,7 @@ Partial Public Class frmIP
     Private Sub txSendIp111_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp111.ValueChanged
         ' This field has no KeyPress handler, so only ValueChanged marks it changed.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -538,7 +538,7 @@ Partial Public Class frmIP
         ' ValueChanged. The settings are therefore marked changed as soon as a key is typed, even
         ' one that does not end up changing the value. e.Handled is never set, so the character
         ' still reaches the field.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -551,7 +551,7 @@ Partial Public Class frmIP
                                          ByVal e As System.EventArgs) Handles txSendIp104.ValueChanged
         ' For this field, KeyPress and ValueChanged both call mSetDiffFlag. One typed digit can
         ' reach it twice, so that call must tolerate repeats.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -564,7 +564,7 @@ Partial Public Class frmIP
                                      ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp103.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2, before the value is known
         ' to differ.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -576,7 +576,7 @@ Partial Public Class frmIP
     Private Sub txSendIp103_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp103.ValueChanged
         ' This may repeat the mark already set by KeyPress for the same edit.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -588,7 +588,7 @@ Partial Public Class frmIP
     Private Sub txSendIp102_KeyPress(ByVal sender As Object,
                                      ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp102.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -599,7 +599,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp102_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp102.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -611,7 +611,7 @@ Partial Public Class frmIP
     Private Sub txSendIp101_KeyPress(ByVal sender As Object,
                                      ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp101.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -622,7 +622,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp101_ValueChanged(ByVal sender As Object,
                                          ByVal e As System.EventArgs) Handles txSendIp101.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -634,7 +634,7 @@ Partial Public Class frmIP
     Private Sub txSendIp94_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp94.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2. The key is not consumed.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -645,7 +645,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp94_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp94.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -657,7 +657,7 @@ Partial Public Class frmIP
     Private Sub txSendIp93_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp93.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -668,7 +668,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp93_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp93.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -680,7 +680,7 @@ Partial Public Class frmIP
     Private Sub txSendIp92_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp92.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -691,7 +691,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp92_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp92.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -703,7 +703,7 @@ Partial Public Class frmIP
     Private Sub txSendIp91_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp91.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -714,7 +714,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp91_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp91.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -726,7 +726,7 @@ Partial Public Class frmIP
     Private Sub txSendIp84_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp84.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -737,7 +737,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp84_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp84.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -749,7 +749,7 @@ Partial Public Class frmIP
     Private Sub txSendIp83_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp83.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -760,7 +760,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp83_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp83.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -772,7 +772,7 @@ Partial Public Class frmIP
     Private Sub txSendIp82_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp82.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -783,7 +783,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp82_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp82.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -795,7 +795,7 @@ Partial Public Class frmIP
     Private Sub txSendIp81_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp81.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -806,7 +806,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp81_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp81.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -818,7 +818,7 @@ Partial Public Class frmIP
     Private Sub txSendIp74_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp74.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -829,7 +829,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp74_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp74.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -841,7 +841,7 @@ Partial Public Class frmIP
     Private Sub txSendIp73_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp73.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -852,7 +852,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp73_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp73.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -864,7 +864,7 @@ Partial Public Class frmIP
     Private Sub txSendIp72_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp72.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -875,7 +875,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp72_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp72.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -887,7 +887,7 @@ Partial Public Class frmIP
     Private Sub txSendIp71_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp71.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -898,7 +898,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp71_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp71.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -910,7 +910,7 @@ Partial Public Class frmIP
     Private Sub txSendIp64_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp64.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -921,7 +921,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp64_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp64.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -933,7 +933,7 @@ Partial Public Class frmIP
     Private Sub txSendIp63_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp63.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -944,7 +944,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp63_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp63.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -956,7 +956,7 @@ Partial Public Class frmIP
     Private Sub txSendIp62_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp62.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -967,7 +967,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp62_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp62.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -979,7 +979,7 @@ Partial Public Class frmIP
     Private Sub txSendIp61_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp61.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -990,7 +990,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp61_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp61.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1002,7 +1002,7 @@ Partial Public Class frmIP
     Private Sub txSendIp54_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp54.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1013,7 +1013,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp54_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp54.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1025,7 +1025,7 @@ Partial Public Class frmIP
     Private Sub txSendIp53_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp53.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1036,7 +1036,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp53_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp53.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1048,7 +1048,7 @@ Partial Public Class frmIP
     Private Sub txSendIp52_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp52.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1059,7 +1059,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp52_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp52.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1071,7 +1071,7 @@ Partial Public Class frmIP
     Private Sub txSendIp51_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp51.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1082,7 +1082,7 @@ Partial Public Class frmIP
     End Sub
     Private Sub txSendIp51_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp51.ValueChanged
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1094,7 +1094,7 @@ Partial Public Class frmIP
     Private Sub txSendIp44_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp44.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1106,7 +1106,7 @@ Partial Public Class frmIP
     Private Sub txSendIp44_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp44.ValueChanged
         ' Values set in code while LoadFlag is not 2 are not counted as edits.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1118,7 +1118,7 @@ Partial Public Class frmIP
     Private Sub txSendIp43_KeyPress(ByVal sender As Object,
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp43.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1130,7 +1130,7 @@ Partial Public Class frmIP
     Private Sub txSendIp43_ValueChanged(ByVal sender As Object,
                                         ByVal e As System.EventArgs) Handles txSendIp43.ValueChanged
         ' Values set in code while LoadFlag is not 2 are not counted as edits.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)
@@ -1143,7 +1143,7 @@ Partial Public Class frmIP
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txSendIp42.KeyPress
         ' Any typed character marks the form changed once LoadFlag is 2. The key is not consumed,
         ' so it still reaches the field.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> LoadStatus.CompleteMakeControl Then
             Return
         End If
         Call mSetDiffFlag(DiffFlag, btnApply)

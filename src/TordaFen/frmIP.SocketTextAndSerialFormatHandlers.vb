@@ -10,19 +10,19 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub txSendIP32_TextChanged(sender As Object, e As EventArgs)
 
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP33_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP34_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -32,7 +32,7 @@ Partial Public Class frmIP
     ''' </summary>
     Private Sub txSendPort3_TextChanged(sender As Object, e As EventArgs)
 
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -50,7 +50,7 @@ Partial Public Class frmIP
     ''' one keystroke can call mSetDiffFlag twice.
     ''' </summary>
     Private Sub txPass3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass3.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -59,43 +59,43 @@ Partial Public Class frmIP
     ''' Catches password changes that KeyPress does not see, such as a paste.
     ''' </summary>
     Private Sub txPass3_TextChanged(sender As Object, e As EventArgs) Handles txPass3.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort4_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP41_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP42_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP43_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP44_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort4_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -105,49 +105,49 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass4.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass4_TextChanged(sender As Object, e As EventArgs) Handles txPass4.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort5_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP51_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP52_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP53_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP54_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort5_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -157,49 +157,49 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass5.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass5_TextChanged(sender As Object, e As EventArgs) Handles txPass5.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort6_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP61_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP62_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP63_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP64_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort6_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -209,49 +209,49 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass6.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass6_TextChanged(sender As Object, e As EventArgs) Handles txPass6.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort7_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP71_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP72_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP73_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP74_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort7_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -261,49 +261,49 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass7.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass7_TextChanged(sender As Object, e As EventArgs) Handles txPass7.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort8_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP81_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP82_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP83_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP84_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort8_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -313,49 +313,49 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass8_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass8.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass8_TextChanged(sender As Object, e As EventArgs) Handles txPass8.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort9_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP91_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP92_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP93_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP94_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort9_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -365,49 +365,49 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass9.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass9_TextChanged(sender As Object, e As EventArgs) Handles txPass9.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort10_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP101_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP102_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP103_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP104_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort10_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -417,49 +417,49 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass10.KeyPress
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPass10_TextChanged(sender As Object, e As EventArgs) Handles txPass10.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort11_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP111_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP112_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP113_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP114_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort11_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -473,43 +473,43 @@ Partial Public Class frmIP
     ''' them as edited.
     ''' </summary>
     Private Sub txPass11_TextChanged(sender As Object, e As EventArgs) Handles txPass11.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txPort12_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP121_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP122_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP123_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendIP124_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
 
     Private Sub txSendPort12_TextChanged(sender As Object, e As EventArgs)
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -519,7 +519,7 @@ Partial Public Class frmIP
     End Sub
 
     Private Sub txPass12_TextChanged(sender As Object, e As EventArgs) Handles txPass12.TextChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -532,7 +532,7 @@ Partial Public Class frmIP
     Private Sub cmbBps4B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbBps4B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 ' Once the key is swallowed the selection does not move, so SelectedIndexChanged
@@ -565,7 +565,7 @@ Partial Public Class frmIP
     ''' the LoadFlag guard is needed.
     ''' </summary>
     Private Sub cmbBps6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps4B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -576,7 +576,7 @@ Partial Public Class frmIP
     Private Sub cmbDataBit4B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbDataBit4B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -602,7 +602,7 @@ Partial Public Class frmIP
     ''' Bound to cmbDataBit4B through Handles, even though the name ends in 6.
     ''' </summary>
     Private Sub cmbDataBit6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit4B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -613,7 +613,7 @@ Partial Public Class frmIP
     Private Sub cmbParity4B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbParity4B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -639,7 +639,7 @@ Partial Public Class frmIP
     ''' Bound to cmbParity4B through Handles, even though the name ends in 6.
     ''' </summary>
     Private Sub cmbParity6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity4B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -650,7 +650,7 @@ Partial Public Class frmIP
     Private Sub cmbStopBit4B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbStopBit4B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -676,7 +676,7 @@ Partial Public Class frmIP
     ''' Bound to cmbStopBit4B through Handles, even though the name ends in 6.
     ''' </summary>
     Private Sub cmbStopBit6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStopBit4B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -688,7 +688,7 @@ Partial Public Class frmIP
     Private Sub cmbBps3B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbBps3B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -711,7 +711,7 @@ Partial Public Class frmIP
     ''' Bound to cmbBps3B through Handles, even though the name ends in 5.
     ''' </summary>
     Private Sub cmbBps5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps3B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -719,7 +719,7 @@ Partial Public Class frmIP
     Private Sub cmbDataBit3B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbDataBit3B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -742,7 +742,7 @@ Partial Public Class frmIP
     ''' Bound to cmbDataBit3B through Handles, even though the name ends in 5.
     ''' </summary>
     Private Sub cmbDataBit5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit3B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -750,7 +750,7 @@ Partial Public Class frmIP
     Private Sub cmbParity3B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbParity3B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -773,7 +773,7 @@ Partial Public Class frmIP
     ''' Bound to cmbParity3B through Handles, even though the name ends in 5.
     ''' </summary>
     Private Sub cmbParity5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity3B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -781,7 +781,7 @@ Partial Public Class frmIP
     Private Sub cmbStopBit3B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbStopBit3B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -804,7 +804,7 @@ Partial Public Class frmIP
     ''' Bound to cmbStopBit3B through Handles, even though the name ends in 5.
     ''' </summary>
     Private Sub cmbStopBit5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStopBit3B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -816,7 +816,7 @@ Partial Public Class frmIP
     Private Sub cmbBps2B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbBps2B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -839,7 +839,7 @@ Partial Public Class frmIP
     ''' Bound to cmbBps2B through Handles, even though the name ends in 4.
     ''' </summary>
     Private Sub cmbBps4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps2B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -847,7 +847,7 @@ Partial Public Class frmIP
     Private Sub cmbDataBit2B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbDataBit2B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -870,7 +870,7 @@ Partial Public Class frmIP
     ''' Bound to cmbDataBit2B through Handles, even though the name ends in 4.
     ''' </summary>
     Private Sub cmbDataBit4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit2B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub
@@ -878,7 +878,7 @@ Partial Public Class frmIP
     Private Sub cmbParity2B_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbParity2B.KeyDown
 
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> LoadStatus.CompleteMakeControl Then
                 Exit Sub
             ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
@@ -901,7 +901,7 @@ Partial Public Class frmIP
     ''' Bound to cmbParity2B through Handles, even though the name ends in 4.
     ''' </summary>
     Private Sub cmbParity4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity2B.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
     End Sub

@@ -222,7 +222,7 @@ Partial Public Class frmIP
         ' the user starts.
         mClearDiffFlag(DiffFlag, btnApply)
 
-        LoadFlag = 2
+        LoadFlag = LoadStatus.CompleteMakeControl
     End Sub
 
 End Class
