@@ -30,7 +30,7 @@ Partial Public Class frmBmp
         Else
             TabControl1.Enabled = False
         End If
-        gTaskFlag(14) = True
+        gTaskFlag(TASK_BITMAP) = True
         ' From here on, the event handlers act on user changes.
         LoadFlag = 2
     End Sub

@@ -287,7 +287,7 @@ Partial Public Class frmBmp
     ''' This runs on every dispose, however the form was closed.
     ''' </summary>
     Private Sub frmBitmap_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(14) = False
+        gTaskFlag(TASK_BITMAP) = False
     End Sub
 
     ''' <summary>

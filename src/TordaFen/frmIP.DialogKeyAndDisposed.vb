@@ -43,7 +43,7 @@ Partial Public Class frmIP
     Private Sub frmIP_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' This runs on Disposed rather than on closing, so the flag stays set until the form is
         ' disposed.
-        gTaskFlag(6) = False
+        gTaskFlag(TASK_IP) = False
     End Sub
 End Class
 End Namespace

@@ -434,7 +434,7 @@ Partial Public Class frmIP
             SetwData()
             Call mClearDiffFlag(DiffFlag, btnApply)
             btnSet_Click = True
-            If gTaskFlag(3) Then
+            If gTaskFlag(TASK_CMDEDIT) Then
                 frmCmd元.DisplayPortColor()
             End If
         End If

@@ -50,7 +50,7 @@ Partial Public Class frmIP
             wGwaOpt(i) = stGwaOpt(i)
         Next i
 
-        gTaskFlag(6) = True
+        gTaskFlag(TASK_IP) = True
         ' LoadFlag stays 0 while the form is being filled and becomes 2 only as the last step of
         ' Load.
         LoadFlag = 0

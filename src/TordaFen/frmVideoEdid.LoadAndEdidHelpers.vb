@@ -106,7 +106,7 @@ Partial Public Class frmVideoEdid
     ''' Clears the flag set at the end of frmVideoEdid_Load, even when it was never set.
     ''' </summary>
     Private Sub frmVideoEdid_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
-        gTaskFlag(27) = False
+        gTaskFlag(TASK_VIDEO_EDID) = False
     End Sub
 
 
@@ -701,7 +701,7 @@ Partial Public Class frmVideoEdid
 
 
             ' Set only when gGIVFlag is True. frmVideoEdid_Disposed clears it in either case.
-            gTaskFlag(27) = True
+            gTaskFlag(TASK_VIDEO_EDID) = True
         Else
             ' Without gGIVFlag no values were read, so the input and output controls are disabled.
             tabEDID.Enabled = False
