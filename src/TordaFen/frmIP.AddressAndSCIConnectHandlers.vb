@@ -820,9 +820,7 @@ Partial Public Class frmIP
         ' StopBit 1 gives "@SCT,2,9600,8,0,1". The port number goes into the text without a range
         ' check.
         Dim format As tagComFormat = GetComFormat(port)
-        Dim commandText As String = "@SCT," & port & "," & format.Bps & "," & format.DataBit & "," & format.Parity & "," & format.StopBit
-
-        Return commandText
+        Return "@SCT," & port & "," & format.Bps & "," & format.DataBit & "," & format.Parity & "," & format.StopBit
     End Function
 
 End Class
