@@ -73,7 +73,7 @@ Partial Public Class frmBmp
     ''' The page is toggled first, so the bitmap request and SetChannelAssign run against the group
     ''' that is now shown.
     ''' </summary>
-    Private Sub btnAudioOutputSwitching_Click(sender As Object, e As EventArgs) Handles btnOutputChannelSwitching.Click
+    Private Sub btnOutputChannelSwitching_Click(sender As Object, e As EventArgs) Handles btnOutputChannelSwitching.Click
         ChangeDisplayInOutputChannelSwitching()
         RequestBitmapAssignToUnit()
         SetChannelAssign()

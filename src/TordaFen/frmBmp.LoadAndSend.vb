@@ -4,7 +4,7 @@ Partial Public Class frmBmp
     Inherits System.Windows.Forms.Form
 
 #Region "   Load"
-    Private Sub frmBitmap_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBmp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Saved so aspect modes 0 and 2 can restore pic2 to its original size.
         wpicSize = pic2.Size()
         LoadFlag = 0

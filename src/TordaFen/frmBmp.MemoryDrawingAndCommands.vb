@@ -286,7 +286,7 @@ Partial Public Class frmBmp
     ''' <summary>
     ''' This runs on every dispose, however the form was closed.
     ''' </summary>
-    Private Sub frmBitmap_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmBmp_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         gTaskFlag(TASK_BITMAP) = False
     End Sub
 

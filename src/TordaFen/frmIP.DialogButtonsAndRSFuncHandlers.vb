@@ -709,7 +709,7 @@ Partial Public Class frmIP
     ''' This handler is wired to cmbRS_Func1B despite its name. The cmbRS_Func4, 5 and 6 handlers
     ''' below likewise serve the 2B, 3B and 4B combos.
     ''' </summary>
-    Private Sub cmbRS_Func3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func1B.SelectedIndexChanged
+    Private Sub cmbRS_Func1B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func1B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -746,7 +746,7 @@ Partial Public Class frmIP
         End Try
     End Sub
 
-    Private Sub cmbRS_Func4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func2B.SelectedIndexChanged
+    Private Sub cmbRS_Func2B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func2B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -783,7 +783,7 @@ Partial Public Class frmIP
         End Try
     End Sub
 
-    Private Sub cmbRS_Func5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func3B.SelectedIndexChanged
+    Private Sub cmbRS_Func3B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func3B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)
@@ -820,7 +820,7 @@ Partial Public Class frmIP
         End Try
     End Sub
 
-    Private Sub cmbRS_Func6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func4B.SelectedIndexChanged
+    Private Sub cmbRS_Func4B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func4B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON
             Call mSetDiffFlag(DiffFlag, btnApply)

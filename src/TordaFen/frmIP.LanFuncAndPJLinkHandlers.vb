@@ -13,7 +13,7 @@ Partial Public Class frmIP
     ''' opens the address boxes and the protocol list. Any other index, such as -1 with nothing
     ''' selected, changes nothing.
     ''' </summary>
-    Private Sub cmbMode8_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func6.SelectedIndexChanged
+    Private Sub cmbLAN_Func6_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func6.SelectedIndexChanged
         mSetDiffFlag(DiffFlag, btnApply)
         ' The protocol handler runs before the Select so the Select has the last word. With mode 0
         ' it disables the port and password even if the protocol handler just enabled the port.
@@ -74,7 +74,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Channel 7 mode handler, with the same rules and call order as channel 6.
     ''' </summary>
-    Private Sub cmbMode9_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func7.SelectedIndexChanged
+    Private Sub cmbLAN_Func7_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func7.SelectedIndexChanged
         mSetDiffFlag(DiffFlag, btnApply)
         ' Must run before the Select, for the same reason as on channel 6.
         cmbPJLink7_SelectedIndexChanged(sender, e)
@@ -120,7 +120,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Channel 8 mode handler, with the same rules and call order as channel 6.
     ''' </summary>
-    Private Sub cmbMode10_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func8.SelectedIndexChanged
+    Private Sub cmbLAN_Func8_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func8.SelectedIndexChanged
         mSetDiffFlag(DiffFlag, btnApply)
         ' Must run before the Select so mode 0 can still disable the port and password afterwards.
         cmbPJLink8_SelectedIndexChanged(sender, e)
@@ -526,7 +526,7 @@ Partial Public Class frmIP
     ''' Channel 1 mode handler. As on channel 6, the protocol handler runs first and the Select runs
     ''' second, so mode 0 ends with every field disabled.
     ''' </summary>
-    Private Sub cmbMode3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func1.SelectedIndexChanged
+    Private Sub cmbLAN_Func1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func1.SelectedIndexChanged
         mSetDiffFlag(DiffFlag, btnApply)
         ' Through this call a mode change to the projector protocol also resets the port text to
         ' 4352.
@@ -581,7 +581,7 @@ Partial Public Class frmIP
     ''' Channel 2 mode handler. Index 0 disables every field. Index 1 opens the address boxes and
     ''' the protocol list.
     ''' </summary>
-    Private Sub cmbMode4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func2.SelectedIndexChanged
+    Private Sub cmbLAN_Func2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbLAN_Func2.SelectedIndexChanged
         mSetDiffFlag(DiffFlag, btnApply)
         ' Runs first. With mode 1 the inner If below then overrides the port and password states
         ' this call set.

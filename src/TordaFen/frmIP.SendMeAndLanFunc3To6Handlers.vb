@@ -477,7 +477,7 @@ Partial Public Class frmIP
     ''' Marks the form changed and lets the PJLink handler run first, then sets which fields are
     ''' usable. Indexes other than 0 and 1 leave every control as it is.
     ''' </summary>
-    Private Sub cmbMode5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLAN_Func3.SelectedIndexChanged
+    Private Sub cmbLAN_Func3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLAN_Func3.SelectedIndexChanged
 
         Call mSetDiffFlag(DiffFlag, btnApply)
         Call cmbPJLink3_SelectedIndexChanged(sender, e)
@@ -539,7 +539,7 @@ Partial Public Class frmIP
         End Try
 
     End Sub
-    Private Sub cmbMode6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLAN_Func4.SelectedIndexChanged
+    Private Sub cmbLAN_Func4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLAN_Func4.SelectedIndexChanged
 
         Call mSetDiffFlag(DiffFlag, btnApply)
         Call cmbPJLink4_SelectedIndexChanged(sender, e)
@@ -596,7 +596,7 @@ Partial Public Class frmIP
 
     End Sub
 
-    Private Sub cmbMode7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLAN_Func5.SelectedIndexChanged
+    Private Sub cmbLAN_Func5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLAN_Func5.SelectedIndexChanged
 
         Call mSetDiffFlag(DiffFlag, btnApply)
         Call cmbPJLink5_SelectedIndexChanged(sender, e)

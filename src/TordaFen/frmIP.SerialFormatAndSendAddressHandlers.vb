@@ -79,7 +79,7 @@ Partial Public Class frmIP
     End Sub
 
     '==========================================================================================
-    '   Event Name : cmbStopBit4_SelectedIndexChanged
+    '   Event Name : cmbStopBit2B_SelectedIndexChanged
     '   Event Date : 2017-07-28
     '   Parameter  :
     '       Argument          Type             I/O          Description
@@ -88,7 +88,7 @@ Partial Public Class frmIP
     '   Return     : None
     '   History    : 2014-11-28, 코드정리()
     '==========================================================================================
-    Private Sub cmbStopBit4_SelectedIndexChanged(ByVal sender As System.Object,
+    Private Sub cmbStopBit2B_SelectedIndexChanged(ByVal sender As System.Object,
                                                  ByVal e As System.EventArgs) Handles cmbStopBit2B.SelectedIndexChanged
         ' SelectedIndexChanged also fires when SelectedIndex or the item list is set in code. This
         ' gate keeps such changes from reaching mSetDiffFlag while LoadFlag is not 2. Code that
@@ -156,7 +156,7 @@ Partial Public Class frmIP
     End Sub
 
     '==========================================================================================
-    '   Event Name : cmbBps3_SelectedIndexChanged
+    '   Event Name : cmbBps1B_SelectedIndexChanged
     '   Event Date : 2017-07-28
     '   Parameter  :
     '       Argument          Type             I/O          Description
@@ -165,7 +165,7 @@ Partial Public Class frmIP
     '   Return     : None
     '   History    : 2014-11-28, 코드정리()
     '==========================================================================================
-    Private Sub cmbBps3_SelectedIndexChanged(ByVal sender As System.Object,
+    Private Sub cmbBps1B_SelectedIndexChanged(ByVal sender As System.Object,
                                              ByVal e As System.EventArgs) Handles cmbBps1B.SelectedIndexChanged
         ' Setting the speed list in code fires this handler too. The gate keeps that from counting
         ' as an edit unless LoadFlag is 2.
@@ -228,7 +228,7 @@ Partial Public Class frmIP
     End Sub
 
     '==========================================================================================
-    '   Event Name : cmbDataBit3_SelectedIndexChanged
+    '   Event Name : cmbDataBit1B_SelectedIndexChanged
     '   Event Date : 2017-07-28
     '   Parameter  :
     '       Argument          Type             I/O          Description
@@ -237,7 +237,7 @@ Partial Public Class frmIP
     '   Return     : None
     '   History    : 2014-11-28, 코드정리()
     '==========================================================================================
-    Private Sub cmbDataBit3_SelectedIndexChanged(ByVal sender As System.Object,
+    Private Sub cmbDataBit1B_SelectedIndexChanged(ByVal sender As System.Object,
                                                  ByVal e As System.EventArgs) Handles cmbDataBit1B.SelectedIndexChanged
         ' Selections made in code while LoadFlag is not 2 do not reach mSetDiffFlag.
         If LoadFlag <> LoadStatus.CompleteMakeControl Then
@@ -297,7 +297,7 @@ Partial Public Class frmIP
     End Sub
 
     '==========================================================================================
-    '   Event Name : cmbParity3_SelectedIndexChanged
+    '   Event Name : cmbParity1B_SelectedIndexChanged
     '   Event Date : 2017-07-28
     '   Parameter  :
     '       Argument          Type             I/O          Description
@@ -306,7 +306,7 @@ Partial Public Class frmIP
     '   Return     : None
     '   History    : 2014-11-28, 코드정리()
     '==========================================================================================
-    Private Sub cmbParity3_SelectedIndexChanged(ByVal sender As System.Object,
+    Private Sub cmbParity1B_SelectedIndexChanged(ByVal sender As System.Object,
                                                 ByVal e As System.EventArgs) Handles cmbParity1B.SelectedIndexChanged
         ' Selections made in code while LoadFlag is not 2 do not reach mSetDiffFlag.
         If LoadFlag <> LoadStatus.CompleteMakeControl Then
@@ -366,7 +366,7 @@ Partial Public Class frmIP
     End Sub
 
     '==========================================================================================
-    '   Event Name : cmbStopBit3_SelectedIndexChanged
+    '   Event Name : cmbStopBit1B_SelectedIndexChanged
     '   Event Date : 2017-07-28
     '   Parameter  :
     '       Argument          Type             I/O          Description
@@ -375,7 +375,7 @@ Partial Public Class frmIP
     '   Return     : None
     '   History    : 2014-11-28, 코드정리()
     '==========================================================================================
-    Private Sub cmbStopBit3_SelectedIndexChanged(ByVal sender As System.Object,
+    Private Sub cmbStopBit1B_SelectedIndexChanged(ByVal sender As System.Object,
                                                  ByVal e As System.EventArgs) Handles cmbStopBit1B.SelectedIndexChanged
         ' Selections made in code while LoadFlag is not 2 do not reach mSetDiffFlag.
         If LoadFlag <> LoadStatus.CompleteMakeControl Then

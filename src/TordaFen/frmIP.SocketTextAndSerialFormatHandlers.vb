@@ -564,7 +564,7 @@ Partial Public Class frmIP
     ''' wiring. SelectedIndexChanged also fires when code sets the index during load, which is why
     ''' the LoadFlag guard is needed.
     ''' </summary>
-    Private Sub cmbBps6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps4B.SelectedIndexChanged
+    Private Sub cmbBps4B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps4B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -601,7 +601,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbDataBit4B through Handles, even though the name ends in 6.
     ''' </summary>
-    Private Sub cmbDataBit6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit4B.SelectedIndexChanged
+    Private Sub cmbDataBit4B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit4B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -638,7 +638,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbParity4B through Handles, even though the name ends in 6.
     ''' </summary>
-    Private Sub cmbParity6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity4B.SelectedIndexChanged
+    Private Sub cmbParity4B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity4B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -675,7 +675,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbStopBit4B through Handles, even though the name ends in 6.
     ''' </summary>
-    Private Sub cmbStopBit6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStopBit4B.SelectedIndexChanged
+    Private Sub cmbStopBit4B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStopBit4B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -710,7 +710,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbBps3B through Handles, even though the name ends in 5.
     ''' </summary>
-    Private Sub cmbBps5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps3B.SelectedIndexChanged
+    Private Sub cmbBps3B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps3B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -741,7 +741,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbDataBit3B through Handles, even though the name ends in 5.
     ''' </summary>
-    Private Sub cmbDataBit5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit3B.SelectedIndexChanged
+    Private Sub cmbDataBit3B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit3B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -772,7 +772,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbParity3B through Handles, even though the name ends in 5.
     ''' </summary>
-    Private Sub cmbParity5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity3B.SelectedIndexChanged
+    Private Sub cmbParity3B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity3B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -803,7 +803,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbStopBit3B through Handles, even though the name ends in 5.
     ''' </summary>
-    Private Sub cmbStopBit5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStopBit3B.SelectedIndexChanged
+    Private Sub cmbStopBit3B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbStopBit3B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -838,7 +838,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbBps2B through Handles, even though the name ends in 4.
     ''' </summary>
-    Private Sub cmbBps4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps2B.SelectedIndexChanged
+    Private Sub cmbBps2B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBps2B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -869,7 +869,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbDataBit2B through Handles, even though the name ends in 4.
     ''' </summary>
-    Private Sub cmbDataBit4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit2B.SelectedIndexChanged
+    Private Sub cmbDataBit2B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDataBit2B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If
@@ -900,7 +900,7 @@ Partial Public Class frmIP
     ''' <summary>
     ''' Bound to cmbParity2B through Handles, even though the name ends in 4.
     ''' </summary>
-    Private Sub cmbParity4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity2B.SelectedIndexChanged
+    Private Sub cmbParity2B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbParity2B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             Call mSetDiffFlag(DiffFlag, btnApply)
         End If

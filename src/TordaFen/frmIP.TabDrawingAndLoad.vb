@@ -178,14 +178,14 @@ Partial Public Class frmIP
             End If
         End If
 
-        cmbMode3_SelectedIndexChanged(sender, e)        '(MODE3接続先)
-        cmbMode4_SelectedIndexChanged(sender, e)        '(MODE4接続先)
-        cmbMode5_SelectedIndexChanged(sender, e)        '(MODE5接続先)
-        cmbMode6_SelectedIndexChanged(sender, e)        '(MODE6接続先)
-        cmbMode7_SelectedIndexChanged(sender, e)        '(MODE7接続先)
-        cmbMode8_SelectedIndexChanged(sender, e)        '(MODE8接続先)
-        cmbMode9_SelectedIndexChanged(sender, e)        '(MODE9接続先)
-        cmbMode10_SelectedIndexChanged(sender, e)       '(MODE10接続先)
+        cmbLAN_Func1_SelectedIndexChanged(sender, e)        '(MODE3接続先)
+        cmbLAN_Func2_SelectedIndexChanged(sender, e)        '(MODE4接続先)
+        cmbLAN_Func3_SelectedIndexChanged(sender, e)        '(MODE5接続先)
+        cmbLAN_Func4_SelectedIndexChanged(sender, e)        '(MODE6接続先)
+        cmbLAN_Func5_SelectedIndexChanged(sender, e)        '(MODE7接続先)
+        cmbLAN_Func6_SelectedIndexChanged(sender, e)        '(MODE8接続先)
+        cmbLAN_Func7_SelectedIndexChanged(sender, e)        '(MODE9接続先)
+        cmbLAN_Func8_SelectedIndexChanged(sender, e)       '(MODE10接続先)
 
         If stMachineType = IXMETOR_804FD Then
             If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
