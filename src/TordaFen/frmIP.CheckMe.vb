@@ -58,18 +58,18 @@ Partial Public Class frmIP
             End If
         End If
 
-        Dim IPtmp As Integer
+        Dim port As Integer
 
         'Port1
-        IPtmp = Val(txPort1.Text)
+        port = Val(txPort1.Text)
         ' Val reads the leading number and ignores the rest, so "5000abc" is taken as 5000, and
         ' text with no leading digits gives 0, which is rejected. Under Option Strict Off, the
         ' Double is rounded to the Integer using round-half-to-even: "4999.5" becomes 5000 and
         ' passes, while "6999.6" becomes 7000 and fails. A value beyond the Integer range throws
         ' OverflowException, which this function does not catch. Accepted ports are exactly 23,
         ' 80, 1100 and 5000 through 6999 inclusive.
-        If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+        If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                And (Not (port >= 5000 And port <= 6999)) Then
 
             'Not Port
             txPort1.Select()
@@ -115,11 +115,11 @@ Partial Public Class frmIP
         'Port1 End--------------------------------------
 
         'Port2
-        IPtmp = Val(txPort2.Text)
+        port = Val(txPort2.Text)
         ' Same rules as Port1. Ports 1 to 8 are checked on every machine type, so any change to
         ' the accepted port set has to be repeated in every port block.
-        If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+        If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                And (Not (port >= 5000 And port <= 6999)) Then
 
             'Not Port
             txPort2.Select()
@@ -156,9 +156,9 @@ Partial Public Class frmIP
         'Port2 End--------------------------------------
 
         'Port3
-        IPtmp = Val(txPort3.Text)
-        If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+        port = Val(txPort3.Text)
+        If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                And (Not (port >= 5000 And port <= 6999)) Then
 
             'Not Port
             txPort3.Select()
@@ -193,9 +193,9 @@ Partial Public Class frmIP
         'Port3 End--------------------------------------
 
         'Port4
-        IPtmp = Val(txPort4.Text)
-        If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+        port = Val(txPort4.Text)
+        If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                And (Not (port >= 5000 And port <= 6999)) Then
 
             'Not Port
             txPort4.Select()
@@ -230,9 +230,9 @@ Partial Public Class frmIP
         'Port4 End--------------------------------------
 
         'Port5
-        IPtmp = Val(txPort5.Text)
-        If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+        port = Val(txPort5.Text)
+        If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                And (Not (port >= 5000 And port <= 6999)) Then
 
             'Not Port
             txPort5.Select()
@@ -267,9 +267,9 @@ Partial Public Class frmIP
         'Port5 End--------------------------------------
 
         'Port6
-        IPtmp = Val(txPort6.Text)
-        If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+        port = Val(txPort6.Text)
+        If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                And (Not (port >= 5000 And port <= 6999)) Then
 
             'Not Port
             txPort6.Select()
@@ -304,9 +304,9 @@ Partial Public Class frmIP
         'Port6 End--------------------------------------
 
         'Port7
-        IPtmp = Val(txPort7.Text)
-        If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+        port = Val(txPort7.Text)
+        If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                And (Not (port >= 5000 And port <= 6999)) Then
 
             'Not Port
             txPort7.Select()
@@ -348,9 +348,9 @@ Partial Public Class frmIP
         'Port7 End--------------------------------------
 
         'Port8
-        IPtmp = Val(txPort8.Text)
-        If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+        port = Val(txPort8.Text)
+        If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                And (Not (port >= 5000 And port <= 6999)) Then
 
             'Not Port
             txPort8.Select()
@@ -390,11 +390,11 @@ Partial Public Class frmIP
             Case [MACHINE_TYPE].MED_IXMETOR201WX
                 If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
                     'Port9
-                    IPtmp = Val(txPort9.Text)
+                    port = Val(txPort9.Text)
                     ' Same port number rules as Ports 1 to 8. The allowed values have to stay in
                     ' step with the blocks above.
-                    If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                            And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+                    If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                            And (Not (port >= 5000 And port <= 6999)) Then
 
                         'Not Port
                         txPort9.Select()
@@ -432,9 +432,9 @@ Partial Public Class frmIP
                     'Port9 End--------------------------------------
 
                     'Port10
-                    IPtmp = Val(txPort10.Text)
-                    If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                            And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+                    port = Val(txPort10.Text)
+                    If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                            And (Not (port >= 5000 And port <= 6999)) Then
 
                         'Not Port
                         txPort10.Select()
@@ -472,10 +472,10 @@ Partial Public Class frmIP
                 ' zero. Ports 11 and 12 are therefore only ever checked together with 9 and 10.
                 If stIXMETOR804FDOpt > IXMETOR804FD_OPT_KEY Then
                     'Port11
-                    IPtmp = Val(txPort11.Text)
+                    port = Val(txPort11.Text)
                     ' Same port number rules as the other ports.
-                    If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                            And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+                    If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                            And (Not (port >= 5000 And port <= 6999)) Then
 
                         'Not Port
                         txPort11.Select()
@@ -510,10 +510,10 @@ Partial Public Class frmIP
                     'Port11 End--------------------------------------
 
                     'Port12
-                    IPtmp = Val(txPort12.Text)
+                    port = Val(txPort12.Text)
                     ' Same port number rules as the other ports.
-                    If (Not (IPtmp = 23)) And (Not (IPtmp = 1100)) And (Not (IPtmp = 80)) _
-                            And (Not (IPtmp >= 5000 And IPtmp <= 6999)) Then
+                    If (Not (port = 23)) And (Not (port = 1100)) And (Not (port = 80)) _
+                            And (Not (port >= 5000 And port <= 6999)) Then
 
                         'Not Port
                         txPort12.Select()

@@ -414,21 +414,21 @@ Partial Public Class frmIP
                 cmbParity2B.Enabled = False
                 cmbStopBit2B.Enabled = False
 
-                Dim tgt As Integer
+                Dim tableIndex As Integer
                 For i As Integer = 1 To stOutputMax
 
                     ' Table entry for output i is 21 + i - 1. For example, output 1 reads entry 21
                     ' and output 4 reads entry 24.
-                    tgt = 21 + i - 1
+                    tableIndex = 21 + i - 1
 
                     ' Assumes the panels were built earlier in this call for the same machine
                     ' type. The list then holds exactly stOutputMax panels, in output order.
                     With PanelRSCommunications(i - 1)
-                        .Mode = gPortConfigTBL(tgt).Mode
-                        .Bps = stComFormat(gPortConfigTBL(tgt).Format).Bps
-                        .DataBit = stComFormat(gPortConfigTBL(tgt).Format).DataBit
-                        .Parity = stComFormat(gPortConfigTBL(tgt).Format).Parity
-                        .StopBit = stComFormat(gPortConfigTBL(tgt).Format).StopBit
+                        .Mode = gPortConfigTBL(tableIndex).Mode
+                        .Bps = stComFormat(gPortConfigTBL(tableIndex).Format).Bps
+                        .DataBit = stComFormat(gPortConfigTBL(tableIndex).Format).DataBit
+                        .Parity = stComFormat(gPortConfigTBL(tableIndex).Format).Parity
+                        .StopBit = stComFormat(gPortConfigTBL(tableIndex).Format).StopBit
                     End With
                 Next
 

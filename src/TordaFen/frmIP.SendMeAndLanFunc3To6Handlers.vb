@@ -15,24 +15,24 @@ Partial Public Class frmIP
 
         Dim strCom As String
         Dim i As Integer
-        Dim sw As Boolean
+        Dim changed As Boolean
         Select Case stMachineType
             Case IXMETOR_804FD
                 ' Option-board addresses are sent only for machine type 10 with an option fitted.
                 If stIXMETOR804FDOpt > IXMETOR804FD_OPT_PASS Then
 
                     'Gwa Opt
-                    sw = False
+                    changed = False
 
                     ' Any one differing octet resends all four. The w array must have at least as
                     ' many elements as the st array.
                     For i = 0 To stGwaOpt.Count - 1
                         If wGwaOpt(i) <> stGwaOpt(i) Then
-                            sw = True
+                            changed = True
                         End If
                     Next i
 
-                    If sw Then
+                    If changed Then
 
                         strCom = "@SBG," & stGwaOpt(0) & "," & stGwaOpt(1) & "," & stGwaOpt(2) & "," & stGwaOpt(3)
                         Call mSendMessage(strCom, True, 3, False, True)
@@ -40,15 +40,15 @@ Partial Public Class frmIP
                     End If
 
                     'Sub Opt
-                    sw = False
+                    changed = False
 
                     For i = 0 To stSubOpt.Count - 1
                         If wSubOpt(i) <> stSubOpt(i) Then
-                            sw = True
+                            changed = True
                         End If
                     Next i
 
-                    If sw Then
+                    If changed Then
 
                         strCom = "@SBS," & stSubOpt(0) & "," & stSubOpt(1) & "," & stSubOpt(2) & "," & stSubOpt(3)
                         ' A reply that does not echo the command back aborts the whole send with
@@ -60,15 +60,15 @@ Partial Public Class frmIP
                     End If
 
                     'IP Opt
-                    sw = False
+                    changed = False
 
                     For i = 0 To stIPOpt.Count - 1
                         If wIPOpt(i) <> stIPOpt(i) Then
-                            sw = True
+                            changed = True
                         End If
                     Next i
 
-                    If sw Then
+                    If changed Then
 
                         strCom = "@SBI," & stIPOpt(0) & "," & stIPOpt(1) & "," & stIPOpt(2) & "," & stIPOpt(3)
                         Call mSendMessage(strCom, True, 3, False, True)
@@ -79,15 +79,15 @@ Partial Public Class frmIP
         End Select
 
         'Gateway
-        sw = False
+        changed = False
 
         For i = 0 To stGwa.Count - 1
             If wGwa(i) <> stGwa(i) Then
-                sw = True
+                changed = True
             End If
         Next i
 
-        If sw Then
+        If changed Then
 
             strCom = "@SGW," & stGwa(0) & "," & stGwa(1) & "," & stGwa(2) & "," & stGwa(3)
             Call mSendMessage(strCom, True, 3, False, True)
@@ -95,15 +95,15 @@ Partial Public Class frmIP
         End If
 
         'Subnet Mask
-        sw = False
+        changed = False
 
         For i = 0 To stSub.Count - 1
             If wSub(i) <> stSub(i) Then
-                sw = True
+                changed = True
             End If
         Next i
 
-        If sw Then
+        If changed Then
 
             strCom = "@SSB," & stSub(0) & "," & stSub(1) & "," & stSub(2) & "," & stSub(3)
             ' Only the two subnet commands have their reply checked. If the echo is missing,
@@ -115,15 +115,15 @@ Partial Public Class frmIP
         End If
 
         'IP Address
-        sw = False
+        changed = False
 
         For i = 0 To stIP.Count - 1
             If wIP(i) <> stIP(i) Then
-                sw = True
+                changed = True
             End If
         Next i
 
-        If sw Then
+        If changed Then
 
             strCom = "@SIP," & stIP(0) & "," & stIP(1) & "," & stIP(2) & "," & stIP(3)
             ' The device IP goes out last, after gateway and subnet. It is the only address
@@ -165,14 +165,14 @@ Partial Public Class frmIP
         End Select
 
         'Port Format
-        Dim mm As tagComFormat
+        Dim comFormat As tagComFormat
         ' Port 1 format: type 16 has no port number. Type 26 builds it from GetComFormat(1)
         ' fields, e.g. "@SCT,1,bps,databit,parity,stopbit".
         If stMachineType = IXMETOR_EX32 Then
             strCom = "@SCT," & gPortConfigTBL(0).Format
         ElseIf stMachineType = IXMETOR_701AMP Then
-            mm = GetComFormat(1)
-            strCom = "@SCT," & 1 & "," & mm.Bps & "," & mm.DataBit & "," & mm.Parity & "," & mm.StopBit
+            comFormat = GetComFormat(1)
+            strCom = "@SCT," & 1 & "," & comFormat.Bps & "," & comFormat.DataBit & "," & comFormat.Parity & "," & comFormat.StopBit
         Else
             strCom = "@SCT," & 1 & "," & gPortConfigTBL(0).Format
         End If
