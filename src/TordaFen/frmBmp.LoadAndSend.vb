@@ -102,11 +102,11 @@ Partial Public Class frmBmp
             MSDSBitmapSettingsFormLoader.LoadBmpCount(Me)
             Exit Sub
         End If
-        Dim lFlag As Integer
+        Dim savedLoadFlag As Integer
         Dim I, J As Integer
         ' LoadFlag is dropped to 0 while the combos are refilled, so their change handlers, which
         ' act only at 2, send no commands. It is restored at the end.
-        lFlag = LoadFlag
+        savedLoadFlag = LoadFlag
         LoadFlag = 0
         GetBitmapCommand()
         ' The upload slot can't exceed the count reported by the device.
@@ -163,7 +163,7 @@ Partial Public Class frmBmp
             End If
         End If
         Call DrawMem()
-        LoadFlag = lFlag
+        LoadFlag = savedLoadFlag
     End Sub
 
     ''' <summary>
@@ -282,7 +282,7 @@ Partial Public Class frmBmp
     Private Function SetSecter() As Boolean
         Dim SMsg As String
         Dim rMsg As String
-        Dim I0 As Integer
+        Dim sizeTotal As Integer
 
         SetSecter = False
 
@@ -296,16 +296,16 @@ Partial Public Class frmBmp
         End If
 
         ' Only mode 3 carries explicit sizes. Only enabled size fields count toward the total.
-        I0 = 0
+        sizeTotal = 0
         If cmbSecterMode.SelectedIndex = 3 Then
-            If numSecterSize1.Enabled Then I0 = I0 + numSecterSize1.Value
-            If numSecterSize2.Enabled Then I0 = I0 + numSecterSize2.Value
-            If numSecterSize3.Enabled Then I0 = I0 + numSecterSize3.Value
-            If numSecterSize4.Enabled Then I0 = I0 + numSecterSize4.Value
+            If numSecterSize1.Enabled Then sizeTotal = sizeTotal + numSecterSize1.Value
+            If numSecterSize2.Enabled Then sizeTotal = sizeTotal + numSecterSize2.Value
+            If numSecterSize3.Enabled Then sizeTotal = sizeTotal + numSecterSize3.Value
+            If numSecterSize4.Enabled Then sizeTotal = sizeTotal + numSecterSize4.Value
         End If
 
         ' Limit on the summed sector sizes.
-        If I0 > 128 Then
+        If sizeTotal > 128 Then
             MsgBox(My.Resources.STR020, MsgBoxStyle.Critical)
             numSecterSize1.Focus()
             Exit Function

@@ -74,7 +74,7 @@ Partial Public Class frmBmp
     ''' bands are stacked from the top of the left half of the picture.
     ''' </summary>
     Private Sub DrawMem()
-        Dim wColor As Integer = 0
+        Dim usedSectors As Integer = 0
         Dim wHeight As Integer = 0
 
         Dim wX1 As Integer
@@ -105,10 +105,10 @@ Partial Public Class frmBmp
         ' pixels, giving 2 pixels per sector.
         wHeight = wHeight1 \ 158
 
-        stKK = wHeight
+        sectorRowHeight = wHeight
 
 
-        wColor = 0
+        usedSectors = 0
 
         Dim f1Y As Integer
         Dim fX As Integer
@@ -119,19 +119,19 @@ Partial Public Class frmBmp
         Dim sf As New StringFormat()
         For i = 0 To GBDCount - 1
             If GBDSecter(i) <> 0 Then
-                f1Y = wY2 + (wColor + GBDSecter(i)) * wHeight
+                f1Y = wY2 + (usedSectors + GBDSecter(i)) * wHeight
                 Gra.DrawLine(bPen, wX2, f1Y, wWidth, f1Y)
                 '文字列を表示する長方形の領域
                 sMsg1 = (i + 1).ToString + "(" + GBDSecter(i).ToString + "/" + GBVSecter(i).ToString + ")"
                 fSizeF = Gra.MeasureString(sMsg1, fnt, 1000, sf)
                 fX = wX2 + (wWidth - fSizeF.Width) / 2
-                fY = wY2 + wColor * wHeight + (GBDSecter(i) * wHeight - fSizeF.Height) / 2
+                fY = wY2 + usedSectors * wHeight + (GBDSecter(i) * wHeight - fSizeF.Height) / 2
                 ' The label is drawn only when the band is taller than the text, so thin bands
                 ' stay unlabelled.
                 If GBDSecter(i) * wHeight > fSizeF.Height Then
                     Gra.DrawString(sMsg1, fnt, Brushes.Black, fX, fY)
                 End If
-                wColor = wColor + GBDSecter(i)
+                usedSectors = usedSectors + GBDSecter(i)
             End If
         Next
 

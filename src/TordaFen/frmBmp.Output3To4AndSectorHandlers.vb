@@ -809,10 +809,10 @@ Partial Public Class frmBmp
     End Sub
 
     ''' <summary>
-    ''' Shows the picture box width and height and stKK, separated by bars.
+    ''' Shows the picture box width and height and sectorRowHeight, separated by bars.
     ''' </summary>
     Private Sub lblDebug_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblDebug.DoubleClick
-        lblDebug.Text = "(W:H:KK)=" & picBlockImage.Width & "|" & picBlockImage.Height & "|" & stKK
+        lblDebug.Text = "(W:H:KK)=" & picBlockImage.Width & "|" & picBlockImage.Height & "|" & sectorRowHeight
     End Sub
 
     ''' <summary>

@@ -64,7 +64,7 @@ Partial Public Class frmBmp
     Private rMsg As String
     Private wMsg As String
     ''' <summary>
-    ''' Integer fields start at 0 before any assignment. Code that tests LoadFlag, stKK or
+    ''' Integer fields start at 0 before any assignment. Code that tests LoadFlag, sectorRowHeight or
     ''' _OutputChannelSwitchingStatus before it is set therefore sees 0.
     ''' </summary>
     Private LoadFlag As Integer
@@ -74,7 +74,7 @@ Partial Public Class frmBmp
     ''' </summary>
     Private wpicSize As System.Drawing.Size
     Private wBitmapCount As Integer
-    Private stKK As Integer
+    Private sectorRowHeight As Integer
 
 End Class
 End Namespace
