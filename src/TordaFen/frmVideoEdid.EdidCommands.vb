@@ -3,35 +3,35 @@ Partial Public Class frmVideoEdid
     Inherits System.Windows.Forms.Form
 
     Private Function GetEdidCommand() As Boolean
-        Dim lcSendData As String
-        Dim lcLoop As Integer
+        Dim reply As String
+        Dim inputIndex As Integer
         Dim returnCode As Boolean = False
 
         ' Stops at the first empty reply and returns False; no later query is sent.
-        lcSendData = mSendMessage("@GED", True, 3, False, True)
-        If lcSendData = "" Then Return returnCode
-        lcSendData = mSendMessage("@GVF", True, 3, False, True)
-        If lcSendData = "" Then Return returnCode
-        lcSendData = mSendMessage("@GHF", True, 3, False, True)
-        If lcSendData = "" Then Return returnCode
-        lcSendData = mSendMessage("@GDI", True, 3, False, True)
-        If lcSendData = "" Then Return returnCode
+        reply = mSendMessage("@GED", True, 3, False, True)
+        If reply = "" Then Return returnCode
+        reply = mSendMessage("@GVF", True, 3, False, True)
+        If reply = "" Then Return returnCode
+        reply = mSendMessage("@GHF", True, 3, False, True)
+        If reply = "" Then Return returnCode
+        reply = mSendMessage("@GDI", True, 3, False, True)
+        If reply = "" Then Return returnCode
 
         ' Per-input queries number inputs from 1. With 5 inputs this sends "@GAF,1" to "@GAF,5",
         ' then "@GSP,1" to "@GSP,5".
         Dim lcVideoCount As Integer = 5
         If stMachineType = TELVATO Then lcVideoCount = 8
 
-        For lcLoop = 0 To lcVideoCount - 1
-            lcSendData = mSendMessage("@GAF," & lcLoop + 1, True, 3, False, True)
-            If lcSendData = "" Then Return returnCode
-        Next lcLoop
+        For inputIndex = 0 To lcVideoCount - 1
+            reply = mSendMessage("@GAF," & inputIndex + 1, True, 3, False, True)
+            If reply = "" Then Return returnCode
+        Next inputIndex
 
         ' Speaker queries run only after every audio format query has answered.
-        For lcLoop = 0 To lcVideoCount - 1
-            lcSendData = mSendMessage("@GSP," & lcLoop + 1, True, 3, False, True)
-            If lcSendData = "" Then Return returnCode
-        Next lcLoop
+        For inputIndex = 0 To lcVideoCount - 1
+            reply = mSendMessage("@GSP," & inputIndex + 1, True, 3, False, True)
+            If reply = "" Then Return returnCode
+        Next inputIndex
 
         Return True
     End Function

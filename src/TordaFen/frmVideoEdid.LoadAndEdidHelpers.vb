@@ -722,8 +722,8 @@ Partial Public Class frmVideoEdid
     ''' gGIVFlag is False. When gTimeOutFlag is set, it shows an error and sends no query.
     ''' </summary>
     Private Sub SetEdidStatus(ByVal pCh As Integer, ByVal pLabel As Label)
-        Dim pStr As String
-        Dim stText As String
+        Dim reply As String
+        Dim statusText As String
 
 
         If (gGIVFlag = False) Then
@@ -733,19 +733,19 @@ Partial Public Class frmVideoEdid
         Else
 
             ' For pCh = 3 this sends "@GES,3,0".
-            pStr = mSendMessage("@GES," & pCh & ",0", True, 3, False, True)
+            reply = mSendMessage("@GES," & pCh & ",0", True, 3, False, True)
 
             ' An empty reply leaves the label's previous text in place.
-            If (pStr = "") Then Exit Sub
+            If (reply = "") Then Exit Sub
 
-            ' The text is built from Output(pCh - 1), not from pStr. pStr only decides whether the
+            ' The text is built from Output(pCh - 1), not from reply; reply only decides whether the
             ' label is updated. The text has four lines, each ending in CRLF.
-            stText = Output(pCh - 1).EdidMoniterStatus(0) & vbCrLf
-            stText = stText & Output(pCh - 1).EdidMoniterStatus(1) & vbCrLf
-            stText = stText & Output(pCh - 1).EdidMoniterStatus(2) & vbCrLf
-            stText = stText & Output(pCh - 1).EdidMoniterStatus(3) & vbCrLf
+            statusText = Output(pCh - 1).EdidMoniterStatus(0) & vbCrLf
+            statusText = statusText & Output(pCh - 1).EdidMoniterStatus(1) & vbCrLf
+            statusText = statusText & Output(pCh - 1).EdidMoniterStatus(2) & vbCrLf
+            statusText = statusText & Output(pCh - 1).EdidMoniterStatus(3) & vbCrLf
 
-            pLabel.Text = stText
+            pLabel.Text = statusText
 
         End If
 

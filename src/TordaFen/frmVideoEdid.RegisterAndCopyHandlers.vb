@@ -423,8 +423,8 @@ Partial Public Class frmVideoEdid
     ''' left, or when it is already ticked so that it can be cleared.
     ''' </summary>
     Private Sub SetTagCount(ByVal pCh As Integer)
-        Dim wLoadFlag As Integer, j As Integer, wCnt As Integer
-        wLoadFlag = LoadFlag
+        Dim savedLoadFlag As Integer, j As Integer, wCnt As Integer
+        savedLoadFlag = LoadFlag
         ' LoadFlag is lowered to 1 for the whole update, so handlers that act only on LoadFlag = 2
         ' ignore the events raised while the boxes and the speaker count change. The saved value
         ' is put back at the end.
@@ -443,7 +443,7 @@ Partial Public Class frmVideoEdid
                 End If
             End If
         Next
-        LoadFlag = wLoadFlag
+        LoadFlag = savedLoadFlag
     End Sub
 #End Region
 
