@@ -73,7 +73,7 @@ Partial Public Class frmVideoInput
 
         ' IIf evaluates both branches. That costs nothing here because each branch only builds a
         ' string.
-        wMsg = IIf(stMachineType = 26, "@SIB," & pCh & "," & pValue, "@SBR," & pCh & "," & pValue)
+        wMsg = IIf(stMachineType = IXMETOR_701AMP, "@SIB," & pCh & "," & pValue, "@SBR," & pCh & "," & pValue)
 
         rMsg = mSendMessage(wMsg, True, 3, True, True)
 
@@ -451,7 +451,7 @@ Partial Public Class frmVideoInput
 
         SCOSend = ""
 
-        wMsg = IIf(stMachineType = 26, "@SIC," & pCh & "," & pRed & "," & pGreen & "," & pBlue, "@SCO," & pCh & "," & pRed & "," & pGreen & "," & pBlue)
+        wMsg = IIf(stMachineType = IXMETOR_701AMP, "@SIC," & pCh & "," & pRed & "," & pGreen & "," & pBlue, "@SCO," & pCh & "," & pRed & "," & pGreen & "," & pBlue)
 
         rMsg = mSendMessage(wMsg, True, 3, True, True)
 

@@ -79,7 +79,7 @@ Partial Public Class frmVideoInput
                                             ' OrElse short-circuits here. For machine type 10,
                                             ' @GAI is never sent and @GID follows directly; for
                                             ' other types, @GID is sent only if @GAI replied.
-                                            If stMachineType = 10 OrElse mSendMessage("@GAI", True, 3, True, True) <> "" Then
+                                            If stMachineType = IXMETOR_804FD OrElse mSendMessage("@GAI", True, 3, True, True) <> "" Then
                                                 If mSendMessage("@GID", True, 3, True, True) <> "" Then
                                                 End If
                                             End If
@@ -296,7 +296,7 @@ Partial Public Class frmVideoInput
         LoadDefaultColor(6)
         ' Type 10 shows channels 6 to 8 with the digital controls (the _2 sync combos); other
         ' types use the analog kind and sync combos.
-        If stMachineType = 10 Then
+        If stMachineType = IXMETOR_804FD Then
             If gVideoInput.VideoInput(5).DegitalInputSurveillance = 0 Then
                 optOff6.Checked = True
             Else
@@ -312,7 +312,7 @@ Partial Public Class frmVideoInput
             cmbSyncOff6.SelectedIndex = gVideoInput.VideoInput(5).InputSurveillance
         End If
         LoadDefaultColor(7)
-        If stMachineType = 10 Then
+        If stMachineType = IXMETOR_804FD Then
             If gVideoInput.VideoInput(6).DegitalInputSurveillance = 0 Then
                 optOff7.Checked = True
             Else
@@ -329,7 +329,7 @@ Partial Public Class frmVideoInput
         End If
 
         LoadDefaultColor(8)
-        If stMachineType = 10 Then
+        If stMachineType = IXMETOR_804FD Then
             If gVideoInput.VideoInput(7).DegitalInputSurveillance = 0 Then
                 optOff8.Checked = True
             Else
@@ -345,9 +345,9 @@ Partial Public Class frmVideoInput
             cmbSyncOff8.SelectedIndex = gVideoInput.VideoInput(7).InputSurveillance
         End If
 
-        If stMachineType <> 10 Then
+        If stMachineType <> IXMETOR_804FD Then
             LoadDefaultColor(9)
-            If stMachineType <> 10 Then
+            If stMachineType <> IXMETOR_804FD Then
                 cmbKind9.SelectedIndex = gVideoInput.VideoInput(8).Kind
                 cmbSyncOff9.SelectedIndex = gVideoInput.VideoInput(8).InputSurveillance
             End If
@@ -376,7 +376,7 @@ Partial Public Class frmVideoInput
             If gGIVFlag = False Then
                 tabControl.Enabled = False
             Else
-                If stMachineType = 10 Then
+                If stMachineType = IXMETOR_804FD Then
                     pnlDegital6.Visible = True
                     pnlDegital7.Visible = True
                     pnlDegital8.Visible = True
@@ -401,7 +401,7 @@ Partial Public Class frmVideoInput
                 GetVideoInputCommand()
                 ' Machine type 7 sizes every output from the first output's resolution.
                 ' ResolutionStatus is 1-based into stAspect: status 1 reads stAspect(0).
-                If stMachineType = 7 Then
+                If stMachineType = IXMETOR_5402SL Then
                     If Output(0).ResolutionStatus > 0 Then
                         For I As Integer = 0 To stOutputMax - 1
                             stH(I) = stAspect(Output(0).ResolutionStatus - 1).H

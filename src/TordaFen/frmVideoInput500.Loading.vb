@@ -293,7 +293,7 @@ Partial Public Class frmVideoInput500
         numOut1In5.Value = gAutoSwitchingPriority(0, 4)
 
         ' Only machine type 14 has a second set of output switching settings.
-        If stMachineType = 14 Then
+        If stMachineType = IXMETOR_502 Then
 
             numMaskTime21.Value = Fix(gAutoSwitchingTime(1) / 1000)
             numMaskTime22.Value = gAutoSwitchingTime(1) - (numMaskTime21.Value * 1000)
@@ -345,7 +345,7 @@ Partial Public Class frmVideoInput500
             End If
 
             ' Machine type 15 loses the second auto-switching tab page.
-            If stMachineType = 15 Then TabAutoSwitching.TabPages.RemoveAt(1)
+            If stMachineType = IXMETOR_501 Then TabAutoSwitching.TabPages.RemoveAt(1)
 
 
             LoadFlag = 2

@@ -371,8 +371,8 @@ GetVideoInputCommand_Quit:
         numOut1In6.Value = CDec(gAutoSwitchingPriority(0, 5))
         numOut1In7.Value = CDec(gAutoSwitchingPriority(0, 6))
 
-        ' Output 2 priorities are filled only when stMachineType is 12.
-        If stMachineType = 12 Then
+        ' Output 2 priorities are filled only when stMachineType is IXMETOR_702.
+        If stMachineType = IXMETOR_702 Then
             numMaskTime21.Value = CDec(Fix(gAutoSwitchingTime(1) / 1000))
             numMaskTime22.Value = CDec(gAutoSwitchingTime(1) - 1000 * numMaskTime21.Value)
             numOut2In1.Value = CDec(gAutoSwitchingPriority(1, 0))
@@ -421,7 +421,7 @@ GetVideoInputCommand_Quit:
                 tabControl.Enabled = False
             End If
 
-            If stMachineType = 13 Then
+            If stMachineType = IXMETOR_701 Then
                 ' For machine type 13 the second auto-switching tab is removed.
                 Me.TabAutoSwitching.TabPages.RemoveAt(1)
             End If
