@@ -98,7 +98,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numBright1_Enter(sender As Object, e As EventArgs) Handles numBright1.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' Selects all of the text so that typing replaces the value instead of inserting into it.
         ' The cast assumes the second child of the entered control is its edit box; any other
@@ -123,7 +123,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numBright1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright1.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -133,7 +133,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numBright1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright1.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
@@ -143,15 +143,15 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numBright1_ValueChanged(sender As Object, e As EventArgs) Handles numBright1.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' LoadFlag is 1 for the duration of the send. That blocks re-entry from further
         ' ValueChanged events, wheel input and focus moves, and it is put back to 2 afterwards.
         ' The decimal Value is converted to the Integer parameter on the way in. Failure is
         ' already shown by SBRSend, so the returned reply is not inspected here.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(1, numBright1.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numBright2_Enter(sender As Object, e As EventArgs) Handles numBright2.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -175,29 +175,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright2.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numBright2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright2.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numBright2_ValueChanged(sender As Object, e As EventArgs) Handles numBright2.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(2, numBright2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numBright3_Enter(sender As Object, e As EventArgs) Handles numBright3.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -211,29 +211,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright3.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numBright3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright3.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numBright3_ValueChanged(sender As Object, e As EventArgs) Handles numBright3.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(3, numBright3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numBright4_Enter(sender As Object, e As EventArgs) Handles numBright4.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -247,29 +247,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright4.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numBright4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright4.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numBright4_ValueChanged(sender As Object, e As EventArgs) Handles numBright4.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(4, numBright4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numBright5_Enter(sender As Object, e As EventArgs) Handles numBright5.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -283,29 +283,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright5.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numBright5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright5.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numBright5_ValueChanged(sender As Object, e As EventArgs) Handles numBright5.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(5, numBright5.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numBright6_Enter(sender As Object, e As EventArgs) Handles numBright6.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -319,29 +319,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright6.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numBright6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright6.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numBright6_ValueChanged(sender As Object, e As EventArgs) Handles numBright6.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(6, numBright6.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numBright7_Enter(sender As Object, e As EventArgs) Handles numBright7.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -355,29 +355,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright7.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numBright7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright7.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numBright7_ValueChanged(sender As Object, e As EventArgs) Handles numBright7.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(7, numBright7.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numBright8_Enter(sender As Object, e As EventArgs) Handles numBright8.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -391,29 +391,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright8.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numBright8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright8.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numBright8_ValueChanged(sender As Object, e As EventArgs) Handles numBright8.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(8, numBright8.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numBright9_Enter(sender As Object, e As EventArgs) Handles numBright9.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -427,23 +427,23 @@ Partial Public Class frmVideoInput
 
     Private Sub numBright9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright9.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numBright9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright9.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numBright9_ValueChanged(sender As Object, e As EventArgs) Handles numBright9.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(9, numBright9.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -475,7 +475,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContRed1_Enter(sender As Object, e As EventArgs) Handles numContRed1.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -489,13 +489,13 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed1.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContRed1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed1.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
@@ -506,17 +506,17 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContRed1_ValueChanged(sender As Object, e As EventArgs) Handles numContRed1.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(1, numContRed1.Value, numContGreen1.Value, numContBlue1.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContGreen1_Enter(sender As Object, e As EventArgs) Handles numContGreen1.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -530,13 +530,13 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen1.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContGreen1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen1.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
@@ -545,17 +545,17 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContGreen1_ValueChanged(sender As Object, e As EventArgs) Handles numContGreen1.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(1, numContRed1.Value, numContGreen1.Value, numContBlue1.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContBlue1_Enter(sender As Object, e As EventArgs) Handles numContBlue1.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -569,13 +569,13 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue1.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContBlue1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue1.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
@@ -584,17 +584,17 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContBlue1_ValueChanged(sender As Object, e As EventArgs) Handles numContBlue1.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(1, numContRed1.Value, numContGreen1.Value, numContBlue1.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContRed2_Enter(sender As Object, e As EventArgs) Handles numContRed2.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -608,13 +608,13 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed2.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContRed2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed2.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
@@ -624,17 +624,17 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContRed2_ValueChanged(sender As Object, e As EventArgs) Handles numContRed2.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContGreen2_Enter(sender As Object, e As EventArgs) Handles numContGreen2.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -648,29 +648,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen2.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContGreen2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen2.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numContGreen2_ValueChanged(sender As Object, e As EventArgs) Handles numContGreen2.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContBlue2_Enter(sender As Object, e As EventArgs) Handles numContBlue2.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -684,23 +684,23 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue2.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContBlue2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue2.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numContBlue2_ValueChanged(sender As Object, e As EventArgs) Handles numContBlue2.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -710,7 +710,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub NumContRed3_Enter(sender As Object, e As EventArgs) Handles NumContRed3.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -724,13 +724,13 @@ Partial Public Class frmVideoInput
 
     Private Sub NumContRed3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContRed3.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub NumContRed3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumContRed3.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
@@ -739,17 +739,17 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub NumContRed3_ValueChanged(sender As Object, e As EventArgs) Handles NumContRed3.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(3, NumContRed3.Value, NumContGreen3.Value, NumContBlue3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub NumContGreen3_Enter(sender As Object, e As EventArgs) Handles NumContGreen3.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -763,30 +763,30 @@ Partial Public Class frmVideoInput
 
     Private Sub NumContGreen3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContGreen3.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub NumContGreen3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumContGreen3.Validating
 
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub NumContGreen3_ValueChanged(sender As Object, e As EventArgs) Handles NumContGreen3.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(3, NumContRed3.Value, NumContGreen3.Value, NumContBlue3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub NumContBlue3_Enter(sender As Object, e As EventArgs) Handles NumContBlue3.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -800,29 +800,29 @@ Partial Public Class frmVideoInput
 
     Private Sub NumContBlue3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContBlue3.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub NumContBlue3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumContBlue3.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub NumContBlue3_ValueChanged(sender As Object, e As EventArgs) Handles NumContBlue3.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(3, NumContRed3.Value, NumContGreen3.Value, NumContBlue3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContRed4_Enter(sender As Object, e As EventArgs) Handles numContRed4.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -836,14 +836,14 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed4.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContRed4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed4.Validating
 
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
@@ -852,17 +852,17 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContRed4_ValueChanged(sender As Object, e As EventArgs) Handles numContRed4.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContGreen4_Enter(sender As Object, e As EventArgs) Handles numContGreen4.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -876,29 +876,29 @@ Partial Public Class frmVideoInput
 
     Private Sub numContGreen4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen4.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContGreen4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen4.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numContGreen4_ValueChanged(sender As Object, e As EventArgs) Handles numContGreen4.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContBlue4_Enter(sender As Object, e As EventArgs) Handles numContBlue4.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -912,30 +912,30 @@ Partial Public Class frmVideoInput
 
     Private Sub numContBlue4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue4.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContBlue4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue4.Validating
 
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
     Private Sub numContBlue4_ValueChanged(sender As Object, e As EventArgs) Handles numContBlue4.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContRed5_Enter(sender As Object, e As EventArgs) Handles numContRed5.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
 
@@ -949,13 +949,13 @@ Partial Public Class frmVideoInput
 
     Private Sub numContRed5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed5.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
     Private Sub numContRed5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed5.Validating
 
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 
     End Sub
 
@@ -965,11 +965,11 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numContRed5_ValueChanged(sender As Object, e As EventArgs) Handles numContRed5.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(5, numContRed5.Value, numContGreen5.Value, numContBlue5.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 

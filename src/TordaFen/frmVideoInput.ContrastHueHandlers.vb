@@ -41,7 +41,7 @@ Partial Public Class frmVideoInput
     Private Sub numContGreen5_Enter(sender As Object, e As EventArgs) Handles numContGreen5.Enter
         ' Text is selected only in the idle state, so focus changes made while loading or sending
         ' leave the text untouched.
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -60,7 +60,7 @@ Partial Public Class frmVideoInput
     ''' sending.
     ''' </summary>
     Private Sub numContGreen5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen5.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
@@ -69,7 +69,7 @@ Partial Public Class frmVideoInput
     ''' focus on this control until the current send has finished.
     ''' </summary>
     Private Sub numContGreen5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen5.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -84,12 +84,12 @@ Partial Public Class frmVideoInput
 
         ' At any LoadFlag other than 2, for example while the form loads values or a send is
         ' running, the change is not sent to the device.
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' LoadFlag 1 marks a send in progress. The guard above only acts at 2, so value changes
         ' raised while this send runs do not start a second send. Values other than 1 or 2 block
         ' sending too.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
 
         ' Value is Decimal. Assigning it to Integer rounds to the nearest whole number, with ties
         ' going to even: 12.5 becomes 12 and 13.5 becomes 14.
@@ -102,12 +102,12 @@ Partial Public Class frmVideoInput
 
         ' Restoring 2 re-enables sending, the mouse wheel and Enter text selection, and lets focus
         ' leave again. If it is skipped, every handler here stays inert.
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContBlue5_Enter(sender As Object, e As EventArgs) Handles numContBlue5.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -118,12 +118,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContBlue5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue5.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue5.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -135,20 +135,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed5.Value
         wGreen = numContGreen5.Value
         wBlue = numContBlue5.Value
         rMsg = SCOSend(5, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContRed6_Enter(sender As Object, e As EventArgs) Handles numContRed6.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -159,12 +159,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContRed6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed6.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContRed6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed6.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -176,8 +176,8 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed6.Value
         wGreen = numContGreen6.Value
@@ -185,12 +185,12 @@ Partial Public Class frmVideoInput
 
         rMsg = SCOSend(6, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContGreen6_Enter(sender As Object, e As EventArgs) Handles numContGreen6.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -201,12 +201,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContGreen6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen6.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContGreen6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen6.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -215,20 +215,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed6.Value
         wGreen = numContGreen6.Value
         wBlue = numContBlue6.Value
         rMsg = SCOSend(6, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContBlue6_Enter(sender As Object, e As EventArgs) Handles numContBlue6.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -239,12 +239,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContBlue6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue6.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue6.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -253,15 +253,15 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed6.Value
         wGreen = numContGreen6.Value
         wBlue = numContBlue6.Value
         rMsg = SCOSend(6, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -269,7 +269,7 @@ Partial Public Class frmVideoInput
     ''' Channel 7 follows the same Enter, LostFocus, wheel and Validating rules as channel 5.
     ''' </summary>
     Private Sub numContRed7_Enter(sender As Object, e As EventArgs) Handles numContRed7.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -280,12 +280,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContRed7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed7.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContRed7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed7.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -297,20 +297,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed7.Value
         wGreen = numContGreen7.Value
         wBlue = numContBlue7.Value
         rMsg = SCOSend(7, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContGreen7_Enter(sender As Object, e As EventArgs) Handles numContGreen7.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -321,12 +321,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContGreen7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen7.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContGreen7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen7.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -335,20 +335,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed7.Value
         wGreen = numContGreen7.Value
         wBlue = numContBlue7.Value
         rMsg = SCOSend(7, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContBlue7_Enter(sender As Object, e As EventArgs) Handles numContBlue7.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -359,12 +359,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContBlue7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue7.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue7.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -373,20 +373,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed7.Value
         wGreen = numContGreen7.Value
         wBlue = numContBlue7.Value
         rMsg = SCOSend(7, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContRed8_Enter(sender As Object, e As EventArgs) Handles numContRed8.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -397,12 +397,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContRed8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed8.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContRed8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed8.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -414,20 +414,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed8.Value
         wGreen = numContGreen8.Value
         wBlue = numContBlue8.Value
         rMsg = SCOSend(8, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContGreen8_Enter(sender As Object, e As EventArgs) Handles numContGreen8.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -438,12 +438,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContGreen8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen8.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContGreen8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen8.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -452,20 +452,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed8.Value
         wGreen = numContGreen8.Value
         wBlue = numContBlue8.Value
         rMsg = SCOSend(8, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContBlue8_Enter(sender As Object, e As EventArgs) Handles numContBlue8.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -476,12 +476,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContBlue8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue8.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue8.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -490,20 +490,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed8.Value
         wGreen = numContGreen8.Value
         wBlue = numContBlue8.Value
         rMsg = SCOSend(8, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContRed9_Enter(sender As Object, e As EventArgs) Handles numContRed9.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -514,12 +514,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContRed9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed9.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContRed9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed9.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -531,20 +531,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed9.Value
         wGreen = numContGreen9.Value
         wBlue = numContBlue9.Value
         rMsg = SCOSend(9, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContGreen9_Enter(sender As Object, e As EventArgs) Handles numContGreen9.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -555,12 +555,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContGreen9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen9.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContGreen9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen9.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -569,20 +569,20 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed9.Value
         wGreen = numContGreen9.Value
         wBlue = numContBlue9.Value
         rMsg = SCOSend(9, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numContBlue9_Enter(sender As Object, e As EventArgs) Handles numContBlue9.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -593,12 +593,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numContBlue9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue9.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numContBlue9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue9.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -607,15 +607,15 @@ Partial Public Class frmVideoInput
         Dim wGreen As Integer
         Dim wBlue As Integer
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
 
         wRed = numContRed9.Value
         wGreen = numContGreen9.Value
         wBlue = numContBlue9.Value
         rMsg = SCOSend(9, wRed, wGreen, wBlue)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -653,7 +653,7 @@ Partial Public Class frmVideoInput
     End Function
 
     Private Sub numHue1_Enter(sender As Object, e As EventArgs) Handles numHue1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -664,12 +664,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numHue1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue1.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -680,16 +680,16 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numHue1_ValueChanged(sender As Object, e As EventArgs) Handles numHue1.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         ' For example, numHue1 at 12 sends "@SHU,1,12".
         rMsg = SHUSend(1, numHue1.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numHue2_Enter(sender As Object, e As EventArgs) Handles numHue2.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -700,22 +700,22 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numHue2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue2.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue2.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
 
     Private Sub numHue2_ValueChanged(sender As Object, e As EventArgs) Handles numHue2.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(2, numHue2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -723,7 +723,7 @@ Partial Public Class frmVideoInput
     ''' The control name starts with a capital N here and must stay as spelled for Handles to bind.
     ''' </summary>
     Private Sub NumHue3_Enter(sender As Object, e As EventArgs) Handles NumHue3.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -734,12 +734,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub NumHue3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumHue3.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub NumHue3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumHue3.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -749,15 +749,15 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub NumHue3_ValueChanged(sender As Object, e As EventArgs) Handles NumHue3.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(3, NumHue3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numHue4_Enter(sender As Object, e As EventArgs) Handles numHue4.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -768,27 +768,27 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numHue4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue4.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue4.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
 
     Private Sub numHue4_ValueChanged(sender As Object, e As EventArgs) Handles numHue4.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(4, numHue4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numHue5_Enter(sender As Object, e As EventArgs) Handles numHue5.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -799,27 +799,27 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numHue5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue5.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue5.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
 
     Private Sub numHue5_ValueChanged(sender As Object, e As EventArgs) Handles numHue5.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(5, numHue5.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numHue6_Enter(sender As Object, e As EventArgs) Handles numHue6.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -830,28 +830,28 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numHue6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue6.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue6.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
 
     Private Sub numHue6_ValueChanged(sender As Object, e As EventArgs) Handles numHue6.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(6, numHue6.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numHue7_Enter(sender As Object, e As EventArgs) Handles numHue7.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -863,28 +863,28 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numHue7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue7.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue7.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
 
     Private Sub numHue7_ValueChanged(sender As Object, e As EventArgs) Handles numHue7.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(7, numHue7.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numHue8_Enter(sender As Object, e As EventArgs) Handles numHue8.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -896,28 +896,28 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numHue8_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue8.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue8.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
 
     Private Sub numHue8_ValueChanged(sender As Object, e As EventArgs) Handles numHue8.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(8, numHue8.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
     Private Sub numHue9_Enter(sender As Object, e As EventArgs) Handles numHue9.Enter
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -929,23 +929,23 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numHue9_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue9.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numHue9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue9.Validating
 
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
 
     Private Sub numHue9_ValueChanged(sender As Object, e As EventArgs) Handles numHue9.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(9, numHue9.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -973,7 +973,7 @@ Partial Public Class frmVideoInput
     End Function
 
     Private Sub numSat1_Enter(sender As Object, e As EventArgs) Handles numSat1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -984,12 +984,12 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSat1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat1.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
     Private Sub numSat1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSat1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
@@ -999,12 +999,12 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub numSat1_ValueChanged(sender As Object, e As EventArgs) Handles numSat1.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         ' numSat1 always targets channel 1. The Decimal value is rounded half to even into the
         ' Integer parameter.
         rMsg = SSTSend(1, numSat1.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -1012,7 +1012,7 @@ Partial Public Class frmVideoInput
     ''' numSat2 follows the same Enter, LostFocus, wheel and Validating rules as the other up-downs.
     ''' </summary>
     Private Sub numSat2_Enter(sender As Object, e As EventArgs) Handles numSat2.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With CType(sender, Control)
             CType(.Controls(1), TextBox).SelectAll()
         End With
@@ -1023,7 +1023,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub numSat2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat2.MouseWheel
-        If LoadFlag = 2 Then Exit Sub
+        If LoadFlag = EnumLoadFlag.noEvent Then Exit Sub
         If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
     End Sub
 
@@ -1032,7 +1032,7 @@ Partial Public Class frmVideoInput
     ''' progress.
     ''' </summary>
     Private Sub numSat2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSat2.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 

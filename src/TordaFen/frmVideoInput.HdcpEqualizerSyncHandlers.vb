@@ -15,13 +15,13 @@ Partial Public Class frmVideoInput
     Private Sub numCount5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numCount5.MouseWheel
         ' Unlike the combo boxes, the wheel is blocked here only outside state 2. In state 2 the
         ' wheel changes the value, and that change is rounded and sent like a typed one.
-        If LoadFlag <> 2 AndAlso TypeOf e Is Windows.Forms.HandledMouseEventArgs Then CType(e, Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is Windows.Forms.HandledMouseEventArgs Then CType(e, Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numCount5_Validating(sender As Object, e As CancelEventArgs) Handles numCount5.Validating
         ' Cancelling keeps focus on numCount5 while its ValueChanged handler is still running with
         ' LoadFlag at 1.
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
             Exit Sub
         End If
@@ -32,13 +32,13 @@ Partial Public Class frmVideoInput
     ''' 2.
     ''' </summary>
     Private Sub numCount5_ValueChanged(sender As Object, e As EventArgs) Handles numCount5.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' While LoadFlag is 1, the assignment below raises ValueChanged again, and the guard above
         ' makes that nested call exit at once. This way only one command goes out per user change.
         ' LoadFlag must be set back to 2 afterwards, or every later change on the screen is
         ' ignored.
-        LoadFlag = 1 'Event Handler is running.
+        LoadFlag = EnumLoadFlag.InEvent 'Event Handler is running.
 
         ' This truncates toward zero to a whole hundred: 1250 becomes 1200, 199 becomes 100 and
         ' -150 becomes -100. A value already on a hundred is left unchanged, so no second
@@ -48,7 +48,7 @@ Partial Public Class frmVideoInput
         ' channel 5.
         rMsg = SDTSend(5, optOff5.Checked, optOn5.Checked, numCount5.Value)
 
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Function SHESend(ByVal pCh As Integer, ByVal pValue As Integer) As Object
@@ -72,7 +72,7 @@ Partial Public Class frmVideoInput
     ''' </summary>
     Private Sub cmbHDCP1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             ' Up, Down, Left and Right are swallowed so the keyboard cannot step through the
             ' selection; other keys are left alone. While LoadFlag is not 2, the early exit leaves
@@ -98,7 +98,7 @@ Partial Public Class frmVideoInput
     ''' A selection change made while LoadFlag is not 2 sends nothing to the device.
     ''' </summary>
     Private Sub cmbHDCP1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbHDCP1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' The list position is sent as the value, so the order of the items must match the values
         ' the device expects. A box with nothing selected has index -1, and that number is sent as
@@ -108,7 +108,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbHDCP2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbHDCP2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -126,14 +126,14 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbHDCP2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbHDCP2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SHESend(2, cmbHDCP2.SelectedIndex)
     End Sub
 
     Private Sub cmbHDCP3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbHDCP3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -151,14 +151,14 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbHDCP3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbHDCP3.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SHESend(3, cmbHDCP3.SelectedIndex)
     End Sub
 
     Private Sub cmbHDCP4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbHDCP4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -179,7 +179,7 @@ Partial Public Class frmVideoInput
         ' Any exception from the send is swallowed here, so the only sign of a failed reply is the
         ' red status message.
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             rMsg = SHESend(4, cmbHDCP4.SelectedIndex)
         Catch ex As Exception
@@ -188,7 +188,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbHDCP5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbHDCP5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -208,7 +208,7 @@ Partial Public Class frmVideoInput
     Private Sub cmbHDCP5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbHDCP5.SelectedIndexChanged
         ' Any exception from the send is swallowed here, as for channel 4.
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             rMsg = SHESend(5, cmbHDCP5.SelectedIndex)
         Catch ex As Exception
@@ -231,7 +231,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbEqu1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqu1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -249,7 +249,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbEqu1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqu1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' The equalization list position is sent as the value for channel 1.
         rMsg = SIQSend(1, cmbEqu1.SelectedIndex)
@@ -257,7 +257,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbEqu2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqu2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -275,14 +275,14 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbEqu2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqu2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SIQSend(2, cmbEqu2.SelectedIndex)
     End Sub
 
     Private Sub cmbEqu3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqu3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -300,14 +300,14 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbEqu3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqu3.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SIQSend(3, cmbEqu3.SelectedIndex)
     End Sub
 
     Private Sub cmbEqu4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqu4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -328,7 +328,7 @@ Partial Public Class frmVideoInput
         ' Any exception from the send is swallowed; a failed reply shows only the red status
         ' message.
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             rMsg = SIQSend(4, cmbEqu4.SelectedIndex)
         Catch ex As Exception
@@ -337,7 +337,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbEqu5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqu5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -356,7 +356,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbEqu5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqu5.SelectedIndexChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             rMsg = SIQSend(5, cmbEqu5.SelectedIndex)
         Catch ex As Exception
@@ -379,7 +379,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbKind6_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind6.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -401,7 +401,7 @@ Partial Public Class frmVideoInput
     ''' to 9.
     ''' </summary>
     Private Sub cmbKind6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind6.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' The input-type list position is sent as the value, so the item order must match the
         ' device values.
@@ -410,7 +410,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbKind7_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind7.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -428,14 +428,14 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbKind7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind7.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SAISend(7, cmbKind7.SelectedIndex)
     End Sub
 
     Private Sub cmbKind8_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind8.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -453,14 +453,14 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbKind8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind8.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SAISend(8, cmbKind8.SelectedIndex)
     End Sub
 
     Private Sub cmbKind9_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind9.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -478,7 +478,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbKind9_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind9.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SAISend(9, cmbKind9.SelectedIndex)
     End Sub
@@ -496,7 +496,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbSyncOff1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -514,7 +514,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbSyncOff1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' The list position is sent as the sync-off value, and the reply is stored without any
         ' check.
@@ -523,7 +523,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbSyncOff2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -541,14 +541,14 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbSyncOff2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SIDSend(2, cmbSyncOff2.SelectedIndex)
     End Sub
 
     Private Sub cmbSyncOff3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -569,7 +569,7 @@ Partial Public Class frmVideoInput
         ' Any exception from the send is swallowed here, and SIDSend shows no message either, so a
         ' failure leaves no trace on screen.
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             rMsg = SIDSend(3, cmbSyncOff3.SelectedIndex)
         Catch ex As Exception
@@ -578,7 +578,7 @@ Partial Public Class frmVideoInput
 
     Private Sub cmbSyncOff4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -596,14 +596,14 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbSyncOff4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SIDSend(4, cmbSyncOff4.SelectedIndex)
     End Sub
 
     Private Sub cmbSyncOff5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down _
                 Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -621,7 +621,7 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Sub cmbSyncOff5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SIDSend(5, cmbSyncOff5.SelectedIndex)
     End Sub

@@ -395,7 +395,7 @@ Partial Public Class frmVideoInput
                     pnlAnalog8.Visible = True
                 End If
 
-                LoadFlag = 0
+                LoadFlag = EnumLoadFlag.InLoad
                 ' The device is queried before stH/stV are filled and LoadMe runs, while LoadFlag
                 ' is 0. The tab control is enabled only afterwards.
                 GetVideoInputCommand()
@@ -420,7 +420,7 @@ Partial Public Class frmVideoInput
                 tabControl.Enabled = True
                 LoadMe()
             End If
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             gTaskFlag(26) = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -433,7 +433,7 @@ Partial Public Class frmVideoInput
         DefaultColorSend = ""
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Function
         ' LoadFlag is 1 during the reset and is set back to 2 when the read-back ends.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         DefaultColorSend = mSendMessage("@IDC," & CStr(pCh), True, 3, True, True)
         ' The success message depends on the @IDC reply alone; the controls are refreshed even if
         ' that reply was empty.
@@ -459,7 +459,7 @@ Partial Public Class frmVideoInput
                 End If
             End If
         End If
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Function
 
     Private Sub btn1_Click(sender As Object, e As System.EventArgs) Handles btn1.Click
