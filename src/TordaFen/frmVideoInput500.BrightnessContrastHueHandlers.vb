@@ -14,7 +14,7 @@ Partial Public Class frmVideoInput500
         ' LoadFlag is set to 1 before the sends. This stops the value handlers from sending @SBR,
         ' @SCO or @SHU back to the device while LoadDefaultColor writes the restored values into
         ' the controls.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
 
         ' Only @IDC names the input. Its reply decides whether the completion message is shown,
         ' but an empty reply still goes on to the re-reads.
@@ -41,7 +41,7 @@ Partial Public Class frmVideoInput500
         If msgDisp Then MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
 
 ReadEnd:
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
         Return ret
 
@@ -154,7 +154,7 @@ ReadEnd:
     Private Sub numBright2_Enter(sender As Object, e As EventArgs) Handles numBright2.Enter
         ' Controls(1) of a NumericUpDown is its text box. Selecting all lets typed digits replace
         ' the whole value.
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBright2_LostFocus(sender As Object, e As EventArgs) Handles numBright2.LostFocus
@@ -164,7 +164,7 @@ ReadEnd:
     End Sub
 
     Private Sub numBright2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright2.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             ' Marking the wheel event handled stops the NumericUpDown from stepping its value
             ' while sending is blocked.
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
@@ -173,23 +173,23 @@ ReadEnd:
 
     Private Sub numBright2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright2.Validating
         ' Cancelling keeps focus on this control until the running send or reload has finished.
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numBright2_ValueChanged(sender As Object, e As EventArgs) Handles numBright2.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         ' LoadFlag is 1 during the send. Any ValueChanged raised while the reply is awaited, or by
         ' code setting another control, is ignored, so nothing is sent twice. Setting it back to 2
         ' afterwards re-enables user edits.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         ' The control keeps the new value even when no acknowledgement arrives. The Decimal Value
         ' is converted to Integer for the call.
         rMsg = SBRSend(2, numBright2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numBright3_Enter(sender As Object, e As EventArgs) Handles numBright3.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBright3_LostFocus(sender As Object, e As EventArgs) Handles numBright3.LostFocus
@@ -197,24 +197,24 @@ ReadEnd:
     End Sub
 
     Private Sub numBright3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numBright3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright3.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numBright3_ValueChanged(sender As Object, e As EventArgs) Handles numBright3.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(3, numBright3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numBright4_Enter(sender As Object, e As EventArgs) Handles numBright4.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBright4_LostFocus(sender As Object, e As EventArgs) Handles numBright4.LostFocus
@@ -222,24 +222,24 @@ ReadEnd:
     End Sub
 
     Private Sub numBright4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright4.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numBright4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numBright4_ValueChanged(sender As Object, e As EventArgs) Handles numBright4.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(4, numBright4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numBright5_Enter(sender As Object, e As EventArgs) Handles numBright5.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numBright5_LostFocus(sender As Object, e As EventArgs) Handles numBright5.LostFocus
@@ -247,20 +247,20 @@ ReadEnd:
     End Sub
 
     Private Sub numBright5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright5.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numBright5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright5.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numBright5_ValueChanged(sender As Object, e As EventArgs) Handles numBright5.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SBRSend(5, numBright5.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     ''' <summary>
@@ -291,7 +291,7 @@ ReadEnd:
     End Function
 
     Private Sub numContRed2_Enter(sender As Object, e As EventArgs) Handles numContRed2.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContRed2_LostFocus(sender As Object, e As EventArgs) Handles numContRed2.LostFocus
@@ -299,26 +299,26 @@ ReadEnd:
     End Sub
 
     Private Sub numContRed2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed2.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContRed2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed2.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContRed2_ValueChanged(sender As Object, e As EventArgs) Handles numContRed2.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         ' All three contrast handlers of an input send the same triple, so changing any one colour
         ' resends the other two unchanged.
         rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContGreen2_Enter(sender As Object, e As EventArgs) Handles numContGreen2.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContGreen2_LostFocus(sender As Object, e As EventArgs) Handles numContGreen2.LostFocus
@@ -326,24 +326,24 @@ ReadEnd:
     End Sub
 
     Private Sub numContGreen2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen2.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContGreen2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen2.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContGreen2_ValueChanged(sender As Object, e As EventArgs) Handles numContGreen2.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContBlue2_Enter(sender As Object, e As EventArgs) Handles numContBlue2.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContBlue2_LostFocus(sender As Object, e As EventArgs) Handles numContBlue2.LostFocus
@@ -351,24 +351,24 @@ ReadEnd:
     End Sub
 
     Private Sub numContBlue2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue2.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContBlue2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue2.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContBlue2_ValueChanged(sender As Object, e As EventArgs) Handles numContBlue2.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub NumContRed3_Enter(sender As Object, e As EventArgs) Handles NumContRed3.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumContRed3_LostFocus(sender As Object, e As EventArgs) Handles NumContRed3.LostFocus
@@ -376,24 +376,24 @@ ReadEnd:
     End Sub
 
     Private Sub NumContRed3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContRed3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub NumContRed3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumContRed3.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub NumContRed3_ValueChanged(sender As Object, e As EventArgs) Handles NumContRed3.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(3, NumContRed3.Value, NumContGreen3.Value, NumContBlue3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub NumContGreen3_Enter(sender As Object, e As EventArgs) Handles NumContGreen3.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumContGreen3_LostFocus(sender As Object, e As EventArgs) Handles NumContGreen3.LostFocus
@@ -401,24 +401,24 @@ ReadEnd:
     End Sub
 
     Private Sub NumContGreen3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContGreen3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub NumContGreen3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumContGreen3.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub NumContGreen3_ValueChanged(sender As Object, e As EventArgs) Handles NumContGreen3.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(3, NumContRed3.Value, NumContGreen3.Value, NumContBlue3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub NumContBlue3_Enter(sender As Object, e As EventArgs) Handles NumContBlue3.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumContBlue3_LostFocus(sender As Object, e As EventArgs) Handles NumContBlue3.LostFocus
@@ -426,24 +426,24 @@ ReadEnd:
     End Sub
 
     Private Sub NumContBlue3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumContBlue3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub NumContBlue3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumContBlue3.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub NumContBlue3_ValueChanged(sender As Object, e As EventArgs) Handles NumContBlue3.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(3, NumContRed3.Value, NumContGreen3.Value, NumContBlue3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContRed4_Enter(sender As Object, e As EventArgs) Handles numContRed4.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContRed4_LostFocus(sender As Object, e As EventArgs) Handles numContRed4.LostFocus
@@ -451,24 +451,24 @@ ReadEnd:
     End Sub
 
     Private Sub numContRed4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed4.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContRed4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContRed4_ValueChanged(sender As Object, e As EventArgs) Handles numContRed4.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContGreen4_Enter(sender As Object, e As EventArgs) Handles numContGreen4.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContGreen4_LostFocus(sender As Object, e As EventArgs) Handles numContGreen4.LostFocus
@@ -476,24 +476,24 @@ ReadEnd:
     End Sub
 
     Private Sub numContGreen4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen4.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContGreen4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContGreen4_ValueChanged(sender As Object, e As EventArgs) Handles numContGreen4.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContBlue4_Enter(sender As Object, e As EventArgs) Handles numContBlue4.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContBlue4_LostFocus(sender As Object, e As EventArgs) Handles numContBlue4.LostFocus
@@ -501,24 +501,24 @@ ReadEnd:
     End Sub
 
     Private Sub numContBlue4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue4.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContBlue4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContBlue4_ValueChanged(sender As Object, e As EventArgs) Handles numContBlue4.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContRed5_Enter(sender As Object, e As EventArgs) Handles numContRed5.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContRed5_LostFocus(sender As Object, e As EventArgs) Handles numContRed5.LostFocus
@@ -526,24 +526,24 @@ ReadEnd:
     End Sub
 
     Private Sub numContRed5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed5.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContRed5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed5.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContRed5_ValueChanged(sender As Object, e As EventArgs) Handles numContRed5.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(5, numContRed5.Value, numContGreen5.Value, numContBlue5.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContGreen5_Enter(sender As Object, e As EventArgs) Handles numContGreen5.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContGreen5_LostFocus(sender As Object, e As EventArgs) Handles numContGreen5.LostFocus
@@ -551,24 +551,24 @@ ReadEnd:
     End Sub
 
     Private Sub numContGreen5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen5.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContGreen5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen5.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContGreen5_ValueChanged(sender As Object, e As EventArgs) Handles numContGreen5.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(5, numContRed5.Value, numContGreen5.Value, numContBlue5.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContBlue5_Enter(sender As Object, e As EventArgs) Handles numContBlue5.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numContBlue5_LostFocus(sender As Object, e As EventArgs) Handles numContBlue5.LostFocus
@@ -576,20 +576,20 @@ ReadEnd:
     End Sub
 
     Private Sub numContBlue5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue5.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numContBlue5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue5.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numContBlue5_ValueChanged(sender As Object, e As EventArgs) Handles numContBlue5.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(5, numContRed5.Value, numContGreen5.Value, numContBlue5.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Function SHUSend(ByVal pCh As Integer, ByVal pValue As Integer)
@@ -614,7 +614,7 @@ ReadEnd:
     End Function
 
     Private Sub numHue2_Enter(sender As Object, e As EventArgs) Handles numHue2.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numHue2_LostFocus(sender As Object, e As EventArgs) Handles numHue2.LostFocus
@@ -622,24 +622,24 @@ ReadEnd:
     End Sub
 
     Private Sub numHue2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue2.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numHue2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue2.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numHue2_ValueChanged(sender As Object, e As EventArgs) Handles numHue2.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(2, numHue2.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub NumHue3_Enter(sender As Object, e As EventArgs) Handles NumHue3.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub NumHue3_LostFocus(sender As Object, e As EventArgs) Handles NumHue3.LostFocus
@@ -647,24 +647,24 @@ ReadEnd:
     End Sub
 
     Private Sub NumHue3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumHue3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub NumHue3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumHue3.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub NumHue3_ValueChanged(sender As Object, e As EventArgs) Handles NumHue3.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(3, NumHue3.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numHue4_Enter(sender As Object, e As EventArgs) Handles numHue4.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numHue4_LostFocus(sender As Object, e As EventArgs) Handles numHue4.LostFocus
@@ -672,24 +672,24 @@ ReadEnd:
     End Sub
 
     Private Sub numHue4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue4.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numHue4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numHue4_ValueChanged(sender As Object, e As EventArgs) Handles numHue4.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(4, numHue4.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numHue5_Enter(sender As Object, e As EventArgs) Handles numHue5.Enter
-        If Me.LoadFlag = 2 Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
+        If Me.LoadFlag = EnumLoadFlag.noEvent Then CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
 
     Private Sub numHue5_LostFocus(sender As Object, e As EventArgs) Handles numHue5.LostFocus
@@ -697,20 +697,20 @@ ReadEnd:
     End Sub
 
     Private Sub numHue5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue5.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled() = True
         End If
     End Sub
 
     Private Sub numHue5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue5.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numHue5_ValueChanged(sender As Object, e As EventArgs) Handles numHue5.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(5, numHue5.Value)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
 End Class

@@ -11,7 +11,7 @@ Partial Public Class frmVideoInput500
     ''' </summary>
     Private Sub cmbSyncOff2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.[Up] Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -36,7 +36,7 @@ Partial Public Class frmVideoInput500
     ''' filled in or a command is in flight, and then nothing is sent.
     ''' </summary>
     Private Sub cmbSyncOff2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' The list position is sent as the setting, so the item order must match the device's
         ' numbering. Moving an item changes what the device receives, and a cleared selection
@@ -46,7 +46,7 @@ Partial Public Class frmVideoInput500
 
     Private Sub cmbSyncOff3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.[Up] Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -62,7 +62,7 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub cmbSyncOff3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff3.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SIDSend(3, cmbSyncOff3.SelectedIndex)
     End Sub
@@ -72,7 +72,7 @@ Partial Public Class frmVideoInput500
     ''' between LoadFlag being set to 1 and being set back to 2.
     ''' </summary>
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         Me.Close()
     End Sub
 
@@ -90,7 +90,7 @@ Partial Public Class frmVideoInput500
 #Region "Audio"
     Private Sub cmbKind4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.[Up] Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -106,14 +106,14 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub cmbKind4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         ' The list position is sent as the audio source for input 4. The item order must stay
         ' aligned with the device values, as for the sync lists.
         rMsg = SAISend(4, cmbKind4.SelectedIndex)
     End Sub
     Private Sub cmbKind5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.[Up] Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -129,14 +129,14 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub cmbKind5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         rMsg = SAISend(5, cmbKind5.SelectedIndex)
     End Sub
 #End Region
 #Region "Synchronization"
     Private Sub cmbSyncOff4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.[Up] Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -152,14 +152,14 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub cmbSyncOff4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SIDSend(4, cmbSyncOff4.SelectedIndex)
     End Sub
 
     Private Sub cmbSyncOff5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.[Up] Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -175,7 +175,7 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub cmbSyncOff5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         rMsg = SIDSend(5, cmbSyncOff5.SelectedIndex)
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class frmVideoInput500
     ''' NumericUpDown below. Only the control and the send call differ.
     ''' </summary>
     Private Sub numBright1_Enter(sender As Object, e As EventArgs) Handles numBright1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' Index 1 of a NumericUpDown's child controls is its edit box, which derives from TextBox.
         ' Selecting its text lets typing replace the value instead of inserting into it.
@@ -199,29 +199,29 @@ Partial Public Class frmVideoInput500
     Private Sub numBright1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBright1.MouseWheel
         ' Unlike on the combo boxes, the wheel is blocked only while LoadFlag is not 2. After
         ' loading, each wheel step changes the value and sends a command.
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numBright1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBright1.Validating
         ' LoadFlag is 1 only while a value is being sent. Cancelling validation then keeps focus
         ' on this control, so focus cannot move to another control and start a second command
         ' before the first returns.
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numBright1_ValueChanged(sender As Object, e As EventArgs) Handles numBright1.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' LoadFlag stays at 1 for the whole send. Any ValueChanged raised meanwhile returns at the
         ' guard, Validating cancels, and OK is ignored. It must be set back to 2 afterwards, or
         ' every handler on the form stays inert.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         ' Convert.ToInt32 on a Decimal rounds half to even, so 2.5 sends 2 and 3.5 sends 4.
         rMsg = SBRSend(1, Convert.ToInt32(numBright1.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContRed1_Enter(sender As Object, e As EventArgs) Handles numContRed1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -229,24 +229,24 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numContRed1)
     End Sub
     Private Sub numContRed1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContRed1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numContRed1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContRed1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numContRed1_ValueChanged(sender As Object, e As EventArgs) Handles numContRed1.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         ' All three contrast values for channel 1 go out together, so changing red also resends
         ' the current green and blue. The three contrast handlers must keep the same argument
         ' order: red, green, blue.
         rMsg = SCOSend(1, Convert.ToInt32(numContRed1.Value), Convert.ToInt32(numContGreen1.Value), Convert.ToInt32(numContBlue1.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
     Private Sub numContGreen1_Enter(sender As Object, e As EventArgs) Handles numContGreen1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -254,22 +254,22 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numContGreen1)
     End Sub
     Private Sub numContGreen1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContGreen1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numContGreen1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContGreen1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numContGreen1_ValueChanged(sender As Object, e As EventArgs) Handles numContGreen1.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(1, Convert.ToInt32(numContRed1.Value), Convert.ToInt32(numContGreen1.Value), Convert.ToInt32(numContBlue1.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numContBlue1_Enter(sender As Object, e As EventArgs) Handles numContBlue1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -277,21 +277,21 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numContBlue1)
     End Sub
     Private Sub numContBlue1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numContBlue1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numContBlue1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numContBlue1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numContBlue1_ValueChanged(sender As Object, e As EventArgs) Handles numContBlue1.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SCOSend(1, Convert.ToInt32(numContRed1.Value), Convert.ToInt32(numContGreen1.Value), Convert.ToInt32(numContBlue1.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
     Private Sub numHue1_Enter(sender As Object, e As EventArgs) Handles numHue1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -299,21 +299,21 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numHue1)
     End Sub
     Private Sub numHue1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numHue1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numHue1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numHue1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numHue1_ValueChanged(sender As Object, e As EventArgs) Handles numHue1.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SHUSend(1, Convert.ToInt32(numHue1.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
     Private Sub numSat1_Enter(sender As Object, e As EventArgs) Handles numSat1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -321,21 +321,21 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSat1)
     End Sub
     Private Sub numSat1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSat1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSat1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSat1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numSat1_ValueChanged(sender As Object, e As EventArgs) Handles numSat1.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = SSTSend(1, Convert.ToInt32(numSat1.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
     Private Sub numSetup1_Enter(sender As Object, e As EventArgs) Handles numSetup1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -343,22 +343,22 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSetup1)
     End Sub
     Private Sub numSetup1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSetup1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSetup1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSetup1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numSetup1_ValueChanged(sender As Object, e As EventArgs) Handles numSetup1.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         ' mDecimal5 runs after LoadFlag is set to 1. If it changes numSetup1.Value, the
         ' ValueChanged it raises returns at the guard instead of sending a second command.
         mDecimal5(numSetup1)
         ' The control itself is passed here, not a number.
         rMsg = SSUSend(1, numSetup1)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub btn1_Click(sender As Object, e As EventArgs) Handles btn1.Click
@@ -390,7 +390,7 @@ Partial Public Class frmVideoInput500
     End Function
 
     Private Sub numSharpness1_Enter(sender As Object, e As EventArgs) Handles numSharpness1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -398,23 +398,23 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness1)
     End Sub
     Private Sub numSharpness1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numSharpness1_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness1.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         ' Me.SFLSend is the sharpness sender defined in this form. The channel number is fixed per
         ' handler, 1 to 5.
         rMsg = Me.SFLSend(1, Convert.ToInt32(numSharpness1.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
     Private Sub numSharpness2_Enter(sender As Object, e As EventArgs) Handles numSharpness2.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -422,22 +422,22 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness2)
     End Sub
     Private Sub numSharpness2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness2.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness2.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numSharpness2_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness2.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = Me.SFLSend(2, Convert.ToInt32(numSharpness2.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     Private Sub numSharpness3_Enter(sender As Object, e As EventArgs) Handles numSharpness3.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -445,21 +445,21 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness3)
     End Sub
     Private Sub numSharpness3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness3.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness3.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numSharpness3_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness3.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = Me.SFLSend(3, Convert.ToInt32(numSharpness3.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
     Private Sub numSharpness4_Enter(sender As Object, e As EventArgs) Handles numSharpness4.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -467,21 +467,21 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness4)
     End Sub
     Private Sub numSharpness4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness4.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness4.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numSharpness4_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness4.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = Me.SFLSend(4, Convert.ToInt32(numSharpness4.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
     Private Sub numSharpness5_Enter(sender As Object, e As EventArgs) Handles numSharpness5.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -489,18 +489,18 @@ Partial Public Class frmVideoInput500
         mNumericUpDownLostFocus(numSharpness5)
     End Sub
     Private Sub numSharpness5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSharpness5.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSharpness5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numSharpness5.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numSharpness5_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness5.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         rMsg = Me.SFLSend(5, Convert.ToInt32(numSharpness5.Value))
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 #End Region
 
@@ -510,7 +510,7 @@ Partial Public Class frmVideoInput500
     ''' numMaskTime12. The Handles clause decides which control is wired.
     ''' </summary>
     Private Sub numAutoSwitchingMaskTime1_Enter(sender As Object, e As EventArgs) Handles numMaskTime12.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -522,19 +522,19 @@ Partial Public Class frmVideoInput500
         Try
             ' The Try keeps a failed cast inside the handler. Otherwise this matches the
             ' NumericUpDown wheel rule above.
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
     End Sub
     Private Sub numMaskTime1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numMaskTime12.Validating
         ' As with the colour values, focus is held on the control while a mask time command is in
         ' flight.
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
     Private Sub numMaskTime2_Enter(sender As Object, e As EventArgs) Handles numMaskTime22.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -544,33 +544,33 @@ Partial Public Class frmVideoInput500
 
     Private Sub numMaskTime2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numMaskTime22.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
     End Sub
     Private Sub numMaskTime2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numMaskTime22.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numMaskTime2_ValueChanged(sender As Object, e As EventArgs) Handles numMaskTime22.ValueChanged
         ' Exceptions from the send are discarded here, and no status message is shown for them.
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             ' Both mask time values for input 2 go out in one command. A change to numMaskTime22
             ' therefore also resends the current numMaskTime21.
             rMsg = SMTSend(2, Convert.ToInt32(numMaskTime21.Value), Convert.ToInt32(numMaskTime22.Value))
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
 #End Region
 
 #Region "Auto Switching Priority(20200307)"
     Private Sub numOut1In1_Enter(sender As Object, e As EventArgs) Handles numOut1In1.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         ' Selecting all text makes a typed priority replace the old one.
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
@@ -604,33 +604,33 @@ Partial Public Class frmVideoInput500
         Try
             ' On the priority fields the wheel is blocked only while LoadFlag is not 2, as on the
             ' other NumericUpDowns.
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
     End Sub
     Private Sub numOut1In1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut1In1.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numOut1In1_ValueChanged(sender As Object, e As EventArgs) Handles numOut1In1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             ' LoadFlag is held at 1 so that a value change raised during the send does not send
             ' again.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             ' Output 1 and input 1 are fixed. The other priority fields use the same call with
             ' their own output and input numbers.
             rMsg = SAUSend(1, 1, Convert.ToInt32(numOut1In1.Value))
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
         End Try
     End Sub
     Private Sub numOut1In2_Enter(sender As Object, e As EventArgs) Handles numOut1In2.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
@@ -639,29 +639,29 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut1In2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut1In2.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
     End Sub
     Private Sub numOut1In2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut1In2.Validating
-        If LoadFlag <> 1 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
     Private Sub numOut1In2_ValueChanged(sender As Object, e As EventArgs) Handles numOut1In2.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             ' Output 1, input 2 maps to gAutoSwitchingPriority(0, 1) inside SAUSend.
             rMsg = SAUSend(1, 2, Convert.ToInt32(numOut1In2.Value))
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
         End Try
     End Sub
     Private Sub numOut1in3_Enter(sender As Object, e As EventArgs) Handles numOut1in3.Enter
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub

@@ -324,7 +324,7 @@ Partial Public Class frmVideoInput500
             If gGIVFlag Then
                 ' LoadFlag stays 0 while the queries run and the controls are filled, and becomes
                 ' 2 only at the end.
-                LoadFlag = 0
+                LoadFlag = EnumLoadFlag.InLoad
                 GetVideoInputCommand()
 
                 For i = 0 To stOutputMax - 1
@@ -348,7 +348,7 @@ Partial Public Class frmVideoInput500
             If stMachineType = IXMETOR_501 Then TabAutoSwitching.TabPages.RemoveAt(1)
 
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             gTaskFlag(26) = True
         Catch ex As Exception

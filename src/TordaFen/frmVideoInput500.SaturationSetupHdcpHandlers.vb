@@ -23,7 +23,7 @@ Partial Public Class frmVideoInput500
 	End Function
 
 	Private Sub numSat2_Enter(sender As System.Object, e As System.EventArgs) Handles numSat2.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			' Item(1) of a NumericUpDown is its inner edit box. Selecting all its text lets typed
 			' digits replace the current value instead of being inserted into it.
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
@@ -35,7 +35,7 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numSat2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSat2.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			' Wheel input is ignored unless the page is live, so scrolling while loading or
 			' mid-send cannot change the value.
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
@@ -45,21 +45,21 @@ Partial Public Class frmVideoInput500
 	Private Sub numSat2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSat2.Validating
 		' While a send is in progress (LoadFlag 1), cancelling validation keeps focus on this
 		' control until the send has finished.
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numSat2_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numSat2.ValueChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		' Set to 1 around the send so nested ValueChanged events, and focus changes through
 		' Validating, are held off until the reply has been handled.
-		LoadFlag = 1
+		LoadFlag = EnumLoadFlag.InEvent
 		rMsg = SSTSend(2, numSat2.Value)
 		' Restored to 2 only after SSTSend returns. From here on, user edits send commands again.
-		LoadFlag = 2
+		LoadFlag = EnumLoadFlag.noEvent
 	End Sub
 
 	Private Sub NumSat3_Enter(sender As System.Object, e As System.EventArgs) Handles NumSat3.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
@@ -69,25 +69,25 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub NumSat3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSat3.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub NumSat3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSat3.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub NumSat3_ValueChanged(sender As Object, e As System.EventArgs) Handles NumSat3.ValueChanged
 
-		If LoadFlag <> 2 Then Exit Sub
-		LoadFlag = 1
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+		LoadFlag = EnumLoadFlag.InEvent
 		rMsg = SSTSend(3, NumSat3.Value)
-		LoadFlag = 2
+		LoadFlag = EnumLoadFlag.noEvent
 	End Sub
 
 	Private Sub numSat4_Enter(sender As System.Object, e As System.EventArgs) Handles numSat4.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
@@ -97,21 +97,21 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numSat4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSat4.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub numSat4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSat4.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numSat4_ValueChanged(sender As Object, e As System.EventArgs) Handles numSat4.ValueChanged
 
-		If LoadFlag <> 2 Then Exit Sub
-		LoadFlag = 1
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+		LoadFlag = EnumLoadFlag.InEvent
 		rMsg = SSTSend(4, numSat4.Value)
-		LoadFlag = 2
+		LoadFlag = EnumLoadFlag.noEvent
 	End Sub
 
 	Private Sub numSat5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat5.LostFocus
@@ -119,21 +119,21 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numSat5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSat5.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub numSat5_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSat5.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numSat5_ValueChanged(sender As Object, e As System.EventArgs) Handles numSat5.ValueChanged
 
-		If LoadFlag <> 2 Then Exit Sub
-		LoadFlag = 1
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+		LoadFlag = EnumLoadFlag.InEvent
 		rMsg = SSTSend(5, numSat5.Value)
-		LoadFlag = 2
+		LoadFlag = EnumLoadFlag.noEvent
 	End Sub
 
 
@@ -155,7 +155,7 @@ Partial Public Class frmVideoInput500
 	End Function
 
 	Private Sub numSetup2_Enter(sender As System.Object, e As System.EventArgs) Handles numSetup2.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
@@ -165,27 +165,27 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numSetup2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSetup2.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub numSetup2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSetup2.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numSetup2_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numSetup2.ValueChanged
-		If LoadFlag <> 2 Then Exit Sub
-		LoadFlag = 1
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+		LoadFlag = EnumLoadFlag.InEvent
 		' Runs before SSUSend so the command is built from the value as this call leaves it, not
 		' from the raw typed value.
 		mDecimal5(numSetup2)	'set step 0.5
 		rMsg = SSUSend(2, numSetup2)
-		LoadFlag = 2
+		LoadFlag = EnumLoadFlag.noEvent
 	End Sub
 
 	Private Sub NumSetup3_Enter(sender As System.Object, e As System.EventArgs) Handles NumSetup3.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
@@ -195,25 +195,25 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub NumSetup3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSetup3.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub NumSetup3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSetup3.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub NumSetup3_ValueChanged(sender As System.Object, e As System.EventArgs) Handles NumSetup3.ValueChanged
-		If LoadFlag <> 2 Then Exit Sub
-		LoadFlag = 1
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+		LoadFlag = EnumLoadFlag.InEvent
 		mDecimal5(NumSetup3)	'set step 0.5
 		rMsg = SSUSend(3, NumSetup3)
-		LoadFlag = 2
+		LoadFlag = EnumLoadFlag.noEvent
 	End Sub
 
 	Private Sub numSetup4_Enter(sender As System.Object, e As System.EventArgs) Handles numSetup4.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
@@ -223,21 +223,21 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numSetup4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSetup4.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub numSetup4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSetup4.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numSetup4_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numSetup4.ValueChanged
-		If LoadFlag <> 2 Then Exit Sub
-		LoadFlag = 1
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+		LoadFlag = EnumLoadFlag.InEvent
 		mDecimal5(numSetup4)	'set step 0.5
 		rMsg = SSUSend(4, numSetup4)
-		LoadFlag = 2
+		LoadFlag = EnumLoadFlag.noEvent
 	End Sub
 
 	Private Sub numSetup5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSetup5.LostFocus
@@ -245,21 +245,21 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numSetup5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSetup5.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub numSetup5_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSetup5.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numSetup5_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numSetup5.ValueChanged
-		If LoadFlag <> 2 Then Exit Sub
-		LoadFlag = 1
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+		LoadFlag = EnumLoadFlag.InEvent
 		mDecimal5(numSetup5)	'set step 0.5
 		rMsg = SSUSend(5, numSetup5)
-		LoadFlag = 2
+		LoadFlag = EnumLoadFlag.noEvent
 	End Sub
 
 	Private Sub SetInputVideo(pMode As Integer, pnumCount As NumericUpDown)
@@ -292,7 +292,7 @@ Partial Public Class frmVideoInput500
 	End Function
 
 	Private Sub optOff1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOff1.CheckedChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		' The delay command is sent before the counter is enabled or disabled, using whichever
 		' radio button is checked at the time this runs.
 		rMsg = SDTSend(1, optOff1.Checked, optOn1.Checked, numCount1.Value)
@@ -301,14 +301,14 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub optOn1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOn1.CheckedChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SDTSend(1, optOff1.Checked, optOn1.Checked, numCount1.Value)
 		' On enables the counter again so a delay can be entered and sent.
 		SetInputVideo(1, numCount1)
 	End Sub
 
 	Private Sub numCount1_Enter(sender As System.Object, e As System.EventArgs) Handles numCount1.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
@@ -318,48 +318,48 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numCount1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numCount1.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub numCount1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numCount1.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numCount1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCount1.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			' Set to 1 before the rounding assignment below. Otherwise the write to Value would
 			' re-enter this handler and send a command for every nested change.
-			LoadFlag = 1
+			LoadFlag = EnumLoadFlag.InEvent
 			' Truncates to a multiple of 100 before sending, so 1250 becomes 1200. Assigning Value
 			' raises ValueChanged again, but LoadFlag is already 1, so the nested call returns
 			' without sending a second command.
 			numCount1.Value = Fix(numCount1.Value / 100) * 100
 			rMsg = SDTSend(1, optOff1.Checked, optOn1.Checked, numCount1.Value)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 
 		End Try
 	End Sub
 
 	Private Sub optOff2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOff2.CheckedChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SDTSend(2, optOff2.Checked, optOn2.Checked, numCount2.Value)
 		SetInputVideo(0, numCount2)
 	End Sub
 
 	Private Sub optOn2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOn2.CheckedChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SDTSend(2, optOff2.Checked, optOn2.Checked, numCount2.Value)
 		SetInputVideo(1, numCount2)
 	End Sub
 
 	Private Sub numCount2_Enter(sender As System.Object, e As System.EventArgs) Handles numCount2.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
@@ -369,43 +369,43 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numCount2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numCount2.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub numCount2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numCount2.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numCount2_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCount2.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			numCount2.Value = Fix(numCount2.Value / 100) * 100
 			rMsg = SDTSend(2, optOff2.Checked, optOn2.Checked, numCount2.Value)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 
 		End Try
 	End Sub
 
 	Private Sub optOff3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOff3.CheckedChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SDTSend(3, optOff3.Checked, optOn3.Checked, numCount3.Value)
 		SetInputVideo(0, numCount3)
 	End Sub
 
 	Private Sub optOn3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOn3.CheckedChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SDTSend(3, optOff3.Checked, optOn3.Checked, numCount3.Value)
 		SetInputVideo(1, numCount3)
 	End Sub
 
 	Private Sub numCount3_Enter(sender As System.Object, e As System.EventArgs) Handles numCount3.Enter
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			CType(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
 		End If
 	End Sub
@@ -415,25 +415,25 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub numCount3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numCount3.MouseWheel
-		If LoadFlag <> 2 Then
+		If LoadFlag <> EnumLoadFlag.noEvent Then
 			If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then DirectCast(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
 		End If
 	End Sub
 
 	Private Sub numCount3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numCount3.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 
 	Private Sub numCount3_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCount3.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			numCount3.Value = Fix(numCount3.Value / 100) * 100
 			rMsg = SDTSend(3, optOff3.Checked, optOn3.Checked, numCount3.Value)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 
 		End Try
 	End Sub
@@ -454,7 +454,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub cmbHDCP1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP1.KeyDown
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			' Arrow keys would step the selection one item at a time and send a command for each
 			' step. They are swallowed so a change only happens through the drop-down list.
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
@@ -477,7 +477,7 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub cmbHDCP1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbHDCP1.SelectedIndexChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		' SelectedIndex is sent unchanged as the HDCP value, so the order of the combo items sets
 		' the number the device receives.
 		rMsg = SHESend(1, cmbHDCP1.SelectedIndex)
@@ -485,7 +485,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub cmbHDCP2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP2.KeyDown
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
 		Catch ex As Exception
@@ -503,13 +503,13 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub cmbHDCP2_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbHDCP2.SelectedIndexChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SHESend(2, cmbHDCP2.SelectedIndex)
 	End Sub
 
 	Private Sub cmbHDCP3_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP3.KeyDown
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
 		Catch ex As Exception
@@ -527,7 +527,7 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub cmbHDCP3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbHDCP3.SelectedIndexChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SHESend(3, cmbHDCP3.SelectedIndex)
 	End Sub
 
@@ -547,7 +547,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub cmbEqu1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbEqu1.KeyDown
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
 		Catch ex As Exception
@@ -565,7 +565,7 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub cmbEqu1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbEqu1.SelectedIndexChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		' The color space value is the combo's SelectedIndex, so reordering the items changes
 		' which code each choice sends.
 		rMsg = SIQSend(1, cmbEqu1.SelectedIndex)
@@ -573,7 +573,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub cmbEqu2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbEqu2.KeyDown
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
 		Catch ex As Exception
@@ -591,13 +591,13 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub cmbEqu2_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbEqu2.SelectedIndexChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SIQSend(2, cmbEqu2.SelectedIndex)
 	End Sub
 
 	Private Sub cmbEqu3_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbEqu3.KeyDown
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
 		Catch ex As Exception
@@ -615,7 +615,7 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub cmbEqu3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbEqu3.SelectedIndexChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		rMsg = SIQSend(3, cmbEqu3.SelectedIndex)
 	End Sub
 
@@ -646,7 +646,7 @@ Partial Public Class frmVideoInput500
 
 	Private Sub cmbSyncOff1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbSyncOff1.KeyDown
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
 		Catch ex As Exception
@@ -664,7 +664,7 @@ Partial Public Class frmVideoInput500
 	End Sub
 
 	Private Sub cmbSyncOff1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbSyncOff1.SelectedIndexChanged
-		If LoadFlag <> 2 Then Exit Sub
+		If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 		' The selected index is sent as the sync-off mode. No error is shown here if the device
 		' does not echo the command.
 		rMsg = SIDSend(1, cmbSyncOff1.SelectedIndex)

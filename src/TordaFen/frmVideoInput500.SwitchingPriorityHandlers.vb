@@ -15,7 +15,7 @@ Partial Public Class frmVideoInput500
     ''' </summary>
     Private Sub numOut1in3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut1in3.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -27,7 +27,7 @@ Partial Public Class frmVideoInput500
     ''' control until the send has finished.
     ''' </summary>
     Private Sub numOut1in3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut1in3.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
@@ -38,14 +38,14 @@ Partial Public Class frmVideoInput500
     ''' </summary>
     Private Sub numOut1in3_ValueChanged(sender As Object, e As EventArgs) Handles numOut1in3.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
             ' Setting 1 here blocks re-entry, wheel changes and focus changes until LoadFlag
             ' returns to 2.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SAUSend(1, 3, numOut1in3.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     ''' <summary>
@@ -53,7 +53,7 @@ Partial Public Class frmVideoInput500
     ''' child 1 of the NumericUpDown.
     ''' </summary>
     Private Sub numOut1In4_Enter(sender As Object, e As EventArgs) Handles numOut1In4.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut1In4_LostFocus(sender As Object, e As EventArgs) Handles numOut1In4.LostFocus
@@ -61,7 +61,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut1In4_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numOut1In4.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -69,23 +69,23 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numOut1In4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut1In4.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
     End Sub
     Private Sub numOut1In4_ValueChanged(sender As Object, e As EventArgs) Handles numOut1In4.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SAUSend(1, 4, numOut1In4.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Sub numOut1In5_Enter(sender As Object, e As EventArgs) Handles numOut1In5.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut1In5_LostFocus(sender As Object, e As EventArgs) Handles numOut1In5.LostFocus
@@ -93,7 +93,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut1In5_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numOut1In5.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -101,23 +101,23 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numOut1In5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut1In5.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
     End Sub
     Private Sub numOut1In5_ValueChanged(sender As Object, e As EventArgs) Handles numOut1In5.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SAUSend(1, 5, numOut1In5.Value)   '出力チャネル=1,入力チャネル=5
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Sub numOut2In1_Enter(sender As Object, e As EventArgs) Handles numOut2In1.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In1_LostFocus(sender As Object, e As EventArgs) Handles numOut2In1.LostFocus
@@ -125,7 +125,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In1_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numOut2In1.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -133,7 +133,7 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numOut2In1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut2In1.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
@@ -144,16 +144,16 @@ Partial Public Class frmVideoInput500
     ''' </summary>
     Private Sub numOut2In1_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In1.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SAUSend(2, 1, numOut2In1.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Sub numOut2In2_Enter(sender As Object, e As EventArgs) Handles numOut2In2.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In2_LostFocus(sender As Object, e As EventArgs) Handles numOut2In2.LostFocus
@@ -161,7 +161,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In2_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numOut2In2.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -169,23 +169,23 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numOut2In2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut2In2.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
     End Sub
     Private Sub numOut2In2_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In2.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SAUSend(2, 2, numOut2In2.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Sub numOut2In3_Enter(sender As Object, e As EventArgs) Handles numOut2In3.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In3_LostFocus(sender As Object, e As EventArgs) Handles numOut2In3.LostFocus
@@ -193,7 +193,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In3_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numOut2In3.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -201,23 +201,23 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numOut2In3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut2In3.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
     End Sub
     Private Sub numOut2In3_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In3.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SAUSend(2, 3, numOut2In3.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Sub numOut2In4_Enter(sender As Object, e As EventArgs) Handles numOut2In4.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In4_LostFocus(sender As Object, e As EventArgs) Handles numOut2In4.LostFocus
@@ -225,7 +225,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In4_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numOut2In4.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -233,23 +233,23 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numOut2In4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut2In4.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
     End Sub
     Private Sub numOut2In4_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In4.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SAUSend(2, 4, numOut2In4.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Sub numOut2In5_Enter(sender As Object, e As EventArgs) Handles numOut2In5.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numOut2In5_LostFocus(sender As Object, e As EventArgs) Handles numOut2In5.LostFocus
@@ -257,7 +257,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numOut2In5_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numOut2In5.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -265,19 +265,19 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numOut2In5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numOut2In5.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
     End Sub
     Private Sub numOut2In5_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In5.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SAUSend(2, 5, numOut2In5.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Function SMTSend(ByVal pCh As Integer, ByVal pValue1 As Integer, ByVal pValue2 As Integer)
@@ -297,7 +297,7 @@ Partial Public Class frmVideoInput500
         End If
     End Function
     Private Sub numMaskTime11_Enter(sender As Object, e As EventArgs) Handles numMaskTime11.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numMaskTime11_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime11.LostFocus
@@ -305,7 +305,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numMaskTime11_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numMaskTime11.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -313,33 +313,33 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numMaskTime11_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numMaskTime11.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
     End Sub
     Private Sub numMaskTime11_ValueChanged(sender As Object, e As EventArgs) Handles numMaskTime11.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SMTSend(1, numMaskTime11.Value, numMaskTime12.Value)   'Ch=1段目,秒
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Sub numMaskTime12_ValueChanged(sender As Object, e As EventArgs) Handles numMaskTime12.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             rMsg = SMTSend(1, numMaskTime11.Value, numMaskTime12.Value)   'Ch=1段目,秒
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     Private Sub numMaskTime21_Enter(sender As Object, e As EventArgs) Handles numMaskTime21.Enter
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         CType(CType(sender, Control).Controls(1), TextBox).SelectAll()
     End Sub
     Private Sub numMaskTime21_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime21.LostFocus
@@ -347,7 +347,7 @@ Partial Public Class frmVideoInput500
     End Sub
     Private Sub numMaskTime21_MouseWheel(sender As Object, e As Windows.Forms.MouseEventArgs) Handles numMaskTime21.MouseWheel
         Try
-            If (LoadFlag <> 2) Then
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then
                 CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
                 Exit Sub
             End If
@@ -355,21 +355,21 @@ Partial Public Class frmVideoInput500
         End Try
     End Sub
     Private Sub numMaskTime21_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numMaskTime21.Validating
-        If (LoadFlag = 1) Then
+        If (LoadFlag = EnumLoadFlag.InEvent) Then
             e.Cancel = True
             Exit Sub
         End If
     End Sub
     Private Sub numMaskTime21_ValueChanged(sender As Object, e As EventArgs) Handles numMaskTime21.ValueChanged
         Try
-            If (LoadFlag <> 2) Then Exit Sub
-            LoadFlag = 1
+            If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             ' The value of numMaskTime22 is read at the moment numMaskTime21 changes and goes out
             ' in the same command.
             rMsg = SMTSend(2, numMaskTime21.Value, numMaskTime22.Value)   'Ch=2段目,秒
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
     ''' <summary>
