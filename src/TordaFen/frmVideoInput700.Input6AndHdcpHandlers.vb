@@ -10,19 +10,19 @@ Partial Public Class frmVideoInput700
         ' A LoadFlag of 2 means the form is idle and ready for user edits. Any other value, such
         ' as while loading or while a send is in progress, makes the handler do nothing. Setting
         ' it to 1 before sending stops value changes made during the send from sending again.
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         ' A change to any one of the three contrast boxes sends all three current values for
         ' channel 6 in a single command. The other two boxes must therefore already hold the
         ' values wanted on the device.
         rMsg = SCOSend(6, numContRed6.Value, numContGreen6.Value, numContBlue6.Value)
         ' LoadFlag is restored only after the send has returned, so that other edits are ignored
         ' while the command is in flight.
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
     End Sub
     Private Sub numContBlue6_Enter(sender As Object, e As System.EventArgs) Handles numContBlue6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             ' The child control at index 1 is cast to the box's text editor. Selecting all its
             ' text lets a typed number replace the old one instead of adding to it. If the cast
             ' fails, the exception is ignored and nothing is selected. Nothing is selected during
@@ -36,10 +36,10 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub numContBlue6_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numContBlue6.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SCOSend(6, numContRed6.Value, numContGreen6.Value, numContBlue6.Value)
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
     End Sub
     Private Function SHUSend(pCh As Integer, pValue As Integer)
         Dim wString As String = ""
@@ -61,7 +61,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numHue6_Enter(sender As Object, e As System.EventArgs) Handles numHue6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -71,11 +71,11 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub numHue6_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numHue6.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         ' Only channel 6 has hue, saturation, setup and contrast boxes on this part of the form.
         rMsg = SHUSend(6, numHue6.Value)
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
     End Sub
     Private Function SSTSend(pCh As Integer, pValue As Integer) As String
         Dim wString As String = ""
@@ -93,7 +93,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numSat6_Enter(sender As Object, e As System.EventArgs) Handles numSat6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -103,10 +103,10 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub numSat6_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numSat6.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SSTSend(6, numSat6.Value)
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
     End Sub
     Private Function SSUSend(pCh As Integer, pValue As NumericUpDown)
         Dim wString As String = ""
@@ -124,7 +124,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numSetup6_Enter(sender As Object, e As System.EventArgs) Handles numSetup6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -134,13 +134,13 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub numSetup6_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numSetup6.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         ' mDecimal5 runs before the send, so the command carries whatever value it leaves in the
         ' box.
         mDecimal5(numSetup6)
         rMsg = SSUSend(6, numSetup6)
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
     End Sub
     Private Sub SetInputVideo(pMode As Integer, pnumCount As NumericUpDown)
         ' A pMode of 0 disables the box. Any other value enables it.
@@ -169,7 +169,7 @@ Partial Public Class frmVideoInput700
     End Function
 
     Private Sub optOff1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOff1.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(1, optOff1.Checked, optOn1.Checked, numCount1.Value)
         ' The count box is disabled after the Off state has been sent. While Off is checked the
         ' count is not used, since 0 goes out instead.
@@ -177,7 +177,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub optOn1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOn1.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(1, optOff1.Checked, optOn1.Checked, numCount1.Value)
         ' The count box is enabled again, and the current count is sent along with the On state.
         SetInputVideo(1, numCount1)
@@ -185,7 +185,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numCount1_Enter(sender As Object, e As System.EventArgs) Handles numCount1.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -197,40 +197,40 @@ Partial Public Class frmVideoInput700
     Private Sub numCount1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numCount1.Validating
         ' While a count change is being sent, LoadFlag is 1 and validation is cancelled. This
         ' keeps focus in the box until the send has finished and LoadFlag is back to 2.
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
     Private Sub numCount1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCount1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             ' Counts snap down to whole hundreds: 1250 becomes 1200 and 99 becomes 0. Setting
             ' Value here raises ValueChanged again. Because LoadFlag is already 1, that nested
             ' call exits at once, so only one command goes out, carrying the snapped value.
             numCount1.Value = Fix(numCount1.Value / 100) * 100
             rMsg = SDTSend(1, optOff1.Checked, optOn1.Checked, numCount1.Value)
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)
         End Try
     End Sub
 
     Private Sub optOff2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOff2.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(2, optOff2.Checked, optOn2.Checked, numCount2.Value)
         SetInputVideo(0, numCount2)
     End Sub
 
     Private Sub optOn2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOn2.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(2, optOff2.Checked, optOn2.Checked, numCount2.Value)
         SetInputVideo(1, numCount2)
     End Sub
 
     Private Sub numCount2_Enter(sender As Object, e As System.EventArgs) Handles numCount2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -241,31 +241,31 @@ Partial Public Class frmVideoInput700
 
     Private Sub numCount2_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCount2.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             numCount2.Value = Fix(numCount2.Value / 100) * 100
             rMsg = SDTSend(2, optOff2.Checked, optOn2.Checked, numCount2.Value)
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
     Private Sub optOff3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOff3.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(3, optOff3.Checked, optOn3.Checked, numCount3.Value)
         SetInputVideo(0, numCount3)
     End Sub
 
     Private Sub optOn3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOn3.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(3, optOff3.Checked, optOn3.Checked, numCount3.Value)
         SetInputVideo(1, numCount3)
     End Sub
 
     Private Sub numCount3_Enter(sender As Object, e As System.EventArgs) Handles numCount3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -276,24 +276,24 @@ Partial Public Class frmVideoInput700
 
     Private Sub numCount3_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCount3.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             numCount3.Value = Fix(numCount3.Value / 100) * 100
             rMsg = SDTSend(3, optOff3.Checked, optOn3.Checked, numCount3.Value)
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
     Private Sub optOff4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOff4.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(4, optOff4.Checked, optOn4.Checked, numCount4.Value)
         SetInputVideo(0, numCount4)
     End Sub
 
     Private Sub optOn4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOn4.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(4, optOff4.Checked, optOn4.Checked, numCount4.Value)
         SetInputVideo(1, numCount4)
     End Sub
@@ -301,7 +301,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numCount4_Enter(sender As Object, e As System.EventArgs) Handles numCount4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -312,31 +312,31 @@ Partial Public Class frmVideoInput700
 
     Private Sub numCount4_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCount4.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             numCount4.Value = Fix(numCount4.Value / 100) * 100
             rMsg = SDTSend(4, optOff4.Checked, optOn4.Checked, numCount4.Value)
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
 
     Private Sub optOff5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOff5.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(5, optOff5.Checked, optOn5.Checked, numCount5.Value)
         SetInputVideo(0, numCount5)
     End Sub
 
     Private Sub optOn5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optOn5.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SDTSend(5, optOff5.Checked, optOn5.Checked, numCount5.Value)
         SetInputVideo(1, numCount5)
     End Sub
 
     Private Sub numCount5_Enter(sender As Object, e As System.EventArgs) Handles numCount5.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -347,13 +347,13 @@ Partial Public Class frmVideoInput700
 
     Private Sub numCount5_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numCount5.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             numCount5.Value = Fix(numCount5.Value / 100) * 100
             rMsg = SDTSend(5, optOff5.Checked, optOn5.Checked, numCount5.Value)
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         End Try
     End Sub
     Private Function SHESend(pCh As Integer, pValue As Integer)
@@ -371,7 +371,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbHDCP1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             ' Arrow keys are swallowed so they cannot step through the list and send an HDCP
             ' command by accident. This happens only while LoadFlag is 2. During load the keys
             ' pass through.
@@ -392,7 +392,7 @@ Partial Public Class frmVideoInput700
         End Try
     End Sub
     Private Sub cmbHDCP1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHDCP1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         ' The selected index itself is the value sent, so the order of items in the list decides
         ' the HDCP value the device receives. LoadFlag is not set to 1 here, because sending does
         ' not change the selection.
@@ -401,7 +401,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbHDCP2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -415,13 +415,13 @@ Partial Public Class frmVideoInput700
         End Try
     End Sub
     Private Sub cmbHDCP2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHDCP2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SHESend(2, cmbHDCP2.SelectedIndex)
     End Sub
 
     Private Sub cmbHDCP3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -435,13 +435,13 @@ Partial Public Class frmVideoInput700
         End Try
     End Sub
     Private Sub cmbHDCP3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHDCP3.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SHESend(3, cmbHDCP3.SelectedIndex)
     End Sub
 
     Private Sub cmbHDCP4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -455,13 +455,13 @@ Partial Public Class frmVideoInput700
         End Try
     End Sub
     Private Sub cmbHDCP4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHDCP4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SHESend(4, cmbHDCP4.SelectedIndex)
     End Sub
 
     Private Sub cmbHDCP5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCP5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -475,7 +475,7 @@ Partial Public Class frmVideoInput700
         End Try
     End Sub
     Private Sub cmbHDCP5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHDCP5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SHESend(5, cmbHDCP5.SelectedIndex)
     End Sub
     Private Function SIQSend(pCh As Integer, pValue As Integer) As String
@@ -494,7 +494,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbEqu1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbEqu1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             ' Arrow keys are blocked here for the same reason as in the HDCP lists: a stray key
             ' would otherwise change the equalizer choice and send it.
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -510,7 +510,7 @@ Partial Public Class frmVideoInput700
         End Try
     End Sub
     Private Sub cmbEqu1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbEqu1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         ' As with HDCP, the equalizer command carries the selected index, so item order decides
         ' the value sent.
         rMsg = SIQSend(1, cmbEqu1.SelectedIndex)
@@ -518,7 +518,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbEqu2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbEqu2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -532,13 +532,13 @@ Partial Public Class frmVideoInput700
         End Try
     End Sub
     Private Sub cmbEqu2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbEqu2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         rMsg = SIQSend(2, cmbEqu2.SelectedIndex)
     End Sub
 
     Private Sub cmbEqu3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbEqu3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If

@@ -429,7 +429,7 @@ GetVideoInputCommand_Quit:
             ' Value changes are only sent to the device while LoadFlag is 2. If anything above
             ' throws, the catch skips this line, LoadFlag stays 0 and no edit on this form is
             ' sent.
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
             ' This flag is set on load and cleared on Disposed.
             gTaskFlag(26) = True
         Catch ex As Exception
@@ -450,7 +450,7 @@ GetVideoInputCommand_Quit:
         End If
         ' LoadDefaultColor below raises ValueChanged on every colour control; LoadFlag 1 keeps
         ' those handlers from sending each value back to the device.
-        LoadFlag = 1
+        LoadFlag = LoadControlStatus.Loading
         rMsg = mSendMessage("@IDC," & pCh, True, 3, False, True)
         If rMsg <> "" Then rFlag = True
         ' On an empty reply from here on, the jump skips LoadDefaultColor and the message below.
@@ -468,7 +468,7 @@ GetVideoInputCommand_Quit:
             MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
         End If
 DefaultColorSend_Quit:
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
         DefaultColorSend = rMsg
     End Function
 
@@ -549,7 +549,7 @@ DefaultColorSend_Quit:
 
     Private Sub numBright6_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numBright6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             ' The child at index 1 is cast to TextBox so that its text can be selected; a failed
             ' cast is swallowed.
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
@@ -563,12 +563,12 @@ DefaultColorSend_Quit:
     End Sub
 
     Private Sub numBright6_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numBright6.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         ' LoadFlag is 1 while the command is out, so a ValueChanged raised during the send does
         ' not send again.
-        LoadFlag = 1
+        LoadFlag = LoadControlStatus.Loading
         rMsg = CStr(SBRSend(6, CInt(numBright6.Value)))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
     End Sub
 
     Private Function SCOSend(ByVal pCh As Integer, _
@@ -588,7 +588,7 @@ DefaultColorSend_Quit:
 
     Private Sub numContRed6_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numContRed6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -599,18 +599,18 @@ DefaultColorSend_Quit:
     End Sub
 
     Private Sub numContRed6_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numContRed6.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         ' The device takes all three contrast values in one command, so changing red also resends
         ' the current green and blue.
         rMsg = SCOSend(6, CInt(numContRed6.Value), CInt(numContGreen6.Value), CInt(numContBlue6.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
 
     Private Sub numContGreen6_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numContGreen6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try

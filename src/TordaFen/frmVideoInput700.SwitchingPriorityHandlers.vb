@@ -11,7 +11,7 @@ Partial Public Class frmVideoInput700
             ' Selects the whole text only when the form is idle. Controls(1) is taken to be the
             ' NumericUpDown's inner TextBox; if the cast fails, the exception is swallowed and
             ' nothing is selected.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -26,7 +26,7 @@ Partial Public Class frmVideoInput700
         Try
             ' While not idle, marking the wheel event handled stops the wheel from changing the
             ' value during a send.
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
@@ -35,19 +35,19 @@ Partial Public Class frmVideoInput700
     Private Sub numOut1In5_Validating(sender As Object, e As CancelEventArgs) Handles numOut1In5.Validating
         ' Cancelling validation during a send keeps focus in this control until the reply has been
         ' handled.
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
     Private Sub numOut1In5_ValueChanged(sender As Object, e As EventArgs) Handles numOut1In5.ValueChanged
         Try
             ' Setting LoadFlag to 1 around the send stops a nested ValueChanged from sending a
             ' second command for the same edit.
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(1, 5, Convert.ToInt32(numOut1In5.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
@@ -58,7 +58,7 @@ Partial Public Class frmVideoInput700
     ''' </summary>
     Private Sub numOut1In6_Enter(sender As Object, e As EventArgs) Handles numOut1In6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -71,7 +71,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut1In6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut1In6.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
@@ -79,24 +79,24 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub numOut1In6_Validating(sender As Object, e As CancelEventArgs) Handles numOut1In6.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
     Private Sub numOut1In6_ValueChanged(sender As Object, e As EventArgs) Handles numOut1In6.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(1, 6, Convert.ToInt32(numOut1In6.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
 
     Private Sub numOut1In7_Enter(sender As Object, e As EventArgs) Handles numOut1In7.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -109,31 +109,31 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut1In7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut1In7.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
     End Sub
 
     Private Sub numOut1In7_Validating(sender As Object, e As CancelEventArgs) Handles numOut1In7.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
     Private Sub numOut1In7_ValueChanged(sender As Object, e As EventArgs) Handles numOut1In7.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(1, 7, Convert.ToInt32(numOut1In7.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
 
     Private Sub numOut2In2_Enter(sender As Object, e As EventArgs) Handles numOut2In2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -146,31 +146,31 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut2In2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut2In2.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
     End Sub
 
     Private Sub numOut2In2_Validating(sender As Object, e As CancelEventArgs) Handles numOut2In2.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
     Private Sub numOut2In2_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In2.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(2, 2, Convert.ToInt32(numOut2In2.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
 
     Private Sub numOut2In3_Enter(sender As Object, e As EventArgs) Handles numOut2In3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -183,31 +183,31 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut2In3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut2In3.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
     End Sub
 
     Private Sub numOut2In3_Validating(sender As Object, e As CancelEventArgs) Handles numOut2In3.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
     Private Sub numOut2In3_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In3.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(2, 3, Convert.ToInt32(numOut2In3.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
 
     Private Sub numOut2In4_Enter(sender As Object, e As EventArgs) Handles numOut2In4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -220,31 +220,31 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut2In4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut2In4.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
     End Sub
 
     Private Sub numOut2In4_Validating(sender As Object, e As CancelEventArgs) Handles numOut2In4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
     Private Sub numOut2In4_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In4.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(2, 4, Convert.ToInt32(numOut2In4.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
 
     Private Sub numOut2In5_Enter(sender As Object, e As EventArgs) Handles numOut2In5.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -259,7 +259,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut2In5_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut2In5.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
@@ -267,18 +267,18 @@ Partial Public Class frmVideoInput700
 
 
     Private Sub numOut2In5_Validating(sender As Object, e As CancelEventArgs) Handles numOut2In5.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
 
     Private Sub numOut2In5_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In5.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(2, 5, Convert.ToInt32(numOut2In5.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
@@ -286,7 +286,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut2In6_Enter(sender As Object, e As EventArgs) Handles numOut2In6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -301,7 +301,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut2In6_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut2In6.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
@@ -309,25 +309,25 @@ Partial Public Class frmVideoInput700
 
 
     Private Sub numOut2In6_Validating(sender As Object, e As CancelEventArgs) Handles numOut2In6.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
 
     Private Sub numOut2In6_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In6.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(2, 6, Convert.ToInt32(numOut2In6.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub
 
     Private Sub numOut2In7_Enter(sender As Object, e As EventArgs) Handles numOut2In7.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -342,7 +342,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub numOut2In7_MouseWheel(sender As Object, e As MouseEventArgs) Handles numOut2In7.MouseWheel
         Try
-            If LoadFlag <> 2 Then CType(e, HandledMouseEventArgs).Handled = True
+            If LoadFlag <> LoadControlStatus.Loaded Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
 
         End Try
@@ -350,17 +350,17 @@ Partial Public Class frmVideoInput700
 
 
     Private Sub numOut2In7_Validating(sender As Object, e As CancelEventArgs) Handles numOut2In7.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
     Private Sub numOut2In7_ValueChanged(sender As Object, e As EventArgs) Handles numOut2In7.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+            LoadFlag = LoadControlStatus.Loading
             rMsg = SAUSend(2, 7, Convert.ToInt32(numOut2In7.Value))
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
 
         End Try
     End Sub

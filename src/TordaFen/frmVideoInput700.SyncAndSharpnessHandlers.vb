@@ -7,7 +7,7 @@ Partial Public Class frmVideoInput700
     Private Sub cmbEqu3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqu3.SelectedIndexChanged
         ' The guard stops commands while LoadFlag is not 2, for instance while a reload or another
         ' send is in progress.
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         ' The channel number is fixed per control, and the zero-based list index is sent as the
         ' value, so the list order must match the values the device expects.
@@ -17,7 +17,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbEqu4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqu4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             ' Arrow keys are swallowed so they cannot step through the list and send a command for
             ' every item passed. This applies only when LoadFlag is 2.
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
@@ -39,7 +39,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbEqu4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqu4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SIQSend(4, cmbEqu4.SelectedIndex)
 
@@ -47,7 +47,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbEqu5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqu5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -63,7 +63,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbEqu5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqu5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SIQSend(5, cmbEqu5.SelectedIndex)
 
@@ -89,7 +89,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbKind6_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind6.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -105,7 +105,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbKind6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind6.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         ' The list index is sent as the input kind for channel 6. SAISend shows the status message
         ' on failure, and rMsg receives "" in that case.
@@ -115,7 +115,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbKind7_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind7.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -131,7 +131,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbKind7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind7.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SAISend(7, cmbKind7.SelectedIndex)
 
@@ -162,7 +162,7 @@ Partial Public Class frmVideoInput700
     End Function
     Private Sub cmbSyncOff1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -178,7 +178,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbSyncOff1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         ' The list index is sent unchecked as the sync setting for channel 1. A failure leaves the
         ' combo showing the new value.
@@ -188,7 +188,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbSyncOff2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -204,7 +204,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbSyncOff2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SIDSend(2, cmbSyncOff2.SelectedIndex)
 
@@ -212,7 +212,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbSyncOff3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -228,14 +228,14 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbSyncOff3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff3.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SIDSend(3, cmbSyncOff3.SelectedIndex)
 
     End Sub
     Private Sub cmbSyncOff4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -251,7 +251,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbSyncOff4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SIDSend(4, cmbSyncOff4.SelectedIndex)
 
@@ -259,7 +259,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbSyncOff5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -275,14 +275,14 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbSyncOff5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SIDSend(5, cmbSyncOff5.SelectedIndex)
 
     End Sub
     Private Sub cmbSyncOff6_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff6.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -298,7 +298,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbSyncOff6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff6.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SIDSend(6, cmbSyncOff6.SelectedIndex)
 
@@ -306,7 +306,7 @@ Partial Public Class frmVideoInput700
 
     Private Sub cmbSyncOff7_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff7.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -322,7 +322,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbSyncOff7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOff7.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SIDSend(7, cmbSyncOff7.SelectedIndex)
 
@@ -331,14 +331,14 @@ Partial Public Class frmVideoInput700
 
         ' The OK button does not close the form while LoadFlag is not 2, such as during a send or
         ' a reload.
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         Me.Close()
 
     End Sub
 
     Private Sub optDigital_CheckedChanged(sender As Object, e As EventArgs) Handles optDigital.CheckedChanged
 
-        If LoadFlag <> 2 OrElse Not optDigital.Checked Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded OrElse Not optDigital.Checked Then Exit Sub
 
         ' The device is queried and the controls are reloaded only when SINSend returns a
         ' non-empty reply, so an empty reply leaves the controls as they were.
@@ -352,14 +352,14 @@ Partial Public Class frmVideoInput700
             SetDigital(1)
             ' Setting LoadFlag back to 2 only after the reload means user edits are sent again
             ' from this point.
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         End If
 
 
     End Sub
     Private Sub optAnalog_CheckedChanged(sender As Object, e As EventArgs) Handles optAnalog.CheckedChanged
 
-        If LoadFlag <> 2 OrElse Not optAnalog.Checked Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded OrElse Not optAnalog.Checked Then Exit Sub
 
         If SINSend(0) <> "" Then
             ' Same reload sequence as the digital branch, with the input switched by sending 0
@@ -367,14 +367,14 @@ Partial Public Class frmVideoInput700
             LoadFlag = 0
             GetVideoInputCommand2()
             SetDigital(0)
-            LoadFlag = 2
+            LoadFlag = LoadControlStatus.Loaded
         End If
 
 
     End Sub
     Private Sub cmbKind5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbKind5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch ex As Exception
 
@@ -390,7 +390,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub cmbKind5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKind5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 
         rMsg = SAISend(5, cmbKind5.SelectedIndex)
 
@@ -415,7 +415,7 @@ Partial Public Class frmVideoInput700
     End Function
     Private Sub numSharpness1_Enter(sender As Object, e As EventArgs) Handles numSharpness1.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             ' On an UpDownBase control such as NumericUpDown, Controls(1) is the inner edit box,
             ' so its text is selected for overtyping when focus arrives. Any failed cast or lookup
             ' is swallowed.
@@ -433,26 +433,26 @@ Partial Public Class frmVideoInput700
     Private Sub numSharpness1_Validating(sender As Object, e As CancelEventArgs) Handles numSharpness1.Validating
         ' While a value is being sent (LoadFlag = 1), validation is cancelled, which keeps focus
         ' on this box until the send ends.
-        If LoadFlag = 1 Then e.Cancel = True : Exit Sub
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True : Exit Sub
     End Sub
     Private Sub numSharpness1_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness1.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         ' LoadFlag = 1 marks a send in progress: the Validating handlers cancel while it holds,
         ' and every other handler's guard skips, so no second command is issued before this one
         ' returns.
-        LoadFlag = 1
+        LoadFlag = LoadControlStatus.Loading
         ' CInt rounds a Decimal to the nearest even integer on a tie, so 2.5 is sent as 2 and 3.5
         ' as 4.
         rMsg = SFLSend(1, CInt(numSharpness1.Value))
         ' LoadFlag is restored on every path SFLSend returns by, including a failed echo check.
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
 
     Private Sub numSharpness2_Enter(sender As Object, e As EventArgs) Handles numSharpness2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -464,19 +464,19 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub numSharpness2_Validating(sender As Object, e As CancelEventArgs) Handles numSharpness2.Validating
-        If LoadFlag = 1 Then e.Cancel = True : Exit Sub
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True : Exit Sub
     End Sub
     Private Sub numSharpness2_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness2.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SFLSend(2, CInt(numSharpness2.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
     Private Sub numSharpness3_Enter(sender As Object, e As EventArgs) Handles numSharpness3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -489,15 +489,15 @@ Partial Public Class frmVideoInput700
 
     Private Sub numSharpness3_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness3.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SFLSend(3, CInt(numSharpness3.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
     Private Sub numSharpness4_Enter(sender As Object, e As EventArgs) Handles numSharpness4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -510,15 +510,15 @@ Partial Public Class frmVideoInput700
 
     Private Sub numSharpness4_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness4.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SFLSend(4, CInt(numSharpness4.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
     Private Sub numSharpness5_Enter(sender As Object, e As EventArgs) Handles numSharpness5.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -531,15 +531,15 @@ Partial Public Class frmVideoInput700
 
     Private Sub numSharpness5_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness5.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SFLSend(5, CInt(numSharpness5.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
     Private Sub numSharpness6_Enter(sender As Object, e As EventArgs) Handles numSharpness6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -552,15 +552,15 @@ Partial Public Class frmVideoInput700
 
     Private Sub numSharpness6_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness6.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SFLSend(6, CInt(numSharpness6.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
     Private Sub numSharpness7_Enter(sender As Object, e As EventArgs) Handles numSharpness7.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -573,15 +573,15 @@ Partial Public Class frmVideoInput700
 
     Private Sub numSharpness7_ValueChanged(sender As Object, e As EventArgs) Handles numSharpness7.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SFLSend(7, CInt(numSharpness7.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
     Private Sub numBright1_Enter(sender As Object, e As EventArgs) Handles numBright1.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -593,22 +593,22 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub numBright1_Validating(sender As Object, e As CancelEventArgs) Handles numBright1.Validating
-        If LoadFlag = 1 Then e.Cancel = True : Exit Sub
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True : Exit Sub
     End Sub
     Private Sub numBright1_ValueChanged(sender As Object, e As EventArgs) Handles numBright1.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         ' Same send-in-progress pattern as the sharpness boxes, with the brightness value sent
         ' through SBRSend for channel 1.
         rMsg = SBRSend(1, CInt(numBright1.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
 
     Private Sub numBright2_Enter(sender As Object, e As EventArgs) Handles numBright2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -620,20 +620,20 @@ Partial Public Class frmVideoInput700
     End Sub
 
     Private Sub numBright2_Validating(sender As Object, e As CancelEventArgs) Handles numBright2.Validating
-        If LoadFlag = 1 Then e.Cancel = True : Exit Sub
+        If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True : Exit Sub
     End Sub
     Private Sub numBright2_ValueChanged_1(sender As Object, e As EventArgs) Handles numBright2.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SBRSend(2, CInt(numBright2.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
 
     Private Sub numBright3_Enter(sender As Object, e As EventArgs) Handles numBright3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
@@ -646,16 +646,16 @@ Partial Public Class frmVideoInput700
 
     Private Sub numBright3_ValueChanged_1(sender As Object, e As EventArgs) Handles numBright3.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
+        LoadFlag = LoadControlStatus.Loading
         rMsg = SBRSend(3, CInt(numBright3.Value))
-        LoadFlag = 2
+        LoadFlag = LoadControlStatus.Loaded
 
     End Sub
 
     Private Sub numBright4_Enter(sender As Object, e As EventArgs) Handles numBright4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
             Dim txtBox As TextBox = Me.ActiveControl.Controls(1) : txtBox.SelectAll()
         Catch ex As Exception
 
