@@ -33,7 +33,7 @@ Public Class IXMETOR701AMPEDIDForm
         Timer1.Enabled = True
         ' The tick handler does nothing unless this flag is set; it is cleared again when the form
         ' is disposed.
-        gTaskFlag(27) = True
+        gTaskFlag(TASK_VIDEO_EDID) = True
 
     End Sub
 
@@ -61,11 +61,11 @@ Public Class IXMETOR701AMPEDIDForm
 
     Private Sub IXMETOR701AMPEDIDForm_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
         Timer1.Enabled = False
-        gTaskFlag(27) = False
+        gTaskFlag(TASK_VIDEO_EDID) = False
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        If gTaskFlag(27) = False Then Exit Sub
+        If gTaskFlag(TASK_VIDEO_EDID) = False Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         ' ----------------------------
         If gGIVFlag = False Then Exit Sub

@@ -356,7 +356,7 @@ Partial Public Class frmVideoInput
 
     Private Sub frmSetVideoInput_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
         ' Pairs with the Load handler, which sets this flag once loading finishes.
-        gTaskFlag(26) = False
+        gTaskFlag(TASK_VIDEO_INPUT) = False
     End Sub
 
     Private Sub frmSetVideoInput_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
@@ -372,7 +372,7 @@ Partial Public Class frmVideoInput
             pnlDegital8.Location = pnlDegital1.Location
 
             ' Without gGIVFlag no device query is made and the tabs stay disabled, but LoadFlag
-            ' and gTaskFlag(26) are still set below.
+            ' and gTaskFlag(TASK_VIDEO_INPUT) are still set below.
             If gGIVFlag = False Then
                 tabControl.Enabled = False
             Else
@@ -421,7 +421,7 @@ Partial Public Class frmVideoInput
                 LoadMe()
             End If
             LoadFlag = EnumLoadFlag.noEvent
-            gTaskFlag(26) = True
+            gTaskFlag(TASK_VIDEO_INPUT) = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

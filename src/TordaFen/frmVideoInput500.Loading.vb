@@ -311,7 +311,7 @@ Partial Public Class frmVideoInput500
     Private Sub frmSetVideoInput_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
         ' Clears the flag that Load sets, so it is True only while the dialog exists.
-        gTaskFlag(26) = False
+        gTaskFlag(TASK_VIDEO_INPUT) = False
     End Sub
 
     Private Sub frmSetVideoInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -350,9 +350,9 @@ Partial Public Class frmVideoInput500
 
             LoadFlag = EnumLoadFlag.noEvent
 
-            gTaskFlag(26) = True
+            gTaskFlag(TASK_VIDEO_INPUT) = True
         Catch ex As Exception
-            ' If any step fails, gTaskFlag(26) is left unset.
+            ' If any step fails, gTaskFlag(TASK_VIDEO_INPUT) is left unset.
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try

@@ -387,7 +387,7 @@ GetVideoInputCommand_Quit:
     End Sub
 
     Private Sub frmSetVideoInput_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        gTaskFlag(26) = False
+        gTaskFlag(TASK_VIDEO_INPUT) = False
     End Sub
 
     Private Sub frmSetVideoInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -431,7 +431,7 @@ GetVideoInputCommand_Quit:
             ' sent.
             LoadFlag = LoadControlStatus.Loaded
             ' This flag is set on load and cleared on Disposed.
-            gTaskFlag(26) = True
+            gTaskFlag(TASK_VIDEO_INPUT) = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
