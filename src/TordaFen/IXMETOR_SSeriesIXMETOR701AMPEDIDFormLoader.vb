@@ -59,8 +59,7 @@ Public Class IXMETOR_SSeriesIXMETOR701AMPEDIDFormLoader
                 ' stOutputMax = 4, max is 8, ticks 1–8 update panels 0–7, and tick 9 resets the
                 ' counter.
                 If stCounter <= max Then
-                    Dim index = stCounter - 1
-                    EDIDInformationPanels(index).UpdateDisplay()
+                    EDIDInformationPanels(stCounter - 1).UpdateDisplay()
                 Else
                     stCounter = 0
                 End If
@@ -164,8 +163,7 @@ Public Class IXMETOR_SSeriesIXMETOR701AMPEDIDFormLoader
         Next
 
         ' If no field has this name, GetField returns Nothing and SetValue throws.
-        Dim info = t.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        info.SetValue(target, value)
+        t.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(target, value)
 
     End Sub
 
@@ -186,11 +184,9 @@ Public Class IXMETOR701AMPEDIDQuery
     Public Sub GetEDIDFromUnit()
 
         If gGIVFlag Then
-            Dim secondGED As String = mSendMessage("@GED", True, 3, True, True)
-
             ' An empty reply counts as failure, and AndAlso stops at the first command that
             ' returns empty.
-            If secondGED <> "" Then
+            If mSendMessage("@GED", True, 3, True, True) <> "" Then
 
                 If mSendMessage("@GVF", True, 3, True, True) <> "" AndAlso
                    mSendMessage("@GHL", True, 3, True, True) <> "" AndAlso
@@ -200,15 +196,11 @@ Public Class IXMETOR701AMPEDIDQuery
                     For i As Integer = 0 To stInputMax - 1
                         ' Input numbers sent to the unit are 1-based. An empty @GAF reply ends the
                         ' whole query before any @GSP is sent.
-                        Dim m = mSendMessage("@GAF," & (i + 1), True, 3, True, True)
-
-                        If m = "" Then Exit Sub
+                        If mSendMessage("@GAF," & (i + 1), True, 3, True, True) = "" Then Exit Sub
                     Next
 
                     For i As Integer = 0 To stInputMax - 1
-                        Dim m = mSendMessage("@GSP," & (i + 1), True, 3, True, True)
-
-                        If m = "" Then Exit For
+                        If mSendMessage("@GSP," & (i + 1), True, 3, True, True) = "" Then Exit For
                     Next
 
                 End If

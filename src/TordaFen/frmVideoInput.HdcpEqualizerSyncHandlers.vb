@@ -484,14 +484,11 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Function SIDSend(ByVal pCh As Integer, ByVal pSyncOff As Integer) As String
-        Dim mReturn As String = ""
-
         ' Unlike the other send functions, the reply is not checked here and no red message is
         ' shown. Whatever mSendMessage returns is passed back.
         wMsg = "@SID," & pCh & "," & pSyncOff
         rMsg = mSendMessage(wMsg, True, 3, True, True)
-        mReturn = rMsg
-        Return mReturn
+        Return rMsg
     End Function
 
     Private Sub cmbSyncOff1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOff1.KeyDown

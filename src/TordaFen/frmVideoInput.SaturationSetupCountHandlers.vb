@@ -407,9 +407,9 @@ Partial Public Class frmVideoInput
 
         ' For example, channel 2 set to On with a count of 300 sends "@SDT,2,300". With Off
         ' checked it sends "@SDT,2,0".
-        If pOff Then i = 0 Else i = CInt(pValue)
+        If pOff Then i = 0 Else i = pValue
 
-        wMsg = "@SDT," & CStr(pCh) & "," & CStr(Fix(i))
+        wMsg = "@SDT," & CStr(pCh) & "," & CStr(i)
         rMsg = mSendMessage(wMsg, True, 3, True, True)
 
         ' On a missing echo, the status bar turns red with STR081 and an empty string is returned.

@@ -10,8 +10,6 @@ Partial Public Class frmVideoInput500
         ' Any exception is swallowed and the function then returns False, so the key counts as
         ' unhandled.
         Try
-            Dim ret As Boolean
-
             ' アクティブなコントロールを取得
             Dim ctl As Control = Me.ActiveControl
 
@@ -22,9 +20,7 @@ Partial Public Class frmVideoInput500
                 ' rather than moving focus.
                 If ctl.GetType Is GetType(Button) Then
 
-                    ret = MyBase.ProcessDialogKey(keyData)
-
-                    Return (ret)
+                    Return MyBase.ProcessDialogKey(keyData)
                 End If
             Else
                 Console.WriteLine("現在アクティブなコントロールはありません。")
@@ -37,9 +33,7 @@ Partial Public Class frmVideoInput500
                 Return (True)
             End If
 
-            ret = MyBase.ProcessDialogKey(keyData)
-
-            Return (ret)
+            Return MyBase.ProcessDialogKey(keyData)
         Catch ex As Exception
             Exit Try
         End Try

@@ -281,7 +281,7 @@ Partial Public Class frmVideoInput500
 		' When Off is checked the delay is always sent as 0, whatever the counter shows. When On
 		' is checked the counter value is sent, so 1500 gives "@SDT,1,1500".
 		If pOff Then temp = 0 Else temp = pValue
-		wMsg = "@SDT," & pCh & "," & Fix(temp)
+		wMsg = "@SDT," & pCh & "," & temp
 		rMsg = mSendMessage(wMsg, True, 3, False, True)
 		If InStr(rMsg, wMsg) = 0 Then
 			frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)

@@ -155,10 +155,10 @@ Partial Public Class frmVideoInput700
         Dim wValue As Integer
         ' When Off is checked, 0 is sent in place of the count. Otherwise the count box value goes
         ' out as it stands.
-        If pOff = True Then wValue = 0 Else wValue = Convert.ToInt32(pValue)
+        If pOff = True Then wValue = 0 Else wValue = pValue
         ' The command has the form "@SDT,channel,count". For example, channel 1 set to On with a
         ' count of 1200 sends "@SDT,1,1200", and Off sends "@SDT,1,0".
-        wMsg = "@SDT," & pCh & "," & Fix(wValue)
+        wMsg = "@SDT," & pCh & "," & wValue
         rMsg = mSendMessage(wMsg, True, 3, False, True)
         If InStr(rMsg, wMsg) = 0 Then
             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR081, 3000)

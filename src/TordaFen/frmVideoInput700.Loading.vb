@@ -362,7 +362,7 @@ GetVideoInputCommand_Quit:
         ' The time is split into whole thousands and remainder, e.g. 2350 gives 2 and 350. Fix
         ' truncates toward zero.
         numMaskTime11.Value = CDec(Fix(gAutoSwitchingTime(0) / 1000))
-        numMaskTime12.Value = CDec(gAutoSwitchingTime(0) - 1000 * numMaskTime11.Value)
+        numMaskTime12.Value = gAutoSwitchingTime(0) - 1000 * numMaskTime11.Value
         numOut1In1.Value = CDec(gAutoSwitchingPriority(0, 0))
         numOut1In2.Value = CDec(gAutoSwitchingPriority(0, 1))
         numOut1in3.Value = CDec(gAutoSwitchingPriority(0, 2))
@@ -374,7 +374,7 @@ GetVideoInputCommand_Quit:
         ' Output 2 priorities are filled only when stMachineType is IXMETOR_702.
         If stMachineType = IXMETOR_702 Then
             numMaskTime21.Value = CDec(Fix(gAutoSwitchingTime(1) / 1000))
-            numMaskTime22.Value = CDec(gAutoSwitchingTime(1) - 1000 * numMaskTime21.Value)
+            numMaskTime22.Value = gAutoSwitchingTime(1) - 1000 * numMaskTime21.Value
             numOut2In1.Value = CDec(gAutoSwitchingPriority(1, 0))
             numOut2In2.Value = CDec(gAutoSwitchingPriority(1, 1))
             numOut2In3.Value = CDec(gAutoSwitchingPriority(1, 2))
