@@ -8,7 +8,7 @@ Partial Public Class frmVideoInput700
 		' call, so any change to that behaviour applies to all of them at once.
 		Call mNumericUpDownLostFocus(numBright4)
 	End Sub
-	Private Sub numBright4_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numBright4.ValueChanged
+	Private Sub numBright4_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numBright4.ValueChanged
 		' ValueChanged fires for Value assignments made from code as well as for typing and the
 		' arrows. Only state 2 sends to the device; any other LoadFlag value makes this handler do
 		' nothing. Code that fills the boxes with values read back or stored must keep LoadFlag
@@ -49,7 +49,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numBright5_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numBright5.LostFocus
 		Call mNumericUpDownLostFocus(numBright5)
 	End Sub
-	Private Sub numBright5_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numBright5.ValueChanged
+	Private Sub numBright5_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numBright5.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SBRSend(5, numBright5.Value)
@@ -65,7 +65,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numBright7_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numBright7.LostFocus
 		Call mNumericUpDownLostFocus(numBright7)
 	End Sub
-	Private Sub numBright7_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numBright7.ValueChanged
+	Private Sub numBright7_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numBright7.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		' On this form the channel after 5 is 7. No handler here sends channel 6, so the number
@@ -96,7 +96,7 @@ Partial Public Class frmVideoInput700
 	''' two. For example, raising red 1 from 50 to 51 sends channel 1 with red 51 and whatever green
 	''' 1 and blue 1 currently show.
 	''' </summary>
-	Private Sub numContRed1_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed1.ValueChanged
+	Private Sub numContRed1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed1.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		' The argument order is channel, red, green, blue. All three handlers of a channel must
@@ -118,7 +118,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContGreen1_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numContGreen1.Validating
 		If LoadFlag = LoadControlStatus.Loading Then eventArgs.Cancel = True
 	End Sub
-	Private Sub numContGreen1_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen1.ValueChanged
+	Private Sub numContGreen1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen1.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(1, numContRed1.Value, numContGreen1.Value, numContBlue1.Value)
@@ -137,7 +137,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContBlue1_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numContBlue1.Validating
 		If LoadFlag = LoadControlStatus.Loading Then eventArgs.Cancel = True
 	End Sub
-	Private Sub numContBlue1_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue1.ValueChanged
+	Private Sub numContBlue1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue1.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(1, numContRed1.Value, numContGreen1.Value, numContBlue1.Value)
@@ -156,7 +156,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContRed2_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numContRed2.Validating
 		If LoadFlag = LoadControlStatus.Loading Then eventArgs.Cancel = True
 	End Sub
-	Private Sub numContRed2_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed2.ValueChanged
+	Private Sub numContRed2_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed2.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
@@ -175,7 +175,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContGreen2_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numContGreen2.Validating
 		If LoadFlag = LoadControlStatus.Loading Then eventArgs.Cancel = True
 	End Sub
-	Private Sub numContGreen2_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen2.ValueChanged
+	Private Sub numContGreen2_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen2.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
@@ -194,7 +194,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContBlue2_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numContBlue2.Validating
 		If LoadFlag = LoadControlStatus.Loading Then eventArgs.Cancel = True
 	End Sub
-	Private Sub numContBlue2_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue2.ValueChanged
+	Private Sub numContBlue2_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue2.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(2, numContRed2.Value, numContGreen2.Value, numContBlue2.Value)
@@ -210,7 +210,7 @@ Partial Public Class frmVideoInput700
 	Private Sub NumContRed3_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContRed3.LostFocus
 		Call mNumericUpDownLostFocus(NumContRed3)
 	End Sub
-	Private Sub NumContRed3_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContRed3.ValueChanged
+	Private Sub NumContRed3_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContRed3.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		' The channel 3 boxes follow the same rules as the other channels. The literal 3 is paired
@@ -228,7 +228,7 @@ Partial Public Class frmVideoInput700
 	Private Sub NumContGreen3_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContGreen3.LostFocus
 		Call mNumericUpDownLostFocus(NumContGreen3)
 	End Sub
-	Private Sub NumContGreen3_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContGreen3.ValueChanged
+	Private Sub NumContGreen3_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContGreen3.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(3, NumContRed3.Value, NumContGreen3.Value, NumContBlue3.Value)
@@ -244,7 +244,7 @@ Partial Public Class frmVideoInput700
 	Private Sub NumContBlue3_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContBlue3.LostFocus
 		Call mNumericUpDownLostFocus(NumContBlue3)
 	End Sub
-	Private Sub NumContBlue3_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContBlue3.ValueChanged
+	Private Sub NumContBlue3_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumContBlue3.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(3, NumContRed3.Value, NumContGreen3.Value, NumContBlue3.Value)
@@ -260,7 +260,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContRed4_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed4.LostFocus
 		Call mNumericUpDownLostFocus(numContRed4)
 	End Sub
-	Private Sub numContRed4_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed4.ValueChanged
+	Private Sub numContRed4_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed4.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
@@ -276,7 +276,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContGreen4_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen4.LostFocus
 		Call mNumericUpDownLostFocus(numContGreen4)
 	End Sub
-	Private Sub numContGreen4_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen4.ValueChanged
+	Private Sub numContGreen4_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen4.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
@@ -292,7 +292,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContBlue4_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue4.LostFocus
 		Call mNumericUpDownLostFocus(numContBlue4)
 	End Sub
-	Private Sub numContBlue4_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue4.ValueChanged
+	Private Sub numContBlue4_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue4.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(4, numContRed4.Value, numContGreen4.Value, numContBlue4.Value)
@@ -308,7 +308,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContRed5_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed5.LostFocus
 		Call mNumericUpDownLostFocus(numContRed5)
 	End Sub
-	Private Sub numContRed5_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed5.ValueChanged
+	Private Sub numContRed5_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed5.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(5, numContRed5.Value, numContGreen5.Value, numContBlue5.Value)
@@ -324,7 +324,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContGreen5_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen5.LostFocus
 		Call mNumericUpDownLostFocus(numContGreen5)
 	End Sub
-	Private Sub numContGreen5_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen5.ValueChanged
+	Private Sub numContGreen5_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen5.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(5, numContRed5.Value, numContGreen5.Value, numContBlue5.Value)
@@ -340,7 +340,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContBlue5_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue5.LostFocus
 		Call mNumericUpDownLostFocus(numContBlue5)
 	End Sub
-	Private Sub numContBlue5_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue5.ValueChanged
+	Private Sub numContBlue5_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue5.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(5, numContRed5.Value, numContGreen5.Value, numContBlue5.Value)
@@ -356,7 +356,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContRed7_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed7.LostFocus
 		Call mNumericUpDownLostFocus(numContRed7)
 	End Sub
-	Private Sub numContRed7_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed7.ValueChanged
+	Private Sub numContRed7_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContRed7.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		' The channel 7 contrast boxes send channel 7 and must keep the red, green, blue order
@@ -374,7 +374,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContGreen7_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen7.LostFocus
 		Call mNumericUpDownLostFocus(numContGreen7)
 	End Sub
-	Private Sub numContGreen7_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen7.ValueChanged
+	Private Sub numContGreen7_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContGreen7.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(7, numContRed7.Value, numContGreen7.Value, numContBlue7.Value)
@@ -390,7 +390,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numContBlue7_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue7.LostFocus
 		Call mNumericUpDownLostFocus(numContBlue7)
 	End Sub
-	Private Sub numContBlue7_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue7.ValueChanged
+	Private Sub numContBlue7_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numContBlue7.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SCOSend(7, numContRed7.Value, numContGreen7.Value, numContBlue7.Value)
@@ -409,7 +409,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numHue1_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numHue1.Validating
 		If LoadFlag = LoadControlStatus.Loading Then eventArgs.Cancel = True
 	End Sub
-	Private Sub numHue1_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue1.ValueChanged
+	Private Sub numHue1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue1.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		' Hue is sent on its own, one value per channel. Unlike contrast, a hue change does not
@@ -430,7 +430,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numHue2_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numHue2.Validating
 		If LoadFlag = LoadControlStatus.Loading Then eventArgs.Cancel = True
 	End Sub
-	Private Sub numHue2_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue2.ValueChanged
+	Private Sub numHue2_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue2.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SHUSend(2, numHue2.Value)
@@ -446,7 +446,7 @@ Partial Public Class frmVideoInput700
 	Private Sub NumHue3_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumHue3.LostFocus
 		Call mNumericUpDownLostFocus(NumHue3)
 	End Sub
-	Private Sub NumHue3_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumHue3.ValueChanged
+	Private Sub NumHue3_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumHue3.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SHUSend(3, NumHue3.Value)
@@ -462,7 +462,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numHue4_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue4.LostFocus
 		Call mNumericUpDownLostFocus(numHue4)
 	End Sub
-	Private Sub numHue4_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue4.ValueChanged
+	Private Sub numHue4_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue4.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SHUSend(4, numHue4.Value)
@@ -478,7 +478,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numHue5_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue5.LostFocus
 		Call mNumericUpDownLostFocus(numHue5)
 	End Sub
-	Private Sub numHue5_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue5.ValueChanged
+	Private Sub numHue5_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue5.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SHUSend(5, numHue5.Value)
@@ -494,7 +494,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numHue7_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue7.LostFocus
 		Call mNumericUpDownLostFocus(numHue7)
 	End Sub
-	Private Sub numHue7_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue7.ValueChanged
+	Private Sub numHue7_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numHue7.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		rMsg = SHUSend(7, numHue7.Value)
@@ -513,7 +513,7 @@ Partial Public Class frmVideoInput700
 	Private Sub numSat1_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numSat1.Validating
 		If LoadFlag = LoadControlStatus.Loading Then eventArgs.Cancel = True
 	End Sub
-	Private Sub numSat1_ValueChanged_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numSat1.ValueChanged
+	Private Sub numSat1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numSat1.ValueChanged
 		If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
 		LoadFlag = LoadControlStatus.Loading
 		' Saturation is sent on its own, one value per channel, in the same way as hue and

@@ -66,7 +66,7 @@ Partial Public Class frmVideoInput700
     ''' Saturation for input 2. The channel number passed to SSTSend matches the digit in the
     ''' control name.
     ''' </summary>
-    Private Sub numSat2_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat2.ValueChanged
+    Private Sub numSat2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat2.ValueChanged
         If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
         Try
@@ -95,7 +95,7 @@ Partial Public Class frmVideoInput700
         mNumericUpDownLostFocus(NumSat3)
     End Sub
 
-    Private Sub NumSat3_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSat3.ValueChanged
+    Private Sub NumSat3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSat3.ValueChanged
         If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
         rMsg = SSTSend(3, Convert.ToInt32(NumSat3.Value))
@@ -119,7 +119,7 @@ Partial Public Class frmVideoInput700
     End Sub
 
 
-    Private Sub numSat4_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat4.ValueChanged
+    Private Sub numSat4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat4.ValueChanged
         If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
         rMsg = SSTSend(4, Convert.ToInt32(numSat4.Value))
@@ -141,7 +141,7 @@ Partial Public Class frmVideoInput700
         mNumericUpDownLostFocus(numSat5)
     End Sub
 
-    Private Sub numSat5_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat5.ValueChanged
+    Private Sub numSat5_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat5.ValueChanged
         If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
         rMsg = SSTSend(5, Convert.ToInt32(numSat5.Value))
@@ -164,7 +164,7 @@ Partial Public Class frmVideoInput700
         mNumericUpDownLostFocus(numSat7)
     End Sub
 
-    Private Sub numSat7_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat7.ValueChanged
+    Private Sub numSat7_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSat7.ValueChanged
         If Me.LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
         rMsg = SSTSend(7, Convert.ToInt32(numSat7.Value))
@@ -194,7 +194,7 @@ Partial Public Class frmVideoInput700
     ''' Setup level for input 1. The box itself is passed, not its value, so SSUSend reads the value
     ''' after mDecimal5 has run.
     ''' </summary>
-    Private Sub numSetup1_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup1.ValueChanged
+    Private Sub numSetup1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup1.ValueChanged
         If LoadFlag = LoadControlStatus.Loaded Then
             LoadFlag = LoadControlStatus.Loading
             ' mDecimal5 runs while LoadFlag is Loading. If it changes the box's value, the nested
@@ -226,7 +226,7 @@ Partial Public Class frmVideoInput700
         If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True
     End Sub
 
-    Private Sub numSetup2_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup2.ValueChanged
+    Private Sub numSetup2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup2.ValueChanged
         If LoadFlag = LoadControlStatus.Loaded Then
             LoadFlag = LoadControlStatus.Loading
             Call mDecimal5(numSetup2)
@@ -250,7 +250,7 @@ Partial Public Class frmVideoInput700
         mNumericUpDownLostFocus(NumSetup3)
     End Sub
 
-    Private Sub NumSetup3_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumSetup3.ValueChanged
+    Private Sub NumSetup3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumSetup3.ValueChanged
         If LoadFlag = LoadControlStatus.Loaded Then
             LoadFlag = LoadControlStatus.Loading
             Call mDecimal5(NumSetup3)
@@ -274,7 +274,7 @@ Partial Public Class frmVideoInput700
         mNumericUpDownLostFocus(numSetup4)
     End Sub
 
-    Private Sub numSetup4_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup4.ValueChanged
+    Private Sub numSetup4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup4.ValueChanged
         If LoadFlag = LoadControlStatus.Loaded Then
             LoadFlag = LoadControlStatus.Loading
             Call mDecimal5(numSetup4)
@@ -298,7 +298,7 @@ Partial Public Class frmVideoInput700
         mNumericUpDownLostFocus(numSetup5)
     End Sub
 
-    Private Sub numSetup5_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup5.ValueChanged
+    Private Sub numSetup5_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup5.ValueChanged
         If LoadFlag = LoadControlStatus.Loaded Then
             LoadFlag = LoadControlStatus.Loading
             Call mDecimal5(numSetup5)
@@ -322,7 +322,7 @@ Partial Public Class frmVideoInput700
         mNumericUpDownLostFocus(numSetup7)
     End Sub
 
-    Private Sub numSetup7_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup7.ValueChanged
+    Private Sub numSetup7_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSetup7.ValueChanged
         If LoadFlag = LoadControlStatus.Loaded Then
             LoadFlag = LoadControlStatus.Loading
             Call mDecimal5(numSetup7)
@@ -335,22 +335,22 @@ Partial Public Class frmVideoInput700
     ''' Each button restores default colours for one input number. The button name does not always
     ''' match the number sent.
     ''' </summary>
-    Private Sub btn1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
+    Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
         DefaultColorSend(1)
     End Sub
 
-    Private Sub btn2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.Click
+    Private Sub btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.Click
         DefaultColorSend(2)
     End Sub
 
     ''' <summary>
     ''' Button1 restores input 3.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         DefaultColorSend(3)
     End Sub
 
-    Private Sub btn4_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn4.Click
+    Private Sub btn4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn4.Click
         DefaultColorSend(4)
     End Sub
 
@@ -360,7 +360,7 @@ Partial Public Class frmVideoInput700
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         DefaultColorSend(5)
     End Sub
-    Private Sub btn7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn7.Click
+    Private Sub btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn7.Click
         DefaultColorSend(7)
     End Sub
 

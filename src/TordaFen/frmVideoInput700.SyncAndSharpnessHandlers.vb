@@ -622,7 +622,7 @@ Partial Public Class frmVideoInput700
     Private Sub numBright2_Validating(sender As Object, e As CancelEventArgs) Handles numBright2.Validating
         If LoadFlag = LoadControlStatus.Loading Then e.Cancel = True : Exit Sub
     End Sub
-    Private Sub numBright2_ValueChanged_1(sender As Object, e As EventArgs) Handles numBright2.ValueChanged
+    Private Sub numBright2_ValueChanged(sender As Object, e As EventArgs) Handles numBright2.ValueChanged
 
         If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
@@ -644,7 +644,7 @@ Partial Public Class frmVideoInput700
         mNumericUpDownLostFocus(numBright3)
     End Sub
 
-    Private Sub numBright3_ValueChanged_1(sender As Object, e As EventArgs) Handles numBright3.ValueChanged
+    Private Sub numBright3_ValueChanged(sender As Object, e As EventArgs) Handles numBright3.ValueChanged
 
         If LoadFlag <> LoadControlStatus.Loaded Then Exit Sub
         LoadFlag = LoadControlStatus.Loading
