@@ -79,30 +79,30 @@ Public Class IXMETOR_SSeriesIXMETOR701AMPEDIDFormLoader
         For i As Integer = 1 To stOutputMax
             Dim tc As TabControl = CType(c, TabControl)
 
-            Dim tp As New TabPage
-            Dim eip2 As New EDIDInformationPanel2
-            tp.Controls.Add(eip2)
-            tp.Text = "Out" & i & "A"
+            Dim pageA As New TabPage
+            Dim panelA As New EDIDInformationPanel2
+            pageA.Controls.Add(panelA)
+            pageA.Text = "Out" & i & "A"
             ' Output i gets panel Index 2(i-1) for A and 2(i-1)+1 for B, so Out3A is 4 and Out3B
             ' is 5. This matches the position in EDIDInformationPanels and the item order in
             ' cmbOutputNo.
-            eip2.Index = ((i - 1) * 2)
-            tp.BackColor = Color.White
-            eip2.BackColor = Color.White
-            eip2.UpdateDisplay()
-            EDIDInformationPanels.Add(eip2)
-            tc.TabPages.Add(tp)
+            panelA.Index = ((i - 1) * 2)
+            pageA.BackColor = Color.White
+            panelA.BackColor = Color.White
+            panelA.UpdateDisplay()
+            EDIDInformationPanels.Add(panelA)
+            tc.TabPages.Add(pageA)
 
-            Dim tp2 As New TabPage
-            Dim eip3 As New EDIDInformationPanel2
-            tp2.Controls.Add(eip3)
-            eip3.Index = ((i - 1) * 2) + 1
-            tp2.Text = "Out" & i & "B"
-            tp2.BackColor = Color.White
-            eip3.BackColor = Color.White
-            eip3.UpdateDisplay()
-            EDIDInformationPanels.Add(eip3)
-            tc.TabPages.Add(tp2)
+            Dim pageB As New TabPage
+            Dim panelB As New EDIDInformationPanel2
+            pageB.Controls.Add(panelB)
+            panelB.Index = ((i - 1) * 2) + 1
+            pageB.Text = "Out" & i & "B"
+            pageB.BackColor = Color.White
+            panelB.BackColor = Color.White
+            panelB.UpdateDisplay()
+            EDIDInformationPanels.Add(panelB)
+            tc.TabPages.Add(pageB)
         Next
     End Sub
 

@@ -39,7 +39,7 @@ Partial Public Class frmVideoInput
     ''' <summary>
     ''' Buttons 1 to 9 map one-to-one onto input channels 1 to 9.
     ''' </summary>
-    Private Sub btnTimimg1_Click(sender As Object, e As EventArgs) Handles btnTiming1.Click
+    Private Sub btnTiming1_Click(sender As Object, e As EventArgs) Handles btnTiming1.Click
         Call GetInputStatus(1)
     End Sub
     Private Sub btnTiming2_Click(sender As Object, e As EventArgs) Handles btnTiming2.Click

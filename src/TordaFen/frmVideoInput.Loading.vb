@@ -52,30 +52,30 @@ Partial Public Class frmVideoInput
     ''' requested.
     ''' </summary>
     Private Sub GetVideoInputCommand()
-        Dim StrWk As String, I As Integer
+        Dim reply As String, I As Integer
 
         With Me
-            StrWk = mSendMessage("@GTD", True, 3, True, True)
-            If StrWk <> "" Then
-                StrWk = mSendMessage("@GBR", True, 3, True, True)
-                If StrWk <> "" Then
+            reply = mSendMessage("@GTD", True, 3, True, True)
+            If reply <> "" Then
+                reply = mSendMessage("@GBR", True, 3, True, True)
+                If reply <> "" Then
                     For I = 0 To stInputMax - 1
-                        StrWk = mSendMessage("@GCO," & CStr(I + 1), True, 3, True, True)
-                        If StrWk = "" Then Exit For
+                        reply = mSendMessage("@GCO," & CStr(I + 1), True, 3, True, True)
+                        If reply = "" Then Exit For
                     Next
                     If I <= stInputMax - 1 Then Exit Sub
-                    StrWk = mSendMessage("@GHU", True, 3, True, True)
-                    If StrWk <> "" Then
-                        StrWk = mSendMessage("@GST", True, 3, True, True)
-                        If StrWk <> "" Then
-                            StrWk = mSendMessage("@GSU", True, 3, True, True)
-                            If StrWk <> "" Then
-                                StrWk = mSendMessage("@GDT", True, 3, True, True)
-                                If StrWk <> "" Then
-                                    StrWk = mSendMessage("@GHE", True, 3, True, True)
-                                    If StrWk <> "" Then
-                                        StrWk = mSendMessage("@GIQ", True, 3, True, True)
-                                        If StrWk <> "" Then
+                    reply = mSendMessage("@GHU", True, 3, True, True)
+                    If reply <> "" Then
+                        reply = mSendMessage("@GST", True, 3, True, True)
+                        If reply <> "" Then
+                            reply = mSendMessage("@GSU", True, 3, True, True)
+                            If reply <> "" Then
+                                reply = mSendMessage("@GDT", True, 3, True, True)
+                                If reply <> "" Then
+                                    reply = mSendMessage("@GHE", True, 3, True, True)
+                                    If reply <> "" Then
+                                        reply = mSendMessage("@GIQ", True, 3, True, True)
+                                        If reply <> "" Then
                                             ' OrElse short-circuits here. For machine type 10,
                                             ' @GAI is never sent and @GID follows directly; for
                                             ' other types, @GID is sent only if @GAI replied.
@@ -354,12 +354,12 @@ Partial Public Class frmVideoInput
         End If
     End Sub
 
-    Private Sub frmSetVideoInput_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
+    Private Sub frmVideoInput_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
         ' Pairs with the Load handler, which sets this flag once loading finishes.
         gTaskFlag(TASK_VIDEO_INPUT) = False
     End Sub
 
-    Private Sub frmSetVideoInput_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmVideoInput_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
             ' All digital panels share one position, and only the visible one shows, as chosen by
             ' machine type below.
@@ -428,8 +428,8 @@ Partial Public Class frmVideoInput
     End Sub
 
     Private Function DefaultColorSend(pCh As Integer) As String
-        Dim StrWk As String, intResFlg As Boolean
-        intResFlg = False
+        Dim reply As String, resetSucceeded As Boolean
+        resetSucceeded = False
         DefaultColorSend = ""
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Function
         ' LoadFlag is 1 during the reset and is set back to 2 when the read-back ends.
@@ -437,22 +437,22 @@ Partial Public Class frmVideoInput
         DefaultColorSend = mSendMessage("@IDC," & CStr(pCh), True, 3, True, True)
         ' The success message depends on the @IDC reply alone; the controls are refreshed even if
         ' that reply was empty.
-        If DefaultColorSend <> "" Then intResFlg = True
-        StrWk = mSendMessage("@GBR", True, 3, True, True)
-        If StrWk <> "" Then
+        If DefaultColorSend <> "" Then resetSucceeded = True
+        reply = mSendMessage("@GBR", True, 3, True, True)
+        If reply <> "" Then
             For I As Integer = 0 To stInputMax - 1
-                StrWk = mSendMessage("@GCO," & CStr(I + 1), True, 3, True, True)
-                If StrWk = "" Then Exit For
+                reply = mSendMessage("@GCO," & CStr(I + 1), True, 3, True, True)
+                If reply = "" Then Exit For
             Next
             ' An empty reply from any channel ends the read-back before the controls are touched.
-            If StrWk <> "" Then StrWk = mSendMessage("@GHU", True, 3, True, True)
-            If StrWk <> "" Then
-                StrWk = mSendMessage("@GST", True, 3, True, True)
-                If StrWk <> "" Then
-                    StrWk = mSendMessage("@GSU", True, 3, True, True)
-                    If StrWk <> "" Then
+            If reply <> "" Then reply = mSendMessage("@GHU", True, 3, True, True)
+            If reply <> "" Then
+                reply = mSendMessage("@GST", True, 3, True, True)
+                If reply <> "" Then
+                    reply = mSendMessage("@GSU", True, 3, True, True)
+                    If reply <> "" Then
                         LoadDefaultColor(pCh)
-                        If intResFlg Then
+                        If resetSucceeded Then
                             MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
                         End If
                     End If

@@ -111,7 +111,7 @@ ReadEnd:
     ''' <summary>
     ''' The timing buttons map directly to inputs 1, 2 and 3.
     ''' </summary>
-    Private Sub btnTimimg1_Click(sender As Object, e As EventArgs) Handles btnTiming1.Click
+    Private Sub btnTiming1_Click(sender As Object, e As EventArgs) Handles btnTiming1.Click
         GetInputStatus(1)
     End Sub
 

@@ -39,57 +39,57 @@ Partial Public Class frmVideoInput500
         End Try
     End Function
     Private Sub GetVideoInputCommand()
-        Dim sv As String
+        Dim reply As String
         ' コマンドをふる
 
-        sv = mSendMessage("@GTD", True, 3, False, True)   'ラベル
+        reply = mSendMessage("@GTD", True, 3, False, True)   'ラベル
         ' Each query needs a non-empty reply; the first empty one ends the method and the
         ' remaining queries are not sent.
-        If sv = "" Then Exit Sub
-        sv = mSendMessage("@GBR", True, 3, False, True)
-        If sv = "" Then Exit Sub
+        If reply = "" Then Exit Sub
+        reply = mSendMessage("@GBR", True, 3, False, True)
+        If reply = "" Then Exit Sub
         For i = 0 To stInputMax - 1 'コントラスト
-            sv = mSendMessage("@GCO," & (i + 1), True, 3, False, True)
-            If sv = "" Then Exit Sub
+            reply = mSendMessage("@GCO," & (i + 1), True, 3, False, True)
+            If reply = "" Then Exit Sub
         Next
 
-        sv = mSendMessage("@GHU", True, 3, False, True)  '色あい
-        If sv = "" Then Exit Sub
-        sv = mSendMessage("@GST", True, 3, False, True)  'シャープネス
-        If sv = "" Then Exit Sub
-        sv = mSendMessage("@GSU", True, 3, False, True)  '彩度
-        If sv = "" Then Exit Sub
-        sv = mSendMessage("@GDT", True, 3, False, True)   'Dサイズ
-        If sv = "" Then Exit Sub
-        sv = mSendMessage("@GHE", True, 3, False, True)   'HDCP
-        If sv = "" Then Exit Sub
-        sv = mSendMessage("@GIQ", True, 3, False, True)   'IQ
-        If sv = "" Then Exit Sub
+        reply = mSendMessage("@GHU", True, 3, False, True)  '色あい
+        If reply = "" Then Exit Sub
+        reply = mSendMessage("@GST", True, 3, False, True)  'シャープネス
+        If reply = "" Then Exit Sub
+        reply = mSendMessage("@GSU", True, 3, False, True)  '彩度
+        If reply = "" Then Exit Sub
+        reply = mSendMessage("@GDT", True, 3, False, True)   'Dサイズ
+        If reply = "" Then Exit Sub
+        reply = mSendMessage("@GHE", True, 3, False, True)   'HDCP
+        If reply = "" Then Exit Sub
+        reply = mSendMessage("@GIQ", True, 3, False, True)   'IQ
+        If reply = "" Then Exit Sub
 
-        sv = mSendMessage("@GAI", True, 3, False, True)   '自動切換え時間
-        If sv = "" Then Exit Sub
-        sv = mSendMessage("@GID", True, 3, False, True)   '自動切換えプライオリティ
-        If sv = "" Then Exit Sub
-        sv = mSendMessage("@GFL", True, 3, False, True)
-        If sv = "" Then Exit Sub
+        reply = mSendMessage("@GAI", True, 3, False, True)   '自動切換え時間
+        If reply = "" Then Exit Sub
+        reply = mSendMessage("@GID", True, 3, False, True)   '自動切換えプライオリティ
+        If reply = "" Then Exit Sub
+        reply = mSendMessage("@GFL", True, 3, False, True)
+        If reply = "" Then Exit Sub
 
         ' From SwitchingPriorityFormatChangeVersion on, @GAU is queried once per output with the
         ' output number starting at 1; older machines get a single @GAU.
         If SwitchingPriorityFormatChangeVersion <= GetMacineVersion() Then
             For i = 0 To stOutputMax - 1
-                sv = mSendMessage("@GAU," & (i + 1), True, 3, False, True)
-                If sv = "" Then Exit Sub
+                reply = mSendMessage("@GAU," & (i + 1), True, 3, False, True)
+                If reply = "" Then Exit Sub
             Next
         Else
-            sv = mSendMessage("@GAU", True, 3, False, True)
-            If sv = "" Then Exit Sub
+            reply = mSendMessage("@GAU", True, 3, False, True)
+            If reply = "" Then Exit Sub
         End If
 
         ' @GMT is sent only when this @GAU reply is non-empty; an empty reply skips it.
-        sv = mSendMessage("@GAU", True, 3, False, True)   'インプットヒストリーエラー
-        If sv <> "" Then
-            sv = mSendMessage("@GMT", True, 3, False, True)
-            If sv = "" Then Exit Sub
+        reply = mSendMessage("@GAU", True, 3, False, True)   'インプットヒストリーエラー
+        If reply <> "" Then
+            reply = mSendMessage("@GMT", True, 3, False, True)
+            If reply = "" Then Exit Sub
         End If
 
 
@@ -302,13 +302,13 @@ Partial Public Class frmVideoInput500
     End Sub
 
 
-    Private Sub frmSetVideoInput_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub frmVideoInput500_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
         ' Clears the flag that Load sets, so it is True only while the dialog exists.
         gTaskFlag(TASK_VIDEO_INPUT) = False
     End Sub
 
-    Private Sub frmSetVideoInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmVideoInput500_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The three digital panels share one location, stacked on top of each other.
             pnlDegital2.Location = pnlDegital1.Location

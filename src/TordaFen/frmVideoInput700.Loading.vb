@@ -386,11 +386,11 @@ GetVideoInputCommand_Quit:
 
     End Sub
 
-    Private Sub frmSetVideoInput_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub frmVideoInput700_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         gTaskFlag(TASK_VIDEO_INPUT) = False
     End Sub
 
-    Private Sub frmSetVideoInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmVideoInput700_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Ch As Integer
 
         Try
@@ -439,7 +439,7 @@ GetVideoInputCommand_Quit:
     Private Function DefaultColorSend(ByVal pCh As Integer) As String
         Dim Ch As Integer
         Dim rMsg As String
-        Dim rFlag As Boolean = False
+        Dim resetSucceeded As Boolean = False
 
         ' The return value is empty when the user cancels; otherwise it is the @IDC reply, which
         ' may be empty.
@@ -452,7 +452,7 @@ GetVideoInputCommand_Quit:
         ' those handlers from sending each value back to the device.
         LoadFlag = LoadControlStatus.Loading
         rMsg = mSendMessage("@IDC," & pCh, True, 3, False, True)
-        If rMsg <> "" Then rFlag = True
+        If rMsg <> "" Then resetSucceeded = True
         ' On an empty reply from here on, the jump skips LoadDefaultColor and the message below.
         If mSendMessage("@GBR", True, 3, False, True) = "" Then GoTo DefaultColorSend_Quit
         For Ch = 0 To stInputMax - 1
@@ -464,7 +464,7 @@ GetVideoInputCommand_Quit:
         If mSendMessage("@GFL", True, 3, False, True) = "" Then GoTo DefaultColorSend_Quit
 
         Call LoadDefaultColor(pCh)
-        If rFlag = True Then
+        If resetSucceeded = True Then
             MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
         End If
 DefaultColorSend_Quit:
@@ -502,7 +502,7 @@ DefaultColorSend_Quit:
         frmVideoTiming.Dispose()
     End Sub
 
-    Private Sub btnTimimg1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTiming1.Click
+    Private Sub btnTiming1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTiming1.Click
         Call GetInputStatus(1)
     End Sub
 
