@@ -59,9 +59,9 @@ ReadEnd:
     End Sub
 
     ''' <summary>
-    ''' This handler is wired to btn4 and restores input 4.
+    ''' btn4 restores input 4.
     ''' </summary>
-    Private Sub btn6_Click(sender As Object, e As EventArgs) Handles btn4.Click
+    Private Sub btn4_Click(sender As Object, e As EventArgs) Handles btn4.Click
         DefaultColorSend(4)
     End Sub
 

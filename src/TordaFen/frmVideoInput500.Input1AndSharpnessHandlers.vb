@@ -505,20 +505,16 @@ Partial Public Class frmVideoInput500
 #End Region
 
 #Region "Auto Switching Mask Time(20200318)"
-    ''' <summary>
-    ''' The handler names say MaskTime1 or AutoSwitchingMaskTime1, but the Handles clauses bind
-    ''' numMaskTime12. The Handles clause decides which control is wired.
-    ''' </summary>
-    Private Sub numAutoSwitchingMaskTime1_Enter(sender As Object, e As EventArgs) Handles numMaskTime12.Enter
+    Private Sub numMaskTime12_Enter(sender As Object, e As EventArgs) Handles numMaskTime12.Enter
         If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
-    Private Sub numAutoSwitchingMaskTime1_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime12.LostFocus
+    Private Sub numMaskTime12_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime12.LostFocus
         mNumericUpDownLostFocus(numMaskTime12)
     End Sub
 
-    Private Sub numAutoSwitchingMaskTime1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numMaskTime12.MouseWheel
+    Private Sub numMaskTime12_MouseWheel(sender As Object, e As MouseEventArgs) Handles numMaskTime12.MouseWheel
         Try
             ' The Try keeps a failed cast inside the handler. Otherwise this matches the
             ' NumericUpDown wheel rule above.
@@ -526,33 +522,33 @@ Partial Public Class frmVideoInput500
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub numMaskTime1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numMaskTime12.Validating
+    Private Sub numMaskTime12_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numMaskTime12.Validating
         ' As with the colour values, focus is held on the control while a mask time command is in
         ' flight.
         If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
 
-    Private Sub numMaskTime2_Enter(sender As Object, e As EventArgs) Handles numMaskTime22.Enter
+    Private Sub numMaskTime22_Enter(sender As Object, e As EventArgs) Handles numMaskTime22.Enter
         If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
         DirectCast(CType(sender, Control).Controls.Item(1), TextBox).SelectAll()
     End Sub
-    Private Sub numMaskTime2_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime22.LostFocus
+    Private Sub numMaskTime22_LostFocus(sender As Object, e As EventArgs) Handles numMaskTime22.LostFocus
         mNumericUpDownLostFocus(numMaskTime22)
     End Sub
 
-    Private Sub numMaskTime2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numMaskTime22.MouseWheel
+    Private Sub numMaskTime22_MouseWheel(sender As Object, e As MouseEventArgs) Handles numMaskTime22.MouseWheel
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub numMaskTime2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numMaskTime22.Validating
+    Private Sub numMaskTime22_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numMaskTime22.Validating
         If LoadFlag <> EnumLoadFlag.InEvent Then Exit Sub
         e.Cancel = True
     End Sub
-    Private Sub numMaskTime2_ValueChanged(sender As Object, e As EventArgs) Handles numMaskTime22.ValueChanged
+    Private Sub numMaskTime22_ValueChanged(sender As Object, e As EventArgs) Handles numMaskTime22.ValueChanged
         ' Exceptions from the send are discarded here, and no status message is shown for them.
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
