@@ -59,14 +59,14 @@ Partial Public Class frmVideoOutput
         With tabOutputTiming2
             Select Case stMachineType
                 ' tabOutputTiming2 must start with at least nine pages for these removals.
-                Case 10, 19, 20, 21, 22, 23, 24
+                Case IXMETOR_804FD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     .TabPages.RemoveAt(8)
-                Case 14, 15
+                Case IXMETOR_502, IXMETOR_501
                     .TabPages.RemoveAt(8) '	Remove 9th Page
                     .TabPages.RemoveAt(7) '	Remove 8th Page
                     .TabPages.RemoveAt(6) '	Remove 7th Page
                     .TabPages.RemoveAt(5) '	Remove 6th Page
-                Case 12, 13, 17, 18
+                Case IXMETOR_702, IXMETOR_701, IXMETOR_701UHD, IXMETOR_702UHD
                     .TabPages.RemoveAt(8) '	Remove 9th Page
                     .TabPages.RemoveAt(7) '	Remove 8th Page
             End Select
@@ -91,7 +91,7 @@ Partial Public Class frmVideoOutput
         ' to 11.
         With TabOutputSetting
             Select Case stMachineType
-                Case 10
+                Case IXMETOR_804FD
                     ' Renaming uses the page indexes from before any removal, so it must run
                     ' before the RemoveAt calls below.
                     .TabPages(0).Text = My.Resources.STR_OUT & "1A"
@@ -120,7 +120,7 @@ Partial Public Class frmVideoOutput
                     End Select
                 ' Removing 10-11 and then 0-7 leaves only the two pages that started at indexes 8
                 ' and 9.
-                Case 13, 15, 17, 19
+                Case IXMETOR_701, IXMETOR_501, IXMETOR_701UHD, IXMETOR_801UHD
                     .TabPages.RemoveAt(11) '	Remove 12th Page
                     .TabPages.RemoveAt(10) '	Remove 11th Page
 
@@ -134,7 +134,7 @@ Partial Public Class frmVideoOutput
                     .TabPages.RemoveAt(0) '	Remove 1th Page
 
                 ' Removing 0-7 leaves the four pages that started at indexes 8-11.
-                Case 12, 14, 18, 20
+                Case IXMETOR_702, IXMETOR_502, IXMETOR_702UHD, IXMETOR_802UHD
                     .TabPages.RemoveAt(7) '	Remove 8th Page
                     .TabPages.RemoveAt(6) '	Remove 7th Page
                     .TabPages.RemoveAt(5) '	Remove 6th Page
@@ -177,7 +177,7 @@ Partial Public Class frmVideoOutput
         ' This list is the union of the two cases that keep only the later TabOutputSetting pages.
         ' These models fill the A-suffixed switching combos instead of 1-4.
         Select Case stMachineType
-            Case 13, 15, 17, 19, 12, 14, 18, 20
+            Case IXMETOR_701, IXMETOR_501, IXMETOR_701UHD, IXMETOR_801UHD, IXMETOR_702, IXMETOR_502, IXMETOR_702UHD, IXMETOR_802UHD
                 LoadVideoSwitching(cmbVideoSwitching1A)
                 ' Only the switching lists for outputs that still have a tab are filled.
                 If stOutputMax >= 2 Then
@@ -198,7 +198,7 @@ Partial Public Class frmVideoOutput
 
         ' The frame lock control is shown only for type 10.
         Select Case stMachineType
-            Case 10
+            Case IXMETOR_804FD
                 lblFrameLock.Visible = True
                 cmbFrameLock.Visible = True
             Case Else
@@ -224,7 +224,7 @@ Partial Public Class frmVideoOutput
 
         SetFrameLock()
         '-------------------------------
-        If stMachineType = 21 Or stMachineType = 22 Or stMachineType = 23 Or stMachineType = 24 Then
+        If stMachineType = IXMETOR_6203 Or stMachineType = IXMETOR_6204 Or stMachineType = IXMETOR_6206 Or stMachineType = IXMETOR_6208 Then
             SelectOutputTiming()
         End If
         '-----------------------
@@ -259,7 +259,7 @@ Partial Public Class frmVideoOutput
             End If
 
             Select Case stMachineType
-                Case 10
+                Case IXMETOR_804FD
                     ' On type 10 with option 0, only the first entry shows the reported
                     ' resolution. With other options, the first two entries show it.
                     If pCombox.SelectedIndex = 0 Or (pCombox.SelectedIndex = 1 And stIXMETOR804FDOpt <> 0) Then
@@ -271,14 +271,14 @@ Partial Public Class frmVideoOutput
                     Else
                         pLabel.Text = ""
                     End If
-                Case 12, 13, 14, 15
+                Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                     If pCombox.SelectedIndex = 0 Or pCombox.SelectedIndex = 1 Then
                         tStr = stAspectString(Output(pOutCh - 1).ResolutionStatus - 1)
                         pLabel.Text = "*" & tStr
                     Else
                         pLabel.Text = ""
                     End If
-                Case 17, 18, 19, 20
+                Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     If pCombox.SelectedIndex = 0 Or pCombox.SelectedIndex = 1 Then
                         ' These models offset the status by 2, so a status of 3 reads
                         ' stAspectString(1).
@@ -290,7 +290,7 @@ Partial Public Class frmVideoOutput
                 Case Else
                     If pCombox.SelectedIndex = 0 Then
                         ' Output 2 of type 7 never shows a reported resolution.
-                        If stMachineType = 7 And pOutCh = 2 Then
+                        If stMachineType = IXMETOR_5402SL And pOutCh = 2 Then
                             pLabel.Text = ""
                         Else
                             tStr = stAspectString(Output(pOutCh - 1).ResolutionStatus - 1)

@@ -46,7 +46,7 @@ Partial Public Class frmVideoOutput
         cmbCECConnect1.SelectedIndex = Output(0).CECConnect
         ' The connector selector is shown only on machine type 10 with a non-zero stIXMETOR804FDOpt.
         ' Otherwise it is hidden and its stored value is not loaded.
-        If stMachineType = 10 And stIXMETOR804FDOpt <> 0 Then
+        If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt <> 0 Then
             lblOutputConnector1.Visible = True
             cmbOutputConnector1.Visible = True
             cmbOutputConnector1.SelectedIndex = Output(0).OutputConnector
@@ -84,7 +84,7 @@ Partial Public Class frmVideoOutput
             End Select
             cmbDeepColorOutput2.SelectedIndex = Output(1).DeepColorOutput
             cmbCECConnect2.SelectedIndex = Output(1).CECConnect
-            If stMachineType = 10 And stIXMETOR804FDOpt <> 0 Then
+            If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt <> 0 Then
                 lblOutputConnector2.Visible = True
                 cmbOutputConnector2.Visible = True
                 cmbOutputConnector2.SelectedIndex = Output(1).OutputConnector
@@ -119,7 +119,7 @@ Partial Public Class frmVideoOutput
             End Select
             cmbDeepColorOutput3.SelectedIndex = Output(2).DeepColorOutput
             cmbCECConnect3.SelectedIndex = Output(2).CECConnect
-            If stMachineType = 10 And stIXMETOR804FDOpt <> 0 Then
+            If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt <> 0 Then
                 lblOutputConnector3.Visible = True
                 cmbOutputConnector3.Visible = True
                 cmbOutputConnector3.SelectedIndex = Output(2).OutputConnector
@@ -154,7 +154,7 @@ Partial Public Class frmVideoOutput
             End Select
             cmbDeepColorOutput4.SelectedIndex = Output(3).DeepColorOutput
             cmbCECConnect4.SelectedIndex = Output(3).CECConnect
-            If stMachineType = 10 And stIXMETOR804FDOpt <> 0 Then
+            If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt <> 0 Then
                 lblOutputConnector4.Visible = True
                 cmbOutputConnector4.Visible = True
                 cmbOutputConnector4.SelectedIndex = Output(3).OutputConnector
@@ -169,7 +169,7 @@ Partial Public Class frmVideoOutput
         ' switching or wipe colour settings, so only mode, HDCP, deep colour, CEC and connector
         ' are loaded for them.
         Select Case stMachineType
-            Case 10
+            Case IXMETOR_804FD
                 ' stIXMETOR804FDOpt of 2 or 3 adds outputs 5 and 6. A value of 4 or more also adds
                 ' outputs 7 and 8.
                 If stIXMETOR804FDOpt >= 2 Then
@@ -191,7 +191,7 @@ Partial Public Class frmVideoOutput
                     End Select
                     cmbDeepColorOutput5.SelectedIndex = Output(4).DeepColorOutput
                     cmbCECConnect5.SelectedIndex = Output(4).CECConnect
-                    If stMachineType = 10 And stIXMETOR804FDOpt <> 0 Then
+                    If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt <> 0 Then
                         lblOutputConnector5.Visible = True
                         cmbOutputConnector5.Visible = True
                         cmbOutputConnector5.SelectedIndex = Output(4).OutputConnector
@@ -217,7 +217,7 @@ Partial Public Class frmVideoOutput
                     End Select
                     cmbDeepColorOutput6.SelectedIndex = Output(5).DeepColorOutput
                     cmbCECConnect6.SelectedIndex = Output(5).CECConnect
-                    If stMachineType = 10 And stIXMETOR804FDOpt <> 0 Then
+                    If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt <> 0 Then
                         lblOutputConnector6.Visible = True
                         cmbOutputConnector6.Visible = True
                         cmbOutputConnector6.SelectedIndex = Output(5).OutputConnector
@@ -245,7 +245,7 @@ Partial Public Class frmVideoOutput
                     End Select
                     cmbDeepColorOutput7.SelectedIndex = Output(6).DeepColorOutput
                     cmbCECConnect7.SelectedIndex = Output(6).CECConnect
-                    If stMachineType = 10 And stIXMETOR804FDOpt <> 0 Then
+                    If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt <> 0 Then
                         lblOutputConnector7.Visible = True
                         cmbOutputConnector7.Visible = True
                         cmbOutputConnector7.SelectedIndex = Output(6).OutputConnector
@@ -271,7 +271,7 @@ Partial Public Class frmVideoOutput
                     End Select
                     cmbDeepColorOutput8.SelectedIndex = Output(7).DeepColorOutput
                     cmbCECConnect8.SelectedIndex = Output(7).CECConnect
-                    If stMachineType = 10 And stIXMETOR804FDOpt <> 0 Then
+                    If stMachineType = IXMETOR_804FD And stIXMETOR804FDOpt <> 0 Then
                         lblOutputConnector8.Visible = True
                         cmbOutputConnector8.Visible = True
                         cmbOutputConnector8.SelectedIndex = Output(7).OutputConnector
@@ -291,7 +291,7 @@ Partial Public Class frmVideoOutput
         ' On types 17-20 the HDCP and output mode combos are refilled before any index is set.
         ' Setting SelectedIndex first would target the old item list.
         Select Case stMachineType
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 InitHDCPOutputModeComboBoxesInIXMETOR801UHD()
                 InitOutputModeComboBoxesInIXMETOR801UHD()
         End Select
@@ -352,7 +352,7 @@ Partial Public Class frmVideoOutput
         ' Long reach mode for 1B is loaded on all of types 17-20. This matches
         ' ChangeVisibleToOutputSettingControls, which shows the 1B selector for those types.
         Select Case stMachineType
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 cmbHDBaseTLongReachMode1B.SelectedIndex = Output(1).HDBaseTOutputLongRearchMode
         End Select
 
@@ -409,7 +409,7 @@ Partial Public Class frmVideoOutput
             cmbOutputConnector2B.SelectedIndex = Output(3).OutputConnector
             ' Only types 18 and 20 show the 2B long reach selector, so only they load it.
             Select Case stMachineType
-                Case 18, 20
+                Case IXMETOR_702UHD, IXMETOR_802UHD
                     cmbHDBaseTLongReachMode2B.SelectedIndex = Output(3).HDBaseTOutputLongRearchMode
             End Select
         End If
@@ -425,7 +425,7 @@ Partial Public Class frmVideoOutput
         Try
             ' Frame lock is a single setting held in Output(0). It is used only on machine type
             ' 10.
-            If stMachineType = 10 Then
+            If stMachineType = IXMETOR_804FD Then
                 cmbFrameLock.SelectedIndex = Output(0).FrameLock
             End If
 
@@ -435,11 +435,11 @@ Partial Public Class frmVideoOutput
 
             ' Machine types not listed here load nothing beyond frame lock and visibility.
             Select Case stMachineType
-                Case 4, 5, 6, 7, 8, 9, 10
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD
                     LoadOutputSetting54FD()
-                Case 12, 13, 14, 15, 17, 18, 19, 20
+                Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     LoadOutputSetting700()
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     LoadOutputSettingInIXMETOR6203()
             End Select
 
@@ -460,7 +460,7 @@ Partial Public Class frmVideoOutput
             Select Case stMachineType
                 ' Types 17-20 have no equalizer setting in either layout. Types 17 and 19 have a
                 ' long reach mode on 1B only.
-                Case 17, 19
+                Case IXMETOR_701UHD, IXMETOR_801UHD
                     lblEqualizer1.Visible = False
                     lblEqualizer2.Visible = False
                     lblEqualizer3.Visible = False
@@ -481,7 +481,7 @@ Partial Public Class frmVideoOutput
                     cmbHDBaseTLongReachMode2B.Visible = False
 
                 ' Types 18 and 20 have a long reach mode on both 1B and 2B.
-                Case 18, 20
+                Case IXMETOR_702UHD, IXMETOR_802UHD
                     lblEqualizer1.Visible = False
                     lblEqualizer2.Visible = False
                     lblEqualizer3.Visible = False
@@ -521,7 +521,7 @@ Partial Public Class frmVideoOutput
     Private Sub AddEventHandlerToOutputSettingControls()
         Try
             Select Case stMachineType
-                Case 17, 18, 19, 20
+                Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     ' The first argument tells the shared handler which output pair changed: 1 for
                     ' 1B and 2 for 2B.
                     AddHandler cmbHDBaseTLongReachMode1B.SelectedIndexChanged,

@@ -14,7 +14,7 @@ Partial Public Class frmVideoOutput
         ' ArgumentOutOfRangeException when a stored value falls outside its range or item count.
         Try
             Select Case stMachineType
-                Case 21 To 24
+                Case IXMETOR_6203 To IXMETOR_6208
                     ' Init runs before the two Load calls, the same order LoadEffect uses for
                     ' these types.
                     InitTabOutputTimingInIXMETOR6203()
@@ -246,7 +246,7 @@ Partial Public Class frmVideoOutput
                 Select Case stMachineType
                     ' Types 17 to 20 show and load gamma for outputs 1 and 2 only. Outputs 3 and 4
                     ' get brightness and contrast but no gamma.
-                    Case 17 To 20
+                    Case IXMETOR_701UHD To IXMETOR_802UHD
                         lblOutputGamma1.Visible = True
                         numOutputGamma1.Visible = True
 
@@ -282,7 +282,7 @@ Partial Public Class frmVideoOutput
                         End If
                     ' Types 21 to 24 leave the per-output brightness, contrast and gamma controls
                     ' untouched and use their own routines.
-                    Case 21 To 24
+                    Case IXMETOR_6203 To IXMETOR_6208
                         InitTabImageEffectInIXMETOR6203()
                         LoadTabImageEffectInIXMETOR6203()
                     Case Else

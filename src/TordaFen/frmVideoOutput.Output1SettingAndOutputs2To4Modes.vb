@@ -421,7 +421,7 @@ Partial Public Class frmVideoOutput
 				' types it addresses channel 2. The same mapping is used for the output mode, sync
 				' and video output lists.
 				Select Case stMachineType
-					Case 12, 14
+					Case IXMETOR_702, IXMETOR_502
 						pCh = 3
 					Case Else
 						pCh = 2
@@ -556,7 +556,7 @@ Partial Public Class frmVideoOutput
 				' Same channel mapping as the equalizer list: channel 3 on types 12 and 14,
 				' channel 2 otherwise.
 				Select Case stMachineType
-					Case 12, 14
+					Case IXMETOR_702, IXMETOR_502
 						pCh = 3
 					Case Else
 						pCh = 2
@@ -689,7 +689,7 @@ Partial Public Class frmVideoOutput
 				' Same channel mapping as the equalizer list: channel 3 on types 12 and 14,
 				' channel 2 otherwise.
 				Select Case stMachineType
-					Case 12, 14
+					Case IXMETOR_702, IXMETOR_502
 						pCh = 3
 					Case Else
 						pCh = 2
@@ -822,7 +822,7 @@ Partial Public Class frmVideoOutput
 				' Same channel mapping as the equalizer list: channel 3 on types 12 and 14,
 				' channel 2 otherwise.
 				Select Case stMachineType
-					Case 12, 14
+					Case IXMETOR_702, IXMETOR_502
 						pCh = 3
 					Case Else
 						pCh = 2
@@ -955,7 +955,7 @@ Partial Public Class frmVideoOutput
 				' Same channel mapping as the equalizer list: channel 3 on types 12 and 14,
 				' channel 2 otherwise.
 				Select Case stMachineType
-					Case 12, 14
+					Case IXMETOR_702, IXMETOR_502
 						pCh = 3
 					Case Else
 						pCh = 2

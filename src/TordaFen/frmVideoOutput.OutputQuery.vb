@@ -96,7 +96,7 @@ Partial Public Class frmVideoOutput
         End If
 
         Select Case stMachineType
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' For machine types 21 and 23, the count is stWindowMax when ModeSelect is 1 and
                 ' stOutputMax otherwise. IIf evaluates both values and returns Object, hence the
                 ' CInt. Indexes sent are 1-based: iCnt 0 sends "@GOM,1". A count of 0 skips the
@@ -214,7 +214,7 @@ Partial Public Class frmVideoOutput
         End If
 
         Select Case stMachineType
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' Uses the same count rule as the @GOM/@GBC loop: stWindowMax for types 21 and 23
                 ' when ModeSelect is 1.
                 For iCnt = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
@@ -241,7 +241,7 @@ Partial Public Class frmVideoOutput
         Select Case stMachineType
             ' @GGM is sent only for machine types 17 to 24. Other types skip it without stopping
             ' the read.
-            Case 17 To 24
+            Case IXMETOR_701UHD To IXMETOR_6208
                 '■ 編集用　出力ガンマモード設定
                 '   GET OUTPUT GAMMA MODE command
                 responseString = mSendMessage("@GGM", True, 3, True, True)
@@ -253,7 +253,7 @@ Partial Public Class frmVideoOutput
         Select Case stMachineType
             ' The empty case means @GEQ is skipped for types 17 to 20 and sent for every other
             ' type, including 21 to 24.
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
             Case Else
                 '■ HD4,M4,VS4　HDMI出力色差GET
                 '   EDIT QUA command
@@ -353,7 +353,7 @@ Partial Public Class frmVideoOutput
         ' Option-status queries differ by machine type. Types not listed here send none of them
         ' and go straight on.
         Select Case stMachineType
-            Case 10
+            Case IXMETOR_804FD
                 '■ IXMETOR-804HD
                 '   前面パネルLOCK
                 '   GET LCD PANEL LOCK STATUS command
@@ -371,7 +371,7 @@ Partial Public Class frmVideoOutput
                         Exit Sub
                     End If
                 End If
-            Case 14, 15
+            Case IXMETOR_502, IXMETOR_501
                 '■　EXD4/VS4/VH/HD4/MS4/MS5709/MS5710/MS5811
                 '   入力 Loss Of Signal Fall Back （入力のレートにあわせて変更する設定）
                 '   GET VS4 VIDEO OPTION STATUS command
@@ -381,7 +381,7 @@ Partial Public Class frmVideoOutput
                 End If
             ' Types 12 and 13 send @GVO and then @GIN. An empty @GVO reply means @GIN is never
             ' sent.
-            Case 12, 13
+            Case IXMETOR_702, IXMETOR_701
                 '■ EXD4LN
                 '   EXB-4DXIN4/LN
                 responseString = mSendMessage("@GVO", True, 3, False, True)
@@ -395,14 +395,14 @@ Partial Public Class frmVideoOutput
                 If responseString = vbNullString Then
                     Exit Sub
                 End If
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 '■  VC59, VC59D, VC34, VC34D
                 '   EXB-4VXI1/2
                 responseString = mSendMessage("@GVO", True, 3, False, True)
                 If responseString = vbNullString Then
                     Exit Sub
                 End If
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 '■ CMB-4HD2,4DX1,4BL,4HD2B
                 '   EXB-4DXIN4/LN or EXB-4HD2IN4/LN
                 '   HD BASE-T Extender IN VIDEO OPTION STATUS command
@@ -416,7 +416,7 @@ Partial Public Class frmVideoOutput
         Select Case stMachineType
             ' Per-output @GOA queries are sent only for machine types 17 to 24, with indexes 1 to
             ' stOutputMax.
-            Case 17 To 24
+            Case IXMETOR_701UHD To IXMETOR_6208
                 Dim iOptCnt As Integer
                 For iOptCnt = 0 To stOutputMax - 1
                     '■ 出力画質モード取得

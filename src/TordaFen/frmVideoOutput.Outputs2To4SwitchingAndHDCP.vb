@@ -102,7 +102,7 @@ Partial Public Class frmVideoOutput
             LoadFlag = 1 : .Enabled = False
             Dim SFTFormat As Integer
             Select Case stMachineType
-                Case 12, 14
+                Case IXMETOR_702, IXMETOR_502
                     SFTFormat = 3
                 Case Else
                     SFTFormat = 2
@@ -194,7 +194,7 @@ Partial Public Class frmVideoOutput
             ' 2.
             Dim SWCFormat As Integer
             Select Case stMachineType
-                Case 12, 14
+                Case IXMETOR_702, IXMETOR_502
                     SWCFormat = 3
                 Case Else
                     SWCFormat = 2
@@ -251,7 +251,7 @@ Partial Public Class frmVideoOutput
             .Enabled = False
             Dim SENFormat As Integer
             Select Case stMachineType
-                Case 12, 14
+                Case IXMETOR_702, IXMETOR_502
                     SENFormat = 3
                 Case Else
                     SENFormat = 2
@@ -318,7 +318,7 @@ Partial Public Class frmVideoOutput
         End If
         Dim SHRFormat As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 SHRFormat = 3
             Case Else
                 SHRFormat = 2
@@ -357,7 +357,7 @@ Partial Public Class frmVideoOutput
         End If
         Dim SHRFormat As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 SHRFormat = 3
             Case Else
                 SHRFormat = 2
@@ -399,7 +399,7 @@ Partial Public Class frmVideoOutput
         End If
         Dim SHRFormat As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 SHRFormat = 3
             Case Else
                 SHRFormat = 2
@@ -447,7 +447,7 @@ Partial Public Class frmVideoOutput
             .Enabled = False
             Dim SDCFormat As Integer
             Select Case stMachineType
-                Case 12, 14
+                Case IXMETOR_702, IXMETOR_502
                     SDCFormat = 3
                 Case Else
                     SDCFormat = 2
@@ -519,7 +519,7 @@ Partial Public Class frmVideoOutput
             .Enabled = False
             Dim SCEFormat As Integer
             Select Case stMachineType
-                Case 12, 14
+                Case IXMETOR_702, IXMETOR_502
                     SCEFormat = 3
                 Case Else
                     SCEFormat = 2
@@ -583,7 +583,7 @@ Partial Public Class frmVideoOutput
             .Enabled = False
             Dim HAUFormat As Integer
             Select Case stMachineType
-                Case 12, 14
+                Case IXMETOR_702, IXMETOR_502
                     HAUFormat = 3
                 Case Else
                     HAUFormat = 2
@@ -664,7 +664,7 @@ Partial Public Class frmVideoOutput
             If optRetryCount2.Checked Then
                 Dim SHRFormat As Integer
                 Select Case stMachineType
-                    Case 12, 14
+                    Case IXMETOR_702, IXMETOR_502
                         SHRFormat = 3
                     Case Else
                         SHRFormat = 2

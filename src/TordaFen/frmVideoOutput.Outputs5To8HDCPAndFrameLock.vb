@@ -57,7 +57,7 @@ Partial Public Class frmVideoOutput
         ' mapping is repeated in each output 5 handler and must be changed in all of them
         ' together.
         Select Case stMachineType
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 vChannel = 2
             Case Else
                 vChannel = 5
@@ -95,7 +95,7 @@ Partial Public Class frmVideoOutput
         ' other type, 13 and 15 included, it stays channel 6. For example, type 14 sends to 4 and
         ' type 15 sends to 6.
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 vChannel = 4
             Case Else
                 vChannel = 6
@@ -180,14 +180,14 @@ Partial Public Class frmVideoOutput
 
         ' On type 10 the lists are locked only while Output(0).FrameLock is non-zero. On type 7
         ' they are always locked. The decision reads Output(0).FrameLock, not cmbFrameLock.
-        If stMachineType = 10 Then
+        If stMachineType = IXMETOR_804FD Then
             If Output(0).FrameLock <> 0 Then
                 cmbResolution2.Enabled = False
                 cmbResolution3.Enabled = False
                 cmbResolution4.Enabled = False
                 Exit Sub
             End If
-        ElseIf stMachineType = 7 Then
+        ElseIf stMachineType = IXMETOR_5402SL Then
             cmbResolution2.Enabled = False
             cmbResolution3.Enabled = False
             cmbResolution4.Enabled = False
@@ -231,7 +231,7 @@ Partial Public Class frmVideoOutput
         If LoadFlag <> 2 Then Exit Sub
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 vChannel = 2
             Case Else
                 vChannel = 5
@@ -248,7 +248,7 @@ Partial Public Class frmVideoOutput
     Private Sub optRetryAlways6_CheckedChanged(sender As Object, e As EventArgs) Handles optRetryAlways6.CheckedChanged
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 vChannel = 4
             Case Else
                 vChannel = 6
@@ -278,7 +278,7 @@ Partial Public Class frmVideoOutput
     Private Sub optRetryCount5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryCount5.CheckedChanged
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 vChannel = 2
             Case Else
                 vChannel = 5
@@ -297,7 +297,7 @@ Partial Public Class frmVideoOutput
     Private Sub optRetryCount6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryCount6.CheckedChanged
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 vChannel = 4
             Case Else
                 vChannel = 6
@@ -331,7 +331,7 @@ Partial Public Class frmVideoOutput
     Private Sub optRetryNone5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryNone5.CheckedChanged
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 vChannel = 2
             Case Else
                 vChannel = 5
@@ -347,7 +347,7 @@ Partial Public Class frmVideoOutput
     Private Sub optRetryNone6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryNone6.CheckedChanged
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 vChannel = 4
             Case Else
                 vChannel = 6
@@ -394,7 +394,7 @@ Partial Public Class frmVideoOutput
     Private Sub cmbDeepColorOutput5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDeepColorOutput5.SelectedIndexChanged
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 vChannel = 2
             Case Else
                 vChannel = 5
@@ -432,7 +432,7 @@ Partial Public Class frmVideoOutput
     Private Sub cmbDeepColorOutput6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDeepColorOutput6.SelectedIndexChanged
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 vChannel = 4
             Case Else
                 vChannel = 6
@@ -526,7 +526,7 @@ Partial Public Class frmVideoOutput
         If LoadFlag <> 2 Then Exit Sub
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 vChannel = 2
             Case Else
                 vChannel = 5
@@ -550,7 +550,7 @@ Partial Public Class frmVideoOutput
     Private Sub cmbCECConnect6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCECConnect6.SelectedIndexChanged
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 vChannel = 4
             Case Else
                 vChannel = 6
@@ -625,7 +625,7 @@ Partial Public Class frmVideoOutput
         Dim vChannel As Integer
         If LoadFlag <> 2 Then Exit Sub
         Select Case stMachineType
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 vChannel = 2
             Case Else
                 vChannel = 5
@@ -644,7 +644,7 @@ Partial Public Class frmVideoOutput
     Private Sub btnHDCP6_Click(sender As Object, e As EventArgs) Handles btnHDCP6.Click
         Dim vChannel As Integer
         Select Case stMachineType
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 vChannel = 4
             Case Else
                 vChannel = 6
@@ -701,7 +701,7 @@ Partial Public Class frmVideoOutput
         Try
             If LoadFlag <> 2 Then Exit Sub
             Select Case stMachineType
-                Case 12, 13, 14, 15
+                Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                     vChannel = 2
                 Case Else
                     vChannel = 5
@@ -743,7 +743,7 @@ Partial Public Class frmVideoOutput
         Try
             If LoadFlag <> 2 Then Exit Sub
             Select Case stMachineType
-                Case 12, 14
+                Case IXMETOR_702, IXMETOR_502
                     vChannel = 4
                 Case Else
                     vChannel = 6

@@ -22,7 +22,7 @@ Partial Public Class frmVideoOutput
     Private Sub SizingContorls()
         Select Case stMachineType
             ' Other machine types keep their unchanged sizes.
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 SizingContorlsInIXMETOR6208Series()
         End Select
     End Sub

@@ -216,7 +216,7 @@ Partial Public Class frmVideoOutput
         ' 5 they read stAspect(3), the others stAspect(4). ResolutionStatus must keep the
         ' resulting index inside stAspect, or the lookup throws.
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 Select Case pInCh
                     ' The limits are set on focus, not on every size change. Minimum is the
                     ' negated input size, so with a size of 1920 the position can go down to
@@ -298,7 +298,7 @@ Partial Public Class frmVideoOutput
     ' IMPORTANT!! If adding more input ports, look for "FIXME set InputPosition minimum and maximum values" in IXMETOR_V2 prior to changing this
     Private Sub SetInputPosVValue(ByVal pInCh As Integer)
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 Select Case pInCh
                     Case 1 : numInPosV1.Minimum = numInSizeV1.Value * -1 : numInPosV1.Maximum = stAspect(Output(0).ResolutionStatus - 2).V
                     Case 2 : numInPosV2.Minimum = numInSizeV2.Value * -1 : numInPosV2.Maximum = stAspect(Output(0).ResolutionStatus - 2).V

@@ -19,10 +19,10 @@ Partial Public Class frmVideoOutput
         ' types read it at ResolutionStatus - 1. The same status therefore picks the entry one
         ' position lower on those types. The allowed horizontal size runs from a quarter to four
         ' times that entry's H. For H = 1920 that is 480 to 7680.
-        If stMachineType = 17 OrElse
-            stMachineType = 18 OrElse
-            stMachineType = 19 OrElse
-            stMachineType = 20 Then
+        If stMachineType = IXMETOR_701UHD OrElse
+            stMachineType = IXMETOR_702UHD OrElse
+            stMachineType = IXMETOR_801UHD OrElse
+            stMachineType = IXMETOR_802UHD Then
             Select Case pInCh
                 Case 1
                     ' "/" is floating division, so an H not divisible by 4 gives a fractional
@@ -157,10 +157,10 @@ Partial Public Class frmVideoOutput
     ''' types 17 to 20 again read the entry one position lower.
     ''' </summary>
     Private Sub SetValueInputSizeV(ByVal pInCh As Integer)
-        If stMachineType = 17 OrElse
-            stMachineType = 18 OrElse
-            stMachineType = 19 OrElse
-            stMachineType = 20 Then
+        If stMachineType = IXMETOR_701UHD OrElse
+            stMachineType = IXMETOR_702UHD OrElse
+            stMachineType = IXMETOR_801UHD OrElse
+            stMachineType = IXMETOR_802UHD Then
             Select Case pInCh
                 Case 1
                     numInSizeV1.Minimum = stAspect(Output(0).ResolutionStatus - 2).V / 4

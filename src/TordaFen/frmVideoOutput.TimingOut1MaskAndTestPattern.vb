@@ -174,7 +174,7 @@ Partial Public Class frmVideoOutput
 		
     Private Sub SetValueOutputMaskRight(ByVal pCh As Integer)
         Select Case stMachineType
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 Select Case pCh
                     Case 1
                         NumMaskRight1.Minimum = NumMaskLeft1.Value
@@ -262,7 +262,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub SetValueOutputMaskBottom(ByVal pCh As Integer)
         Select Case stMachineType
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 Select Case pCh
                     Case 1
                         NumMaskBottom1.Minimum = NumMaskTop1.Value

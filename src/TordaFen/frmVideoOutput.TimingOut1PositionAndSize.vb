@@ -95,7 +95,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub SetValueOutputPosH(pCh As Integer)
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 Select Case pCh
                     Case 1
                         ' The lower limit is the negative of the current width, so the output can
@@ -202,7 +202,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub SetValueOutputPosV(pCh As Integer)
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 Select Case pCh
                     Case 1
                         NumPosV1.Minimum = NumSizeV1.Value * (-1)
@@ -328,7 +328,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub SetValueOutputSizeH(pCh As Integer)
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 Select Case pCh
                     Case 1
                         ' Size may range from a quarter to four times the resolution width, so
@@ -416,7 +416,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub SetValueOutputSizeV(pCh As Integer)
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 Select Case pCh
                     Case 1
                         NumSizeV1.Minimum = stAspect(Output(pCh - 1).ResolutionStatus - 2).V / 4
