@@ -16,7 +16,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numBri4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numBri4.MouseWheel
         '若不等于2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>
@@ -25,7 +25,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numBri4_Validating(sender As Object, e As CancelEventArgs) Handles numBri4.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -37,22 +37,22 @@ Partial Public Class frmVideoOutput
         ' Any exception, including from the send, is swallowed. The handler then returns silently.
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numBri4.Enabled = False
             '傳送資料回Dialog
             Call SOBSend(4, numBri4)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numBri4.Enabled = True
             '選定該欄位
             numBri4.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numBri4.Enabled = True
         End Try
     End Sub
@@ -64,7 +64,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConR2_Enter(sender As Object, e As EventArgs) Handles numConR2.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -82,12 +82,12 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConR2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConR2.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConR2_Validating(sender As Object, e As CancelEventArgs) Handles numConR2.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -97,22 +97,22 @@ Partial Public Class frmVideoOutput
     Private Sub numConR2_ValueChanged(sender As Object, e As EventArgs) Handles numConR2.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConR2.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(2, numConR2, numConG2, numConB2)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConR2.Enabled = True
             '選定該欄位
             numConR2.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConR2.Enabled = True
         End Try
     End Sub
@@ -124,7 +124,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConR3_Enter(sender As Object, e As EventArgs) Handles numConR3.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -138,33 +138,33 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConR3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConR3.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConR3_Validating(sender As Object, e As CancelEventArgs) Handles numConR3.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numConR3_ValueChanged(sender As Object, e As EventArgs) Handles numConR3.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConR3.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(3, numConR3, numConG3, numConB3)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConR3.Enabled = True
             '選定該欄位
             numConR3.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConR3.Enabled = True
         End Try
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConR4_Enter(sender As Object, e As EventArgs) Handles numConR4.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -186,33 +186,33 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConR4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConR4.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConR4_Validating(sender As Object, e As CancelEventArgs) Handles numConR4.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numConR4_ValueChanged(sender As Object, e As EventArgs) Handles numConR4.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConR4.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(4, numConR4, numConG4, numConB4)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConR4.Enabled = True
             '選定該欄位
             numConR4.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConR4.Enabled = True
         End Try
     End Sub
@@ -220,7 +220,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConB2_Enter(sender As Object, e As EventArgs) Handles numConB2.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -234,12 +234,12 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConB2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConB2.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConB2_Validating(sender As Object, e As CancelEventArgs) Handles numConB2.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -248,22 +248,22 @@ Partial Public Class frmVideoOutput
     Private Sub numConB2_ValueChanged(sender As Object, e As EventArgs) Handles numConB2.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConB2.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(2, numConR2, numConG2, numConB2)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConB2.Enabled = True
             '選定該欄位
             numConB2.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConB2.Enabled = True
         End Try
     End Sub
@@ -271,7 +271,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConB3_Enter(sender As Object, e As EventArgs) Handles numConB3.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -285,33 +285,33 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConB3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConB3.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConB3_Validating(sender As Object, e As CancelEventArgs) Handles numConB3.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numConB3_ValueChanged(sender As Object, e As EventArgs) Handles numConB3.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConB3.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(3, numConR3, numConG3, numConB3)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConB3.Enabled = True
             '選定該欄位
             numConB3.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConB3.Enabled = True
         End Try
     End Sub
@@ -319,7 +319,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConB4_Enter(sender As Object, e As EventArgs) Handles numConB4.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -333,33 +333,33 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConB4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConB4.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConB4_Validating(sender As Object, e As CancelEventArgs) Handles numConB4.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numConB4_ValueChanged(sender As Object, e As EventArgs) Handles numConB4.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConB4.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(4, numConR4, numConG4, numConB4)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConB4.Enabled = True
             '選定該欄位
             numConB4.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConB4.Enabled = True
         End Try
     End Sub
@@ -367,7 +367,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConG2_Enter(sender As Object, e As EventArgs) Handles numConG2.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -381,33 +381,33 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConG2_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConG2.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConG2_Validating(sender As Object, e As CancelEventArgs) Handles numConG2.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numConG2_ValueChanged(sender As Object, e As EventArgs) Handles numConG2.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConG2.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(2, numConR2, numConG2, numConB2)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConG2.Enabled = True
             '選定該欄位
             numConG2.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConG2.Enabled = True
         End Try
     End Sub
@@ -415,7 +415,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConG3_Enter(sender As Object, e As EventArgs) Handles numConG3.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -429,33 +429,33 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConG3_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConG3.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConG3_Validating(sender As Object, e As CancelEventArgs) Handles numConG3.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numConG3_ValueChanged(sender As Object, e As EventArgs) Handles numConG3.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConG3.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(3, numConR3, numConG3, numConB3)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConG3.Enabled = True
             '選定該欄位
             numConG3.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConG3.Enabled = True
         End Try
     End Sub
@@ -463,7 +463,7 @@ Partial Public Class frmVideoOutput
     Private Sub numConG4_Enter(sender As Object, e As EventArgs) Handles numConG4.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -477,33 +477,33 @@ Partial Public Class frmVideoOutput
 
     Private Sub numConG4_MouseWheel(sender As Object, e As MouseEventArgs) Handles numConG4.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numConG4_Validating(sender As Object, e As CancelEventArgs) Handles numConG4.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub numConG4_ValueChanged(sender As Object, e As EventArgs) Handles numConG4.ValueChanged
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '將Flag改成1，當在執行時不會再Validating...。
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             '將可執行狀態改成不可行，避免多次觸發。
             numConG4.Enabled = False
             '傳送資料回Dialog
             Call SOCSend(4, numConR4, numConG4, numConB4)
             '將Flag改成2，解除並確保能在Validating時作動。
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             '將可執行狀態改成可行。
             numConG4.Enabled = True
             '選定該欄位
             numConG4.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConG4.Enabled = True
         End Try
     End Sub
@@ -514,12 +514,12 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub btnEffect2_Click(sender As Object, e As EventArgs) Handles btnEffect2.Click
         ' Clicks during load or while another command is in flight are ignored.
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         ' Cancel returns before LoadFlag or the button are touched, so nothing needs restoring.
         If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
         ' With LoadFlag at 1, the spinners' ValueChanged handlers exit at their guard. Any value
         ' change during this send does not start a second command.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         Try
             With btnEffect2
                 .Enabled = False
@@ -538,7 +538,7 @@ Partial Public Class frmVideoOutput
             btnEffect2.Enabled = True
             ' LoadFlag is restored to 2 once the send has finished, even if it threw, and the button is
             ' usable again.
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
 
@@ -546,9 +546,9 @@ Partial Public Class frmVideoOutput
     ''' Same flow as btnEffect2_Click, using channel 3 and its controls.
     ''' </summary>
     Private Sub btnEffect3_Click(sender As Object, e As EventArgs) Handles btnEffect3.Click
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         Try
             With btnEffect3
                 .Enabled = False
@@ -560,7 +560,7 @@ Partial Public Class frmVideoOutput
             End With
         Finally
             btnEffect3.Enabled = True
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
 
@@ -568,9 +568,9 @@ Partial Public Class frmVideoOutput
     ''' Same flow as btnEffect2_Click, using channel 4 and its controls.
     ''' </summary>
     Private Sub btnEffect4_Click(sender As Object, e As EventArgs) Handles btnEffect4.Click
-        If (LoadFlag <> 2) Then Exit Sub
+        If (LoadFlag <> EnumLoadFlag.noEvent) Then Exit Sub
         If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         Try
             With btnEffect4
                 .Enabled = False
@@ -582,7 +582,7 @@ Partial Public Class frmVideoOutput
             End With
         Finally
             btnEffect4.Enabled = True
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
 #End Region
@@ -604,7 +604,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbEqualizer1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqualizer1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' The Or operators here are non-short-circuit, so all four comparisons are evaluated.
             ' This is harmless because each is a plain compare.
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right) Then
@@ -633,7 +633,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbEqualizer1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqualizer1.SelectedIndexChanged
         '若不等於2，則跳出。避免Load時執行。
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         ' The list is disabled for the duration of the send so it cannot be reopened or changed
         ' mid-command. It is re-enabled before Select so that it can take focus again.
         With cmbEqualizer1
@@ -659,7 +659,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputMode1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbOutputMode1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right) Then
                 e.Handled = True
             End If
@@ -680,7 +680,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputMode1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputMode1.SelectedIndexChanged
         '若不等於2，則跳出。避免Load時執行。
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputMode1
             '先關閉功能，避免在傳送時還能Focus
             .Enabled = False
@@ -706,7 +706,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbSyncOutput1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOutput1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right) Then
                 e.Handled = True
             End If
@@ -727,7 +727,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbSyncOutput1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOutput1.SelectedIndexChanged
         '若不等於2，則跳出。避免Load時執行。
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbSyncOutput1
             '先關閉功能，避免在傳送時還能Focus
             .Enabled = False
@@ -749,7 +749,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbVideoOutput1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbVideoOutput1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right) Then
                 e.Handled = True
             End If
@@ -770,7 +770,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbVideoOutput1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVideoOutput1.SelectedIndexChanged
         '若不等於2，則跳出。避免Load時執行。
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbVideoOutput1
             '先關閉功能，避免在傳送時還能Focus
             .Enabled = False
@@ -792,7 +792,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbVideoSwitching1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbVideoSwitching1.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right) Then
                 e.Handled = True
             End If
@@ -813,7 +813,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbVideoSwitching1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVideoSwitching1.SelectedIndexChanged
         '若不等於2，則跳出。避免Load時執行。
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbVideoSwitching1
             '先關閉功能，避免在傳送時還能Focus
             .Enabled = False
@@ -840,7 +840,7 @@ Partial Public Class frmVideoOutput
     Private Sub numSwitchingSpeed1_Enter(sender As Object, e As EventArgs) Handles numSwitchingSpeed1.Enter
         Try
             '若不等於2時，跳出，確保load時不會執行(避免Changed)。
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             '反白該行資料 (其實不太需要，新的有自動反白)
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
@@ -857,7 +857,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numSwitchingSpeed1_MouseWheel(sender As Object, e As MouseEventArgs) Handles numSwitchingSpeed1.MouseWheel
         '若不等於2時，表示不允許滑鼠作動。
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>
@@ -866,7 +866,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numSwitchingSpeed1_Validating(sender As Object, e As CancelEventArgs) Handles numSwitchingSpeed1.Validating
         '若等於1時，強制結束Validating作動。可以確保執行時不會執行離開欄位。
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
 End Class

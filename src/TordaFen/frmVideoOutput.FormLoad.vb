@@ -5,7 +5,7 @@ Partial Public Class frmVideoOutput
     Private Sub frmOutput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The flag stays 0 during load and becomes 2 at the end. SetcmbResolution uses it to
         ' ignore change events fired while loading.
-        LoadFlag = 0
+        LoadFlag = EnumLoadFlag.InLoad
 
         ' The device is only queried when gGIVFlag is set. Otherwise the lists are filled from the
         ' values already held.
@@ -228,7 +228,7 @@ Partial Public Class frmVideoOutput
             SelectOutputTiming()
         End If
         '-----------------------
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
 
     End Sub
 
@@ -247,7 +247,7 @@ Partial Public Class frmVideoOutput
                 ' LoadFlag is only 2 once frmOutput_Load has finished, so events raised while the
                 ' lists are being filled do not send @GTD. An init call skips this check and the
                 ' device query.
-                If LoadFlag <> 2 Then Exit Sub
+                If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
                 If gGIVFlag Then
                     rMsg = mSendMessage("@GTD", True, 5, False, True)

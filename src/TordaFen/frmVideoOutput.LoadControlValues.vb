@@ -62,7 +62,7 @@ Partial Public Class frmVideoOutput
         ' it set keeps its own value afterwards.
         Dim savLoadFlg As Integer = LoadFlag
 
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
 
         mSetValueEx(pMaskLeft, Output(pOutCh - 1).MaskLeft)
         mSetValueEx(pMaskRight, Output(pOutCh - 1).MaskRight)
@@ -120,7 +120,7 @@ Partial Public Class frmVideoOutput
         ' LoadFlag is saved and restored here the same way as in LoadOutputMasking, so it is 1
         ' only while the four input masking values are set.
         Dim savLoadFlg As Integer = LoadFlag
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
 
         ' There is no Try block here, unlike the input position and size loaders, so an
         ' out-of-range pInCh throws to the caller.

@@ -578,7 +578,7 @@ Partial Public Class frmVideoOutput
         Try
             ' Arrow keys are blocked only when LoadFlag is 2. In any other state the combo handles
             ' them normally.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             ' Marking the key handled stops the combo from stepping to the next or previous
             ' resolution from the keyboard.
@@ -599,7 +599,7 @@ Partial Public Class frmVideoOutput
     Private Sub cmbResolution1_MouseWheel(sender As Object, e As MouseEventArgs) Handles cmbResolution1.MouseWheel
         Try
             ' As with the arrow keys, the wheel is blocked only when LoadFlag is 2.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 
             ' Windows Forms raises MouseWheel with HandledMouseEventArgs. Setting Handled stops
             ' the wheel from changing the selected resolution.

@@ -6,13 +6,13 @@ Partial Public Class frmVideoOutput
 	Inherits System.Windows.Forms.Form
 	
 	Private Sub numSwitchingSpeed1_ValueChanged(sender As Object, e As EventArgs) Handles numSwitchingSpeed1.ValueChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With numSwitchingSpeed1
 				
 				' Dropping LoadFlag to 1 stops the Value assignment below from re-entering this
 				' handler and sending twice.
-				LoadFlag = 1
+				LoadFlag = EnumLoadFlag.InEvent
 				
 				.Enabled = False
 				
@@ -23,7 +23,7 @@ Partial Public Class frmVideoOutput
 				
 				' LoadFlag must be back at 2 before the handler exits, or every later change on
 				' the screen is ignored.
-				LoadFlag = 2
+				LoadFlag = EnumLoadFlag.noEvent
 				
 				.Enabled = True
 				
@@ -50,7 +50,7 @@ Partial Public Class frmVideoOutput
 	
 	
 	Private Sub btnWipColor1_Click(sender As Object, e As EventArgs) Handles btnWipColor1.Click
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			btnWipColor1.Enabled = False
 			
@@ -92,7 +92,7 @@ Partial Public Class frmVideoOutput
 			
 			' Arrow keys stay active during loading, so code or the user can still move the list
 			' before the screen is live.
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			' Marking arrow keys handled stops the list from changing its selection. Each step
 			' would otherwise raise SelectedIndexChanged and send a command.
@@ -118,7 +118,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbHDCPOutputMode1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbHDCPOutputMode1.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbHDCPOutputMode1
 				
@@ -156,7 +156,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbDeepColorOutput1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbDeepColorOutput1.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -178,7 +178,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbDeepColorOutput1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDeepColorOutput1.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbDeepColorOutput1
 				
@@ -212,7 +212,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbCECConnect1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbCECConnect1.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -234,7 +234,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbCECConnect1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCECConnect1.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbCECConnect1
 				
@@ -281,7 +281,7 @@ Partial Public Class frmVideoOutput
 	End Function
 	
 	Private Sub btnHDCP1_Click(sender As Object, e As EventArgs) Handles btnHDCP1.Click
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With btnHDCP1
 				
@@ -332,7 +332,7 @@ Partial Public Class frmVideoOutput
 	''' options therefore sends two SHR commands, and the device keeps whichever arrives last.
 	''' </summary>
 	Private Sub optRetryAlways1_CheckedChanged(sender As Object, e As EventArgs) Handles optRetryAlways1.CheckedChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			If optRetryAlways1.Checked = True Then
 				
@@ -348,7 +348,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub optRetryCount1_CheckedChanged(sender As Object, e As EventArgs) Handles optRetryCount1.CheckedChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			If optRetryCount1.Checked = True Then
 				
@@ -369,7 +369,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub optRetryNone1_CheckedChanged(sender As Object, e As EventArgs) Handles optRetryNone1.CheckedChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			If optRetryNone1.Checked = True Then
 				
@@ -387,7 +387,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbEqualizer2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqualizer2.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -409,7 +409,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbEqualizer2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqualizer2.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbEqualizer2
 				
@@ -442,7 +442,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbEqualizer3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqualizer3.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -464,7 +464,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbEqualizer3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqualizer3.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbEqualizer3
 				
@@ -483,7 +483,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbEqualizer4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbEqualizer4.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -505,7 +505,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbEqualizer4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEqualizer4.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbEqualizer4
 				
@@ -523,7 +523,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbOutputMode2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbOutputMode2.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -545,7 +545,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbOutputMode2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputMode2.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbOutputMode2
 				
@@ -576,7 +576,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbOutputMode3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbOutputMode3.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -598,7 +598,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbOutputMode3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputMode3.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbOutputMode3
 				
@@ -616,7 +616,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbOutputMode4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbOutputMode4.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -638,7 +638,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbOutputMode4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputMode4.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbOutputMode4
 				
@@ -656,7 +656,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbSyncOutput2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOutput2.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -678,7 +678,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbSyncOutput2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOutput2.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbSyncOutput2
 				
@@ -709,7 +709,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbSyncOutput3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOutput3.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -731,7 +731,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbSyncOutput3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOutput3.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbSyncOutput3
 				
@@ -749,7 +749,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbSyncOutput4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbSyncOutput4.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -771,7 +771,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbSyncOutput4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSyncOutput4.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbSyncOutput4
 				
@@ -789,7 +789,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbVideoOutput2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbVideoOutput2.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -811,7 +811,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbVideoOutput2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVideoOutput2.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbVideoOutput2
 				
@@ -842,7 +842,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbVideoOutput3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbVideoOutput3.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -864,7 +864,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbVideoOutput3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVideoOutput3.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbVideoOutput3
 				
@@ -882,7 +882,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbVideoOutput4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbVideoOutput4.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -904,7 +904,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbVideoOutput4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVideoOutput4.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbVideoOutput4
 				
@@ -922,7 +922,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbVideoSwitching2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbVideoSwitching2.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True
@@ -944,7 +944,7 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub cmbVideoSwitching2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVideoSwitching2.SelectedIndexChanged
-		If LoadFlag = 2 Then
+		If LoadFlag = EnumLoadFlag.noEvent Then
 			
 			With cmbVideoSwitching2
 				
@@ -975,7 +975,7 @@ Partial Public Class frmVideoOutput
 	Private Sub cmbVideoSwitching3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbVideoSwitching3.KeyDown
 		Try
 			
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			
 			If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
 				e.Handled = True

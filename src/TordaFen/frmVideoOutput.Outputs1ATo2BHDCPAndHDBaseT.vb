@@ -12,7 +12,7 @@ Partial Public Class frmVideoOutput
     Private Sub cmbOutputConnector1B_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbOutputConnector1B.SelectedIndexChanged
         ' Every handler starts with this guard, so a change made while LoadFlag holds any value
         ' but 2 sends nothing to the unit.
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbOutputConnector1B
             ' The combo stays disabled while the command is sent, so no second selection can be
             ' made before the send returns. Disabling a focused control moves focus away, so
@@ -26,7 +26,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputConnector2A_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbOutputConnector2A.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Arrow keys are marked handled so they do not step through the list. Each step would
             ' otherwise raise SelectedIndexChanged and send a command to the unit. While LoadFlag
             ' is not 2, the keys pass through.
@@ -51,7 +51,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbOutputConnector2A_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbOutputConnector2A.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbOutputConnector2A
             .Enabled = False
             ' Connector choice for output 3 (2A), sent as the raw SelectedIndex.
@@ -63,7 +63,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputConnector2B_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbOutputConnector2B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -82,7 +82,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbOutputConnector2B_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbOutputConnector2B.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbOutputConnector2B
             .Enabled = False
             ' Connector choice for output 4 (2B), sent as the raw SelectedIndex.
@@ -97,7 +97,7 @@ Partial Public Class frmVideoOutput
     ''' cleared and sends -1 then too. The spinner is only disabled here, never re-enabled.
     ''' </summary>
     Private Sub optRetryAlways1A_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryAlways1A.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways1A.Checked = True Then
             numHDCPRetryCount1A.Enabled = False
         End If
@@ -105,7 +105,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryAlways1B_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryAlways1B.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways1B.Checked = True Then
             numHDCPRetryCount1B.Enabled = False
         End If
@@ -114,7 +114,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput1A_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbDeepColorOutput1A.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -133,7 +133,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbDeepColorOutput1A_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbDeepColorOutput1A.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbDeepColorOutput1A
             .Enabled = False
             ' Unlike the connector combos, the deep-color, CEC and HDCP-mode senders take the
@@ -146,7 +146,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput1B_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbDeepColorOutput1B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -165,7 +165,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbDeepColorOutput1B_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbDeepColorOutput1B.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbDeepColorOutput1B
             .Enabled = False
             rMsg = SDCSend(2, cmbDeepColorOutput1B)
@@ -176,7 +176,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput2A_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbDeepColorOutput2A.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -195,7 +195,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbDeepColorOutput2A_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbDeepColorOutput2A.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbDeepColorOutput2A
             .Enabled = False
             rMsg = SDCSend(3, cmbDeepColorOutput2A)
@@ -206,7 +206,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput2B_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbDeepColorOutput2B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -225,7 +225,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbDeepColorOutput2B_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbDeepColorOutput2B.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbDeepColorOutput2B
             .Enabled = False
             rMsg = SDCSend(4, cmbDeepColorOutput2B)
@@ -236,7 +236,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbCECConnect1A_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbCECConnect1A.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -255,7 +255,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbCECConnect1A_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbCECConnect1A.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbCECConnect1A
             .Enabled = False
             ' CEC setting for output 1 (1A), sent with the same disable, send and reselect order
@@ -268,7 +268,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbCECConnect1B_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbCECConnect1B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -287,7 +287,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbCECConnect1B_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbCECConnect1B.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbCECConnect1B
             .Enabled = False
             rMsg = SCESend(2, cmbCECConnect1B)
@@ -298,7 +298,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbCECConnect2A_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbCECConnect2A.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -317,7 +317,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbCECConnect2A_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbCECConnect2A.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbCECConnect2A
             .Enabled = False
             rMsg = SCESend(3, cmbCECConnect2A)
@@ -328,7 +328,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbCECConnect2B_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbCECConnect2B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -347,7 +347,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbCECConnect2B_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbCECConnect2B.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbCECConnect2B
             .Enabled = False
             rMsg = SCESend(4, cmbCECConnect2B)
@@ -357,7 +357,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnHDCP1A_Click(sender As System.Object, e As System.EventArgs) Handles btnHDCP1A.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.btnHDCP1A
             .Enabled = False
             ' Re-authentication takes only the output number. The button is disabled during the
@@ -369,7 +369,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnHDCP1B_Click(sender As System.Object, e As System.EventArgs) Handles btnHDCP1B.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.btnHDCP1B
             .Enabled = False
             rMsg = HAUSend(2)
@@ -379,7 +379,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnHDCP2A_Click(sender As System.Object, e As System.EventArgs) Handles btnHDCP2A.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.btnHDCP2A
             .Enabled = False
             rMsg = HAUSend(3)
@@ -389,7 +389,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnHDCP2B_Click(sender As System.Object, e As System.EventArgs) Handles btnHDCP2B.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.btnHDCP2B
             .Enabled = False
             rMsg = HAUSend(4)
@@ -400,7 +400,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbHDCPOutputMode1B_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCPOutputMode1B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -419,7 +419,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbHDCPOutputMode1B_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbHDCPOutputMode1B.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbHDCPOutputMode1B
             .Enabled = False
             ' HDCP output mode for output 2 (1B).
@@ -435,7 +435,7 @@ Partial Public Class frmVideoOutput
     ''' set, and it sends the current spinner value in both cases.
     ''' </summary>
     Private Sub optRetryCount1A_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryCount1A.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount1A.Checked = True Then
             numHDCPRetryCount1A.Enabled = True
         Else
@@ -447,7 +447,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryCount1B_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryCount1B.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount1B.Checked = True Then
             numHDCPRetryCount1B.Enabled = True
         Else
@@ -457,7 +457,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryCount2A_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryCount2A.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount2A.Checked = True Then
             numHDCPRetryCount2A.Enabled = True
         Else
@@ -467,7 +467,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryCount2B_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryCount2B.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount2B.Checked = True Then
             numHDCPRetryCount2B.Enabled = True
         Else
@@ -481,7 +481,7 @@ Partial Public Class frmVideoOutput
     ''' Always handler.
     ''' </summary>
     Private Sub optRetryNone1A_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryNone1A.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone1A.Checked = True Then
             numHDCPRetryCount1A.Enabled = False
         End If
@@ -489,7 +489,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryNone1B_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryNone1B.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone1B.Checked = True Then
             numHDCPRetryCount1B.Enabled = False
         End If
@@ -497,7 +497,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryNone2A_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryNone2A.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone2A.Checked = True Then
             numHDCPRetryCount2A.Enabled = False
         End If
@@ -505,7 +505,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryNone2B_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryNone2B.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone2B.Checked = True Then
             numHDCPRetryCount2B.Enabled = False
         End If
@@ -514,7 +514,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount1A_Enter(sender As System.Object, e As System.EventArgs) Handles numHDCPRetryCount1A.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Controls(1) of a NumericUpDown is its edit box, and selecting its text lets a typed
             ' number replace the old one. This relies on the form's ActiveControl being the
             ' spinner just entered. Otherwise the index or the cast fails, and the catch skips the
@@ -531,7 +531,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount1A_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numHDCPRetryCount1A.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' The value is sent only while the Count option is set. With Always or None selected,
             ' edits just change the spinner, and that value is sent later when Count is chosen.
             If optRetryCount1A.Checked = True Then
@@ -539,17 +539,17 @@ Partial Public Class frmVideoOutput
                 ' that checks it returns early. Any event raised in the meantime, such as one from
                 ' toggling Enabled, is ignored rather than sent as a second command. It is set
                 ' back to 2 before the spinner is re-enabled and focused.
-                LoadFlag = 1
+                LoadFlag = EnumLoadFlag.InEvent
                 numHDCPRetryCount1A.Enabled = False
                 ' CInt rounds the Decimal to the nearest integer, with halves going to the even
                 ' number: 2.5 sends 2 and 3.5 sends 4. A whole-number value passes unchanged.
                 rMsg = SHRSend(1, CInt(numHDCPRetryCount1A.Value))
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
                 numHDCPRetryCount1A.Enabled = True
                 numHDCPRetryCount1A.Focus()
             End If
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount1A.Enabled = True
 
         End Try
@@ -557,7 +557,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount1B_Enter(sender As System.Object, e As System.EventArgs) Handles numHDCPRetryCount1B.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -570,17 +570,17 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount1B_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numHDCPRetryCount1B.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If optRetryCount1B.Checked = True Then
-                LoadFlag = 1
+                LoadFlag = EnumLoadFlag.InEvent
                 numHDCPRetryCount1B.Enabled = False
                 rMsg = SHRSend(2, CInt(numHDCPRetryCount1B.Value))
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
                 numHDCPRetryCount1B.Enabled = True
                 numHDCPRetryCount1B.Focus()
             End If
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount1B.Enabled = True
 
         End Try
@@ -588,7 +588,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount2A_Enter(sender As System.Object, e As System.EventArgs) Handles numHDCPRetryCount2A.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -601,17 +601,17 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount2A_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numHDCPRetryCount2A.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If optRetryCount2A.Checked = True Then
-                LoadFlag = 1
+                LoadFlag = EnumLoadFlag.InEvent
                 numHDCPRetryCount2A.Enabled = False
                 rMsg = SHRSend(3, CInt(numHDCPRetryCount2A.Value))
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
                 numHDCPRetryCount2A.Enabled = True
                 numHDCPRetryCount2A.Focus()
             End If
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount2A.Enabled = True
 
         End Try
@@ -619,7 +619,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount2B_Enter(sender As System.Object, e As System.EventArgs) Handles numHDCPRetryCount2B.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -632,24 +632,24 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount2B_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numHDCPRetryCount2B.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If optRetryCount2B.Checked = True Then
-                LoadFlag = 1
+                LoadFlag = EnumLoadFlag.InEvent
                 numHDCPRetryCount2B.Enabled = False
                 rMsg = SHRSend(4, CInt(numHDCPRetryCount2B.Value))
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
                 numHDCPRetryCount2B.Enabled = True
                 numHDCPRetryCount2B.Focus()
             End If
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount2B.Enabled = True
 
         End Try
     End Sub
 
     Private Sub optRetryAlways2A_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryAlways2A.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways2A.Checked = True Then
             numHDCPRetryCount2A.Enabled = False
         End If
@@ -658,7 +658,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryAlways2B_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryAlways2B.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways2B.Checked = True Then
             numHDCPRetryCount2B.Enabled = False
         End If
@@ -668,7 +668,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbHDCPOutputMode2B_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbHDCPOutputMode2B.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -687,7 +687,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbHDCPOutputMode2B_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbHDCPOutputMode2B.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With Me.cmbHDCPOutputMode2B
             .Enabled = False
             ' HDCP output mode for output 4 (2B).

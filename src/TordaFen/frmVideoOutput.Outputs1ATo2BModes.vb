@@ -13,14 +13,14 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Setting LoadFlag to 1 makes every handler that fires during the send leave at its
             ' guard. The flag returns to 2 after SHRSend returns or throws.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             numHDCPRetryCount7.Enabled = False
             ' The retry count for this box is sent as 7. numHDCPRetryCount8 sends 8.
             rMsg = SHRSend(7, numHDCPRetryCount7.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount7.Enabled = True
             ' Focus is put back because disabling the box moved it away.
             numHDCPRetryCount7.Focus()
@@ -29,7 +29,7 @@ Partial Public Class frmVideoOutput
         Catch ex As Exception
             ' The exception is swallowed; nothing is reported.
             Dim ErrorDescription As Exception = ex
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount7.Enabled = True
         End Try
 
@@ -40,7 +40,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' The active control's second child is cast to TextBox and its text fully selected, so
             ' typing replaces the whole number. If the cast fails, the catch swallows the error
             ' and nothing is selected.
@@ -64,20 +64,20 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Same sequence as numHDCPRetryCount7: guard the send with LoadFlag = 1, send, then
             ' restore the flag, enabled state and focus.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             numHDCPRetryCount8.Enabled = False
             rMsg = SHRSend(8, numHDCPRetryCount8.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount8.Enabled = True
             numHDCPRetryCount8.Focus()
 
 
         Catch ex As Exception
             Dim ErrorDescription As Exception = ex
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount8.Enabled = True
         End Try
 
@@ -88,7 +88,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Arrow keys are marked handled so they cannot step through the list. Each step would
             ' raise SelectedIndexChanged and send to the device. While LoadFlag is not 2 the keys
             ' pass through, but SelectedIndexChanged ignores them then.
@@ -125,7 +125,7 @@ Partial Public Class frmVideoOutput
 
         ' Changes made while LoadFlag is not 2, such as filling the list from loaded settings, are
         ' not sent back to the device.
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbEqualizer1A
             ' The list is disabled until SEQSend returns so it cannot be changed again mid-send.
             ' .Select() then puts focus back, since disabling moves it away. Unlike the numeric
@@ -142,7 +142,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -168,7 +168,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbEqualizer1B_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputMode1B.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputMode1B
             .Enabled = False
             ' Output-mode and HDCP-mode sends number the outputs 1A = 1, 1B = 2, 2A = 3, 2B = 4,
@@ -184,7 +184,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -207,7 +207,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbEqualizer2A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbEqualizer2A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbEqualizer2A
             .Enabled = False
             ' The equalizer for 2A is sent as 2. Its result is not stored in rMsg.
@@ -222,7 +222,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -248,7 +248,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbEqualizer2B_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputMode2B.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputMode2B
             .Enabled = False
             ' Output 2B is 4 in the output-mode numbering.
@@ -263,7 +263,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -286,7 +286,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputMode1A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputMode1A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputMode1A
             .Enabled = False
             ' Output 1A is 1 in the output-mode numbering.
@@ -301,7 +301,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -324,7 +324,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputMode2A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputMode2A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputMode2A
             .Enabled = False
             ' Output 2A is 3 in the output-mode numbering.
@@ -339,7 +339,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -362,7 +362,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbSyncOutput1A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSyncOutput1A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbSyncOutput1A
             .Enabled = False
             ' Sync output is numbered 1 for 1A and 2 for 2A.
@@ -377,7 +377,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -400,7 +400,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbSyncOutput2A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSyncOutput2A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbSyncOutput2A
             .Enabled = False
             rMsg = SUYSend(2, cmbSyncOutput2A)
@@ -414,7 +414,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -437,7 +437,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbVideoOutput1A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVideoOutput1A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbVideoOutput1A
             .Enabled = False
             ' Video output is numbered 1 for 1A and 2 for 2A.
@@ -452,7 +452,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -475,7 +475,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbVideoOutput2A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVideoOutput2A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbVideoOutput2A
             .Enabled = False
             rMsg = SBOSend(2, cmbVideoOutput2A)
@@ -489,7 +489,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -512,7 +512,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbVideoSwitching1A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVideoSwitching1A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbVideoSwitching1A
             .Enabled = False
             ' The switching effect is numbered 1 for 1A and 2 for 2A. The same list is passed to
@@ -528,7 +528,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -551,7 +551,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbVideoSwitching2A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVideoSwitching2A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbVideoSwitching2A
             .Enabled = False
             rMsg = SFFSend(2, cmbVideoSwitching2A)
@@ -565,7 +565,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Selects the whole value on entry, as for numHDCPRetryCount8. Errors from the cast
             ' are swallowed.
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
@@ -587,7 +587,7 @@ Partial Public Class frmVideoOutput
         ' Unlike the lists, the wheel is blocked here only while LoadFlag is not 2. Once settings
         ' have loaded, each wheel notch changes the speed and goes through ValueChanged, and so
         ' through a send.
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -595,7 +595,7 @@ Partial Public Class frmVideoOutput
 
         ' Cancelling validation while LoadFlag is 1 keeps focus from leaving this box while its
         ' value is being snapped and sent.
-        If LoadFlag = 1 Then e.Cancel = True : Exit Sub
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True : Exit Sub
 
     End Sub
 
@@ -605,9 +605,9 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numSwitchingSpeed1A_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSwitchingSpeed1A.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With numSwitchingSpeed1A
-            LoadFlag = 1                            'prevent any control being triggered
+            LoadFlag = EnumLoadFlag.InEvent                            'prevent any control being triggered
             .Enabled = False
             ' Fix truncates toward zero, so the speed is snapped down to a multiple of 10 before
             ' it is sent: 37 becomes 30, 9 becomes 0, 40 stays 40. Assigning Value raises
@@ -616,7 +616,7 @@ Partial Public Class frmVideoOutput
             numSwitchingSpeed1A.Value = Fix(numSwitchingSpeed1A.Value / 10) * 10
             ' The speed is numbered 1 for output 1A and 2 for output 2A.
             rMsg = SFTSend(1, numSwitchingSpeed1A)
-            LoadFlag = 2                            'change load status to finished
+            LoadFlag = EnumLoadFlag.noEvent                            'change load status to finished
             .Enabled = True
             .Focus()
         End With
@@ -627,7 +627,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
 
         Catch ex As Exception
@@ -644,7 +644,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numSwitchingSpeed2A_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numSwitchingSpeed2A.MouseWheel
 
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 
     End Sub
 
@@ -652,7 +652,7 @@ Partial Public Class frmVideoOutput
 
         ' Same rule as numSwitchingSpeed1A: no focus change passes validation while a send is in
         ' progress.
-        If LoadFlag = 1 Then e.Cancel = True : Exit Sub
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True : Exit Sub
 
     End Sub
 
@@ -662,15 +662,15 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numSwitchingSpeed2A_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSwitchingSpeed2A.ValueChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With numSwitchingSpeed2A
-            LoadFlag = 1                            'prevent any control being triggered
+            LoadFlag = EnumLoadFlag.InEvent                            'prevent any control being triggered
             .Enabled = False
             ' Same snap as output 1A: 58 is sent as 50. The nested ValueChanged from this
             ' assignment is stopped by LoadFlag = 1.
             numSwitchingSpeed2A.Value = Fix(numSwitchingSpeed2A.Value / 10) * 10
             rMsg = SFTSend(2, numSwitchingSpeed2A)
-            LoadFlag = 2                            'change load status to finished
+            LoadFlag = EnumLoadFlag.noEvent                            'change load status to finished
             .Enabled = True
             .Focus()
         End With
@@ -683,7 +683,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub btnWipColor1A_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnWipColor1A.Click
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With btnWipColor1A
             ' The button stays disabled until the dialog has closed and any send has returned.
             .Enabled = False
@@ -707,7 +707,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub btnWipColor2A_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnWipColor2A.Click
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With btnWipColor2A
             .Enabled = False
             ColorDialog1.Color = picWipColor2A.BackColor
@@ -726,7 +726,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -749,7 +749,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbHDCPOutputMode1A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHDCPOutputMode1A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbHDCPOutputMode1A
             .Enabled = False
             rMsg = SENSend(1, cmbHDCPOutputMode1A)
@@ -763,7 +763,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -786,7 +786,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbHDCPOutputMode2A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHDCPOutputMode2A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbHDCPOutputMode2A
             .Enabled = False
             ' Output 2A is 3 here, as in the output-mode numbering. The HDCP mode for 1A is sent
@@ -802,7 +802,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception
@@ -825,7 +825,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputConnector1A_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputConnector1A.SelectedIndexChanged
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputConnector1A
             .Enabled = False
             ' Unlike the other list sends, this passes the selected index rather than the list.
@@ -841,7 +841,7 @@ Partial Public Class frmVideoOutput
 
         Try
 
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
 
         Catch ex As Exception

@@ -18,7 +18,7 @@ Partial Public Class frmVideoOutput
     ''' such as while another send is running.
     ''' </summary>
     Private Sub cmbVideoSwitching3_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbVideoSwitching3.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             With cmbVideoSwitching3
                 ' The list is disabled for the length of the send so no further selection can
                 ' start a second one. Select afterwards puts focus back, because disabling moves
@@ -36,7 +36,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbVideoSwitching4_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbVideoSwitching4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -48,7 +48,7 @@ Partial Public Class frmVideoOutput
     ''' Same as output 3, but sends with 4.
     ''' </summary>
     Private Sub cmbVideoSwitching4_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbVideoSwitching4.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             With cmbVideoSwitching4
                 .Enabled = False
                 rMsg = SFFSend(4, cmbVideoSwitching4)
@@ -67,7 +67,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numSwitchingSpeed2_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numSwitchingSpeed2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch
         End Try
@@ -80,26 +80,26 @@ Partial Public Class frmVideoOutput
     ''' and a send.
     ''' </summary>
     Private Sub numSwitchingSpeed2_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numSwitchingSpeed2.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     ''' <summary>
     ''' A send is running while LoadFlag is 1. Cancelling keeps focus from validating away from this
     ''' box until ValueChanged sets LoadFlag back to 2.
     ''' </summary>
     Private Sub numSwitchingSpeed2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSwitchingSpeed2.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
     ''' <summary>
     ''' Rounds the speed down to a multiple of 10 and sends it. Machine types 12 and 14 send with 3,
     ''' the argument the output-3 box always uses; other types send with 2.
     ''' </summary>
     Private Sub numSwitchingSpeed2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numSwitchingSpeed2.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With numSwitchingSpeed2
             ' LoadFlag must be 1 before the Value assignment below, because that assignment raises
             ' ValueChanged again. The guard then exits, so the speed is sent once. While it is 1,
             ' every other handler on the form also ignores its events.
-            LoadFlag = 1 : .Enabled = False
+            LoadFlag = EnumLoadFlag.InEvent : .Enabled = False
             Dim SFTFormat As Integer
             Select Case stMachineType
                 Case IXMETOR_702, IXMETOR_502
@@ -112,13 +112,13 @@ Partial Public Class frmVideoOutput
             numSwitchingSpeed2.Value = Fix(numSwitchingSpeed2.Value / 10) * 10
             SFTSend(SFTFormat, numSwitchingSpeed2)
             ' LoadFlag goes back to 2 before Focus, so the Validating handler no longer cancels.
-            LoadFlag = 2 : .Enabled = True : .Focus()
+            LoadFlag = EnumLoadFlag.noEvent : .Enabled = True : .Focus()
         End With
     End Sub
 
     Private Sub numSwitchingSpeed3_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numSwitchingSpeed3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch
         End Try
@@ -127,27 +127,27 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numSwitchingSpeed3)
     End Sub
     Private Sub numSwitchingSpeed3_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numSwitchingSpeed3.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSwitchingSpeed3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSwitchingSpeed3.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
     ''' <summary>
     ''' Same as output 2, but always sends with 3.
     ''' </summary>
     Private Sub numSwitchingSpeed3_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numSwitchingSpeed3.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With numSwitchingSpeed3
-            LoadFlag = 1 : .Enabled = False
+            LoadFlag = EnumLoadFlag.InEvent : .Enabled = False
             numSwitchingSpeed3.Value = Fix(numSwitchingSpeed3.Value / 10) * 10
             rMsg = SFTSend(3, numSwitchingSpeed3)
-            LoadFlag = 2 : .Enabled = True : .Focus()
+            LoadFlag = EnumLoadFlag.noEvent : .Enabled = True : .Focus()
         End With
     End Sub
 
     Private Sub numSwitchingSpeed4_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numSwitchingSpeed4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch
         End Try
@@ -156,21 +156,21 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numSwitchingSpeed4)
     End Sub
     Private Sub numSwitchingSpeed4_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numSwitchingSpeed4.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
     End Sub
     Private Sub numSwitchingSpeed4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numSwitchingSpeed4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
     ''' <summary>
     ''' Same as output 2, but always sends with 4.
     ''' </summary>
     Private Sub numSwitchingSpeed4_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numSwitchingSpeed4.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With numSwitchingSpeed4
-            LoadFlag = 1 : .Enabled = False
+            LoadFlag = EnumLoadFlag.InEvent : .Enabled = False
             numSwitchingSpeed4.Value = Fix(numSwitchingSpeed4.Value / 10) * 10
             rMsg = SFTSend(4, numSwitchingSpeed4)
-            LoadFlag = 2 : .Enabled = True : .Focus()
+            LoadFlag = EnumLoadFlag.noEvent : .Enabled = True : .Focus()
         End With
     End Sub
 
@@ -184,7 +184,7 @@ Partial Public Class frmVideoOutput
     ''' output's switching list.
     ''' </summary>
     Private Sub btnWipColor2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnWipColor2.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         ' Disabled while the modal dialog is open and during the send.
         btnWipColor2.Enabled = False
         ColorDialog1.Color = picWipColor2.BackColor
@@ -204,7 +204,7 @@ Partial Public Class frmVideoOutput
         btnWipColor2.Enabled = True
     End Sub
     Private Sub btnWipColor3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnWipColor3.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         btnWipColor3.Enabled = False
         ColorDialog1.Color = picWipColor3.BackColor
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
@@ -214,7 +214,7 @@ Partial Public Class frmVideoOutput
         btnWipColor3.Enabled = True
     End Sub
     Private Sub btnWipColor4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnWipColor4.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         btnWipColor4.Enabled = False
         ColorDialog1.Color = picWipColor4.BackColor
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
@@ -234,7 +234,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbHDCPOutputMode2_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbHDCPOutputMode2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -246,7 +246,7 @@ Partial Public Class frmVideoOutput
     ''' Sends the chosen HDCP output mode. Machine types 12 and 14 send with 3, other types with 2.
     ''' </summary>
     Private Sub cmbHDCPOutputMode2_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbHDCPOutputMode2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbHDCPOutputMode2
             .Enabled = False
             Dim SENFormat As Integer
@@ -263,7 +263,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbHDCPOutputMode3_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbHDCPOutputMode3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -272,7 +272,7 @@ Partial Public Class frmVideoOutput
         Try : CType(e, HandledMouseEventArgs).Handled = True : Catch : End Try
     End Sub
     Private Sub cmbHDCPOutputMode3_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbHDCPOutputMode3.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbHDCPOutputMode3
             .Enabled = False
             rMsg = SENSend(3, cmbHDCPOutputMode3)
@@ -282,7 +282,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbHDCPOutputMode4_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbHDCPOutputMode4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -291,7 +291,7 @@ Partial Public Class frmVideoOutput
         Try : CType(e, HandledMouseEventArgs).Handled = True : Catch : End Try
     End Sub
     Private Sub cmbHDCPOutputMode4_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbHDCPOutputMode4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbHDCPOutputMode4
             .Enabled = False
             rMsg = SENSend(4, cmbHDCPOutputMode4)
@@ -309,7 +309,7 @@ Partial Public Class frmVideoOutput
     ''' Always is sent as -1, None as 0, and Count as the value of the count box.
     ''' </summary>
     Private Sub optRetryAlways2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryAlways2.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         ' CheckedChanged also fires when this button loses its check, and the send below still
         ' runs then. So one change of option sends once from the button losing the check and once
         ' from the button gaining it.
@@ -326,14 +326,14 @@ Partial Public Class frmVideoOutput
         SHRSend(SHRFormat, -1)
     End Sub
     Private Sub optRetryAlways3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryAlways3.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways3.Checked() = True Then
             numHDCPRetryCount3.Enabled = False
         End If
         rMsg = SHRSend(3, -1)
     End Sub
     Private Sub optRetryAlways4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryAlways4.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways4.Checked() = True Then
             numHDCPRetryCount4.Enabled = False
         End If
@@ -349,7 +349,7 @@ Partial Public Class frmVideoOutput
     ''' button loses the check.
     ''' </summary>
     Private Sub optRetryCount2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryCount2.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount2.Checked() = True Then
             numHDCPRetryCount2.Enabled = True
         Else
@@ -366,7 +366,7 @@ Partial Public Class frmVideoOutput
         SHRSend(SHRFormat, CInt(numHDCPRetryCount2.Value))
     End Sub
     Private Sub optRetryCount3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryCount3.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount3.Checked() = True Then
             numHDCPRetryCount3.Enabled = True
         Else
@@ -375,7 +375,7 @@ Partial Public Class frmVideoOutput
         rMsg = SHRSend(3, CInt(numHDCPRetryCount3.Value))
     End Sub
     Private Sub optRetryCount4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryCount4.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount4.Checked() = True Then
             numHDCPRetryCount4.Enabled = True
         Else
@@ -393,7 +393,7 @@ Partial Public Class frmVideoOutput
     ''' check.
     ''' </summary>
     Private Sub optRetryNone2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryNone2.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone2.Checked() = True Then
             numHDCPRetryCount2.Enabled = False
         End If
@@ -407,14 +407,14 @@ Partial Public Class frmVideoOutput
         SHRSend(SHRFormat, 0)
     End Sub
     Private Sub optRetryNone3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryNone3.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone3.Checked() = True Then
             numHDCPRetryCount3.Enabled = False
         End If
         rMsg = SHRSend(3, 0)
     End Sub
     Private Sub optRetryNone4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optRetryNone4.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone4.Checked() = True Then
             numHDCPRetryCount4.Enabled = False
         End If
@@ -429,7 +429,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput2_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbDeepColorOutput2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -442,7 +442,7 @@ Partial Public Class frmVideoOutput
     ''' 2.
     ''' </summary>
     Private Sub cmbDeepColorOutput2_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbDeepColorOutput2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbDeepColorOutput2
             .Enabled = False
             Dim SDCFormat As Integer
@@ -459,7 +459,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput3_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbDeepColorOutput3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -468,7 +468,7 @@ Partial Public Class frmVideoOutput
         Try : CType(e, HandledMouseEventArgs).Handled = True : Catch : End Try
     End Sub
     Private Sub cmbDeepColorOutput3_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbDeepColorOutput3.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbDeepColorOutput3
             .Enabled = False
             rMsg = SDCSend(3, cmbDeepColorOutput3)
@@ -478,7 +478,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput4_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbDeepColorOutput4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -487,7 +487,7 @@ Partial Public Class frmVideoOutput
         Try : CType(e, HandledMouseEventArgs).Handled = True : Catch : End Try
     End Sub
     Private Sub cmbDeepColorOutput4_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbDeepColorOutput4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbDeepColorOutput4
             .Enabled = False
             rMsg = SDCSend(4, cmbDeepColorOutput4)
@@ -501,7 +501,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbCECConnect2_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbCECConnect2.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -514,7 +514,7 @@ Partial Public Class frmVideoOutput
     ''' with 2.
     ''' </summary>
     Private Sub cmbCECConnect2_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbCECConnect2.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbCECConnect2
             .Enabled = False
             Dim SCEFormat As Integer
@@ -531,7 +531,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbCECConnect3_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbCECConnect3.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -540,7 +540,7 @@ Partial Public Class frmVideoOutput
         Try : CType(e, HandledMouseEventArgs).Handled = True : Catch : End Try
     End Sub
     Private Sub cmbCECConnect3_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbCECConnect3.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbCECConnect3
             .Enabled = False
             rMsg = SCESend(3, cmbCECConnect3)
@@ -550,7 +550,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbCECConnect4_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbCECConnect4.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
         Catch
         End Try
@@ -559,7 +559,7 @@ Partial Public Class frmVideoOutput
         Try : CType(e, HandledMouseEventArgs).Handled = True : Catch : End Try
     End Sub
     Private Sub cmbCECConnect4_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbCECConnect4.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbCECConnect4
             .Enabled = False
             rMsg = SCESend(4, cmbCECConnect4)
@@ -578,7 +578,7 @@ Partial Public Class frmVideoOutput
     ''' with 3, other types with 2.
     ''' </summary>
     Private Sub btnHDCP2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHDCP2.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With btnHDCP2
             .Enabled = False
             Dim HAUFormat As Integer
@@ -593,7 +593,7 @@ Partial Public Class frmVideoOutput
         End With
     End Sub
     Private Sub btnHDCP3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHDCP3.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With btnHDCP3
             .Enabled = False
             rMsg = HAUSend(3)
@@ -601,7 +601,7 @@ Partial Public Class frmVideoOutput
         End With
     End Sub
     Private Sub btnHDCP4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHDCP4.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With btnHDCP4
             .Enabled = False
             rMsg = HAUSend(4)
@@ -618,7 +618,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numHDCPRetryCount1_Enter(sender As Object, e As EventArgs) Handles numHDCPRetryCount1.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch
         End Try
@@ -632,22 +632,22 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numHDCPRetryCount1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numHDCPRetryCount1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If optRetryCount1.Checked Then
                 ' LoadFlag 1 blocks re-entry into this handler and into every other handler during
                 ' the send.
-                LoadFlag = 1 : numHDCPRetryCount1.Enabled = False
+                LoadFlag = EnumLoadFlag.InEvent : numHDCPRetryCount1.Enabled = False
                 rMsg = SHRSend(1, CInt(numHDCPRetryCount1.Value))
-                LoadFlag = 2 : numHDCPRetryCount1.Enabled = True : numHDCPRetryCount1.Focus()
+                LoadFlag = EnumLoadFlag.noEvent : numHDCPRetryCount1.Enabled = True : numHDCPRetryCount1.Focus()
             End If
         Catch
-            LoadFlag = 2 : numHDCPRetryCount1.Enabled = True
+            LoadFlag = EnumLoadFlag.noEvent : numHDCPRetryCount1.Enabled = True
         End Try
     End Sub
 
     Private Sub numHDCPRetryCount2_Enter(sender As Object, e As EventArgs) Handles numHDCPRetryCount2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch
         End Try
@@ -660,7 +660,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numHDCPRetryCount2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numHDCPRetryCount2.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If optRetryCount2.Checked Then
                 Dim SHRFormat As Integer
                 Select Case stMachineType
@@ -669,12 +669,12 @@ Partial Public Class frmVideoOutput
                     Case Else
                         SHRFormat = 2
                 End Select
-                LoadFlag = 1 : numHDCPRetryCount2.Enabled = False
+                LoadFlag = EnumLoadFlag.InEvent : numHDCPRetryCount2.Enabled = False
                 SHRSend(SHRFormat, CInt(numHDCPRetryCount2.Value))
-                LoadFlag = 2 : numHDCPRetryCount2.Enabled = True : numHDCPRetryCount2.Focus()
+                LoadFlag = EnumLoadFlag.noEvent : numHDCPRetryCount2.Enabled = True : numHDCPRetryCount2.Focus()
             End If
         Catch
-            LoadFlag = 2 : numHDCPRetryCount2.Enabled = True
+            LoadFlag = EnumLoadFlag.noEvent : numHDCPRetryCount2.Enabled = True
         End Try
     End Sub
 

@@ -14,7 +14,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub cmbOutputConnector4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector4.SelectedIndexChanged
         ' Output 4 is sent to channel 4 on every machine type; only outputs 5 and 6 are remapped.
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputConnector4
             ' The list is disabled while the command is sent and enabled again afterwards. Select
             ' gives focus back, because disabling a focused control moves focus to the next
@@ -30,7 +30,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputConnector5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbOutputConnector5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' While the form is live, arrow keys are swallowed so stepping through the list can't
             ' fire SelectedIndexChanged and send a command for each item passed.
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -50,7 +50,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbOutputConnector5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         Dim vChannel As Integer
         ' The device channel isn't always the row number. On machine types 12 to 15 the fifth
         ' output row is addressed as channel 2; on every other type it is channel 5. The same
@@ -72,7 +72,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputConnector6_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbOutputConnector6.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -100,7 +100,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 6
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputConnector6
             .Enabled = False
             rMsg = SVOSend(vChannel, .SelectedIndex)
@@ -111,7 +111,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputConnector7_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbOutputConnector7.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -129,7 +129,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbOutputConnector7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector7.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputConnector7
             .Enabled = False
             ' Outputs 7 and 8 are sent to their own row numbers on every machine type.
@@ -141,7 +141,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbOutputConnector8_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbOutputConnector8.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -155,7 +155,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub cmbOutputConnector8_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbOutputConnector8.SelectedIndexChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             With cmbOutputConnector8
                 .Enabled = False
                 rMsg = SVOSend(8, .SelectedIndex)
@@ -195,7 +195,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub cmbFrameLock_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbFrameLock.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -213,7 +213,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbFrameLock_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFrameLock.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbFrameLock
             .Enabled = False
             ' The list index is sent as the frame lock value, so the order of list items must
@@ -228,7 +228,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryAlways5_CheckedChanged(sender As Object, e As EventArgs) Handles optRetryAlways5.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         Dim vChannel As Integer
         Select Case stMachineType
             Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
@@ -253,7 +253,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 6
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways6.Checked = True Then
             numHDCPRetryCount6.Enabled = False
         End If
@@ -261,7 +261,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryAlways7_CheckedChanged(sender As Object, e As EventArgs) Handles optRetryAlways7.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways7.Checked = True Then
             numHDCPRetryCount7.Enabled = False
         End If
@@ -269,7 +269,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub optRetryAlways8_CheckedChanged(sender As Object, e As EventArgs) Handles optRetryAlways8.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryAlways8.Checked = True Then
             numHDCPRetryCount8.Enabled = False
         End If
@@ -283,7 +283,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 5
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount5.Checked = True Then
             numHDCPRetryCount5.Enabled = True
         Else
@@ -302,7 +302,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 6
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount6.Checked = True Then
             numHDCPRetryCount6.Enabled = True
         Else
@@ -311,7 +311,7 @@ Partial Public Class frmVideoOutput
         rMsg = SHRSend(vChannel, numHDCPRetryCount6.Value)
     End Sub
     Private Sub optRetryCount7_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryCount7.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount7.Checked = True Then
             numHDCPRetryCount7.Enabled = True
         Else
@@ -320,7 +320,7 @@ Partial Public Class frmVideoOutput
         rMsg = SHRSend(7, numHDCPRetryCount7.Value)
     End Sub
     Private Sub optRetryCount8_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryCount8.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryCount8.Checked = True Then
             numHDCPRetryCount8.Enabled = True
         Else
@@ -336,7 +336,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 5
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone5.Checked = True Then
             numHDCPRetryCount5.Enabled = False
         End If
@@ -352,21 +352,21 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 6
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone6.Checked = True Then
             numHDCPRetryCount6.Enabled = False
         End If
         rMsg = SHRSend(vChannel, 0)
     End Sub
     Private Sub optRetryNone7_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryNone7.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone7.Checked = True Then
             numHDCPRetryCount7.Enabled = False
         End If
         rMsg = SHRSend(7, 0)
     End Sub
     Private Sub optRetryNone8_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles optRetryNone8.CheckedChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If optRetryNone8.Checked = True Then
             numHDCPRetryCount8.Enabled = False
         End If
@@ -374,7 +374,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub cmbDeepColorOutput5_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbDeepColorOutput5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -399,7 +399,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 5
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbDeepColorOutput5
             .Enabled = False
             ' The whole list is passed rather than its index. Which property is read and turned
@@ -412,7 +412,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput6_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbDeepColorOutput6.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -437,7 +437,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 6
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbDeepColorOutput6
             .Enabled = False
             rMsg = SDCSend(vChannel, cmbDeepColorOutput6)
@@ -448,7 +448,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput7_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbDeepColorOutput7.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -466,7 +466,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbDeepColorOutput7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDeepColorOutput7.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbDeepColorOutput7
             .Enabled = False
             rMsg = SDCSend(7, cmbDeepColorOutput7)
@@ -477,7 +477,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbDeepColorOutput8_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbDeepColorOutput8.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -495,7 +495,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbDeepColorOutput8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDeepColorOutput8.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbDeepColorOutput8
             .Enabled = False
             rMsg = SDCSend(8, cmbDeepColorOutput8)
@@ -505,7 +505,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub cmbCECConnect5_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbCECConnect5.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -523,7 +523,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbCECConnect5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCECConnect5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         Dim vChannel As Integer
         Select Case stMachineType
             Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
@@ -555,7 +555,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 6
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbCECConnect6
             .Enabled = False
             rMsg = SCESend(vChannel, cmbCECConnect6)
@@ -565,7 +565,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub cmbCECConnect7_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbCECConnect7.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -583,7 +583,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbCECConnect7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCECConnect7.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbCECConnect7
             .Enabled = False
             rMsg = SCESend(7, cmbCECConnect7)
@@ -593,7 +593,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub cmbCECConnect8_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbCECConnect8.KeyDown
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -611,7 +611,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbCECConnect8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCECConnect8.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbCECConnect8
             .Enabled = False
             rMsg = SCESend(8, cmbCECConnect8)
@@ -623,7 +623,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub btnHDCP5_Click(sender As Object, e As EventArgs) Handles btnHDCP5.Click
         Dim vChannel As Integer
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         Select Case stMachineType
             Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 vChannel = 2
@@ -649,7 +649,7 @@ Partial Public Class frmVideoOutput
             Case Else
                 vChannel = 6
         End Select
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With btnHDCP6
             .Enabled = False
             rMsg = HAUSend(vChannel)
@@ -659,7 +659,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnHDCP7_Click(sender As Object, e As EventArgs) Handles btnHDCP7.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With btnHDCP7
             .Enabled = False
             rMsg = HAUSend(7)
@@ -669,7 +669,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnHDCP8_Click(sender As Object, e As EventArgs) Handles btnHDCP8.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With btnHDCP8
             .Enabled = False
             rMsg = HAUSend(8)
@@ -680,7 +680,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount5_Enter(sender As Object, e As EventArgs) Handles numHDCPRetryCount5.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Selects the whole number so typing replaces it rather than appending to it. Child
             ' control 1 is used as the edit box; if it is not a TextBox, the cast throws and is
             ' ignored.
@@ -699,7 +699,7 @@ Partial Public Class frmVideoOutput
     Private Sub numHDCPRetryCount5_ValueChanged(sender As Object, e As EventArgs) Handles numHDCPRetryCount5.ValueChanged
         Dim vChannel As Integer
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             Select Case stMachineType
                 Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                     vChannel = 2
@@ -710,15 +710,15 @@ Partial Public Class frmVideoOutput
             ' <> 2 ignores the events that disabling and refocusing raise, and a second command
             ' can't go out. It returns to 2 before Focus, so the Enter handler runs again and
             ' reselects the text.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             numHDCPRetryCount5.Enabled = False
             ' The count is sent directly, with no check of which retry option is checked.
             rMsg = SHRSend(vChannel, numHDCPRetryCount5.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount5.Enabled = True
             numHDCPRetryCount5.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount5.Enabled = True
             MessageBox.Show(ex.Message)
         End Try
@@ -727,7 +727,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount6_Enter(sender As Object, e As EventArgs) Handles numHDCPRetryCount6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls(1), System.Windows.Forms.TextBox).SelectAll()
         Catch ex As Exception
 
@@ -741,7 +741,7 @@ Partial Public Class frmVideoOutput
     Private Sub numHDCPRetryCount6_ValueChanged(sender As Object, e As EventArgs) Handles numHDCPRetryCount6.ValueChanged
         Dim vChannel As Integer
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             Select Case stMachineType
                 Case IXMETOR_702, IXMETOR_502
                     vChannel = 4
@@ -751,14 +751,14 @@ Partial Public Class frmVideoOutput
             End Select
             ' Same as output 5: LoadFlag stays at 1 during the send so guarded handlers ignore the
             ' side events, and it is back at 2 before Focus so Enter reselects the text.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             numHDCPRetryCount6.Enabled = False
             rMsg = SHRSend(vChannel, numHDCPRetryCount6.Value)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount6.Enabled = True
             numHDCPRetryCount6.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numHDCPRetryCount6.Enabled = True
             MessageBox.Show(ex.Message)
         End Try
@@ -766,7 +766,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numHDCPRetryCount7_Enter(sender As Object, e As EventArgs) Handles numHDCPRetryCount7.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls(1), System.Windows.Forms.TextBox).SelectAll()
         Catch ex As Exception
 

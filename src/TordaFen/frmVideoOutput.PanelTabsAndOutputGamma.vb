@@ -457,18 +457,18 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numOutputGamma1_ValueChanged(sender As Object, e As EventArgs) Handles numOutputGamma1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             ' A disabled control cannot keep focus, so disabling it during the send moves focus
             ' away. Focus() is called after re-enabling to return it.
             numOutputGamma1.Enabled = False
             Call SendBRIVIRIOCommandSetOutputGammaToUnit(1, numOutputGamma1)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numOutputGamma1.Enabled = True
             numOutputGamma1.Focus()
             Exit Sub
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numOutputGamma1.Enabled = True
 
         End Try
@@ -480,16 +480,16 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numOutputGamma2_ValueChanged(sender As Object, e As EventArgs) Handles numOutputGamma2.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numOutputGamma2.Enabled = False
             Call SendBRIVIRIOCommandSetOutputGammaToUnit(2, numOutputGamma2)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numOutputGamma2.Enabled = True
             numOutputGamma2.Focus()
             Exit Sub
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numOutputGamma2.Enabled = True
 
         End Try

@@ -6,7 +6,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbScroll1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbScroll1.MouseWheel
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             ' On combo boxes the wheel is blocked in normal use, so scrolling over the list cannot
             ' send a command by accident. The Try swallows the cast failure if the arguments are
             ' not HandledMouseEventArgs.
@@ -16,7 +16,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbScroll1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbScroll1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Return
+        If LoadFlag <> EnumLoadFlag.noEvent Then Return
         ' The combo is disabled for the duration of the synchronous send, so no second change can
         ' start before the reply arrives.
         cmbScroll1.Enabled = False
@@ -34,7 +34,7 @@ Partial Public Class frmVideoOutput
     End Function
 
     Private Sub cmbInputAspect1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbInputAspect1.KeyDown
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             ' Arrow keys are swallowed so the selection, and the device command it sends, changes
             ' only through the drop-down.
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
@@ -45,14 +45,14 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbInputAspect1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbInputAspect1.MouseWheel
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub cmbInputAspect1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbInputAspect1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Return
+        If LoadFlag <> EnumLoadFlag.noEvent Then Return
         cmbInputAspect1.Enabled = False
         rMsg = SAPSend(1, cmbInputAspect1.SelectedIndex) '*** Version 1.1.7
         cmbInputAspect1.Enabled = True
@@ -65,7 +65,7 @@ Partial Public Class frmVideoOutput
     End Function
 
     Private Sub cmbAspectProcess1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbAspectProcess1.KeyDown
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -74,14 +74,14 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbAspectProcess1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbAspectProcess1.MouseWheel
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub cmbAspectProcess1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbAspectProcess1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Return
+        If LoadFlag <> EnumLoadFlag.noEvent Then Return
         cmbAspectProcess1.Enabled = False
         rMsg = SARSend(1, cmbAspectProcess1.SelectedIndex) '*** Version 1.1.7
         cmbAspectProcess1.Enabled = True
@@ -95,7 +95,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numOverScan1_Enter(sender As Object, e As EventArgs) Handles numOverScan1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             ' Controls(1) of a NumericUpDown is its edit box. Selecting its text lets a typed
             ' value replace the old one, and any failure here is ignored.
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
@@ -110,26 +110,26 @@ Partial Public Class frmVideoOutput
     Private Sub numOverScan1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles numOverScan1.MouseWheel
         ' On numeric fields the wheel is blocked only while loading or sending. In normal use it
         ' still steps the value, and each step sends a command.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub numOverScan1_Validating(sender As Object, e As CancelEventArgs) Handles numOverScan1.Validating
         ' Validating is cancelled while a send is in progress, so focus cannot leave mid-exchange.
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub numOverScan1_ValueChanged(sender As Object, e As EventArgs) Handles numOverScan1.ValueChanged
-        If LoadFlag <> 2 Then Return
+        If LoadFlag <> EnumLoadFlag.noEvent Then Return
         ' LoadFlag 1 marks a send in progress. It stops reentrant ValueChanged sends, blocks the
         ' wheel and makes Validating cancel, so focus stays here until the reply is handled.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         numOverScan1.Enabled = False
         rMsg = SOVSend(1, numOverScan1) '*** 1.1.7
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
         numOverScan1.Enabled = True
         ' Disabling the control moves focus away, so focus is given back once the send is done.
         numOverScan1.Focus()
@@ -143,7 +143,7 @@ Partial Public Class frmVideoOutput
     End Function
 
     Private Sub cmbMonitorAspect1_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbMonitorAspect1.KeyDown
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then
                 e.Handled = True
             End If
@@ -152,14 +152,14 @@ Partial Public Class frmVideoOutput
 
     Private Sub cmbMonitorAspect1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles cmbMonitorAspect1.MouseWheel
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             CType(e, HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub cmbMonitorAspect1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMonitorAspect1.SelectedIndexChanged
-        If LoadFlag <> 2 Then Return
+        If LoadFlag <> EnumLoadFlag.noEvent Then Return
         cmbMonitorAspect1.Enabled = False
         rMsg = SUMSend(1, cmbMonitorAspect1) '*** 1.1.7
         cmbMonitorAspect1.Enabled = True
@@ -170,7 +170,7 @@ Partial Public Class frmVideoOutput
         ' LoadFlag is set to 1 for the whole exchange so that reloading the masking fields does
         ' not fire their own send handlers. It is only put back here on the path where both
         ' replies succeed.
-        Dim SaveFlag As Int32 = LoadFlag : LoadFlag = 1 : Temp = ""
+        Dim SaveFlag As Int32 = LoadFlag : LoadFlag = EnumLoadFlag.InEvent : Temp = ""
         rMsg = mSendMessage("@SNP," & pInCh & "," & pH.Value & "," & pV.Value, True, 3, False, True)
         ' InStr returns 0 when the text is absent, so any occurrence of "@ERR,1" in the reply
         ' counts as a rejection. The masking is then not reloaded.
@@ -250,7 +250,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numInPosH1_Enter(sender As Object, e As EventArgs) Handles numInPosH1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -267,30 +267,30 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosH1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles numInPosH1.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub numInPosH1_Validating(sender As Object, e As CancelEventArgs) Handles numInPosH1.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub numInPosH1_ValueChanged(sender As Object, e As EventArgs) Handles numInPosH1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Return
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
+            LoadFlag = EnumLoadFlag.InEvent
             numInPosH1.Enabled = False
             ' H and V are always sent together, so either field's change sends both current
             ' values.
             rMsg = SNPSend(1, numInPosH1, numInPosV1) '*** 1.1.7
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInPosH1.Enabled = True
             numInPosH1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInPosH1.Enabled = True
         End Try
     End Sub
@@ -327,7 +327,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub numInPosV1_Enter(sender As Object, e As EventArgs) Handles numInPosV1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -342,28 +342,28 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInPosV1_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles numInPosV1.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub numInPosV1_Validating(sender As Object, e As CancelEventArgs) Handles numInPosV1.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub numInPosV1_ValueChanged(sender As Object, e As EventArgs) Handles numInPosV1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Return
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
+            LoadFlag = EnumLoadFlag.InEvent
             numInPosV1.Enabled = False
             rMsg = SNPSend(1, numInPosH1, numInPosV1) '*** 1.1.7
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInPosV1.Enabled = True
             numInPosV1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInPosV1.Enabled = True
         End Try
     End Sub

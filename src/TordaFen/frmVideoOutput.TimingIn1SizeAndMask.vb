@@ -95,7 +95,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numInSizeH1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInSizeH1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             DirectCast(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -118,13 +118,13 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numInSizeH1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInSizeH1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
     Private Sub numInSizeH1_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles numInSizeH1.Validating
         'To prevent reading errors here at the program initialization
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
     ''' <summary>
     ''' LoadFlag 2 is the idle state. While it is 1 during the send, nested ValueChanged calls
@@ -133,8 +133,8 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numInSizeH1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numInSizeH1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Return
-            LoadFlag = 1 'To prevent reading errors here at the program initialization
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
+            LoadFlag = EnumLoadFlag.InEvent 'To prevent reading errors here at the program initialization
             ' Disabling the focused control moves focus away and raises LostFocus here. The
             ' Focus() call after the send brings it back, and GotFocus then recomputes the range.
             numInSizeH1.Enabled = False
@@ -143,11 +143,11 @@ Partial Public Class frmVideoOutput
             rMsg = SNSSend(1, numInSizeH1, numInSizeV1)
             ' If SNSSend throws, the Catch skips these lines but still sets LoadFlag back to 2 and
             ' re-enables this control.
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInSizeH1.Enabled = True
             numInSizeH1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInSizeH1.Enabled = True
         End Try
     End Sub
@@ -224,7 +224,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInSizeV1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInSizeV1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             DirectCast(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -242,27 +242,27 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInSizeV1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInSizeV1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
     Private Sub numInSizeV1_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles numInSizeV1.Validating
         'To prevent reading errors here at the program initialization
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
     Private Sub numInSizeV1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numInSizeV1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Return
-            LoadFlag = 1 'To prevent reading errors here at the program initialization
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
+            LoadFlag = EnumLoadFlag.InEvent 'To prevent reading errors here at the program initialization
             numInSizeV1.Enabled = False
             ' This sends the same pair as the horizontal handler, so the device always receives
             ' both sizes of channel 1.
             rMsg = SNSSend(1, numInSizeH1, numInSizeV1)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInSizeV1.Enabled = True
             numInSizeV1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInSizeV1.Enabled = True
 
         End Try
@@ -337,7 +337,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskLeft1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskLeft1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             DirectCast(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -355,27 +355,27 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskLeft1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInMaskLeft1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
     Private Sub numInMaskLeft1_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles numInMaskLeft1.Validating
         'To prevent reading errors here at the program initialization
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
     Private Sub numInMaskLeft1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskLeft1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Return
-            LoadFlag = 1 'To prevent reading errors here at the program initialization
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
+            LoadFlag = EnumLoadFlag.InEvent 'To prevent reading errors here at the program initialization
             numInMaskLeft1.Enabled = False
             ' Any edge change sends all four edges of channel 1. The return value is discarded, so
             ' a nack shows only in the status strip.
             SNMSend(1, numInMaskTop1, numInMaskLeft1, numInMaskRight1, numInMaskBottom1)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskLeft1.Enabled = True
             numInMaskLeft1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskLeft1.Enabled = True
         End Try
     End Sub
@@ -418,7 +418,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskTop1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskTop1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             DirectCast(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -434,27 +434,27 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskTop1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInMaskTop1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
     Private Sub numInMaskTop1_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles numInMaskTop1.Validating
         'To prevent reading errors here at the program initialization
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
     Private Sub numInMaskTop1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskTop1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Return
-            LoadFlag = 1 'To prevent reading errors here at the program initialization
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
+            LoadFlag = EnumLoadFlag.InEvent 'To prevent reading errors here at the program initialization
             numInMaskTop1.Enabled = False
             ' This sends the same four edges as the other mask handlers, so the edge order in
             ' SNMSend applies here too.
             SNMSend(1, numInMaskTop1, numInMaskLeft1, numInMaskRight1, numInMaskBottom1)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskTop1.Enabled = True
             numInMaskTop1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskTop1.Enabled = True
 
         End Try
@@ -497,7 +497,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskRight1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskRight1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             DirectCast(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -515,25 +515,25 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskRight1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInMaskRight1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
     Private Sub numInMaskRight1_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles numInMaskRight1.Validating
         'To prevent reading errors here at the program initialization
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
     Private Sub numInMaskRight1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskRight1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Return
-            LoadFlag = 1 'To prevent reading errors here at the program initialization
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
+            LoadFlag = EnumLoadFlag.InEvent 'To prevent reading errors here at the program initialization
             numInMaskRight1.Enabled = False
             SNMSend(1, numInMaskTop1, numInMaskLeft1, numInMaskRight1, numInMaskBottom1)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight1.Enabled = True
             numInMaskRight1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight1.Enabled = True
 
         End Try
@@ -576,7 +576,7 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskBottom1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskBottom1.Enter
         Try
-            If LoadFlag <> 2 Then Return
+            If LoadFlag <> EnumLoadFlag.noEvent Then Return
             DirectCast(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
 
@@ -594,13 +594,13 @@ Partial Public Class frmVideoOutput
     End Sub
     Private Sub numInMaskBottom1_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles numInMaskBottom1.MouseWheel
         'To prevent users from using the Scroll wheel control
-        If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
     End Sub
     ' Keyboard: 'Validating'
     ' No macro supported here
     Private Sub numInMaskBottom1_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles numInMaskBottom1.Validating
         'To prevent reading errors here at the program initialization
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
 End Class

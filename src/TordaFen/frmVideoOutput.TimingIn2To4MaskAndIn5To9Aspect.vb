@@ -11,7 +11,7 @@ Partial Public Class frmVideoOutput
         Try
             ' Only while LoadFlag is 2. Any exception from the cast is swallowed, so focus still
             ' arrives even if nothing is selected.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -29,13 +29,13 @@ Partial Public Class frmVideoOutput
         ' The wheel is swallowed unless LoadFlag is 2, so the value cannot step while a send or
         ' auto detection runs. Windows Forms raises MouseWheel with HandledMouseEventArgs, and
         ' setting Handled stops the up-down from stepping.
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskRight3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight3.Validating
         ' LoadFlag 1 means a value is being sent. Cancelling validation keeps focus on this
         ' control, so no other field can be edited until the send ends.
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -46,29 +46,29 @@ Partial Public Class frmVideoOutput
         Try
             ' Skips changes made while loading, during auto detection, or during another send.
             ' This also stops the send below from re-entering through a second ValueChanged.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Set before the send so every other handler stands still and Validating holds focus
             ' here.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             ' A disabled control takes no input, so no further steps can arrive while the send is
             ' in progress.
             numInMaskRight3.Enabled = False
             SNMSend(3, numInMaskTop3, numInMaskLeft3, numInMaskRight3, numInMaskBottom3)
             ' Cleared before re-enabling so the control is live only once the handlers accept
             ' changes again.
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight3.Enabled = True
             ' Disabling the focused control moved focus away; this returns it so editing can go
             ' on.
             numInMaskRight3.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight3.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskRight4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInMaskRight4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -83,11 +83,11 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskRight4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskRight4.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskRight4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -96,21 +96,21 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numInMaskRight4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numInMaskRight4.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskRight4.Enabled = False
             SNMSend(4, numInMaskTop4, numInMaskLeft4, numInMaskRight4, numInMaskBottom4)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight4.Enabled = True
             numInMaskRight4.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight4.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskBottom2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInMaskBottom2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -125,11 +125,11 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskBottom2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom2.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskBottom2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom2.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -138,21 +138,21 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numInMaskBottom2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numInMaskBottom2.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskBottom2.Enabled = False
             SNMSend(2, numInMaskTop2, numInMaskLeft2, numInMaskRight2, numInMaskBottom2)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom2.Enabled = True
             numInMaskBottom2.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom2.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskBottom3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInMaskBottom3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -167,11 +167,11 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskBottom3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom3.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskBottom3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom3.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -180,21 +180,21 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numInMaskBottom3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numInMaskBottom3.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskBottom3.Enabled = False
             SNMSend(3, numInMaskTop3, numInMaskLeft3, numInMaskRight3, numInMaskBottom3)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom3.Enabled = True
             numInMaskBottom3.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom3.Enabled = True
         End Try
     End Sub
     Private Sub numInMaskBottom4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numInMaskBottom4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -209,11 +209,11 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numInMaskBottom4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom4.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numInMaskBottom4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom4.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -221,15 +221,15 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numInMaskBottom4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numInMaskBottom4.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskBottom4.Enabled = False
             SNMSend(4, numInMaskTop4, numInMaskLeft4, numInMaskRight4, numInMaskBottom4)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom4.Enabled = True
             numInMaskBottom4.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom4.Enabled = True
         End Try
     End Sub
@@ -237,7 +237,7 @@ Partial Public Class frmVideoOutput
     ''' Runs automatic input detection for input 2, only after the user confirms.
     ''' </summary>
     Private Sub btnInAuto2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnInAuto2.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         ' While gTimeOutFlag is set nothing is sent. STR003 is shown and LoadFlag is left at 2.
         If gTimeOutFlag Then
             MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
@@ -247,7 +247,7 @@ Partial Public Class frmVideoOutput
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Sub
         ' LoadFlag 0, not 1. Every handler then skips sending, so any value or selection change
         ' raised during the call is not sent back. Validating also does not hold focus.
-        LoadFlag = 0
+        LoadFlag = EnumLoadFlag.InLoad
         btnInAuto2.Enabled = False
         ' Passes every position, size, mask, aspect and overscan control of input 2. rMsg is
         ' shared by all handlers and keeps only the latest reply.
@@ -259,54 +259,54 @@ Partial Public Class frmVideoOutput
         End If
         btnInAuto2.Enabled = True
         ' Restored last, so no handler reacts until the button is usable again.
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     ''' <summary>
     ''' Same steps as input 2, with the controls of input 3.
     ''' </summary>
     Private Sub btnInAuto3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnInAuto3.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If gTimeOutFlag Then
             MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
             Exit Sub
         End If
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Sub
-        LoadFlag = 0
+        LoadFlag = EnumLoadFlag.InLoad
         btnInAuto3.Enabled = False
         rMsg = IASSend(3, numInPosH3, numInPosV3, numInSizeH3, numInSizeV3, numInMaskTop3, numInMaskLeft3, numInMaskRight3, numInMaskBottom3, cmbInputAspect3, cmbAspectProcess3, numOverScan3, True)
         If InStr(rMsg, "@IAS") <> 0 Then
             MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
         End If
         btnInAuto3.Enabled = True
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
 
     ''' <summary>
     ''' Same steps as input 2, with the controls of input 4.
     ''' </summary>
     Private Sub btnInAuto4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnInAuto4.Click
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If gTimeOutFlag Then
             MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
             Exit Sub
         End If
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Sub
-        LoadFlag = 0
+        LoadFlag = EnumLoadFlag.InLoad
         btnInAuto4.Enabled = False
         rMsg = IASSend(4, numInPosH4, numInPosV4, numInSizeH4, numInSizeV4, numInMaskTop4, numInMaskLeft4, numInMaskRight4, numInMaskBottom4, cmbInputAspect4, cmbAspectProcess4, numOverScan4, True)
         If InStr(rMsg, "@IAS") <> 0 Then
             MsgBox(My.Resources.STR042, MsgBoxStyle.Information)
         End If
         btnInAuto4.Enabled = True
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
     End Sub
     ''' <summary>
     ''' Arrow keys are swallowed only while LoadFlag is 2, so the selection changes only through the
     ''' list. In other states the keys pass through, but SelectedIndexChanged then sends nothing.
     ''' </summary>
     Private Sub cmbInputAspect5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbInputAspect5.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -316,7 +316,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbInputAspect5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbInputAspect5.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -328,7 +328,7 @@ Partial Public Class frmVideoOutput
     ''' controls stay live during the send; only this box is disabled.
     ''' </summary>
     Private Sub cmbInputAspect5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInputAspect5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbInputAspect5.Enabled = False
         rMsg = SAPSend(5, cmbInputAspect5.SelectedIndex)
         cmbInputAspect5.Enabled = True
@@ -337,7 +337,7 @@ Partial Public Class frmVideoOutput
     ''' Same key rule as input 5.
     ''' </summary>
     Private Sub cmbInputAspect6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbInputAspect6.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -346,7 +346,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbInputAspect6_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbInputAspect6.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -356,7 +356,7 @@ Partial Public Class frmVideoOutput
     ''' Same as input 5: SAPSend with input 6 and the selected index.
     ''' </summary>
     Private Sub cmbInputAspect6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInputAspect6.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbInputAspect6.Enabled = False
         rMsg = SAPSend(6, cmbInputAspect6.SelectedIndex)
         cmbInputAspect6.Enabled = True
@@ -365,7 +365,7 @@ Partial Public Class frmVideoOutput
     ''' Same key rule as input 5.
     ''' </summary>
     Private Sub cmbInputAspect7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbInputAspect7.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -374,7 +374,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbInputAspect7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbInputAspect7.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -384,7 +384,7 @@ Partial Public Class frmVideoOutput
     ''' Same as input 5, for input 7.
     ''' </summary>
     Private Sub cmbInputAspect7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInputAspect7.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbInputAspect7.Enabled = False
         rMsg = SAPSend(7, cmbInputAspect7.SelectedIndex)
         cmbInputAspect7.Enabled = True
@@ -393,7 +393,7 @@ Partial Public Class frmVideoOutput
     ''' Same key rule as input 5.
     ''' </summary>
     Private Sub cmbInputAspect8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbInputAspect8.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -402,7 +402,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbInputAspect8_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbInputAspect8.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -412,7 +412,7 @@ Partial Public Class frmVideoOutput
     ''' Same as input 5, for input 8.
     ''' </summary>
     Private Sub cmbInputAspect8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInputAspect8.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbInputAspect8.Enabled = False
         rMsg = SAPSend(8, cmbInputAspect8.SelectedIndex)
         cmbInputAspect8.Enabled = True
@@ -421,7 +421,7 @@ Partial Public Class frmVideoOutput
     ''' Same key rule as input 5.
     ''' </summary>
     Private Sub cmbInputAspect9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbInputAspect9.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -430,7 +430,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbInputAspect9_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbInputAspect9.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -440,7 +440,7 @@ Partial Public Class frmVideoOutput
     ''' Same as input 5, for input 9.
     ''' </summary>
     Private Sub cmbInputAspect9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInputAspect9.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbInputAspect9.Enabled = False
         rMsg = SAPSend(9, cmbInputAspect9.SelectedIndex)
         cmbInputAspect9.Enabled = True
@@ -449,7 +449,7 @@ Partial Public Class frmVideoOutput
     ''' Arrow keys are blocked only while LoadFlag is 2, as on the input aspect boxes.
     ''' </summary>
     Private Sub cmbAspectProcess5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbAspectProcess5.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -458,7 +458,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbAspectProcess5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbAspectProcess5.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -469,7 +469,7 @@ Partial Public Class frmVideoOutput
     ''' send, and LoadFlag stays at 2.
     ''' </summary>
     Private Sub cmbAspectProcess5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAspectProcess5.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbAspectProcess5.Enabled = False
         rMsg = SARSend(5, cmbAspectProcess5.SelectedIndex)
         cmbAspectProcess5.Enabled = True
@@ -478,7 +478,7 @@ Partial Public Class frmVideoOutput
     ''' Same key rule as input 5.
     ''' </summary>
     Private Sub cmbAspectProcess6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbAspectProcess6.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -487,7 +487,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbAspectProcess6_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbAspectProcess6.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -497,7 +497,7 @@ Partial Public Class frmVideoOutput
     ''' Same as input 5, for input 6.
     ''' </summary>
     Private Sub cmbAspectProcess6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAspectProcess6.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbAspectProcess6.Enabled = False
         rMsg = SARSend(6, cmbAspectProcess6.SelectedIndex)
         cmbAspectProcess6.Enabled = True
@@ -506,7 +506,7 @@ Partial Public Class frmVideoOutput
     ''' Same key rule as input 5.
     ''' </summary>
     Private Sub cmbAspectProcess7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbAspectProcess7.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -515,7 +515,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbAspectProcess7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbAspectProcess7.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -525,7 +525,7 @@ Partial Public Class frmVideoOutput
     ''' Same as input 5, for input 7.
     ''' </summary>
     Private Sub cmbAspectProcess7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAspectProcess7.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbAspectProcess7.Enabled = False
         rMsg = SARSend(7, cmbAspectProcess7.SelectedIndex)
         cmbAspectProcess7.Enabled = True
@@ -534,7 +534,7 @@ Partial Public Class frmVideoOutput
     ''' Same key rule as input 5.
     ''' </summary>
     Private Sub cmbAspectProcess8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbAspectProcess8.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -543,7 +543,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbAspectProcess8_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbAspectProcess8.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -553,7 +553,7 @@ Partial Public Class frmVideoOutput
     ''' Same as input 5, for input 8.
     ''' </summary>
     Private Sub cmbAspectProcess8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAspectProcess8.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbAspectProcess8.Enabled = False
         rMsg = SARSend(8, cmbAspectProcess8.SelectedIndex)
         cmbAspectProcess8.Enabled = True
@@ -562,7 +562,7 @@ Partial Public Class frmVideoOutput
     ''' Same key rule as input 5.
     ''' </summary>
     Private Sub cmbAspectProcess9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbAspectProcess9.KeyDown
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Then e.Handled = True
     End Sub
 
@@ -571,7 +571,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub cmbAspectProcess9_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbAspectProcess9.MouseWheel
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         Catch ex As Exception
         End Try
@@ -581,7 +581,7 @@ Partial Public Class frmVideoOutput
     ''' Same as input 5, for input 9.
     ''' </summary>
     Private Sub cmbAspectProcess9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAspectProcess9.SelectedIndexChanged
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         cmbAspectProcess9.Enabled = False
         rMsg = SARSend(9, cmbAspectProcess9.SelectedIndex)
         cmbAspectProcess9.Enabled = True
@@ -592,7 +592,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numOverScan5_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numOverScan5.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -606,14 +606,14 @@ Partial Public Class frmVideoOutput
     ''' The wheel is swallowed unless LoadFlag is 2.
     ''' </summary>
     Private Sub numOverScan5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan5.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     ''' <summary>
     ''' Holds focus here while a send is in progress.
     ''' </summary>
     Private Sub numOverScan5_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numOverScan5.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -621,11 +621,11 @@ Partial Public Class frmVideoOutput
     ''' SOVSend. There is no Try here, so an exception from the send leaves this handler.
     ''' </summary>
     Private Sub numOverScan5_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numOverScan5.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         numOverScan5.Enabled = False
         rMsg = SOVSend(5, numOverScan5)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
         numOverScan5.Enabled = True
         numOverScan5.Focus()
     End Sub
@@ -634,7 +634,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numOverScan6_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numOverScan6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -645,22 +645,22 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numOverScan6_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan6.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numOverScan6_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numOverScan6.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
     ''' Same steps as input 5, for input 6.
     ''' </summary>
     Private Sub numOverScan6_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numOverScan6.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         numOverScan6.Enabled = False
         rMsg = SOVSend(6, numOverScan6)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
         numOverScan6.Enabled = True
         numOverScan6.Focus()
     End Sub
@@ -669,7 +669,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub numOverScan7_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles numOverScan7.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(Me.ActiveControl.Controls.Item(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -680,22 +680,22 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub numOverScan7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numOverScan7.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub numOverScan7_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numOverScan7.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     ''' <summary>
     ''' Same steps as input 5, for input 7.
     ''' </summary>
     Private Sub numOverScan7_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numOverScan7.ValueChanged
-        If LoadFlag <> 2 Then Exit Sub
-        LoadFlag = 1
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+        LoadFlag = EnumLoadFlag.InEvent
         numOverScan7.Enabled = False
         rMsg = SOVSend(7, numOverScan7)
-        LoadFlag = 2
+        LoadFlag = EnumLoadFlag.noEvent
         numOverScan7.Enabled = True
         numOverScan7.Focus()
     End Sub

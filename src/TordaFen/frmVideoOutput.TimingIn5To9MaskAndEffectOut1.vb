@@ -5,7 +5,7 @@ Partial Public Class frmVideoOutput
 #Region "Mask right"
     Private Sub numInMaskRight7_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskRight7.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Controls(1) of a NumericUpDown is its edit box. Selecting all its text makes typing
             ' replace the value. If ActiveControl is some other control, the cast fails and the
             ' exception is swallowed.
@@ -22,7 +22,7 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskRight7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight7.Validating
         ' While a send is in progress, cancelling validation keeps focus on the control and stops
         ' the typed text from being committed as a new value.
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
@@ -30,29 +30,29 @@ Partial Public Class frmVideoOutput
         Try
             ' LoadFlag 2 is the only state in which an edit is sent. Values set in code while
             ' LoadFlag is anything else change the control without sending a command.
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' LoadFlag 1 marks a send in progress. Any ValueChanged raised during the send exits
             ' at the guard above, so one edit produces one command.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             ' Disabling the control stops further clicks or typing from queuing up while
             ' mSendMessage waits for the device.
             numInMaskRight7.Enabled = False
             ' The channel number, not an index, is passed, and all four edges of channel 7 go out
             ' together. Changing only the right edge still resends top, left and bottom.
             SNMSend(7, numInMaskTop7, numInMaskLeft7, numInMaskRight7, numInMaskBottom7)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight7.Enabled = True
             ' Disabling the control moved focus away, so focus is put back after the send.
             numInMaskRight7.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight7.Enabled = True
         End Try
     End Sub
 
     Private Sub numInMaskRight8_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskRight8.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -66,12 +66,12 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskRight8_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskRight8.MouseWheel
         ' Marking the wheel event handled stops the wheel from changing the value unless the form
         ' is ready to send.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskRight8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight8.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
@@ -79,23 +79,23 @@ Partial Public Class frmVideoOutput
         Try
             ' This uses the same send guard as channel 7. Edits made while LoadFlag is not 2 are
             ' not sent.
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskRight8.Enabled = False
             ' The whole edge set of channel 8 is resent, not only the right edge.
             SNMSend(8, numInMaskTop8, numInMaskLeft8, numInMaskRight8, numInMaskBottom8)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight8.Enabled = True
             numInMaskRight8.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight8.Enabled = True
         End Try
     End Sub
 
     Private Sub numInMaskRight9_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskRight9.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -107,27 +107,27 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numInMaskRight9)
     End Sub
     Private Sub numInMaskRight9_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskRight9.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskRight9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskRight9.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numInMaskRight9_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numInMaskRight9.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskRight9.Enabled = False
             ' All four edges of channel 9 are resent.
             SNMSend(9, numInMaskTop9, numInMaskLeft9, numInMaskRight9, numInMaskBottom9)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight9.Enabled = True
             numInMaskRight9.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskRight9.Enabled = True
         End Try
     End Sub
@@ -137,7 +137,7 @@ Partial Public Class frmVideoOutput
 #Region "Mask bottom"
     Private Sub numInMaskBottom5_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskBottom5.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -149,34 +149,34 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numInMaskBottom5)
     End Sub
     Private Sub numInMaskBottom5_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom5.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom5_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom5.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numInMaskBottom5_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numInMaskBottom5.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskBottom5.Enabled = False
             ' A bottom edge change resends all four edges of channel 5.
             SNMSend(5, numInMaskTop5, numInMaskLeft5, numInMaskRight5, numInMaskBottom5)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom5.Enabled = True
             numInMaskBottom5.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom5.Enabled = True
         End Try
     End Sub
 
     Private Sub numInMaskBottom6_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskBottom6.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -188,34 +188,34 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numInMaskBottom6)
     End Sub
     Private Sub numInMaskBottom6_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom6.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom6.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numInMaskBottom6_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numInMaskBottom6.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskBottom6.Enabled = False
             ' All four edges of channel 6 are resent.
             SNMSend(6, numInMaskTop6, numInMaskLeft6, numInMaskRight6, numInMaskBottom6)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom6.Enabled = True
             numInMaskBottom6.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom6.Enabled = True
         End Try
     End Sub
 
     Private Sub numInMaskBottom7_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskBottom7.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -227,34 +227,34 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numInMaskBottom7)
     End Sub
     Private Sub numInMaskBottom7_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom7.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom7_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom7.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numInMaskBottom7_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numInMaskBottom7.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskBottom7.Enabled = False
             ' This is the same command the right-edge handler of channel 7 sends.
             SNMSend(7, numInMaskTop7, numInMaskLeft7, numInMaskRight7, numInMaskBottom7)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom7.Enabled = True
             numInMaskBottom7.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom7.Enabled = True
         End Try
     End Sub
 
     Private Sub numInMaskBottom8_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskBottom8.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -266,34 +266,34 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numInMaskBottom8)
     End Sub
     Private Sub numInMaskBottom8_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom8.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom8_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom8.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numInMaskBottom8_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numInMaskBottom8.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskBottom8.Enabled = False
             ' This is the same command the right-edge handler of channel 8 sends.
             SNMSend(8, numInMaskTop8, numInMaskLeft8, numInMaskRight8, numInMaskBottom8)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom8.Enabled = True
             numInMaskBottom8.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom8.Enabled = True
         End Try
     End Sub
 
     Private Sub numInMaskBottom9_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numInMaskBottom9.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -305,27 +305,27 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numInMaskBottom9)
     End Sub
     Private Sub numInMaskBottom9_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numInMaskBottom9.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numInMaskBottom9_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numInMaskBottom9.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numInMaskBottom9_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numInMaskBottom9.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numInMaskBottom9.Enabled = False
             ' This is the same command the right-edge handler of channel 9 sends.
             SNMSend(9, numInMaskTop9, numInMaskLeft9, numInMaskRight9, numInMaskBottom9)
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom9.Enabled = True
             numInMaskBottom9.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom9.Enabled = True
         End Try
     End Sub
@@ -347,7 +347,7 @@ Partial Public Class frmVideoOutput
     End Function
     Private Sub numBri1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numBri1.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -356,36 +356,36 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numBri1)
     End Sub
     Private Sub numBri1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numBri1.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numBri1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBri1.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numBri1_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numBri1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numBri1.Enabled = False
 
             ' Any returned text is ignored. The error status is shown inside SOBSend.
             SOBSend(1, numBri1)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numBri1.Enabled = True
             numBri1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numBri1.Enabled = True
         End Try
     End Sub
 
     Private Sub numBri2_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numBri2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -394,35 +394,35 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numBri2)
     End Sub
     Private Sub numBri2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numBri2.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numBri2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBri2.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numBri2_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numBri2.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numBri2.Enabled = False
 
             SOBSend(2, numBri2)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numBri2.Enabled = True
             numBri2.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numBri2.Enabled = True
         End Try
     End Sub
 
     Private Sub numBri3_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numBri3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -431,35 +431,35 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numBri3)
     End Sub
     Private Sub numBri3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numBri3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numBri3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numBri3.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numBri3_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numBri3.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numBri3.Enabled = False
 
             SOBSend(3, numBri3)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numBri3.Enabled = True
             numBri3.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numBri3.Enabled = True
         End Try
     End Sub
 
     Private Sub numBri4_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numBri4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -481,7 +481,7 @@ Partial Public Class frmVideoOutput
     End Function
     Private Sub numConR1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numConR1.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -490,37 +490,37 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numConR1)
     End Sub
     Private Sub numConR1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numConR1.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numConR1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numConR1.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numConR1_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numConR1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numConR1.Enabled = False
 
             ' All three colour controls are passed, so changing red also resends the current green
             ' and blue of channel 1.
             SOCSend(1, numConR1, numConG1, numConB1)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConR1.Enabled = True
             numConR1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConR1.Enabled = True
         End Try
     End Sub
 
     Private Sub numConG1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numConG1.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -529,37 +529,37 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numConG1)
     End Sub
     Private Sub numConG1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numConG1.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numConG1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numConG1.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numConG1_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numConG1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numConG1.Enabled = False
 
             ' This is the same single command as the red handler. Only the control that gets
             ' disabled and refocused differs.
             SOCSend(1, numConR1, numConG1, numConB1)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConG1.Enabled = True
             numConG1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConG1.Enabled = True
         End Try
     End Sub
 
     Private Sub numConB1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles numConB1.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             DirectCast(Me.ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -568,30 +568,30 @@ Partial Public Class frmVideoOutput
         mNumericUpDownLostFocus(numConB1)
     End Sub
     Private Sub numConB1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles numConB1.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is HandledMouseEventArgs Then DirectCast(e, HandledMouseEventArgs).Handled = True
         End If
     End Sub
     Private Sub numConB1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles numConB1.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
     Private Sub numConB1_ValueChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles numConB1.ValueChanged
         Try
-            If LoadFlag <> 2 Then Exit Sub
-            LoadFlag = 1
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+            LoadFlag = EnumLoadFlag.InEvent
             numConB1.Enabled = False
 
             ' This is the same single command as the red handler. Only the control that gets
             ' disabled and refocused differs.
             SOCSend(1, numConR1, numConG1, numConB1)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConB1.Enabled = True
             numConB1.Focus()
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numConB1.Enabled = True
         End Try
     End Sub
@@ -652,14 +652,14 @@ Partial Public Class frmVideoOutput
     Private Sub btnEffect1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEffect1.Click
         Dim msClickedButton As Button
 
-        If LoadFlag <> 2 Then Exit Sub
+        If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         ' Cancel leaves the device and the controls untouched.
         If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Sub
 
         ' LoadFlag must be 1 before ODCSend runs. ODCSend writes the read-back values into
         ' numBri1, numConR1 and the other controls, and their ValueChanged handlers would
         ' otherwise send those values straight back as SOB/SOC commands.
-        LoadFlag = 1
+        LoadFlag = EnumLoadFlag.InEvent
         msClickedButton = btnEffect1
         msClickedButton.Enabled = False
 
@@ -676,7 +676,7 @@ Partial Public Class frmVideoOutput
             msClickedButton.Select()
             ' LoadFlag goes back to 2 last, so Select() on the button cannot start any value-change
             ' sends.
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
         End Try
     End Sub
 #End Region

@@ -6,10 +6,10 @@ Partial Public Class frmVideoOutput
         ' LoadFlag 2 means the form is idle and editable, and 1 means a send or reload is in
         ' progress. Dropping to 1 keeps the value-changed handlers of fields refreshed during the
         ' sends from issuing commands of their own.
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             Dim myLoadFlag As Integer
             myLoadFlag = LoadFlag
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
             cmbResolution1.Enabled = False
             SOTSend(1, cmbResolution1, lblResolution1, NumPosH1, NumPosV1, NumSizeH1, NumSizeV1, NumMaskTop1, NumMaskLeft1, NumMaskRight1, NumMaskBottom1)
             ' After the resolution command, position and masking are resent for every output up to
@@ -36,7 +36,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub SetBackColor(pCh As Integer, pPicturebox As PictureBox)
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             ' The dialog opens on the current colour, so cancelling leaves both the swatch and the
             ' device unchanged.
             ColorDialog1.Color = pPicturebox.BackColor
@@ -53,7 +53,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnBackColor1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBackColor1.Click
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             ' The button stays disabled until the dialog and the send have returned.
             btnBackColor1.Enabled = False
             SetBackColor(1, picBackColor1)
@@ -138,7 +138,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumPosH1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles NumPosH1.Enter
         Try
-            If LoadFlag = 2 Then
+            If LoadFlag = EnumLoadFlag.noEvent Then
                 ' Controls(1) of a NumericUpDown is its edit box, and selecting its text lets
                 ' typing replace the whole value. A failed cast is swallowed and only skips the
                 ' selection.
@@ -161,22 +161,22 @@ Partial Public Class frmVideoOutput
     Private Sub NumPosH1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumPosH1.MouseWheel
         ' While LoadFlag is not 2, the wheel is marked handled so it cannot change the value and
         ' trigger a send.
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumPosH1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumPosH1.Validating
         ' Cancelling validation while LoadFlag is 1 keeps focus on the field during a send or
         ' reload.
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub NumH1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumPosH1.ValueChanged
         Try
-            If LoadFlag = 2 Then
+            If LoadFlag = EnumLoadFlag.noEvent Then
                 ' The flag drops to 1 and the control is disabled so the reload inside SOPSend
                 ' cannot re-enter this handler or start a second send. Focus is restored
                 ' afterwards, because disabling the focused control moves focus elsewhere.
-                LoadFlag = 1
+                LoadFlag = EnumLoadFlag.InEvent
                 NumPosH1.Enabled = False
                 If NumPosH1.Value > NumPosH1.Maximum Then
                     NumPosH1.Value = NumPosH1.Maximum
@@ -184,12 +184,12 @@ Partial Public Class frmVideoOutput
                 ' Both axes are sent, since @SOP carries horizontal and vertical position
                 ' together.
                 rMsg = SOPSend(1, NumPosH1, NumPosV1)
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
                 NumPosH1.Enabled = True
                 NumPosH1.Focus()
             End If
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumPosH1.Enabled = True
 
         End Try
@@ -238,7 +238,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumPosV1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles NumPosV1.Enter
         Try
-            If LoadFlag = 2 Then
+            If LoadFlag = EnumLoadFlag.noEvent Then
                 CType(Me.ActiveControl.Controls(1), System.Windows.Forms.TextBox).SelectAll()
             End If
         Catch ex As Exception
@@ -254,27 +254,27 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumPosV1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumPosV1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumPosV1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumPosV1.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub NumV1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumPosV1.ValueChanged
         Try
-            If LoadFlag = 2 Then
-                LoadFlag = 1
+            If LoadFlag = EnumLoadFlag.noEvent Then
+                LoadFlag = EnumLoadFlag.InEvent
                 NumPosV1.Enabled = False
                 ' The cached Output(0) entry is updated before the command is sent.
                 Output(0).PosV = NumPosV1.Value
                 rMsg = SOPSend(1, NumPosH1, NumPosV1)
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
                 NumPosV1.Enabled = True
                 NumPosV1.Focus()
             End If
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumPosV1.Enabled = True
 
         End Try
@@ -366,7 +366,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumSizeH1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles NumSizeH1.Enter
         Try
-            If LoadFlag = 2 Then
+            If LoadFlag = EnumLoadFlag.noEvent Then
                 CType(Me.ActiveControl.Controls(1), System.Windows.Forms.TextBox).SelectAll()
             End If
         Catch ex As Exception
@@ -375,7 +375,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumSizeH1_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles NumSizeH1.GotFocus
         ' Limits are changed only while the form is editable.
-        If LoadFlag = 2 Then SetValueOutputSizeH(1)
+        If LoadFlag = EnumLoadFlag.noEvent Then SetValueOutputSizeH(1)
     End Sub
 
     Private Sub NumSizeH1_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles NumSizeH1.LostFocus
@@ -383,28 +383,28 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumSizeH1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeH1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumSizeH1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeH1.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub NumSizeH1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumSizeH1.ValueChanged
         Try
-            If LoadFlag = 2 Then
-                LoadFlag = 1
+            If LoadFlag = EnumLoadFlag.noEvent Then
+                LoadFlag = EnumLoadFlag.InEvent
                 NumSizeH1.Enabled = False
                 ' The cached width is stored before sending, and both size fields are passed,
                 ' since @SOS carries width and height together.
                 Output(0).SizeH = NumSizeH1.Value
                 rMsg = SOSSend(1, NumSizeH1, NumSizeV1)
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
                 NumSizeH1.Enabled = True
                 NumSizeH1.Focus()
             End If
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumSizeH1.Enabled = True
 
         End Try
@@ -451,7 +451,7 @@ Partial Public Class frmVideoOutput
 
     Private Sub NumSizeV1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles NumSizeV1.Enter
         Try
-            If LoadFlag = 2 Then
+            If LoadFlag = EnumLoadFlag.noEvent Then
                 CType(Me.ActiveControl.Controls(1), System.Windows.Forms.TextBox).SelectAll()
             End If
         Catch ex As Exception
@@ -467,26 +467,26 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumSizeV1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeV1.MouseWheel
-        If LoadFlag <> 2 AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
+        If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
     End Sub
 
     Private Sub NumSizeV1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeV1.Validating
-        If LoadFlag = 1 Then e.Cancel = True
+        If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
     End Sub
 
     Private Sub NumSizeV1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumSizeV1.ValueChanged
         Try
-            If LoadFlag = 2 Then
-                LoadFlag = 1
+            If LoadFlag = EnumLoadFlag.noEvent Then
+                LoadFlag = EnumLoadFlag.InEvent
                 NumSizeV1.Enabled = False
                 Output(0).SizeV = NumSizeV1.Value
                 rMsg = SOSSend(1, NumSizeH1, NumSizeV1)
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
                 NumSizeV1.Enabled = True
                 NumSizeV1.Focus()
             End If
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumSizeV1.Enabled = True
 
         End Try

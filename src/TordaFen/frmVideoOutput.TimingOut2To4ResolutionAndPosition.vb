@@ -9,20 +9,20 @@ Partial Public Class frmVideoOutput
 
     Private Sub numInMaskBottom1_ValueChanged(sender As Object, e As EventArgs) Handles numInMaskBottom1.ValueChanged
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
 
             ' LoadFlag 1 makes the other value handlers ignore changes until this send ends. It
             ' also makes the Validating handlers cancel, so focus cannot leave mid-send.
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
 
             numInMaskBottom1.Enabled = False
 
             ' All four mask controls of channel 1 are passed, not only the one that changed.
             SNMSend(1, numInMaskTop1, numInMaskLeft1, numInMaskRight1, numInMaskBottom1)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             numInMaskBottom1.Enabled = True
             ' Disabling the control during the send can move focus away, so focus is put back
@@ -30,7 +30,7 @@ Partial Public Class frmVideoOutput
             numInMaskBottom1.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             numInMaskBottom1.Enabled = True
             Exit Sub
         End Try
@@ -125,7 +125,7 @@ Partial Public Class frmVideoOutput
     End Function
     Private Sub btnInAuto1_Click(sender As Object, e As EventArgs) Handles btnInAuto1.Click
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
 
@@ -142,7 +142,7 @@ Partial Public Class frmVideoOutput
             ' LoadFlag 0 covers the whole run. IASSend rewrites the aspect, position, size and
             ' mask controls, and every change handler here acts only when LoadFlag is 2, so none
             ' of the reloaded values is sent back to the device.
-            LoadFlag = 0
+            LoadFlag = EnumLoadFlag.InLoad
 
             btnInAuto1.Enabled = False
 
@@ -156,7 +156,7 @@ Partial Public Class frmVideoOutput
             End If
 
             btnInAuto1.Enabled = True
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
         Catch ex As Exception
             Console.WriteLine("btnInAuto1 Error !!! " & ex.Message)
@@ -166,14 +166,14 @@ Partial Public Class frmVideoOutput
     Private Sub cmbResolution2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbResolution2.KeyDown
         ' While idle, arrow keys are swallowed so that stepping through the list cannot send a new
         ' resolution for each item passed.
-        If LoadFlag = 2 AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
+        If LoadFlag = EnumLoadFlag.noEvent AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub cmbResolution2_MouseWheel(sender As Object, e As MouseEventArgs) Handles cmbResolution2.MouseWheel
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
             ' For MouseWheel, Windows Forms passes HandledMouseEventArgs, and setting Handled
@@ -185,31 +185,31 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbResolution2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbResolution2.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             ' Resolutions for outputs 2 to 4 are sent only when Output(0) (output 1) has FrameLock
             ' 0. Otherwise the new selection stays on screen but nothing is sent.
             If Output(0).FrameLock = 0 Then
                 ' SOTSend is handed this output's position, size and mask controls. LoadFlag 0
                 ' keeps their ValueChanged handlers silent if SOTSend updates them.
-                LoadFlag = 0
+                LoadFlag = EnumLoadFlag.InLoad
 
                 cmbResolution2.Enabled = False
 
                 SOTSend(2, cmbResolution2, lblResolution2, NumPosH2, NumPosV2, NumSizeH2, NumSizeV2, NumMaskTop2, NumMaskLeft2, NumMaskRight2, NumMaskBottom2)
 
                 cmbResolution2.Enabled = True
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
             End If
         End If
     End Sub
     Private Sub cmbResolution3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbResolution3.KeyDown
-        If LoadFlag = 2 AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
+        If LoadFlag = EnumLoadFlag.noEvent AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
             e.Handled = True
         End If
     End Sub
     Private Sub cmbResolution3_MouseWheel(sender As Object, e As MouseEventArgs) Handles cmbResolution3.MouseWheel
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
@@ -219,27 +219,27 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbResolution3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbResolution3.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             If Output(0).FrameLock = 0 Then
-                LoadFlag = 0
+                LoadFlag = EnumLoadFlag.InLoad
 
                 cmbResolution3.Enabled = False
 
                 SOTSend(3, cmbResolution3, lblResolution3, NumPosH3, NumPosV3, NumSizeH3, NumSizeV3, NumMaskTop3, NumMaskLeft3, NumMaskRight3, NumMaskBottom3)
 
                 cmbResolution3.Enabled = True
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
             End If
         End If
     End Sub
     Private Sub cmbResolution4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbResolution4.KeyDown
-        If LoadFlag = 2 AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
+        If LoadFlag = EnumLoadFlag.noEvent AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
             e.Handled = True
         End If
     End Sub
     Private Sub cmbResolution4_MouseWheel(sender As Object, e As MouseEventArgs) Handles cmbResolution4.MouseWheel
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
@@ -249,28 +249,28 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbResolution4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbResolution4.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             If Output(0).FrameLock = 0 Then
-                LoadFlag = 0
+                LoadFlag = EnumLoadFlag.InLoad
 
                 cmbResolution4.Enabled = False
 
                 SOTSend(4, cmbResolution4, lblResolution4, NumPosH4, NumPosV4, NumSizeH4, NumSizeV4, NumMaskTop4, NumMaskLeft4, NumMaskRight4, NumMaskBottom4)
 
                 cmbResolution4.Enabled = True
-                LoadFlag = 2
+                LoadFlag = EnumLoadFlag.noEvent
             End If
         End If
     End Sub
 
     Private Sub cmbMonitorAspect2_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbMonitorAspect2.KeyDown
-        If LoadFlag = 2 AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
+        If LoadFlag = EnumLoadFlag.noEvent AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
             e.Handled = True
         End If
     End Sub
     Private Sub cmbMonitorAspect2_MouseWheel(sender As Object, e As MouseEventArgs) Handles cmbMonitorAspect2.MouseWheel
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
@@ -280,7 +280,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbMonitorAspect2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMonitorAspect2.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             ' LoadFlag stays at 2 here; only the combo is disabled while SUMSend runs.
             cmbMonitorAspect2.Enabled = False
 
@@ -290,13 +290,13 @@ Partial Public Class frmVideoOutput
         End If
     End Sub
     Private Sub cmbMonitorAspect3_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbMonitorAspect3.KeyDown
-        If LoadFlag = 2 AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
+        If LoadFlag = EnumLoadFlag.noEvent AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
             e.Handled = True
         End If
     End Sub
     Private Sub cmbMonitorAspect3_MouseWheel(sender As Object, e As MouseEventArgs) Handles cmbMonitorAspect3.MouseWheel
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
             CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
@@ -306,7 +306,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbMonitorAspect3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMonitorAspect3.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             cmbMonitorAspect3.Enabled = False
 
             rMsg = SUMSend(3, cmbMonitorAspect3)
@@ -315,7 +315,7 @@ Partial Public Class frmVideoOutput
         End If
     End Sub
     Private Sub cmbMonitorAspect4_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbMonitorAspect4.KeyDown
-        If LoadFlag = 2 AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
+        If LoadFlag = EnumLoadFlag.noEvent AndAlso (e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Or (e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right)) Then
             e.Handled = True
         End If
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub cmbMonitorAspect4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMonitorAspect4.SelectedIndexChanged
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             cmbMonitorAspect4.Enabled = False
 
             rMsg = SUMSend(4, cmbMonitorAspect4)
@@ -339,7 +339,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnBackColor2_Click(sender As Object, e As EventArgs) Handles btnBackColor2.Click
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             ' Disabling the button blocks a second click while SetBackColor runs.
             btnBackColor2.Enabled = False
 
@@ -350,7 +350,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnBackColor3_Click(sender As Object, e As EventArgs) Handles btnBackColor3.Click
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             btnBackColor3.Enabled = False
 
             SetBackColor(3, picBackColor3)
@@ -360,7 +360,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub btnBackColor4_Click(sender As Object, e As EventArgs) Handles btnBackColor4.Click
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             btnBackColor4.Enabled = False
 
             SetBackColor(4, picBackColor4)
@@ -372,7 +372,7 @@ Partial Public Class frmVideoOutput
 #Region "マウスホイール操作抑制対応"
     Private Sub NumPosH2_Enter(sender As Object, e As EventArgs) Handles NumPosH2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             ' Controls(1) is cast to TextBox and its text selected on entry, so typing replaces
             ' the whole number. If the cast fails, nothing is selected.
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
@@ -392,7 +392,7 @@ Partial Public Class frmVideoOutput
     Private Sub NumPosH2_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosH2.MouseWheel
         ' This is the reverse of the combo boxes: the wheel is blocked only while loading or
         ' sending, and works when LoadFlag is 2.
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
@@ -401,17 +401,17 @@ Partial Public Class frmVideoOutput
         ' While a send is in progress (LoadFlag 1), validation is cancelled so focus cannot leave
         ' this control. The ValueChanged handler calls Focus() again once the control is
         ' re-enabled.
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub NumH2_ValueChanged(sender As Object, e As EventArgs) Handles NumPosH2.ValueChanged
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
 
             NumPosH2.Enabled = False
 
@@ -421,20 +421,20 @@ Partial Public Class frmVideoOutput
             ' @SOPコマンド送信
             rMsg = SOPSend(2, NumPosH2, NumPosV2)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             NumPosH2.Enabled = True
             NumPosH2.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumPosH2.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
     Private Sub NumPosH3_Enter(sender As Object, e As EventArgs) Handles NumPosH3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -450,23 +450,23 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumPosH3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosH3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub NumPosH3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumPosH3.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub NumH3_ValueChanged(sender As Object, e As EventArgs) Handles NumPosH3.ValueChanged
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
 
             NumPosH3.Enabled = False
 
@@ -474,20 +474,20 @@ Partial Public Class frmVideoOutput
             ' @SOPコマンド送信
             rMsg = SOPSend(3, NumPosH3, NumPosV3)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             NumPosH3.Enabled = True
             NumPosH3.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumPosH3.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
     Private Sub NumPosH4_Enter(sender As Object, e As EventArgs) Handles NumPosH4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -503,23 +503,23 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumPosH4_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosH4.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub NumPosH4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumPosH4.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub NumH4_ValueChanged(sender As Object, e As EventArgs) Handles NumPosH4.ValueChanged
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
 
             NumPosH4.Enabled = False
 
@@ -527,20 +527,20 @@ Partial Public Class frmVideoOutput
             ' @SOPコマンド送信
             rMsg = SOPSend(4, NumPosH4, NumPosV4)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             NumPosH4.Enabled = True
             NumPosH4.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumPosH4.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
     Private Sub NumPosV2_Enter(sender As Object, e As EventArgs) Handles NumPosV2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -556,23 +556,23 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumPosV2_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosV2.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub NumPosV2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumPosV2.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub NumV2_ValueChanged(sender As Object, e As EventArgs) Handles NumPosV2.ValueChanged
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
 
             NumPosV2.Enabled = False
 
@@ -580,20 +580,20 @@ Partial Public Class frmVideoOutput
             ' @SOPコマンド送信
             rMsg = SOPSend(2, NumPosH2, NumPosV2)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             NumPosV2.Enabled = True
             NumPosV2.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumPosV2.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
     Private Sub NumPosV3_Enter(sender As Object, e As EventArgs) Handles NumPosV3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -609,23 +609,23 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumPosV3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosV3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub NumPosV3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumPosV3.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub NumV3_ValueChanged(sender As Object, e As EventArgs) Handles NumPosV3.ValueChanged
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
 
             NumPosV3.Enabled = False
 
@@ -633,20 +633,20 @@ Partial Public Class frmVideoOutput
             ' @SOPコマンド送信
             rMsg = SOPSend(3, NumPosH3, NumPosV3)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             NumPosV3.Enabled = True
             NumPosV3.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumPosV3.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
     Private Sub NumPosV4_Enter(sender As Object, e As EventArgs) Handles NumPosV4.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -662,23 +662,23 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumPosV4_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumPosV4.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub NumPosV4_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumPosV4.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub NumV4_ValueChanged(sender As Object, e As EventArgs) Handles NumPosV4.ValueChanged
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
 
             NumPosV4.Enabled = False
 
@@ -686,20 +686,20 @@ Partial Public Class frmVideoOutput
             ' @SOPコマンド送信
             rMsg = SOPSend(4, NumPosH4, NumPosV4)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             NumPosV4.Enabled = True
             NumPosV4.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumPosV4.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
     Private Sub NumSizeH2_Enter(sender As Object, e As EventArgs) Handles NumSizeH2.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -709,7 +709,7 @@ Partial Public Class frmVideoOutput
     Private Sub NumSizeH2_GotFocus(sender As Object, e As EventArgs) Handles NumSizeH2.GotFocus
         ' Unlike the other position and size fields, this one calls SetValueOutputSizeH only when
         ' LoadFlag is 2.
-        If LoadFlag = 2 Then
+        If LoadFlag = EnumLoadFlag.noEvent Then
             SetValueOutputSizeH(2)
         End If
     End Sub
@@ -719,23 +719,23 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumSizeH2_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumSizeH2.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub NumSizeH2_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumSizeH2.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub NumSizeH2_ValueChanged(sender As Object, e As EventArgs) Handles NumSizeH2.ValueChanged
         Try
-            If LoadFlag <> 2 Then
+            If LoadFlag <> EnumLoadFlag.noEvent Then
                 Exit Sub
             End If
-            LoadFlag = 1
+            LoadFlag = EnumLoadFlag.InEvent
 
             NumSizeH2.Enabled = False
 
@@ -744,20 +744,20 @@ Partial Public Class frmVideoOutput
             ' @SOSコマンド送信
             rMsg = SOSSend(2, NumSizeH2, NumSizeV2)
 
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
 
             NumSizeH2.Enabled = True
             NumSizeH2.Focus()
 
         Catch ex As Exception
-            LoadFlag = 2
+            LoadFlag = EnumLoadFlag.noEvent
             NumSizeH2.Enabled = True
         End Try
     End Sub
 #Region "マウスホイール操作抑制対応"
     Private Sub NumSizeH3_Enter(sender As Object, e As EventArgs) Handles NumSizeH3.Enter
         Try
-            If LoadFlag <> 2 Then Exit Sub
+            If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
             CType(ActiveControl.Controls(1), TextBox).SelectAll()
         Catch ex As Exception
         End Try
@@ -773,13 +773,13 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Sub NumSizeH3_MouseWheel(sender As Object, e As MouseEventArgs) Handles NumSizeH3.MouseWheel
-        If LoadFlag <> 2 Then
+        If LoadFlag <> EnumLoadFlag.noEvent Then
             If TypeOf e Is System.Windows.Forms.HandledMouseEventArgs Then CType(e, System.Windows.Forms.HandledMouseEventArgs).Handled = True
         End If
     End Sub
 
     Private Sub NumSizeH3_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumSizeH3.Validating
-        If LoadFlag = 1 Then
+        If LoadFlag = EnumLoadFlag.InEvent Then
             e.Cancel = True
         End If
     End Sub

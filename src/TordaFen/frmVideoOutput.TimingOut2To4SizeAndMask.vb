@@ -10,11 +10,11 @@ Partial Public Class frmVideoOutput
 		Try
 			' LoadFlag 2 is the only state that reaches the device. Values set by code while the
 			' flag has any other value change the control on screen only.
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			' LoadFlag 1 blocks re-entry. Every ValueChanged handler on the form returns early
 			' until LoadFlag is 2 again, so a value change raised during the send, in this field
 			' or another, is not sent a second time.
-			LoadFlag = 1
+			LoadFlag = EnumLoadFlag.InEvent
 			' Disabling the field stops further typing or spinning into it until the send returns.
 			NumSizeH3.Enabled = False
 			' Output is zero-based, while the output numbers given to SOSSend and the SetValue
@@ -27,12 +27,12 @@ Partial Public Class frmVideoOutput
 			rMsg = SOSSend(3, NumSizeH3, NumSizeV3)
 			' The flag is set back to 2 before the field is enabled and focused again. That way
 			' the Enter handler raised by Focus sees LoadFlag 2 and selects the text again.
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			' Disabling the field moved focus off it. Focus hands it back so the operator can keep
 			' adjusting the same value.
 			NumSizeH3.Enabled = True : NumSizeH3.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeH3.Enabled = True
 		End Try
 	End Sub
@@ -43,7 +43,7 @@ Partial Public Class frmVideoOutput
 	''' </summary>
 	Private Sub NumSizeH4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSizeH4.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			' Controls(1) of a NumericUpDown is its edit box, which derives from TextBox.
 			' Selecting all of its text lets a typed number replace the old value instead of being
 			' inserted into it. The cast uses ActiveControl rather than sender. If the active
@@ -71,35 +71,35 @@ Partial Public Class frmVideoOutput
 		' Marking the wheel event handled stops the spin box from stepping its value while
 		' LoadFlag is not 2. Without this, scrolling during a send would change the value while
 		' the ValueChanged guard drops it, so the screen and the device would disagree.
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumSizeH4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeH4.Validating
 		' LoadFlag 1 means a send is in progress. Cancelling validation keeps focus from leaving
 		' this field, so another field cannot start its own send before this one returns. Every
 		' field's Validating handler applies the same rule.
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumSizeH4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSizeH4.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumSizeH4.Enabled = False
 			Output(3).SizeH = NumSizeH4.Value
 			' Output(3) above and SOSSend(4, ...) here both refer to output 4.
 			rMsg = SOSSend(4, NumSizeH4, NumSizeV4)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeH4.Enabled = True : NumSizeH4.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeH4.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumSizeV2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSizeV2.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -114,33 +114,33 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumSizeV2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeV2.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumSizeV2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeV2.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumSizeV2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSizeV2.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumSizeV2.Enabled = False
 			' Only the vertical side is stored in Output(1). The horizontal side stays as it was
 			' stored, while SOSSend still reads both controls directly.
 			Output(1).SizeV = NumSizeV2.Value
 			rMsg = SOSSend(2, NumSizeH2, NumSizeV2)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeV2.Enabled = True : NumSizeV2.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeV2.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumSizeV3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSizeV3.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -155,34 +155,34 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumSizeV3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeV3.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumSizeV3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeV3.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumSizeV3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSizeV3.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumSizeV3.Enabled = False
 			' Output(2) holds output 3. Only its vertical size is updated here.
 			Output(2).SizeV = NumSizeV3.Value
 			' The horizontal control is passed along with the vertical one, just as in the
 			' NumSizeH3 handler, so both handlers send the same pair.
 			rMsg = SOSSend(3, NumSizeH3, NumSizeV3)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeV3.Enabled = True : NumSizeV3.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeV3.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumSizeV4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSizeV4.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -197,31 +197,31 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumSizeV4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumSizeV4.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumSizeV4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumSizeV4.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumSizeV4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumSizeV4.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumSizeV4.Enabled = False
 			Output(3).SizeV = NumSizeV4.Value
 			rMsg = SOSSend(4, NumSizeH4, NumSizeV4)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeV4.Enabled = True : NumSizeV4.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumSizeV4.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskLeft2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskLeft2.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -236,11 +236,11 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskLeft2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskLeft2.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskLeft2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskLeft2.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	''' <summary>
@@ -248,24 +248,24 @@ Partial Public Class frmVideoOutput
 	''' </summary>
 	Private Sub NumMaskLeft2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskLeft2.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskLeft2.Enabled = False
 			' The argument order is fixed: top, left, right, bottom, then position H and V, then
 			' size H and V. Every mask handler passes this full set whichever edge changed, so
 			' each mask change resends the whole geometry of its output.
 			SOMSend(2, NumMaskTop2, NumMaskLeft2, NumMaskRight2, NumMaskBottom2, NumPosH2, NumPosV2, NumSizeH2, NumSizeV2)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskLeft2.Enabled = True : NumMaskLeft2.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskLeft2.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskLeft3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskLeft3.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -280,30 +280,30 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskLeft3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskLeft3.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskLeft3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskLeft3.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskLeft3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskLeft3.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskLeft3.Enabled = False
 			SOMSend(3, NumMaskTop3, NumMaskLeft3, NumMaskRight3, NumMaskBottom3, NumPosH3, NumPosV3, NumSizeH3, NumSizeV3)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskLeft3.Enabled = True : NumMaskLeft3.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskLeft3.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskLeft4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskLeft4.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -318,30 +318,30 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskLeft4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskLeft4.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskLeft4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskLeft4.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskLeft4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskLeft4.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskLeft4.Enabled = False
 			SOMSend(4, NumMaskTop4, NumMaskLeft4, NumMaskRight4, NumMaskBottom4, NumPosH4, NumPosV4, NumSizeH4, NumSizeV4)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskLeft4.Enabled = True : NumMaskLeft4.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskLeft4.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskTop2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskTop2.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -356,11 +356,11 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskTop2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskTop2.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskTop2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskTop2.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	''' <summary>
@@ -369,21 +369,21 @@ Partial Public Class frmVideoOutput
 	''' </summary>
 	Private Sub NumMaskTop2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskTop2.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskTop2.Enabled = False
 			SOMSend(2, NumMaskTop2, NumMaskLeft2, NumMaskRight2, NumMaskBottom2, NumPosH2, NumPosV2, NumSizeH2, NumSizeV2)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskTop2.Enabled = True : NumMaskTop2.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskTop2.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskTop3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskTop3.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -398,30 +398,30 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskTop3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskTop3.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskTop3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskTop3.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskTop3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskTop3.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskTop3.Enabled = False
 			SOMSend(3, NumMaskTop3, NumMaskLeft3, NumMaskRight3, NumMaskBottom3, NumPosH3, NumPosV3, NumSizeH3, NumSizeV3)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskTop3.Enabled = True : NumMaskTop3.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskTop3.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskTop4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskTop4.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -436,30 +436,30 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskTop4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskTop4.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskTop4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskTop4.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskTop4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskTop4.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskTop4.Enabled = False
 			SOMSend(4, NumMaskTop4, NumMaskLeft4, NumMaskRight4, NumMaskBottom4, NumPosH4, NumPosV4, NumSizeH4, NumSizeV4)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskTop4.Enabled = True : NumMaskTop4.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskTop4.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskRight2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskRight2.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -474,30 +474,30 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskRight2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskRight2.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskRight2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskRight2.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskRight2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskRight2.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskRight2.Enabled = False
 			SOMSend(2, NumMaskTop2, NumMaskLeft2, NumMaskRight2, NumMaskBottom2, NumPosH2, NumPosV2, NumSizeH2, NumSizeV2)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskRight2.Enabled = True : NumMaskRight2.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskRight2.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskRight3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskRight3.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -512,30 +512,30 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskRight3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskRight3.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskRight3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskRight3.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskRight3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskRight3.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskRight3.Enabled = False
 			SOMSend(3, NumMaskTop3, NumMaskLeft3, NumMaskRight3, NumMaskBottom3, NumPosH3, NumPosV3, NumSizeH3, NumSizeV3)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskRight3.Enabled = True : NumMaskRight3.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskRight3.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskRight4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskRight4.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -550,30 +550,30 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskRight4_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskRight4.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskRight4_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskRight4.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskRight4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskRight4.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskRight4.Enabled = False
 			SOMSend(4, NumMaskTop4, NumMaskLeft4, NumMaskRight4, NumMaskBottom4, NumPosH4, NumPosV4, NumSizeH4, NumSizeV4)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskRight4.Enabled = True : NumMaskRight4.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskRight4.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskBottom2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskBottom2.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -588,30 +588,30 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskBottom2_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskBottom2.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskBottom2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskBottom2.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskBottom2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskBottom2.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskBottom2.Enabled = False
 			SOMSend(2, NumMaskTop2, NumMaskLeft2, NumMaskRight2, NumMaskBottom2, NumPosH2, NumPosV2, NumSizeH2, NumSizeV2)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskBottom2.Enabled = True : NumMaskBottom2.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskBottom2.Enabled = True
 		End Try
 	End Sub
 	
 	Private Sub NumMaskBottom3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskBottom3.Enter
 		Try
-			If LoadFlag <> 2 Then Exit Sub
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
 			CType(Me.ActiveControl.Controls(1), TextBox).SelectAll()
 		Catch ex As Exception
 		End Try
@@ -626,23 +626,23 @@ Partial Public Class frmVideoOutput
 	End Sub
 	
 	Private Sub NumMaskBottom3_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumMaskBottom3.MouseWheel
-		If LoadFlag <> 2 AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+		If LoadFlag <> EnumLoadFlag.noEvent AndAlso TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
 	End Sub
 	
 	Private Sub NumMaskBottom3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NumMaskBottom3.Validating
-		If LoadFlag = 1 Then e.Cancel = True
+		If LoadFlag = EnumLoadFlag.InEvent Then e.Cancel = True
 	End Sub
 	
 	Private Sub NumMaskBottom3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumMaskBottom3.ValueChanged
 		Try
-			If LoadFlag <> 2 Then Exit Sub
-			LoadFlag = 1
+			If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
+			LoadFlag = EnumLoadFlag.InEvent
 			NumMaskBottom3.Enabled = False
 			SOMSend(3, NumMaskTop3, NumMaskLeft3, NumMaskRight3, NumMaskBottom3, NumPosH3, NumPosV3, NumSizeH3, NumSizeV3)
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskBottom3.Enabled = True : NumMaskBottom3.Focus()
 		Catch ex As Exception
-			LoadFlag = 2
+			LoadFlag = EnumLoadFlag.noEvent
 			NumMaskBottom3.Enabled = True
 		End Try
 	End Sub
