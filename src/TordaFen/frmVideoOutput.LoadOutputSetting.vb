@@ -39,7 +39,7 @@ Partial Public Class frmVideoOutput
                 ' outside the box's Minimum/Maximum throws, and the outer handler then abandons
                 ' the rest of the load.
                 If Output(0).HDCPRetryCount > 0 Then
-                    numHDCPRetryCount1.Value = CInt(Output(0).HDCPRetryCount)
+                    numHDCPRetryCount1.Value = Output(0).HDCPRetryCount
                 End If
         End Select
         cmbDeepColorOutput1.SelectedIndex = Output(0).DeepColorOutput
@@ -65,7 +65,7 @@ Partial Public Class frmVideoOutput
             cmbVideoSwitching2.SelectedIndex = Output(1).VideoSwitching
             ' Unlike output 1, the switching speed for outputs 2-4 is written only when gGIVFlag
             ' is set. Otherwise these boxes keep whatever value they had.
-            If gGIVFlag Then numSwitchingSpeed2.Value = CInt(Output(1).SwitchingSpeed)
+            If gGIVFlag Then numSwitchingSpeed2.Value = Output(1).SwitchingSpeed
             picWipColor2.BackColor = Color.FromArgb(Output(1).WipeColor.Red, Output(1).WipeColor.Green, Output(1).WipeColor.Blue)
             cmbHDCPOutputMode2.SelectedIndex = Output(1).HDCPOutputMode
             Select Case Output(1).HDCPRetryCount
@@ -79,7 +79,7 @@ Partial Public Class frmVideoOutput
                     optRetryCount2.Checked = True
                     numHDCPRetryCount2.Enabled = True
                     If Output(1).HDCPRetryCount > 0 Then
-                        numHDCPRetryCount2.Value = CInt(Output(1).HDCPRetryCount)
+                        numHDCPRetryCount2.Value = Output(1).HDCPRetryCount
                     End If
             End Select
             cmbDeepColorOutput2.SelectedIndex = Output(1).DeepColorOutput
@@ -100,7 +100,7 @@ Partial Public Class frmVideoOutput
             cmbSyncOutput3.SelectedIndex = Output(2).SyncOutput
             cmbVideoOutput3.SelectedIndex = Output(2).VideoOutput
             cmbVideoSwitching3.SelectedIndex = Output(2).VideoSwitching
-            If gGIVFlag Then numSwitchingSpeed3.Value = CInt(Output(2).SwitchingSpeed)
+            If gGIVFlag Then numSwitchingSpeed3.Value = Output(2).SwitchingSpeed
             picWipColor3.BackColor = Color.FromArgb(Output(2).WipeColor.Red, Output(2).WipeColor.Green, Output(2).WipeColor.Blue)
             cmbHDCPOutputMode3.SelectedIndex = Output(2).HDCPOutputMode
             Select Case Output(2).HDCPRetryCount
@@ -114,7 +114,7 @@ Partial Public Class frmVideoOutput
                     optRetryCount3.Checked = True
                     numHDCPRetryCount3.Enabled = True
                     If Output(2).HDCPRetryCount > 0 Then
-                        numHDCPRetryCount3.Value = CInt(Output(2).HDCPRetryCount)
+                        numHDCPRetryCount3.Value = Output(2).HDCPRetryCount
                     End If
             End Select
             cmbDeepColorOutput3.SelectedIndex = Output(2).DeepColorOutput
@@ -135,7 +135,7 @@ Partial Public Class frmVideoOutput
             cmbSyncOutput4.SelectedIndex = Output(3).SyncOutput
             cmbVideoOutput4.SelectedIndex = Output(3).VideoOutput
             cmbVideoSwitching4.SelectedIndex = Output(3).VideoSwitching
-            If gGIVFlag Then numSwitchingSpeed4.Value = CInt(Output(3).SwitchingSpeed)
+            If gGIVFlag Then numSwitchingSpeed4.Value = Output(3).SwitchingSpeed
             picWipColor4.BackColor = Color.FromArgb(Output(3).WipeColor.Red, Output(3).WipeColor.Green, Output(3).WipeColor.Blue)
             cmbHDCPOutputMode4.SelectedIndex = Output(3).HDCPOutputMode
             Select Case Output(3).HDCPRetryCount
@@ -149,7 +149,7 @@ Partial Public Class frmVideoOutput
                     optRetryCount4.Checked = True
                     numHDCPRetryCount4.Enabled = True
                     If Output(3).HDCPRetryCount > 0 Then
-                        numHDCPRetryCount4.Value = CInt(Output(3).HDCPRetryCount)
+                        numHDCPRetryCount4.Value = Output(3).HDCPRetryCount
                     End If
             End Select
             cmbDeepColorOutput4.SelectedIndex = Output(3).DeepColorOutput
@@ -186,7 +186,7 @@ Partial Public Class frmVideoOutput
                             optRetryCount5.Checked = True
                             numHDCPRetryCount5.Enabled = True
                             If Output(4).HDCPRetryCount > 0 Then
-                                numHDCPRetryCount5.Value = CInt(Output(4).HDCPRetryCount)
+                                numHDCPRetryCount5.Value = Output(4).HDCPRetryCount
                             End If
                     End Select
                     cmbDeepColorOutput5.SelectedIndex = Output(4).DeepColorOutput
@@ -212,7 +212,7 @@ Partial Public Class frmVideoOutput
                             optRetryCount6.Checked = True
                             numHDCPRetryCount6.Enabled = True
                             If Output(5).HDCPRetryCount > 0 Then
-                                numHDCPRetryCount6.Value = CInt(Output(5).HDCPRetryCount)
+                                numHDCPRetryCount6.Value = Output(5).HDCPRetryCount
                             End If
                     End Select
                     cmbDeepColorOutput6.SelectedIndex = Output(5).DeepColorOutput
@@ -240,7 +240,7 @@ Partial Public Class frmVideoOutput
                             optRetryCount7.Checked = True
                             numHDCPRetryCount7.Enabled = True
                             If Output(6).HDCPRetryCount > 0 Then
-                                numHDCPRetryCount7.Value = CInt(Output(6).HDCPRetryCount)
+                                numHDCPRetryCount7.Value = Output(6).HDCPRetryCount
                             End If
                     End Select
                     cmbDeepColorOutput7.SelectedIndex = Output(6).DeepColorOutput
@@ -266,7 +266,7 @@ Partial Public Class frmVideoOutput
                             optRetryCount8.Checked = True
                             numHDCPRetryCount8.Enabled = True
                             If Output(7).HDCPRetryCount > 0 Then
-                                numHDCPRetryCount8.Value = CInt(Output(7).HDCPRetryCount)
+                                numHDCPRetryCount8.Value = Output(7).HDCPRetryCount
                             End If
                     End Select
                     cmbDeepColorOutput8.SelectedIndex = Output(7).DeepColorOutput
@@ -318,7 +318,7 @@ Partial Public Class frmVideoOutput
                 optRetryCount1A.Checked = True
                 numHDCPRetryCount1A.Enabled = True
                 If Output(0).HDCPRetryCount > 0 Then
-                    numHDCPRetryCount1A.Value = CInt(Output(0).HDCPRetryCount)
+                    numHDCPRetryCount1A.Value = Output(0).HDCPRetryCount
                 End If
         End Select
         cmbDeepColorOutput1A.SelectedIndex = Output(0).DeepColorOutput
@@ -341,7 +341,7 @@ Partial Public Class frmVideoOutput
                 optRetryCount1B.Checked = True
                 numHDCPRetryCount1B.Enabled = True
                 If Output(1).HDCPRetryCount > 0 Then
-                    numHDCPRetryCount1B.Value = CInt(Output(1).HDCPRetryCount)
+                    numHDCPRetryCount1B.Value = Output(1).HDCPRetryCount
                 End If
         End Select
         cmbDeepColorOutput1B.SelectedIndex = Output(1).DeepColorOutput
@@ -378,7 +378,7 @@ Partial Public Class frmVideoOutput
                     optRetryCount2A.Checked = True
                     numHDCPRetryCount2A.Enabled = True
                     If Output(2).HDCPRetryCount > 0 Then
-                        numHDCPRetryCount2A.Value = CInt(Output(2).HDCPRetryCount)
+                        numHDCPRetryCount2A.Value = Output(2).HDCPRetryCount
                     End If
             End Select
             cmbDeepColorOutput2A.SelectedIndex = Output(2).DeepColorOutput
@@ -399,7 +399,7 @@ Partial Public Class frmVideoOutput
                     optRetryCount2B.Checked = True
                     numHDCPRetryCount2B.Enabled = True
                     If Output(3).HDCPRetryCount > 0 Then
-                        numHDCPRetryCount2B.Value = CInt(Output(3).HDCPRetryCount)
+                        numHDCPRetryCount2B.Value = Output(3).HDCPRetryCount
                     End If
             End Select
             cmbDeepColorOutput2B.SelectedIndex = Output(3).DeepColorOutput
