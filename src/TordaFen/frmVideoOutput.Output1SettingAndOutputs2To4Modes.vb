@@ -303,7 +303,7 @@ Partial Public Class frmVideoOutput
 	Private Function SHRSend(pCh As Integer, pCount As Integer) As String
 		
 		Dim rSendString As String
-		Dim LF As Integer
+		Dim savedLoadFlag As Integer
 		
 		rSendString = ""
 		
@@ -311,11 +311,11 @@ Partial Public Class frmVideoOutput
 			
 			' LoadFlag is saved and restored around the send, so whatever value the send leaves in
 			' it does not last past this call.
-			LF = LoadFlag
+			savedLoadFlag = LoadFlag
 			
 			rMsg = mSendMessage("@SHR," & pCh & "," & pCount, True, 3, True, True)
 			
-			LoadFlag = LF
+			LoadFlag = savedLoadFlag
 			
 			rSendString = rMsg
 			

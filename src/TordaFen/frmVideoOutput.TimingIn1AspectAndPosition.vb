@@ -166,11 +166,11 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Function SNPSend(ByVal pInCh As Integer, ByVal pH As System.Windows.Forms.NumericUpDown, ByVal pV As System.Windows.Forms.NumericUpDown) As [String]
-        Dim Temp As [String]
+        Dim positionReply As [String]
         ' LoadFlag is set to 1 for the whole exchange so that reloading the masking fields does
         ' not fire their own send handlers. It is only put back here on the path where both
         ' replies succeed.
-        Dim SaveFlag As Int32 = LoadFlag : LoadFlag = EnumLoadFlag.InEvent : Temp = ""
+        Dim SaveFlag As Int32 = LoadFlag : LoadFlag = EnumLoadFlag.InEvent : positionReply = ""
         rMsg = mSendMessage("@SNP," & pInCh & "," & pH.Value & "," & pV.Value, True, 3, False, True)
         ' InStr returns 0 when the text is absent, so any occurrence of "@ERR,1" in the reply
         ' counts as a rejection. The masking is then not reloaded.
@@ -182,7 +182,7 @@ Partial Public Class frmVideoOutput
             If rMsg <> "" Then
                 ' The @SNP reply is kept because rMsg is overwritten by the @GNM reply that
                 ' follows.
-                Temp = rMsg
+                positionReply = rMsg
                 rMsg = mSendMessage("@GNM," & pInCh, True, 3, True, True)
                 If InStr(rMsg, "@ERR,1") Then ' @ERR,1 {CR}
                     frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
@@ -207,7 +207,7 @@ Partial Public Class frmVideoOutput
         End If
         ' The caller receives the reply to the position command, not the masking reply. It is
         ' empty on error or no reply.
-        Return Temp
+        Return positionReply
     End Function
 
     ' IMPORTANT!! If adding more input ports, look for "FIXME set InputPosition minimum and maximum values" in IXMETOR_V2 prior to changing this
@@ -369,7 +369,7 @@ Partial Public Class frmVideoOutput
     End Sub
 
     Private Function SNSSend(ByVal pInCh As Integer, ByVal pH As System.Windows.Forms.NumericUpDown, ByVal pV As System.Windows.Forms.NumericUpDown) As [String]
-        Dim Temp As [String] = ""
+        Dim sizeReply As [String] = ""
 
         ' Unlike SNPSend, this function does not change LoadFlag itself. It relies on its caller
         ' to block reentrant sends during the reloads.
@@ -379,7 +379,7 @@ Partial Public Class frmVideoOutput
             frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
         Else
             If rMsg <> "" Then
-                Temp = rMsg
+                sizeReply = rMsg
 
                 ' After a size change the positions are reloaded first and the masking second. A
                 ' rejection at either step shows STR076 and skips whatever follows it.
@@ -421,7 +421,7 @@ Partial Public Class frmVideoOutput
         End If
 
         ' Only the reply to @SNS is returned. It is empty on rejection or no reply.
-        Return Temp
+        Return sizeReply
 
     End Function
 

@@ -49,8 +49,8 @@ Partial Public Class frmVideoOutput
             ' index 1 is the edit box, which derives from TextBox. This relies on ActiveControl
             ' being this field when Enter fires. If the cast or the index fails, the Try swallows
             ' the error and nothing is selected.
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -101,8 +101,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInPosV3_Enter(sender As Object, e As EventArgs) Handles numInPosV3.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -141,8 +141,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInPosV4_Enter(sender As Object, e As EventArgs) Handles numInPosV4.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -183,8 +183,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInSizeH2_Enter(sender As Object, e As EventArgs) Handles numInSizeH2.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -225,8 +225,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInSizeH3_Enter(sender As Object, e As EventArgs) Handles numInSizeH3.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -265,8 +265,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInSizeH4_Enter(sender As Object, e As EventArgs) Handles numInSizeH4.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -305,8 +305,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInSizeV2_Enter(sender As Object, e As EventArgs) Handles numInSizeV2.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -345,8 +345,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInSizeV3_Enter(sender As Object, e As EventArgs) Handles numInSizeV3.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -385,8 +385,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInSizeV4_Enter(sender As Object, e As EventArgs) Handles numInSizeV4.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -425,8 +425,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskLeft2_Enter(sender As Object, e As EventArgs) Handles numInMaskLeft2.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -468,8 +468,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskLeft3_Enter(sender As Object, e As EventArgs) Handles numInMaskLeft3.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -508,8 +508,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskLeft4_Enter(sender As Object, e As EventArgs) Handles numInMaskLeft4.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -548,8 +548,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskTop2_Enter(sender As Object, e As EventArgs) Handles numInMaskTop2.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -590,8 +590,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskTop3_Enter(sender As Object, e As EventArgs) Handles numInMaskTop3.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -630,8 +630,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskTop4_Enter(sender As Object, e As EventArgs) Handles numInMaskTop4.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
@@ -670,8 +670,8 @@ Partial Public Class frmVideoOutput
     Private Sub numInMaskRight2_Enter(sender As Object, e As EventArgs) Handles numInMaskRight2.Enter
         Try
             If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
-            Dim t As TextBox = ActiveControl.Controls(1)
-            t.SelectAll()
+            Dim editBox As TextBox = ActiveControl.Controls(1)
+            editBox.SelectAll()
         Catch ex As Exception
         End Try
     End Sub
