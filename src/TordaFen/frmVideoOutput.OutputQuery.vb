@@ -11,7 +11,7 @@ Partial Public Class frmVideoOutput
 
     <System.Security.Permissions.UIPermission(System.Security.Permissions.SecurityAction.Demand, Window:=System.Security.Permissions.UIPermissionWindow.AllWindows)>
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
-        ' 現在（Active）のフォーカスがあるコントロールの取得  'STEP1.0で追記
+        ' 現在（Active）のフォーカスがあるコントロールの取得
         Dim CurrentControl As Control = Me.ActiveControl
         ' Any exception is swallowed and the function falls through to its default return of
         ' False, so the key is reported as unhandled.

@@ -138,6 +138,5 @@ Partial Public Class frmVideoOutput
     ''' which cannot be told apart from a stored 0.
     ''' </summary>
     Dim wResolution(50) As Integer
-    ' TT #728
 End Class
 End Namespace
