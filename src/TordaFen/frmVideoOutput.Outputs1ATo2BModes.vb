@@ -163,10 +163,7 @@ Partial Public Class frmVideoOutput
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is attached to cmbOutputMode1B and sends the output mode.
-    ''' </summary>
-    Private Sub cmbEqualizer1B_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputMode1B.SelectedIndexChanged
+    Private Sub cmbOutputMode1B_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputMode1B.SelectedIndexChanged
 
         If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputMode1B
@@ -243,10 +240,7 @@ Partial Public Class frmVideoOutput
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is attached to cmbOutputMode2B and sends the output mode.
-    ''' </summary>
-    Private Sub cmbEqualizer2B_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputMode2B.SelectedIndexChanged
+    Private Sub cmbOutputMode2B_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOutputMode2B.SelectedIndexChanged
 
         If LoadFlag <> EnumLoadFlag.noEvent Then Exit Sub
         With cmbOutputMode2B
