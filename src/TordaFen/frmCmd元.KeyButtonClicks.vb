@@ -688,11 +688,11 @@ Partial Public Class frmCmd元
 		Try
 
 			Select Case stMachineType
-				Case 10, _
-					12, _
-					13, _
-					14, _
-					15
+				Case IXMETOR_804FD, _
+					IXMETOR_702, _
+					IXMETOR_701, _
+					IXMETOR_502, _
+					IXMETOR_501
 
 					' For these types the row index is not the port number once past the first
 					' row: row 0 gives port 0, row 1 gives port 2, row 2 gives port 3, so port 1
@@ -704,21 +704,21 @@ Partial Public Class frmCmd元
 						PortNo = cmbPort.SelectedIndex
 					End If
 
-				Case 4, _
-					5, _
-					6, _
-					7, _
-					8, _
+				Case IXMETOR_5401, _
+					IXMETOR_5401SL, _
+					IXMETOR_5402, _
+					IXMETOR_5402SL, _
+					IXMETOR_5403, _
 					9, _
-					17, _
-					18, _
-					19, _
-					20, _
-					21, _
-					22, _
-					23, _
-					24, _
-					26
+					IXMETOR_701UHD, _
+					IXMETOR_702UHD, _
+					IXMETOR_801UHD, _
+					IXMETOR_802UHD, _
+					IXMETOR_6203, _
+					IXMETOR_6204, _
+					IXMETOR_6206, _
+					IXMETOR_6208, _
+					IXMETOR_701AMP
 
 					PortNo = cmbPort.SelectedIndex
 

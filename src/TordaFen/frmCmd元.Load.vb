@@ -94,7 +94,7 @@ Partial Public Class frmCmd元
         LoadFlag = 0
         Dim pos As Point
         Select Case Module1.stMachineType
-            Case 10
+            Case IXMETOR_804FD
                 lblCEC1.Text = My.Resources.STR_OUT & "1A"
                 lblCEC2.Text = My.Resources.STR_OUT & "2A"
                 lblCEC3.Text = My.Resources.STR_OUT & "3A"
@@ -151,7 +151,7 @@ Partial Public Class frmCmd元
                     .Items.Add(My.Resources.STR_CMD_COM)
                     .Items.Add("CEC")
                 End With
-            Case 12, 14
+            Case IXMETOR_702, IXMETOR_502
                 lblCEC1.Text = My.Resources.STR_OUT & "1A"
                 lblCEC2.Text = My.Resources.STR_OUT & "2A"
                 lblCEC1B.Text = My.Resources.STR_OUT & "1B"
@@ -172,7 +172,7 @@ Partial Public Class frmCmd元
                     .Items.Add(My.Resources.STR_CMD_COM)
                     .Items.Add("CEC")
                 End With
-            Case 20
+            Case IXMETOR_802UHD
                 lblCEC1.Text = My.Resources.STR_OUT & "1A"
                 lblCEC2.Text = My.Resources.STR_OUT & "2A"
                 lblCEC1B.Text = My.Resources.STR_OUT & "1B"
@@ -196,7 +196,7 @@ Partial Public Class frmCmd元
                     .Items.Add("CC")
                     .Items.Add("CEC")
                 End With
-            Case 18
+            Case IXMETOR_702UHD
                 lblCEC1.Text = My.Resources.STR_OUT & "1A"
                 lblCEC2.Text = My.Resources.STR_OUT & "2A"
                 lblCEC1B.Text = My.Resources.STR_OUT & "1B"
@@ -218,7 +218,7 @@ Partial Public Class frmCmd元
                     .Items.Add("CC")
                     .Items.Add("CEC")
                 End With
-            Case 13, 15
+            Case IXMETOR_701, IXMETOR_501
                 lblCEC1.Text = My.Resources.STR_OUT & "1A"
                 lblCEC1B.Text = My.Resources.STR_OUT & "1B"
                 chkPort2.Visible = False
@@ -240,7 +240,7 @@ Partial Public Class frmCmd元
                     .Items.Add(My.Resources.STR_CMD_COM)
                     .Items.Add("CEC")
                 End With
-            Case 19
+            Case IXMETOR_801UHD
                 lblCEC1.Text = My.Resources.STR_OUT & "1A"
                 lblCEC1B.Text = My.Resources.STR_OUT & "1B"
                 chkPort2.Visible = False
@@ -264,7 +264,7 @@ Partial Public Class frmCmd元
                     .Items.Add("CC")
                     .Items.Add("CEC")
                 End With
-            Case 26
+            Case IXMETOR_701AMP
                 lblCEC1.Text = My.Resources.STR_OUT & "1A"
                 lblCEC1B.Text = My.Resources.STR_OUT & "1B"
                 chkPort2.Visible = True
@@ -294,7 +294,7 @@ Partial Public Class frmCmd元
                     .Items.Add("CC")
                     .Items.Add("CEC")
                 End With
-            Case 17
+            Case IXMETOR_701UHD
                 lblCEC1.Text = My.Resources.STR_OUT & "1A"
                 lblCEC1B.Text = My.Resources.STR_OUT & "1B"
                 chkPort2.Visible = False
@@ -317,7 +317,7 @@ Partial Public Class frmCmd元
                     .Items.Add("CC")
                     .Items.Add("CEC")
                 End With
-            Case 16
+            Case IXMETOR_EX32
                 With cmbPort
                     .Items.Clear()
                     .Items.Add(My.Resources.STR_CMD_COM)
@@ -338,7 +338,7 @@ Partial Public Class frmCmd元
                 chkPort16.Visible = False
                 chkPort17.Visible = False
                 chkPort18.Visible = False
-            Case 21
+            Case IXMETOR_6203
                 ' The three labels set after this call take effect over anything it sets.
                 ' chkPort3, chkPort4 and chkPort15 to chkPort17 keep their designer visibility.
                 InitDisplayInIXMETOR6203()
@@ -360,7 +360,7 @@ Partial Public Class frmCmd元
                 grpOut2B.Visible = False
                 grpOut3B.Visible = False
                 grpOut4B.Visible = False
-            Case 22, 23, 24
+            Case IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 ' Runs before the labels are set, so the label texts set in this branch are the
                 ' ones shown.
                 InitDisplayInIXMETOR6203()
@@ -490,7 +490,7 @@ Partial Public Class frmCmd元
         ' 430.
         stSize(4).Height = pnlCEC.Top + pnlCEC.Height + 80
         Select Case Module1.stMachineType
-            Case 22, 23, 24
+            Case IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 ' Runs after all shared sizes are filled in, so anything it writes to stSize
                 ' replaces them for models 22 to 24.
                 InitSizeInIXMETOR6203()

@@ -35,7 +35,7 @@ Partial Public Class frmCmd元
                     Select Case stMachineType
                         ' Models 12-15 have no Port2, Port5 or Port6 boxes. Example: Port3 + Port8
                         ' = 2 + 16 = 18.
-                        Case 12, 13, 14, 15
+                        Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                             ' Commnad Port Check
                             If chkPort1.Checked = True Then
                                 gCmdTBL(pNo).portRS1 = 1    'YOKO Port1
@@ -88,7 +88,7 @@ Partial Public Class frmCmd元
                             End If
                         ' Model 10 uses all six serial ports and twelve LAN ports. Example: Port1
                         ' + Port7 + Port19 = 1 + 64 + 262144 = 262209.
-                        Case 10
+                        Case IXMETOR_804FD
                             ' Commnad Port Check
                             If chkPort1.Checked = True Then
                                 gCmdTBL(pNo).portRS1 = 1    'YOKO Port1
@@ -168,7 +168,7 @@ Partial Public Class frmCmd元
                                 port = port + 262144
                             End If
                         ' Models 4-9 use two serial ports, so LAN Port7 starts at bit value 4.
-                        Case 4, 5, 6, 7, 8, 9
+                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
                             ' Commnad Port Check
                             If chkPort1.Checked = True Then
                                 gCmdTBL(pNo).portRS1 = 1    'YOKO Port1
@@ -216,7 +216,7 @@ Partial Public Class frmCmd元
                                 port = port + 1024
                             End If
                         ' Model 16 has only serial Port1, so LAN Port7 starts at bit value 2.
-                        Case 16
+                        Case IXMETOR_EX32
                             ' Commnad Port Check
                             If chkPort1.Checked = True Then
                                 gCmdTBL(pNo).portRS1 = 1    'YOKO Port1
@@ -259,7 +259,7 @@ Partial Public Class frmCmd元
                                 gCmdTBL(pNo).portLoopBack = 1   'YOKO Port19
                                 port = port + 512
                             End If
-                        Case 17, 18
+                        Case IXMETOR_701UHD, IXMETOR_702UHD
                             ' Commnad Port Check
                             If chkPort1.Checked = True Then
                                 gCmdTBL(pNo).portRS1 = 1    'YOKO Port1
@@ -314,7 +314,7 @@ Partial Public Class frmCmd元
                             End If
                         ' Models 19 and 20 add Port5 at 8, so their bits have no gap, unlike
                         ' models 17 and 18.
-                        Case 19, 20
+                        Case IXMETOR_801UHD, IXMETOR_802UHD
                             ' Commnad Port Check
                             If chkPort1.Checked = True Then
                                 gCmdTBL(pNo).portRS1 = 1    'YOKO Port1
@@ -369,7 +369,7 @@ Partial Public Class frmCmd元
                                 gCmdTBL(pNo).portLoopBack = 1   'YOKO Port19
                                 port = port + 4096
                             End If
-                        Case 26
+                        Case IXMETOR_701AMP
                             ' Commnad Port Check
                             If chkPort1.Checked = True Then
                                 gCmdTBL(pNo).portRS1 = 1    'YOKO Port1
@@ -425,7 +425,7 @@ Partial Public Class frmCmd元
                                 gCmdTBL(pNo).portLoopBack = 1   'YOKO Port19
                                 port = port + 4096
                             End If
-                        Case 21, 22, 23, 24
+                        Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
 
                             ' Commnad Port Check
                             Dim key As Integer
@@ -495,16 +495,16 @@ Partial Public Class frmCmd元
                 Case 1
                     'CEC
                     Select Case stMachineType
-                        Case 12, 13, 14, 15
+                        Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                             gCmdTBL(pNo).portCEC = 1    ' RJ-45
                             port = port + 4096
-                        Case 10
+                        Case IXMETOR_804FD
                             gCmdTBL(pNo).portCEC = 1    'RJ-45
                             port = port + 524288
-                        Case 4, 5, 6, 7, 8, 9, 21, 22, 23, 24
+                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                             gCmdTBL(pNo).portCC = 1 ' 9-Pin Communication Control Interface
                             port = port + 2048
-                        Case 17, 18, 19, 20, 26
+                        Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_701AMP
                             gCmdTBL(pNo).portCC = 1 ' 9-Pin Communication Control Interface
                             port = port + 8192
                     End Select
@@ -516,7 +516,7 @@ Partial Public Class frmCmd元
                     'earc
 
                     Select Case stMachineType
-                        Case 17, 18, 19, 20, 26
+                        Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_701AMP
                             gCmdTBL(pNo).portCEC = 1    ' RJ-45
                             port = port + 16384
                         Case Else
@@ -621,12 +621,12 @@ Partial Public Class frmCmd元
             ' Models 12, 13 and 16 fall through this Select, so no CEC command fields are written
             ' for them.
             Select Case stMachineType
-                Case 4, 5, 6, 7, 8, 9, 10
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD
                     gCmdTBL(pNo).CECCommand1 = cmbCEC1.SelectedIndex
                     gCmdTBL(pNo).CECCommand2 = cmbCEC2.SelectedIndex
                     gCmdTBL(pNo).CECCommand3 = cmbCEC3.SelectedIndex
                     gCmdTBL(pNo).CECCommand4 = cmbCEC4.SelectedIndex
-                    If stMachineType = 10 Then
+                    If stMachineType = IXMETOR_804FD Then
                         ' Only options 2 and 4 save extra CEC fields: option 2 saves 5 and 6, and
                         ' option 4 saves 5 to 8. Options 0 and 1, and any other value, save only
                         ' fields 1 to 4.
@@ -643,7 +643,7 @@ Partial Public Class frmCmd元
                                 gCmdTBL(pNo).CECCommand8 = cmbCEC4B.SelectedIndex
                         End Select
                     End If
-                Case 14, 15, 17, 18, 19, 20
+                Case IXMETOR_502, IXMETOR_501, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     gCmdTBL(pNo).CECCommand1 = cmbCEC1.SelectedIndex
                     gCmdTBL(pNo).CECCommand2 = cmbCEC2.SelectedIndex
 
@@ -652,12 +652,12 @@ Partial Public Class frmCmd元
                 ' On this model the second field comes from cmbCEC1B and the third from cmbCEC2,
                 ' which is not the order used by the other models. Anything reading CECCommand2 or
                 ' CECCommand3 for model 26 must follow this mapping.
-                Case 26
+                Case IXMETOR_701AMP
                     gCmdTBL(pNo).CECCommand1 = cmbCEC1.SelectedIndex
                     gCmdTBL(pNo).CECCommand2 = cmbCEC1B.SelectedIndex
                     gCmdTBL(pNo).CECCommand3 = cmbCEC2.SelectedIndex
 
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     gCmdTBL(pNo).CECCommand1 = cmbCEC1.SelectedIndex
                     gCmdTBL(pNo).CECCommand2 = cmbCEC2.SelectedIndex
                     gCmdTBL(pNo).CECCommand3 = cmbCEC3.SelectedIndex
@@ -708,7 +708,7 @@ Partial Public Class frmCmd元
 
         ' Comminucation Port Color
         Select Case stMachineType
-            Case 26
+            Case IXMETOR_701AMP
                 Call DisplayPortColorIXMETOR701AMP()
             Case Else
                 Call DisplayPortColorIXMETOR5401()
