@@ -12,7 +12,7 @@ Partial Public Class frmCmdLink
         ' of pairs depends on the machine type: 10 for type 16, 9 for the listed types, 8 +
         ' stOutputMax for the S series, and 8 otherwise.
         wCmd = "@STG"
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             gToggle(0) = IIf(chktgl1.Checked = True, 1, 0)
             gToggle(1) = IIf(chktgl2.Checked = True, 1, 0)
             gToggle(2) = IIf(chktgl3.Checked = True, 1, 0)
@@ -26,14 +26,14 @@ Partial Public Class frmCmdLink
             For i = 0 To 9
                 wCmd = wCmd & "," & i + 1 & "," & gToggle(i)
             Next
-        ElseIf (stMachineType = 19) Or (stMachineType = 20) Or
-                                                                       (stMachineType = 17) Or
-                                                                       (stMachineType = 18) Or
-                                                                       (stMachineType = 21) Or
-                                                                       (stMachineType = 22) Or
-                                                                       (stMachineType = 23) Or
-                                                                       (stMachineType = 24) Or
-                                                                       (stMachineType = 26) Then
+        ElseIf (stMachineType = IXMETOR_801UHD) Or (stMachineType = IXMETOR_802UHD) Or
+                                                                       (stMachineType = IXMETOR_701UHD) Or
+                                                                       (stMachineType = IXMETOR_702UHD) Or
+                                                                       (stMachineType = IXMETOR_6203) Or
+                                                                       (stMachineType = IXMETOR_6204) Or
+                                                                       (stMachineType = IXMETOR_6206) Or
+                                                                       (stMachineType = IXMETOR_6208) Or
+                                                                       (stMachineType = IXMETOR_701AMP) Then
             gToggle(0) = IIf(chktgl1.Checked = True, 1, 0)
             gToggle(1) = IIf(chktgl2.Checked = True, 1, 0)
             gToggle(2) = IIf(chktgl3.Checked = True, 1, 0)
@@ -307,7 +307,7 @@ Partial Public Class frmCmdLink
 
         ' Indexes 0 to 10 cover all eleven toggle positions on the main panel.
         For i As Integer = 0 To 10
-            If stMachineType = 16 Then
+            If stMachineType = IXMETOR_EX32 Then
                 Call frmMainPanel.LoadPanelEX32(i)
             Else
                 frmMainPanel.DisplayCommand(i, gToggle(i))

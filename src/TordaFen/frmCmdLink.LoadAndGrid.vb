@@ -171,7 +171,7 @@ Partial Public Class frmCmdLink
         ' 16, 10 or 11 for the S series, 9 otherwise.
         If stCommandFlag = True Then
             Select Case stMachineType
-                Case 16
+                Case IXMETOR_EX32
                     index = ToggleMake(0, index)
                     index = ToggleMake(1, index)
                     index = ToggleMake(2, index)
@@ -213,34 +213,34 @@ Partial Public Class frmCmdLink
         End If
 
         Select Case stMachineType
-            Case 10
+            Case IXMETOR_804FD
                 SetName804FD()
-            Case 4 _
-                    , 5 _
-                    , 6 _
-                    , 7 _
-                    , 8 _
+            Case IXMETOR_5401 _
+                    , IXMETOR_5401SL _
+                    , IXMETOR_5402 _
+                    , IXMETOR_5402SL _
+                    , IXMETOR_5403 _
                     , 9
                 SetName5404()
-            Case 14 _
-                    , 15
+            Case IXMETOR_502 _
+                    , IXMETOR_501
                 SetName502()
-            Case 12 _
-                    , 13
+            Case IXMETOR_702 _
+                    , IXMETOR_701
                 SetName702()
-            Case 16
+            Case IXMETOR_EX32
                 SetNameEX32()
-            Case 17 _
-                        , 18 _
-                        , 19 _
-                        , 20
+            Case IXMETOR_701UHD _
+                        , IXMETOR_702UHD _
+                        , IXMETOR_801UHD _
+                        , IXMETOR_802UHD
                 SetNameIXMETOR801UHD()
-            Case 26
+            Case IXMETOR_701AMP
                 SetNameIXMETOR701AMP()
-            Case 21 _
-                        , 22 _
-                        , 23 _
-                        , 24
+            Case IXMETOR_6203 _
+                        , IXMETOR_6204 _
+                        , IXMETOR_6206 _
+                        , IXMETOR_6208
                 SetNameIXMETOR6208()
         End Select
 
@@ -313,7 +313,7 @@ Partial Public Class frmCmdLink
 
         ' Type 16 gets ten boxes and the S series ten or eleven. Other models use nine and hide
         ' the last two.
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             SetEX32()
         ElseIf IsIXMETOR_SSeries() Then
             SetMSDS()
@@ -493,7 +493,7 @@ Partial Public Class frmCmdLink
 
         ' Reads gToggle 0 to 9 for type 16, 0 to 10 for the S series and 0 to 8 otherwise,
         ' matching the boxes laid out at load.
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             If gToggle(0) = 1 Then
                 chktgl1.Checked = True
             Else

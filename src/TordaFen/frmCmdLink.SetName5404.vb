@@ -34,12 +34,12 @@ Partial Public Class frmCmdLink
         ' 9 four. Slots 18 to 20 and 27 to 46 do not check these flags, so they come out enabled
         ' for any machine type, including unmatched ones.
         Select Case stMachineType
-            Case 4, 5
+            Case IXMETOR_5401, IXMETOR_5401SL
                 iDspFlag(0) = True
-            Case 6, 7
+            Case IXMETOR_5402, IXMETOR_5402SL
                 iDspFlag(0) = True
                 iDspFlag(1) = True
-            Case 8
+            Case IXMETOR_5403
                 iDspFlag(0) = True
                 iDspFlag(1) = True
                 iDspFlag(2) = True

@@ -289,7 +289,7 @@ Partial Public Class frmCmdLink
         wName(2) = My.Resources.STR_DISPLAY & "1 " & My.Resources.STR_POWER & " " & My.Resources.STR_OFF
         ' When stMachineType is not 14, these slots stay at 0 and their names are not rewritten,
         ' so wName keeps whatever label it held before.
-        If stMachineType = 14 Then
+        If stMachineType = IXMETOR_502 Then
             wCmdFlag(3) = 1
             wName(3) = My.Resources.STR_DISPLAY & "2 " & My.Resources.STR_POWER & " " & My.Resources.STR_ON
 
@@ -329,7 +329,7 @@ Partial Public Class frmCmdLink
         wName(16) = Join4(stName(245), stName(246), stName(19), stName(20))
         ' This block fills groups three and four, in the order 239/240 then 247/248, matching the
         ' group order used by SetName804FD.
-        If stMachineType = 14 Then
+        If stMachineType = IXMETOR_502 Then
             wCmdFlag(17) = 1
             wName(17) = Join4(stName(239), stName(240), stName(1), stName(2))
             wCmdFlag(18) = 1
@@ -386,7 +386,7 @@ Partial Public Class frmCmdLink
         wName(2) = My.Resources.STR_DISPLAY & "1 " & My.Resources.STR_POWER & " " & My.Resources.STR_OFF
         ' When stMachineType is not 12, slots 3 and 4 stay disabled and keep their previous
         ' labels.
-        If stMachineType = 12 Then
+        If stMachineType = IXMETOR_702 Then
             wCmdFlag(3) = 1
             wName(3) = My.Resources.STR_DISPLAY & "2 " & My.Resources.STR_POWER & " " & My.Resources.STR_ON
 
@@ -434,7 +434,7 @@ Partial Public Class frmCmdLink
 
         ' Without type 12, slots 21 to 36 stay at 0, and their wName entries are left as they
         ' were.
-        If stMachineType = 12 Then
+        If stMachineType = IXMETOR_702 Then
             wCmdFlag(21) = 1
             wName(21) = Join4(stName(239), stName(240), stName(1), stName(2))
             wCmdFlag(22) = 1
