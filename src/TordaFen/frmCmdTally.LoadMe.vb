@@ -148,7 +148,7 @@ Partial Public Class frmCmdTally
 
                 cmbExcE.SelectedIndex = gToggleStartupStatus(4)
 
-                If stMachineType = 10 Then GoTo SKIP_1
+                If stMachineType = IXMETOR_804FD Then GoTo SKIP_1
                 Select Case gToggleBlink(5)
                     Case -1
                         optBlinkF.Checked = True
@@ -164,7 +164,7 @@ Partial Public Class frmCmdTally
 SKIP_1:
 
                 Select Case stMachineType
-                    Case 10, 21, 22, 23, 24
+                    Case IXMETOR_804FD, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                         wDisplayPosition(0) = 6
                         wDisplayPosition(1) = 7
                         wDisplayPosition(2) = 8
@@ -173,17 +173,17 @@ SKIP_1:
                         wDisplayPosition(5) = 7
                         wDisplayPosition(6) = 8
                         wDisplayPosition(7) = 9
-                    Case 4 To 9
+                    Case IXMETOR_5401 To 9
                         wDisplayPosition(0) = 10
                         wDisplayPosition(1) = 11
                         wDisplayPosition(2) = 12
                         wDisplayPosition(3) = 13
 
-                    Case 12 To 15
+                    Case IXMETOR_702 To IXMETOR_501
                         wDisplayPosition(0) = 1
                         wDisplayPosition(1) = 2
 
-                    Case 17 To 20
+                    Case IXMETOR_701UHD To IXMETOR_802UHD
                         wDisplayPosition(0) = 4
                         wDisplayPosition(1) = 5
                     Case Else
@@ -192,7 +192,7 @@ SKIP_1:
 
                 cmbExcF.SelectedIndex = gToggleStartupStatus(5)
 
-                If stMachineType = 10 Then GoTo SKIP_2
+                If stMachineType = IXMETOR_804FD Then GoTo SKIP_2
                 Select Case gToggleBlink(6)
                     Case -1
                         optBlinkG.Checked = True
@@ -209,7 +209,7 @@ SKIP_2:
 
                 cmbExcG.SelectedIndex = gToggleStartupStatus(6)
 
-                If stMachineType = 10 Then GoTo SKIP_3
+                If stMachineType = IXMETOR_804FD Then GoTo SKIP_3
                 Select Case gToggleBlink(7)
                     Case -1
                         optBlinkH.Checked = True
@@ -226,7 +226,7 @@ SKIP_3:
 
                 cmbExcH.SelectedIndex = gToggleStartupStatus(7)
 
-                If stMachineType = 10 Then GoTo SKIP_4
+                If stMachineType = IXMETOR_804FD Then GoTo SKIP_4
                 Select Case gToggleBlink(8)
                     Case -1
                         optBlinkI.Checked = True
@@ -244,7 +244,7 @@ SKIP_4:
                 cmbExcI.SelectedIndex = gToggleStartupStatus(8)
 
                 Select Case stMachineType
-                    Case 17 To 24, 26
+                    Case IXMETOR_701UHD To IXMETOR_6208, IXMETOR_701AMP
                         Select Case gToggleLight(5)
                             Case 0
                                 optSetF.Checked = True
@@ -279,7 +279,7 @@ SKIP_5:
 
                 Select Case stMachineType
                     ' The tally lights use gToggleLight slots 9 to 17. Type 7 is not in this list.
-                    Case 4, 5, 6, 8, 9
+                    Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5403, 9
                         Select Case gToggleLight(9)
                             Case 0
                                 optSetTallyA.Checked = True
@@ -343,12 +343,12 @@ SKIP_5:
             ' values replace those set in the earlier block. For example, types 21 to 24 end with
             ' 10 to 17, not 6 to 9.
             Select Case stMachineType
-                Case 10
+                Case IXMETOR_804FD
                     wDisplayPosition(0) = 6
                     wDisplayPosition(1) = 7
                     wDisplayPosition(2) = 8
                     wDisplayPosition(3) = 9
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     wDisplayPosition(0) = 10
                     wDisplayPosition(1) = 11
                     wDisplayPosition(2) = 12
@@ -357,18 +357,18 @@ SKIP_5:
                     wDisplayPosition(5) = 15
                     wDisplayPosition(6) = 16
                     wDisplayPosition(7) = 17
-                Case 4, 5, 6, 7, 8, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
                     wDisplayPosition(0) = 10
                     wDisplayPosition(1) = 11
                     wDisplayPosition(2) = 12
                     wDisplayPosition(3) = 13
-                Case 12 To 15
+                Case IXMETOR_702 To IXMETOR_501
                     ' For types 12 to 15, displays 1 and 2 read gToggleBlink(0) and (1), the same
                     ' slots as outputs A and B.
                     wDisplayPosition(0) = 1
                     wDisplayPosition(1) = 2
 
-                Case 17 To 20, 26
+                Case IXMETOR_701UHD To IXMETOR_802UHD, IXMETOR_701AMP
                     wDisplayPosition(0) = 4
                     wDisplayPosition(1) = 5
 
@@ -377,7 +377,7 @@ SKIP_5:
             '-----------------------------------------------------
             'display indicators
             '-----------------------------------------------------
-            If stMachineType >= 17 AndAlso stMachineType <= 20 OrElse stMachineType = 26 Then
+            If stMachineType >= IXMETOR_701UHD AndAlso stMachineType <= IXMETOR_802UHD OrElse stMachineType = IXMETOR_701AMP Then
 
                 ' The enclosing test groups as (17 to 20) OrElse 26, because AndAlso binds tighter
                 ' than OrElse. For these types displays 1 and 2 read fixed slots 9 and 10 instead
@@ -480,7 +480,7 @@ SKIP_5:
             ' Displays 5 to 8 exist only for types 23 and 24, and they read wDisplayPosition(4) to
             ' (7).
             Select Case stMachineType
-                Case 23, 24
+                Case IXMETOR_6206, IXMETOR_6208
                     If stOutputMax >= 5 Then
                         Select Case gToggleBlink(wDisplayPosition(4) - 1)
                             Case -1
@@ -554,7 +554,7 @@ SKIP_6:
                 ' position in the designer. This block removes only 22 to 25, so the block below
                 ' can keep using its indices 0 to 21 unchanged. The tab control must hold at least
                 ' 26 pages here, or RemoveAt throws and the rest of the load is skipped.
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
 
                     ' Pages 22 to 25 are kept in pairs. An stOutputMax of 8 keeps all four, 6 or 7
                     ' keeps 22 and 23, and below 6 removes all four. Every other type loses all
@@ -580,22 +580,22 @@ SKIP_6:
             ' has removed nothing below 22, and because each case counts down. Adding a removal
             ' out of order would shift the pages that follow it.
             Select Case stMachineType
-                Case 8
+                Case IXMETOR_5403
                     'remove Tally page
                     tabButton.TabPages.RemoveAt(12)
-                Case 6, 7
+                Case IXMETOR_5402, IXMETOR_5402SL
                     'remove page for tally and additional
                     tabButton.TabPages.RemoveAt(12)
                     tabButton.TabPages.RemoveAt(11)
 
-                Case 4, 5
+                Case IXMETOR_5401, IXMETOR_5401SL
                     'remove page for tally and additional and F page
                     tabButton.TabPages.RemoveAt(12)
                     tabButton.TabPages.RemoveAt(11)
                     tabButton.TabPages.RemoveAt(10)
 
 
-                Case 10
+                Case IXMETOR_804FD
                     'remove pages for Additional, Fan Status , F to I outputs, F to J Tally, Run On, Inversion, Tally Freq
                     tabButton.TabPages.RemoveAt(21)
                     tabButton.TabPages.RemoveAt(20)
@@ -614,7 +614,7 @@ SKIP_6:
                     ' Type 10 keeps original pages 0 to 4 and 9 to 12.
                     tabButton.TabPages.RemoveAt(5)
 
-                Case 13, 15
+                Case IXMETOR_701, IXMETOR_501
 
                     'remove pages for Additional, Fan Status , F to I outputs, F to J Tally, Run On, Inversion, Tally Freq
                     tabButton.TabPages.RemoveAt(21)
@@ -644,7 +644,7 @@ SKIP_6:
                     ' Types 13 and 15 keep only original page 9, which becomes index 0.
                     tabButton.TabPages.RemoveAt(0)
 
-                Case 17, 19
+                Case IXMETOR_701UHD, IXMETOR_801UHD
 
                     'remove pages for Additional, Fan Status , F to I outputs, F to J Tally, Run On, Inversion, Tally Freq
                     tabButton.TabPages.RemoveAt(21)
@@ -664,7 +664,7 @@ SKIP_6:
                     ' page 10.
                     tabButton.TabPages.RemoveAt(10)
 
-                Case 26
+                Case IXMETOR_701AMP
                     'remove pages for Additional, Fan Status , F to I outputs, F to J Tally, Run On, Inversion, Tally Freq
                     tabButton.TabPages.RemoveAt(21)
                     tabButton.TabPages.RemoveAt(20)
@@ -681,7 +681,7 @@ SKIP_6:
                     tabButton.TabPages.RemoveAt(11)
                     tabButton.TabPages.RemoveAt(10)
 
-                Case 12, 14
+                Case IXMETOR_702, IXMETOR_502
 
                     'remove pages for Additional, Fan Status , F to I outputs, F to J Tally, Run On, Inversion, Tally Freq
                     tabButton.TabPages.RemoveAt(21)
@@ -710,7 +710,7 @@ SKIP_6:
                     ' Types 12 and 14 keep original pages 9 and 10.
                     tabButton.TabPages.RemoveAt(0)
 
-                Case 18, 20
+                Case IXMETOR_702UHD, IXMETOR_802UHD
 
                     'remove pages for Additional, Fan Status , F to I outputs, F to J Tally, Run On, Inversion, Tally Freq
                     tabButton.TabPages.RemoveAt(21)
@@ -727,7 +727,7 @@ SKIP_6:
                     tabButton.TabPages.RemoveAt(12)
                     tabButton.TabPages.RemoveAt(11)
 
-                Case 16
+                Case IXMETOR_EX32
 
                     'remove pages for Additional, Fan Status , F to I outputs, F to J Tally, Run On, Inversion, Tally Freq
                     tabButton.TabPages.RemoveAt(21)
@@ -760,7 +760,7 @@ SKIP_6:
                     ' above, the tab control is left with no pages.
                     tabButton.TabPages.RemoveAt(0)
 
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
 
                     'remove pages for Additional, Fan Status , I to I outputs, J to J Tally & Run On, Inversion
                     tabButton.TabPages.RemoveAt(21)

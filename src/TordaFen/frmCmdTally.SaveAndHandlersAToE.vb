@@ -154,7 +154,7 @@ Partial Public Class frmCmdTally
         Dim result As Boolean = False
         Dim SendOk As Boolean
 
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             SendOk = SendMeEX32()
         Else
             SendOk = SendMe()

@@ -41,9 +41,9 @@ Partial Public Class frmCmdTally
             stStatus(4) = IIf(optSetE.Checked, 0, 1)
 
             Select Case stMachineType
-                Case 10
+                Case IXMETOR_804FD
                     stCommand = "@STL,1," & CStr(stStatus(0)) & ",2," & CStr(stStatus(1)) & ",3," & CStr(stStatus(2)) & ",4," & CStr(stStatus(3)) & ",5," & CStr(stStatus(4))
-                Case 17, 18, 19, 20, 21, 22, 23, 24, 26
+                Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208, IXMETOR_701AMP
                     stStatus(5) = IIf(optSetF.Checked, 0, 1)
                     stStatus(6) = IIf(optSetG.Checked, 0, 1)
                     stStatus(7) = IIf(optSetH.Checked, 0, 1)
@@ -73,7 +73,7 @@ Partial Public Class frmCmdTally
             stLockOut(4) = If(optBlinkE.Checked, -1, If(optNoneE.Checked, 0, CInt(numTimeE.Value)))
 
             Select Case stMachineType
-                Case 10    'squeeze
+                Case IXMETOR_804FD    'squeeze
                     stLockOut(5) = If(optDisplayBlink1.Checked, -1, If(optDisplayNone1.Checked, 0, CInt(numDisplayTime1.Value)))
                     stLockOut(6) = If(optDisplayBlink2.Checked, -1, If(optDisplayNone2.Checked, 0, CInt(numDisplayTime2.Value)))
                     stLockOut(7) = If(optDisplayBlink3.Checked, -1, If(optDisplayNone3.Checked, 0, CInt(numDisplayTime3.Value)))
@@ -83,7 +83,7 @@ Partial Public Class frmCmdTally
                     ' follows it.
                     stCommand = "@STF,1," & CStr(stLockOut(0)) & ",2," & CStr(stLockOut(1)) & ",3," & CStr(stLockOut(2)) & ",4," & CStr(stLockOut(3)) & ",5," & CStr(stLockOut(4)) & "," & CStr(wDisplayPosition(0)) & "," & CStr(stLockOut(5)) & "," & CStr(wDisplayPosition(1)) & "," & CStr(stLockOut(6)) & "," & CStr(wDisplayPosition(2)) & "," & CStr(stLockOut(7)) & "," & CStr(wDisplayPosition(3)) & "," & CStr(stLockOut(8))
 
-                Case 17, 18, 19, 20    '1 mm2 Laser, Webbing, Flowtech (Cap Plus), Imprinter
+                Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD    '1 mm2 Laser, Webbing, Flowtech (Cap Plus), Imprinter
                     stLockOut(5) = If(optBlinkF.Checked, -1, If(optNoneF.Checked, 0, CInt(numTimeF.Value)))
                     stLockOut(6) = If(optBlinkG.Checked, -1, If(optNoneG.Checked, 0, CInt(numTimeG.Value)))
                     stLockOut(7) = If(optBlinkH.Checked, -1, If(optNoneH.Checked, 0, CInt(numTimeH.Value)))
@@ -98,7 +98,7 @@ Partial Public Class frmCmdTally
                         Case 2
                             stCommand = "@STF,1," & CStr(stLockOut(0)) & ",2," & CStr(stLockOut(1)) & ",3," & CStr(stLockOut(2)) & ",10," & CStr(stLockOut(9)) & ",11," & CStr(stLockOut(10))
                     End Select
-                Case 26     '7168 Flatbed
+                Case IXMETOR_701AMP     '7168 Flatbed
                     stLockOut(5) = If(optBlinkF.Checked, -1, If(optNoneF.Checked, 0, CInt(numTimeF.Value)))
                     stLockOut(6) = If(optBlinkG.Checked, -1, If(optNoneG.Checked, 0, CInt(numTimeG.Value)))
                     stLockOut(7) = If(optBlinkH.Checked, -1, If(optNoneH.Checked, 0, CInt(numTimeH.Value)))
@@ -107,7 +107,7 @@ Partial Public Class frmCmdTally
                     ' Points 1 to 6 come from outputs A to F, and the single display goes out as
                     ' point 10.
                     stCommand = "@STF,1," & CStr(stLockOut(0)) & ",2," & CStr(stLockOut(1)) & ",3," & CStr(stLockOut(2)) & ",4," & CStr(stLockOut(3)) & ",5," & CStr(stLockOut(4)) & ",6," & CStr(stLockOut(5)) & ",10," & CStr(stLockOut(9))
-                Case 21, 22, 23, 24  'Brother P-Touch 2300 Label Maker, Sato Cg408, Cg412, GLB, Datamax
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208  'Brother P-Touch 2300 Label Maker, Sato Cg408, Cg412, GLB, Datamax
                     stLockOut(5) = If(optBlinkF.Checked, -1, If(optNoneF.Checked, 0, CInt(numTimeF.Value)))
                     stLockOut(6) = If(optBlinkG.Checked, -1, If(optNoneG.Checked, 0, CInt(numTimeG.Value)))
                     stLockOut(7) = If(optBlinkH.Checked, -1, If(optNoneH.Checked, 0, CInt(numTimeH.Value)))
