@@ -106,7 +106,7 @@ Partial Public Class frmCmd元
                 ' Only option values 0, 2 and 4 change anything. Any other value keeps the
                 ' designer visibility of these ports and B outputs.
                 Select Case Module1.stIXMETOR804FDOpt
-                    Case 0
+                    Case IXMETOR804FD_OPT_PASS
                         chkPort3.Visible = False
                         chkPort4.Visible = False
                         chkPort5.Visible = False
@@ -119,7 +119,7 @@ Partial Public Class frmCmd元
                         grpOut2B.Visible = False
                         grpOut3B.Visible = False
                         grpOut4B.Visible = False
-                    Case 2
+                    Case IXMETOR804FD_OPT_KEY
                         chkPort3.Visible = True
                         chkPort4.Visible = True
                         chkPort5.Visible = False

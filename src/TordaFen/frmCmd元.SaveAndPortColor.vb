@@ -631,9 +631,9 @@ Partial Public Class frmCmd元
                         ' option 4 saves 5 to 8. Options 0 and 1, and any other value, save only
                         ' fields 1 to 4.
                         Select Case stIXMETOR804FDOpt
-                            Case 0
+                            Case IXMETOR804FD_OPT_PASS
                             Case 1
-                            Case 2
+                            Case IXMETOR804FD_OPT_KEY
                                 gCmdTBL(pNo).CECCommand5 = cmbCEC1B.SelectedIndex
                                 gCmdTBL(pNo).CECCommand6 = cmbCEC2B.SelectedIndex
                             Case 4
