@@ -274,10 +274,8 @@ Partial Public Class frmCmdRecv
     End Sub
 
     Private Sub btnClearData_Click(sender As Object, e As EventArgs) Handles btnClearData.Click
-        Dim result As Integer
         ' Cancel leaves every value untouched. Any other result goes on to reset the data.
-        result = MsgBox(My.Resources.STR014, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question)
-        If result = vbCancel Then Exit Sub
+        If MsgBox(My.Resources.STR014, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question) = vbCancel Then Exit Sub
 
 
         ' Only the data bytes and the length are reset here; the masks are kept. The diff flag is
@@ -324,10 +322,8 @@ Partial Public Class frmCmdRecv
     End Sub
 
     Private Sub btnClearMask_Click(sender As Object, e As EventArgs) Handles btnClearMask.Click
-        Dim result As Integer
         ' Cancel leaves every mask untouched.
-        result = MsgBox(My.Resources.STR117, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question)
-        If result = vbCancel Then Exit Sub
+        If MsgBox(My.Resources.STR117, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question) = vbCancel Then Exit Sub
 
         ' "FF" is the value the Load handler treats as the default mask when it chooses the mask
         ' mode.

@@ -75,11 +75,9 @@ try_go:
             Call MSDSCommandTallyFormLoader.GetCommandConfig()
             Return
         End If
-        Dim RtnStr As String
         ' An empty reply to @GIT skips every other query, so the form loads with the values it
         ' already held.
-        RtnStr = mSendMessage("@GIT", True, 3, False, True)
-        If RtnStr <> "" Then
+        If mSendMessage("@GIT", True, 3, False, True) <> "" Then
             'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ1（固定の値）
             'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ2（可変の値：機種によって異なる）
             If stCommandFlag = True Then
