@@ -671,7 +671,7 @@ Partial Public Class frmCmd元
     ''' until Dispose is called.
     ''' </summary>
     Private Sub frmCmd_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(3) = False
+        gTaskFlag(TASK_CMDEDIT) = False
     End Sub
     ''' <summary>
     ''' Looks the field's text up in column 0 of stAsciiCode and shows column 1 beside it. "NUL" is

@@ -311,11 +311,11 @@ Partial Public Class frmCmd元
         If mSetCommandMessage(gCmdEditNo - 1) = "" Then Exit Function
 
         '******** UPDATE SCREEN *******
-        If gTaskFlag(1) = True Then frmCmdLink.DisplayCmdList()
+        If gTaskFlag(TASK_CMDLINK) = True Then frmCmdLink.DisplayCmdList()
         ' The list in frmCmdLink is refreshed when gTaskFlag(1) is set, and the list in frmCmdList
         ' when gTaskFlag(2) is set. If mSetCommandMessage returns an empty string, SaveMe has
         ' already stored the command, yet the lists are not refreshed and False is returned.
-        If gTaskFlag(2) = True Then frmCmdList.DisplayCmdList()
+        If gTaskFlag(TASK_CMDLIST) = True Then frmCmdList.DisplayCmdList()
         SendMe = True
         ' This runs only on success. Any earlier exit leaves the diff flag and btnApply as they
         ' were.

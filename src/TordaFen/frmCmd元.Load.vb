@@ -426,7 +426,7 @@ Partial Public Class frmCmd元
                 chkPort18.Visible = False
         End Select
         MSDSSeriesCommandFormLoader.load(Me)
-        Module1.gTaskFlag(3) = True
+        Module1.gTaskFlag(TASK_CMDEDIT) = True
         ' These three share pnlAscii's position, so they overlap each other on the form.
         grpKeyboad.Location = pnlAscii.Location
         grdPJ.Location = pnlAscii.Location
