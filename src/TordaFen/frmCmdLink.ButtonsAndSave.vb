@@ -79,7 +79,7 @@ Partial Public Class frmCmdLink
         End If
 
         ' A reply without the command is a failure: the earlier toggles are put back and shown.
-        If InStr(mSendMessage(wCmd, True, 3, True, True), wCmd) = 0 Then
+        If InStr(mSendMessage(wCmd, True, TIMEOUT_SHORT, True, True), wCmd) = 0 Then
             wOldToggle.CopyTo(gToggle, 0)
             GetToggle()
             MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
@@ -341,7 +341,7 @@ Partial Public Class frmCmdLink
             End If
         Next
 
-        wMsg = mSendMessage(wCmd, True, 3, True, True)
+        wMsg = mSendMessage(wCmd, True, TIMEOUT_SHORT, True, True)
         Return wMsg
     End Function
     Private Function SaveMe() As Boolean
@@ -374,7 +374,7 @@ Partial Public Class frmCmdLink
                         wCmd = wCmd & ",0"
                     End If
                 Next i
-                If mSendMessage(wCmd, True, 3, True, True) = "" Then 'エラーが発生
+                If mSendMessage(wCmd, True, TIMEOUT_SHORT, True, True) = "" Then 'エラーが発生
                     'ERR033 通信エラー
                     MsgBox(My.Resources.STR003, MsgBoxStyle.Critical)
                     Exit Function

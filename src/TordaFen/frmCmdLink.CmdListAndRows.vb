@@ -26,7 +26,7 @@ Partial Public Class frmCmdLink
     ''' however the window is closed.
     ''' </summary>
     Private Sub frmCmdLink_Disposed(sender As System.Object, e As System.EventArgs) Handles Me.Disposed
-        gTaskFlag(1) = False
+        gTaskFlag(TASK_CMDLINK) = False
         ' The panel is re-enabled only if it was disabled, and Select then gives it focus back.
         If frmMainPanel.Enabled = False Then
             frmMainPanel.Enabled = True

@@ -302,7 +302,7 @@ Partial Public Class frmCmdLink
         chktgl7.Font = grpExtCtrl.Font
         chktgl8.Font = grpExtCtrl.Font
 
-        gTaskFlag(1) = True
+        gTaskFlag(TASK_CMDLINK) = True
 
         ' LoadFlag stays 0 while the controls are filled and becomes 2 only at the very end.
         LoadFlag = 0
