@@ -49,7 +49,7 @@ try_go:
 #End Region
 
     Private Sub frmCmdConf_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
-        gTaskFlag(34) = False
+        gTaskFlag(TASK_CMDBUTTON) = False
     End Sub
     Private Sub frmCmdConf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadFlag = 0
@@ -67,7 +67,7 @@ try_go:
         ' LoadFlag is 0 while the controls are being filled and 2 once loading is done.
         LoadFlag = 2
         ' Set after loading completes; the Disposed handler clears the same entry.
-        gTaskFlag(34) = True
+        gTaskFlag(TASK_CMDBUTTON) = True
     End Sub
 
     Private Sub GetCommandConfig()
@@ -77,7 +77,7 @@ try_go:
         End If
         ' An empty reply to @GIT skips every other query, so the form loads with the values it
         ' already held.
-        If mSendMessage("@GIT", True, 3, False, True) <> "" Then
+        If mSendMessage("@GIT", True, TIMEOUT_SHORT, False, True) <> "" Then
             'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ1（固定の値）
             'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ2（可変の値：機種によって異なる）
             If stCommandFlag = True Then
@@ -295,7 +295,7 @@ UserError:
         Next
         ' --- From Turn ON Setting All 見つける
 
-        If mSendMessage(mStr, True, 3, True, True) <> "" Then
+        If mSendMessage(mStr, True, TIMEOUT_SHORT, True, True) <> "" Then
             SendSUP_EX32 = True
         End If
     End Function
@@ -314,7 +314,7 @@ UserError:
             Next
         Next
 
-        If mSendMessage(mStr, True, 3, True, True) <> "" Then SendSTL_EX32 = True
+        If mSendMessage(mStr, True, TIMEOUT_SHORT, True, True) <> "" Then SendSTL_EX32 = True
 
     End Function
     Private Function SendSTF_EX32() As Object
@@ -328,7 +328,7 @@ UserError:
             Next
         Next
 
-        If mSendMessage(mStr, True, 3, True, True) <> "" Then SendSTF_EX32 = True
+        If mSendMessage(mStr, True, TIMEOUT_SHORT, True, True) <> "" Then SendSTF_EX32 = True
 
     End Function
 End Class

@@ -61,7 +61,7 @@ Partial Public Class frmCmdTally
                     stStatus(13) = IIf(optSetTallyI.Checked, 0, 1)
                     stCommand = "@STL,1," & CStr(stStatus(0)) & ",2," & CStr(stStatus(1)) & ",3," & CStr(stStatus(2)) & ",4," & CStr(stStatus(3)) & ",5," & CStr(stStatus(4)) & ",10," & CStr(stStatus(5)) & ",11," & CStr(stStatus(6)) & ",12," & CStr(stStatus(7)) & ",13," & CStr(stStatus(8)) & ",14," & CStr(stStatus(9)) & ",15," & CStr(stStatus(10)) & ",16," & CStr(stStatus(11)) & ",17," & CStr(stStatus(12)) & ",18," & CStr(stStatus(13))
             End Select
-            iRet = mSendMessage(stCommand, True, 3, True, True)
+            iRet = mSendMessage(stCommand, True, TIMEOUT_SHORT, True, True)
             If iRet = "" Then GoTo SendMeError
 
             ' Each lockout is encoded as -1 for blink, 0 for none, or else the time from the
@@ -157,7 +157,7 @@ Partial Public Class frmCmdTally
                     End Select
             End Select
 
-            iRet = mSendMessage(stCommand, True, 3, True, True)
+            iRet = mSendMessage(stCommand, True, TIMEOUT_SHORT, True, True)
             If iRet = "" Then GoTo SendMeError
 
         Else
@@ -172,7 +172,7 @@ Partial Public Class frmCmdTally
                 stLockOut(10) = If(optDisplayBlink2.Checked, -1, If(optDisplayNone2.Checked, 0, CInt(numDisplayTime2.Value)))
                 stCommand = "@STF,1," & CStr(stLockOut(9)) & ",2," & CStr(stLockOut(10))
             End If
-            iRet = mSendMessage(stCommand, True, 3, True, True)
+            iRet = mSendMessage(stCommand, True, TIMEOUT_SHORT, True, True)
             If iRet = "" Then GoTo SendMeError
         End If
 
