@@ -237,10 +237,10 @@ Partial Public Class frmCmd元
         If MsgBox(My.Resources.STR110 & My.Resources.STR_RECV_CMD & " " & grdRecvCmd.Rows(i).Cells(0).Value & My.Resources.STR114 & " ?", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question) = MsgBoxResult.Cancel Then Exit Sub
         ' + binds tighter than &, so the number is added before joining. Selected row 0 sends
         ' "@DEC,101" and row 31 sends "@DEC,132".
-        Call mSendMessage("@DEC," & 100 + (i + 1), True, 3, True, True)
+        Call mSendMessage("@DEC," & 100 + (i + 1), True, TIMEOUT_SHORT, True, True)
         ' Row index to 1-based number: row 0 sends "@GRC,1". No result of either send is checked
         ' before the grid row is cleared below.
-        Call mSendMessage("@GRC," & i + 1, True, 3, True, True)
+        Call mSendMessage("@GRC," & i + 1, True, TIMEOUT_SHORT, True, True)
         ' The memo and the cell 2 check are cleared only after both sends, and only in the grid.
         grdRecvCmd.Rows(i).Cells(1).Value = ""
         grdRecvCmd.Rows(i).Cells(2).Value = False
