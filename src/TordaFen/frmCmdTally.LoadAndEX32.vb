@@ -84,28 +84,28 @@ try_go:
                 ' EX32 requests ten @GUP entries; every other model requests nine.
                 If stMachineType = eMachineType.EX32 Then
                     'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ1（ｖ1.65.04e追加）
-                    If mSendMessage("@GUP,1,2,3,4,5,6,7,8,9,10", True, 3, False, True) = "" Then GoTo UserError
-                ElseIf mSendMessage("@GUP,1,2,3,4,5,6,7,8,9", True, 3, False, True) = "" Then
+                    If mSendMessage("@GUP,1,2,3,4,5,6,7,8,9,10", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
+                ElseIf mSendMessage("@GUP,1,2,3,4,5,6,7,8,9", True, TIMEOUT_SHORT, False, True) = "" Then
                     GoTo UserError
                 End If
 
                 Select Case stMachineType
                     Case eMachineType.IXMETOR501
                         'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ3
-                        If mSendMessage("@GTL,1,2,3,4,5", True, 3, False, True) = "" Then GoTo UserError
+                        If mSendMessage("@GTL,1,2,3,4,5", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                     Case eMachineType.IXMETOR508UHD
                         'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ3(9個のField2に限定される)
-                        If mSendMessage("@GTL,1,2,3,4,5,6,7,8,9", True, 3, False, True) = "" Then GoTo UserError
+                        If mSendMessage("@GTL,1,2,3,4,5,6,7,8,9", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                     Case eMachineType.IXMETOR2800, eMachineType.IXMETOR2800UHD, ' IXMETOR2800UHD add 2005/10/25
                         eMachineType.IXMETOR4808, eMachineType.IXMETOR4814, eMachineType.IXMETOR4808UHD, eMachineType.IXMETOR4814UHD             'SP-4000S/U対応 2008.02.28
                         'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ3
-                        If mSendMessage("@GTL,1,2,3,4,5,10,11,12,13,14,15,16,17,18", True, 3, False, True) = "" Then GoTo UserError
+                        If mSendMessage("@GTL,1,2,3,4,5,10,11,12,13,14,15,16,17,18", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                     Case eMachineType.EX32
                         'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ3
-                        If mSendMessage("@GTL,1,2,3,4,5,6,7,8,9,10", True, 3, False, True) = "" Then GoTo UserError
+                        If mSendMessage("@GTL,1,2,3,4,5,6,7,8,9,10", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                     Case eMachineType.EX4, eMachineType.EX8, eMachineType.EX4UHD, eMachineType.EX8UHD,
                         eMachineType.IXMETOR1610, eMachineType.IXMETOR2410, eMachineType.IXMETOR4810, eMachineType.IXMETOR4810UHD      'ｺﾏﾝﾄﾞﾀﾘｰｸﾞﾙｰﾌﾟ3(9個のField2に限定される) (Ver4.0.0.1)
-                        If mSendMessage("@GTL,1,2,3,4,5,6,7,8,9", True, 3, False, True) = "" Then GoTo UserError
+                        If mSendMessage("@GTL,1,2,3,4,5,6,7,8,9", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
 
                 End Select
             End If
@@ -114,50 +114,50 @@ try_go:
                 Case eMachineType.MSDISO
                 Case eMachineType.IXMETOR
                 Case eMachineType.IXMETOR501
-                    If mSendMessage("@GTF,0", True, 3, False, True) = "" Then GoTo UserError
+                    If mSendMessage("@GTF,0", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                 Case eMachineType.IXMETOR2800, eMachineType.IXMETOR2800UHD,
                     eMachineType.IXMETOR4808, eMachineType.IXMETOR4814, eMachineType.IXMETOR4808UHD, eMachineType.IXMETOR4814UHD             'SP-4000S/U対応 2008.02.28
                     ' The @GTF field list grows with stOutputMax, one more field for each added
                     ' output.
                     Select Case stOutputMax
                         Case 1
-                            If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case 2
-                            If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10,11", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10,11", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case 3
-                            If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10,11,12", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10,11,12", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case Else
-                            If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10,11,12,13", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10,11,12,13", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                     End Select
                 Case eMachineType.IXMETOR401, eMachineType.IXMETOR401UHD
-                    Call mSendMessage("@GTF,1", True, 3, False, True)
+                    Call mSendMessage("@GTF,1", True, TIMEOUT_SHORT, False, True)
                 Case eMachineType.IXMETOR402, eMachineType.IXMETOR402UHD
-                    Call mSendMessage("@GTF,1,2", True, 3, False, True)
+                    Call mSendMessage("@GTF,1,2", True, TIMEOUT_SHORT, False, True)
                 Case eMachineType.IXMETOR508UHD
-                    Call mSendMessage("@GTF,1,2,3,4,5,6,10", True, 3, False, True)
+                    Call mSendMessage("@GTF,1,2,3,4,5,6,10", True, TIMEOUT_SHORT, False, True)
                 Case eMachineType.EX32
-                    If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10", True, 3, False, True) = "" Then GoTo UserError
+                    If mSendMessage("@GTF,1,2,3,4,5,6,7,8,9,10", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                 Case eMachineType.EX4, eMachineType.EX8, eMachineType.EX4UHD, eMachineType.EX8UHD
                     Select Case stOutputMax
                         Case 1
-                            If mSendMessage("@GTF,1,2,3,10", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,10", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case 2
-                            If mSendMessage("@GTF,1,2,3,10,11", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,10,11", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                     End Select
                 Case eMachineType.IXMETOR1610, eMachineType.IXMETOR2410, eMachineType.IXMETOR4810, eMachineType.IXMETOR4810UHD
                     Select Case stOutputMax
                         Case 3
-                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case 4
-                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case 5
-                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case 6
-                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case 7
-                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15,16", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15,16", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                         Case 8
-                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15,16,17", True, 3, False, True) = "" Then GoTo UserError
+                            If mSendMessage("@GTF,1,2,3,4,5,10,11,12,13,14,15,16,17", True, TIMEOUT_SHORT, False, True) = "" Then GoTo UserError
                     End Select
             End Select
         End If
@@ -251,7 +251,7 @@ UserError:
         SendMeEX32 = False
 
         ' Recombines the two fields the way LoadMeEX32 split them: 12 and 345 send "@SIT,12345".
-        If mSendMessage("@SIT," & numNonOperation.Value * 1000 + numNonOperation1.Value, True, 3, True, True) <> "" Then
+        If mSendMessage("@SIT," & numNonOperation.Value * 1000 + numNonOperation1.Value, True, TIMEOUT_SHORT, True, True) <> "" Then
             If stCommandFlag Then
                 '--- コマンド発行時
                 If Not SendSUP_EX32() Then

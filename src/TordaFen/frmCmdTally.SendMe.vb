@@ -24,13 +24,13 @@ Partial Public Class frmCmdTally
         Dim iRet As String
         ' The idle time goes out as one number, numNonOperation times 1000 plus numNonOperation1.
         ' For example, 2 and 500 give "@SIT,2500".
-        iRet = mSendMessage("@SIT," & (numNonOperation.Value * 1000) + numNonOperation1.Value, True, 3, True, True)
+        iRet = mSendMessage("@SIT," & (numNonOperation.Value * 1000) + numNonOperation1.Value, True, TIMEOUT_SHORT, True, True)
         ' An empty reply counts as failure. The jump skips every later command, so the device may
         ' be left with only some of the settings applied.
         If iRet = "" Then GoTo SendMeError
 
         If stCommandFlag Then
-            iRet = mSendMessage("@SUP,1," & CStr(cmbExcA.SelectedIndex) & ",2," & CStr(cmbExcB.SelectedIndex) & ",3," & CStr(cmbExcC.SelectedIndex) & ",4," & CStr(cmbExcD.SelectedIndex) & ",5," & CStr(cmbExcE.SelectedIndex) & ",6," & CStr(cmbExcF.SelectedIndex) & ",7," & CStr(cmbExcG.SelectedIndex) & ",8," & CStr(cmbExcH.SelectedIndex) & ",9," & CStr(cmbExcI.SelectedIndex), True, 3, True, True)
+            iRet = mSendMessage("@SUP,1," & CStr(cmbExcA.SelectedIndex) & ",2," & CStr(cmbExcB.SelectedIndex) & ",3," & CStr(cmbExcC.SelectedIndex) & ",4," & CStr(cmbExcD.SelectedIndex) & ",5," & CStr(cmbExcE.SelectedIndex) & ",6," & CStr(cmbExcF.SelectedIndex) & ",7," & CStr(cmbExcG.SelectedIndex) & ",8," & CStr(cmbExcH.SelectedIndex) & ",9," & CStr(cmbExcI.SelectedIndex), True, TIMEOUT_SHORT, True, True)
             If iRet = "" Then GoTo SendMeError
 
             ' The value is inverted: a checked option sends 0 and an unchecked one sends 1.
