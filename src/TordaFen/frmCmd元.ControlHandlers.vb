@@ -158,47 +158,47 @@ Partial Public Class frmCmd元
     ''' The Handles clause, not the method name, decides the sender. This one reacts to chkPort7,
     ''' and the handlers below are likewise tied to the boxes in their Handles clauses.
     ''' </summary>
-    Private Sub chkPort3_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort7.CheckedChanged
+    Private Sub chkPort7_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort7.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub chkPort4_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort8.CheckedChanged
+    Private Sub chkPort8_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort8.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub chkPort5_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort9.CheckedChanged
+    Private Sub chkPort9_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort9.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub chkPort6_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort10.CheckedChanged
+    Private Sub chkPort10_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort10.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub chkPort7_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort11.CheckedChanged
+    Private Sub chkPort11_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort11.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub chkPort8_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort12.CheckedChanged
+    Private Sub chkPort12_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort12.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub chkPort9_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort13.CheckedChanged
+    Private Sub chkPort13_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort13.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub chkPort10_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort14.CheckedChanged
+    Private Sub chkPort14_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort14.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub
 
-    Private Sub chkPort11_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort19.CheckedChanged
+    Private Sub chkPort19_CheckedChanged(sender As Object, e As EventArgs) Handles chkPort19.CheckedChanged
         If LoadFlag <> 2 Then Exit Sub
         mSetDiffFlag(DiffFlag, btnApply)
     End Sub

@@ -744,22 +744,22 @@ Partial Public Class frmCmd元
 	''' <summary>
 	''' Each port check box marks the settings as changed only once LoadFlag is 2.
 	''' </summary>
-	Private Sub chkPort3_CheckedChanged_1(sender As System.Object, e As System.EventArgs) Handles chkPort3.CheckedChanged
+	Private Sub chkPort3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkPort3.CheckedChanged
 		If LoadFlag <> 2 Then Exit Sub
 		Call mSetDiffFlag(DiffFlag, btnApply)
 	End Sub
 
-	Private Sub chkPort4_CheckedChanged_1(sender As System.Object, e As System.EventArgs) Handles chkPort4.CheckedChanged
+	Private Sub chkPort4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkPort4.CheckedChanged
 		If LoadFlag <> 2 Then Exit Sub
 		Call mSetDiffFlag(DiffFlag, btnApply)
 	End Sub
 
-	Private Sub chkPort5_CheckedChanged_1(sender As System.Object, e As System.EventArgs) Handles chkPort5.CheckedChanged
+	Private Sub chkPort5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkPort5.CheckedChanged
 		If LoadFlag <> 2 Then Exit Sub
 		Call mSetDiffFlag(DiffFlag, btnApply)
 	End Sub
 
-	Private Sub chkPort6_CheckedChanged_1(sender As System.Object, e As System.EventArgs) Handles chkPort6.CheckedChanged
+	Private Sub chkPort6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkPort6.CheckedChanged
 		If LoadFlag <> 2 Then Exit Sub
 		Call mSetDiffFlag(DiffFlag, btnApply)
 	End Sub
