@@ -176,7 +176,7 @@ Partial Public Class frmCmdRecv
     ''' <summary>
     ''' Closes without calling SaveMe.
     ''' </summary>
-    Private Sub btnCancel_Click_1(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         If LoadFlag <> 2 Then Exit Sub
         Me.Close()
     End Sub
