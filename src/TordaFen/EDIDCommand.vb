@@ -4,7 +4,7 @@ Namespace TordaFen
         ''' Callers get Nothing unless the machine type is 26 or an S-series unit.
         ''' </summary>
         Public Shared Function GetCommand() As IEDIDCommand
-            If stMachineType = 26 Then
+            If stMachineType = IXMETOR_701AMP Then
                 Return New IXMETOR701AMPEDIDCommand
             ElseIf IsIXMETOR_SSeries() Then
                 Return New MSDSSeriesEDIDCommand

@@ -98,7 +98,7 @@ Partial Public Class frmCmd元
         ' Key 19 (chkPort18) is registered only for types 22, 23 and 24, so type 21 never counts
         ' that box as a target.
         Select Case stMachineType
-            Case 22, 23, 24
+            Case IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 CommunicationPortCheckBoxTable.Add(19, chkPort18)
             Case Else
         End Select
@@ -130,13 +130,13 @@ Partial Public Class frmCmd元
         chkPortOut8B.Location = New System.Drawing.Point(chkPort18.Left, chkPort18.Bottom + 6)
 
         Select Case stMachineType
-            Case 23
+            Case IXMETOR_6206
                 CommunicationPortCheckBoxTable.Add(20, chkPortOut5B)
                 CommunicationPortCheckBoxTable.Add(21, chkPortOut6B)
 
                 grpPort.Controls.Add(chkPortOut5B)
                 grpPort.Controls.Add(chkPortOut6B)
-            Case 24
+            Case IXMETOR_6208
                 CommunicationPortCheckBoxTable.Add(20, chkPortOut5B)
                 CommunicationPortCheckBoxTable.Add(21, chkPortOut6B)
                 CommunicationPortCheckBoxTable.Add(22, chkPortOut7B)
@@ -168,7 +168,7 @@ Partial Public Class frmCmd元
     ''' </summary>
     Private Function TargetToIXMETOR6208SeriesAndHasCheckedPort()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 For portNumber = 0 To 23
                     If CommunicationPortCheckBoxTable.ContainsKey(portNumber) AndAlso CommunicationPortCheckBoxTable(portNumber).Checked Then
                         Return True

@@ -6,7 +6,7 @@ Friend Class IXMETOR62SeriesWindowPictureBoxChannelIndexesCreator
     ''' creators mutually exclusive.
     ''' </summary>
     Public Function IsValid() As Boolean Implements IGetChannelIndexes.IsValid
-        Return Not IsIXMETOR_SSeries() And Not (stMachineType = 26)
+        Return Not IsIXMETOR_SSeries() And Not (stMachineType = IXMETOR_701AMP)
     End Function
 
     Public Function GetChannelIndexes(combinationVideoFrontPanel As CombinationVideoFrontPanel2, windowCount As Integer) As WindowPictureBoxChannlelIndexes Implements IGetChannelIndexes.GetChannelIndexes

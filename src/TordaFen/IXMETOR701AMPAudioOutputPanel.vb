@@ -110,7 +110,7 @@ Public Class IXMETOR701AMPAudioOutputPanel
             '###############
             '## IXMETOR-701P2 ##
             '###############
-            If stMachineType = 21 Or stMachineType = 22 Or stMachineType = 23 Or stMachineType = 24 Then
+            If stMachineType = IXMETOR_6203 Or stMachineType = IXMETOR_6204 Or stMachineType = IXMETOR_6206 Or stMachineType = IXMETOR_6208 Then
                 .Items.Add(My.Resources.STR122) 'Auto
                 WSamplingFreq(WCnt) = 0
                 WCnt = WCnt + 1
@@ -136,7 +136,7 @@ Public Class IXMETOR701AMPAudioOutputPanel
                 '###############
                 '## IXMETOR-LM1DA ##
                 '###############
-            ElseIf stMachineType = 26 Then
+            ElseIf stMachineType = IXMETOR_701AMP Then
                 ' This type lists nine entries, at positions 0 to 8, so the array is enlarged from
                 ' eight slots to nine.
                 ReDim WSamplingFreq(8)
@@ -167,7 +167,7 @@ Public Class IXMETOR701AMPAudioOutputPanel
                 .Items.Add("192kHz")
                 WSamplingFreq(WCnt) = 7
                 WCnt = WCnt + 1
-            ElseIf stMachineType <> 10 Then   ' IXMETOR-304DAでもない
+            ElseIf stMachineType <> IXMETOR_804FD Then   ' IXMETOR-304DAでもない
                 .Items.Add(My.Resources.STR122) 'Auto
                 WSamplingFreq(WCnt) = 0
                 WCnt = WCnt + 1

@@ -472,7 +472,7 @@ Public Class IXMETOR701AMPConnectorAudioInputPanel
                 Return True
             End If
 
-            If stMachineType = 26 And 2.0 <= GetMacineVersion() Then
+            If stMachineType = IXMETOR_701AMP And 2.0 <= GetMacineVersion() Then
                 Return True
             End If
 

@@ -169,29 +169,29 @@ Public Class IXMETOR701AMPOutputConnectorOutputSettingPanel
             ' CECConnect index must match this order. Unlisted machine types get only the two
             ' fixed entries.
             Select Case stMachineType
-                Case 10
+                Case IXMETOR_804FD
                     For index = 0 To stInputMax - 1
                         .Items.Add(My.Resources.STR_IN & index + 1)
                     Next
-                Case 4, 5, 6, 7, 8, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
                     ' Counts 0 to 4, giving IN1 to IN5.
                     For index = 0 To 3 + 1
 
                         .Items.Add(My.Resources.STR_IN & index + 1)
                     Next
-                Case 14, 15
+                Case IXMETOR_502, IXMETOR_501
                     ' Counts 0 to 2, giving IN1 to IN3.
                     For index = 0 To 1 + 1
 
                         .Items.Add(My.Resources.STR_IN & index + 1)
                     Next
-                Case 12, 13
+                Case IXMETOR_702, IXMETOR_701
                     ' Counts 0 to 3, giving IN1 to IN4.
                     For index = 0 To 2 + 1
 
                         .Items.Add(My.Resources.STR_IN & index + 1)
                     Next
-                Case 17, 18, 19, 20
+                Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     For index = 0 To stInputMax - 1
 
                         ' IN6 and IN7 are left out, so every later input sits two item indexes
@@ -201,7 +201,7 @@ Public Class IXMETOR701AMPOutputConnectorOutputSettingPanel
                             .Items.Add(My.Resources.STR_IN & index + 1)
                         End If
                     Next
-                Case 26
+                Case IXMETOR_701AMP
                     ' Gives stInputMax - 3 entries, e.g. IN1 to IN4 when stInputMax is 7; IN5 then
                     ' gets separate HDMI and HDBaseT entries.
                     For index = 0 To stInputMax - 4

@@ -33,7 +33,7 @@ Public Class IXMETOR701AMPVideoOutputQuery
         If (mSendMessage("@GOS", True, 3, True, True) = "") Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' When ModeSelect is 1, the count comes from stWindowMax instead of stOutputMax.
                 ' IIf returns Object and evaluates both values, hence the CInt. Example: 4 windows
                 ' sends @GOM,1 then @GBC,1, up to @GOM,4 then @GBC,4.
@@ -42,7 +42,7 @@ Public Class IXMETOR701AMPVideoOutputQuery
                     If (mSendMessage("@GBC," & (i + 1), True, 3, True, True) = "") Then Exit Sub
                 Next
 
-            Case 26
+            Case IXMETOR_701AMP
 
                 ' Machine type 26 sends every @GOM before any @GBC. It passes 10 and False where
                 ' the other cases pass 3 and True.

@@ -6,7 +6,7 @@ Friend Class IXMETOR701AMPWindowPictureBoxChannelIndexesCreator
     ''' them matches.
     ''' </summary>
     Public Function IsValid() As Boolean Implements IGetChannelIndexes.IsValid
-        Return (stMachineType = 26)
+        Return (stMachineType = IXMETOR_701AMP)
     End Function
 
     Public Function GetChannelIndexes(combinationVideoFrontPanel As CombinationVideoFrontPanel2, windowCount As Integer) As WindowPictureBoxChannlelIndexes Implements IGetChannelIndexes.GetChannelIndexes

@@ -152,7 +152,7 @@ Public Class PanelAutoSwitchingInputChannel
     ''' </summary>
     Private Sub GetVideoInputCommand()
         Select Case stMachineType
-            Case 21 To 24, 26
+            Case IXMETOR_6203 To IXMETOR_6208, IXMETOR_701AMP
                 RequestAutoSwitchingMode()
             Case Else
                 If IsIXMETOR_SSeries() = True Then
@@ -343,10 +343,10 @@ Public Class PanelAutoSwitchingInputChannel
     ''' </summary>
     Private Sub ChangeVisibleAutoSwitchingModeCombobox()
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 lblAutoSwitchingMode.Visible = True
                 cmbAutoSwitchingMode.Visible = True
-            Case 26
+            Case IXMETOR_701AMP
                 If ChannelNumber = 1 Then
                     lblAutoSwitchingMode.Visible = True
                     cmbAutoSwitchingMode.Visible = True

@@ -133,7 +133,7 @@ Public Class PanelImageEffect
                 ' input numbers. Other units get one @GBR and a @GCO per input, matching the set
                 ' commands below.
                 Select Case stMachineType
-                    Case 26
+                    Case IXMETOR_701AMP
                         For count = 0 To stInputMax - 1
                             If mSendMessage("@GIB," & count + 1, True, 3, False, True) = "" Then Exit Sub
                         Next
@@ -147,7 +147,7 @@ Public Class PanelImageEffect
                         End If
                 End Select
                 Select Case stMachineType
-                    Case 26
+                    Case IXMETOR_701AMP
                         For count = 0 To stInputMax - 1
                             If mSendMessage("@GIC," & count + 1, True, 3, False, True) = "" Then Exit Sub
                         Next
@@ -269,7 +269,7 @@ Public Class PanelImageEffect
         Dim mReturnValue As String
 
         ' Type 26 and the S series take @SIB for brightness; other units take @SBR.
-        If stMachineType = 26 Or IsIXMETOR_SSeries() Then
+        If stMachineType = IXMETOR_701AMP Or IsIXMETOR_SSeries() Then
             pCommand = "@SIB," & ChannelNumber & "," & numBright1.Value
         Else
             pCommand = "@SBR," & ChannelNumber & "," & numBright1.Value
@@ -291,7 +291,7 @@ Public Class PanelImageEffect
         Dim buffRet = String.Empty
         Dim pCommand = String.Empty
 
-        If stMachineType = 26 Or IsIXMETOR_SSeries() Then
+        If stMachineType = IXMETOR_701AMP Or IsIXMETOR_SSeries() Then
             ' All three contrasts go in one command, e.g. "@SIC,2,100,95,110", which is why one
             ' handler serves the red, green and blue controls.
             pCommand = "@SIC," & ChannelNumber & "," & numContRed1.Value & "," & numContGreen1.Value & "," & numContBlue1.Value

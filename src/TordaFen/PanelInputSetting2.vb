@@ -138,27 +138,27 @@ Public Class PanelInputSetting2
         '追加コマンドが必要な場合
         Select Case stMachineType
             ' Machine types 17 to 24 and 26 also need the fixed input table query for this channel.
-            Case 17 To 24, 26
+            Case IXMETOR_701UHD To IXMETOR_6208, IXMETOR_701AMP
                 If mSendMessage("@GFX," & ChannelNumber, True, 3, False, True) = "" Then Exit Sub
         End Select
         If HasHDBaseTLongReachMode Then
             Select Case stMachineType
                 ' Long reach mode is only queried when the panel has it turned on and the machine
                 ' type is 17 to 24 or 26.
-                Case 17 To 24, 26
+                Case IXMETOR_701UHD To IXMETOR_6208, IXMETOR_701AMP
                     If mSendMessage("@GIA," & ChannelNumber, True, 3, False, True) = "" Then Exit Sub
             End Select
         End If
         If HasHDBaseTPowerSupply Then
             Select Case stMachineType
                 ' The power supply and connector queries are sent only for machine type 26.
-                Case 26
+                Case IXMETOR_701AMP
                     If mSendMessage("@GHP", True, 3, False, True) = "" Then Exit Sub
             End Select
         End If
         If HasInputConnector Then
             Select Case stMachineType
-                Case 26
+                Case IXMETOR_701AMP
                     If mSendMessage("@GIE," & ChannelNumber, True, 3, False, True) = "" Then Exit Sub
             End Select
         End If
@@ -166,7 +166,7 @@ Public Class PanelInputSetting2
     End Sub
     Private Sub ChangeVisibleToInputSettingControls()
         Select Case stMachineType
-            Case 17 To 24, 26
+            Case IXMETOR_701UHD To IXMETOR_6208, IXMETOR_701AMP
                 grpInputTableFixed.Visible = True
             Case Else
                 grpInputTableFixed.Visible = False
@@ -390,7 +390,7 @@ Public Class PanelInputSetting2
     End Sub
     Public Sub ChangeEnableToHasHDBaseTLongReachModeControls()
         Select Case stMachineType
-            Case 26
+            Case IXMETOR_701AMP
                 ' On machine type 26, long reach mode can be edited only while connector index 1
                 ' is selected. Other machine types leave the Enabled state as it is.
                 Select Case cmbInputConnector.SelectedIndex

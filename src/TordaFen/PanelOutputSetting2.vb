@@ -115,7 +115,7 @@ Public Class PanelOutputSetting2
         ' Only types 21 to 24 change control states. Other types keep their current Enabled
         ' values.
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 ChangeEnableControlsInIXMETOR6208Series()
         End Select
     End Sub
@@ -270,7 +270,7 @@ Public Class PanelOutputSetting2
         ' whatever colour it already had. Color.FromArgb throws if any component is outside 0 to
         ' 255.
         Select Case stMachineType
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 If Not IsExsistNumberOnlyWindow() Then '　NumberOnlyWindowでない場合
                     picWipColor1.BackColor = Color.FromArgb(Output(Index).WipeColor.Red, Output(Index).WipeColor.Green, Output(Index).WipeColor.Blue)
                 End If
@@ -536,7 +536,7 @@ Public Class PanelOutputSetting2
     Private Function SVOSend(ByVal pCh As Integer, ByVal pValue As Integer) As String
         ' Types 21 to 24 use the two-flag encoding. Every other type sends the raw index.
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SVOSendInIXMETOR6208Series(pCh, pValue)
             Case Else
                 Call SVOSendInTELVATOSeries(pCh, pValue)
@@ -628,7 +628,7 @@ Public Class PanelOutputSetting2
     'CECコンボボックス初期化
     Private Sub InitCECComboBox()
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call InitCECComboBoxInIXMETOR6208Series()
         End Select
     End Sub
@@ -647,7 +647,7 @@ Public Class PanelOutputSetting2
 
     Private Sub InitOutputConnectorComboBox()
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call InitOutputConnectorComboBoxInIXMETOR6208Series()
         End Select
     End Sub
@@ -700,11 +700,11 @@ Public Class PanelOutputSetting2
     Private Function IsExsistNumberOnlyWindow()
         '指定が可能なモデルである場合
         Select Case stMachineType
-            Case 21
+            Case IXMETOR_6203
                 If ChannelNumber = 4 Then
                     Return True
                 End If
-            Case 23
+            Case IXMETOR_6206
                 If ChannelNumber = 7 Or ChannelNumber = 8 Then
                     Return True
                 End If

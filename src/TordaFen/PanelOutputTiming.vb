@@ -126,7 +126,7 @@ Public Class PanelOutputTiming
 
         'コントロールの有効無効
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Me.ChangeEnableControlsInIXMETOR6208Series()
         End Select
     End Sub
@@ -196,7 +196,7 @@ Public Class PanelOutputTiming
     ''' Applies only to type 16. A board state of 1 shows the panel, and any other state hides it.
     ''' </summary>
     Private Sub SetBoardMode()
-        If stMachineType <> 16 Then
+        If stMachineType <> IXMETOR_EX32 Then
             Exit Sub
         End If
         Select Case gStatus.OutWearing(Me.Index \ 4)
@@ -288,7 +288,7 @@ Public Class PanelOutputTiming
     End Sub
     Private Sub GetAllSizingStatus()
         Select Case stMachineType
-            Case 16
+            Case IXMETOR_EX32
                 Me.GetAllSizingStatusInMSDEX32()
             Case Else
                 Me.GetAllSizingStatusInIXMETOR62Series()
@@ -477,7 +477,7 @@ Public Class PanelOutputTiming
             End If
 
             Select Case stMachineType
-                Case 10
+                Case IXMETOR_804FD
                     ' On type 10, the second entry counts as automatic only when stIXMETOR804FDOpt is
                     ' nonzero. This matches LoadcmbResolution, which adds that entry only then.
                     If pCombox.SelectedIndex = 0 Or (pCombox.SelectedIndex = 1 And stIXMETOR804FDOpt <> 0) Then
@@ -488,7 +488,7 @@ Public Class PanelOutputTiming
                         pLabel.Text = ""
                     End If
 
-                Case 12, 13, 14, 15
+                Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                     If pCombox.SelectedIndex = 0 Or pCombox.SelectedIndex = 1 Then
                         'オートリゾル(入力解像度を表示)
                         aAspectString = stAspectString(Output(pOutCh - 1).ResolutionStatus - 1)
@@ -499,7 +499,7 @@ Public Class PanelOutputTiming
                 Case Else
                     If pCombox.SelectedIndex = 0 Then
                         ' Type 7 output 2 never shows the input aspect.
-                        If stMachineType = 7 And pOutCh = 2 Then
+                        If stMachineType = IXMETOR_5402SL And pOutCh = 2 Then
                             pLabel.Text = ""
                         Else
                             'オートリゾル(入力解像度を表示)
@@ -537,10 +537,10 @@ Public Class PanelOutputTiming
         With pCmb
             .Items.Clear()
             Select Case stMachineType
-                Case 10, 12, 13, 14, 15
+                Case IXMETOR_804FD, IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                     .Items.Add(My.Resources.STR123) : wResolution(iCnt) = 0 : iCnt += 1
 
-                    If stMachineType = 10 Then
+                    If stMachineType = IXMETOR_804FD Then
                         If stIXMETOR804FDOpt <> 0 Then
                             .Items.Add(My.Resources.STR124) : wResolution(iCnt) = 1 : iCnt += 1
                         End If
@@ -579,7 +579,7 @@ Public Class PanelOutputTiming
                     .Items.Add(My.Resources.STR153) : wResolution(iCnt) = 30 : iCnt += 1
                     .Items.Add(My.Resources.STR154) : wResolution(iCnt) = 31 : iCnt += 1
                 ' Types 17 to 20 skip codes 34 to 39. Their 4K entries use 40 to 49.
-                Case 17, 18, 19, 20
+                Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     .Items.Add(My.Resources.STR123) : wResolution(iCnt) = 0 : iCnt += 1
                     .Items.Add(My.Resources.STR124) : wResolution(iCnt) = 1 : iCnt += 1
                     .Items.Add(My.Resources.STR125) : wResolution(iCnt) = 2 : iCnt += 1
@@ -636,7 +636,7 @@ Public Class PanelOutputTiming
                     iCnt += 1
                     .Items.Add(My.Resources.STR_4096x2160_60) : wResolution(iCnt) = 49
                     iCnt += 1
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     .Items.Add(My.Resources.STR_INPUT_TYPE_AUTO) : wResolution(iCnt) = 0
                     iCnt += 1
                     .Items.Add(My.Resources.STR127) : wResolution(iCnt) = 3 : iCnt += 1
@@ -1002,7 +1002,7 @@ Public Class PanelOutputTiming
     End Function
     Private Sub GetAllInputSizingStatus()
         Select Case stMachineType
-            Case 16
+            Case IXMETOR_EX32
                 GetAllInputSizingStatusInMSDEX32()
             Case Else
                 GetAllInputSizingStatusInIXMETOR62Series()
@@ -1078,7 +1078,7 @@ Public Class PanelOutputTiming
     ''' </summary>
     Private Function GetHPositionMinimum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return (NumSizeH.Value * -1)
             Case Else
                 Return NumSizeH.Value * -1 + 32
@@ -1090,7 +1090,7 @@ Public Class PanelOutputTiming
     ''' </summary>
     Private Function GetHPositionMaximum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).H
             Case Else
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).H - 32
@@ -1098,7 +1098,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetVPositionMinimum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return (NumSizeV.Value * -1)
             Case Else
                 Return NumSizeV.Value * -1 + 32
@@ -1106,7 +1106,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetVPositionMaximum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).V
             Case Else
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).V - 32
@@ -1118,7 +1118,7 @@ Public Class PanelOutputTiming
     ''' </summary>
     Private Function GetHSizeMinimum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).H / 4
             Case Else
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).H / 4
@@ -1126,7 +1126,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetHSizeMaximum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).H * 4
             Case Else
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).H * 4
@@ -1134,7 +1134,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetVSizeMinimum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).V / 4
             Case Else
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).V / 4
@@ -1142,7 +1142,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetVSizeMaximum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).V * 4
             Case Else
                 Return stAspect(Output(Me.Index).ResolutionStatus - 1).V * 4
@@ -1154,7 +1154,7 @@ Public Class PanelOutputTiming
     ''' </summary>
     Private Function GetMaskingLeftMinimum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return IIf(NumPosH.Value <= 0, 0, NumPosH.Value)
             Case Else
                 Return IIf(NumPosH.Value <= 0, 0, NumPosH.Value)
@@ -1166,7 +1166,7 @@ Public Class PanelOutputTiming
     ''' </summary>
     Private Function GetMaskingLeftMaximum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return NumMaskRight.Value
             Case Else
                 Return NumMaskRight.Value - 32
@@ -1175,7 +1175,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetMaskingTopMinimum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return IIf(NumPosV.Value <= 0, 0, NumPosV.Value)
             Case Else
                 Return IIf(NumPosV.Value <= 0, 0, NumPosV.Value)
@@ -1183,7 +1183,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetMaskingTopMaximum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return NumMaskBottom.Value
             Case Else
                 Return NumMaskBottom.Value - 32
@@ -1192,7 +1192,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetMaskingRightMinimum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return NumMaskLeft.Value
             Case Else
                 Return NumMaskLeft.Value
@@ -1205,7 +1205,7 @@ Public Class PanelOutputTiming
     ''' </summary>
     Private Function GetMaskingRightMaximum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return IIf(stAspect(Output(Me.Index).ResolutionStatus - 1).H < NumPosH.Value + NumSizeH.Value, stAspect(Output(Me.Index).ResolutionStatus - 1).H, NumPosH.Value + NumSizeH.Value)
             Case Else
                 Return IIf(stAspect(Output(Me.Index).ResolutionStatus - 1).H < NumPosH.Value + NumSizeH.Value, stAspect(Output(Me.Index).ResolutionStatus - 1).H, NumPosH.Value + NumSizeH.Value)
@@ -1214,7 +1214,7 @@ Public Class PanelOutputTiming
     End Function
     Private Function GetMaskingBottomMinimum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return NumMaskTop.Value
             Case Else
                 Return NumMaskTop.Value
@@ -1226,7 +1226,7 @@ Public Class PanelOutputTiming
     ''' </summary>
     Private Function GetMaskingBottomMaximum()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Return IIf(stAspect(Output(Me.Index).ResolutionStatus - 1).V < NumPosV.Value + NumSizeV.Value, stAspect(Output(Me.Index).ResolutionStatus - 1).V, NumPosV.Value + NumSizeV.Value)
             Case Else
                 Return IIf(stAspect(Output(Me.Index).ResolutionStatus - 1).V < NumPosV.Value + NumSizeV.Value, stAspect(Output(Me.Index).ResolutionStatus - 1).V, NumPosV.Value + NumSizeV.Value)

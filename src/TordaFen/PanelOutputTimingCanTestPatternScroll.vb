@@ -59,7 +59,7 @@ Public Class PanelOutputTimingCanTestPatternScroll
         Select Case MachineType
             ' Only machine types 21 to 24 change the group's enabled state. Other types leave it
             ' as it is.
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 ChangeEnableControlsInIXMETOR6208Series()
             Case Else
         End Select

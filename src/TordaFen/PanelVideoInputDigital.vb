@@ -131,7 +131,7 @@ Public Class PanelVideoInputDigital
     Private Sub SendBRIVIRIOCommandSetHDBaseTPowerOutputToUnit()
         Dim rev As String
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 rev = mSendMessage("@SHP," & ChannelNumber & "," & cmbHDCPowerOutput.SelectedIndex, True, 3, False, True)
             Case Else
                 rev = mSendMessage("@SHP," & cmbHDCPowerOutput.SelectedIndex, True, 3, False, True)

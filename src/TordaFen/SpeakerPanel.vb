@@ -182,13 +182,13 @@ Public Class SpeakerPanel
     ''' </summary>
     Private Function IsNeedValidateConnectorType()
         Select Case stMachineType
-            Case 26
+            Case IXMETOR_701AMP
                 Return Channel = 6 Or Channel = 7
-            Case 27, 28
+            Case IXMETOR_S72, IXMETOR_S71
                 Return Channel = 6 Or Channel = 7
-            Case 29
+            Case IXMETOR_S52
                 Return Channel = 5
-            Case 30
+            Case IXMETOR_S51
                 Return Channel = 5
             Case Else
                 Return False

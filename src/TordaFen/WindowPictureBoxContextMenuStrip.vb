@@ -447,7 +447,7 @@ Partial Public Class WindowPictureBoxContextMenuStrip
             If gTimeOutFlag = False Then
                 ' This machine type uses its own timing form, which is disposed after each
                 ' showing. Other types get the shared form with the selected window's index.
-                If stMachineType = 16 Then
+                If stMachineType = IXMETOR_EX32 Then
                     With frmVideoOutputEX32
                         .ShowDialog()
                         .Dispose()

@@ -108,7 +108,7 @@ Namespace TordaFen
         Implements IWindowPictureBoxLoader
 
         Public Function IsValid() As Boolean Implements IWindowPictureBoxLoader.IsValid
-            Return (stMachineType = 26)
+            Return (stMachineType = IXMETOR_701AMP)
         End Function
 
         Public Function CaluculateCombinationVideoSizePixelInForm(converter As ApplicationFormPixelConverter, windowPictureBox As WindowPictureBox) As XYValueObject Implements IWindowPictureBoxLoader.CaluculateCombinationVideoSizePixelInForm

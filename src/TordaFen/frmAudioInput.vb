@@ -77,7 +77,7 @@ Public Class frmAudioInput
 
             ' @GSD is skipped for types 17 to 24 and for the S series. These are the same cases in
             ' which GetAudioSourceStatus returns at once without using it.
-            If Not (stMachineType >= 17 And stMachineType <= 24) AndAlso IsIXMETOR_SSeries() = False Then
+            If Not (stMachineType >= IXMETOR_701UHD And stMachineType <= IXMETOR_6208) AndAlso IsIXMETOR_SSeries() = False Then
                 '---< Get Audio Input Digital>--------------
                 mSendMessage("@GSD", True, 3, True, True)
             End If
@@ -86,7 +86,7 @@ Public Class frmAudioInput
             mSendMessage("@GLY", True, 3, True, True)
 
             ' @GIN is only requested for types 12, 13 and 17 to 24.
-            If (stMachineType >= 12 And stMachineType <= 13) OrElse (stMachineType >= 17 And stMachineType <= 24) Then
+            If (stMachineType >= IXMETOR_702 And stMachineType <= IXMETOR_701) OrElse (stMachineType >= IXMETOR_701UHD And stMachineType <= IXMETOR_6208) Then
                 mSendMessage("@GIN", True, 3, True, True)
             End If
 
@@ -102,7 +102,7 @@ Public Class frmAudioInput
             ' Channel n reads gAudioInput(n - 1), the names stName(2n - 1) and stName(2n), and
             ' visibility from stCheck(n - 1). Channel 1 uses index 0 and names 1 and 2.
             cmbSource1.SelectedIndex = gAudioInput(0).InputSource
-            If (stMachineType < 17 OrElse 24 < stMachineType) Then
+            If (stMachineType < IXMETOR_701UHD OrElse IXMETOR_6208 < stMachineType) Then
                 GetAudioSourceStatus(1, cmbSource1, lblAudioSelect1, False)
             End If
             ' NumericUpDown.Value throws if LipSync is outside 0 to 8, the designer range of
@@ -118,7 +118,7 @@ Public Class frmAudioInput
             '---< CH2 >-----------------------------
             lblCH2.Text = My.Resources.STR_IN & 2 & " " & stName(3) & stName(4)
             cmbSource2.SelectedIndex = gAudioInput(1).InputSource
-            If (stMachineType < 17 OrElse 24 < stMachineType) Then
+            If (stMachineType < IXMETOR_701UHD OrElse IXMETOR_6208 < stMachineType) Then
                 GetAudioSourceStatus(2, cmbSource2, lblAudioSelect2, False)
             End If
             numLip2.Value = gAudioInput(1).LipSync
@@ -130,7 +130,7 @@ Public Class frmAudioInput
             '---< CH3 >-----------------------------
             lblCH3.Text = My.Resources.STR_IN & 3 & " " & stName(5) & stName(6)
             cmbSource3.SelectedIndex = gAudioInput(2).InputSource
-            If (stMachineType < 17 OrElse 24 < stMachineType) Then
+            If (stMachineType < IXMETOR_701UHD OrElse IXMETOR_6208 < stMachineType) Then
                 GetAudioSourceStatus(3, cmbSource3, lblAudioSelect3, False)
             End If
             numLip3.Value = gAudioInput(2).LipSync
@@ -143,7 +143,7 @@ Public Class frmAudioInput
             If stInputMax >= 4 Then
                 lblCH4.Text = My.Resources.STR_IN & 4 & " " & stName(7) & stName(8)
                 cmbSource4.SelectedIndex = gAudioInput(3).InputSource
-                If (stMachineType < 17 OrElse 24 < stMachineType) Then
+                If (stMachineType < IXMETOR_701UHD OrElse IXMETOR_6208 < stMachineType) Then
                     GetAudioSourceStatus(4, cmbSource4, lblAudioSelect4, False)
                 End If
                 numLip4.Value = gAudioInput(3).LipSync
@@ -153,7 +153,7 @@ Public Class frmAudioInput
                 grpInput4.Visible = stCheck(3)
 
                 ' Types 14 and 15 hide the source selection for input 4.
-                If stMachineType >= 14 And stMachineType <= 15 Then
+                If stMachineType >= IXMETOR_502 And stMachineType <= IXMETOR_501 Then
                     lblInputSelect4.Visible = False
                     cmbSource4.Visible = False
                     lblAudioSelect4.Visible = False
@@ -169,7 +169,7 @@ Public Class frmAudioInput
             If stInputMax >= 5 Then
                 lblCH5.Text = My.Resources.STR_IN & 5 & " " & stName(9) & stName(10)
                 cmbSource5.SelectedIndex = gAudioInput(4).InputSource
-                If (stMachineType < 17 OrElse 24 < stMachineType) Then
+                If (stMachineType < IXMETOR_701UHD OrElse IXMETOR_6208 < stMachineType) Then
                     GetAudioSourceStatus(5, cmbSource5, lblAudioSelect5, False)
                 End If
                 numLip5.Value = gAudioInput(4).LipSync
@@ -181,11 +181,11 @@ Public Class frmAudioInput
                 ' Types not listed here keep the designer visibility of input 5's source controls.
                 ' For 12 and 13, the selector shows only when video input 5 (index 4) is digital.
                 Select Case stMachineType
-                    Case 14, 15
+                    Case IXMETOR_502, IXMETOR_501
                         lblInputSelect5.Visible = False
                         cmbSource5.Visible = False
                         lblAudioSelect5.Visible = False
-                    Case 12, 13
+                    Case IXMETOR_702, IXMETOR_701
                         If gVideoInput.VideoInput(4).Digital = 1 Then
                             lblInputSelect5.Visible = True
                             cmbSource5.Visible = True
@@ -195,7 +195,7 @@ Public Class frmAudioInput
                             cmbSource5.Visible = False
                             lblAudioSelect5.Visible = False
                         End If
-                    Case 17 To 24
+                    Case IXMETOR_701UHD To IXMETOR_6208
                         lblInputSelect5.Visible = True
                         cmbSource5.Visible = True
                         lblAudioSelect5.Visible = True
@@ -208,7 +208,7 @@ Public Class frmAudioInput
             If stInputMax >= 6 Then
                 lblCH6.Text = My.Resources.STR_IN & 6 & " " & stName(11) & stName(12)
                 cmbSource6.SelectedIndex = gAudioInput(5).InputSource
-                If (stMachineType < 17 OrElse 24 < stMachineType) Then
+                If (stMachineType < IXMETOR_701UHD OrElse IXMETOR_6208 < stMachineType) Then
                     GetAudioSourceStatus(6, cmbSource6, lblAudioSelect6, False)
                 End If
                 lblAudioLevel6.Text = Format(gAudioInput(5).Level, "0") & "dB"
@@ -217,15 +217,15 @@ Public Class frmAudioInput
 
                 ' Input 6 shows its source selector only for types 10 and 17 to 24.
                 Select Case stMachineType
-                    Case 10
+                    Case IXMETOR_804FD
                         lblInputSelect6.Visible = True
                         cmbSource6.Visible = True
                         lblAudioSelect6.Visible = True
-                    Case 17, 18, 19, 20
+                    Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                         lblInputSelect6.Visible = True
                         cmbSource6.Visible = True
                         lblAudioSelect6.Visible = True
-                    Case 21, 22, 23, 24
+                    Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                         lblInputSelect6.Visible = True
                         cmbSource6.Visible = True
                         lblAudioSelect6.Visible = True
@@ -247,7 +247,7 @@ Public Class frmAudioInput
                 ' Inputs 7 and 8 skip the call only for types 17 to 20. For 21 to 24 the call is
                 ' made, but GetAudioSourceStatus returns False at once, so the label keeps its
                 ' text.
-                If (stMachineType < 17 OrElse 20 < stMachineType) Then
+                If (stMachineType < IXMETOR_701UHD OrElse IXMETOR_802UHD < stMachineType) Then
                     GetAudioSourceStatus(7, cmbSource7, lblAudioSelect7, False)
                 End If
                 lblAudioLevel7.Text = Format(gAudioInput(6).Level, "0") & "dB"
@@ -255,15 +255,15 @@ Public Class frmAudioInput
                 trkAudioLevel7.Value = gAudioInput(6).Level
 
                 Select Case stMachineType
-                    Case 10
+                    Case IXMETOR_804FD
                         lblInputSelect7.Visible = True
                         cmbSource7.Visible = True
                         lblAudioSelect7.Visible = True
-                    Case 17, 18, 19, 20
+                    Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                         lblInputSelect7.Visible = True
                         cmbSource7.Visible = True
                         lblAudioSelect7.Visible = True
-                    Case 21, 22, 23, 24
+                    Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                         lblInputSelect7.Visible = True
                         cmbSource7.Visible = True
                         lblAudioSelect7.Visible = True
@@ -282,7 +282,7 @@ Public Class frmAudioInput
             If stInputMax >= 8 Then
                 lblCH8.Text = My.Resources.STR_IN & 8 & " " & stName(15) & stName(16)
                 cmbSource8.SelectedIndex = gAudioInput(7).InputSource
-                If (stMachineType < 17 OrElse 20 < stMachineType) Then
+                If (stMachineType < IXMETOR_701UHD OrElse IXMETOR_802UHD < stMachineType) Then
                     GetAudioSourceStatus(8, cmbSource8, lblAudioSelect8, False)
                 End If
                 lblAudioLevel8.Text = Format(gAudioInput(7).Level, "0") & "dB"
@@ -290,15 +290,15 @@ Public Class frmAudioInput
                 trkAudioLevel8.Value = gAudioInput(7).Level
 
                 Select Case stMachineType
-                    Case 10
+                    Case IXMETOR_804FD
                         lblInputSelect8.Visible = True
                         cmbSource8.Visible = True
                         lblAudioSelect8.Visible = True
-                    Case 17, 18, 19, 20
+                    Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                         lblInputSelect8.Visible = True
                         cmbSource8.Visible = True
                         lblAudioSelect8.Visible = True
-                    Case 21, 22, 23, 24
+                    Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                         lblInputSelect8.Visible = True
                         cmbSource8.Visible = True
                         lblAudioSelect8.Visible = True
@@ -390,7 +390,7 @@ Public Class frmAudioInput
     Public Function GetAudioSourceStatus(pChannel As Integer, pCombobox As ComboBox, pLabel As Label, pMode As Boolean) As Boolean
         Dim aRtn As Boolean = False
 
-        If (17 <= stMachineType) AndAlso (stMachineType <= 24) Then
+        If (IXMETOR_701UHD <= stMachineType) AndAlso (stMachineType <= IXMETOR_6208) Then
             Return False
         End If
 
@@ -1052,9 +1052,9 @@ Public Class frmAudioInput
     ''' </summary>
     Private Sub InitAudioInputSelectComboBoxes()
         Select Case stMachineType
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 InitAudioInputSelectComboBoxesInIXMETOR801UHDSeries()
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 InitAudioInputSelectComboBoxesInIXMETOR6203Series()
             Case Else
                 Return

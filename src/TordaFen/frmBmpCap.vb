@@ -145,7 +145,7 @@ Public Class frmBmpCap
             If mSendMessage("@GBD", True, 3, True, True) = "" OrElse mSendMessage("@GBV", True, 3, True, True) = "" Then Exit Sub
 
             Select Case stMachineType
-                Case 21, 23
+                Case IXMETOR_6203, IXMETOR_6206
                     ' On machine types 21 and 23 with ModeSelect 1, the channel limit is
                     ' stWindowMax instead of stOutputMax.
                     numOutCh.Maximum = IIf(gVideoFunction.ModeSelect = 1 _
@@ -275,7 +275,7 @@ Public Class frmBmpCap
     ''' </summary>
     Private Sub ChangeEnableCaptureButton()
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 ChangeEnableCaptureButtonInIXMETOR6208Series()
             Case Else
         End Select

@@ -21,7 +21,7 @@ Public Class frmBmpOutput
         Dim wRouter As Integer
         Dim wButtonCount As Integer
         Select Case (stMachineType)
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' For types 21 and 23 the row count is stWindowMax when ModeSelect is 1, otherwise
                 ' stOutputMax. For example, stWindowMax = 4 gives rows 0 to 3.
                 For wRouter = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
@@ -33,7 +33,7 @@ Public Class frmBmpOutput
                 For wRouter = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
                     wPicBox(wRouter, gBitmapConfig(wRouter, 0).Status).BackColor = System.Drawing.Color.Blue
                 Next
-            Case 26
+            Case IXMETOR_701AMP
                 ' This type loops up to stOutputMax inclusive, so it covers stOutputMax + 1 rows.
                 For wRouter = 0 To stOutputMax
                     '　全てのBitmapをFalse（一旦ＯＦＦにする）
@@ -110,14 +110,14 @@ Public Class frmBmpOutput
         If wMsg = "" Then Exit Sub
 
         Select Case (stMachineType)
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' One @GBM query per output, numbered from 1. The row count follows the same rule
                 ' as DisplayMe.
                 For Cont1 = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
                     rMsg = mSendMessage("@GBM," & CStr(Cont1 + 1), True, 3, False, True)
                     If rMsg = "" Then Exit Sub
                 Next
-            Case 26
+            Case IXMETOR_701AMP
                 For Cont1 = 0 To stOutputMax
                     rMsg = mSendMessage("@GBM," & CStr(Cont1 + 1), True, 3, False, True)
                     If rMsg = "" Then Exit Sub
@@ -229,7 +229,7 @@ Public Class frmBmpOutput
 
         ' 最初は全て白
         Select Case (stMachineType)
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' Slots 1 to 4 start disabled. Slot 0 (no overlay) always stays enabled.
                 For Cont1 = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
                     For Cont2 = 1 To 4
@@ -249,7 +249,7 @@ Public Class frmBmpOutput
                     Next Cont2
                 Next
 
-            Case 26
+            Case IXMETOR_701AMP
                 For Cont1 = 0 To stOutputMax
                     For Cont2 = 1 To 4
                         wPicBox(Cont1, Cont2).Enabled = False
@@ -292,7 +292,7 @@ Public Class frmBmpOutput
 
         '外部入力を隠す
         Select Case (stMachineType)
-            Case 21, 23
+            Case IXMETOR_6203, IXMETOR_6206
                 ' Tabs are removed from the highest index down, so earlier indices do not shift. A
                 ' count of N leaves N tabs. Counts with no listed case keep all eight tabs.
                 Select Case (CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)))
@@ -329,7 +329,7 @@ Public Class frmBmpOutput
                     Case Else
                 End Select
 
-            Case 26
+            Case IXMETOR_701AMP
                 ' Leaves exactly two tabs, which are then renamed.
                 TabControl1.TabPages.RemoveAt(7)
                 TabControl1.TabPages.RemoveAt(6)
@@ -394,7 +394,7 @@ Public Class frmBmpOutput
     ''' </summary>
     Private Sub ChangeEnableControlsInModeSelect()
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 ' For types 21 to 24 with ModeSelect 2, the even-numbered output tabs are
                 ' disabled.
                 If gVideoFunction.ModeSelect = 2 Then

@@ -35,7 +35,7 @@ Public Class frmCRSList
         Next
 
         Select Case stMachineType
-            Case 21, 23 'V4,IXMETOR
+            Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                 'OUT1-XXを追加
                 For i = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
                     dc = New DataGridViewComboBoxColumn
@@ -85,7 +85,7 @@ Public Class frmCRSList
         grdCRS.Rows.Clear()
         With grdCRS.Rows
             Select Case stMachineType
-                Case 21, 23 'V4,IXMETOR
+                Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                     For i = 0 To stCrossPointMax - 1 '指定数分
                         Select Case CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax))
                             Case 1
@@ -209,7 +209,7 @@ Public Class frmCRSList
         gCrossPoint(i).NameDown = grdCRS.Rows(i).Cells(2).Value
 
         Select Case stMachineType
-            Case 21, 23 'V4,IXMETOR
+            Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                 For j = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1 '16
                     gCrossPoint(i).Video(j) = grdCRS.Rows(i).Cells(4 + (j * 2)).Value
                     gCrossPoint(i).Audio(j) = grdCRS.Rows(i).Cells(5 + (j * 2)).Value
@@ -264,7 +264,7 @@ Public Class frmCRSList
         gCrossPoint(i).NameDown = ""
 
         Select Case stMachineType
-            Case 21, 23 'V4,IXMETOR
+            Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                 ' The model is cleared for the same number of outputs as the grid has pairs, so
                 ' both hold -1 for this crosspoint.
                 For j = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1 '16
@@ -561,7 +561,7 @@ Public Class frmCRSList
         BackPtnString = "@ECM," & CStr(pNo)
 
         Select Case stMachineType
-            Case 21, 23 'V4,IXMETOR
+            Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                 For i = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1 '16
                     BackPtnString = BackPtnString & "," & gCrossPoint(pNo - 1).Video(i) & "," & gCrossPoint(pNo - 1).Audio(i)
                 Next

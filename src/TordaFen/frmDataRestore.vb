@@ -47,22 +47,22 @@ Public Class frmDataRestore
             Select Case stMachineType
                 ' A machine type not listed here accepts any file without a model check. The match
                 ' is a substring test against the model field.
-                Case 4, 5, 6, 7, 8, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
                     If InStr(wFileMachineType, "IXMETOR-54") = 0 Then
                         sr.Close()
                         GoTo ErrTrap
                     End If
-                Case 10
+                Case IXMETOR_804FD
                     If InStr(wFileMachineType, "IXMETOR-804FD") = 0 Then
                         sr.Close()
                         GoTo ErrTrap
                     End If
-                Case 14, 15
+                Case IXMETOR_502, IXMETOR_501
                     If InStr(wFileMachineType, "IXMETOR-50") = 0 Then
                         sr.Close()
                         GoTo ErrTrap
                     End If
-                Case 12, 13
+                Case IXMETOR_702, IXMETOR_701
                     If InStr(wFileMachineType, "IXMETOR-70") = 0 Then
                         sr.Close()
                         GoTo ErrTrap

@@ -97,7 +97,7 @@ Public Class frmKeyLock
                 ' match the @SLM field order in SaveMe for the same model. For example, KeyLock(3)
                 ' is display power for 12 to 15, preset load for 16, and command for 17 to 20 and
                 ' 21 to 24.
-                Case 12 To 15   'FS-7460/61/70/71
+                Case IXMETOR_702 To IXMETOR_501   'FS-7460/61/70/71
                     chkCh.Enabled = True
                     If gEtc.KeyLock(0) = 1 Then
                         chkCh.Checked = True
@@ -122,7 +122,7 @@ Public Class frmKeyLock
                     Else
                         chkDisplayPower.Checked = False
                     End If
-                Case 16 'FS-7472
+                Case IXMETOR_EX32 'FS-7472
                     chkCh.Enabled = True
                     If gEtc.KeyLock(0) = 1 Then
                         chkCh.Checked = True
@@ -153,7 +153,7 @@ Public Class frmKeyLock
                     Else
                         chkCommandMode.Checked = False
                     End If
-                Case 17 To 20   'FS-7400/7401/7470/7471
+                Case IXMETOR_701UHD To IXMETOR_802UHD   'FS-7400/7401/7470/7471
                     chkCh.Enabled = True
                     If gEtc.KeyLock(0) = 1 Then
                         chkCh.Checked = True
@@ -186,7 +186,7 @@ Public Class frmKeyLock
                     End If
                 ' This model has eight fields. chkSwitch and chkOutSelect are relabelled here
                 ' (PinP, Volume) and use indexes 6 and 7, the last two fields of @SLM.
-                Case 26 'FS-7855
+                Case IXMETOR_701AMP 'FS-7855
                     chkCh.Enabled = True
                     If gEtc.KeyLock(0) = 1 Then
                         chkCh.Checked = True
@@ -237,7 +237,7 @@ Public Class frmKeyLock
                     Else
                         chkOutSelect.Checked = False
                     End If
-                Case 21 To 22 'FS-7857/7858
+                Case IXMETOR_6203 To IXMETOR_6204 'FS-7857/7858
                     chkCh.Enabled = True
                     If gEtc.KeyLock(0) = 1 Then
                         chkCh.Checked = True
@@ -269,7 +269,7 @@ Public Class frmKeyLock
                         chkDisplayPower.Checked = False
                     End If
                 ' Same as 21 to 22 plus chkOutSelect at index 5.
-                Case 23 To 24 'FS-7857H/7858H
+                Case IXMETOR_6206 To IXMETOR_6208 'FS-7857H/7858H
                     chkCh.Enabled = True
                     If gEtc.KeyLock(0) = 1 Then
                         chkCh.Checked = True
@@ -400,28 +400,28 @@ Public Class frmKeyLock
             SaveMe = MSDSKeyLockFormLoader.SaveMe(Me, DiffFlag, btnApply)
         Else
             Select Case stMachineType
-                Case 12 To 15   'FS-7460/61/70/71
+                Case IXMETOR_702 To IXMETOR_501   'FS-7460/61/70/71
                     Para(0) = IIf(chkCh.Checked, 1, 0)
                     Para(1) = IIf(chkSwitch.Checked, 1, 0)
                     Para(2) = IIf(chkMenu.Checked, 1, 0)
                     Para(3) = IIf(chkDisplayPower.Checked, 1, 0)
                     ' Example: model 12 with channel and menu locked sends "@SLM,1,0,1,0".
                     Com = "@SLM," & Para(0) & "," & Para(1) & "," & Para(2) & "," & Para(3)
-                Case 16 'FS-7472
+                Case IXMETOR_EX32 'FS-7472
                     Para(0) = IIf(chkCh.Checked, 1, 0)
                     Para(1) = IIf(chkSwitch.Checked, 1, 0)
                     Para(2) = IIf(chkMenu.Checked, 1, 0)
                     Para(3) = IIf(chkPresetLoad.Checked, 1, 0)
                     Para(4) = IIf(chkCommandMode.Checked, 1, 0)
                     Com = "@SLM," & Para(0) & "," & Para(1) & "," & Para(2) & "," & Para(3) & "," & Para(4)
-                Case 17 To 20   'FS-7400/7401/7470/7471
+                Case IXMETOR_701UHD To IXMETOR_802UHD   'FS-7400/7401/7470/7471
                     Para(0) = IIf(chkCh.Checked, 1, 0)
                     Para(1) = IIf(chkSwitch.Checked, 1, 0)
                     Para(2) = IIf(chkMenu.Checked, 1, 0)
                     Para(3) = IIf(chkCommand.Checked, 1, 0)
                     Para(4) = IIf(chkDisplayPower.Checked, 1, 0)
                     Com = "@SLM," & Para(0) & "," & Para(1) & "," & Para(2) & "," & Para(3) & "," & Para(4)
-                Case 26 'FS-7855
+                Case IXMETOR_701AMP 'FS-7855
                     Para(0) = IIf(chkCh.Checked, 1, 0)
                     Para(1) = IIf(chkMenu.Checked, 1, 0)
                     Para(2) = IIf(chkPresetLoad.Checked, 1, 0)
@@ -434,7 +434,7 @@ Public Class frmKeyLock
                 ' Load treats 21 to 22 and 23 to 24 separately, but this always sends six fields.
                 ' For 21 and 22, the sixth field comes from chkOutSelect, which Load leaves
                 ' disabled and never sets.
-                Case 21 To 24   'FS-785x シリーズ共通
+                Case IXMETOR_6203 To IXMETOR_6208   'FS-785x シリーズ共通
                     Para(0) = IIf(chkCh.Checked, 1, 0)
                     Para(1) = IIf(chkMenu.Checked, 1, 0)
                     Para(2) = IIf(chkPresetLoad.Checked, 1, 0)

@@ -121,13 +121,13 @@ Public Class frmOptions
             ' disables it. The overlay and function-assign command boxes are disabled for every
             ' type.
             Select Case stMachineType
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     '切換対応機器：マルチメデイア表示
 
                     chkTFunctionAssignCommand.Enabled = False
                     chkTOverlayBitmap.Enabled = False
 
-                Case 26
+                Case IXMETOR_701AMP
 
                     'Pinp1画面利用
                     chkTVideoFunction.Text = My.Resources.PinP
@@ -144,7 +144,7 @@ Public Class frmOptions
 
             ' Runs after the Select, so type 16 disables chkMTCmd even when stCommandFlag enabled
             ' it.
-            If stMachineType = 16 Then
+            If stMachineType = IXMETOR_EX32 Then
                 '対象機器：ビデオサーバーの時の機能制限
                 chkMTCmd.Enabled = False
                 chkMTCRSLoad.Enabled = False

@@ -87,7 +87,7 @@ Public Class frmStartup
         Select Case stMachineType
             ' Type 10 has 18 presets: opt9 is hidden and left out, so the numbers shift down after
             ' opt8.
-            Case 10
+            Case IXMETOR_804FD
                 wOpt(0) = opt1
                 wOpt(1) = opt2
                 wOpt(2) = opt3
@@ -110,7 +110,7 @@ Public Class frmStartup
                 opt9.Visible = False
             ' Types 12-15 have 17 presets: opt8 and opt9 are hidden and left out, so opt10 becomes
             ' memory 8.
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 wOpt(0) = opt1
                 wOpt(1) = opt2
                 wOpt(2) = opt3
@@ -131,7 +131,7 @@ Public Class frmStartup
                 wOptCnt = 17
                 opt8.Visible = False
                 opt9.Visible = False
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 wOpt(0) = opt1
                 wOpt(1) = opt2
                 wOpt(2) = opt3

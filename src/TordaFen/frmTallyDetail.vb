@@ -282,25 +282,25 @@ Public Class frmTallyDetail
         cmbCommandNo.Items.Add(My.Resources.STR_CMD & " I")
         'ディスプレイ電源
         Select Case stMachineType
-            Case 9, 10
+            Case 9, IXMETOR_804FD
                 rdoDisplay1.Enabled = True
                 rdoDisplay2.Enabled = True
                 rdoDisplay3.Enabled = True
                 rdoDisplay4.Enabled = True
 
-            Case 8
+            Case IXMETOR_5403
                 rdoDisplay1.Enabled = True
                 rdoDisplay2.Enabled = True
                 rdoDisplay3.Enabled = True
                 rdoDisplay4.Enabled = False
 
-            Case 6, 7
+            Case IXMETOR_5402, IXMETOR_5402SL
                 rdoDisplay1.Enabled = True
                 rdoDisplay2.Enabled = True
                 rdoDisplay3.Enabled = False
                 rdoDisplay4.Enabled = False
 
-            Case 4, 5
+            Case IXMETOR_5401, IXMETOR_5401SL
                 rdoDisplay1.Enabled = True
                 rdoDisplay2.Enabled = False
                 rdoDisplay3.Enabled = False
@@ -314,7 +314,7 @@ Public Class frmTallyDetail
         ' on the first Paint.
         cmbAudioControl.Items.Clear()
         Select Case stMachineType
-            Case 4, 5, 6, 7, 8, 9
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
                 cmbAudioControl.Enabled = False
             Case Else
                 cmbAudioControl.Enabled = True
@@ -332,15 +332,15 @@ Public Class frmTallyDetail
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 2")
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 3")
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 4")
-            Case 8
+            Case IXMETOR_5403
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 1")
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 2")
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 3")
-            Case 6, 7
+            Case IXMETOR_5402, IXMETOR_5402SL
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 1")
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 2")
 
-            Case 4, 5
+            Case IXMETOR_5401, IXMETOR_5401SL
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 1")
         End Select
 

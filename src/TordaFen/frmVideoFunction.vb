@@ -195,7 +195,7 @@ Public Class frmVideoFunction
                 ' This runs after the UpdateDisplay calls, so for machine type 21 the channel
                 ' number of window 4 is set last.
                 Select Case stMachineType
-                    Case 21
+                    Case IXMETOR_6203
                         PanelWindowInVideoFunction4.ChangeChannelNumber(4)
                 End Select
             Case 8
@@ -210,7 +210,7 @@ Public Class frmVideoFunction
                 ' For machine type 23 the channel numbers of windows 7 and 8 are likewise set
                 ' after the refresh.
                 Select Case stMachineType
-                    Case 23
+                    Case IXMETOR_6206
                         PanelWindowInVideoFunction7.ChangeChannelNumber(7)
                         PanelWindowInVideoFunction8.ChangeChannelNumber(8)
                 End Select
@@ -337,7 +337,7 @@ Public Class frmVideoFunction
         ' Only machine types 21 to 24 produce priorities. Any other type returns an empty list,
         ' and the command is sent with no values.
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 windowPrioritys = CType(GetWindowPrioritysInIXMETOR6208Series(), List(Of Integer))
 
         End Select

@@ -32,11 +32,11 @@ Public Class frmVideoInput2
         ' A machine type not listed here and not S-series keeps all designer tabs with no data
         ' loaded.
         Select Case stMachineType
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 InitVideoInputControlsInIXMETOR801UHD()
-            Case 26
+            Case IXMETOR_701AMP
                 InitVideoInputControlsInIXMETOR701AMP()
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 InitVideoInputControlsInIXMETOR6203()
         End Select
         ' Each init path removes designer tab pages by fixed index and expects the full designer
@@ -48,11 +48,11 @@ Public Class frmVideoInput2
 
     Private Sub InitVideoOutputControls()
         Select Case stMachineType
-            Case 17, 18, 19, 20
+            Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 InitVideoOutputControlsInIXMETOR801UHD()
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 InitVideoOutputControlsInIXMETOR6208()
-            Case 26
+            Case IXMETOR_701AMP
                 InitVideoOutputControlsInIXMETOR701AMP()
         End Select
         If IsIXMETOR_SSeries() Then

@@ -233,7 +233,7 @@ Public Class frmVideoInputEX32
 
         If ExistInputBoard(InputBoard.Analog) Then
             ' The analog query is not sent when stMachineType is 10.
-            If stMachineType <> 10 Then
+            If stMachineType <> IXMETOR_804FD Then
                 Buffer = mSendMessage("@GAI", True, 3, True, True)
                 If Buffer = "" Then
                     Exit Sub

@@ -47,7 +47,7 @@ Public Class frmdataBackup
         txFileName.Text = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\backup.txt"
         '
         Select Case stMachineType
-            Case 10
+            Case IXMETOR_804FD
                 chkUnitData.Enabled = False
             Case Else
                 chkUnitData.Enabled = True
@@ -151,7 +151,7 @@ Public Class frmdataBackup
             ' Type 10 has no unit data group, so each later group moves down one slot. The bit
             ' positions the device reads change with the model.
             Select Case stMachineType
-                Case 10
+                Case IXMETOR_804FD
                     myMessage(2) = IIf(chkPresetMemory.Checked = True, 1, 0)
                     myMessage(3) = IIf(chkInputVideo.Checked = True, 1, 0)
                     myMessage(4) = IIf(chkCrossPoint.Checked = True, 1, 0)

@@ -139,7 +139,7 @@ Public Class frmtransmissionmode
         Dim result As String = ""
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 result = GetParameterBRIVIRIOCommandSetTransmitterSendChannelInIXMETOR6208()
             Case Else
         End Select
@@ -188,7 +188,7 @@ Public Class frmtransmissionmode
         Dim result As String = ""
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 result = GetParameterBRIVIRIOCommandSetTransmitterReceiveChannelInIXMETOR6208()
             Case Else
         End Select
@@ -238,7 +238,7 @@ Public Class frmtransmissionmode
     Private Function GetParameterBRIVIRIOCommandSetTransmissionMode() As String
         Dim result As String = ""
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 result = GetParameterBRIVIRIOCommandSetTransmissionModeIn6208()
             Case Else
         End Select
@@ -535,7 +535,7 @@ Public Class frmtransmissionmode
         Dim count As Integer = 0
         ' 機種ごとのループ数が異なるため機種ごとのLoop制御をする
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 count = CountTransmissionChannelInIXMETOR6208()
             Case Else
         End Select
