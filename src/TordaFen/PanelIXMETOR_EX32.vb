@@ -246,7 +246,7 @@ Public Class PanelIXMETOR_EX32
             ' @SSA (audio), and any other value sends @IOS. The selected output is 1-based, so OUT
             ' 5 writes array slot 4.
             Select Case stSwitchingMode
-                Case 1
+                Case SWITCHING_MODE_VA
                     stResult = "@SSW"
                     If numOUT1.Value = 0 Then
                         If numIN1.Value = 0 Then
@@ -276,7 +276,7 @@ Public Class PanelIXMETOR_EX32
                         End If
                     Next
 
-                Case 2
+                Case SWITCHING_MODE_V
                     stResult = "@SSV"
                     If numOUT1.Value = 0 Then
                         If numIN1.Value = 0 Then
@@ -299,7 +299,7 @@ Public Class PanelIXMETOR_EX32
                         End If
                     Next
 
-                Case 3
+                Case SWITCHING_MODE_A
                     stResult = "@SSA"
                     If numOUT1.Value = 0 Then
                         If numIN1.Value = 0 Then
@@ -438,7 +438,7 @@ Public Class PanelIXMETOR_EX32
 
     Private Sub btnVA_Click(sender As Object, e As EventArgs) Handles btnVA.Click
         Try
-            stSwitchingMode = 1
+            stSwitchingMode = SWITCHING_MODE_VA
             DisplaySwitchingMode()
 
         Catch ex As Exception
@@ -449,7 +449,7 @@ Public Class PanelIXMETOR_EX32
     Private Sub btnVideo_Click(sender As Object, e As EventArgs) Handles btnVideo.Click
 
         Try
-            stSwitchingMode = 2
+            stSwitchingMode = SWITCHING_MODE_V
             DisplaySwitchingMode()
 
         Catch ex As Exception
@@ -461,7 +461,7 @@ Public Class PanelIXMETOR_EX32
     Private Sub btnAudio_Click(sender As Object, e As EventArgs) Handles btnAudio.Click
 
         Try
-            stSwitchingMode = 3
+            stSwitchingMode = SWITCHING_MODE_A
             DisplaySwitchingMode()
 
         Catch ex As Exception
@@ -477,28 +477,28 @@ Public Class PanelIXMETOR_EX32
     Public Sub DisplaySwitchingMode()
 
         Select Case gModelType
-            Case 0
+            Case MODEL_VIDEO_AUDIO
                 lblSwitchingMode.Visible = True
                 Select Case stSwitchingMode
-                    Case 1
+                    Case SWITCHING_MODE_VA
                         lblSwitchingMode.BackColor = Color.Orange
                         lblSwitchingMode.Text = "V&A"
 
-                    Case 2
+                    Case SWITCHING_MODE_V
                         lblSwitchingMode.BackColor = Color.LightGreen
                         lblSwitchingMode.Text = "Video"
 
-                    Case 3
+                    Case SWITCHING_MODE_A
                         ' Alpha 100 makes this a translucent red over the label background.
                         lblSwitchingMode.BackColor = Color.FromArgb(100, 255, 0, 0)
                         lblSwitchingMode.Text = "Audio"
 
                 End Select
-            Case 1
-                stSwitchingMode = 2
+            Case MODEL_VIDEO
+                stSwitchingMode = SWITCHING_MODE_V
                 lblSwitchingMode.Visible = False
-            Case 2
-                stSwitchingMode = 3
+            Case MODEL_AUDIO
+                stSwitchingMode = SWITCHING_MODE_A
                 lblSwitchingMode.Visible = False
         End Select
 

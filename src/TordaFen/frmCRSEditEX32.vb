@@ -59,13 +59,13 @@ Public Class frmCRSEditEX32
             Case eModel.bit32 'quad
                 lblSwitchingMode.Visible = True '微妙に状態が変わった場合のために
                 Select Case stSwitchingMode
-                    Case 1
+                    Case SWITCHING_MODE_VA
                         lblSwitchingMode.BackColor = Color.Orange
                         lblSwitchingMode.Text = "V&A"
-                    Case 2
+                    Case SWITCHING_MODE_V
                         lblSwitchingMode.BackColor = Color.LightGreen
                         lblSwitchingMode.Text = "Video"
-                    Case 3
+                    Case SWITCHING_MODE_A
                         ' Red with alpha 100, so the label is semi-transparent.
                         lblSwitchingMode.BackColor = Color.FromArgb(100, 255, 0, 0) '透過
                         lblSwitchingMode.Text = "Audio"
@@ -74,10 +74,10 @@ Public Class frmCRSEditEX32
 
             Case eModel.bit16
                 'zone1,2ch時,VとAをラベルで表示
-                stSwitchingMode = 2
+                stSwitchingMode = SWITCHING_MODE_V
                 lblSwitchingMode.Visible = False
             Case eModel.bit8
-                stSwitchingMode = 3
+                stSwitchingMode = SWITCHING_MODE_A
                 lblSwitchingMode.Visible = False
         End Select
 
@@ -121,13 +121,13 @@ Public Class frmCRSEditEX32
             Select Case gModelType
                 Case eModel.bit32
                     grpSwitchingMode.Visible = True
-                    stSwitchingMode = 1
+                    stSwitchingMode = SWITCHING_MODE_VA
                 Case eModel.bit16
                     grpSwitchingMode.Visible = False
-                    stSwitchingMode = 2
+                    stSwitchingMode = SWITCHING_MODE_V
                 Case eModel.bit8
                     grpSwitchingMode.Visible = False
-                    stSwitchingMode = 3
+                    stSwitchingMode = SWITCHING_MODE_A
             End Select
             DisplaySwitchingMode()
 
@@ -275,19 +275,19 @@ Public Class frmCRSEditEX32
 
     Private Sub btnVA_Click(sender As Object, e As EventArgs) Handles btnVA.Click
         '20160425
-        stSwitchingMode = 1
+        stSwitchingMode = SWITCHING_MODE_VA
         DisplaySwitchingMode()
     End Sub
 
     Private Sub btnVideo_Click(sender As Object, e As EventArgs) Handles btnVideo.Click
         '20160425
-        stSwitchingMode = 2
+        stSwitchingMode = SWITCHING_MODE_V
         DisplaySwitchingMode()
     End Sub
 
     Private Sub btnAudio_Click(sender As Object, e As EventArgs) Handles btnAudio.Click
         '20160425
-        stSwitchingMode = 3
+        stSwitchingMode = SWITCHING_MODE_A
         DisplaySwitchingMode()
     End Sub
 
@@ -684,7 +684,7 @@ Public Class frmCRSEditEX32
         End If
 
         Select Case stSwitchingMode
-            Case 1 'All
+            Case SWITCHING_MODE_VA 'All
                 If numOUT1.Value = 0 Then
                     For i = 0 To stOutputMax - 1
                         ' OUT 0 means every output. An output that cannot take the chosen input
@@ -703,7 +703,7 @@ Public Class frmCRSEditEX32
                     stMemory.Audio(numOUT1.Value - 1) = numIN1.Value
                 End If
 
-            Case 2 'Video
+            Case SWITCHING_MODE_V 'Video
                 If numOUT1.Value = 0 Then
                     For i = 0 To stOutputMax - 1
                         If mChkInOutCh(numIN1.Value, i + 1) = True Then
@@ -716,7 +716,7 @@ Public Class frmCRSEditEX32
                     stMemory.Video(numOUT1.Value - 1) = numIN1.Value
                 End If
 
-            Case 3 ' Audio
+            Case SWITCHING_MODE_A ' Audio
                 If numOUT1.Value = 0 Then
                     For i = 0 To stOutputMax - 1
                         If mChkInOutCh(numIN1.Value, i + 1) = True Then

@@ -53,16 +53,16 @@ Public Class frmSwitchingMode
         ' Values other than 2 or 3 fall back to the optVA choice, same as 1.
         Select Case stSwitchingMode
 
-            Case 1
+            Case SWITCHING_MODE_VA
                 optVA.Checked = True
                 optVideo.Checked = False
                 optAudio.Checked = False
 
-            Case 2
+            Case SWITCHING_MODE_V
                 optVA.Checked = False
                 optVideo.Checked = True
                 optAudio.Checked = False
-            Case 3
+            Case SWITCHING_MODE_A
                 optVA.Checked = False
                 optVideo.Checked = False
                 optAudio.Checked = True
@@ -82,14 +82,14 @@ Public Class frmSwitchingMode
 
             If optVA.Checked Then
                 '#1145 ADD START
-                stSwitchingMode = 1
+                stSwitchingMode = SWITCHING_MODE_VA
             Else
                 If optVideo.Checked Then
-                    stSwitchingMode = 2
+                    stSwitchingMode = SWITCHING_MODE_V
                     '#1145 ADD END
                 Else
                     If optAudio.Checked Then
-                        stSwitchingMode = 3
+                        stSwitchingMode = SWITCHING_MODE_A
                     End If
                 End If
             End If
