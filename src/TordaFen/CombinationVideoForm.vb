@@ -22,10 +22,10 @@ Public Class CombinationVideoForm
     End Sub
     Private Sub CombinationVideoPanel1_Load(sender As Object, e As EventArgs) Handles CombinationVideoPanel1.Load
         ' Stays set while the dialog is open; cleared again in the Disposed handler.
-        gTaskFlag(40) = True
+        gTaskFlag(TASK_VIDEO_FUNCTION) = True
     End Sub
     Private Sub CombinationVideoForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        gTaskFlag(40) = True
+        gTaskFlag(TASK_VIDEO_FUNCTION) = True
         ' Attached at Load, after the first UpdateDisplay, so mode changes made while filling the
         ' panels don't re-enter UpdateDisplay.
         AddHandler Me.PanelModeSelect1.ModeSelectChanged, AddressOf ModeSelectChanged
@@ -99,7 +99,7 @@ Public Class CombinationVideoForm
     End Sub
     Private Sub RunProcessInDisposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
         Call SaveSettings()
-        gTaskFlag(40) = False
+        gTaskFlag(TASK_VIDEO_FUNCTION) = False
     End Sub
     Private Sub SaveSettings()
         ' Nothing is saved if UpdateDisplay never built the grid.

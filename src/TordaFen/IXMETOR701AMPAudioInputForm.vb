@@ -26,7 +26,7 @@ Public Class IXMETOR701AMPAudioInputForm
         MSDSSeriesAudioInputFormLoader.Load(Me)
 
         ' Set while the form exists and cleared again on Disposed.
-        gTaskFlag(30) = True
+        gTaskFlag(TASK_AUDIO_INPUT) = True
 
     End Sub
 
@@ -53,7 +53,7 @@ Public Class IXMETOR701AMPAudioInputForm
 
     Private Sub IXMETOR701AMPAudioInputForm_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
 
-        gTaskFlag(30) = False
+        gTaskFlag(TASK_AUDIO_INPUT) = False
 
     End Sub
 

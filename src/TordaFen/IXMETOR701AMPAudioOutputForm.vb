@@ -23,7 +23,7 @@ Public Class IXMETOR701AMPAudioOutputForm
         LoadToControl()
         ' Flag 31 stays True while this dialog exists; the Disposed handler clears it, so both
         ' lines must change together.
-        gTaskFlag(31) = True
+        gTaskFlag(TASK_AUDIO_OUTPUT) = True
     End Sub
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.Close()
@@ -35,7 +35,7 @@ Public Class IXMETOR701AMPAudioOutputForm
     End Sub
 
     Private Sub IXMETOR701AMPAudioOutputForm_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
-        gTaskFlag(31) = False
+        gTaskFlag(TASK_AUDIO_OUTPUT) = False
     End Sub
 End Class
 End Namespace

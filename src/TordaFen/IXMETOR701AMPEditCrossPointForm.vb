@@ -264,7 +264,7 @@ Public Class IXMETOR701AMPEditCrossPointForm
 
 
     Private Sub frmPattenList_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        gTaskFlag(32) = False
+        gTaskFlag(TASK_CRSLIST) = False
     End Sub
     Private Sub GetCommandSendMe()
         Dim i As Integer
@@ -537,7 +537,7 @@ Public Class IXMETOR701AMPEditCrossPointForm
             Next i
 
             ' This flag is set while the dialog is open and cleared again on Disposed.
-            gTaskFlag(32) = True
+            gTaskFlag(TASK_CRSLIST) = True
 
             Call DisplayPtnList()
 

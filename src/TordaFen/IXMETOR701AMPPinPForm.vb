@@ -23,7 +23,7 @@ Public Class IXMETOR701AMPPinPForm
     End Function
 
     Private Sub IXMETOR701AMPPinPForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        gTaskFlag(40) = True
+        gTaskFlag(TASK_VIDEO_FUNCTION) = True
     End Sub
 
     Private Sub CombinationVideoForm_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -91,7 +91,7 @@ Public Class IXMETOR701AMPPinPForm
 
     Private Sub RunProcessInDisposed(sender As Object, e As EventArgs) Handles Me.Disposed
         SaveSettings()
-        gTaskFlag(40) = False
+        gTaskFlag(TASK_VIDEO_FUNCTION) = False
     End Sub
 
     Private Sub SaveSettings()

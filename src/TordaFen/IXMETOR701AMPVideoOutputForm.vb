@@ -35,7 +35,7 @@ Public Class IXMETOR701AMPVideoOutputForm
         SelectOutputImage()
         ' Marks the dialog as open; the Disposed handler clears the same flag, so any exit path
         ' that disposes the form resets it.
-        gTaskFlag(25) = True
+        gTaskFlag(TASK_VIDEO_OUTPUT) = True
     End Sub
 
     Private Sub GetVideoOutputFromUnit()
@@ -50,7 +50,7 @@ Public Class IXMETOR701AMPVideoOutputForm
     End Sub
 
     Private Sub IXMETOR701AMPVideoOutputForm_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        gTaskFlag(25) = False
+        gTaskFlag(TASK_VIDEO_OUTPUT) = False
     End Sub
 
     Public Overloads Function ShowDialog(ByVal index As Integer) As DialogResult

@@ -47,7 +47,7 @@ Public Class MSDSBitmapOutputFormLoader
             Next
 
             SetPrivateField(form, "LoadFlag", 2)
-            gTaskFlag(15) = True
+            gTaskFlag(TASK_BMPDISP) = True
 
         End If
 

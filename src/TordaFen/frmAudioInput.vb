@@ -47,7 +47,7 @@ Public Class frmAudioInput
     End Function
 
     Private Sub frmAudioInput_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(30) = False
+        gTaskFlag(TASK_AUDIO_INPUT) = False
     End Sub
 
     Private Sub frmAudioInput_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -338,10 +338,10 @@ Public Class frmAudioInput
         End If
 
         ' Set only after every control has been filled, so the ValueChanged and
-        ' SelectedIndexChanged events raised above send nothing. gTaskFlag(30) is set here and
+        ' SelectedIndexChanged events raised above send nothing. gTaskFlag(TASK_AUDIO_INPUT) is set here and
         ' cleared again in the Disposed handler.
         LoadFlag = 2
-        gTaskFlag(30) = True
+        gTaskFlag(TASK_AUDIO_INPUT) = True
     End Sub
 
     Public Function SetAudioLevelMessage(pChannel As Integer, pTrackBar As TrackBar, pLable As Label) As Boolean

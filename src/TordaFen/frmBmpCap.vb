@@ -129,7 +129,7 @@ Public Class frmBmpCap
 
     Private Sub frmBitmapCapture_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
         ' This clears the flag that load set, so it tracks whether this dialog is alive.
-        gTaskFlag(9) = False
+        gTaskFlag(TASK_BMPCAP) = False
     End Sub
 
     Private Sub frmBitmapCapture_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
@@ -141,7 +141,7 @@ Public Class frmBmpCap
             OK_Button.Enabled = True
 
             ' If either query returns empty, LoadFlag never reaches 2. The OK and Cancel handlers
-            ' then ignore clicks, and gTaskFlag(9) stays unset.
+            ' then ignore clicks, and gTaskFlag(TASK_BMPCAP) stays unset.
             If mSendMessage("@GBD", True, 3, True, True) = "" OrElse mSendMessage("@GBV", True, 3, True, True) = "" Then Exit Sub
 
             Select Case stMachineType
@@ -162,7 +162,7 @@ Public Class frmBmpCap
 
         ' The value 2 marks load as complete, and the click and Enter handlers check for it.
         LoadFlag = 2
-        gTaskFlag(9) = True
+        gTaskFlag(TASK_BMPCAP) = True
     End Sub
 
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click

@@ -86,11 +86,11 @@ Public Class frmBmpOutput
     ''' Clears the task flag that Load sets as its last step.
     ''' </summary>
     Private Sub frmBmpDisp_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(15) = False
+        gTaskFlag(TASK_BMPDISP) = False
     End Sub
     ''' <summary>
     ''' Any empty reply below ends Load early. LoadFlag then stays 0, so the slot buttons send
-    ''' nothing, OK does not close, and gTaskFlag(15) is not set.
+    ''' nothing, OK does not close, and gTaskFlag(TASK_BMPDISP) is not set.
     ''' </summary>
     Private Sub frmBmpDisp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Cont1 As Integer
@@ -386,7 +386,7 @@ Public Class frmBmpOutput
         LoadFlag = 2
 
         '　ＴＩＭＥＲタスクスタート
-        gTaskFlag(15) = True
+        gTaskFlag(TASK_BMPDISP) = True
     End Sub
     ''' <summary>
     ''' This must run before the tab removal. Indices 1, 3, 5 and 7 still refer to the original tabs

@@ -292,7 +292,7 @@ Public Class frmCRSList
     '----------------------------------------------------------------------------
     Private Sub frmPattenList_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         ' Clears the open flag set in Load, so the dialog can be opened again.
-        gTaskFlag(32) = False
+        gTaskFlag(TASK_CRSLIST) = False
     End Sub
 
     '----------------------------------------------------------------------------
@@ -329,7 +329,7 @@ Public Class frmCRSList
                 gCrossPoint(i).NameDown = stName((i * 2) + 40)
             Next
             ' Marks this dialog as open. The Disposed handler clears the same flag.
-            gTaskFlag(32) = True
+            gTaskFlag(TASK_CRSLIST) = True
             Call DisplayPtnList()
             Call mClearDiffFlag(DiffFlag, btnApply)
             ' No copy source exists until Copy is used. Paste and Escape treat -1 as "nothing

@@ -68,7 +68,7 @@ Err:
 
 
 	Private Sub frmPattenList_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-		gTaskFlag(32) = False
+		gTaskFlag(TASK_CRSLIST) = False
 	End Sub
 
 	Private Sub コピーToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -121,7 +121,7 @@ Err:
 		Call EscapeFlag()
 
 		' Stays set while this form exists; the Disposed handler clears it.
-		gTaskFlag(32) = True
+		gTaskFlag(TASK_CRSLIST) = True
 		LoadFlag = 2
 	End Sub
 

@@ -38,7 +38,7 @@ Public Class frmCRSSave
     '   更新履歴
     '------------------------------------------------------------------------------
     Private Sub frmCrossPointSave_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(33) = False   ' 2008/05/15
+        gTaskFlag(TASK_CRSSAVE) = False   ' 2008/05/15
     End Sub
 
     '------------------------------------------------------------------------------
@@ -50,9 +50,9 @@ Public Class frmCRSSave
     Private Sub frmCrossPointSave_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadFlag = 0
 
-        ' gTaskFlag(33) stays True for the life of this form and is cleared only in the Disposed
+        ' gTaskFlag(TASK_CRSSAVE) stays True for the life of this form and is cleared only in the Disposed
         ' handler.
-        gTaskFlag(33) = True    ' 2008/05/15
+        gTaskFlag(TASK_CRSSAVE) = True    ' 2008/05/15
 
         'ADD-S 2008/05/15 
         btn1.Text = stName(39) & vbCrLf & stName(40)

@@ -58,7 +58,7 @@ Public Class frmCRSSaveName
 
     Private Sub frmCRSSaveName_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         ' Cleared on Disposed, so the flag resets however the form closes.
-        gTaskFlag(33) = False
+        gTaskFlag(TASK_CRSSAVE) = False
     End Sub
     Dim LoadFlag As Integer
     Private Sub LoadName()
@@ -75,7 +75,7 @@ Public Class frmCRSSaveName
 
     Private Sub frmCRSSaveName_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadFlag = 0
-        gTaskFlag(33) = True
+        gTaskFlag(TASK_CRSSAVE) = True
         gCrossPointSetFlag = False
         '最大名称数表示
         numNo.Maximum = stCrossPointMax          'スロット数の最大設定

@@ -198,7 +198,7 @@ Public Class frmCmdLinkDetail
             cmdNo = selCmd.Index
         Next selCmd
 
-        If gTaskFlag(3) Then
+        If gTaskFlag(TASK_CMDEDIT) Then
             frmCmd元.Select()
         Else
             gCmdEditNo = cmdNo

@@ -42,8 +42,8 @@ Public Class frmCmdList
     End Sub
 
     Private Sub frmCmdList_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
-        ' Cleared here and set in Load, so gTaskFlag(2) is True only while this form exists.
-        gTaskFlag(2) = False
+        ' Cleared here and set in Load, so gTaskFlag(TASK_CMDLIST) is True only while this form exists.
+        gTaskFlag(TASK_CMDLIST) = False
         If frmMainPanel.Enabled = False Then frmMainPanel.Enabled = True : frmMainPanel.Select()
     End Sub
 
@@ -55,7 +55,7 @@ Public Class frmCmdList
         LoadFlag = 0
         DiffFlag = False
 
-        gTaskFlag(2) = True 'フォーム生成
+        gTaskFlag(TASK_CMDLIST) = True 'フォーム生成
 
         For i = 0 To 31
             stDiffFlag(i) = False

@@ -108,7 +108,7 @@ Public Class frmCmdRecvList
     '　終了となったときの処理
     '--------------------------------------------------------------------------------------------------------------------------------
     Private Sub frmRecvCmdList_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
-        gTaskFlag(4) = False
+        gTaskFlag(TASK_RECVLIST) = False
 
         If (frmMainPanel.Enabled = False) Then
             frmMainPanel.Enabled = True
@@ -124,7 +124,7 @@ Public Class frmCmdRecvList
 
         LoadFlag = 0
         ' Set while this dialog is open and cleared again in the Disposed handler.
-        gTaskFlag(4) = True
+        gTaskFlag(TASK_RECVLIST) = True
 
         For i = 0 To 31
             stDiffFlag(i) = False

@@ -50,7 +50,7 @@ Public Class frmConnect
         Return bRtn
     End Function
     Private Sub frmConnect_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(5) = False
+        gTaskFlag(TASK_CONNECT) = False
     End Sub
     ''' <summary>
     ''' Returns the first serial port name the system reports, or "" when there is none.
@@ -123,7 +123,7 @@ Public Class frmConnect
         LoadFlag = 2
 
         ' True while the dialog is loaded. It is reset when the form is disposed.
-        gTaskFlag(5) = True
+        gTaskFlag(TASK_CONNECT) = True
 
 
     End Sub

@@ -89,12 +89,12 @@ ErrTrap:
     End Sub
 
     Private Sub frmRestore_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(8) = False
+        gTaskFlag(TASK_RESTORE) = False
     End Sub
 
     Private Sub frmRestore_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' gTaskFlag(8) stays True while this form exists and is cleared when it is disposed.
-        gTaskFlag(8) = True
+        ' gTaskFlag(TASK_RESTORE) stays True while this form exists and is cleared when it is disposed.
+        gTaskFlag(TASK_RESTORE) = True
         wOldSoft = False
         gRestoreFlag = False
 

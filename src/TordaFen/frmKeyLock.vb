@@ -65,7 +65,7 @@ Public Class frmKeyLock
     Private Sub frmEtc_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Set True at the end of Load and cleared when the form is disposed, so it marks this
         ' dialog as open.
-        gTaskFlag(36) = False
+        gTaskFlag(TASK_KEYLOCK) = False
     End Sub
     Private Sub frmEtc_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         LoadFlag = 0
@@ -385,7 +385,7 @@ Public Class frmKeyLock
         ' return early during Load and do not mark the form as changed.
         LoadFlag = 2
 
-        gTaskFlag(36) = True
+        gTaskFlag(TASK_KEYLOCK) = True
     End Sub
     Private Function SaveMe() As Boolean
         Dim Com As String

@@ -56,7 +56,7 @@ Public Class frmOptions
     Private Sub frmDisplay_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Try
             ' Pairs with the True set in Load, so the flag is cleared once the form is disposed.
-            gTaskFlag(29) = False
+            gTaskFlag(TASK_OPTION) = False
         Catch ex As Exception
             Console.Write("frmDisplay_Disposed Error = " & ex.Message)
         End Try
@@ -233,7 +233,7 @@ Public Class frmOptions
             DisplayLoad()
             ' DisplayLoad catches its own errors, so this flag is set even when loading fails
             ' partway.
-            gTaskFlag(29) = True
+            gTaskFlag(TASK_OPTION) = True
         Catch ex As Exception
             Console.Write("frmDisplay_Load Error =" & ex.Message)
 

@@ -69,7 +69,7 @@ Public Class frmSaveAllSettingsName
     Private Sub frmSaveAllSettingsName_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         Try
             ' Cleared on Disposed so the flag resets however the dialog closes.
-            gTaskFlag(38) = False
+            gTaskFlag(TASK_MEMSAVE) = False
         Catch ex As Exception
             Console.WriteLine("frmSaveAllSettingsName Error !!! = " + ex.Message)
         End Try
@@ -79,7 +79,7 @@ Public Class frmSaveAllSettingsName
         Try
             LoadFlag = 0
             gAllSetingsSetFlag = False
-            gTaskFlag(38) = True
+            gTaskFlag(TASK_MEMSAVE) = True
             ' If the current value is above the new maximum it is clamped, which raises
             ' ValueChanged; LoadFlag 0 makes that a no-op.
             numNo.Maximum = stPresetMax

@@ -63,7 +63,7 @@ Public Class frmStartup
 
     Private Sub frmCrossPointStartup_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         ' Cleared even when Load exited early and never set it.
-        gTaskFlag(37) = False
+        gTaskFlag(TASK_POWER) = False
     End Sub
 
     Private Sub frmStartup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -79,11 +79,11 @@ Public Class frmStartup
         Me.Size = New Size(297, 350)
         If gGIVFlag = True Then
             wMsg = mSendMessage("@GMU", True, 3, True, True)
-            ' An empty @GMU reply leaves LoadFlag at 0 and gTaskFlag(37) unset. Apply, OK and
+            ' An empty @GMU reply leaves LoadFlag at 0 and gTaskFlag(TASK_POWER) unset. Apply, OK and
             ' Cancel then do nothing.
             If wMsg = "" Then Exit Sub
         End If
-        gTaskFlag(37) = True
+        gTaskFlag(TASK_POWER) = True
         Select Case stMachineType
             ' Type 10 has 18 presets: opt9 is hidden and left out, so the numbers shift down after
             ' opt8.

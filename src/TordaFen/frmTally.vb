@@ -16,7 +16,7 @@ Public Class frmTally
         Try
             LoadFlag = 0
             ' Cleared together with LoadFlag, undoing the set in frmTally_Load.
-            gTaskFlag(11) = False
+            gTaskFlag(TASK_PARALLEL) = False
         Catch ex As Exception
             Console.Write("frmTally_Disposed Error =" & ex.Message)
         End Try
@@ -59,7 +59,7 @@ Public Class frmTally
             If (mSendMessage("@GTE,0", True, 3, True, True)) = "" Then Exit Sub 'ステータスの問い合わせ
 
             ' Set only after both queries have answered. Disposed clears it again.
-            gTaskFlag(11) = True
+            gTaskFlag(TASK_PARALLEL) = True
 
             For i = 0 To 45
                 stParallel(i) = gParallel(i)

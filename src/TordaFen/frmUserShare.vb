@@ -9,7 +9,7 @@ Public Class frmUserShare
     'デストラクタ
     Private Sub frmSettingFile_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Clears the open mark set at the end of Load.
-        gTaskFlag(39) = False
+        gTaskFlag(TASK_SETTINGFILE) = False
     End Sub
 
     ''' <summary>
@@ -38,7 +38,7 @@ Public Class frmUserShare
                 Button1.Enabled = False
             End If
 
-            gTaskFlag(39) = True
+            gTaskFlag(TASK_SETTINGFILE) = True
 
             ' Only a completed Load enables the button, checkbox and Cancel handlers.
             LoadFlag = 2

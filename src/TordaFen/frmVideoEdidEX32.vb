@@ -13,7 +13,7 @@ Public Class frmVideoEdidEX32
         Call GetEdidCommand()
         Call SetControl()
 
-        gTaskFlag(27) = True
+        gTaskFlag(TASK_VIDEO_EDID) = True
     End Sub
 
     Private Sub SetControl()
@@ -94,7 +94,7 @@ Public Class frmVideoEdidEX32
 #Region " Thread 상태플래그 설정 "
 
     Private Sub frmVideoEdidEX32_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
-        gTaskFlag(27) = False
+        gTaskFlag(TASK_VIDEO_EDID) = False
     End Sub
 
 #End Region

@@ -12,7 +12,7 @@ Public Class frmVideoFunction
         ' Handlers are attached last, so the first fill of the display runs without them firing.
         AddHandlerControls()
         ' This flag is set once loading is done and is cleared again when the form is disposed.
-        gTaskFlag(40) = True
+        gTaskFlag(TASK_VIDEO_FUNCTION) = True
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
@@ -271,7 +271,7 @@ Public Class frmVideoFunction
 
     Private Sub frmVideoFunction_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' This clears the flag set at the end of Load.
-        gTaskFlag(40) = False
+        gTaskFlag(TASK_VIDEO_FUNCTION) = False
     End Sub
 
     Private Function SendIDKCommandSetWindowPriorityToUnit() As String

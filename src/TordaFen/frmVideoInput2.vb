@@ -18,14 +18,14 @@ Public Class frmVideoInput2
     End Sub
 
     Private Sub frmVideoInput2_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(26) = False
+        gTaskFlag(TASK_VIDEO_INPUT) = False
     End Sub
 
     Private Sub frmVideoInput2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.InitVideoInputControls()
         Me.InitVideoOutputControls()
         ' Set only after both init steps return; cleared again when the form is disposed.
-        gTaskFlag(26) = True
+        gTaskFlag(TASK_VIDEO_INPUT) = True
     End Sub
 
     Private Sub InitVideoInputControls()

@@ -20,7 +20,7 @@ Public Class frmVideoInputEX32
         Call SetControl()
 
         ' Set while this form is open and cleared in the Disposed handler.
-        gTaskFlag(26) = True
+        gTaskFlag(TASK_VIDEO_INPUT) = True
 
     End Sub
 
@@ -372,7 +372,7 @@ Public Class frmVideoInputEX32
 
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        ' Closing ends ShowDialog; the menu then disposes the form, which clears gTaskFlag(26).
+        ' Closing ends ShowDialog; the menu then disposes the form, which clears gTaskFlag(TASK_VIDEO_INPUT).
         Call Me.Close()
 
     End Sub
@@ -380,7 +380,7 @@ Public Class frmVideoInputEX32
 #Region "기타 용"
 
     Private Sub frmVideoInputEX32_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(26) = False
+        gTaskFlag(TASK_VIDEO_INPUT) = False
     End Sub
 
     Private Function ExistSignalType()

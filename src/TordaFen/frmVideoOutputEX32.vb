@@ -19,7 +19,7 @@ Public Class frmVideoOutputEX32
         End If
         SetControl()
         ' This is set while the form is open. The Disposed handler clears it.
-        gTaskFlag(25) = True
+        gTaskFlag(TASK_VIDEO_OUTPUT) = True
     End Sub
 
     '画面設定関連---------------------------------------------------------------
@@ -290,7 +290,7 @@ Public Class frmVideoOutputEX32
 
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        ' Closing ends ShowDialog; the menu then disposes the form, which clears gTaskFlag(25).
+        ' Closing ends ShowDialog; the menu then disposes the form, which clears gTaskFlag(TASK_VIDEO_OUTPUT).
         Me.Close()
     End Sub
 
@@ -338,7 +338,7 @@ Public Class frmVideoOutputEX32
     End Sub
 
     Private Sub frmVideoOutputEX32_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
-        gTaskFlag(25) = False
+        gTaskFlag(TASK_VIDEO_OUTPUT) = False
     End Sub
 End Class
 End Namespace

@@ -27,7 +27,7 @@ Public Class frmVideoStatus
         TimerStatus.Interval = 3000
         TimerStatus.Enabled = True
         ' Set while this form is open and cleared in the Disposed handler.
-        gTaskFlag(28) = True
+        gTaskFlag(TASK_VIDEO_STATUS) = True
     End Sub
 
     Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
@@ -105,7 +105,7 @@ Public Class frmVideoStatus
     End Sub
 
     Private Sub frmVideoStatus_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        gTaskFlag(28) = False
+        gTaskFlag(TASK_VIDEO_STATUS) = False
     End Sub
 
     Private Sub frmVideoStatus_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing

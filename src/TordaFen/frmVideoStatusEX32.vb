@@ -46,7 +46,7 @@ Public Class frmVideoStatusEX32
         LoadTabStatus()
         SetTimerStatus()
         ' Set while this form is open and cleared in the Disposed handler.
-        gTaskFlag(28) = True
+        gTaskFlag(TASK_VIDEO_STATUS) = True
     End Sub
 
     '-------------------------------------------------------------------------------
@@ -656,7 +656,7 @@ Public Class frmVideoStatusEX32
     '-------------------------------------------------------------------------------
     Private Sub frmVideoStatusEX32_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Cleared on dispose, whether through OK_Button or any other close path.
-        gTaskFlag(28) = False
+        gTaskFlag(TASK_VIDEO_STATUS) = False
 
     End Sub
 

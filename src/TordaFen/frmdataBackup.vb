@@ -36,13 +36,13 @@ Public Class frmdataBackup
     End Sub
 
     Private Sub frmBackupALL_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
-        gTaskFlag(7) = False
+        gTaskFlag(TASK_BACKUP) = False
 
     End Sub
 
     Private Sub frmBackupALL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This flag stays set while the form exists and is cleared in Disposed.
-        gTaskFlag(7) = True
+        gTaskFlag(TASK_BACKUP) = True
         '
         txFileName.Text = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\backup.txt"
         '
