@@ -74,7 +74,6 @@ Public Class PanelAudioInput
         ' is index 5 on board 1.
         Dim pValue As Integer = Me.Channel - 1
 
-        '@@2015/4/24 for SEQ#137 start
         Select Case gStatus.InWearing(pValue \ 4)
             ' Only board states 1 and 2 show the panel. Any other state hides it and loads no
             ' values.
@@ -97,7 +96,6 @@ Public Class PanelAudioInput
             Case Else
                 Me.Visible = False
         End Select
-        '@@2015/4/24 for SEQ#137 End
 
     End Sub
 
@@ -139,7 +137,6 @@ Public Class PanelAudioInput
         Dim RESULT As Boolean
         Dim rtn As String
 
-        '@@2015/4/23 for CL#120 start
         If gSendFlag Then Return False
 
         RESULT = False
@@ -179,7 +176,6 @@ Public Class PanelAudioInput
     Public Function SetAudioSourceMessage(pChannel As Integer, ByVal pComboBox As ComboBox) As Boolean
         Dim mResult As Boolean ' RS232Cの応答
 
-        '@@2015/4/24 for CL#138 Start
         mResult = False
         'コマンド送信"@SAS," + <in> + “,” + <ソース>
         If mSendMessage("@SAS," & pChannel & "," & pComboBox.SelectedIndex, True, 3, True, True) = "" Then

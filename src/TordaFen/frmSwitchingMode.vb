@@ -81,12 +81,10 @@ Public Class frmSwitchingMode
         If LoadFlag = 2 Then
 
             If optVA.Checked Then
-                '#1145 ADD START
                 stSwitchingMode = SWITCHING_MODE_VA
             Else
                 If optVideo.Checked Then
                     stSwitchingMode = SWITCHING_MODE_V
-                    '#1145 ADD END
                 Else
                     If optAudio.Checked Then
                         stSwitchingMode = SWITCHING_MODE_A
