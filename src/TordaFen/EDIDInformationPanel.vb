@@ -50,8 +50,7 @@ Public Class EDIDInformationPanel
     End Function
     Private Sub GetEDIDInformation()
         Dim Query As New IXMETOR701AMPEDIDQuery
-        Dim Number As Integer = GetNumber()
-        Query.GetEDIDInformationFromUnit(Number)
+        Query.GetEDIDInformationFromUnit(GetNumber())
     End Sub
 
     Private Sub BtnGet1_Click(sender As Object, e As EventArgs) Handles btnGet1.Click

@@ -359,8 +359,7 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
             ' finished.
             btnAuto.Enabled = False
 
-            Dim index = GetNumber()
-            Command.ExcuteInitializeToOutputImage(index)
+            Command.ExcuteInitializeToOutputImage(GetNumber())
 
             ' Values are read back from the unit so the panel shows the defaults the unit actually
             ' applied.

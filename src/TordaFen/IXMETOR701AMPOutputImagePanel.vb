@@ -59,8 +59,7 @@ Public Class IXMETOR701AMPOutputImagePanel
         ' 7, 6 and 5 go. Later calls find nothing left to remove.
         For i As Integer = Me.tabOutputTiming2.TabPages.Count To 1 Step -1
             If stInputMax < i Then
-                Dim j As Integer = i - 1
-                Me.tabOutputTiming2.TabPages.RemoveAt(j)
+                Me.tabOutputTiming2.TabPages.RemoveAt(i - 1)
             End If
         Next i
         ' Input 1 is always refreshed. Inputs 2 to 7 are refreshed only while their tab is kept.

@@ -236,8 +236,7 @@ Public Class IXMETOR_SSeriesIXMETOR701AMPVideoOutputFormLoader
                         ' the same mode in the new combo box as in the template. Items that are
                         ' not strings make this loop throw.
                         For Each s As String In cbo.Items
-                            Dim t As String = cbo.GetItemText(s)
-                            cboNew.Items.Add(t)
+                            cboNew.Items.Add(cbo.GetItemText(s))
                         Next
                         cbo.Visible = False
                         AddHandler cboNew.SelectedIndexChanged, AddressOf ChangeHDBaseTOutputLongReachMode

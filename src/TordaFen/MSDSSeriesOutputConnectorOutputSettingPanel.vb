@@ -263,8 +263,7 @@ Public Class MSDSSeriesOutputConnectorOutputSettingPanel
             ' The button stays disabled while the user confirms and the command is sent, so
             ' another click cannot start a second authentication.
             .Enabled = False
-            Dim ans = MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel)
-            If ans = MsgBoxResult.Cancel Then
+            If MsgBox(My.Resources.STR041, MsgBoxStyle.Question + MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
                 ' On cancel nothing is sent, and the button is usable again.
                 .Enabled = True
                 Exit Sub

@@ -57,8 +57,7 @@ Public Class PanelAudioOutputMenu
 
     Private Sub LoadControl()
         ' Channel counts from 1, while the gAudioOutput and board arrays count from 0.
-        Dim mIndex As Integer = Channel - 1
-        Call BoardMode(mIndex)
+        Call BoardMode(Channel - 1)
     End Sub
 
     Private Sub BoardMode(ByVal index As Integer)

@@ -96,9 +96,7 @@ Public Class PanelInputEDID
         ' Four inputs share one status slot. Channel 5 gives lCh 4 and reads InWearing(1). Status
         ' 1 shows every setting, 2 shows only the PC resolution, and any other value hides all of
         ' them.
-        Dim m As Integer = gStatus.InWearing(lCh \ 4)
-
-        Select Case m
+        Select Case gStatus.InWearing(lCh \ 4)
             Case 1
                 LabelEDIDData.Visible = True
                 LabelPCResolution.Visible = True

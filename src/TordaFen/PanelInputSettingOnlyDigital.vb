@@ -90,15 +90,13 @@ Public Class PanelInputSettingOnlyDigital
         ' Replies are not kept here; an empty reply skips the remaining queries.
         Dim recv As String = mSendMessage("@GDT", True, 3, False, True)
         If recv = "" Then Exit Sub
-        Dim recvB As String = mSendMessage("@GHE", True, 3, False, True)
-        If recvB = "" Then Exit Sub
+        If mSendMessage("@GHE", True, 3, False, True) = "" Then Exit Sub
 
         ' These models have no equalizer setting; the same list hides cmbEqu1 and skips @SIQ.
         Select Case stMachineType
             Case MACHINE_TYPE.IXMETOR7208, MACHINE_TYPE.IXMETOR7216, MACHINE_TYPE.IXMETOR7220, MACHINE_TYPE.IXMETOR7416, MACHINE_TYPE.IXMETOR7420, MACHINE_TYPE.IXMETOR801UHD, MACHINE_TYPE.IXMETOR802UHD, MACHINE_TYPE.IXMETOR6208
             Case Else
-                Dim recvC As String = mSendMessage("@GIQ", True, 3, False, True)
-                If recvC = "" Then Exit Sub
+                If mSendMessage("@GIQ", True, 3, False, True) = "" Then Exit Sub
         End Select
     End Sub
 

@@ -44,8 +44,7 @@ Public Class PanelModeSelect
         RemoveHandler cmbModeSelect.SelectedIndexChanged, OnModeSelectChanged
     End Sub
     Private Sub GetVideoInputCommand()
-        Dim getRev As String = mSendMessage("@GOR", True, 3, False, True)
-        If getRev = "" Then
+        If mSendMessage("@GOR", True, 3, False, True) = "" Then
             Exit Sub
         End If
     End Sub

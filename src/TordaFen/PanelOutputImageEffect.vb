@@ -153,8 +153,7 @@ Public Class PanelOutputImageEffect : Implements IFromChannel
         End Try
     End Sub
     Private Sub btnEffect_Click(sender As Object, e As EventArgs)
-        Dim _mRet = MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question)
-        If _mRet = vbCancel Then Exit Sub
+        If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question) = vbCancel Then Exit Sub
 
 
         With Me.btnEffect

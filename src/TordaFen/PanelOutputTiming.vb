@@ -868,8 +868,7 @@ Public Class PanelOutputTiming
 
         ' The dialog opens on the colour currently shown. Cancel sends nothing.
         ColorDialog1.Color = pPicturebox.BackColor
-        Dim result As DialogResult = ColorDialog1.ShowDialog()
-        If result = DialogResult.OK Then
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
             ' The swatch changes before the send, so it shows the new colour whatever the device
             ' replies. Example command: "@SBC,3,255,0,128".
             pPicturebox.BackColor = ColorDialog1.Color

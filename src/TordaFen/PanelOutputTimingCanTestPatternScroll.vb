@@ -55,8 +55,7 @@ Public Class PanelOutputTimingCanTestPatternScroll
         SetScroll(Me.cmbTestPattern1.SelectedIndex, cmbScroll1)
     End Sub
     Private Sub ChangeEnableControls()
-        Dim MachineType As Integer = stMachineType
-        Select Case MachineType
+        Select Case stMachineType
             ' Only machine types 21 to 24 change the group's enabled state. Other types leave it
             ' as it is.
             Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
@@ -98,8 +97,7 @@ Public Class PanelOutputTimingCanTestPatternScroll
         Const cChannelNumber7 As Integer = 7
         Const cChannelNumber8 As Integer = 8
 
-        Dim ChannelNumber As Integer = Me.ChannelNumber
-        Select Case ChannelNumber
+        Select Case Me.ChannelNumber
             Case cChannelNumber1, cChannelNumber5
                 Me.grpTestPatternScroll.Enabled = False
             Case cChannelNumber2, cChannelNumber3, cChannelNumber4, cChannelNumber6, cChannelNumber7, cChannelNumber8
@@ -117,8 +115,7 @@ Public Class PanelOutputTimingCanTestPatternScroll
         Const cChannelNumber7 As Integer = 7
         Const cChannelNumber8 As Integer = 8
 
-        Dim ChannelNumber As Integer = Me.ChannelNumber
-        Select Case ChannelNumber
+        Select Case Me.ChannelNumber
             ' In 4K mode odd channels are enabled and even channels are disabled.
             Case cChannelNumber1, cChannelNumber3, cChannelNumber5, cChannelNumber7
                 Me.grpTestPatternScroll.Enabled = True

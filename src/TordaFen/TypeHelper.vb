@@ -21,8 +21,7 @@ Friend Class TypeHelper
             ' T is skipped by name. Every other match must be concrete with a constructor
             ' matching args, or CreateInstance throws.
             If dImplementType.Name <> GetType(T).Name Then
-                Dim dInstance = Activator.CreateInstance(dImplementType, args)
-                dInstanses.Add(dInstance)
+                dInstanses.Add(Activator.CreateInstance(dImplementType, args))
             End If
         Next
         Return New ReadOnlyCollection(Of T)(dInstanses)

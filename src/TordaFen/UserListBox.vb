@@ -272,8 +272,7 @@ Namespace TordaFen
                 g.FillRectangle(gb, e.Bounds)
                 gb.Dispose()
             Else
-                Dim color1 As Color = ItemBackColor
-                Dim sb1 As SolidBrush = New SolidBrush(color1)
+                Dim sb1 As SolidBrush = New SolidBrush(ItemBackColor)
                 g.FillRectangle(sb1, e.Bounds)
                 sb1.Dispose()
             End If

@@ -151,9 +151,7 @@ Public Class WindowPictureBoxGroup
         dGraphics = Graphics.FromImage(dBitmap)
         ' Built from the red, green and blue parts of Output(0).BackColor, the same way
         ' SetPanelBackColor colours panels, so the grid background matches the panel.
-        Dim dColor As Color = ColorTranslator.FromOle(RGB(Output(0).BackColor.Red, Output(0).BackColor.Green, Output(0).BackColor.Blue))
-
-        dGraphics.Clear(dColor)
+        dGraphics.Clear(ColorTranslator.FromOle(RGB(Output(0).BackColor.Red, Output(0).BackColor.Green, Output(0).BackColor.Blue)))
         distSelectPen = New Pen(stGridColor, 1.5)
         distSelectPen.DashStyle = Drawing2D.DashStyle.Solid
 

@@ -76,8 +76,7 @@ Public Class WindowPriorityUpdater
         ' The array follows group order, then entry order within each group. It is not sorted by
         ' window number.
         Dim priorities = GetPriorities()
-        Dim intPriorities = priorities.Select(Function(s) s.Priority).ToArray
-        Client.SendWindowPriority(intPriorities)
+        Client.SendWindowPriority(priorities.Select(Function(s) s.Priority).ToArray)
     End Sub
 
     ''' <summary>
