@@ -820,8 +820,7 @@ Public Class PanelOutputTiming
         If pExecFlag = True Then
             Dim MSG As String = mSendMessage("@OAS," + pOutCh.ToString, True, 3, True, True)
             If InStr(MSG, "@ERR,1") Then
-                Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-                Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+                My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
                 Exit Function
             End If
             If Not MSG = "" Then
@@ -834,8 +833,7 @@ Public Class PanelOutputTiming
         GOPSend = ""
         ' InStr counts "@ERR,1" found anywhere in the reply as an error.
         If InStr(mSendMessage("@GOP", True, 3, True, True), "@ERR,1") Then
-            Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-            Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+            My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
             Exit Function
         End If
     End Function
@@ -845,8 +843,7 @@ Public Class PanelOutputTiming
         GOSSend = ""
         Dim MSG As String = mSendMessage("@GOS", True, 3, True, True)
         If InStr(MSG, "@ERR,1") Then
-            Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-            Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+            My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
             Exit Function
         End If
         GOSSend = MSG
@@ -857,8 +854,7 @@ Public Class PanelOutputTiming
         GOMSend = ""
         Dim MSG As String = mSendMessage("@GOM," + pOutCh.ToString, True, 3, True, True)
         If InStr(MSG, "@ERR,1") Then
-            Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-            Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+            My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
             Exit Function
         End If
         GOMSend = MSG
@@ -899,8 +895,7 @@ Public Class PanelOutputTiming
         msg = mSendMessage("@SOP," + pOutCh.ToString + "," + pH.Value.ToString + "," + pV.Value.ToString, True, 3, False, True)
 
         If InStr(msg, "@ERR,1") Then
-            Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-            Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+            My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
             Exit Function
         End If
 
@@ -909,8 +904,7 @@ Public Class PanelOutputTiming
 
             msg = mSendMessage("@GOM," + pOutCh.ToString, True, 3, True, True)
             If InStr(msg, "@ERR,1") Then
-                Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-                Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+                My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
                 Exit Function
             End If
             ' Reloads for the panel's own channel, whatever pOutCh was passed.
@@ -925,16 +919,14 @@ Public Class PanelOutputTiming
         SOSSend = ""
         msg = mSendMessage("@SOS," + pOutCh.ToString + "," + pH.Value.ToString + "," + pV.Value.ToString, True, 3, False, True)
         If InStr(msg, "@ERR,1") Then
-            Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-            Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+            My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
             Exit Function
         End If
         If msg <> "" Then
             SOSSend = msg
             msg = mSendMessage("@GOM," + pOutCh.ToString, True, 3, True, True)
             If InStr(msg, "@ERR,1") Then
-                Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-                Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+                My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
                 Exit Function
             End If
             LoadOutputMasking(OrdinaryNumber, NumMaskTop, NumMaskLeft, NumMaskRight, NumMaskBottom, True)
@@ -954,8 +946,7 @@ Public Class PanelOutputTiming
                         pMaskTop.Value.ToString + "," + _
                         pMaskBottom.Value.ToString, True, 3, False, True)
         If InStr(MSG, "@ERR,1") Then
-            Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-            Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+            My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
             Exit Function
         End If
 
@@ -982,13 +973,11 @@ Public Class PanelOutputTiming
 
             mSendMessage("@GOV", True, 3, False, True)
             If InStr(mSendMessage("@GNP", True, 3, False, True), "@ERR,1") Then
-                Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-                Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+                My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
                 Exit Function
             End If
             If InStr(mSendMessage("@GNS", True, 3, False, True), "@ERR,1") Then
-                Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-                Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+                My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
                 Exit Function
             End If
             'パワー接続HDMI入力の追加 add End
@@ -1010,8 +999,7 @@ Public Class PanelOutputTiming
     Private Sub GetAllInputSizingStatusInIXMETOR62Series()
         For iCnt As Integer = 0 To stInputMax - 1
             If InStr(mSendMessage("@GNM," + (iCnt + 1).ToString, True, 3, False, True), "@ERR,1") Then
-                Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-                Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+                My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
                 Exit Sub
             End If
         Next
@@ -1025,8 +1013,7 @@ Public Class PanelOutputTiming
             Select Case gStatus.InWearing(iCnt \ 4)
                 Case 1, 2
                     If InStr(mSendMessage("@GNM," + (iCnt + 1).ToString, True, 3, False, True), "@ERR,1") Then
-                        Dim Fr = CType(My.Forms.frmMainPanel, frmMainPanel)
-                        Fr.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
+                        My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
                         Exit Sub
                     End If
             End Select
