@@ -507,8 +507,8 @@ Public Class PanelOutputTimingInput
 
             RemoveEventHandler()
 
-            mSetValueEx(CType(pPosH, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).PosH)
-            mSetValueEx(CType(pPosV, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).PosV)
+            mSetValueEx(pPosH, gVideoInput.VideoInput(pInCh - 1).PosH)
+            mSetValueEx(pPosV, gVideoInput.VideoInput(pInCh - 1).PosV)
 
             SetEventHandler()
 
@@ -520,8 +520,8 @@ Public Class PanelOutputTimingInput
         Try
             RemoveEventHandler()
 
-            mSetValueEx(CType(pSizeH, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).SizeH)
-            mSetValueEx(CType(pSizeV, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).SizeV)
+            mSetValueEx(pSizeH, gVideoInput.VideoInput(pInCh - 1).SizeH)
+            mSetValueEx(pSizeV, gVideoInput.VideoInput(pInCh - 1).SizeV)
 
             SetEventHandler()
         Catch ex As Exception
@@ -532,10 +532,10 @@ Public Class PanelOutputTimingInput
         ' the caller.
         Me.RemoveEventHandler()
 
-        mSetValueEx(CType(pMaskLeft, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).MaskLeft)
-        mSetValueEx(CType(pMaskRight, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).MaskRight)
-        mSetValueEx(CType(pMaskTop, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).MaskTop)
-        mSetValueEx(CType(pMaskBottom, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).MaskBottom)
+        mSetValueEx(pMaskLeft, gVideoInput.VideoInput(pInCh - 1).MaskLeft)
+        mSetValueEx(pMaskRight, gVideoInput.VideoInput(pInCh - 1).MaskRight)
+        mSetValueEx(pMaskTop, gVideoInput.VideoInput(pInCh - 1).MaskTop)
+        mSetValueEx(pMaskBottom, gVideoInput.VideoInput(pInCh - 1).MaskBottom)
 
         SetEventHandler()
     End Sub
