@@ -116,17 +116,17 @@ Public Class MSDSBitmapSettingsFormLoader
             Dim spndNumMatch As Match = spndNumRegex.Match(c.Name)
             ' The first digit run is converted implicitly, so a name containing grpOut without
             ' digits would throw InvalidCastException.
-            Dim spndNutm As Integer = spndNumMatch.Value
+            Dim spndNum As Integer = spndNumMatch.Value
             ' Groups past two per output keep their designer caption.
-            If spndNutm > stOutputMax * 2 Then Continue For
+            If spndNum > stOutputMax * 2 Then Continue For
 
             Dim gb As GroupBox = c
-            Dim labelName As String = IIf(spndNutm Mod 2 = 0, My.Resources.PinP, My.Resources.Main)
+            Dim labelName As String = IIf(spndNum Mod 2 = 0, My.Resources.PinP, My.Resources.Main)
             Dim ch As Integer = 0
             ' Odd numbers are Main and even numbers PinP, both on channel (n + 1) / 2 rounded
             ' down. grpOut3 becomes Main2 and grpOut4 becomes PinP2, and channel 1 gets no suffix.
             ' / yields Double, but these divisions are exact.
-            If spndNutm Mod 2 = 0 Then ch = spndNutm / 2 Else ch = (spndNutm + 1) / 2
+            If spndNum Mod 2 = 0 Then ch = spndNum / 2 Else ch = (spndNum + 1) / 2
             Dim chString As String = IIf(ch <> 1, ch.ToString, String.Empty)
             gb.Text = labelName & chString
         Next

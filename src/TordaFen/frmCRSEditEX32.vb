@@ -621,13 +621,13 @@ Public Class frmCRSEditEX32
             RecentHeight = Me.Height
 
             .Height = 0
-            Dim Temp As Integer = TableLayoutPanel2.Location.Y + TableLayoutPanel2.Margin.Top - .Location.Y ' FORM1.HEIGHT
+            Dim availableHeight As Integer = TableLayoutPanel2.Location.Y + TableLayoutPanel2.Margin.Top - .Location.Y ' FORM1.HEIGHT
             ' Finds the first row count that would reach the button panel and keeps one fewer.
             ' Example: header 23, rows 21, space 300: 14 rows need 319, so 13 rows (298) are shown
             ' and scrollbar width is added. If all rows fit, the grid takes full height with no
             ' scrollbar width.
             For I As Double = 1 To stOutputMax / 2
-                If .ColumnHeadersHeight + (.Rows(0).Height * I + 2) >= Temp Then
+                If .ColumnHeadersHeight + (.Rows(0).Height * I + 2) >= availableHeight Then
                     .Height = Math.Round(.ColumnHeadersHeight + (.Rows(0).Height * (I - 1) + 2), 0)
                     .Width = .Columns(0).Width + .Columns(1).Width + .Columns(2).Width + .Columns(3).Width + .Columns(4).Width + .Columns(5).Width + SystemInformation.VerticalScrollBarWidth
                     Exit Sub

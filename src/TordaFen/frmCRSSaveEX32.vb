@@ -20,13 +20,13 @@ Public Class frmCRSSaveEX32
 
     Private Sub InitiarizeSaveButton()
         Dim cnt As Integer = 0
-        Dim SttCNT As Integer = 0
+        Dim slotNumber As Integer = 0
 
         ' Fills indexes 0 to 31 with slots 1 to 32, and index 32 stays Nothing.
         While cnt <= 31
-            SttCNT = cnt + 1
+            slotNumber = cnt + 1
             SaveButton(cnt) = New btnCRSSave()
-            SaveButton(cnt).Number = SttCNT
+            SaveButton(cnt).Number = slotNumber
             SaveButton(cnt).CloseTarget = Me
             cnt = cnt + 1
         End While

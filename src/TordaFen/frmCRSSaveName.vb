@@ -64,9 +64,9 @@ Public Class frmCRSSaveName
     Private Sub LoadName()
         txCh1Up.Text = CrossPointTable.GetNameUp(numNo.Value)    'データ入力
         txCh1Down.Text = CrossPointTable.GetNameDown(numNo.Value)    'データ入力
-        Dim A As String = mSendMessage("@CPS," & numNo.Value, True, 3, True, True)
+        Dim reply As String = mSendMessage("@CPS," & numNo.Value, True, 3, True, True)
         ' An empty reply means the device did not answer, and txName keeps its previous text.
-        If A = "" Then
+        If reply = "" Then
         Else
             ' Preset numbers are 1-based and gCrossPoint is 0-based, so preset 1 reads index 0.
             txName.Text = mMemoSpaceCute(gCrossPoint(numNo.Value - 1).Name)
@@ -87,13 +87,13 @@ Public Class frmCRSSaveName
 
     Private Function LoadMe() As Boolean
         LoadMe = False
-        Dim A As String
+        Dim reply As String
 
         For I As Integer = 0 To stCrossPointMax - 1                  'データ読み込み
             ' Queries presets 1 to stCrossPointMax; the first unanswered query shows STR003 and
             ' returns False.
-            A = mSendMessage("@CPS," & I + 1, True, 3, True, True)
-            If A = "" Then
+            reply = mSendMessage("@CPS," & I + 1, True, 3, True, True)
+            If reply = "" Then
                 MsgBox(My.Resources.STR003, vbCritical)
                 Exit Function
             End If
@@ -103,7 +103,7 @@ Public Class frmCRSSaveName
 
     Private Function SendMe() As Boolean
         SendMe = False
-        Dim Temp1 As String
+        Dim command As String
         ' Nothing is stored or sent until the name passes this check; on failure focus goes back
         ' to txName.
         If mIsMatchMemoryMemo(txName.Text) = False Then
@@ -121,11 +121,11 @@ Public Class frmCRSSaveName
         ' A nonempty name is appended: preset 5 with name "ABC" gives "@SCM,5,ABC", and an empty
         ' name gives "@SCM,5".
         If Len(txName.Text) Then
-            Temp1 = "@SCM," & numNo.Value & "," & txName.Text             '送信コマンド
+            command = "@SCM," & numNo.Value & "," & txName.Text             '送信コマンド
         Else
-            Temp1 = "@SCM," & numNo.Value                  '送信コマンド
+            command = "@SCM," & numNo.Value                  '送信コマンド
         End If
-        If mSendMessage(Temp1, True, 3, True, True) = "" Then
+        If mSendMessage(command, True, 3, True, True) = "" Then
             MsgBox(My.Resources.STR003, vbCritical)
             Exit Function
         End If

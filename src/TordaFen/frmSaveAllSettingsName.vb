@@ -15,14 +15,14 @@ Public Class frmSaveAllSettingsName
     End Sub
     <System.Security.Permissions.UIPermission(System.Security.Permissions.SecurityAction.Demand, Window:=System.Security.Permissions.UIPermissionWindow.AllWindows)>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
-        Dim f1 As Control
-        f1 = ActiveControl    'アクティブコントロールの取得
+        Dim focusedControl As Control
+        focusedControl = ActiveControl    'アクティブコントロールの取得
         Try
-            If (f1 Is Nothing) = False Then     'アクティブコントロールが存在している場合
-                Console.WriteLine("現在アクティブなコントロールは、{0}です。", f1.Name)
+            If (focusedControl Is Nothing) = False Then     'アクティブコントロールが存在している場合
+                Console.WriteLine("現在アクティブなコントロールは、{0}です。", focusedControl.Name)
                 ' A focused button keeps the normal Enter handling, so Enter presses it instead of
                 ' moving focus.
-                If f1.GetType Is GetType(Button) = True Then       'ボタンの種類がBUTTONの場合はブロック
+                If focusedControl.GetType Is GetType(Button) = True Then       'ボタンの種類がBUTTONの場合はブロック
                     Return MyBase.ProcessDialogKey(keyData)
                 End If
             Else
