@@ -77,7 +77,7 @@ Public Class PanelAudioInput
         Select Case gStatus.InWearing(pValue \ 4)
             ' Only board states 1 and 2 show the panel. Any other state hides it and loads no
             ' values.
-            Case 1, 2
+            Case INPUT_DIGITAL, INPUT_ANALOG
                 Me.Visible = True
                 '入力ソース選択の初期化
                 cmbSource.SelectedIndex = gAudioInput(pValue).InputSource

@@ -70,7 +70,7 @@ Public Class PanelAudioOutputMenu
             ' 1. A value of 1 shows every control including sampling frequency, 2 hides the
             ' sampling controls, and any other value hides the whole group.
             Select Case gStatus.OutWearing(index \ 4)
-                Case 1
+                Case OutputBoard.Degital
                     grpAudioOutputMenu.Visible = True
                     numLipSync.Visible = True
                     LabelSampling.Visible = True
@@ -103,7 +103,7 @@ Public Class PanelAudioOutputMenu
                         cmbSpeeker.Enabled = True
                     End If
                     cmbSpeeker.SelectedIndex = gAudioOutput(index).Speeker
-                Case 2
+                Case OutputBoard.Analog
                     grpAudioOutputMenu.Visible = True
                     numLipSync.Visible = True
                     LabelSampling.Visible = False

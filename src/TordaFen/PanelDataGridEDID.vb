@@ -101,9 +101,9 @@ Public Class PanelDataGridEDID
             ' Each board covers four rows. Int floors the quotient, so row 13 gives 3.25, which is
             ' board 3. CInt would round instead, so 3/4 would become board 1.
             Select Case gStatus.InWearing(Int(Counter / 4))
-                Case 1
+                Case INPUT_DIGITAL
                     Me.grdInput(1, Counter).Value = My.Resources.Resources.STR_BORD_DIGITAL
-                Case 2
+                Case INPUT_ANALOG
                     Me.grdInput(1, Counter).Value = My.Resources.Resources.STR_BORD_ANALOG
                 Case Else
                     Me.grdInput(1, Counter).Value = "--"
@@ -119,7 +119,7 @@ Public Class PanelDataGridEDID
     Private Sub LoadInputEDID()
         Dim Row As Integer
         For Row = 0 To grdInput.RowCount - 1 Step 1
-            If gStatus.InWearing(Int(Row / 4)) < 1 Then
+            If gStatus.InWearing(Int(Row / 4)) < INPUT_DIGITAL Then
 
                 For Column As Integer = EDID_DATA_COLUMN_INDEX To SPEAKER_COLUMN_INDEX
                     grdInput(Column, Row).Value = "--"
@@ -142,7 +142,7 @@ Public Class PanelDataGridEDID
     ''' </summary>
     Private Sub SetEDIDDataCell(i As Integer)
         Dim strDataDisp As String = "--"
-        If gStatus.InWearing(Int(i / 4)) = 1 Then
+        If gStatus.InWearing(Int(i / 4)) = INPUT_DIGITAL Then
             Select Case gVideoInput.VideoInput(i).EDID
                 Case 0
                     strDataDisp = My.Resources.Resources.STR156 ' 非登録
@@ -208,7 +208,7 @@ Public Class PanelDataGridEDID
     Private Sub SetAVResolutionCell(i As Integer)
         Dim strDisp As String = "--"
         Dim AvResolution As Integer
-        If gStatus.InWearing(Int(i / 4)) = 1 Then
+        If gStatus.InWearing(Int(i / 4)) = INPUT_DIGITAL Then
             AvResolution = gVideoInput.VideoInput(i).AV
             Select Case AvResolution
                 Case 0
@@ -230,7 +230,7 @@ Public Class PanelDataGridEDID
     Private Sub SetAudioFormatCell(i As Integer)
         Dim strDisp As String = "--"
         Dim AudioFreq As Integer
-        If gStatus.InWearing(Int(i / 4)) = 1 Then
+        If gStatus.InWearing(Int(i / 4)) = INPUT_DIGITAL Then
             AudioFreq = gVideoInput.VideoInput(i).Freq(0)
             Select Case AudioFreq
                 Case 1
@@ -254,7 +254,7 @@ Public Class PanelDataGridEDID
     End Sub
     Private Sub SetSpeakerCell(i As Integer)
         Dim strDisp As String = "--"
-        If gStatus.InWearing(Int(i / 4)) = 1 Then
+        If gStatus.InWearing(Int(i / 4)) = INPUT_DIGITAL Then
             strDisp = My.Resources.Resources.STR_SPEAKER_NUMBER + ":" + CStr(gVideoInput.VideoInput(i).SpeakerCount)
 
             ' lsTotalSp counts speakers: some positions count as two and others as one. The loop
@@ -359,7 +359,7 @@ Public Class PanelDataGridEDID
                 End If
                 ' The EDID text is copied only when both boards are 1, since other boards always
                 ' show "--" there.
-                If gStatus.InWearing(Int(stCopyRow / 4)) = 1 And gStatus.InWearing(Int(Row / 4)) = 1 Then
+                If gStatus.InWearing(Int(stCopyRow / 4)) = INPUT_DIGITAL And gStatus.InWearing(Int(Row / 4)) = INPUT_DIGITAL Then
                     grdInput.Rows(Row).Cells(2).Value = grdInput.Rows(stCopyRow).Cells(2).Value
                 End If
 
@@ -478,7 +478,7 @@ Public Class PanelDataGridEDID
         Dim r As DataGridViewRow
         For Each r In grdInput.SelectedRows
             Select Case gStatus.InWearing(Int(r.Index / 4))
-                Case 1, 2
+                Case INPUT_DIGITAL, INPUT_ANALOG
                     btnCopy.Enabled = True
                 Case Else
                     btnCopy.Enabled = False
@@ -513,9 +513,9 @@ Public Class PanelDataGridEDID
             Exit Sub
         End If
         For Each r In grdInput.SelectedRows
-            If gStatus.InWearing(Int(r.Index / 4)) = 1 Then
+            If gStatus.InWearing(Int(r.Index / 4)) = INPUT_DIGITAL Then
                 btnEscape.Enabled = True
-            ElseIf gStatus.InWearing(Int(r.Index / 4)) = 2 Then
+            ElseIf gStatus.InWearing(Int(r.Index / 4)) = INPUT_ANALOG Then
                 btnEscape.Enabled = True
             Else
                 btnEscape.Enabled = False
@@ -528,9 +528,9 @@ Public Class PanelDataGridEDID
         Dim r As DataGridViewRow
         For Each r In grdInput.SelectedRows
             Select Case gStatus.InWearing(Int(r.Index / 4))
-                Case 1
+                Case INPUT_DIGITAL
                     btnDelete.Enabled = True
-                Case 2
+                Case INPUT_ANALOG
                     btnDelete.Enabled = True
                 Case Else
                     btnDelete.Enabled = False

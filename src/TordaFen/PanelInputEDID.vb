@@ -97,7 +97,7 @@ Public Class PanelInputEDID
         ' 1 shows every setting, 2 shows only the PC resolution, and any other value hides all of
         ' them.
         Select Case gStatus.InWearing(lCh \ 4)
-            Case 1
+            Case INPUT_DIGITAL
                 LabelEDIDData.Visible = True
                 LabelPCResolution.Visible = True
                 LabelAVResolution.Visible = True
@@ -117,7 +117,7 @@ Public Class PanelInputEDID
                 SetSpeakerPosition(Channel, chkSp00, chkSp01, chkSp02, chkSp03, chkSp04, chkSp05, chkSp06, chkSp07, chkSp08, chkSp09, chkSp10)
                 SetTagCount(Channel)
 
-            Case 2
+            Case INPUT_ANALOG
                 LabelEDIDData.Visible = False
                 LabelPCResolution.Visible = True
                 LabelAVResolution.Visible = False

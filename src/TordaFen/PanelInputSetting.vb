@@ -122,7 +122,7 @@ Public Class PanelInputSetting
         SetEventHandler()
 
         'In-Wearing制御
-        If gStatus.InWearing(Index \ 4) < 1 Then
+        If gStatus.InWearing(Index \ 4) < INPUT_DIGITAL Then
             ' A board entry below 1 disables the whole panel. BoardMode has already hidden the
             ' groups through Case Else.
             Me.Enabled = False
@@ -209,7 +209,7 @@ Public Class PanelInputSetting
         ' enables analog type and shows PanelAnalogInput. Any other value hides everything.
         Select Case gStatus.InWearing(Index \ 4)
 
-            Case 1
+            Case INPUT_DIGITAL
                 grpDegital.Visible = True
                 GroupImageEffect.Visible = True
                 lblInputOffCheck.Visible = True
@@ -235,7 +235,7 @@ Public Class PanelInputSetting
                     End If
                 Next
 
-            Case 2
+            Case INPUT_ANALOG
                 grpDegital.Visible = False
                 GroupImageEffect.Visible = True
                 lblInputOffCheck.Visible = True
@@ -1021,7 +1021,7 @@ Public Class PanelInputSetting
             For inputNum = 0 To stInputMax - 1
                 ' Only inputs whose board entry is at least 1 are queried. GCO takes the 1-based
                 ' number, so inputNum 0 sends "@GCO,1".
-                If gStatus.InWearing(inputNum \ 4) >= 1 Then
+                If gStatus.InWearing(inputNum \ 4) >= INPUT_DIGITAL Then
                     getMessage = mSendMessage("@GCO," & inputNum + 1, True, 3, True, True)
                     If getMessage = "" Then
                         ' One empty GCO reply abandons the whole load, and the controls keep their

@@ -149,10 +149,10 @@ Public Class PanelInputTiming
         ' Integer division groups indices in fours, so indices 0-3 read InWearing(0) and 4-7 read
         ' InWearing(1). Only value 2 shows the analog group and enables the panel.
         Select Case gStatus.InWearing(Index \ 4)
-            Case 1
+            Case INPUT_DIGITAL
                 grpAnalog.Visible = False
                 Me.Enabled = False
-            Case 2
+            Case INPUT_ANALOG
                 grpAnalog.Visible = True
                 Me.Enabled = True
             Case Else

@@ -120,7 +120,7 @@ Public Class PanelOutputEDID
 
             ' Outputs share one status entry per group of four, so channels 1–4 read index 0 and
             ' 5–8 read index 1. The query is skipped unless that entry is 1.
-            If gStatus.OutWearing((ch - 1) \ 4) <> 1 Then Return
+            If gStatus.OutWearing((ch - 1) \ 4) <> OutputBoard.Degital Then Return
 
             If mSendMessage("@GES," & ch & ",0", True, 3, False, True) <> "" Then
 
@@ -136,7 +136,7 @@ Public Class PanelOutputEDID
 
         Try
 
-            If gStatus.OutWearing((ch - 1) \ 4) <> 1 Then
+            If gStatus.OutWearing((ch - 1) \ 4) <> OutputBoard.Degital Then
                 str = ""
             Else
 
@@ -232,7 +232,7 @@ Public Class PanelOutputEDID
         Try
 
             '== 2019.01.24 RS232 Test Retest
-            If gStatus.OutWearing((pValue - 1) \ 4) <> 1 Then
+            If gStatus.OutWearing((pValue - 1) \ 4) <> OutputBoard.Degital Then
                 lblOUT.ForeColor = Color.Red
             Else
                 lblOUT.ForeColor = Color.Black

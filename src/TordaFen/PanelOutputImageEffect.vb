@@ -72,9 +72,9 @@ Public Class PanelOutputImageEffect : Implements IFromChannel
     Private Sub SetBoardMode()
         ' Only board type 1 shows the panel.
         Select Case gStatus.OutWearing(Me.Index \ 4)
-            Case 1
+            Case OutputBoard.Degital
                 Me.Visible = True
-            Case 2
+            Case OutputBoard.Analog
                 Me.Visible = False
             Case Else
                 Me.Visible = False

@@ -150,9 +150,9 @@ Public Class PanelOutputSetting
     Private Sub SetBoardMode()
         ' Only state 1 shows the panel; 2 and every other value hide it.
         Select Case gStatus.OutWearing(Me.Index \ 4)
-            Case 1
+            Case OutputBoard.Degital
                 Me.Visible = True
-            Case 2
+            Case OutputBoard.Analog
                 Me.Visible = False
             Case Else
                 Me.Visible = False

@@ -200,10 +200,10 @@ Public Class PanelOutputTiming
             Exit Sub
         End If
         Select Case gStatus.OutWearing(Me.Index \ 4)
-            Case 1
+            Case OutputBoard.Degital
                 grpTestParttern.Visible = True
                 Me.Visible = True
-            Case 2
+            Case OutputBoard.Analog
                 grpTestParttern.Visible = False
                 Me.Visible = False
             Case Else
@@ -308,7 +308,7 @@ Public Class PanelOutputTiming
     ''' </summary>
     Private Sub GetAllSizingStatusInMSDEX32()
         For iCnt As Integer = 0 To stOutputMax - 1
-            If gStatus.OutWearing(iCnt \ 4) = 1 Then
+            If gStatus.OutWearing(iCnt \ 4) = OutputBoard.Degital Then
                 Me.GetSizingStatus(iCnt + 1, False)
             End If
         Next
@@ -1011,7 +1011,7 @@ Public Class PanelOutputTiming
     Private Sub GetAllInputSizingStatusInMSDEX32()
         For iCnt As Integer = 0 To stInputMax - 1
             Select Case gStatus.InWearing(iCnt \ 4)
-                Case 1, 2
+                Case INPUT_DIGITAL, INPUT_ANALOG
                     If InStr(mSendMessage("@GNM," + (iCnt + 1).ToString, True, 3, False, True), "@ERR,1") Then
                         My.Forms.frmMainPanel.ToolStripStatusMsg(Color.Red, My.Resources.STR076, 3000)
                         Exit Sub

@@ -67,7 +67,7 @@ Public Class PanelOutputTimingInput
         ' Status is kept per group of four channels, so Index 5 reads InWearing(1). Only status 1
         ' or 2 reloads the controls.
         Dim rVal As Integer = gStatus.InWearing(Index \ 4)
-        If rVal = 1 OrElse rVal = 2 Then
+        If rVal = INPUT_DIGITAL OrElse rVal = INPUT_ANALOG Then
             LoadcmbInputAspect(OrdinaryNumber, cmbInputAspect, cmbAspectProcess, numOverScan)
             LoadInputPosition(OrdinaryNumber, numInPosH, numInPosV)
             LoadInputSize(OrdinaryNumber, numInSizeH, numInSizeV)
@@ -154,7 +154,7 @@ Public Class PanelOutputTimingInput
         ' Same grouping as in RefreshedOutput. Any other status hides the panel and leaves the
         ' controls unchanged.
         Dim rVal As Integer = gStatus.InWearing(Index \ 4)
-        If rVal = 1 OrElse rVal = 2 Then
+        If rVal = INPUT_DIGITAL OrElse rVal = INPUT_ANALOG Then
 
             Me.Visible = True
 
@@ -630,7 +630,7 @@ Public Class PanelOutputTimingInput
         Dim SequenceNumber As Integer = 0
         For ChIndex As Integer = 0 To 31
             SequenceNumber = ChIndex + 1
-            If gStatus.OutWearing(ChIndex \ 4) = 1 Then
+            If gStatus.OutWearing(ChIndex \ 4) = OutputBoard.Degital Then
                 Return SequenceNumber
             End If
         Next

@@ -80,7 +80,7 @@ Public Class frmVideoEdidEX32
             For i As Integer = 0 To stInputMax - 1
                 ' Each input board serves four inputs. For example, i = 5 checks board 1 and sends
                 ' input number 6.
-                If gStatus.InWearing(i \ 4) = 1 Then
+                If gStatus.InWearing(i \ 4) = INPUT_DIGITAL Then
                     If InStr(mSendMessage("@GAF," & (i + 1), True, 3, False, True), "@GAF") = 0 Then Exit Function
                     If InStr(mSendMessage("@GSP," & (i + 1), True, 3, False, True), "@GSP") = 0 Then Exit Function
                 End If

@@ -86,7 +86,7 @@ Public Class frmVideoInputEX32
 
         ' Four channels share one InWearing entry, for example channel 5 maps to (5 - 1) \ 4 = 1.
         Dim index = (ListChannel.SelectedChannel - 1) \ 4
-        If gStatus.InWearing(index) < 1 Then
+        If gStatus.InWearing(index) < InputBoard.Degital Then
             LabelInputSetting.ForeColor = Color.Red
             LabelInputSetting.Text += vbCrLf + My.Resources.STR_NOT_AVAILABLE_NOW
         Else
@@ -117,7 +117,7 @@ Public Class frmVideoInputEX32
         Dim index = (ListChannel.SelectedChannel - 1) \ 4
         ' Timing needs a value of exactly 2, while the setting page accepts any value of 1 or
         ' more.
-        If gStatus.InWearing(index) <> 2 Then
+        If gStatus.InWearing(index) <> InputBoard.Analog Then
             LabelInputTiming.ForeColor = Color.Red
             LabelInputTiming.Text += vbCrLf + My.Resources.STR_NOT_AVAILABLE_NOW
         Else
@@ -191,7 +191,7 @@ Public Class frmVideoInputEX32
         For i As Integer = 0 To stInputMax - 1
             index = i \ 4
             Select Case gStatus.InWearing(index)
-                Case 1, 2
+                Case InputBoard.Degital, InputBoard.Analog
                     If mSendMessage("@GCO," & CStr(i + 1), True, 3, True, True) = "" Then
                         Exit Sub
                     End If
@@ -249,7 +249,7 @@ Public Class frmVideoInputEX32
         For i As Integer = 0 To stInputMax - 1
             index = i \ 4
             Select Case gStatus.InWearing(index)
-                Case 1, 2
+                Case InputBoard.Degital, InputBoard.Analog
                     If mSendMessage("@GFX," & CStr(i + 1), True, 3, True, True) = "" Then
                         Exit Sub
                     End If

@@ -126,7 +126,7 @@ Public Class frmVideoOutputEX32
         ' Outputs are grouped four to a slot of OutWearing. For example, channels 1 to 4 read
         ' index 0, channel 5 reads index 1, and channel 32 reads index 7. Any value other than 1
         ' marks the channel as not available now.
-        If gStatus.OutWearing((ListChannel.SelectedChannel - 1) \ 4) <> 1 Then
+        If gStatus.OutWearing((ListChannel.SelectedChannel - 1) \ 4) <> OutputBoard.Degital Then
             LabelOutputTiming.Text += vbCrLf & My.Resources.STR_NOT_AVAILABLE_NOW
             LabelOutputTiming.ForeColor = Color.Red
         Else
@@ -143,7 +143,7 @@ Public Class frmVideoOutputEX32
         Next
         LabelOutputImageEffect.Text = VideoOutputTable.GetNameUp(ListChannel.SelectedChannel) & VideoOutputTable.GetNameDown(ListChannel.SelectedChannel)
 
-        If gStatus.OutWearing((ListChannel.SelectedChannel - 1) \ 4) <> 1 Then
+        If gStatus.OutWearing((ListChannel.SelectedChannel - 1) \ 4) <> OutputBoard.Degital Then
             LabelOutputImageEffect.Text += vbCrLf & My.Resources.STR_NOT_AVAILABLE_NOW
             LabelOutputImageEffect.ForeColor = Color.Red
         Else
@@ -158,7 +158,7 @@ Public Class frmVideoOutputEX32
             End If
         Next
         LabelOutputSetting.Text = VideoOutputTable.GetNameUp(ListChannel.SelectedChannel) & VideoOutputTable.GetNameDown(ListChannel.SelectedChannel)
-        If gStatus.OutWearing((ListChannel.SelectedChannel - 1) \ 4) <> 1 Then
+        If gStatus.OutWearing((ListChannel.SelectedChannel - 1) \ 4) <> OutputBoard.Degital Then
             LabelOutputSetting.Text += vbCrLf & My.Resources.STR_NOT_AVAILABLE_NOW
             LabelOutputSetting.ForeColor = Color.Red
         Else
@@ -185,7 +185,7 @@ Public Class frmVideoOutputEX32
                                     ' Here i is zero-based, so i \ 4 gives the same slot as
                                     ' (channel - 1) \ 4 elsewhere. Only channels in slots reading
                                     ' 1 are queried.
-                                    If gStatus.OutWearing(i \ 4) = 1 Then
+                                    If gStatus.OutWearing(i \ 4) = OutputBoard.Degital Then
                                         ' An empty reply for any single channel aborts every
                                         ' remaining query, including the later groups.
                                         If mSendMessage("@GOM," & (i + 1), True, 3, True, True) = "" Then Exit Sub
@@ -197,7 +197,7 @@ Public Class frmVideoOutputEX32
                                     If mSendMessage("@GBR", True, 3, True, True) <> "" Then
                                         If mSendMessage("@GOB", True, 3, True, True) <> "" Then
                                             For i = 0 To stOutputMax - 1
-                                                If gStatus.OutWearing(i \ 4) = 1 Then
+                                                If gStatus.OutWearing(i \ 4) = OutputBoard.Degital Then
                                                     If mSendMessage("@GOC," & (i + 1), True, 3, True, True) = "" Then Exit Sub
                                                 End If
                                             Next i

@@ -201,10 +201,10 @@ Public Class frmVideoStatusEX32
                     ' use InWearing(0) and channel 6 (i = 5, 1.25) uses InWearing(1). A value of 1
                     ' fills all four detail columns, 2 fills only the first two, and any other
                     ' value adds a dashed row for that channel.
-                    If gStatus.InWearing(Int(i / 4)) = 1 Then
+                    If gStatus.InWearing(Int(i / 4)) = INPUT_DIGITAL Then
                         .Rows.Add(mDisplayInputLabel(wCh), vStatus, GetStatus(wCh, INDEX_INPUT_STATUS_2), GetStatus(wCh, INDEX_INPUT_STATUS_3), GetStatus(wCh, INDEX_INPUT_STATUS_4))
                     Else
-                        If gStatus.InWearing(Int(i / 4)) = 2 Then
+                        If gStatus.InWearing(Int(i / 4)) = INPUT_ANALOG Then
                             .Rows.Add(mDisplayInputLabel(wCh), vStatus, GetStatus(wCh, INDEX_INPUT_STATUS_2), "---", "---")
                         Else
                             .Rows.Add(mDisplayInputLabel(wCh), "---", "---", "---", "---")
@@ -232,7 +232,7 @@ Public Class frmVideoStatusEX32
             ' dashes.
             For i As Integer = 0 To 31
                 Dim wCh As Integer = i + 1
-                If gStatus.OutWearing(Int(i / 4)) = 1 Then
+                If gStatus.OutWearing(Int(i / 4)) = OutputBoard.Degital Then
                     Dim vScaler As String
                     Dim vStatus As String
                     ' Output wCh is looked up as wCh + 32. For example, output 5 reads channel 37,
@@ -375,12 +375,12 @@ Public Class frmVideoStatusEX32
                     End If
                     ' Inputs that mChkInCh reports as off are not touched here and keep the dashes
                     ' from LoadInput.
-                    If gStatus.InWearing(Int(i / 4)) = 1 Then
+                    If gStatus.InWearing(Int(i / 4)) = INPUT_DIGITAL Then
                         .Item(1, i).Value = vStatus
                         .Item(2, i).Value = GetStatus(wCh, INDEX_INPUT_STATUS_2)
                         .Item(3, i).Value = GetStatus(wCh, INDEX_INPUT_STATUS_3)
                         .Item(4, i).Value = GetStatus(wCh, INDEX_INPUT_STATUS_4)
-                    ElseIf gStatus.InWearing(Int(i / 4)) = 2 Then
+                    ElseIf gStatus.InWearing(Int(i / 4)) = INPUT_ANALOG Then
                         .Item(1, i).Value = vStatus
                         .Item(2, i).Value = GetStatus(wCh, INDEX_INPUT_STATUS_2)
                         .Item(3, i).Value = "---"
@@ -401,7 +401,7 @@ Public Class frmVideoStatusEX32
         For i As Integer = 0 To 31
             Dim wCh As Integer = i + 1
             With grdMonitor
-                If gStatus.OutWearing(Int(i / 4)) = 1 Then
+                If gStatus.OutWearing(Int(i / 4)) = OutputBoard.Degital Then
                     Dim vScaler As String = Me.GetStatus(wCh + 32, INDEX_OUTPUT_STATUS_1)
                     Select Case vScaler
                         Case "H24"
@@ -570,7 +570,7 @@ Public Class frmVideoStatusEX32
             Dim wCh As Integer = INDEX_OUTPUT_START + i
             ' Only outputs whose group of four has OutWearing = 1 are queried, using channel
             ' numbers 33 to 64.
-            If gStatus.OutWearing(Int(i / 4)) = 1 Then
+            If gStatus.OutWearing(Int(i / 4)) = OutputBoard.Degital Then
                 GetInAndOutStatus(wCh)
             End If
         Next
