@@ -9,15 +9,15 @@ Public Class ClsMain
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
 
-        Dim temp As String
+        Dim cultureName As String
         ' A setting of 0 selects English; any other value selects Japanese.
         If (My.Settings.Language = 0) Then
-            temp = "en"
+            cultureName = "en"
         Else
-            temp = "ja"
+            cultureName = "ja"
         End If
 
-        System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.CreateSpecificCulture(temp)
+        System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.CreateSpecificCulture(cultureName)
         ' UI culture follows the culture so resources and formatting match; both must be set
         ' before the main form is created.
         System.Threading.Thread.CurrentThread.CurrentUICulture = System.Threading.Thread.CurrentThread.CurrentCulture

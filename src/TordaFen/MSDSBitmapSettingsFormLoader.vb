@@ -337,14 +337,14 @@ Public Class MSDSBitmapSettingsFormLoader
     Public Shared Sub InitBitmapAspectControlGroup(form As frmBmp)
         Dim pic = GetPrivateField("wpicSize")
         ' Falls back to an empty Size when the field yields Nothing.
-        Dim tmp = If(pic Is Nothing, New Size, CType(pic, Size))
+        Dim pictureSize = If(pic Is Nothing, New Size, CType(pic, Size))
         BitmapAspectControlGroup = New BitmapAspectControlGroup(
             form.cmbPosition,
             form.cmbAspect,
             form.cmbPinPAspect,
             form.pic2,
             form.pnl0,
-            tmp
+            pictureSize
         )
     End Sub
 

@@ -365,7 +365,7 @@ Public Class PanelIXMETOR_EX32
 
     End Sub
     Private Sub SetLabelIn(ByVal pValue As Integer)
-        Dim stTmp As String = ""
+        Dim channelName As String = ""
 
         Try
 
@@ -377,11 +377,11 @@ Public Class PanelIXMETOR_EX32
             End If
 
             If pValue <> 0 Then
-                stTmp = InputTable.GetNameUp(pValue) & InputTable.GetNameDown(pValue)
+                channelName = InputTable.GetNameUp(pValue) & InputTable.GetNameDown(pValue)
                 ' If both name parts are empty, the label falls back to the generic label plus the
                 ' channel number.
-                If Len(stTmp) <> 0 Then
-                    lblIN.Text = stTmp
+                If Len(channelName) <> 0 Then
+                    lblIN.Text = channelName
                 Else
                     lblIN.Text = My.Resources.STR_IN & pValue
                 End If
@@ -403,7 +403,7 @@ Public Class PanelIXMETOR_EX32
     End Sub
     Private Sub SetLabelOut(ByVal pValue As Integer)
         Try
-            Dim stTmp As String = ""
+            Dim channelName As String = ""
 
             If Not mChkOutCh(pValue) Then
                 lblOUT.ForeColor = Color.Red
@@ -412,9 +412,9 @@ Public Class PanelIXMETOR_EX32
             End If
 
             If pValue <> 0 Then
-                stTmp = VideoOutputTable.GetNameUp(pValue) & VideoOutputTable.GetNameDown(pValue)
-                If Len(stTmp) <> 0 Then
-                    lblOUT.Text = stTmp
+                channelName = VideoOutputTable.GetNameUp(pValue) & VideoOutputTable.GetNameDown(pValue)
+                If Len(channelName) <> 0 Then
+                    lblOUT.Text = channelName
                 Else
                     lblOUT.Text = My.Resources.STR_OUT & pValue
                 End If
