@@ -174,7 +174,7 @@ Public Class OverlayBitmapForm
         Command.UpdateBlendingToUnit(CInt(numOutCh.Value), CInt(cmbBitmap.SelectedValue), CInt(numBlending.Value))
     End Sub
 
-    Private Sub IXMETOR701AMPAudioOutputForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub OverlayBitmapForm_LoadControls(sender As Object, e As EventArgs) Handles Me.Load
         LoadToControl()
         gTaskFlag(31) = True
     End Sub
