@@ -55,7 +55,7 @@ Public Class AudioInputEqualizerGroupPanel
     End Sub
 
 
-    Private Sub AudioInputEqualizerPanel_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub AudioInputEqualizerGroupPanel_Load(sender As Object, e As EventArgs) Handles Me.Load
 
 
 

@@ -8,7 +8,7 @@ Public Class CombinationVideoDeginerSettingsPanel
 
         UpdateDisplay()
     End Sub
-    Private Sub CombinetionVideoDiginerSerringsPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub CombinationVideoDeginerSettingsPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
     Private Sub UpdateDisplay()
         picBk.BackColor = Me.CombinationVideoGrid.GridColor

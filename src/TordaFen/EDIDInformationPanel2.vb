@@ -4,7 +4,7 @@ Public Class EDIDInformationPanel2
     ''' Zero-based; GetNumber turns it into the number sent to the unit.
     ''' </summary>
     Public Property Index As Integer
-    Private Sub EDIDInformationPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub EDIDInformationPanel2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
     ''' <summary>

@@ -33,7 +33,7 @@ Public Class HowllingSuppressorPanel
 
     End Sub
 
-    Private Sub CompressorPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub HowllingSuppressorPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         SetEventHandler()
     End Sub

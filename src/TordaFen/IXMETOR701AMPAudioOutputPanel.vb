@@ -89,7 +89,7 @@ Public Class IXMETOR701AMPAudioOutputPanel
 
     End Sub
 
-    Private Sub IXMETOR701AMPAudioOutputPanelvb_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub IXMETOR701AMPAudioOutputPanel_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Attaching handlers on Load lets edits reach the unit even before UpdateDisplay is first
         ' called.
         SetEventHandler()

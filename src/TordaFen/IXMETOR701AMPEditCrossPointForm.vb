@@ -263,7 +263,7 @@ Public Class IXMETOR701AMPEditCrossPointForm
     End Sub
 
 
-    Private Sub frmPattenList_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub IXMETOR701AMPEditCrossPointForm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         gTaskFlag(TASK_CRSLIST) = False
     End Sub
     Private Sub GetCommandSendMe()

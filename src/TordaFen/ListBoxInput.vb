@@ -88,7 +88,7 @@ Public Class ListBoxInput
 
     End Sub
 
-    Private Sub ListChannelInput_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ListBoxInput_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
     End Sub

@@ -31,7 +31,7 @@ Public Class MSDSSeriesOutputConnectorOutputSettingPanel
 
 
 #Region " Form Event"
-    Private Sub IXMETOR701AMPOutputConnectorOutputSettingPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MSDSSeriesOutputConnectorOutputSettingPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 #End Region

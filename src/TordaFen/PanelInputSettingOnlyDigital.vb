@@ -273,7 +273,7 @@ Public Class PanelInputSettingOnlyDigital
         End Select
 
     End Sub
-    Private Sub PanelInputSettingDigital_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PanelInputSettingOnlyDigital_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -72,7 +72,7 @@ Public Class PanelWindowPriority
     End Sub
 
 
-    Private Sub PanelModeSelect_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PanelWindowPriority_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

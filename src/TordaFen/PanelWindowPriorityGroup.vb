@@ -12,7 +12,7 @@ Namespace TordaFen
         Public Property _Count As Integer
 
 
-        Private Sub PanelWindowPriorityGroupe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Private Sub PanelWindowPriorityGroup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         End Sub
 

@@ -77,7 +77,7 @@ Public Class PinPSettingPanel
         SetEventHandler()
     End Sub
 
-    Private Sub WindowSettingsPanel_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub PinPSettingPanel_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Mono docks a number box's text box (Fill) before its spin buttons (Right), which then cover the
         ' right-aligned number; sent to the back, the buttons are docked first.
         For Each n In {numLeft1, numTop1, numWidth1, numHeight1} : n.Controls(0).SendToBack() : Next

@@ -30,7 +30,7 @@ Public Class WindowSettinAllPanel
         Initialize()
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
     End Sub
-    Private Sub WindowSettingPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub WindowSettinAllPanel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
     ''' <summary>
     ''' All four panels share the same client and updater.

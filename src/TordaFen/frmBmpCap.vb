@@ -127,12 +127,12 @@ Public Class frmBmpCap
     End Function
 
 
-    Private Sub frmBitmapCapture_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
+    Private Sub frmBmpCap_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
         ' This clears the flag that load set, so it tracks whether this dialog is alive.
         gTaskFlag(TASK_BMPCAP) = False
     End Sub
 
-    Private Sub frmBitmapCapture_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBmpCap_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         LoadFlag = 0
         lblInfo.Text = My.Resources.STR001
 

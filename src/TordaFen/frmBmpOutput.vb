@@ -85,14 +85,14 @@ Public Class frmBmpOutput
     ''' <summary>
     ''' Clears the task flag that Load sets as its last step.
     ''' </summary>
-    Private Sub frmBmpDisp_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmBmpOutput_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         gTaskFlag(TASK_BMPDISP) = False
     End Sub
     ''' <summary>
     ''' Any empty reply below ends Load early. LoadFlag then stays 0, so the slot buttons send
     ''' nothing, OK does not close, and gTaskFlag(TASK_BMPDISP) is not set.
     ''' </summary>
-    Private Sub frmBmpDisp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmBmpOutput_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Cont1 As Integer
         Dim Cont2 As Integer
         LoadFlag = 0

@@ -94,7 +94,7 @@ Public Class frmCRSEditEX32
         Application.DoEvents()
     End Sub
 
-    Private Sub frmPresetMemoryEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCRSEditEX32_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
             stWidth = Me.Width
@@ -147,7 +147,7 @@ Public Class frmCRSEditEX32
         End Try
     End Sub
 
-    Private Sub frmPresetMemoryEdit_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
+    Private Sub frmCRSEditEX32_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
         ' The first paint also ends loading, so any event after it is treated as a user edit.
         LoadFlag = 2  ' Now loadflag 2, initialize completed. 
     End Sub
@@ -610,7 +610,7 @@ Public Class frmCRSEditEX32
         grdChannel.ClearSelection()
     End Sub
 
-    Private Sub frmPresetMemoryEdit_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub frmCRSEditEX32_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         '20220116 テーブル行列を参考にせず、フォームからの生数値を採用する
 
         If LoadFlag <> 2 OrElse stInputMax <> 64 Then Exit Sub

@@ -290,7 +290,7 @@ Public Class frmCRSList
     '　　　　：e       イベント発生時情報
     '　戻り値：なし
     '----------------------------------------------------------------------------
-    Private Sub frmPattenList_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+    Private Sub frmCRSList_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         ' Clears the open flag set in Load, so the dialog can be opened again.
         gTaskFlag(TASK_CRSLIST) = False
     End Sub
@@ -311,7 +311,7 @@ Public Class frmCRSList
         Next
 
     End Sub
-    Private Sub frmPattenList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCRSList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 
         Try

@@ -67,7 +67,7 @@ Err:
 	End Sub
 
 
-	Private Sub frmPattenList_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+	Private Sub frmCRSListEX32_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
 		gTaskFlag(TASK_CRSLIST) = False
 	End Sub
 
@@ -101,7 +101,7 @@ Err:
 		If LoadFlag <> 2 Then Exit Sub
 	End Sub
 
-	Private Sub frmPresetMemoryList_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+	Private Sub frmCRSListEX32_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
 		Dim j As Integer
 

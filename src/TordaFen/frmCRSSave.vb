@@ -37,7 +37,7 @@ Public Class frmCRSSave
     '   補足事項                      ： なし
     '   更新履歴
     '------------------------------------------------------------------------------
-    Private Sub frmCrossPointSave_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmCRSSave_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         gTaskFlag(TASK_CRSSAVE) = False   ' 2008/05/15
     End Sub
 
@@ -47,7 +47,7 @@ Public Class frmCRSSave
     '   補足事項                      ： なし
     '   更新履歴
     '------------------------------------------------------------------------------
-    Private Sub frmCrossPointSave_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCRSSave_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadFlag = 0
 
         ' gTaskFlag(TASK_CRSSAVE) stays True for the life of this form and is cleared only in the Disposed

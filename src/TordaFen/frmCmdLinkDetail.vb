@@ -22,7 +22,7 @@ Public Class frmCmdLinkDetail
         End With
     End Sub
 
-    Private Sub frmCmdLinkDatail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCmdLinkDetail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         LoadFlag = 0
 

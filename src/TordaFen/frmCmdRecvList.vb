@@ -107,7 +107,7 @@ Public Class frmCmdRecvList
     '--------------------------------------------------------------------------------------------------------------------------------
     '　終了となったときの処理
     '--------------------------------------------------------------------------------------------------------------------------------
-    Private Sub frmRecvCmdList_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+    Private Sub frmCmdRecvList_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
         gTaskFlag(TASK_RECVLIST) = False
 
         If (frmMainPanel.Enabled = False) Then
@@ -119,7 +119,7 @@ Public Class frmCmdRecvList
     '--------------------------------------------------------------------------------------------------------------------------------
     '　起動時の処理
     '--------------------------------------------------------------------------------------------------------------------------------
-    Private Sub frmRecvCmdList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCmdRecvList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim i As Integer
 
         LoadFlag = 0

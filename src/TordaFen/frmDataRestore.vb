@@ -88,11 +88,11 @@ ErrTrap:
         Me.Close()
     End Sub
 
-    Private Sub frmRestore_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmDataRestore_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         gTaskFlag(TASK_RESTORE) = False
     End Sub
 
-    Private Sub frmRestore_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmDataRestore_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' gTaskFlag(TASK_RESTORE) stays True while this form exists and is cleared when it is disposed.
         gTaskFlag(TASK_RESTORE) = True
         wOldSoft = False

@@ -62,12 +62,12 @@ Public Class frmKeyLock
             End If
         End If
     End Sub
-    Private Sub frmEtc_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmKeyLock_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Set True at the end of Load and cleared when the form is disposed, so it marks this
         ' dialog as open.
         gTaskFlag(TASK_KEYLOCK) = False
     End Sub
-    Private Sub frmEtc_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmKeyLock_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         LoadFlag = 0
         DiffFlag = False
 

@@ -53,7 +53,7 @@ Public Class frmOptions
         Return result
     End Function
 
-    Private Sub frmDisplay_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub frmOptions_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Try
             ' Pairs with the True set in Load, so the flag is cleared once the form is disposed.
             gTaskFlag(TASK_OPTION) = False
@@ -223,7 +223,7 @@ Public Class frmOptions
         End Try
     End Sub
 
-    Private Sub frmDisplay_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' The form stays disabled until its first Paint, so no clicks or keys reach the
             ' controls before then.

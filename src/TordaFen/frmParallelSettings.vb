@@ -79,7 +79,7 @@ Public Class frmParallelSettings
 
     End Function
 
-    Private Sub frmTallySettings_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmParallelSettings_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
             GetCommandMe()
             LoadFlag = 0

@@ -85,12 +85,12 @@ Public Class frmSaveAllSettings
     ''' <summary>
     ''' Clears the task flag raised on first paint, so every way of closing releases it.
     ''' </summary>
-    Private Sub frmPatternSave_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmSaveAllSettings_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         LoadFlag = 0
         gTaskFlag(TASK.MEM) = False
     End Sub
 
-    Private Sub frmPatternSave_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSaveAllSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The form stays disabled until the first paint, so no slot can be stored before
             ' loading ends.
@@ -158,7 +158,7 @@ Public Class frmSaveAllSettings
     ''' The first paint marks loading as finished: LoadFlag becomes 2, the memory task flag is
     ''' raised and the form is enabled, so this block runs once per showing.
     ''' </summary>
-    Private Sub frmWndPtnSave_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+    Private Sub frmSaveAllSettings_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         If (LoadFlag <> 2) Then
             LoadFlag = 2
             'キーロック機能追加

@@ -61,7 +61,7 @@ Public Class frmStartup
         SMUSend = rMsg
     End Function
 
-    Private Sub frmCrossPointStartup_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub frmStartup_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         ' Cleared even when Load exited early and never set it.
         gTaskFlag(TASK_POWER) = False
     End Sub

@@ -48,7 +48,7 @@ Public Class frmSwitchingMode
     End Function
 
 
-    Private Sub frmSwitching_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmSwitchingMode_Load(sender As Object, e As EventArgs) Handles Me.Load
         LoadFlag = 0
         ' Values other than 2 or 3 fall back to the optVA choice, same as 1.
         Select Case stSwitchingMode

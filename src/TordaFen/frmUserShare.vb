@@ -7,7 +7,7 @@ Public Class frmUserShare
     Private DiffFlag As Boolean = False
 
     'デストラクタ
-    Private Sub frmSettingFile_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmUserShare_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Clears the open mark set at the end of Load.
         gTaskFlag(TASK_SETTINGFILE) = False
     End Sub
@@ -15,7 +15,7 @@ Public Class frmUserShare
     ''' <summary>
     ''' フォームロード
     ''' </summary>
-    Private Sub frmSettingFile_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUserShare_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             DiffFlag = False
             LoadFlag = 0

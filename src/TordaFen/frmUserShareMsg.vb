@@ -14,7 +14,7 @@ Public Class frmUserShareMsg
         Me.Close()
     End Sub
 
-    Private Sub frmShareMsg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmUserShareMsg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Reset so closing without OK leaves no choice.
         gShareFlag = False
         gShareNo = 0

@@ -179,7 +179,7 @@ Public Class frmVideoTiming
 
     End Sub
 
-    Private Sub frmTimming_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmVideoTiming_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             LoadFlag = 0
 

@@ -35,12 +35,12 @@ Public Class frmdataBackup
         End If
     End Sub
 
-    Private Sub frmBackupALL_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+    Private Sub frmdataBackup_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         gTaskFlag(TASK_BACKUP) = False
 
     End Sub
 
-    Private Sub frmBackupALL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmdataBackup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This flag stays set while the form exists and is cleared in Disposed.
         gTaskFlag(TASK_BACKUP) = True
         '

@@ -256,7 +256,7 @@ Public Class frmtransmissionmode
 
         Return result
     End Function
-    Private Sub frmip_disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+    Private Sub frmtransmissionmode_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
         ' 起動したタスクの抹消
         ' 画面を閉じた時に呼ばれる
         gTaskFlag(6) = False
@@ -396,7 +396,7 @@ Public Class frmtransmissionmode
     '
     '
     ' =============================================================================
-    Private Sub frmip_paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
+    Private Sub frmtransmissionmode_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
         ' This branch runs only on the first Paint. Clearing the difference flag here discards
         ' anything flagged while loading, so only operator edits count as changes.
         If loadflag <> 2 Then
