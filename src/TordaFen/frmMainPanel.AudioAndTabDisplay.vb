@@ -65,9 +65,9 @@ Partial Public Class frmMainPanel
         ' Models 12 to 15 and 25 always hide the command tab. Model 16 leaves its visibility as it
         ' is.
         Select Case stMachineType
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 _tabPageManager.ChangeTabPageVisible(0, False)
-            Case 16
+            Case IXMETOR_EX32
             Case 25
                 _tabPageManager.ChangeTabPageVisible(0, False)
             Case Else
@@ -82,7 +82,7 @@ Partial Public Class frmMainPanel
                     ' Fills entries 0 to 10, so gToggle and gToggleStatus need at least 11
                     ' elements.
                     For i = 0 To 10 '部分機種EX32以外で時制御無しといる
-                        If stMachineType = 16 Then
+                        If stMachineType = IXMETOR_EX32 Then
                             LoadPanelEX32(i)
                         Else
                             Call DisplayCommand(i, gToggle(i))
@@ -137,7 +137,7 @@ Partial Public Class frmMainPanel
 
                 Else
                     Select Case stMachineType
-                        Case 21, 22, 23, 24
+                        Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                             ' A nonzero AudioOutputSwitchingStatus points the four sliders at
                             ' levels 5 to 8. For example, pMode 2 reads stAudioLevel(5) instead of
                             ' stAudioLevel(1).
@@ -183,7 +183,7 @@ Partial Public Class frmMainPanel
                                         lblOut4.Text = stAudioLevel(pMode - 1 + 4) & "dB"
                                 End Select
                             End If
-                        Case 26
+                        Case IXMETOR_701AMP
                             ' Model 26 shifts by 100 instead of TRACKBAR_OFFSET, so -20 dB gives
                             ' position 80. Its sliders need a range that fits this larger shift.
                             offset = 100
@@ -249,7 +249,7 @@ Partial Public Class frmMainPanel
             ' nonzero value converts to true.
             If Not CBool(IXMETOR_SSeriesMainFormLoader.RunRefreshAudioMain()) Then
                 Select Case stMachineType
-                    Case 21, 22, 23, 24
+                    Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                         ' LoadFlag is 1 while the sliders are being set from stored levels and 2
                         ' once they match.
                         LoadFlag = 1
@@ -290,7 +290,7 @@ Partial Public Class frmMainPanel
                             Next
                         End If
                         LoadFlag = 2
-                    Case 26
+                    Case IXMETOR_701AMP
                         ' This is the same 100 shift used for model 26 in DisplayAudioMain. Both
                         ' must stay equal so a level lands at the same slider position on either
                         ' path.

@@ -35,7 +35,7 @@ Partial Public Class frmMainPanel
 
         ' The bar position is an offset count, not dB. On machine type 26 the offset is 100, so
         ' position 80 gives -20 dB and position 100 gives 0 dB.
-        If stMachineType = 26 Then
+        If stMachineType = IXMETOR_701AMP Then
             vol_offset = 100
             vol_level = trkBarOut1.Value - vol_offset
 
@@ -48,14 +48,14 @@ Partial Public Class frmMainPanel
 
         Select Case stMachineType
 
-            Case 21, 22, 23, 24   'IXMETOR-8/4/16/32Mk2
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208   'IXMETOR-8/4/16/32Mk2
 
                 ' Types 21 to 24 take the output number and the dB level as arguments; no command
                 ' string is built here.
                 Call SendBRIVIRIOCommandOutputAudioLevelSwitchingInNeedOutputChannelSwitchingUnit(1, vol_level)
 
 
-            Case 26 'IXMETOR-4K
+            Case IXMETOR_701AMP 'IXMETOR-4K
 
                 ' Example: output 1 at -20 dB on type 26 sends "@SAV,1,1,-20". The first field
                 ' after @SAV is 1 for every output; only the second field carries the output
@@ -104,7 +104,7 @@ Partial Public Class frmMainPanel
             Exit Sub
         End If
 
-        If stMachineType = 26 Then
+        If stMachineType = IXMETOR_701AMP Then
             vol_offset = 100
             vol_level = trkBarOut2.Value - vol_offset
 
@@ -115,11 +115,11 @@ Partial Public Class frmMainPanel
 
         Select Case stMachineType
 
-            Case 21, 22, 23, 24   'IXMETOR-8/4/16/32Mk2
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208   'IXMETOR-8/4/16/32Mk2
 
                 Call SendBRIVIRIOCommandOutputAudioLevelSwitchingInNeedOutputChannelSwitchingUnit(2, vol_level)
 
-            Case 26 'IXMETOR-4K
+            Case IXMETOR_701AMP 'IXMETOR-4K
 
                 ' Same layout as output 1 with output number 2, e.g. "@SAV,1,2,-20".
                 mSendMessage("@SAV,1,2" & "," & vol_level, True, 3, False, True)
@@ -158,7 +158,7 @@ Partial Public Class frmMainPanel
             IXMETOR_SSeriesMainFormLoader.trkBarOut_ValueChanged(trkBarOut3, lblOut3)
             Exit Sub
         End If
-        If stMachineType = 26 Then
+        If stMachineType = IXMETOR_701AMP Then
             vol_offset = 100
             vol_level = trkBarOut3.Value - vol_offset
 
@@ -169,12 +169,12 @@ Partial Public Class frmMainPanel
 
         Select Case stMachineType
 
-            Case 21, 22, 23, 24   'IXMETOR-8/4/16/32Mk2
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208   'IXMETOR-8/4/16/32Mk2
 
                 Call SendBRIVIRIOCommandOutputAudioLevelSwitchingInNeedOutputChannelSwitchingUnit(3, vol_level)
 
 
-            Case 26 'IXMETOR-4K
+            Case IXMETOR_701AMP 'IXMETOR-4K
 
                 mSendMessage("@SAV,1,3" & "," & vol_level, True, 3, False, True)
 
@@ -213,7 +213,7 @@ Partial Public Class frmMainPanel
             IXMETOR_SSeriesMainFormLoader.trkBarOut_ValueChanged(trkBarOut4, lblOut4)
             Exit Sub
         End If
-        If stMachineType = 26 Then
+        If stMachineType = IXMETOR_701AMP Then
             vol_offset = 100
             vol_level = trkBarOut4.Value - vol_offset
 
@@ -223,12 +223,12 @@ Partial Public Class frmMainPanel
         End If
         Select Case stMachineType
 
-            Case 21, 22, 23, 24   'IXMETOR-8/4/16/32Mk2
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208   'IXMETOR-8/4/16/32Mk2
 
                 Call SendBRIVIRIOCommandOutputAudioLevelSwitchingInNeedOutputChannelSwitchingUnit(4, vol_level)
 
 
-            Case 26 'IXMETOR-4K
+            Case IXMETOR_701AMP 'IXMETOR-4K
 
                 mSendMessage("@SAV,1,4" & "," & vol_level, True, 3, False, True)
 
@@ -264,7 +264,7 @@ Partial Public Class frmMainPanel
         ' number. stMute is not consulted for them.
         Select Case stMachineType
             'RS-232C コマンド送信
-            Case 21, 22, 23, 24 'IXMETOR-8/4/16/32Mk2
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208 'IXMETOR-8/4/16/32Mk2
 
                 Call SendBRIVIRIOCommandOutputAudioMuteSwitchingInNeedOutputChannelSwitchingUnit(1)
             Case Else
@@ -292,7 +292,7 @@ Partial Public Class frmMainPanel
 
         Select Case stMachineType
             'RS-232C コマンド送信
-            Case 21, 22, 23, 24 'IXMETOR-8/4/16/32Mk2
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208 'IXMETOR-8/4/16/32Mk2
                 Call SendBRIVIRIOCommandOutputAudioMuteSwitchingInNeedOutputChannelSwitchingUnit(2)
             Case Else
                 ' stMute is indexed by output minus one, so output 2 reads stMute(1).
@@ -323,7 +323,7 @@ Partial Public Class frmMainPanel
 
         Select Case stMachineType
             'RS-232C コマンド送信
-            Case 21, 22, 23, 24 'IXMETOR-8/4/16/32Mk2
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208 'IXMETOR-8/4/16/32Mk2
                 Call SendBRIVIRIOCommandOutputAudioMuteSwitchingInNeedOutputChannelSwitchingUnit(3)
             Case Else
                 If stMute(2) = 1 Then
@@ -347,7 +347,7 @@ Partial Public Class frmMainPanel
 
         Select Case stMachineType
             'RS-232C コマンド送信
-            Case 21, 22, 23, 24 'IXMETOR-8/4/16/32Mk2
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208 'IXMETOR-8/4/16/32Mk2
 
                 Call SendBRIVIRIOCommandOutputAudioMuteSwitchingInNeedOutputChannelSwitchingUnit(4)
             Case Else
@@ -901,7 +901,7 @@ Partial Public Class frmMainPanel
 
             ' On machine type 16 an accepted name is not stored, shown or saved. Only command A
             ' has this check; commands B and C store their names on every machine.
-            If stMachineType <> 16 Then
+            If stMachineType <> IXMETOR_EX32 Then
                 stName(index1) = stNameString1
                 stName(index2) = stNameString2
 

@@ -19,7 +19,7 @@ Partial Public Class frmMainPanel
         ' painting. IfNeedClearBackColor runs before the visibility check, so it is called even
         ' when the update is then dropped.
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 ' Need clear background color.
                 IfNeedClearBackColor(pMode)
                 ' Is displayed channel in IXMETOR-6203?
@@ -636,7 +636,7 @@ Partial Public Class frmMainPanel
     Public Sub DisplayDisplay(ByVal pMode As Integer, ByVal pDisplay As Integer)
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Me.DisplayDisplayInIXMETOR6208Series(pMode, pDisplay)
             Case Else
                 Me.DisplayDisplayInIXMETOR54Sries(pMode, pDisplay)
@@ -875,7 +875,7 @@ Partial Public Class frmMainPanel
         ' Same split as DisplayDisplay: 21 to 24 use the banked handler, everything else the IXMETOR54
         ' one.
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Me.DisplayMuteInmSD6208Series(pMode, pMute)
             Case Else
                 Me.DisplayMuteInIXMETOR54Series(pMode, pMute)

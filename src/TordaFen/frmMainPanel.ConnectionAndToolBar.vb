@@ -165,7 +165,7 @@ Partial Public Class frmMainPanel
                     Timer1.Enabled = True
                     gTimeOutFlag = False
                     ' Only machine type 10 also gets @OPT.
-                    If stMachineType = 10 Then
+                    If stMachineType = IXMETOR_804FD Then
                         rt = mSendMessage("@OPT", True, 10, True, pMsgFlag)
                     End If
                 Else
@@ -289,7 +289,7 @@ Partial Public Class frmMainPanel
                 ToolStripMenuBmp.Visible = True
             End If
             ToolStripMenuIP.Visible = stCheck(69)
-            If stMachineType = 10 Then
+            If stMachineType = IXMETOR_804FD Then
                 ToolStripManuTally2.Visible = False
             Else
                 ToolStripManuTally2.Visible = stCheck(70)
@@ -334,12 +334,12 @@ Partial Public Class frmMainPanel
 
             ' Runs last so that machine types 10 and 16 hide these items whatever the options say.
             Select Case stMachineType
-                Case 10 'IXMETOR-0004-V2
+                Case IXMETOR_804FD 'IXMETOR-0004-V2
                     ToolStripManuTally2.Visible = False
                     ToolStripTFunctionAssign.Visible = False
                     ToolStripTFunctionAssignInit.Visible = False
                     ToolStripTParallelInput.Visible = False
-                Case 16 'IXMETOR-EX32: no bitmap functions (frmOptions disables their boxes)
+                Case IXMETOR_EX32 'IXMETOR-EX32: no bitmap functions (frmOptions disables their boxes)
                     ToolStripMenuBmp.Visible = False
                     ToolStripTBmpDisp2.Visible = False
                     ToolStripTBmpEdit.Visible = False

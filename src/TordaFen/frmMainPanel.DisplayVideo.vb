@@ -28,7 +28,7 @@ Partial Public Class frmMainPanel
         Select Case stMachineType
             ' Only machine types 21 to 24 run the clearing step and the display check below. Every
             ' other machine type goes straight to repainting.
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 ' This runs before the display check, so the clearing has already happened even
                 ' when the check then leaves the method.
                 IfNeedClearBackColor(pMode)

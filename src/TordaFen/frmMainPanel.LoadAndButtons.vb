@@ -119,7 +119,7 @@ Partial Public Class frmMainPanel
 
         ' Types 21 to 24 show the display panel from stCheck(83). All other types use stCheck(49).
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHD（Ex32以外）DFS-4Kシリーズ　出力切替・ディスプレイPower ON/OFF　Visibleフラグ
                 pnlDisplay.Visible = If(stCheck(83) = False, False, True)
             Case Else
@@ -143,7 +143,7 @@ Partial Public Class frmMainPanel
         End If
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call DisplayInOutputChannelSwitching()
         End Select
 
@@ -156,7 +156,7 @@ Partial Public Class frmMainPanel
 
         ' Types 12 to 15 ignore stCheck(48) when deciding whether any tab page exists.
         Select Case stMachineType
-            Case 12 To 15
+            Case IXMETOR_702 To IXMETOR_501
                 If stCheck(47) = False And stCheck(45) = False Then
                     TabControl1.Visible = False                 'No Tab Page
                 Else
@@ -186,14 +186,14 @@ Partial Public Class frmMainPanel
         Select Case stMachineType
             ' Type 16 replaces the normal layout with the EX32 panel, type 25 with a new DFS-UHD
             ' panel. Every other type detaches any EX32 panel left from an earlier call.
-            Case 16
+            Case IXMETOR_EX32
                 Call DisplayMeEX32()
 
             Case 25
                 DisposeControlDFS_UHD()
                 Call DisplayMeInDFS_UHD()
 
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 '18-3以外
 
                 If stOutputMax > 4 Then
@@ -835,11 +835,11 @@ Partial Public Class frmMainPanel
         Select Case stMachineType
             ' Types 21 to 24 send power through the output-switching unit with the display number
             ' and 1 for on or 0 for off.
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHDシリーズ　出力切替が必要なディスプレイPowerON/OFF命令
                 Call SendBRIVIRIOCommandDisplayPowerSwitchingInNeedOutputChannelSwitchingUnit(1, 1)
             ' Only display 1 has a type 26 case, which sends @SSK instead of @SDS.
-            Case 26
+            Case IXMETOR_701AMP
                 Call mSendMessage("@SSK,1,1", True, 3, False, True)
             Case Else
                 Call mSendMessage("@SDS,1,1", True, 3, False, True)
@@ -856,10 +856,10 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub  'Not CONNECTED ?
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHDシリーズ　出力切替が必要なディスプレイPowerON/OFF命令
                 Call SendBRIVIRIOCommandDisplayPowerSwitchingInNeedOutputChannelSwitchingUnit(1, 0)
-            Case 26
+            Case IXMETOR_701AMP
                 Call mSendMessage("@SSK,1,0", True, 3, False, True)
             Case Else
                 Call mSendMessage("@SDS,1,0", True, 3, False, True)
@@ -876,7 +876,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub  'Not CONNECTED ?
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHDシリーズ　出力切替が必要なディスプレイPowerON/OFF命令
                 Call SendBRIVIRIOCommandDisplayPowerSwitchingInNeedOutputChannelSwitchingUnit(2, 1)
             Case Else
@@ -894,7 +894,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub  'Not CONNECTED ?
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHDシリーズ　出力切替が必要なディスプレイPowerON/OFF命令
                 Call SendBRIVIRIOCommandDisplayPowerSwitchingInNeedOutputChannelSwitchingUnit(2, 0)
             Case Else
@@ -912,7 +912,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub  'Not CONNECTED ?
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHDシリーズ　出力切替が必要なディスプレイPowerON/OFF命令
                 Call SendBRIVIRIOCommandDisplayPowerSwitchingInNeedOutputChannelSwitchingUnit(3, 1)
             Case Else
@@ -928,7 +928,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub  'Not CONNECTED ?
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHDシリーズ　出力切替が必要なディスプレイPowerON/OFF命令
                 Call SendBRIVIRIOCommandDisplayPowerSwitchingInNeedOutputChannelSwitchingUnit(3, 0)
             Case Else
@@ -944,7 +944,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub  'Not CONNECTED ?
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHDシリーズ　出力切替が必要なディスプレイPowerON/OFF命令
                 Call SendBRIVIRIOCommandDisplayPowerSwitchingInNeedOutputChannelSwitchingUnit(4, 1)
             Case Else
@@ -960,7 +960,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub  'Not CONNECTED ?
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 'EXシリーズ・DFS-UHDシリーズ　出力切替が必要なディスプレイPowerON/OFF命令
                 Call SendBRIVIRIOCommandDisplayPowerSwitchingInNeedOutputChannelSwitchingUnit(4, 0)
             Case Else

@@ -20,7 +20,7 @@ Partial Public Class frmMainPanel
         ' type not listed here leaves the layout and window height from the previous call
         ' unchanged.
         Select Case stMachineType
-            Case 4, 5, 11, 13, 15, 17, 19
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_601, IXMETOR_701, IXMETOR_501, IXMETOR_701UHD, IXMETOR_801UHD
                 lblOut1Name.Visible = True
                 pnlOut1BG.Visible = True
                 lblOut2Name.Visible = False
@@ -40,7 +40,7 @@ Partial Public Class frmMainPanel
                 Me.Height = pnlBG.Top + pnlBG.Height + 6 + StatusStrip1.Height + MenuStrip1.Height + 30
             ' Model 26 gets the same two-row layout as the next case; only its row captions differ
             ' further down.
-            Case 26
+            Case IXMETOR_701AMP
                 lblOut1Name.Visible = True
                 pnlOut1BG.Visible = True
                 lblOut2Name.Visible = True
@@ -52,7 +52,7 @@ Partial Public Class frmMainPanel
 
                 pnlBG.Top = pnlCrossPoint.Top + pnlOut2BG.Top + pnlOut2BG.Height + 6
                 Me.Height = pnlBG.Top + pnlBG.Height + 6 + StatusStrip1.Height + MenuStrip1.Height + 30
-            Case 6, 7, 12, 14, 18, 20
+            Case IXMETOR_5402, IXMETOR_5402SL, IXMETOR_702, IXMETOR_502, IXMETOR_702UHD, IXMETOR_802UHD
                 lblOut1Name.Visible = True
                 pnlOut1BG.Visible = True
                 lblOut2Name.Visible = True
@@ -64,7 +64,7 @@ Partial Public Class frmMainPanel
 
                 pnlBG.Top = pnlCrossPoint.Top + pnlOut2BG.Top + pnlOut2BG.Height + 6
                 Me.Height = pnlBG.Top + pnlBG.Height + 6 + StatusStrip1.Height + MenuStrip1.Height + 30
-            Case 8
+            Case IXMETOR_5403
                 lblOut1Name.Visible = True
                 pnlOut1BG.Visible = True
                 lblOut2Name.Visible = True
@@ -76,7 +76,7 @@ Partial Public Class frmMainPanel
 
                 pnlBG.Top = pnlCrossPoint.Top + pnlOut3BG.Top + pnlOut3BG.Height + 6
                 Me.Height = pnlBG.Top + pnlBG.Height + 6 + StatusStrip1.Height + MenuStrip1.Height + 30
-            Case 21
+            Case IXMETOR_6203
                 lblOut1Name.Visible = True
                 pnlOut1BG.Visible = True
                 lblOut2Name.Visible = True
@@ -94,7 +94,7 @@ Partial Public Class frmMainPanel
                 pnlBG.Top = pnlCrossPoint.Top + IIf(gVideoFunction.ModeSelect = 1, pnlOut4BG.Top + pnlOut4BG.Height, pnlOut3BG.Top + pnlOut3BG.Height) + 6
                 Me.Height = pnlBG.Top + pnlBG.Height + 6 + StatusStrip1.Height + MenuStrip1.Height + 30
 
-            Case 9, 10, 22, 23, 24
+            Case 9, IXMETOR_804FD, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 lblOut1Name.Visible = True
                 pnlOut1BG.Visible = True
                 lblOut2Name.Visible = True
@@ -112,7 +112,7 @@ Partial Public Class frmMainPanel
 
         ' Model 26 labels its two rows with fixed resource strings, so the user names at 237-240
         ' are ignored for it.
-        If (stMachineType = 26) Then
+        If (stMachineType = IXMETOR_701AMP) Then
             lblOut1Name.Text = My.Resources.Resources.Main
             lblOut2Name.Text = My.Resources.Resources.PinP
         Else
@@ -124,7 +124,7 @@ Partial Public Class frmMainPanel
             lblOut4Name.Text = VideoAudioSetName(stName(243), stName(244), 0, 4)
         End If
         ' Model 26 also replaces the four audio output captions with fixed resource strings.
-        If (stMachineType = 26) Then
+        If (stMachineType = IXMETOR_701AMP) Then
             lblNameOut1.Text = My.Resources.Resources.STR_DIGITAL
             lblNameOut2.Text = My.Resources.Resources.STR_ANALOG
             lblNameOut3.Text = My.Resources.Resources.Speaker1
@@ -517,7 +517,7 @@ Partial Public Class frmMainPanel
             lblOut1Name.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(28), False)
             pnlOut1BG.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(28), False)
             PnlAudio1.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(32), False)
-        ElseIf stMachineType = 26 Then
+        ElseIf stMachineType = IXMETOR_701AMP Then
             pnlDisplay1.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(84), False)
             lblOut1Name.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(28), False)
             pnlOut1BG.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(28), False)
@@ -543,7 +543,7 @@ Partial Public Class frmMainPanel
             lblOut2Name.Visible = IIf(wDisplayOutputFlag(1) = True, stCheck(29), False)
             pnlOut2BG.Visible = IIf(wDisplayOutputFlag(1) = True, stCheck(29), False)
             pnlAudio2.Visible = IIf(wDisplayOutputFlag(1) = True, stCheck(33), False)
-        ElseIf stMachineType = 26 Then
+        ElseIf stMachineType = IXMETOR_701AMP Then
             pnlDisplay2.Visible = False
             lblOut2Name.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(29), False)
             pnlOut2BG.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(29), False)
@@ -561,7 +561,7 @@ Partial Public Class frmMainPanel
             lblOut3Name.Visible = IIf(wDisplayOutputFlag(2) = True, stCheck(30), False)
             pnlOut3BG.Visible = IIf(wDisplayOutputFlag(2) = True, stCheck(30), False)
             pnlAudio3.Visible = IIf(wDisplayOutputFlag(2) = True, stCheck(34), False)
-        ElseIf stMachineType = 26 Then
+        ElseIf stMachineType = IXMETOR_701AMP Then
             pnlDisplay3.Visible = False
             lblOut3Name.Visible = False
             pnlOut3BG.Visible = False
@@ -579,7 +579,7 @@ Partial Public Class frmMainPanel
             lblOut4Name.Visible = IIf(wDisplayOutputFlag(3) = True, stCheck(31), False)
             pnlOut4BG.Visible = IIf(wDisplayOutputFlag(3) = True, stCheck(31), False)
             pnlAudio4.Visible = IIf(wDisplayOutputFlag(3) = True, stCheck(35), False)
-        ElseIf stMachineType = 26 Then
+        ElseIf stMachineType = IXMETOR_701AMP Then
             pnlAudio4.Visible = IIf(wDisplayOutputFlag(0) = True, stCheck(32), False)
             pnlDisplay4.Visible = False
             lblOut4Name.Visible = False
@@ -589,7 +589,7 @@ Partial Public Class frmMainPanel
             pnlDisplay4.Visible = False
             ' For model 21 the fourth row follows ModeSelect, matching the first Select, even when
             ' stOutputMax is below 4.
-            If stMachineType = 21 Then
+            If stMachineType = IXMETOR_6203 Then
                 lblOut4Name.Visible = IIf(gVideoFunction.ModeSelect = 1, True, False)
                 pnlOut4BG.Visible = IIf(gVideoFunction.ModeSelect = 1, True, False)
             Else
@@ -605,7 +605,7 @@ Partial Public Class frmMainPanel
         Select Case stMachineType
             ' This runs last, so it hides source columns the model does not have, overriding the
             ' stCheck flags applied above. Model 10 drops source 9, including its Crs button.
-            Case 10
+            Case IXMETOR_804FD
                 lblCrs9.Visible = False
                 btnCrs9.Visible = False
 
@@ -631,7 +631,7 @@ Partial Public Class frmMainPanel
 
             ' Models 14 and 15 drop sources 6-9 on every output. Only Crs 8 and 9 are hidden; Crs
             ' 6 and 7 keep their stCheck state.
-            Case 14, 15
+            Case IXMETOR_502, IXMETOR_501
                 lblCrs8.Visible = False
                 btnCrs8.Visible = False
 
@@ -720,7 +720,7 @@ Partial Public Class frmMainPanel
 
             ' These models drop sources 8 and 9 on every output. All Crs buttons keep their
             ' stCheck state.
-            Case 12, 13, 17, 18, 26
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_701AMP
                 picVCh19Out1.Visible = False
                 picACh19Out1.Visible = False
                 lblCH9Out1.Visible = False
@@ -762,7 +762,7 @@ Partial Public Class frmMainPanel
                 btnOut4Ch8.Visible = False
 
             ' These models drop source 9 on every output and keep Crs 9.
-            Case 19, 20, 21, 22, 23, 24
+            Case IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 picVCh19Out1.Visible = False
                 picACh19Out1.Visible = False
                 lblCH9Out1.Visible = False

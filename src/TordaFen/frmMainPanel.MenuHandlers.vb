@@ -73,7 +73,7 @@ Partial Public Class frmMainPanel
         If stSetFlagSwitchingMode = True Then
             ' Type 16 shows its mode inside PanelIXMETOR_EX32 controls. Only direct children of the
             ' form are searched, so a panel inside another container is not reached.
-            If stMachineType = 16 Then
+            If stMachineType = IXMETOR_EX32 Then
                 For Each obj As Object In Me.Controls
                     If TypeOf obj Is PanelIXMETOR_EX32 Then
                         CType(obj, PanelIXMETOR_EX32).DisplaySwitchingMode()
@@ -97,13 +97,13 @@ Partial Public Class frmMainPanel
             ' gTimeOutFlag blocks every device menu while it is set, in demo mode too.
             If gTimeOutFlag = True Then Exit Sub
 
-            If stMachineType = 16 Then
+            If stMachineType = IXMETOR_EX32 Then
                 With frmVideoOutputEX32
                     .ShowDialog()
                     .Dispose()
                 End With
 
-            ElseIf stMachineType = 26 Or IsIXMETOR_SSeries() Then
+            ElseIf stMachineType = IXMETOR_701AMP Or IsIXMETOR_SSeries() Then
                 With IXMETOR701AMPVideoOutputForm
                     IXMETOR701AMPVideoOutputForm.ShowDialogResult()
                     .Dispose()
@@ -137,22 +137,22 @@ Partial Public Class frmMainPanel
             End If
 
             Select Case stMachineType
-                Case 14, 15
+                Case IXMETOR_502, IXMETOR_501
                     With frmVideoInput500
                         .ShowDialog()
                         .Dispose()
                     End With
-                Case 12, 13
+                Case IXMETOR_702, IXMETOR_701
                     With frmVideoInput700
                         .ShowDialog()
                         .Dispose()
                     End With
-                Case 16
+                Case IXMETOR_EX32
                     With frmVideoInputEX32
                         .ShowDialog()
                         .Dispose()
                     End With
-                Case 17, 18, 19, 20, 21, 22, 23, 24, 26
+                Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208, IXMETOR_701AMP
                     ' A new frmVideoInput2 is made each time, so no state carries between
                     ' openings. The other branches reuse default form instances, which Dispose
                     ' releases and the next access recreates.
@@ -192,22 +192,22 @@ Partial Public Class frmMainPanel
             End If
 
             Select Case stMachineType
-                Case 14, 15
+                Case IXMETOR_502, IXMETOR_501
                     With frmVideoEdid500
                         .ShowDialog()
                         .Dispose()
                     End With
-                Case 12, 13
+                Case IXMETOR_702, IXMETOR_701
                     With frmVideoEdid700
                         .ShowDialog()
                         .Dispose()
                     End With
-                Case 16
+                Case IXMETOR_EX32
                     With frmVideoEdidEX32
                         .ShowDialog()
                         .Dispose()
                     End With
-                Case 26
+                Case IXMETOR_701AMP
                     ' My.Forms.IXMETOR701AMPEDIDForm is the same default instance used on the line
                     ' above.
                     IXMETOR701AMPEDIDForm.ShowDialogResult()
@@ -250,7 +250,7 @@ Partial Public Class frmMainPanel
             Exit Sub
         End If
 
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             ' The status window is modeless and is not disposed here, unlike the dialogs above.
             frmVideoStatusEX32.Show()
         Else
@@ -270,17 +270,17 @@ Partial Public Class frmMainPanel
         Select Case stMachineType
             ' These types share the 700 audio output dialog. Types 21 to 24 fall through to the
             ' generic one.
-            Case 12, 13, 14, 15, 17, 18, 19, 20
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                 With frmAudioOutput700
                     .ShowDialog()
                     .Dispose()
                 End With
-            Case 16
+            Case IXMETOR_EX32
                 With frmAudioOutputEX32
                     .ShowDialog()
                     .Dispose()
                 End With
-            Case 26
+            Case IXMETOR_701AMP
                 With IXMETOR701AMPAudioOutputForm
                     IXMETOR701AMPAudioOutputForm.ShowDialogResult()
                     .Dispose()
@@ -305,12 +305,12 @@ Partial Public Class frmMainPanel
             Exit Sub
         End If
 
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             With frmAudioInputEX32
                 .ShowDialog()
                 .Dispose()
             End With
-        ElseIf stMachineType = 26 Or IsIXMETOR_SSeries() Then
+        ElseIf stMachineType = IXMETOR_701AMP Or IsIXMETOR_SSeries() Then
             With IXMETOR701AMPAudioInputForm
                 IXMETOR701AMPAudioInputForm.ShowDialogResult()
                 .Dispose()
@@ -344,7 +344,7 @@ Partial Public Class frmMainPanel
         If gCrossPointSetFlag = True Then
             Call DisplayMe()
             Select Case stMachineType
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     Call RefreshDisplayName()
             End Select
         End If
@@ -365,13 +365,13 @@ Partial Public Class frmMainPanel
             Exit Sub
         End If
 
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             With frmCRSListEX32
                 .ShowDialog()
                 .Dispose()
             End With
         Else
-            If stMachineType = 26 Then
+            If stMachineType = IXMETOR_701AMP Then
                 With IXMETOR701AMPEditCrossPointForm
                     .ShowDialog()
                     .Dispose()
@@ -412,7 +412,7 @@ Partial Public Class frmMainPanel
         If gAllSetingsSetFlag = True Then
             Call DisplayMe()
             Select Case stMachineType
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     Call RefreshDisplayName()
             End Select
         End If
@@ -430,7 +430,7 @@ Partial Public Class frmMainPanel
             Exit Sub
         End If
 
-        If stMachineType = 16 Then
+        If stMachineType = IXMETOR_EX32 Then
             frmStartupEX32.ShowDialog()
             frmStartupEX32.Dispose()
         Else
@@ -678,7 +678,7 @@ EXIT_ToolStripMenuItem46_Click:
         Call mFormatMe()
         Call DisplayMe()
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Call RefreshDisplayName()
         End Select
         Call ToolStripStatusMsg(Color.Blue, "", 0)
@@ -708,7 +708,7 @@ EXIT_ToolStripMenuItem46_Click:
             '画面再度再描画
             DisplayMe()
             Select Case stMachineType
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     Call RefreshDisplayName()
             End Select
             ' The command link grid is redrawn only when that window is open (gTaskFlag(1)).

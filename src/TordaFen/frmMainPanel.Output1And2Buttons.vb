@@ -456,7 +456,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 ' Machine types 21 to 24 use this routine instead of a text command. Its arguments
                 ' are in the same order: input first, output second.
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(1, 1)
@@ -494,7 +494,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(2, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -522,7 +522,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(3, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -550,7 +550,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(4, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -578,7 +578,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(5, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -606,7 +606,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(6, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -634,7 +634,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(7, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -662,7 +662,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(8, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -690,7 +690,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(9, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -721,7 +721,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(0, 1)
             Case Else
                 'Not BRIVIRIO Code
@@ -752,7 +752,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(1, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -780,7 +780,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(2, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -808,7 +808,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(3, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -836,7 +836,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(4, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -864,7 +864,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(5, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -899,7 +899,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(6, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -927,7 +927,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(7, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -955,7 +955,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(8, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -983,7 +983,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(9, 2)
             Case Else
                 'Not BRIVIRIO Code
@@ -1014,7 +1014,7 @@ Partial Public Class frmMainPanel
         If gTimeOutFlag = True Then Exit Sub
 
         Select Case stMachineType
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(0, 2)
             Case Else
                 'Not BRIVIRIO Code

@@ -16,7 +16,7 @@ Partial Public Class frmMainPanel
         ' Machine types 21 to 24 take their own crosspoint routine and return early, so the
         ' switching mode below never applies to them.
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 ' Arguments are input then output, here input 1 to output 3.
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(1, 3)
                 ' The status request is repeated inside this branch because Exit Sub skips the
@@ -46,7 +46,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(2, 3)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -68,7 +68,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(3, 3)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -90,7 +90,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(4, 3)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -112,7 +112,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(5, 3)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -134,7 +134,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(6, 3)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -156,7 +156,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(7, 3)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -178,7 +178,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(8, 3)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -200,7 +200,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(9, 3)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -226,7 +226,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 ' Input 0 stands for no source on this routine as well.
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(0, 3)
                 mSendMessage("@GSW", True, 3, False, True)
@@ -249,7 +249,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(1, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -271,7 +271,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(2, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -293,7 +293,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(3, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -315,7 +315,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(4, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -337,7 +337,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(5, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -359,7 +359,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(6, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -381,7 +381,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(7, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -403,7 +403,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(8, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -425,7 +425,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(9, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub
@@ -450,7 +450,7 @@ Partial Public Class frmMainPanel
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 Call SendBRIVIRIOCommandCrossPointSwitchingInNeedOutputChannelSwitchingUnit(0, 4)
                 mSendMessage("@GSW", True, 3, False, True)
                 Exit Sub

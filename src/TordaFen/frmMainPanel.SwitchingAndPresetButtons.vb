@@ -425,7 +425,7 @@ Partial Public Class frmMainPanel
             Select Case stMachineType
                 ' Only machine types 21 to 24 get the modal wait dialog. Timer1 is stopped first,
                 ' so its Tick cannot run while the dialog is open.
-                Case 21 To 24
+                Case IXMETOR_6203 To IXMETOR_6208
                     Timer1.Enabled = False
                     frmWait.ShowDialog(15)
             End Select
@@ -444,7 +444,7 @@ Partial Public Class frmMainPanel
     ''' </summary>
     Private Sub SetMaximumToOutputAudioLevel()
         Select Case stMachineType
-            Case 26
+            Case IXMETOR_701AMP
                 trkBarOut1.Maximum = 110
                 trkBarOut2.Maximum = 110
                 trkBarOut3.Maximum = 110
