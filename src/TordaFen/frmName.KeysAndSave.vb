@@ -95,7 +95,7 @@ Partial Public Class frmName
             ' Models 21 to 24 are the multi-screen switchers. The four panels save their own data,
             ' and the video, display and audio output text boxes below are skipped, so stName 237
             ' to 252 and 269 to 277 keep whatever they held before this save.
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
 
                 PanelDisplayPowerName1.DataSave()
                 PanelAudioOutputNameIXMETOR6208.DataSave()
@@ -275,7 +275,7 @@ Partial Public Class frmName
         Select Case stMachineType
             ' For models 21 to 24 nothing is written here, so stCheck 32 to 35 and 83 to 87 keep
             ' their earlier values. The video checks above (28 to 31) are written for every model.
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
 
                 '--------------------
                 'マルチ用のスイッチャーの場合
@@ -552,7 +552,7 @@ Partial Public Class frmName
         End If
 
         ' The preset panel saves after the memory boxes above, which models 21 to 24 hide.
-        If stMachineType >= 21 AndAlso stMachineType <= 24 Then
+        If stMachineType >= IXMETOR_6203 AndAlso stMachineType <= IXMETOR_6208 Then
             PanelNamePresetMemory1.DataSave()
         End If
 

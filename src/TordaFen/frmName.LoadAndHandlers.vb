@@ -522,7 +522,7 @@ Partial Public Class frmName
         ' Only output 1 has a machine-type-26 exception. On type 26 its display fields stay
         ' editable, but its video and audio fields are disabled even when stOutputMax >= 1.
         ' Outputs 2 to 4 check stOutputMax alone.
-        If stOutputMax >= 1 And stMachineType <> 26 Then
+        If stOutputMax >= 1 And stMachineType <> IXMETOR_701AMP Then
             chkVideo1.Enabled = True
             chkAudio1.Enabled = True
             chkDisplay1.Enabled = True
@@ -530,7 +530,7 @@ Partial Public Class frmName
             txDOut1.Enabled = True
             txAOut1Up.Enabled = True
             txAOut1Down.Enabled = True
-        ElseIf stMachineType = 26 Then
+        ElseIf stMachineType = IXMETOR_701AMP Then
             chkVideo1.Enabled = False
             chkAudio1.Enabled = False
             chkDisplay1.Enabled = True
