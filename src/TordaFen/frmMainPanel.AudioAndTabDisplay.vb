@@ -68,7 +68,7 @@ Partial Public Class frmMainPanel
             Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 _tabPageManager.ChangeTabPageVisible(0, False)
             Case IXMETOR_EX32
-            Case 25
+            Case DFS_UHD01
                 _tabPageManager.ChangeTabPageVisible(0, False)
             Case Else
                 GetTabIndex(0)
@@ -96,7 +96,7 @@ Partial Public Class frmMainPanel
         ' Model 25 hides the crosspoint tab regardless of stCheck(47). Other models follow
         ' stCheck(47).
         Select Case stMachineType
-            Case 25
+            Case DFS_UHD01
                 _tabPageManager.ChangeTabPageVisible(1, False)
             Case Else
                 GetTabIndex(1)

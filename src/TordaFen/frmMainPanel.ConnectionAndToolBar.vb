@@ -183,7 +183,7 @@ Partial Public Class frmMainPanel
         Else
             ' Demo mode fills fixed device limits and marks the version check and the read as
             ' done. No port is opened, and Timer1 skips the first-time read.
-            stMachineType = 9
+            stMachineType = TELVATO
             stMachineName = "IXMETOR-5404"
             stMachineVersion = "1.00"
             stOutputMax = 4

@@ -189,7 +189,7 @@ Partial Public Class frmMainPanel
             Case IXMETOR_EX32
                 Call DisplayMeEX32()
 
-            Case 25
+            Case DFS_UHD01
                 DisposeControlDFS_UHD()
                 Call DisplayMeInDFS_UHD()
 
@@ -486,7 +486,7 @@ Partial Public Class frmMainPanel
             ' With gTimeOutFlag set, the command and display handlers return before sending
             ' anything.
             gTimeOutFlag = True
-            stMachineType = 9
+            stMachineType = TELVATO
             stMachineName = "IXMETOR-5404"
             stMachineVersion = "1.00"
             stOutputMax = 4
@@ -503,7 +503,7 @@ Partial Public Class frmMainPanel
                 Timer1.Enabled = True
                 gGIVFlag = False                        'MASTER/SLAVE MODEL
 
-                stMachineType = 9
+                stMachineType = TELVATO
                 stMachineName = "TELVATO "              'Model Name
                 stMachineVersion = "1.00"           'Model Version
                 stOutputMax = 4                     'Output Max

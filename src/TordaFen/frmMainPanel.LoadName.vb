@@ -94,7 +94,7 @@ Partial Public Class frmMainPanel
                 pnlBG.Top = pnlCrossPoint.Top + IIf(gVideoFunction.ModeSelect = 1, pnlOut4BG.Top + pnlOut4BG.Height, pnlOut3BG.Top + pnlOut3BG.Height) + 6
                 Me.Height = pnlBG.Top + pnlBG.Height + 6 + StatusStrip1.Height + MenuStrip1.Height + 30
 
-            Case 9, IXMETOR_804FD, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
+            Case TELVATO, IXMETOR_804FD, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 lblOut1Name.Visible = True
                 pnlOut1BG.Visible = True
                 lblOut2Name.Visible = True

@@ -33,7 +33,7 @@ Partial Public Class frmMainPanel
                 gTimeOutFlag = True
                 ' Demo mode uses a fixed profile instead of asking a device: 4 outputs, 9 inputs,
                 ' 9 crosspoints and 8 presets.
-                stMachineType = 9
+                stMachineType = TELVATO
                 stMachineName = "IXMETOR-5404"
                 stMachineVersion = "1.00"
                 stOutputMax = 4

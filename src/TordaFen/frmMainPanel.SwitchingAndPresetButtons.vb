@@ -157,7 +157,7 @@ Partial Public Class frmMainPanel
     Private Sub StartDebugMode(e As KeyEventArgs)
         Select Case e.KeyCode
             Case Keys.F1
-                stMachineType = 25
+                stMachineType = DFS_UHD01
                 Timer1.Enabled = True
                 ' Setting the timeout flag here also blocks every command path that checks
                 ' gTimeOutFlag.

@@ -696,7 +696,7 @@ Partial Public Class frmName
         End If
         ' On machine type 25, TabPage1 is taken out of the tab control, not just hidden, and
         ' GroupBox1 is disabled.
-        If stMachineType = 25 Then
+        If stMachineType = DFS_UHD01 Then
             GroupBox1.Enabled = False
             TabControl1.TabPages.Remove(TabPage1)
             TabControl1.Refresh()
