@@ -614,9 +614,9 @@ Partial Public Class frmMainPanel
     ''' </summary>
     Public Sub DisplaySwitchingMode(ByVal pMode As Integer)
 
-        If pMode = 2 Then
+        If pMode = STATE_SWITCH_MODE.VIDEO_SW Then
             btnSwitchingMode.Text = My.Resources.STR_VIDEO_NOMI
-        ElseIf pMode = 3 Then
+        ElseIf pMode = STATE_SWITCH_MODE.AUDIO_SW Then
             btnSwitchingMode.Text = My.Resources.STR_AUDIO_NOMI
         Else
             btnSwitchingMode.Text = My.Resources.STR_VIDEO_AUDIO

@@ -468,13 +468,13 @@ Partial Public Class frmMainPanel
                     ' and the second is the output, so this button routes input 1 to output 1.
                     ' stSwitchingMode chooses SSW, SSV or SSA. Any other mode sends no switching
                     ' command, but the state query below still goes out.
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,1,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,1,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,1,1", True, 3, False, True)
                 End Select
@@ -500,13 +500,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,2,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,2,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,2,1", True, 3, False, True)
                 End Select
@@ -528,13 +528,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,3,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,3,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,3,1", True, 3, False, True)
                 End Select
@@ -556,13 +556,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,4,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,4,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,4,1", True, 3, False, True)
                 End Select
@@ -584,13 +584,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,5,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,5,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,5,1", True, 3, False, True)
                 End Select
@@ -612,13 +612,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,6,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,6,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,6,1", True, 3, False, True)
                 End Select
@@ -640,13 +640,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,7,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,7,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,7,1", True, 3, False, True)
                 End Select
@@ -668,13 +668,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,8,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,8,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,8,1", True, 3, False, True)
                 End Select
@@ -696,13 +696,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,9,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,9,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,9,1", True, 3, False, True)
                 End Select
@@ -727,13 +727,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,0,1", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,0,1", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,0,1", True, 3, False, True)
                 End Select
@@ -758,13 +758,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,1,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,1,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,1,2", True, 3, False, True)
                 End Select
@@ -786,13 +786,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,2,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,2,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,2,2", True, 3, False, True)
                 End Select
@@ -814,13 +814,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,3,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,3,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,3,2", True, 3, False, True)
                 End Select
@@ -842,13 +842,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,4,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,4,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,4,2", True, 3, False, True)
                 End Select
@@ -874,15 +874,15 @@ Partial Public Class frmMainPanel
                     ' video and the audio rows for output 2. Modes 2 and 3 update only one row
                     ' each. The display changes before the command is sent and does not wait for
                     ' any reply.
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         DisplayChannel(0, 2, 5)
                         mSendMessage("@SSW,5,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         DisplayChannel(1, 2, 5)
                         mSendMessage("@SSV,5,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         DisplayChannel(2, 2, 5)
                         mSendMessage("@SSA,5,2", True, 3, False, True)
@@ -905,13 +905,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,6,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,6,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,6,2", True, 3, False, True)
                 End Select
@@ -933,13 +933,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,7,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,7,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,7,2", True, 3, False, True)
                 End Select
@@ -961,13 +961,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,8,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,8,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,8,2", True, 3, False, True)
                 End Select
@@ -989,13 +989,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,9,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,9,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,9,2", True, 3, False, True)
                 End Select
@@ -1020,13 +1020,13 @@ Partial Public Class frmMainPanel
                 'Not BRIVIRIO Code
 
                 Select Case stSwitchingMode
-                    Case 1
+                    Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                         'Video
                         mSendMessage("@SSW,0,2", True, 3, False, True)
-                    Case 2
+                    Case STATE_SWITCH_MODE.VIDEO_SW
                         'Video
                         mSendMessage("@SSV,0,2", True, 3, False, True)
-                    Case 3
+                    Case STATE_SWITCH_MODE.AUDIO_SW
                         'Audio
                         mSendMessage("@SSA,0,2", True, 3, False, True)
                 End Select

@@ -29,11 +29,11 @@ Partial Public Class frmMainPanel
         ' takes input then output, so "@SSV,1,3" routes input 1 to output 3. Any other mode value
         ' sends no routing command, but the status request below still goes out.
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,1,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,1,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,1,3", True, 3, False, True)
         End Select
         ' This status request always runs after the mode branch for machine types outside 21 to
@@ -53,11 +53,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,2,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,2,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,2,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -75,11 +75,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,3,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,3,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,3,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -97,11 +97,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,4,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,4,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,4,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -119,11 +119,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,5,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,5,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,5,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -141,11 +141,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,6,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,6,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,6,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -163,11 +163,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,7,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,7,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,7,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -185,11 +185,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,8,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,8,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,8,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -207,11 +207,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,9,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,9,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,9,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -234,11 +234,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,0,3", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,0,3", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,0,3", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -256,11 +256,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,1,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,1,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,1,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -278,11 +278,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,2,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,2,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,2,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -300,11 +300,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,3,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,3,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,3,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -322,11 +322,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,4,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,4,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,4,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -344,11 +344,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,5,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,5,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,5,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -366,11 +366,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,6,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,6,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,6,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -388,11 +388,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,7,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,7,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,7,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -410,11 +410,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,8,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,8,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,8,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -432,11 +432,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,9,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,9,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,9,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
@@ -457,11 +457,11 @@ Partial Public Class frmMainPanel
             Case Else
         End Select
         Select Case stSwitchingMode
-            Case 1
+            Case STATE_SWITCH_MODE.VIDEO_AUDIO_SW
                 mSendMessage("@SSW,0,4", True, 3, False, True)
-            Case 2
+            Case STATE_SWITCH_MODE.VIDEO_SW
                 mSendMessage("@SSV,0,4", True, 3, False, True)
-            Case 3
+            Case STATE_SWITCH_MODE.AUDIO_SW
                 mSendMessage("@SSA,0,4", True, 3, False, True)
         End Select
         mSendMessage("@GSW", True, 3, False, True)
