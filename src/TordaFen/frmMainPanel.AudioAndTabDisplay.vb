@@ -141,7 +141,7 @@ Partial Public Class frmMainPanel
                             ' A nonzero AudioOutputSwitchingStatus points the four sliders at
                             ' levels 5 to 8. For example, pMode 2 reads stAudioLevel(5) instead of
                             ' stAudioLevel(1).
-                            If AudioOutputSwitchingStatus = 0 Then
+                            If AudioOutputSwitchingStatus = AudioOutputSwitchingStatusEnum.displayOneToFourAudioOutput Then
                                 Select Case pMode
                                     Case 1 'CH1 Ch1-8
                                         trkBarOut1.Value = stAudioLevel(pMode - 1) + TRACKBAR_OFFSET
@@ -253,7 +253,7 @@ Partial Public Class frmMainPanel
                         ' LoadFlag is 1 while the sliders are being set from stored levels and 2
                         ' once they match.
                         LoadFlag = 1
-                        If AudioOutputSwitchingStatus = 0 Then
+                        If AudioOutputSwitchingStatus = AudioOutputSwitchingStatusEnum.displayOneToFourAudioOutput Then
                             ' Value and Refresh are touched only when the slider differs, so an
                             ' unchanged level causes no repaint.
                             For i = 0 To myTrackBar.Count - 1
@@ -296,7 +296,7 @@ Partial Public Class frmMainPanel
                         ' path.
                         offset = 100
                         LoadFlag = 1
-                        If AudioOutputSwitchingStatus = 0 Then
+                        If AudioOutputSwitchingStatus = AudioOutputSwitchingStatusEnum.displayOneToFourAudioOutput Then
                             For i = 0 To myTrackBar.Count - 1
                                 If myTrackBar(i).Value <> stAudioLevel(i) + offset Then
                                     myTrackBar(i).Value = stAudioLevel(i) + offset

@@ -956,9 +956,9 @@ Partial Public Class frmMainPanel
     ''' </summary>
     Public Sub DisplayMuteInmSD6208Series(ByVal pMode As Integer, ByVal pMute As Integer)
         Select Case AudioOutputSwitchingStatus
-            Case 0
+            Case AudioOutputSwitchingStatusEnum.displayOneToFourAudioOutput
                 Me.DisplayMuteOneToFourInIXMETOR6208Series(pMode, pMute)
-            Case 1
+            Case AudioOutputSwitchingStatusEnum.displayFiveToEightAudioOutput
                 Me.DisplayMuteFiveToEightInIXMETOR6208Series(pMode, pMute)
         End Select
     End Sub
