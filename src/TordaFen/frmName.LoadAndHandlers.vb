@@ -10,12 +10,9 @@ Partial Public Class frmName
     ''' </summary>
     Private Sub LoadMe()
 
-        Dim tempMT As Integer
-
         txTitle.Text = stName(0)
 
-        tempMT = stMachineType
-        Select Case tempMT
+        Select Case stMachineType
 
             ' Machine types 21 to 24 swap GroupBox3, 5, 7 and 8 for the preset-memory,
             ' display-power, audio-output and video-output panels. Every other type shows the
