@@ -17,7 +17,7 @@ Partial Public Class frmName
             ' Machine types 21 to 24 swap GroupBox3, 5, 7 and 8 for the preset-memory,
             ' display-power, audio-output and video-output panels. Every other type shows the
             ' group boxes and hides the panels.
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 GroupBox3.Visible = False
                 GroupBox5.Visible = False
                 GroupBox7.Visible = False
