@@ -32,8 +32,8 @@ Partial Public Class frmMainPanel
     ''' Index 0 is not checked and does not block polling.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As System.EventArgs) Handles Timer1.Tick
-        Dim ct As String
-        Dim st As Boolean
+        Dim reply As String
+        Dim connected As Boolean
         Dim i As Integer
 
         If stDemoFlag = True Then
@@ -60,9 +60,9 @@ Partial Public Class frmMainPanel
                 ' failed reconnect therefore leaves the link dead, and the count starts again from
                 ' zero.
                 gTimeOutFlag = False
-                st = MyConnect(True) '通信再チェック
+                connected = MyConnect(True) '通信再チェック
                 RetryCount = 0
-                If st = False Then
+                If connected = False Then
                     gTimeOutFlag = True
                     Exit Sub
                 End If
@@ -80,10 +80,10 @@ Partial Public Class frmMainPanel
             ' While tmExec runs, no poll commands are sent and pending reply data is read instead.
             If tmExec.Enabled = False Then
 
-                ct = mSendMessage("@GSW", True, 10) 'チェック
+                reply = mSendMessage("@GSW", True, 10) 'チェック
                 ' An empty reply marks the link dead and clears gGIVFlag. This also stops the poll
                 ' on later ticks until MyConnect sets the flag again.
-                If ct = "" Then '返事なし
+                If reply = "" Then '返事なし
                     gTimeOutFlag = True '通信不能とする
                     gGIVFlag = False
 
@@ -102,23 +102,23 @@ Partial Public Class frmMainPanel
 
                 ' InStr returns a position, so any nonzero value counts as a match. On @ERR,6 the
                 ' rest of this tick is skipped, including the first-time read below.
-                If InStr(ct, "@ERR,6") Then 'エラーなら以後更新なし
+                If InStr(reply, "@ERR,6") Then 'エラーなら以後更新なし
                     Exit Sub
                 End If
-                If InStr(ct, "@GSW") > 0 OrElse InStr(ct, "@GPW") > 0 Then ' @GPW: the S-series reply
+                If InStr(reply, "@GSW") > 0 OrElse InStr(reply, "@GPW") > 0 Then ' @GPW: the S-series reply
                     ToolStripStatusMsg(Color.Blue, My.Resources.STR000, 0)
                     gTimeOutFlag = False
                 End If
-                ' The replies to these four commands are not inspected here, and ct is overwritten
+                ' The replies to these four commands are not inspected here, and reply is overwritten
                 ' each time.
-                ct = mSendMessage("@GAM", True, 10) 'チェック
+                reply = mSendMessage("@GAM", True, 10) 'チェック
                 ' The output levels as RefreshMainPanel reads them: @GAV on type 26 and the S-series.
-                ct = mSendMessage(If(stMachineType = MACHINE_TYPE.IXMETOR_701A OrElse IsIXMETOR_SSeries(), "@GAV", "@GSL"), True, 10) 'チェック
-                ct = mSendMessage("@GTS,0", True, 10) 'チェック
-                ct = mSendMessage("@GDS", True, 10) 'チェック
+                reply = mSendMessage(If(stMachineType = MACHINE_TYPE.IXMETOR_701A OrElse IsIXMETOR_SSeries(), "@GAV", "@GSL"), True, 10) 'チェック
+                reply = mSendMessage("@GTS,0", True, 10) 'チェック
+                reply = mSendMessage("@GDS", True, 10) 'チェック
 
-                ct = mSendMessage("@GTG,0", True, 10) 'チェック
-                If InStr(ct, "@GTG,0") Then
+                reply = mSendMessage("@GTG,0", True, 10) 'チェック
+                If InStr(reply, "@GTG,0") Then
                     stMsgFlag = 0
                 End If
 
@@ -149,24 +149,24 @@ Partial Public Class frmMainPanel
         SendFlag = False
 
         If stDemoFlag = False Then
-            Dim gp As Boolean
-            gp = mOpen()
-            If gp = False Then
+            Dim opened As Boolean
+            opened = mOpen()
+            If opened = False Then
                 gTimeOutFlag = True
                 Exit Function
             End If
             ToolStripStatusMsg(Color.Blue, My.Resources.STR000, 0)
-            If gp = True Then
-                Dim rt As String
-                rt = mSendMessage("@GIV", True, 10, True, pMsgFlag)
+            If opened = True Then
+                Dim reply As String
+                reply = mSendMessage("@GIV", True, 10, True, pMsgFlag)
                 ' Success depends on gGIVFlag, which is cleared above and can only be set while
-                ' the @GIV reply is handled, not on rt.
+                ' the @GIV reply is handled, not on reply.
                 If gGIVFlag = True Then
                     Timer1.Enabled = True
                     gTimeOutFlag = False
                     ' Only machine type 10 also gets @OPT.
                     If stMachineType = IXMETOR_804FD Then
-                        rt = mSendMessage("@OPT", True, 10, True, pMsgFlag)
+                        reply = mSendMessage("@OPT", True, 10, True, pMsgFlag)
                     End If
                 Else
                     gTimeOutFlag = True
