@@ -323,7 +323,7 @@ Partial Public Class frmMainPanel
     '################################################################################
     'Cross Point
     '################################################################################
-    Private Sub btnMem1_Click(sender As Object, e As EventArgs) Handles btnCrs1.Click
+    Private Sub btnCrs1_Click(sender As Object, e As EventArgs) Handles btnCrs1.Click
         ' Recall and routing are ignored unless LoadFlag is exactly 2, and also in demo mode or
         ' after a timeout. A click in those states sends nothing, and nothing is queued for later.
         If LoadFlag <> 2 Then Exit Sub
@@ -336,7 +336,7 @@ Partial Public Class frmMainPanel
         Exit Sub
     End Sub
 
-    Private Sub btnMem2_Click(sender As Object, e As EventArgs) Handles btnCrs2.Click
+    Private Sub btnCrs2_Click(sender As Object, e As EventArgs) Handles btnCrs2.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub
@@ -345,7 +345,7 @@ Partial Public Class frmMainPanel
         Exit Sub
     End Sub
 
-    Private Sub btnMem3_Click(sender As Object, e As EventArgs) Handles btnCrs3.Click
+    Private Sub btnCrs3_Click(sender As Object, e As EventArgs) Handles btnCrs3.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub
@@ -354,7 +354,7 @@ Partial Public Class frmMainPanel
         Exit Sub
     End Sub
 
-    Private Sub btnMem4_Click(sender As Object, e As EventArgs) Handles btnCrs4.Click
+    Private Sub btnCrs4_Click(sender As Object, e As EventArgs) Handles btnCrs4.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub
@@ -363,7 +363,7 @@ Partial Public Class frmMainPanel
         Exit Sub
     End Sub
 
-    Private Sub btnMem5_Click(sender As Object, e As EventArgs) Handles btnCrs5.Click
+    Private Sub btnCrs5_Click(sender As Object, e As EventArgs) Handles btnCrs5.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub
@@ -372,7 +372,7 @@ Partial Public Class frmMainPanel
         Exit Sub
     End Sub
 
-    Private Sub btnMem6_Click(sender As Object, e As EventArgs) Handles btnCrs6.Click
+    Private Sub btnCrs6_Click(sender As Object, e As EventArgs) Handles btnCrs6.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub
@@ -381,7 +381,7 @@ Partial Public Class frmMainPanel
         Exit Sub
     End Sub
 
-    Private Sub btnMem7_Click(sender As Object, e As EventArgs) Handles btnCrs7.Click
+    Private Sub btnCrs7_Click(sender As Object, e As EventArgs) Handles btnCrs7.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub
@@ -390,7 +390,7 @@ Partial Public Class frmMainPanel
         Exit Sub
     End Sub
 
-    Private Sub btnMem8_Click(sender As Object, e As EventArgs) Handles btnCrs8.Click
+    Private Sub btnCrs8_Click(sender As Object, e As EventArgs) Handles btnCrs8.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub
@@ -399,7 +399,7 @@ Partial Public Class frmMainPanel
         Exit Sub
     End Sub
 
-    Private Sub btnMem9_Click(sender As Object, e As EventArgs) Handles btnCrs9.Click
+    Private Sub btnCrs9_Click(sender As Object, e As EventArgs) Handles btnCrs9.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub
@@ -1008,7 +1008,7 @@ Partial Public Class frmMainPanel
     ''' <summary>
     ''' OFF for output 2 works the same way: input 0, output 2.
     ''' </summary>
-    Private Sub btnOut2ChOFF_Click(sender As Object, e As EventArgs) Handles btnOut2OFF.Click
+    Private Sub btnOut2OFF_Click(sender As Object, e As EventArgs) Handles btnOut2OFF.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag = True Then Exit Sub
         If gTimeOutFlag = True Then Exit Sub

@@ -467,7 +467,7 @@ Partial Public Class frmMainPanel
         mSendMessage("@GSW", True, 3, False, True)
     End Sub
 
-    Private Sub btnMem1_Click_1(sender As Object, e As EventArgs) Handles btnMem1.Click
+    Private Sub btnMem1_Click(sender As Object, e As EventArgs) Handles btnMem1.Click
         ' Same three guards as the switching buttons. Machine type does not matter here, so every
         ' model is sent @RPM.
         If LoadFlag <> 2 Then Exit Sub
@@ -486,7 +486,7 @@ Partial Public Class frmMainPanel
         RefreshMainPanel()
     End Sub
 
-    Private Sub btnMem2_Click_1(sender As Object, e As EventArgs) Handles btnMem2.Click
+    Private Sub btnMem2_Click(sender As Object, e As EventArgs) Handles btnMem2.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
@@ -497,7 +497,7 @@ Partial Public Class frmMainPanel
         RefreshMainPanel()
     End Sub
 
-    Private Sub btnMem3_Click_1(sender As Object, e As EventArgs) Handles btnMem3.Click
+    Private Sub btnMem3_Click(sender As Object, e As EventArgs) Handles btnMem3.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
@@ -508,7 +508,7 @@ Partial Public Class frmMainPanel
         RefreshMainPanel()
     End Sub
 
-    Private Sub btnMem4_Click_1(sender As Object, e As EventArgs) Handles btnMem4.Click
+    Private Sub btnMem4_Click(sender As Object, e As EventArgs) Handles btnMem4.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
@@ -519,7 +519,7 @@ Partial Public Class frmMainPanel
         RefreshMainPanel()
     End Sub
 
-    Private Sub btnMem5_Click_1(sender As Object, e As EventArgs) Handles btnMem5.Click
+    Private Sub btnMem5_Click(sender As Object, e As EventArgs) Handles btnMem5.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
@@ -530,7 +530,7 @@ Partial Public Class frmMainPanel
         RefreshMainPanel()
     End Sub
 
-    Private Sub btnMem6_Click_1(sender As Object, e As EventArgs) Handles btnMem6.Click
+    Private Sub btnMem6_Click(sender As Object, e As EventArgs) Handles btnMem6.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
@@ -541,7 +541,7 @@ Partial Public Class frmMainPanel
         RefreshMainPanel()
     End Sub
 
-    Private Sub btnMem7_Click_1(sender As Object, e As EventArgs) Handles btnMem7.Click
+    Private Sub btnMem7_Click(sender As Object, e As EventArgs) Handles btnMem7.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub
@@ -552,7 +552,7 @@ Partial Public Class frmMainPanel
         RefreshMainPanel()
     End Sub
 
-    Private Sub btnMem8_Click_1(sender As Object, e As EventArgs) Handles btnMem8.Click
+    Private Sub btnMem8_Click(sender As Object, e As EventArgs) Handles btnMem8.Click
         If LoadFlag <> 2 Then Exit Sub
         If stDemoFlag Then Exit Sub
         If gTimeOutFlag Then Exit Sub

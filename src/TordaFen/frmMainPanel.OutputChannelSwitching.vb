@@ -72,7 +72,7 @@ Partial Public Class frmMainPanel
         ToolStripMenuSwitchingMode_Click(sender, e)
     End Sub
 
-    Private Sub btnSwichingMode_Click(sender As Object, e As EventArgs) Handles btnSwitchingMode.Click
+    Private Sub btnSwitchingMode_Click(sender As Object, e As EventArgs) Handles btnSwitchingMode.Click
         ' Clicks are ignored until LoadFlag is 2.
         If LoadFlag <> 2 Then
             Exit Sub

@@ -208,11 +208,11 @@ Partial Public Class frmMainPanel
         Return False
     End Function
 
-    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles lblMem10.Click
+    Private Sub lblMem10_Click(sender As Object, e As EventArgs) Handles lblMem10.Click
 
     End Sub
 
-    Private Sub btnMem9_Click_1(sender As Object, e As EventArgs) Handles btnMem9.Click
+    Private Sub btnMem9_Click(sender As Object, e As EventArgs) Handles btnMem9.Click
         If LoadFlag = 2 AndAlso Not stDemoFlag AndAlso Not gTimeOutFlag Then
             mSendMessage("@RPM,9", True, 3, False, True)
             IfNeedWaitMainPanel()
@@ -465,7 +465,7 @@ Partial Public Class frmMainPanel
     ''' <summary>
     ''' Without gGIVFlag the user gets an error box and nothing else happens, even in demo mode.
     ''' </summary>
-    Private Sub オーバーレイビットマップ設定ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuOverlayBitmap.Click
+    Private Sub ToolStripMenuOverlayBitmap_Click(sender As Object, e As EventArgs) Handles ToolStripMenuOverlayBitmap.Click
         If Not gGIVFlag Then
             MsgBox(My.Resources.STR005, MsgBoxStyle.Critical)
             Exit Sub
@@ -485,7 +485,7 @@ Partial Public Class frmMainPanel
     End Sub
 
     Private Sub ToolStripTOverlayBitmap_Click(sender As Object, e As EventArgs) Handles ToolStripTOverlayBitmap.Click
-        オーバーレイビットマップ設定ToolStripMenuItem_Click(sender, e)
+        ToolStripMenuOverlayBitmap_Click(sender, e)
     End Sub
 
     Private Sub FunctionAssignToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FunctionAssignToolStripMenuItem.Click
