@@ -639,7 +639,7 @@ Partial Public Class frmMainPanel
             Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 Me.DisplayDisplayInIXMETOR6208Series(pMode, pDisplay)
             Case Else
-                Me.DisplayDisplayInIXMETOR54Sries(pMode, pDisplay)
+                Me.DisplayDisplayInIXMETOR54Series(pMode, pDisplay)
         End Select
 
     End Sub
@@ -648,7 +648,7 @@ Partial Public Class frmMainPanel
     ''' pMode 1 to 4 selects picDisplay1 to picDisplay4. pDisplay = 1 shows DodgerBlue, and any
     ''' other value, not only 0, shows Gray. Other pMode values are ignored.
     ''' </summary>
-    Public Sub DisplayDisplayInIXMETOR54Sries(ByVal pMode As Integer, ByVal pDisplay As Integer)
+    Public Sub DisplayDisplayInIXMETOR54Series(ByVal pMode As Integer, ByVal pDisplay As Integer)
 
         Select Case pMode
 
