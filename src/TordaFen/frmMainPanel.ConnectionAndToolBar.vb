@@ -238,22 +238,22 @@ Partial Public Class frmMainPanel
                 ToolStripMenuAudio.Visible = True
             End If
 
-            Dim stack(2) As Boolean
+            Dim memoryItemShown(2) As Boolean
             ToolStripMenuCRSSave.Visible = stCheck(62)
             ToolStripMenuCRSEdit.Visible = stCheck(63)
             ' The Crs menu's own visibility is part of the test. Once it has been shown it stays
             ' visible, and it keeps the Memory menu visible.
             If stCheck(62) = False And stCheck(63) = False And ToolStripMenuCrs.Visible = False Then
-                stack(0) = False
+                memoryItemShown(0) = False
             Else
                 ToolStripMenuCrs.Visible = True
-                stack(0) = True
+                memoryItemShown(0) = True
             End If
             ToolStripMenuAllSettings.Visible = stCheck(46)
-            stack(1) = stCheck(46)
+            memoryItemShown(1) = stCheck(46)
             ToolStripMenuPower.Visible = stCheck(64)
-            stack(2) = stCheck(64)
-            If stack(0) = False And stack(1) = False And stack(2) = False Then
+            memoryItemShown(2) = stCheck(64)
+            If memoryItemShown(0) = False And memoryItemShown(1) = False And memoryItemShown(2) = False Then
                 ToolStripMenuMemory.Visible = False
             Else
                 ToolStripMenuMemory.Visible = True
