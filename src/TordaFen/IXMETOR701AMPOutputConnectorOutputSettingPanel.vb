@@ -173,7 +173,7 @@ Public Class IXMETOR701AMPOutputConnectorOutputSettingPanel
                     For index = 0 To stInputMax - 1
                         .Items.Add(My.Resources.STR_IN & index + 1)
                     Next
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO
                     ' Counts 0 to 4, giving IN1 to IN5.
                     For index = 0 To 3 + 1
 

@@ -171,7 +171,7 @@ Partial Module Module1
         Dim i As Integer
         Try
             Select Case stMachineType
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO
                     For i = 0 To stOutputMax - 1
                         ' Each output is queried by its 1-based number plus 10, so output 1 is
                         ' "@GSS,11,0". If stOutputMax is 0 or less, no query is sent.

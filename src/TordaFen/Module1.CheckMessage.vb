@@ -179,7 +179,7 @@ Partial Module Module1
 
                 Case "@GAI"
                     Select Case stMachineType
-                        Case IXMETOR_5401 To 9
+                        Case IXMETOR_5401 To TELVATO
                             For lLoop = 0 To lCount - 1
                                 gVideoInput.VideoInput(lLoop + 5).Kind = bParam(lLoop)
                             Next
@@ -880,7 +880,7 @@ Partial Module Module1
                     gVideoWall.ChangePosition(bParam(0), bParam(1))
                 Case "@SMR", "@GMR"
                     ' Type 25 (PanelOutputPosition/PanelOutputSize): size H, V and position H, V of its one output.
-                    If stMachineType = 25 AndAlso lCount = 4 Then
+                    If stMachineType = DFS_UHD01 AndAlso lCount = 4 Then
                         With Output(0)
                             .SizeH = bParam(0) : .SizeV = bParam(1) : .PosH = bParam(2) : .PosV = bParam(3)
                         End With

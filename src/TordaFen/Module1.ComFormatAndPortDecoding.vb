@@ -147,7 +147,7 @@ Partial Module Module1
                 pDisplayFlag(1) = True
                 pDisplayFlag(2) = True
 
-            Case 9
+            Case TELVATO
                 pDisplayFlag(0) = True
                 pDisplayFlag(1) = True
                 pDisplayFlag(2) = True

@@ -37,7 +37,7 @@ Partial Module Module1
                         If mSendMessage("@OPT", True, 10, False, True) = "" Then
                             GoTo Exit1
                         End If
-                    Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
+                    Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO
                         Call mSetCommandlinkName5404()
                         Call mSetTallyTBL5404()
                     Case IXMETOR_501, IXMETOR_502
@@ -166,7 +166,7 @@ Partial Module Module1
 
             'Guiコマンドデータを取得する
             Select Case stMachineType
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD, IXMETOR_EX32, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_804FD, IXMETOR_EX32, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     If mSendMessage("@GTG,0", True, 10, False, True) = "" Then
                         GoTo Exit1
                     End If
@@ -201,7 +201,7 @@ Partial Module Module1
             Dim firstSdiId As Integer
             For j = 0 To NAME_VIDEO_OUT2_UP
                 Select Case stMachineType
-                    Case 9
+                    Case TELVATO
                         boolOK = True
                         If gCmdLinkTBL(j).id > NAME_SLAVE2_CH3_UP Then boolOK = False
                     Case IXMETOR_5403
@@ -433,7 +433,7 @@ Exit1:
                     stComMessage = stComMessage & "," & gCmdTBL(pNo).CECStop
 
                     Select Case stMachineType
-                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD
+                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_804FD
                             If True = Bit_true(0) Then
                                 stComMessage = stComMessage & "," & 1 & "," & gCmdTBL(pNo).CECCommand1
                             End If

@@ -129,7 +129,7 @@ Partial Module Module1
                 gAudioInput(i).Clear()
             Next i
             '////////////////
-            stMachineType = 9
+            stMachineType = TELVATO
             ' Machine type starts at 9. Option, counts and maximums start at 0, and name and
             ' version are empty.
             stIXMETOR804FDOpt = 0

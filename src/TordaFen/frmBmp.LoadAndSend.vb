@@ -76,7 +76,7 @@ Partial Public Class frmBmp
                 grpOut2.Visible = True
                 grpOut3.Visible = True
                 grpOut4.Visible = False
-            Case 9
+            Case TELVATO
                 grpOut1.Visible = True
                 grpOut2.Visible = True
                 grpOut3.Visible = True

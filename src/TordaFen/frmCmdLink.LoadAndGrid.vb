@@ -220,7 +220,7 @@ Partial Public Class frmCmdLink
                     , IXMETOR_5402 _
                     , IXMETOR_5402SL _
                     , IXMETOR_5403 _
-                    , 9
+                    , TELVATO
                 SetName5404()
             Case IXMETOR_502 _
                     , IXMETOR_501

@@ -43,7 +43,7 @@ Partial Public Class frmCmdLink
                 iDspFlag(0) = True
                 iDspFlag(1) = True
                 iDspFlag(2) = True
-            Case 9
+            Case TELVATO
                 iDspFlag(0) = True
                 iDspFlag(1) = True
                 iDspFlag(2) = True

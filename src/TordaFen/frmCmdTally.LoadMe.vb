@@ -173,7 +173,7 @@ SKIP_1:
                         wDisplayPosition(5) = 7
                         wDisplayPosition(6) = 8
                         wDisplayPosition(7) = 9
-                    Case IXMETOR_5401 To 9
+                    Case IXMETOR_5401 To TELVATO
                         wDisplayPosition(0) = 10
                         wDisplayPosition(1) = 11
                         wDisplayPosition(2) = 12
@@ -279,7 +279,7 @@ SKIP_5:
 
                 Select Case stMachineType
                     ' The tally lights use gToggleLight slots 9 to 17. Type 7 is not in this list.
-                    Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5403, 9
+                    Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5403, TELVATO
                         Select Case gToggleLight(9)
                             Case 0
                                 optSetTallyA.Checked = True
@@ -357,7 +357,7 @@ SKIP_5:
                     wDisplayPosition(5) = 15
                     wDisplayPosition(6) = 16
                     wDisplayPosition(7) = 17
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO
                     wDisplayPosition(0) = 10
                     wDisplayPosition(1) = 11
                     wDisplayPosition(2) = 12

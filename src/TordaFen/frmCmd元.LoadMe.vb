@@ -18,7 +18,7 @@ Partial Public Class frmCmd元
                 ' The meaning of cmbPort index 1 depends on stMachineType. On models 10 and 12 to
                 ' 15 a CEC record selects index 1, the same index a portCC record selects further
                 ' down. All other models use index 2 for CEC.
-                Case 10, 12, 13, 14, 15
+                Case IXMETOR_804FD, IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                     cmbPort.SelectedIndex = 1       'SDI
                 Case Else
                     cmbPort.SelectedIndex = 2       'CEC
@@ -40,14 +40,14 @@ Partial Public Class frmCmd元
             ' 15 and 17 to 20 use fields 1, 2, 5 and 6. Models 21 to 24 use all eight. Combos a
             ' branch does not assign keep their previous selection.
             Select Case stMachineType
-                Case 12, 13, 14, 15,
-                     17, 18, 19, 20
+                Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501,
+                     IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     cmbCEC1.SelectedIndex = gCmdTBL(pNo).CECCommand1
                     cmbCEC2.SelectedIndex = gCmdTBL(pNo).CECCommand2
                     cmbCEC1B.SelectedIndex = gCmdTBL(pNo).CECCommand5
                     cmbCEC2B.SelectedIndex = gCmdTBL(pNo).CECCommand6
 
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     cmbCEC1.SelectedIndex = gCmdTBL(pNo).CECCommand1
                     cmbCEC2.SelectedIndex = gCmdTBL(pNo).CECCommand2
                     cmbCEC3.SelectedIndex = gCmdTBL(pNo).CECCommand3
@@ -59,7 +59,7 @@ Partial Public Class frmCmd元
 
                 ' Model 26 packs its three values into fields 1 to 3. cmbCEC1B takes CECCommand2
                 ' and cmbCEC2 takes CECCommand3, which is not the order used for the other models.
-                Case 26
+                Case IXMETOR_701AMP
                     cmbCEC1.SelectedIndex = gCmdTBL(pNo).CECCommand1
                     cmbCEC1B.SelectedIndex = gCmdTBL(pNo).CECCommand2
                     cmbCEC2.SelectedIndex = gCmdTBL(pNo).CECCommand3
@@ -77,7 +77,7 @@ Partial Public Class frmCmd元
                         cmbCEC2.SelectedIndex = gCmdTBL(pNo).CECCommand2
                         cmbCEC3.SelectedIndex = gCmdTBL(pNo).CECCommand3
                         cmbCEC4.SelectedIndex = gCmdTBL(pNo).CECCommand4
-                        If stMachineType = 10 Then '2020/02/10 –¢ŽÀŒ±
+                        If stMachineType = IXMETOR_804FD Then '2020/02/10 –¢ŽÀŒ±
                             ' For model 10 the B combos depend on stIXMETOR804FDOpt. With 2 only 1B
                             ' and 2B are filled, and with 4 all four are filled. With 0, 1 or any
                             ' other value the B combos are not touched.
@@ -121,7 +121,7 @@ Partial Public Class frmCmd元
                     ' chkPort3/chkPort4 for the S series below). Boxes a model does not write keep
                     ' their previous state, for example chkPort2 on models 12 to 15.
                     Select Case stMachineType
-                        Case 4, 5, 6, 7, 8, 9, 10
+                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_804FD
                             If gCmdTBL(pNo).portRS2 = 1 Then
                                 chkPort2.Checked = True
                             Else
@@ -152,7 +152,7 @@ Partial Public Class frmCmd元
                                 chkPort6.Checked = False
                             End If
 
-                        Case 12, 13, 14, 15
+                        Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                             If gCmdTBL(pNo).portRS3 = 1 Then
                                 chkPort3.Checked = True
                             Else
@@ -165,7 +165,7 @@ Partial Public Class frmCmd元
                                 chkPort4.Checked = False
                             End If
 
-                        Case 17, 18, 19, 20
+                        Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                             If gCmdTBL(pNo).portRS3 = 1 Then
                                 chkPort3.Checked = True
                             Else
@@ -184,7 +184,7 @@ Partial Public Class frmCmd元
                                 chkPort5.Checked = False
                             End If
 
-                        Case 21, 22, 23, 24
+                        Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                             If gCmdTBL(pNo).portRS3 = 1 Then
                                 chkPort3.Checked = True
                             Else
@@ -197,7 +197,7 @@ Partial Public Class frmCmd元
                                 chkPort4.Checked = False
                             End If
 
-                        Case 26
+                        Case IXMETOR_701AMP
                             If gCmdTBL(pNo).portRS2 = 1 Then
                                 chkPort2.Checked = True
                             Else
@@ -316,7 +316,7 @@ Partial Public Class frmCmd元
                     End If
 
                     Select Case stMachineType
-                        Case 21, 22, 23, 24
+                        Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                             ' On models 21 to 24, LAN13 to LAN16 go to
                             ' CommunicationPortCheckBoxTable keys 20 to 23, and keys absent from
                             ' the table are skipped. Here any nonzero value checks the box, so

@@ -168,7 +168,7 @@ Partial Public Class frmCmd元
                                 port = port + 262144
                             End If
                         ' Models 4-9 use two serial ports, so LAN Port7 starts at bit value 4.
-                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
+                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO
                             ' Commnad Port Check
                             If chkPort1.Checked = True Then
                                 gCmdTBL(pNo).portRS1 = 1    'YOKO Port1
@@ -501,7 +501,7 @@ Partial Public Class frmCmd元
                         Case IXMETOR_804FD
                             gCmdTBL(pNo).portCEC = 1    'RJ-45
                             port = port + 524288
-                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
+                        Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                             gCmdTBL(pNo).portCC = 1 ' 9-Pin Communication Control Interface
                             port = port + 2048
                         Case IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_701AMP
@@ -621,7 +621,7 @@ Partial Public Class frmCmd元
             ' Models 12, 13 and 16 fall through this Select, so no CEC command fields are written
             ' for them.
             Select Case stMachineType
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_804FD
                     gCmdTBL(pNo).CECCommand1 = cmbCEC1.SelectedIndex
                     gCmdTBL(pNo).CECCommand2 = cmbCEC2.SelectedIndex
                     gCmdTBL(pNo).CECCommand3 = cmbCEC3.SelectedIndex

@@ -47,7 +47,7 @@ Public Class frmDataRestore
             Select Case stMachineType
                 ' A machine type not listed here accepts any file without a model check. The match
                 ' is a substring test against the model field.
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO
                     If InStr(wFileMachineType, "IXMETOR-54") = 0 Then
                         sr.Close()
                         GoTo ErrTrap

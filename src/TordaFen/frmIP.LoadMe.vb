@@ -67,7 +67,7 @@ Partial Public Class frmIP
                     .TabPages.RemoveAt(5)
                     .TabPages.RemoveAt(4)
                     .TabPages.RemoveAt(1)
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO
                     .TabPages.RemoveAt(5)
                     .TabPages.RemoveAt(4)
                     .TabPages.RemoveAt(3)
@@ -241,7 +241,7 @@ Partial Public Class frmIP
         ' leave cmbRS_Func2 untouched. Models 12 to 18 use entry 1 for SCI B port 1 below instead.
         Select Case stMachineType
             ' 2019/09/06 IXMETOR Upgrade & IXMETOR Key追加
-            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, MACHINE_TYPE_IXMETOR804FD
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, MACHINE_TYPE_IXMETOR804FD
                 cmbRS_Func2.SelectedIndex = gPortConfigTBL(1).Mode
                 cmbBps2.SelectedIndex = stComFormat(gPortConfigTBL(1).Format).Bps
                 cmbDataBit2.SelectedIndex = stComFormat(gPortConfigTBL(1).Format).DataBit

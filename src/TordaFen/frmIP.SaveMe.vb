@@ -231,7 +231,7 @@ Partial Public Class frmIP
             Select Case stMachineType
                 ' Types 12 to 15 set no serial mode except entry 0 at the end. In this block,
                 ' entries 1 and 2 have modes only for types 17 to 26.
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_804FD
                     'OutA 2
                     gPortConfigTBL(1).Mode = .cmbRS_Func2.SelectedIndex
 

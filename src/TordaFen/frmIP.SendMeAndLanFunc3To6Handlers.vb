@@ -153,7 +153,7 @@ Partial Public Class frmIP
 
         Select Case stMachineType
             ' Port 1 mode: types 12 to 16 send it without a port number.
-            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208, IXMETOR_701AMP
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_804FD, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD, IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208, IXMETOR_701AMP
                 'Port Mode
                 strCom = "@SCF," & 1 & "," & gPortConfigTBL(0).Mode
                 Call mSendMessage(strCom, True, 3, False, True)
@@ -180,7 +180,7 @@ Partial Public Class frmIP
 
 
         Select Case stMachineType
-            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD 'IXMETOR-501,515,508,608HD-MK2,1617,1616FD,804FD
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_804FD 'IXMETOR-501,515,508,608HD-MK2,1617,1616FD,804FD
                 'Port Mode
                 strCom = "@SCF," & 2 & "," & gPortConfigTBL(1).Mode
                 Call mSendMessage(strCom, True, 3, False, True)

@@ -282,7 +282,7 @@ Public Class frmTallyDetail
         cmbCommandNo.Items.Add(My.Resources.STR_CMD & " I")
         'ディスプレイ電源
         Select Case stMachineType
-            Case 9, IXMETOR_804FD
+            Case TELVATO, IXMETOR_804FD
                 rdoDisplay1.Enabled = True
                 rdoDisplay2.Enabled = True
                 rdoDisplay3.Enabled = True
@@ -314,7 +314,7 @@ Public Class frmTallyDetail
         ' on the first Paint.
         cmbAudioControl.Items.Clear()
         Select Case stMachineType
-            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9
+            Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO
                 cmbAudioControl.Enabled = False
             Case Else
                 cmbAudioControl.Enabled = True
@@ -327,7 +327,7 @@ Public Class frmTallyDetail
 
         End Select
         Select Case stMachineType
-            Case 9
+            Case TELVATO
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 1")
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 2")
                 cmbAudioControl.Items.Add(My.Resources.STR_OUT & " 3")

@@ -435,7 +435,7 @@ Partial Public Class frmVideoOutput
 
             ' Machine types not listed here load nothing beyond frame lock and visibility.
             Select Case stMachineType
-                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, 9, IXMETOR_804FD
+                Case IXMETOR_5401, IXMETOR_5401SL, IXMETOR_5402, IXMETOR_5402SL, IXMETOR_5403, TELVATO, IXMETOR_804FD
                     LoadOutputSetting54FD()
                 Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501, IXMETOR_701UHD, IXMETOR_702UHD, IXMETOR_801UHD, IXMETOR_802UHD
                     LoadOutputSetting700()
