@@ -1,8 +1,8 @@
 Namespace TordaFen
 ''' <summary>
-''' Models of frmIP: the EV members give the SCI connect lists that frmIP.6 and .8 use for models
-''' 17-20, the others the 62xx models (21-24) that get the IN6 handlers, NR10 the model 26 whose
-''' baud and parity lists frmIP.6 sets.
+''' Models of frmIP: the EV members give the SCI connect lists that frmIP.TabDrawingAndLoad and
+''' frmIP.SaveMe use for models 17-20, the others the 62xx models (21-24) that get the IN6 handlers,
+''' NR10 the model 26 whose baud and parity lists frmIP.TabDrawingAndLoad sets.
 ''' </summary>
 Public Enum MType
     ATL00IXMETOR8304EV = IXMETOR_701UHD

@@ -4,7 +4,8 @@ Partial Module Module1
     Public Const INPUT_DIGITAL = 1
     Public Const INPUT_ANALOG = 2
 
-    ' Model numbers of frmIP.5, as frmIP.6/.8/.9 branch on them for the same ports and tabs.
+    ' Model numbers of frmIP.LoadMe, as frmIP's TabDrawingAndLoad, SaveMe and SendMe pieces branch on
+    ' them for the same ports and tabs.
     Public Const MACHINE_TYPE_IXMETOR804FD = IXMETOR_804FD
     Public Const MACHINE_TYPE_IXMETOR200 = IXMETOR_801UHD
     Public Const MACHINE_TYPE_IXMETOR300 = IXMETOR_802UHD
@@ -14,7 +15,8 @@ Partial Module Module1
     Public Const MACHINE_TYPE_IXMETOR1600S = IXMETOR_6208
     Public Const MACHINE_TYPE_HDBaseT_CONVERTER = IXMETOR_701AMP
 
-    ' stIXMETOR804FDOpt: frmIP.6/.8/.9 add ports 9-10 above 0 and ports 11-12 above 2.
+    ' stIXMETOR804FDOpt: frmIP's TabDrawingAndLoad, SaveMe and SendMe pieces add ports 9-10 above 0
+    ' and ports 11-12 above 2.
     Public Const IXMETOR804FD_OPT_PASS = 0
     Public Const IXMETOR804FD_OPT_KEY = 2
 

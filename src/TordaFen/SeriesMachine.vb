@@ -1,6 +1,6 @@
 Namespace TordaFen
 ''' <summary>
-''' Model groups of frmCmdTally's tally groups F-I (frmCmdTally.4 sends them for 17-24 and 26).
+''' Model groups of frmCmdTally's tally groups F-I (frmCmdTally.SendMe sends them for 17-24 and 26).
 ''' </summary>
 Public Enum SeriesMachine
     IXMETOR801UHDLT = IXMETOR_701UHD
