@@ -121,7 +121,7 @@ Public Class CheckMessageTests
         Assert.Equal({2, 3, 1, 5, 4}, Enumerable.Range(0, 5).Select(Function(i) gAutoSwitchingPriority(1, i)))
     End Sub
 
-    ' echoes, poll and lamps
+    ' Echoes, poll and lamps
 
     ' S-series switching echoes number the output as the unit does (main n, PinP 200+n): @SSV,5,201
     ' lights input 5 on PinP 1's row, @SSA,3,2 input 3 on Main 2's.
@@ -195,7 +195,7 @@ Public Class CheckMessageTests
     End Sub
 
 
-    ' settings read back
+    ' Settings read back
     <Fact>
     Public Sub BitmapPositionIsReadBack()
         gBitmapConfig(1, 2).Position = 0

@@ -439,8 +439,8 @@ Module SwitcherStandIn
         Return "@" & code & If(r.Count > 0, "," & String.Join(",", r), "")
     End Function
 
-    ' CRC-16 as Module1.BackupAndSettingsFile.vb mCrcCalc: poly &H1021, start 0, each data bit (MSB first) enters the
-    ' low bit after the polynomial step.
+    ' CRC-16 as Module1.BackupAndSettingsFile.vb mCrcCalc: poly &H1021, start 0, each data bit (MSB
+    ' first) enters the low bit after the polynomial step.
     Private Function Crc(p As List(Of Integer)) As Integer
         Dim c = 0
         For Each d In p
