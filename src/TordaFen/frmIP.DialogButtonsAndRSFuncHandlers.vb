@@ -705,10 +705,6 @@ Partial Public Class frmIP
         End Try
     End Sub
 
-    ''' <summary>
-    ''' This handler is wired to cmbRS_Func1B despite its name. The cmbRS_Func4, 5 and 6 handlers
-    ''' below likewise serve the 2B, 3B and 4B combos.
-    ''' </summary>
     Private Sub cmbRS_Func1B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRS_Func1B.SelectedIndexChanged
         If LoadFlag = LoadStatus.CompleteMakeControl Then
             'データ変更フラグON

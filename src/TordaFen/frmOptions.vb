@@ -58,7 +58,7 @@ Public Class frmOptions
             ' Pairs with the True set in Load, so the flag is cleared once the form is disposed.
             gTaskFlag(TASK_OPTION) = False
         Catch ex As Exception
-            Console.Write("frmDisplay_Disposed Error = " & ex.Message)
+            Console.Write("frmOptions_Disposed Error = " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -235,7 +235,7 @@ Public Class frmOptions
             ' partway.
             gTaskFlag(TASK_OPTION) = True
         Catch ex As Exception
-            Console.Write("frmDisplay_Load Error =" & ex.Message)
+            Console.Write("frmOptions_Load Error =" & ex.Message)
 
         End Try
     End Sub

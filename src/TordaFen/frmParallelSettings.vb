@@ -99,7 +99,7 @@ Public Class frmParallelSettings
             ' echo back as SET commands.
             LoadFlag = 2
         Catch ex As Exception
-            Console.Write("frmTallySettings_Load Error=" & ex.Message)
+            Console.Write("frmParallelSettings_Load Error=" & ex.Message)
         End Try
     End Sub
 

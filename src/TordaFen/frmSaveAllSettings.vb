@@ -107,7 +107,7 @@ Public Class frmSaveAllSettings
             btn8.Text = stName(stIndex.STR267) & vbCrLf & stName(stIndex.STR268)
 
         Catch ex As Exception
-            Console.Write("frmPatternSave_Load Error = " & ex.Message)
+            Console.Write("frmSaveAllSettings_Load Error = " & ex.Message)
         End Try
     End Sub
 

@@ -44,7 +44,7 @@ Public Class frmUserShare
             LoadFlag = 2
 
         Catch ex As Exception
-            Console.Write("frmSettingFile_Load Error !!! " & ex.Message)
+            Console.Write("frmUserShare_Load Error !!! " & ex.Message)
         End Try
     End Sub
 
