@@ -57,8 +57,7 @@ Public Class PanelAudioOutputMenu
 
     Private Sub LoadControl()
         ' Channel counts from 1, while the gAudioOutput and board arrays count from 0.
-        Dim mIndex As Integer = Channel - 1
-        Call BoardMode(mIndex)
+        Call BoardMode(Channel - 1)
     End Sub
 
     Private Sub BoardMode(ByVal index As Integer)
@@ -71,7 +70,7 @@ Public Class PanelAudioOutputMenu
             ' 1. A value of 1 shows every control including sampling frequency, 2 hides the
             ' sampling controls, and any other value hides the whole group.
             Select Case gStatus.OutWearing(index \ 4)
-                Case 1
+                Case OutputBoard.Degital
                     grpAudioOutputMenu.Visible = True
                     numLipSync.Visible = True
                     LabelSampling.Visible = True
@@ -104,7 +103,7 @@ Public Class PanelAudioOutputMenu
                         cmbSpeeker.Enabled = True
                     End If
                     cmbSpeeker.SelectedIndex = gAudioOutput(index).Speeker
-                Case 2
+                Case OutputBoard.Analog
                     grpAudioOutputMenu.Visible = True
                     numLipSync.Visible = True
                     LabelSampling.Visible = False

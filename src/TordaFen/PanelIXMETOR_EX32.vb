@@ -246,7 +246,7 @@ Public Class PanelIXMETOR_EX32
             ' @SSA (audio), and any other value sends @IOS. The selected output is 1-based, so OUT
             ' 5 writes array slot 4.
             Select Case stSwitchingMode
-                Case 1
+                Case SWITCHING_MODE_VA
                     stResult = "@SSW"
                     If numOUT1.Value = 0 Then
                         If numIN1.Value = 0 Then
@@ -276,7 +276,7 @@ Public Class PanelIXMETOR_EX32
                         End If
                     Next
 
-                Case 2
+                Case SWITCHING_MODE_V
                     stResult = "@SSV"
                     If numOUT1.Value = 0 Then
                         If numIN1.Value = 0 Then
@@ -299,7 +299,7 @@ Public Class PanelIXMETOR_EX32
                         End If
                     Next
 
-                Case 3
+                Case SWITCHING_MODE_A
                     stResult = "@SSA"
                     If numOUT1.Value = 0 Then
                         If numIN1.Value = 0 Then
@@ -365,7 +365,7 @@ Public Class PanelIXMETOR_EX32
 
     End Sub
     Private Sub SetLabelIn(ByVal pValue As Integer)
-        Dim stTmp As String = ""
+        Dim channelName As String = ""
 
         Try
 
@@ -377,11 +377,11 @@ Public Class PanelIXMETOR_EX32
             End If
 
             If pValue <> 0 Then
-                stTmp = InputTable.GetNameUp(pValue) & InputTable.GetNameDown(pValue)
+                channelName = InputTable.GetNameUp(pValue) & InputTable.GetNameDown(pValue)
                 ' If both name parts are empty, the label falls back to the generic label plus the
                 ' channel number.
-                If Len(stTmp) <> 0 Then
-                    lblIN.Text = stTmp
+                If Len(channelName) <> 0 Then
+                    lblIN.Text = channelName
                 Else
                     lblIN.Text = My.Resources.STR_IN & pValue
                 End If
@@ -403,7 +403,7 @@ Public Class PanelIXMETOR_EX32
     End Sub
     Private Sub SetLabelOut(ByVal pValue As Integer)
         Try
-            Dim stTmp As String = ""
+            Dim channelName As String = ""
 
             If Not mChkOutCh(pValue) Then
                 lblOUT.ForeColor = Color.Red
@@ -412,9 +412,9 @@ Public Class PanelIXMETOR_EX32
             End If
 
             If pValue <> 0 Then
-                stTmp = VideoOutputTable.GetNameUp(pValue) & VideoOutputTable.GetNameDown(pValue)
-                If Len(stTmp) <> 0 Then
-                    lblOUT.Text = stTmp
+                channelName = VideoOutputTable.GetNameUp(pValue) & VideoOutputTable.GetNameDown(pValue)
+                If Len(channelName) <> 0 Then
+                    lblOUT.Text = channelName
                 Else
                     lblOUT.Text = My.Resources.STR_OUT & pValue
                 End If
@@ -438,7 +438,7 @@ Public Class PanelIXMETOR_EX32
 
     Private Sub btnVA_Click(sender As Object, e As EventArgs) Handles btnVA.Click
         Try
-            stSwitchingMode = 1
+            stSwitchingMode = SWITCHING_MODE_VA
             DisplaySwitchingMode()
 
         Catch ex As Exception
@@ -449,7 +449,7 @@ Public Class PanelIXMETOR_EX32
     Private Sub btnVideo_Click(sender As Object, e As EventArgs) Handles btnVideo.Click
 
         Try
-            stSwitchingMode = 2
+            stSwitchingMode = SWITCHING_MODE_V
             DisplaySwitchingMode()
 
         Catch ex As Exception
@@ -461,7 +461,7 @@ Public Class PanelIXMETOR_EX32
     Private Sub btnAudio_Click(sender As Object, e As EventArgs) Handles btnAudio.Click
 
         Try
-            stSwitchingMode = 3
+            stSwitchingMode = SWITCHING_MODE_A
             DisplaySwitchingMode()
 
         Catch ex As Exception
@@ -477,28 +477,28 @@ Public Class PanelIXMETOR_EX32
     Public Sub DisplaySwitchingMode()
 
         Select Case gModelType
-            Case 0
+            Case MODEL_VIDEO_AUDIO
                 lblSwitchingMode.Visible = True
                 Select Case stSwitchingMode
-                    Case 1
+                    Case SWITCHING_MODE_VA
                         lblSwitchingMode.BackColor = Color.Orange
                         lblSwitchingMode.Text = "V&A"
 
-                    Case 2
+                    Case SWITCHING_MODE_V
                         lblSwitchingMode.BackColor = Color.LightGreen
                         lblSwitchingMode.Text = "Video"
 
-                    Case 3
+                    Case SWITCHING_MODE_A
                         ' Alpha 100 makes this a translucent red over the label background.
                         lblSwitchingMode.BackColor = Color.FromArgb(100, 255, 0, 0)
                         lblSwitchingMode.Text = "Audio"
 
                 End Select
-            Case 1
-                stSwitchingMode = 2
+            Case MODEL_VIDEO
+                stSwitchingMode = SWITCHING_MODE_V
                 lblSwitchingMode.Visible = False
-            Case 2
-                stSwitchingMode = 3
+            Case MODEL_AUDIO
+                stSwitchingMode = SWITCHING_MODE_A
                 lblSwitchingMode.Visible = False
         End Select
 

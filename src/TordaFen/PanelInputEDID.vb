@@ -96,10 +96,8 @@ Public Class PanelInputEDID
         ' Four inputs share one status slot. Channel 5 gives lCh 4 and reads InWearing(1). Status
         ' 1 shows every setting, 2 shows only the PC resolution, and any other value hides all of
         ' them.
-        Dim m As Integer = gStatus.InWearing(lCh \ 4)
-
-        Select Case m
-            Case 1
+        Select Case gStatus.InWearing(lCh \ 4)
+            Case INPUT_DIGITAL
                 LabelEDIDData.Visible = True
                 LabelPCResolution.Visible = True
                 LabelAVResolution.Visible = True
@@ -119,7 +117,7 @@ Public Class PanelInputEDID
                 SetSpeakerPosition(Channel, chkSp00, chkSp01, chkSp02, chkSp03, chkSp04, chkSp05, chkSp06, chkSp07, chkSp08, chkSp09, chkSp10)
                 SetTagCount(Channel)
 
-            Case 2
+            Case INPUT_ANALOG
                 LabelEDIDData.Visible = False
                 LabelPCResolution.Visible = True
                 LabelAVResolution.Visible = False

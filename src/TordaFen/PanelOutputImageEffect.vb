@@ -72,9 +72,9 @@ Public Class PanelOutputImageEffect : Implements IFromChannel
     Private Sub SetBoardMode()
         ' Only board type 1 shows the panel.
         Select Case gStatus.OutWearing(Me.Index \ 4)
-            Case 1
+            Case OutputBoard.Degital
                 Me.Visible = True
-            Case 2
+            Case OutputBoard.Analog
                 Me.Visible = False
             Case Else
                 Me.Visible = False
@@ -153,8 +153,7 @@ Public Class PanelOutputImageEffect : Implements IFromChannel
         End Try
     End Sub
     Private Sub btnEffect_Click(sender As Object, e As EventArgs)
-        Dim _mRet = MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question)
-        If _mRet = vbCancel Then Exit Sub
+        If MsgBox(My.Resources.STR041, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question) = vbCancel Then Exit Sub
 
 
         With Me.btnEffect

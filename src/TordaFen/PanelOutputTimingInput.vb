@@ -67,7 +67,7 @@ Public Class PanelOutputTimingInput
         ' Status is kept per group of four channels, so Index 5 reads InWearing(1). Only status 1
         ' or 2 reloads the controls.
         Dim rVal As Integer = gStatus.InWearing(Index \ 4)
-        If rVal = 1 OrElse rVal = 2 Then
+        If rVal = INPUT_DIGITAL OrElse rVal = INPUT_ANALOG Then
             LoadcmbInputAspect(OrdinaryNumber, cmbInputAspect, cmbAspectProcess, numOverScan)
             LoadInputPosition(OrdinaryNumber, numInPosH, numInPosV)
             LoadInputSize(OrdinaryNumber, numInSizeH, numInSizeV)
@@ -154,7 +154,7 @@ Public Class PanelOutputTimingInput
         ' Same grouping as in RefreshedOutput. Any other status hides the panel and leaves the
         ' controls unchanged.
         Dim rVal As Integer = gStatus.InWearing(Index \ 4)
-        If rVal = 1 OrElse rVal = 2 Then
+        If rVal = INPUT_DIGITAL OrElse rVal = INPUT_ANALOG Then
 
             Me.Visible = True
 
@@ -507,8 +507,8 @@ Public Class PanelOutputTimingInput
 
             RemoveEventHandler()
 
-            mSetValueEx(CType(pPosH, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).PosH)
-            mSetValueEx(CType(pPosV, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).PosV)
+            mSetValueEx(pPosH, gVideoInput.VideoInput(pInCh - 1).PosH)
+            mSetValueEx(pPosV, gVideoInput.VideoInput(pInCh - 1).PosV)
 
             SetEventHandler()
 
@@ -520,8 +520,8 @@ Public Class PanelOutputTimingInput
         Try
             RemoveEventHandler()
 
-            mSetValueEx(CType(pSizeH, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).SizeH)
-            mSetValueEx(CType(pSizeV, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).SizeV)
+            mSetValueEx(pSizeH, gVideoInput.VideoInput(pInCh - 1).SizeH)
+            mSetValueEx(pSizeV, gVideoInput.VideoInput(pInCh - 1).SizeV)
 
             SetEventHandler()
         Catch ex As Exception
@@ -532,10 +532,10 @@ Public Class PanelOutputTimingInput
         ' the caller.
         Me.RemoveEventHandler()
 
-        mSetValueEx(CType(pMaskLeft, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).MaskLeft)
-        mSetValueEx(CType(pMaskRight, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).MaskRight)
-        mSetValueEx(CType(pMaskTop, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).MaskTop)
-        mSetValueEx(CType(pMaskBottom, NumericUpDown), gVideoInput.VideoInput(pInCh - 1).MaskBottom)
+        mSetValueEx(pMaskLeft, gVideoInput.VideoInput(pInCh - 1).MaskLeft)
+        mSetValueEx(pMaskRight, gVideoInput.VideoInput(pInCh - 1).MaskRight)
+        mSetValueEx(pMaskTop, gVideoInput.VideoInput(pInCh - 1).MaskTop)
+        mSetValueEx(pMaskBottom, gVideoInput.VideoInput(pInCh - 1).MaskBottom)
 
         SetEventHandler()
     End Sub
@@ -630,7 +630,7 @@ Public Class PanelOutputTimingInput
         Dim SequenceNumber As Integer = 0
         For ChIndex As Integer = 0 To 31
             SequenceNumber = ChIndex + 1
-            If gStatus.OutWearing(ChIndex \ 4) = 1 Then
+            If gStatus.OutWearing(ChIndex \ 4) = OutputBoard.Degital Then
                 Return SequenceNumber
             End If
         Next

@@ -22,9 +22,9 @@ Public Class frmAudioOutput700
     ''' </summary>
     Dim wMsg As String
 
-    Private Sub frmSetAudioOutput_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmAudioOutput700_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Clears the flag set at the end of a successful Load.
-        gTaskFlag(31) = False
+        gTaskFlag(TASK_AUDIO_OUTPUT) = False
     End Sub
 
     Private Sub LoadcmbSamplingFreq(ByVal pCmbobox As ComboBox)
@@ -127,7 +127,7 @@ Public Class frmAudioOutput700
         ' @GCH is queried only for types 17 to 20. This is the same range that shows and fills the
         ' Out Audio priority controls.
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 'Out Audio設定(@GCH)
                 wMsg = mSendMessage("@GCH", True, 3, False, True)
                 If wMsg = "" Then GoTo EndProc
@@ -139,7 +139,7 @@ Public Class frmAudioOutput700
         'RP3はAudio Video Mix Mode,Output AES-3 1ch,Output AES-3 2chはないので、
         'TAb取り除く
         Select Case stMachineType
-            Case 13, 15, 17, 19
+            Case IXMETOR_701, IXMETOR_501, IXMETOR_701UHD, IXMETOR_801UHD
                 ' Index 3 is removed before index 2. Removing 2 first would shift the last page
                 ' down to index 2 and leave no index 3. With the page order TabPage1, TabPage5,
                 ' TabPage2, TabPage6, this removes TabPage6 and then TabPage2.
@@ -170,14 +170,14 @@ Public Class frmAudioOutput700
         End If
         cmbSpeeker1A.SelectedIndex = gAudioOutput(0).Speeker
         Select Case stMachineType
-            Case 12 To 15, 17 To 20
+            Case IXMETOR_702 To IXMETOR_501, IXMETOR_701UHD To IXMETOR_802UHD
                 ' The digital outputs use gAudioOutput entries 0 and 1 for channel 1. Other
                 ' channel-1 settings use entry 0.
                 cmbDigitalOutput1A.SelectedIndex = gAudioOutput(0).DigitalOutput
                 cmbDigitalOutput1B.SelectedIndex = gAudioOutput(1).DigitalOutput
         End Select
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 cmbOutAudioPriority1.SelectedIndex = gAudioOutput(0).OutAudioPriority
         End Select
 
@@ -197,14 +197,14 @@ Public Class frmAudioOutput700
         End If
         cmbSpeeker2A.SelectedIndex = gAudioOutput(1).Speeker
         Select Case stMachineType
-            Case 12 To 15, 17 To 20
+            Case IXMETOR_702 To IXMETOR_501, IXMETOR_701UHD To IXMETOR_802UHD
                 ' The channel-2 digital outputs come from gAudioOutput entries 2 and 3, not entry
                 ' 1.
                 cmbDigitalOutput2A.SelectedIndex = gAudioOutput(2).DigitalOutput
                 cmbDigitalOutput2B.SelectedIndex = gAudioOutput(3).DigitalOutput
         End Select
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 cmbOutAudioPriority2.SelectedIndex = gAudioOutput(1).OutAudioPriority
         End Select
 
@@ -213,7 +213,7 @@ EndProc:
 
     End Function
 
-    Private Sub frmAudioOutput_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmAudioOutput700_Load(sender As Object, e As EventArgs) Handles Me.Load
         _tabPageManager = New TabPageManager(TabControl1)
 
         LoadFlag = 0
@@ -234,7 +234,7 @@ EndProc:
         End If
         LoadFlag = 2
         ' This flag is cleared in the Disposed handler.
-        gTaskFlag(31) = True
+        gTaskFlag(TASK_AUDIO_OUTPUT) = True
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
@@ -364,7 +364,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmdTestTone1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdTestTone1A.SelectedIndexChanged
+    Private Sub cmdTestTone1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdTestTone1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
 
@@ -405,7 +405,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbSpeeker1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSpeeker1A.SelectedIndexChanged
+    Private Sub cmbSpeeker1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSpeeker1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
 
@@ -455,7 +455,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbMultiAudio1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMultiAudio1A.SelectedIndexChanged
+    Private Sub cmbMultiAudio1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMultiAudio1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
 
@@ -484,7 +484,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbOutputConnector1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector1A.SelectedIndexChanged
+    Private Sub cmbOutputConnector1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -534,7 +534,7 @@ EndProc:
         End If
     End Sub
 
-    Private Sub numLipSync2_ValueChanged(sender As Object, e As EventArgs) Handles numLipSync2A.ValueChanged
+    Private Sub numLipSync2A_ValueChanged(sender As Object, e As EventArgs) Handles numLipSync2A.ValueChanged
         Dim num1 As NumericUpDown
         Dim wMsg As String
 
@@ -562,7 +562,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbSamplingFreq2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSamplingFreq2A.SelectedIndexChanged
+    Private Sub cmbSamplingFreq2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSamplingFreq2A.SelectedIndexChanged
         Dim wRc As String
         Try
             If LoadFlag <> 2 Then Exit Sub
@@ -590,7 +590,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbOutputConnector2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector2A.SelectedIndexChanged
+    Private Sub cmbOutputConnector2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOutputConnector2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -618,7 +618,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbMultiAudio2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMultiAudio2A.SelectedIndexChanged
+    Private Sub cmbMultiAudio2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMultiAudio2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -647,7 +647,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmdTestTone2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdTestTone2A.SelectedIndexChanged
+    Private Sub cmdTestTone2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmdTestTone2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -681,7 +681,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbSpeeker2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSpeeker2A.SelectedIndexChanged
+    Private Sub cmbSpeeker2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSpeeker2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -728,7 +728,7 @@ EndProc:
         End If
     End Sub
 
-    Private Sub numLipSync1_ValueChanged(sender As Object, e As EventArgs) Handles numLipSync1A.ValueChanged
+    Private Sub numLipSync1A_ValueChanged(sender As Object, e As EventArgs) Handles numLipSync1A.ValueChanged
         Dim num1 As NumericUpDown
         Dim wMsg As String
 
@@ -775,7 +775,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbDigitalOutput1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput1A.SelectedIndexChanged
+    Private Sub cmbDigitalOutput1A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput1A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -805,7 +805,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbDigitalOutput2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput2A.SelectedIndexChanged
+    Private Sub cmbDigitalOutput2A_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput2A.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -835,7 +835,7 @@ EndProc:
         End Try
     End Sub
 
-    Private Sub cmbDigitalOutput5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput1B.SelectedIndexChanged
+    Private Sub cmbDigitalOutput1B_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDigitalOutput1B.SelectedIndexChanged
         Dim cmb1 As ComboBox
         Dim wMsg As String
         Try
@@ -924,7 +924,7 @@ EndProc:
         ' Only types 17 to 20 show the priority controls. LoadMe fills them and queries @GCH for
         ' the same range.
         Select Case stMachineType
-            Case 17 To 20
+            Case IXMETOR_701UHD To IXMETOR_802UHD
                 lblOutAudioPriority1.Visible = True
                 cmbOutAudioPriority1.Visible = True
                 lblOutAudioPriority2.Visible = True

@@ -59,13 +59,13 @@ Public Class frmCRSEditEX32
             Case eModel.bit32 'quad
                 lblSwitchingMode.Visible = True '微妙に状態が変わった場合のために
                 Select Case stSwitchingMode
-                    Case 1
+                    Case SWITCHING_MODE_VA
                         lblSwitchingMode.BackColor = Color.Orange
                         lblSwitchingMode.Text = "V&A"
-                    Case 2
+                    Case SWITCHING_MODE_V
                         lblSwitchingMode.BackColor = Color.LightGreen
                         lblSwitchingMode.Text = "Video"
-                    Case 3
+                    Case SWITCHING_MODE_A
                         ' Red with alpha 100, so the label is semi-transparent.
                         lblSwitchingMode.BackColor = Color.FromArgb(100, 255, 0, 0) '透過
                         lblSwitchingMode.Text = "Audio"
@@ -74,10 +74,10 @@ Public Class frmCRSEditEX32
 
             Case eModel.bit16
                 'zone1,2ch時,VとAをラベルで表示
-                stSwitchingMode = 2
+                stSwitchingMode = SWITCHING_MODE_V
                 lblSwitchingMode.Visible = False
             Case eModel.bit8
-                stSwitchingMode = 3
+                stSwitchingMode = SWITCHING_MODE_A
                 lblSwitchingMode.Visible = False
         End Select
 
@@ -94,7 +94,7 @@ Public Class frmCRSEditEX32
         Application.DoEvents()
     End Sub
 
-    Private Sub frmPresetMemoryEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCRSEditEX32_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
             stWidth = Me.Width
@@ -121,13 +121,13 @@ Public Class frmCRSEditEX32
             Select Case gModelType
                 Case eModel.bit32
                     grpSwitchingMode.Visible = True
-                    stSwitchingMode = 1
+                    stSwitchingMode = SWITCHING_MODE_VA
                 Case eModel.bit16
                     grpSwitchingMode.Visible = False
-                    stSwitchingMode = 2
+                    stSwitchingMode = SWITCHING_MODE_V
                 Case eModel.bit8
                     grpSwitchingMode.Visible = False
-                    stSwitchingMode = 3
+                    stSwitchingMode = SWITCHING_MODE_A
             End Select
             DisplaySwitchingMode()
 
@@ -147,7 +147,7 @@ Public Class frmCRSEditEX32
         End Try
     End Sub
 
-    Private Sub frmPresetMemoryEdit_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
+    Private Sub frmCRSEditEX32_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
         ' The first paint also ends loading, so any event after it is treated as a user edit.
         LoadFlag = 2  ' Now loadflag 2, initialize completed. 
     End Sub
@@ -275,19 +275,19 @@ Public Class frmCRSEditEX32
 
     Private Sub btnVA_Click(sender As Object, e As EventArgs) Handles btnVA.Click
         '20160425
-        stSwitchingMode = 1
+        stSwitchingMode = SWITCHING_MODE_VA
         DisplaySwitchingMode()
     End Sub
 
     Private Sub btnVideo_Click(sender As Object, e As EventArgs) Handles btnVideo.Click
         '20160425
-        stSwitchingMode = 2
+        stSwitchingMode = SWITCHING_MODE_V
         DisplaySwitchingMode()
     End Sub
 
     Private Sub btnAudio_Click(sender As Object, e As EventArgs) Handles btnAudio.Click
         '20160425
-        stSwitchingMode = 3
+        stSwitchingMode = SWITCHING_MODE_A
         DisplaySwitchingMode()
     End Sub
 
@@ -610,7 +610,7 @@ Public Class frmCRSEditEX32
         grdChannel.ClearSelection()
     End Sub
 
-    Private Sub frmPresetMemoryEdit_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub frmCRSEditEX32_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         '20220116 テーブル行列を参考にせず、フォームからの生数値を採用する
 
         If LoadFlag <> 2 OrElse stInputMax <> 64 Then Exit Sub
@@ -621,13 +621,13 @@ Public Class frmCRSEditEX32
             RecentHeight = Me.Height
 
             .Height = 0
-            Dim Temp As Integer = TableLayoutPanel2.Location.Y + TableLayoutPanel2.Margin.Top - .Location.Y ' FORM1.HEIGHT
+            Dim availableHeight As Integer = TableLayoutPanel2.Location.Y + TableLayoutPanel2.Margin.Top - .Location.Y ' FORM1.HEIGHT
             ' Finds the first row count that would reach the button panel and keeps one fewer.
             ' Example: header 23, rows 21, space 300: 14 rows need 319, so 13 rows (298) are shown
             ' and scrollbar width is added. If all rows fit, the grid takes full height with no
             ' scrollbar width.
             For I As Double = 1 To stOutputMax / 2
-                If .ColumnHeadersHeight + (.Rows(0).Height * I + 2) >= Temp Then
+                If .ColumnHeadersHeight + (.Rows(0).Height * I + 2) >= availableHeight Then
                     .Height = Math.Round(.ColumnHeadersHeight + (.Rows(0).Height * (I - 1) + 2), 0)
                     .Width = .Columns(0).Width + .Columns(1).Width + .Columns(2).Width + .Columns(3).Width + .Columns(4).Width + .Columns(5).Width + SystemInformation.VerticalScrollBarWidth
                     Exit Sub
@@ -684,7 +684,7 @@ Public Class frmCRSEditEX32
         End If
 
         Select Case stSwitchingMode
-            Case 1 'All
+            Case SWITCHING_MODE_VA 'All
                 If numOUT1.Value = 0 Then
                     For i = 0 To stOutputMax - 1
                         ' OUT 0 means every output. An output that cannot take the chosen input
@@ -703,7 +703,7 @@ Public Class frmCRSEditEX32
                     stMemory.Audio(numOUT1.Value - 1) = numIN1.Value
                 End If
 
-            Case 2 'Video
+            Case SWITCHING_MODE_V 'Video
                 If numOUT1.Value = 0 Then
                     For i = 0 To stOutputMax - 1
                         If mChkInOutCh(numIN1.Value, i + 1) = True Then
@@ -716,7 +716,7 @@ Public Class frmCRSEditEX32
                     stMemory.Video(numOUT1.Value - 1) = numIN1.Value
                 End If
 
-            Case 3 ' Audio
+            Case SWITCHING_MODE_A ' Audio
                 If numOUT1.Value = 0 Then
                     For i = 0 To stOutputMax - 1
                         If mChkInOutCh(numIN1.Value, i + 1) = True Then

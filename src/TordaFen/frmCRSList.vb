@@ -35,7 +35,7 @@ Public Class frmCRSList
         Next
 
         Select Case stMachineType
-            Case 21, 23 'V4,IXMETOR
+            Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                 'OUT1-XXを追加
                 For i = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
                     dc = New DataGridViewComboBoxColumn
@@ -85,7 +85,7 @@ Public Class frmCRSList
         grdCRS.Rows.Clear()
         With grdCRS.Rows
             Select Case stMachineType
-                Case 21, 23 'V4,IXMETOR
+                Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                     For i = 0 To stCrossPointMax - 1 '指定数分
                         Select Case CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax))
                             Case 1
@@ -209,7 +209,7 @@ Public Class frmCRSList
         gCrossPoint(i).NameDown = grdCRS.Rows(i).Cells(2).Value
 
         Select Case stMachineType
-            Case 21, 23 'V4,IXMETOR
+            Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                 For j = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1 '16
                     gCrossPoint(i).Video(j) = grdCRS.Rows(i).Cells(4 + (j * 2)).Value
                     gCrossPoint(i).Audio(j) = grdCRS.Rows(i).Cells(5 + (j * 2)).Value
@@ -264,7 +264,7 @@ Public Class frmCRSList
         gCrossPoint(i).NameDown = ""
 
         Select Case stMachineType
-            Case 21, 23 'V4,IXMETOR
+            Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                 ' The model is cleared for the same number of outputs as the grid has pairs, so
                 ' both hold -1 for this crosspoint.
                 For j = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1 '16
@@ -290,9 +290,9 @@ Public Class frmCRSList
     '　　　　：e       イベント発生時情報
     '　戻り値：なし
     '----------------------------------------------------------------------------
-    Private Sub frmPattenList_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+    Private Sub frmCRSList_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         ' Clears the open flag set in Load, so the dialog can be opened again.
-        gTaskFlag(32) = False
+        gTaskFlag(TASK_CRSLIST) = False
     End Sub
 
     '----------------------------------------------------------------------------
@@ -311,7 +311,7 @@ Public Class frmCRSList
         Next
 
     End Sub
-    Private Sub frmPattenList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCRSList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 
         Try
@@ -329,7 +329,7 @@ Public Class frmCRSList
                 gCrossPoint(i).NameDown = stName((i * 2) + 40)
             Next
             ' Marks this dialog as open. The Disposed handler clears the same flag.
-            gTaskFlag(32) = True
+            gTaskFlag(TASK_CRSLIST) = True
             Call DisplayPtnList()
             Call mClearDiffFlag(DiffFlag, btnApply)
             ' No copy source exists until Copy is used. Paste and Escape treat -1 as "nothing
@@ -561,7 +561,7 @@ Public Class frmCRSList
         BackPtnString = "@ECM," & CStr(pNo)
 
         Select Case stMachineType
-            Case 21, 23 'V4,IXMETOR
+            Case IXMETOR_6203, IXMETOR_6206 'V4,IXMETOR
                 For i = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1 '16
                     BackPtnString = BackPtnString & "," & gCrossPoint(pNo - 1).Video(i) & "," & gCrossPoint(pNo - 1).Audio(i)
                 Next

@@ -67,8 +67,8 @@ Err:
 	End Sub
 
 
-	Private Sub frmPattenList_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-		gTaskFlag(32) = False
+	Private Sub frmCRSListEX32_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+		gTaskFlag(TASK_CRSLIST) = False
 	End Sub
 
 	Private Sub コピーToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -101,7 +101,7 @@ Err:
 		If LoadFlag <> 2 Then Exit Sub
 	End Sub
 
-	Private Sub frmPresetMemoryList_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+	Private Sub frmCRSListEX32_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
 		Dim j As Integer
 
@@ -121,7 +121,7 @@ Err:
 		Call EscapeFlag()
 
 		' Stays set while this form exists; the Disposed handler clears it.
-		gTaskFlag(32) = True
+		gTaskFlag(TASK_CRSLIST) = True
 		LoadFlag = 2
 	End Sub
 

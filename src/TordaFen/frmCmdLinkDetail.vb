@@ -22,7 +22,7 @@ Public Class frmCmdLinkDetail
         End With
     End Sub
 
-    Private Sub frmCmdLinkDatail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCmdLinkDetail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         LoadFlag = 0
 
@@ -198,7 +198,7 @@ Public Class frmCmdLinkDetail
             cmdNo = selCmd.Index
         Next selCmd
 
-        If gTaskFlag(3) Then
+        If gTaskFlag(TASK_CMDEDIT) Then
             frmCmd元.Select()
         Else
             gCmdEditNo = cmdNo

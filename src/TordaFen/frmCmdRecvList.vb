@@ -107,8 +107,8 @@ Public Class frmCmdRecvList
     '--------------------------------------------------------------------------------------------------------------------------------
     '　終了となったときの処理
     '--------------------------------------------------------------------------------------------------------------------------------
-    Private Sub frmRecvCmdList_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
-        gTaskFlag(4) = False
+    Private Sub frmCmdRecvList_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        gTaskFlag(TASK_RECVLIST) = False
 
         If (frmMainPanel.Enabled = False) Then
             frmMainPanel.Enabled = True
@@ -119,12 +119,12 @@ Public Class frmCmdRecvList
     '--------------------------------------------------------------------------------------------------------------------------------
     '　起動時の処理
     '--------------------------------------------------------------------------------------------------------------------------------
-    Private Sub frmRecvCmdList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCmdRecvList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim i As Integer
 
         LoadFlag = 0
         ' Set while this dialog is open and cleared again in the Disposed handler.
-        gTaskFlag(4) = True
+        gTaskFlag(TASK_RECVLIST) = True
 
         For i = 0 To 31
             stDiffFlag(i) = False

@@ -53,12 +53,12 @@ Public Class frmOptions
         Return result
     End Function
 
-    Private Sub frmDisplay_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub frmOptions_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Try
             ' Pairs with the True set in Load, so the flag is cleared once the form is disposed.
-            gTaskFlag(29) = False
+            gTaskFlag(TASK_OPTION) = False
         Catch ex As Exception
-            Console.Write("frmDisplay_Disposed Error = " & ex.Message)
+            Console.Write("frmOptions_Disposed Error = " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -121,13 +121,13 @@ Public Class frmOptions
             ' disables it. The overlay and function-assign command boxes are disabled for every
             ' type.
             Select Case stMachineType
-                Case 21, 22, 23, 24
+                Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                     '切換対応機器：マルチメデイア表示
 
                     chkTFunctionAssignCommand.Enabled = False
                     chkTOverlayBitmap.Enabled = False
 
-                Case 26
+                Case IXMETOR_701AMP
 
                     'Pinp1画面利用
                     chkTVideoFunction.Text = My.Resources.PinP
@@ -144,7 +144,7 @@ Public Class frmOptions
 
             ' Runs after the Select, so type 16 disables chkMTCmd even when stCommandFlag enabled
             ' it.
-            If stMachineType = 16 Then
+            If stMachineType = IXMETOR_EX32 Then
                 '対象機器：ビデオサーバーの時の機能制限
                 chkMTCmd.Enabled = False
                 chkMTCRSLoad.Enabled = False
@@ -223,7 +223,7 @@ Public Class frmOptions
         End Try
     End Sub
 
-    Private Sub frmDisplay_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' The form stays disabled until its first Paint, so no clicks or keys reach the
             ' controls before then.
@@ -233,9 +233,9 @@ Public Class frmOptions
             DisplayLoad()
             ' DisplayLoad catches its own errors, so this flag is set even when loading fails
             ' partway.
-            gTaskFlag(29) = True
+            gTaskFlag(TASK_OPTION) = True
         Catch ex As Exception
-            Console.Write("frmDisplay_Load Error =" & ex.Message)
+            Console.Write("frmOptions_Load Error =" & ex.Message)
 
         End Try
     End Sub

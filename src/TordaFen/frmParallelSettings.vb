@@ -79,7 +79,7 @@ Public Class frmParallelSettings
 
     End Function
 
-    Private Sub frmTallySettings_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmParallelSettings_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
             GetCommandMe()
             LoadFlag = 0
@@ -99,7 +99,7 @@ Public Class frmParallelSettings
             ' echo back as SET commands.
             LoadFlag = 2
         Catch ex As Exception
-            Console.Write("frmTallySettings_Load Error=" & ex.Message)
+            Console.Write("frmParallelSettings_Load Error=" & ex.Message)
         End Try
     End Sub
 

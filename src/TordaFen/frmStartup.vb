@@ -61,9 +61,9 @@ Public Class frmStartup
         SMUSend = rMsg
     End Function
 
-    Private Sub frmCrossPointStartup_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub frmStartup_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         ' Cleared even when Load exited early and never set it.
-        gTaskFlag(37) = False
+        gTaskFlag(TASK_POWER) = False
     End Sub
 
     Private Sub frmStartup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -79,15 +79,15 @@ Public Class frmStartup
         Me.Size = New Size(297, 350)
         If gGIVFlag = True Then
             wMsg = mSendMessage("@GMU", True, 3, True, True)
-            ' An empty @GMU reply leaves LoadFlag at 0 and gTaskFlag(37) unset. Apply, OK and
+            ' An empty @GMU reply leaves LoadFlag at 0 and gTaskFlag(TASK_POWER) unset. Apply, OK and
             ' Cancel then do nothing.
             If wMsg = "" Then Exit Sub
         End If
-        gTaskFlag(37) = True
+        gTaskFlag(TASK_POWER) = True
         Select Case stMachineType
             ' Type 10 has 18 presets: opt9 is hidden and left out, so the numbers shift down after
             ' opt8.
-            Case 10
+            Case IXMETOR_804FD
                 wOpt(0) = opt1
                 wOpt(1) = opt2
                 wOpt(2) = opt3
@@ -110,7 +110,7 @@ Public Class frmStartup
                 opt9.Visible = False
             ' Types 12-15 have 17 presets: opt8 and opt9 are hidden and left out, so opt10 becomes
             ' memory 8.
-            Case 12, 13, 14, 15
+            Case IXMETOR_702, IXMETOR_701, IXMETOR_502, IXMETOR_501
                 wOpt(0) = opt1
                 wOpt(1) = opt2
                 wOpt(2) = opt3
@@ -131,7 +131,7 @@ Public Class frmStartup
                 wOptCnt = 17
                 opt8.Visible = False
                 opt9.Visible = False
-            Case 21, 22, 23, 24
+            Case IXMETOR_6203, IXMETOR_6204, IXMETOR_6206, IXMETOR_6208
                 wOpt(0) = opt1
                 wOpt(1) = opt2
                 wOpt(2) = opt3

@@ -7,15 +7,15 @@ Public Class frmUserShare
     Private DiffFlag As Boolean = False
 
     'デストラクタ
-    Private Sub frmSettingFile_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frmUserShare_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Clears the open mark set at the end of Load.
-        gTaskFlag(39) = False
+        gTaskFlag(TASK_SETTINGFILE) = False
     End Sub
 
     ''' <summary>
     ''' フォームロード
     ''' </summary>
-    Private Sub frmSettingFile_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUserShare_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             DiffFlag = False
             LoadFlag = 0
@@ -38,13 +38,13 @@ Public Class frmUserShare
                 Button1.Enabled = False
             End If
 
-            gTaskFlag(39) = True
+            gTaskFlag(TASK_SETTINGFILE) = True
 
             ' Only a completed Load enables the button, checkbox and Cancel handlers.
             LoadFlag = 2
 
         Catch ex As Exception
-            Console.Write("frmSettingFile_Load Error !!! " & ex.Message)
+            Console.Write("frmUserShare_Load Error !!! " & ex.Message)
         End Try
     End Sub
 

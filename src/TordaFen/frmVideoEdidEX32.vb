@@ -13,7 +13,7 @@ Public Class frmVideoEdidEX32
         Call GetEdidCommand()
         Call SetControl()
 
-        gTaskFlag(27) = True
+        gTaskFlag(TASK_VIDEO_EDID) = True
     End Sub
 
     Private Sub SetControl()
@@ -80,7 +80,7 @@ Public Class frmVideoEdidEX32
             For i As Integer = 0 To stInputMax - 1
                 ' Each input board serves four inputs. For example, i = 5 checks board 1 and sends
                 ' input number 6.
-                If gStatus.InWearing(i \ 4) = 1 Then
+                If gStatus.InWearing(i \ 4) = INPUT_DIGITAL Then
                     If InStr(mSendMessage("@GAF," & (i + 1), True, 3, False, True), "@GAF") = 0 Then Exit Function
                     If InStr(mSendMessage("@GSP," & (i + 1), True, 3, False, True), "@GSP") = 0 Then Exit Function
                 End If
@@ -94,7 +94,7 @@ Public Class frmVideoEdidEX32
 #Region " Thread 상태플래그 설정 "
 
     Private Sub frmVideoEdidEX32_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
-        gTaskFlag(27) = False
+        gTaskFlag(TASK_VIDEO_EDID) = False
     End Sub
 
 #End Region

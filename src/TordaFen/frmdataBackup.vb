@@ -35,19 +35,19 @@ Public Class frmdataBackup
         End If
     End Sub
 
-    Private Sub frmBackupALL_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
-        gTaskFlag(7) = False
+    Private Sub frmdataBackup_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        gTaskFlag(TASK_BACKUP) = False
 
     End Sub
 
-    Private Sub frmBackupALL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmdataBackup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This flag stays set while the form exists and is cleared in Disposed.
-        gTaskFlag(7) = True
+        gTaskFlag(TASK_BACKUP) = True
         '
         txFileName.Text = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\backup.txt"
         '
         Select Case stMachineType
-            Case 10
+            Case IXMETOR_804FD
                 chkUnitData.Enabled = False
             Case Else
                 chkUnitData.Enabled = True
@@ -151,7 +151,7 @@ Public Class frmdataBackup
             ' Type 10 has no unit data group, so each later group moves down one slot. The bit
             ' positions the device reads change with the model.
             Select Case stMachineType
-                Case 10
+                Case IXMETOR_804FD
                     myMessage(2) = IIf(chkPresetMemory.Checked = True, 1, 0)
                     myMessage(3) = IIf(chkInputVideo.Checked = True, 1, 0)
                     myMessage(4) = IIf(chkCrossPoint.Checked = True, 1, 0)

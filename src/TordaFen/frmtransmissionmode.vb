@@ -139,7 +139,7 @@ Public Class frmtransmissionmode
         Dim result As String = ""
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 result = GetParameterBRIVIRIOCommandSetTransmitterSendChannelInIXMETOR6208()
             Case Else
         End Select
@@ -188,7 +188,7 @@ Public Class frmtransmissionmode
         Dim result As String = ""
 
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 result = GetParameterBRIVIRIOCommandSetTransmitterReceiveChannelInIXMETOR6208()
             Case Else
         End Select
@@ -238,7 +238,7 @@ Public Class frmtransmissionmode
     Private Function GetParameterBRIVIRIOCommandSetTransmissionMode() As String
         Dim result As String = ""
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 result = GetParameterBRIVIRIOCommandSetTransmissionModeIn6208()
             Case Else
         End Select
@@ -256,7 +256,7 @@ Public Class frmtransmissionmode
 
         Return result
     End Function
-    Private Sub frmip_disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+    Private Sub frmtransmissionmode_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
         ' 起動したタスクの抹消
         ' 画面を閉じた時に呼ばれる
         gTaskFlag(6) = False
@@ -396,7 +396,7 @@ Public Class frmtransmissionmode
     '
     '
     ' =============================================================================
-    Private Sub frmip_paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
+    Private Sub frmtransmissionmode_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
         ' This branch runs only on the first Paint. Clearing the difference flag here discards
         ' anything flagged while loading, so only operator edits count as changes.
         If loadflag <> 2 Then
@@ -535,7 +535,7 @@ Public Class frmtransmissionmode
         Dim count As Integer = 0
         ' 機種ごとのループ数が異なるため機種ごとのLoop制御をする
         Select Case stMachineType
-            Case 21 To 24
+            Case IXMETOR_6203 To IXMETOR_6208
                 count = CountTransmissionChannelInIXMETOR6208()
             Case Else
         End Select
