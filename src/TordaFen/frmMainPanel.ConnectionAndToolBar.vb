@@ -160,7 +160,7 @@ Partial Public Class frmMainPanel
                 Dim reply As String
                 reply = mSendMessage("@GIV", True, 10, True, pMsgFlag)
                 ' Success depends on gGIVFlag, which is cleared above and can only be set while
-                ' the @GIV reply is handled, not on reply.
+                ' the @GIV reply is handled, not on the text returned in reply.
                 If gGIVFlag = True Then
                     Timer1.Enabled = True
                     gTimeOutFlag = False
