@@ -30,4 +30,13 @@ Public Class TypesTests
         End Using
     End Sub
 
+    ' List chunking and window priority groups.
+    ' Ten items by four give two full chunks and one of the last two items.
+    <Fact>
+    Public Sub DivideKeepsTheTrailingItems()
+        Dim chunks = ListExtension.Divide(Enumerable.Range(1, 10).ToList(), 4)
+        Assert.Equal({4, 4, 2}, chunks.Select(Function(c) c.Count))
+        Assert.Equal({9, 10}, chunks.Last())
+    End Sub
+
 End Class

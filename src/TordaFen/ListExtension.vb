@@ -37,11 +37,11 @@ Public Class ListExtension
     End Function
 
     ''' <summary>
-    ''' The chunk count is Count / dividesize rounded to an Integer. 11 items by 4 give 3 chunks (4,
-    ''' 4, 3). 10 by 4 gives 2.5, rounded to 2, so the last 2 items are left out.
+    ''' The chunk count is Count / dividesize rounded up. 11 items by 4 give 3 chunks (4, 4, 3), and
+    ''' 10 by 4 give 3 chunks (4, 4, 2).
     ''' </summary>
     Public Shared Function Divide(Of T)(target As List(Of T), dividesize As Integer) As List(Of List(Of T))
-        Dim capacity As Integer = target.Count / dividesize
+        Dim capacity As Integer = Math.Ceiling(target.Count / dividesize)
         Dim result As List(Of List(Of T)) = New List(Of List(Of T))(capacity)
         For i As Integer = 0 To capacity - 1
             Dim index As Integer = i * dividesize
