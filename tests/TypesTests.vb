@@ -39,4 +39,19 @@ Public Class TypesTests
         Assert.Equal({9, 10}, chunks.Last())
     End Sub
 
+    ' An updater built from 8 outputs in groups of 4 brings window 3 to the front of windows 1-4 and
+    ' sends the new order to the unit, which reads it back.
+    <Fact>
+    Public Sub UpdaterBuiltFromCountsBringsAWindowToFront()
+        Using dev As New StandInDevice(IXMETOR_6208)
+            FormsTests.Connect(IXMETOR_6208)
+            Dim updater As New WindowPriorityUpdater(8, 4)
+            updater.BringToFrontWindow(3)
+            Array.Clear(gVideoFunction.WindowPriority, 0, 8)
+            mSendMessage("@GPR", True, 3, True, False)
+            mClose()
+            Assert.Equal({2, 3, 1, 4, 1, 2, 3, 4}, gVideoFunction.WindowPriority.Take(8))
+        End Using
+    End Sub
+
 End Class

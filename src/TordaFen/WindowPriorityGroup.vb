@@ -19,7 +19,11 @@ Public Class WindowPriorityGroup
     Private Property Priorities As List(Of WindowPriority)
 
     Public Sub New(initStart As Integer, initPriorityCount As Integer)
+        Start = initStart
         Priorities = New List(Of WindowPriority)
+        For i As Integer = 0 To initPriorityCount - 1
+            Priorities.Add(New WindowPriority(initStart + i, i + 1))
+        Next
     End Sub
     Public Sub New(initList As List(Of WindowPriority))
         Priorities = New List(Of WindowPriority)
