@@ -128,6 +128,21 @@ Public Class CommandTests
         End Using
     End Sub
 
+    ' A device value outside a control's range (encoder step 0) still leaves the settings editable.
+    <Fact>
+    Public Sub ParallelSettingsSendAfterAValueOutOfRange()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev = Device(9)
+            Ask("@SPP,0")
+            Using p As New frmParallelSettings
+                p.Show()
+                p.cmbLockSetting.SelectedIndex = 1
+            End Using
+            Assert.Equal("@GPL,1", Ask("@GPL"))
+            mClose()
+        End Using
+    End Sub
+
     ' Each judge the reply editor offers is the name the reply list shows for the index sent (@SRC).
     <Fact>
     Public Sub ReplyJudgeReadsAsTheListNamesIt()

@@ -2,8 +2,8 @@ Namespace TELVATO
 Public Class frmParallelSettings
 
     ''' <summary>
-    ''' Stays 0 while the controls are filled from the device. It is set to 2 only once all are
-    ''' filled, and every handler below sends nothing unless it is 2.
+    ''' Stays 0 while the controls are filled from the device. It is set to 2 once all are
+    ''' filled or a fill has failed, and every handler below sends nothing unless it is 2.
     ''' </summary>
     Private LoadFlag As Integer
     Private rMsg As String
@@ -72,7 +72,7 @@ Public Class frmParallelSettings
             ' they return before sending, so loading does not write the values back to the device.
             LoadFlag = 0
             ' An index outside the items, or a value outside the control's range (1 to 50 here, 0
-            ' to 300 for the filters), throws, and the Catch leaves LoadFlag at 0.
+            ' to 300 for the filters), throws, and the Catch sets LoadFlag to 2.
             cmbAudioVolume.SelectedIndex = gParallelSettings.AudioVolumeSwitch
             numRotaryEncoder.Value = gParallelSettings.RotalyEncoder
             cmbLockSetting.SelectedIndex = gParallelSettings.LockSetting
@@ -85,6 +85,7 @@ Public Class frmParallelSettings
 
         Catch ex As Exception
             Console.Write("frmTallySettings_Load Error=" & ex.Message())
+            LoadFlag = 2
         End Try
     End Sub
 

@@ -85,8 +85,8 @@ Public Class frmParallelSettings
             LoadFlag = 0
 
             ' An index or value outside a control's range throws here: the combos allow 0..item
-            ' count - 1, the encoder step 1..50, and each filter 0..300. The Catch then leaves
-            ' LoadFlag at 0, so no change is sent and OK does not close the form.
+            ' count - 1, the encoder step 1..50, and each filter 0..300. The Catch then sets
+            ' LoadFlag to 2, so a change is still sent and OK still closes the form.
             cmbAudioVolume.SelectedIndex = Module1.gParallelSettings.AudioVolumeSwitch
             numRotaryEncoder.Value = Module1.gParallelSettings.RotalyEncoder
             cmbLockSetting.SelectedIndex = Module1.gParallelSettings.LockSetting
@@ -95,11 +95,12 @@ Public Class frmParallelSettings
             NumSwitchFilter.Value = Module1.gParallelSettings.SwitchFilter
             NumRotaryEncoderFilter.Value = Module1.gParallelSettings.RotaryEncoderFilter
 
-            ' Set only after every control holds the loaded value, so those assignments do not
+            ' Set after every control holds the loaded value, so those assignments do not
             ' echo back as SET commands.
             LoadFlag = 2
         Catch ex As Exception
             Console.Write("frmParallelSettings_Load Error=" & ex.Message)
+            LoadFlag = 2
         End Try
     End Sub
 
