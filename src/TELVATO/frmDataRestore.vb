@@ -145,7 +145,9 @@ Partial Public Class frmDataRestore
 
             SW.Close()
 
-            LoadMe = True
+            ' The older layout fills no wMemory line, and wMemory(1) is all that MyRestoreALL
+            ' sends, so it cannot be restored and counts as a failed load.
+            LoadMe = False
             Exit Try
 
         Catch ex As Exception
@@ -215,7 +217,7 @@ Partial Public Class frmDataRestore
                 End If
             End If
 
-            ' This is also False on a model mismatch or a malformed file.
+            ' This is also False on a model mismatch, a malformed file or the older layout.
             If LoadMe(TextBox1.Text) = False Then
                 If MsgBox(My.Resources.STR030, MsgBoxStyle.Critical) <> 0 Then
                     Exit Try
