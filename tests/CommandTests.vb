@@ -189,4 +189,25 @@ Public Class CommandTests
         End Using
     End Sub
 
+    ' Save paths whose set command the device did not take.
+
+    ' The device is gone when the link chain is applied: the chain is not taken as saved.
+    <Fact>
+    Public Sub CommandLinkDetailKeepsAChainTheDeviceDidNotTake()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev = Device(9)
+            gLinkCmdNo = 1 : gLinkCmdName = "Tgl 1" : gLinkCmdMemo = "" : gLinkCmdSetFlag = False
+            For i = 0 To 9 : gLinkCmd(i) = 0 : Next
+            Using d As New frmCmdLinkDetail
+                d.Show()
+                d.btnAdd.PerformClick()
+                dev.Dispose()
+                d.btnApply.PerformClick()
+                Assert.False(gLinkCmdSetFlag)
+                Assert.True(d.btnApply.Enabled)
+            End Using
+            mClose()
+        End Using
+    End Sub
+
 End Class

@@ -245,7 +245,8 @@ Public Class frmCmdLinkDetail
             End If
         Next
 
-        SendSCC(gLinkCmdNo)
+        ' A chain the device did not take (no reply) is not saved: the change is kept.
+        If SendSCC(gLinkCmdNo) = "" Then Return Ret
 
         gLinkCmdSetFlag = True
 
