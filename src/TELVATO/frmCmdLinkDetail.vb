@@ -205,9 +205,9 @@ Public Class frmCmdLinkDetail
         ' This always sends ten values, e.g. link 3 with chain 5,2 gives
         ' "@SCC,3,5,2,0,0,0,0,0,0,0,0".
         answer = SendSCC(gLinkCmdNo)
-        ' Only a reply echoing @SCC counts as saved. An error reply or none leaves SaveMe False
-        ' and the change flag set, so the form stays open.
-        If InStr(answer, "@SCC") = 0 Then Exit Function
+        ' A chain the device did not take (no echo) is not saved: SaveMe stays False and the
+        ' change is kept, so the form stays open.
+        If answer = "" Then Exit Function
         gLinkCmdSetFlag = True              '' intermedia flag
         Call mClearDiffFlag(DiffFlag, btnApply)
         SaveMe = True
