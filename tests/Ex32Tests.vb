@@ -64,4 +64,26 @@ Public Class Ex32Tests
             End Try
         End Using
     End Sub
+
+    ' The crosspoint edit list reports a deleted preset as saved only when the unit echoes its @ECM:
+    ' a unit that leaves the save unanswered gets no "saved" message.
+    <Fact>
+    Public Sub PresetListReportsNoSaveTheUnitLeftUnanswered()
+        Using dev As New StandInDevice(16)
+            Dim main = ConnectTests.Start(dev)
+            Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            Try
+                Dim f As New frmCRSListEX32
+                f.Show()
+                silent.Start()
+                stPort = CType(silent.LocalEndpoint, Net.IPEndPoint).Port
+                Dim texts = FormsTests.AnswerMessageBoxes(Sub() f.btnDelete.PerformClick())
+                f.Dispose()
+                Assert.Equal({My.Resources.STR034}, texts)
+            Finally
+                silent.Stop()
+                main.Close()
+            End Try
+        End Using
+    End Sub
 End Class

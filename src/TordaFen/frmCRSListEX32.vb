@@ -345,7 +345,7 @@ Err:
 		Next
 
 		sBuf = mSendMessage(sSend, True, 3, True, True)
-		If InStr(sSend, sBuf) = 0 Then
+		If InStr(sBuf, sSend) = 0 Then
 			Call mClose()
 			Exit Function
 		End If
