@@ -86,4 +86,29 @@ Public Class Ex32Tests
             End Try
         End Using
     End Sub
+
+    ' Pasting preset 1 onto preset 2 and then deleting preset 2 leaves preset 1's routing as the
+    ' unit holds it, which the edit dialog then shows.
+    <Fact>
+    Public Sub PresetListDeleteOfAPastedPresetKeepsTheCopiedOne()
+        Using dev As New StandInDevice(16)
+            Dim main = ConnectTests.Start(dev)
+            Try
+                mSendMessage("@ECM,1," & String.Join(",", Enumerable.Repeat("3,3", 32)), True, 3, True, False)
+                Dim f As New frmCRSListEX32
+                f.Show()
+                FormsTests.AnswerMessageBoxes(Sub()
+                                                  f.grdPresetMemory.CurrentCell = f.grdPresetMemory(0, 0)
+                                                  f.btnCopy.PerformClick()
+                                                  f.grdPresetMemory.CurrentCell = f.grdPresetMemory(0, 1)
+                                                  f.btnPaste.PerformClick()
+                                                  f.btnDelete.PerformClick()
+                                              End Sub)
+                f.Dispose()
+                Assert.Equal({3, 3}, {gCrossPoint(0).Video(0), gCrossPoint(0).Audio(31)})
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
 End Class

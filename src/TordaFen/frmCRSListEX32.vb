@@ -272,7 +272,7 @@ Err:
 			grdPresetMemory.Rows(i).Cells(j).Value = grdPresetMemory.Rows(stCopyRow).Cells(j).Value
 		Next
 		'Update
-		gCrossPoint(i) = gCrossPoint(stCopyRow)
+		gCrossPoint(i).Copy(gCrossPoint(stCopyRow))
 
 		CrossPointTable.SetNameDisplayFlag(IIf(grdPresetMemory.Rows(i).Cells(1).Value = "○", True, False), i + 1)
 		CrossPointTable.SetNameUp(grdPresetMemory.Rows(i).Cells(2).Value, i + 1)
