@@ -65,8 +65,8 @@ Public Class Ex32Tests
         End Using
     End Sub
 
-    ' The crosspoint edit list reports a deleted preset as saved only when the unit echoes its @ECM:
-    ' a unit that leaves the save unanswered gets no "saved" message.
+    ' The crosspoint edit list and its edit dialog report a preset as saved only when the unit echoes
+    ' its @ECM: a unit that leaves the save unanswered gets no "saved" message.
     <Fact>
     Public Sub PresetListReportsNoSaveTheUnitLeftUnanswered()
         Using dev As New StandInDevice(16)
@@ -107,6 +107,29 @@ Public Class Ex32Tests
                 f.Dispose()
                 Assert.Equal({3, 3}, {gCrossPoint(0).Video(0), gCrossPoint(0).Audio(31)})
             Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PresetEditReportsSaveFailedTheUnitLeftUnanswered()
+        Using dev As New StandInDevice(16)
+            Dim main = ConnectTests.Start(dev)
+            Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            Try
+                gPresetMemoryNo = 1
+                Dim f As New frmCRSEditEX32
+                f.Show()
+                f.Refresh()
+                mClose()
+                silent.Start()
+                stPort = CType(silent.LocalEndpoint, Net.IPEndPoint).Port
+                Dim texts = FormsTests.AnswerMessageBoxes(Sub() f.btnApply.PerformClick())
+                f.Dispose()
+                Assert.Equal({My.Resources.STR003}, texts)
+            Finally
+                silent.Stop()
                 main.Close()
             End Try
         End Using

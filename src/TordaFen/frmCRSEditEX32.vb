@@ -194,10 +194,10 @@ Public Class frmCRSEditEX32
 
         mClose()
 
-        ' Success means the reply text occurs inside the sent command. Only then does the edited
-        ' copy replace the stored preset and the change flag clear, so a failed save leaves both
-        ' the table and the Apply state as they were.
-        If InStr(OutBuffer, RcvBuffer) Then
+        ' Success means the sent command occurs in the reply. Only then does the edited copy
+        ' replace the stored preset and the change flag clear, so a failed save leaves both the
+        ' table and the Apply state as they were.
+        If InStr(RcvBuffer, OutBuffer) Then
             gCrossPoint(gPresetMemoryNo - 1).Copy(stMemory)
             mClearDiffFlag(DiffFlag, btnApply)
             SaveMe = True
