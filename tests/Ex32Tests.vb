@@ -134,4 +134,21 @@ Public Class Ex32Tests
             End Try
         End Using
     End Sub
+
+    ' The panels of the EX32 video forms: EDID speakers, output timing and output effect.
+
+    ' Input 1's speakers fill the weight budget of 8: the EDID panel disables each box not ticked.
+    <Fact>
+    Public Sub EdidPanelDisablesTheSpeakersPastTheBudget()
+        Using dev As New StandInDevice(16)
+            FormsTests.Connect(16)
+            mSendMessage("@SSP,1,8,0,3,5,6", True, 3, True, False)
+            Using f As New frmVideoEdidEX32
+                f.Show()
+                Dim p = f.LayoutEDID.Controls.OfType(Of PanelInputEDID)().Single()
+                Assert.Equal({True, False}, {p.chkSp00.Enabled, p.chkSp01.Enabled})
+            End Using
+            mClose()
+        End Using
+    End Sub
 End Class

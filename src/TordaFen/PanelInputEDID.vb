@@ -59,6 +59,9 @@ Public Class PanelInputEDID
 
     Private Sub Initiarize()
         RemoveEventHandle()
+        ' stBox(n) is speaker box chkSpNN and stSpeekers the speaker count, which SetTagCount weighs.
+        stBox = {chkSp00, chkSp01, chkSp02, chkSp03, chkSp04, chkSp05, chkSp06, chkSp07, chkSp08, chkSp09, chkSp10}
+        stSpeekers = numSpeekers
 
         SetEDID(cmbEDID)
 
@@ -836,7 +839,8 @@ Public Class PanelInputEDID
     End Function
 
     ''' <summary>
-    ''' Sums the weights of the checked boxes and also writes that sum into stSpeekers.
+    ''' Sums the weights of the checked boxes and also writes that sum into stSpeekers. With
+    ''' nothing checked the sum is 0, and the speaker count keeps its value.
     ''' </summary>
     Private Function TagCount(ByVal ch As Integer) As Integer
         Dim pTagcount As Integer = 0
@@ -847,7 +851,7 @@ Public Class PanelInputEDID
                 pTagcount += stBox(i).Tag
             End If
         Next
-        If pTagcount >= 0 Then
+        If pTagcount > 0 Then
             stSpeekers.Value = pTagcount
         End If
 
