@@ -151,4 +151,48 @@ Public Class Ex32Tests
             mClose()
         End Using
     End Sub
+
+    ' The effect button's read-back of the brightness gets no reply: once the link is back, a
+    ' brightness change on the panel still reaches the unit.
+    <Fact>
+    Public Sub EffectPanelStillSendsAfterAnUnansweredReadBack()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        ' a unit that echoes each line but @GOB
+        Threading.Tasks.Task.Run(Sub()
+                                     Try
+                                         Do
+                                             Using c = l.AcceptTcpClient(), r As New IO.StreamReader(c.GetStream())
+                                                 Dim line = r.ReadLine()
+                                                 Do Until line Is Nothing
+                                                     Dim b = Text.Encoding.ASCII.GetBytes(If(line = "@GOB", "", line & vbCrLf))
+                                                     c.GetStream().Write(b, 0, b.Length)
+                                                     line = r.ReadLine()
+                                                 Loop
+                                             End Using
+                                         Loop
+                                     Catch ex As Exception
+                                     End Try
+                                 End Sub)
+        Try
+            stConnectFlag = False
+            stIP(0) = 127 : stIP(1) = 0 : stIP(2) = 0 : stIP(3) = 1
+            stPort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+            stMachineType = IXMETOR_EX32 : gGIVFlag = True : stDemoFlag = False : gTimeOutFlag = False : gSendFlag = False
+            Output(0) = New tagOutput
+            gStatus = New tagStatus : gStatus.OutWearing(0) = OutputBoard.Degital
+            Assert.True(mOpen())
+            Using host As New Form, p As New PanelOutputImageEffect
+                host.Controls.Add(p)
+                host.Show()
+                FormsTests.AnswerMessageBoxes(Sub() p.btnEffect.PerformClick())
+                gTimeOutFlag = False
+                p.numBri.Value = 110
+            End Using
+            Assert.Equal(110, Output(0).Brightness)
+        Finally
+            mClose()
+            l.Stop()
+        End Try
+    End Sub
 End Class

@@ -219,11 +219,10 @@ Public Class PanelOutputImageEffect : Implements IFromChannel
                     pConR.Value = CType(Output(pCh - 1).ContrastR, Decimal)
                     pConG.Value = CType(Output(pCh - 1).ContrastG, Decimal)
                     pConB.Value = CType(Output(pCh - 1).ContrastB, Decimal)
-                    ' Handlers are restored only when both the @GOB and @GOC replies are
-                    ' non-empty.
-                    Call SetEventHandler()
                 End If
             End If
+            ' Handlers are restored whether or not the @GOB and @GOC replies came back.
+            Call SetEventHandler()
         End If
 
         Return ret
