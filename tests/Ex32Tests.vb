@@ -152,6 +152,24 @@ Public Class Ex32Tests
         End Using
     End Sub
 
+    ' Output 1 runs at the automatic resolution and output 2 at a fixed one: the timing panel marks
+    ' with "*" the timing that output 1 runs at, and shows no timing for output 2.
+    <Fact>
+    Public Sub TimingPanelShowsTheTimingOfTheAutomaticResolutionOnly()
+        Using dev As New StandInDevice(16)
+            FormsTests.Connect(16)
+            mSendMessage("@SOT,2,5", True, 3, True, False)
+            Using f As New frmVideoOutputEX32
+                f.Show()
+                f.ListChannel.ListChannel.SelectedIndex = 1
+                Dim second = f.PanelOutputTiming1.lblResolution1.Text
+                f.ListChannel.ListChannel.SelectedIndex = 0
+                Assert.Equal({"", "*" & stAspectString(Output(0).ResolutionStatus - 1)}, {second, f.PanelOutputTiming1.lblResolution1.Text})
+            End Using
+            mClose()
+        End Using
+    End Sub
+
     ' The effect button's read-back of the brightness gets no reply: once the link is back, a
     ' brightness change on the panel still reaches the unit.
     <Fact>

@@ -82,12 +82,13 @@ Public Class PanelOutputTiming
         Try
             ' Visibility for type 16 is decided before any values are loaded.
             SetBoardMode()
-            'cmbResolution, lblResolution1のセットを行う。
-            SetcmbResolution(OrdinaryNumber, cmbResolution, lblResolution1, True)
             ' The list and wResolution are rebuilt before SelectedIndex is set, because the
             ' entries depend on the machine type and ModeSelect.
             LoadcmbResolution(cmbResolution)
             cmbResolution.SelectedIndex = GetResolutionCmbIndex(Output(Me.Index).Resolution)
+            'cmbResolution, lblResolution1のセットを行う。
+            ' The label is set from this channel's selection, so it follows the list.
+            SetcmbResolution(OrdinaryNumber, cmbResolution, lblResolution1, True)
             ' MonitorAspect is used directly as a list index and must be 0 to 5. If it is out of
             ' range, the exception stops the method here, and the controls below keep their old
             ' values.
