@@ -64,7 +64,7 @@ Public Class PanelOutputTiming
             End If
             For Each C In Me.GetInnerControllAll()
                 If TypeOf C Is ComboBox Then
-                    cmbResolution.DisableMouseWheel()
+                    C.DisableMouseWheel()
                 End If
             Next
             ReLoad()
