@@ -48,6 +48,24 @@ Public Class SSeriesVideoTests
         End Using
     End Sub
 
+    ' Type 26, input 1 partly left of the screen (position -300, size 1200): its panel loads.
+    <Fact>
+    Public Sub NegativeInputPositionLoadsIntoItsPanel()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(26)
+            FormsTests.Connect(26)
+            mSendMessage("@SNS,1,1200,600", True, 3, True, True)
+            mSendMessage("@SNP,1,-300,0", True, 3, True, True)
+            Call New IXMETOR701AMPVideoOutputQuery().GetVideoOutputFromUnit()
+            mClose()
+            Using p As New IXMETOR701AMPInputConnectorOutputImagePanel With {.Input = 1}
+                p.UpdateDisplay()
+                Assert.Equal(-300D, p.numInPosH.Value)
+            End Using
+        End Using
+    End Sub
+
     ' The EDID information tab of OUT1B shows that output's monitor status, not OUT1A's.
     <Fact>
     Public Sub EdidInformationOfOut1BShowsItsOwnStatus()

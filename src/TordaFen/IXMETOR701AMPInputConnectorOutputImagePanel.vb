@@ -195,9 +195,9 @@ Public Class IXMETOR701AMPInputConnectorOutputImagePanel
     End Sub
 
     Private Function GetHPositionMinimum()
-        ' This reads the size control, not the stored value. A size of 1920 gives a minimum of
-        ' -1920.
-        Return numInSizeH.Value * -1
+        ' This reads the stored size, as the vertical minimum does: the size control still holds
+        ' its old value while the panel loads. A size of 1920 gives a minimum of -1920.
+        Return gVideoInput.VideoInput(GetIndex).SizeH * -1
     End Function
     Private Function GetHPositionMaximum()
         ' ResolutionStatus is 1-based against stAspect, so status 1 reads stAspect(0).
