@@ -48,6 +48,23 @@ Public Class SSeriesVideoTests
         End Using
     End Sub
 
+    ' Output 2 at 1080p (@SOT,2,15): its Main2 window may be placed up to 1920, output 2's width.
+    <Fact>
+    Public Sub Main2PositionFollowsOutput2sResolution()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            mSendMessage("@SOT,2,15", True, 3, True, True)
+            Call New IXMETOR_SVideoOutputQuery().GetVideoOutputFromUnit()
+            mClose()
+            Using p As New IXMETOR701AMPMainAndPinPOutputImagePanel With {.ChannelNumber = 2, .PinPWindow = PinPWindow.Main}
+                p.UpdateDisplay()
+                Assert.Equal(1920D, p.NumPosH.Maximum)
+            End Using
+        End Using
+    End Sub
+
     ' Type 26, input 1 partly left of the screen (position -300, size 1200): its panel loads.
     <Fact>
     Public Sub NegativeInputPositionLoadsIntoItsPanel()

@@ -274,8 +274,9 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     End Function
 
     Private Function GetHPositionMaximum()
-        ' stAspect is indexed by ResolutionStatus - 1, so a status of 0 would give index -1.
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).H
+        ' stAspect is indexed by ResolutionStatus - 1, so a status of 0 would give index -1. Output
+        ' is indexed by window, so the output's timing is read from its channel's main window.
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H
     End Function
 
     Private Function GetVPositionMinimum()
@@ -283,26 +284,26 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     End Function
 
     Private Function GetVPositionMaximum()
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).V
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V
     End Function
 
     Private Function GetHSizeMinimum()
         ' The size range runs from a quarter to four times the output resolution. For example, H
         ' 1920 gives 480 to 7680. "/" divides as Double, so an H not divisible by 4 gives a
         ' fractional minimum.
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).H / 4
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H / 4
     End Function
 
     Private Function GetHSizeMaximum()
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).H * 4
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H * 4
     End Function
 
     Private Function GetVSizeMinimum()
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).V / 4
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V / 4
     End Function
 
     Private Function GetVSizeMaximum()
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).V * 4
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V * 4
     End Function
 
     Private Function GetMaskingLeftMinimum()
@@ -330,8 +331,8 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     Private Function GetMaskingRightMaximum()
         ' The right mask may not pass the window's right edge clipped to the screen. For example,
         ' PosH 1000, SizeH 1920 and H 1920 give 1920.
-        Return IIf(stAspect(Output(ChannelIndex).ResolutionStatus - 1).H < Output(WindowIndex).PosH + Output(WindowIndex).SizeH,
-                   stAspect(Output(ChannelIndex).ResolutionStatus - 1).H, Output(WindowIndex).PosH + Output(WindowIndex).SizeH)
+        Return IIf(stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H < Output(WindowIndex).PosH + Output(WindowIndex).SizeH,
+                   stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H, Output(WindowIndex).PosH + Output(WindowIndex).SizeH)
     End Function
 
     Private Function GetMaskingBottomMinimum()
@@ -341,8 +342,8 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     Private Function GetMaskingBottomMaximum()
         ' The bottom mask works the same way vertically: PosV + SizeV, capped at the output height
         ' V.
-        Return IIf(stAspect(Output(ChannelIndex).ResolutionStatus - 1).V < Output(WindowIndex).PosV + Output(WindowIndex).SizeV,
-                   stAspect(Output(ChannelIndex).ResolutionStatus - 1).V, Output(WindowIndex).PosV + Output(WindowIndex).SizeV)
+        Return IIf(stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V < Output(WindowIndex).PosV + Output(WindowIndex).SizeV,
+                   stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V, Output(WindowIndex).PosV + Output(WindowIndex).SizeV)
     End Function
 
     Private Sub btnAuto_Click(sender As Object, e As EventArgs) Handles btnAuto.Click
