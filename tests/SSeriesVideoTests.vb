@@ -83,6 +83,30 @@ Public Class SSeriesVideoTests
         End Using
     End Sub
 
+    ' A reset whose read-back gets no reply (the link timed out) leaves the panel's edits sent.
+    <Fact>
+    Public Sub PictureEditIsSentAfterAResetWithoutReply()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(27), f As New Form, p As New IXMETOR701AMPMainAndPinPPictureAdjustmentPanel With {.ChannelNumber = 2, .PinPWindow = PinPWindow.Main}
+            FormsTests.Connect(27)
+            f.Controls.Add(p)
+            f.Show()
+            p.UpdateDisplay()
+            gTimeOutFlag = True
+            FormsTests.AnswerMessageBoxes(Sub() p.btnEffect1.PerformClick())
+            gTimeOutFlag = False
+            Console.SetOut(log)
+            Try
+                p.numBrightness1.Value = If(p.numBrightness1.Value = 90, 91, 90)
+            Finally
+                Console.SetOut(out)
+                mClose()
+            End Try
+        End Using
+        Assert.Contains("Send:@SOB,", log.ToString())
+    End Sub
+
     ' The EDID information tab of OUT1B shows that output's monitor status, not OUT1A's.
     <Fact>
     Public Sub EdidInformationOfOut1BShowsItsOwnStatus()

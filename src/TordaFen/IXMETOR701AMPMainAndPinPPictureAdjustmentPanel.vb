@@ -262,7 +262,7 @@ Public Class IXMETOR701AMPMainAndPinPPictureAdjustmentPanel
         End If
         retVal = sndMsg
         ' Handlers are detached so the read-back values are not sent again. They are reattached
-        ' only when all three reads return non-empty replies.
+        ' after the reads, even when a reply comes back empty.
         Call RemoveEventHandler()
 
         '真の値を読み出し、反映する
@@ -279,10 +279,10 @@ Public Class IXMETOR701AMPMainAndPinPPictureAdjustmentPanel
                     pConG.Value = Output(pCh - 1).ContrastG
                     pConB.Value = Output(pCh - 1).ContrastB
                     pGamma.Value = Output(pCh - 1).Gamma / 10
-                    Call SetEventHandler()
                 End If
             End If
         End If
+        Call SetEventHandler()
         Return retVal
     End Function
 
