@@ -83,6 +83,27 @@ Public Class SSeriesVideoTests
         End Using
     End Sub
 
+    ' Resetting output 2's main picture (asked first) sends @ODC for that window, 3 (2 on the S-series).
+    <Fact>
+    Public Sub PictureResetOfMain2GoesToItsWindow()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(27), f As New Form, p As New IXMETOR701AMPMainAndPinPPictureAdjustmentPanel With {.ChannelNumber = 2, .PinPWindow = PinPWindow.Main}
+            FormsTests.Connect(27)
+            f.Controls.Add(p)
+            f.Show()
+            p.UpdateDisplay()
+            Console.SetOut(log)
+            Try
+                FormsTests.AnswerMessageBoxes(Sub() p.btnEffect1.PerformClick())
+            Finally
+                Console.SetOut(out)
+                mClose()
+            End Try
+        End Using
+        Assert.Contains("Send:@ODC,2" & Environment.NewLine, log.ToString())
+    End Sub
+
     ' A reset whose read-back gets no reply (the link timed out) leaves the panel's edits sent.
     <Fact>
     Public Sub PictureEditIsSentAfterAResetWithoutReply()

@@ -174,9 +174,8 @@ Public Class IXMETOR701AMPMainAndPinPPictureAdjustmentPanel
         If MsgBox(My.Resources.STR041, vbQuestion Or vbOKCancel) = vbCancel Then Exit Sub
 
         Dim num As Button = DirectCast(sender, Button)
-        ' The @ODC target comes from the button's Tag, not from GetNumber(). The Tag must convert
-        ' with CInt.
-        Dim ch As Integer = CInt(num.Tag)
+        ' The @ODC target is this panel's window, as for the other commands.
+        Dim ch As Integer = GetNumber()
 
         Dim numBri As NumericUpDown = numBrightness1
         Dim numConR As NumericUpDown = numContrastR1
