@@ -65,6 +65,28 @@ Public Class SSeriesVideoTests
         End Using
     End Sub
 
+    ' Output 1 at 1600x1200 (@SOT,1,13): moving Main1 to 1500, past its right mask (800), keeps the move
+    ' and ends with the masks in range (their limits clamped back and forth until the stack overflowed).
+    <Fact>
+    Public Sub Main1MovedPastItsRightMaskEndsInRange()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(27), p As New IXMETOR701AMPMainAndPinPOutputImagePanel With {.ChannelNumber = 1, .PinPWindow = PinPWindow.Main}
+            FormsTests.Connect(27)
+            mSendMessage("@SOT,1,13", True, 3, True, True)
+            Call New IXMETOR_SVideoOutputQuery().GetVideoOutputFromUnit()
+            p.UpdateDisplay()
+            Try
+                p.NumPosH.Value = 1500
+            Finally
+                mClose()
+            End Try
+            Assert.Equal(1500D, p.NumPosH.Value)
+            Assert.InRange(p.NumMaskLeft.Value, 0D, p.NumMaskRight.Value)
+            Assert.InRange(p.NumMaskRight.Value, p.NumMaskLeft.Value, 1600D)
+        End Using
+    End Sub
+
     ' Type 26, input 1 partly left of the screen (position -300, size 1200): its panel loads.
     <Fact>
     Public Sub NegativeInputPositionLoadsIntoItsPanel()

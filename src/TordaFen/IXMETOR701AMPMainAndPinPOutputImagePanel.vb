@@ -4,6 +4,7 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     Public Property ChannelNumber As Integer = 1
     Public Property PinPWindow As PinPWindow
     Private Property Command As New IXMETOR701AMPOutputImageCommand
+    Private mSettingLimits As Boolean
 
     Public Sub UpdateDisplay()
         LoadToControl()
@@ -173,19 +174,26 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     ''' <summary>
     ''' When a new Minimum or Maximum no longer holds the current Value, NumericUpDown moves Value
     ''' into range and raises ValueChanged. Called from a value handler, this can send another
-    ''' command to the unit.
+    ''' command to the unit. That handler's own call returns at once: the left and right mask
+    ''' limits can exclude each other, and would otherwise clamp back and forth without end.
     ''' </summary>
     Private Sub SetLimitToControls()
-        SetLimitToOutputSizeHControls()
-        SetLimitToOutputSizeVControls()
+        If mSettingLimits Then Exit Sub
+        mSettingLimits = True
+        Try
+            SetLimitToOutputSizeHControls()
+            SetLimitToOutputSizeVControls()
 
-        SetLimitToOutputMaskLeftControls()
-        SetLimitToOutputMaskTopControls()
-        SetLimitToOutputMaskRightControls()
-        SetLimitToOutputMaskBottomControls()
+            SetLimitToOutputMaskLeftControls()
+            SetLimitToOutputMaskTopControls()
+            SetLimitToOutputMaskRightControls()
+            SetLimitToOutputMaskBottomControls()
 
-        SetLimitToOutputPosHControls()
-        SetLimitToOutputPosVControls()
+            SetLimitToOutputPosHControls()
+            SetLimitToOutputPosVControls()
+        Finally
+            mSettingLimits = False
+        End Try
     End Sub
 
     Private Sub SetLimitToOutputPosHControls()
