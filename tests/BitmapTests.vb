@@ -144,6 +144,28 @@ Public Class BitmapTests
         End Using
     End Sub
 
+    ' Output 2 at 1080p (@SOT,2,15), output 1 at 800x600: on channel 2 the PinP form lets Main2 move
+    ' up to 1920, output 2's width (it took channel 1's PinP window's 800). The form sets windows 3
+    ' and 4 to priorities 2 and 1; the window order found is put back for the later tests.
+    <Fact>
+    Public Sub PinPFormMain2PositionFollowsOutput2sResolution()
+        Dim priorities = gVideoFunction.WindowPriority.ToArray()
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            mSendMessage("@SOT,2,15", True, 3, True, False)
+            mSendMessage("@SPI,2,1", True, 3, True, False)
+            mVideoRead()
+            Using f As New IXMETOR701AMPPinPForm
+                f.UpdateDisplay()
+                f.Show()
+                f.NumericUpDown1.Value = 2
+                mClose()
+                Assert.Equal(1920D, f.IxmeTor701AMPPinPPanel1.PinPSettingAllPanel1.PinPSettingPanel1.numLeft1.Maximum)
+            End Using
+        End Using
+        priorities.CopyTo(gVideoFunction.WindowPriority, 0)
+    End Sub
+
     ' Type 26: "quarter size" on the main window while no window is selected changes the window and
     ' the PinP panel refreshes without a selection.
     <Fact>

@@ -154,7 +154,7 @@ Public Class PinPSettingPanel
         ' Stored values outside the limits snap to the nearest limit instead of throwing.
         If Output(WindowIndex).PosH < -Output(WindowIndex).SizeH Then
             numLeft1.Value = numLeft1.Minimum
-        ElseIf Output(WindowIndex).PosH > stAspect(Output(ChannelIndex).ResolutionStatus - 1).H Then
+        ElseIf Output(WindowIndex).PosH > stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H Then
             numLeft1.Value = numLeft1.Maximum
         Else
             numLeft1.Value = Output(WindowIndex).PosH
@@ -164,7 +164,7 @@ Public Class PinPSettingPanel
     Private Sub SetTopToControl()
         If Output(WindowIndex).PosV < -Output(WindowIndex).SizeV Then
             numTop1.Value = numTop1.Minimum
-        ElseIf Output(WindowIndex).PosV > stAspect(Output(ChannelIndex).ResolutionStatus - 1).V Then
+        ElseIf Output(WindowIndex).PosV > stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V Then
             numTop1.Value = numTop1.Maximum
         Else
             numTop1.Value = Output(WindowIndex).PosV
@@ -200,17 +200,18 @@ Public Class PinPSettingPanel
         Output(WindowIndex).Calculation()
 
         'カレントの最小　最大値をセット
-        numWidth1.Minimum = Output(ChannelIndex).CalcResolution.H / 4
-        numWidth1.Maximum = Output(ChannelIndex).CalcResolution.H * 4
-        numHeight1.Minimum = Output(ChannelIndex).CalcResolution.V / 4
-        numHeight1.Maximum = Output(ChannelIndex).CalcResolution.V * 4
+        ' Output is indexed by window, so the output's timing is read from its channel's main window.
+        numWidth1.Minimum = Output(ChannelIndex * 2).CalcResolution.H / 4
+        numWidth1.Maximum = Output(ChannelIndex * 2).CalcResolution.H * 4
+        numHeight1.Minimum = Output(ChannelIndex * 2).CalcResolution.V / 4
+        numHeight1.Maximum = Output(ChannelIndex * 2).CalcResolution.V * 4
 
         ' The position limits depend on the window size, so they must be reset whenever the size
         ' changes.
         numLeft1.Minimum = Output(WindowIndex).SizeH * (-1)
-        numLeft1.Maximum = Output(ChannelIndex).CalcResolution.H
+        numLeft1.Maximum = Output(ChannelIndex * 2).CalcResolution.H
         numTop1.Minimum = Output(WindowIndex).SizeV * (-1)
-        numTop1.Maximum = Output(ChannelIndex).CalcResolution.V
+        numTop1.Maximum = Output(ChannelIndex * 2).CalcResolution.V
 
     End Sub
 
