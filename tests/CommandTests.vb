@@ -128,6 +128,21 @@ Public Class CommandTests
         End Using
     End Sub
 
+    ' A device value outside a control's range (encoder step 0) still leaves the settings editable.
+    <Fact>
+    Public Sub ParallelSettingsSendAfterAValueOutOfRange()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev = Device(9)
+            Ask("@SPP,0")
+            Using p As New frmParallelSettings
+                p.Show()
+                p.cmbLockSetting.SelectedIndex = 1
+            End Using
+            Assert.Equal("@GPL,1", Ask("@GPL"))
+            mClose()
+        End Using
+    End Sub
+
     ' Each judge the reply editor offers is the name the reply list shows for the index sent (@SRC).
     <Fact>
     Public Sub ReplyJudgeReadsAsTheListNamesIt()
@@ -170,6 +185,27 @@ Public Class CommandTests
                 f.btnApply.PerformClick()
             End Using
             Assert.Equal("@GTF,1,500", Ask("@GTF,1"))
+            mClose()
+        End Using
+    End Sub
+
+    ' Save paths whose set command the device did not take.
+
+    ' The device is gone when the link chain is applied: the chain is not taken as saved.
+    <Fact>
+    Public Sub CommandLinkDetailKeepsAChainTheDeviceDidNotTake()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Using dev = Device(9)
+            gLinkCmdNo = 1 : gLinkCmdName = "Tgl 1" : gLinkCmdMemo = "" : gLinkCmdSetFlag = False
+            For i = 0 To 9 : gLinkCmd(i) = 0 : Next
+            Using d As New frmCmdLinkDetail
+                d.Show()
+                d.btnAdd.PerformClick()
+                dev.Dispose()
+                d.btnApply.PerformClick()
+                Assert.False(gLinkCmdSetFlag)
+                Assert.True(d.btnApply.Enabled)
+            End Using
             mClose()
         End Using
     End Sub

@@ -48,6 +48,108 @@ Public Class SSeriesVideoTests
         End Using
     End Sub
 
+    ' Output 2 at 1080p (@SOT,2,15): its Main2 window may be placed up to 1920, output 2's width.
+    <Fact>
+    Public Sub Main2PositionFollowsOutput2sResolution()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(27)
+            FormsTests.Connect(27)
+            mSendMessage("@SOT,2,15", True, 3, True, True)
+            Call New IXMETOR_SVideoOutputQuery().GetVideoOutputFromUnit()
+            mClose()
+            Using p As New IXMETOR701AMPMainAndPinPOutputImagePanel With {.ChannelNumber = 2, .PinPWindow = PinPWindow.Main}
+                p.UpdateDisplay()
+                Assert.Equal(1920D, p.NumPosH.Maximum)
+            End Using
+        End Using
+    End Sub
+
+    ' Output 1 at 1600x1200 (@SOT,1,13): moving Main1 to 1500, past its right mask (800), keeps the move
+    ' and ends with the masks in range (their limits clamped back and forth until the stack overflowed).
+    <Fact>
+    Public Sub Main1MovedPastItsRightMaskEndsInRange()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(27), p As New IXMETOR701AMPMainAndPinPOutputImagePanel With {.ChannelNumber = 1, .PinPWindow = PinPWindow.Main}
+            FormsTests.Connect(27)
+            mSendMessage("@SOT,1,13", True, 3, True, True)
+            Call New IXMETOR_SVideoOutputQuery().GetVideoOutputFromUnit()
+            p.UpdateDisplay()
+            Try
+                p.NumPosH.Value = 1500
+            Finally
+                mClose()
+            End Try
+            Assert.Equal(1500D, p.NumPosH.Value)
+            Assert.InRange(p.NumMaskLeft.Value, 0D, p.NumMaskRight.Value)
+            Assert.InRange(p.NumMaskRight.Value, p.NumMaskLeft.Value, 1600D)
+        End Using
+    End Sub
+
+    ' Type 26, input 1 partly left of the screen (position -300, size 1200): its panel loads.
+    <Fact>
+    Public Sub NegativeInputPositionLoadsIntoItsPanel()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        mWorkClearData()
+        Using dev As New StandInDevice(26)
+            FormsTests.Connect(26)
+            mSendMessage("@SNS,1,1200,600", True, 3, True, True)
+            mSendMessage("@SNP,1,-300,0", True, 3, True, True)
+            Call New IXMETOR701AMPVideoOutputQuery().GetVideoOutputFromUnit()
+            mClose()
+            Using p As New IXMETOR701AMPInputConnectorOutputImagePanel With {.Input = 1}
+                p.UpdateDisplay()
+                Assert.Equal(-300D, p.numInPosH.Value)
+            End Using
+        End Using
+    End Sub
+
+    ' Resetting output 2's main picture (asked first) sends @ODC for that window, 3 (2 on the S-series).
+    <Fact>
+    Public Sub PictureResetOfMain2GoesToItsWindow()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(27), f As New Form, p As New IXMETOR701AMPMainAndPinPPictureAdjustmentPanel With {.ChannelNumber = 2, .PinPWindow = PinPWindow.Main}
+            FormsTests.Connect(27)
+            f.Controls.Add(p)
+            f.Show()
+            p.UpdateDisplay()
+            Console.SetOut(log)
+            Try
+                FormsTests.AnswerMessageBoxes(Sub() p.btnEffect1.PerformClick())
+            Finally
+                Console.SetOut(out)
+                mClose()
+            End Try
+        End Using
+        Assert.Contains("Send:@ODC,2" & Environment.NewLine, log.ToString())
+    End Sub
+
+    ' A reset whose read-back gets no reply (the link timed out) leaves the panel's edits sent.
+    <Fact>
+    Public Sub PictureEditIsSentAfterAResetWithoutReply()
+        If Environment.GetEnvironmentVariable("STANDIN_EXE") Is Nothing Then Return
+        Dim log As New IO.StringWriter, out = Console.Out
+        Using dev As New StandInDevice(27), f As New Form, p As New IXMETOR701AMPMainAndPinPPictureAdjustmentPanel With {.ChannelNumber = 2, .PinPWindow = PinPWindow.Main}
+            FormsTests.Connect(27)
+            f.Controls.Add(p)
+            f.Show()
+            p.UpdateDisplay()
+            gTimeOutFlag = True
+            FormsTests.AnswerMessageBoxes(Sub() p.btnEffect1.PerformClick())
+            gTimeOutFlag = False
+            Console.SetOut(log)
+            Try
+                p.numBrightness1.Value = If(p.numBrightness1.Value = 90, 91, 90)
+            Finally
+                Console.SetOut(out)
+                mClose()
+            End Try
+        End Using
+        Assert.Contains("Send:@SOB,", log.ToString())
+    End Sub
+
     ' The EDID information tab of OUT1B shows that output's monitor status, not OUT1A's.
     <Fact>
     Public Sub EdidInformationOfOut1BShowsItsOwnStatus()

@@ -205,6 +205,9 @@ Public Class frmCmdLinkDetail
         ' This always sends ten values, e.g. link 3 with chain 5,2 gives
         ' "@SCC,3,5,2,0,0,0,0,0,0,0,0".
         answer = SendSCC(gLinkCmdNo)
+        ' A chain the device did not take (no echo) is not saved: SaveMe stays False and the
+        ' change is kept, so the form stays open.
+        If answer = "" Then Exit Function
         gLinkCmdSetFlag = True              '' intermedia flag
         Call mClearDiffFlag(DiffFlag, btnApply)
         SaveMe = True

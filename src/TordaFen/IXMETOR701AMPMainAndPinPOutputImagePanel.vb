@@ -4,6 +4,7 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     Public Property ChannelNumber As Integer = 1
     Public Property PinPWindow As PinPWindow
     Private Property Command As New IXMETOR701AMPOutputImageCommand
+    Private mSettingLimits As Boolean
 
     Public Sub UpdateDisplay()
         LoadToControl()
@@ -173,19 +174,26 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     ''' <summary>
     ''' When a new Minimum or Maximum no longer holds the current Value, NumericUpDown moves Value
     ''' into range and raises ValueChanged. Called from a value handler, this can send another
-    ''' command to the unit.
+    ''' command to the unit. That handler's own call returns at once: the left and right mask
+    ''' limits can exclude each other, and would otherwise clamp back and forth without end.
     ''' </summary>
     Private Sub SetLimitToControls()
-        SetLimitToOutputSizeHControls()
-        SetLimitToOutputSizeVControls()
+        If mSettingLimits Then Exit Sub
+        mSettingLimits = True
+        Try
+            SetLimitToOutputSizeHControls()
+            SetLimitToOutputSizeVControls()
 
-        SetLimitToOutputMaskLeftControls()
-        SetLimitToOutputMaskTopControls()
-        SetLimitToOutputMaskRightControls()
-        SetLimitToOutputMaskBottomControls()
+            SetLimitToOutputMaskLeftControls()
+            SetLimitToOutputMaskTopControls()
+            SetLimitToOutputMaskRightControls()
+            SetLimitToOutputMaskBottomControls()
 
-        SetLimitToOutputPosHControls()
-        SetLimitToOutputPosVControls()
+            SetLimitToOutputPosHControls()
+            SetLimitToOutputPosVControls()
+        Finally
+            mSettingLimits = False
+        End Try
     End Sub
 
     Private Sub SetLimitToOutputPosHControls()
@@ -274,8 +282,9 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     End Function
 
     Private Function GetHPositionMaximum()
-        ' stAspect is indexed by ResolutionStatus - 1, so a status of 0 would give index -1.
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).H
+        ' stAspect is indexed by ResolutionStatus - 1, so a status of 0 would give index -1. Output
+        ' is indexed by window, so the output's timing is read from its channel's main window.
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H
     End Function
 
     Private Function GetVPositionMinimum()
@@ -283,26 +292,26 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     End Function
 
     Private Function GetVPositionMaximum()
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).V
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V
     End Function
 
     Private Function GetHSizeMinimum()
         ' The size range runs from a quarter to four times the output resolution. For example, H
         ' 1920 gives 480 to 7680. "/" divides as Double, so an H not divisible by 4 gives a
         ' fractional minimum.
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).H / 4
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H / 4
     End Function
 
     Private Function GetHSizeMaximum()
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).H * 4
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H * 4
     End Function
 
     Private Function GetVSizeMinimum()
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).V / 4
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V / 4
     End Function
 
     Private Function GetVSizeMaximum()
-        Return stAspect(Output(ChannelIndex).ResolutionStatus - 1).V * 4
+        Return stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V * 4
     End Function
 
     Private Function GetMaskingLeftMinimum()
@@ -330,8 +339,8 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     Private Function GetMaskingRightMaximum()
         ' The right mask may not pass the window's right edge clipped to the screen. For example,
         ' PosH 1000, SizeH 1920 and H 1920 give 1920.
-        Return IIf(stAspect(Output(ChannelIndex).ResolutionStatus - 1).H < Output(WindowIndex).PosH + Output(WindowIndex).SizeH,
-                   stAspect(Output(ChannelIndex).ResolutionStatus - 1).H, Output(WindowIndex).PosH + Output(WindowIndex).SizeH)
+        Return IIf(stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H < Output(WindowIndex).PosH + Output(WindowIndex).SizeH,
+                   stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).H, Output(WindowIndex).PosH + Output(WindowIndex).SizeH)
     End Function
 
     Private Function GetMaskingBottomMinimum()
@@ -341,8 +350,8 @@ Public Class IXMETOR701AMPMainAndPinPOutputImagePanel
     Private Function GetMaskingBottomMaximum()
         ' The bottom mask works the same way vertically: PosV + SizeV, capped at the output height
         ' V.
-        Return IIf(stAspect(Output(ChannelIndex).ResolutionStatus - 1).V < Output(WindowIndex).PosV + Output(WindowIndex).SizeV,
-                   stAspect(Output(ChannelIndex).ResolutionStatus - 1).V, Output(WindowIndex).PosV + Output(WindowIndex).SizeV)
+        Return IIf(stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V < Output(WindowIndex).PosV + Output(WindowIndex).SizeV,
+                   stAspect(Output(ChannelIndex * 2).ResolutionStatus - 1).V, Output(WindowIndex).PosV + Output(WindowIndex).SizeV)
     End Function
 
     Private Sub btnAuto_Click(sender As Object, e As EventArgs) Handles btnAuto.Click

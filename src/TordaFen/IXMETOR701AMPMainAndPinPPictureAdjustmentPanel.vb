@@ -174,9 +174,8 @@ Public Class IXMETOR701AMPMainAndPinPPictureAdjustmentPanel
         If MsgBox(My.Resources.STR041, vbQuestion Or vbOKCancel) = vbCancel Then Exit Sub
 
         Dim num As Button = DirectCast(sender, Button)
-        ' The @ODC target comes from the button's Tag, not from GetNumber(). The Tag must convert
-        ' with CInt.
-        Dim ch As Integer = CInt(num.Tag)
+        ' The @ODC target is this panel's window, as for the other commands.
+        Dim ch As Integer = GetNumber()
 
         Dim numBri As NumericUpDown = numBrightness1
         Dim numConR As NumericUpDown = numContrastR1
@@ -262,7 +261,7 @@ Public Class IXMETOR701AMPMainAndPinPPictureAdjustmentPanel
         End If
         retVal = sndMsg
         ' Handlers are detached so the read-back values are not sent again. They are reattached
-        ' only when all three reads return non-empty replies.
+        ' after the reads, even when a reply comes back empty.
         Call RemoveEventHandler()
 
         '真の値を読み出し、反映する
@@ -279,10 +278,10 @@ Public Class IXMETOR701AMPMainAndPinPPictureAdjustmentPanel
                     pConG.Value = Output(pCh - 1).ContrastG
                     pConB.Value = Output(pCh - 1).ContrastB
                     pGamma.Value = Output(pCh - 1).Gamma / 10
-                    Call SetEventHandler()
                 End If
             End If
         End If
+        Call SetEventHandler()
         Return retVal
     End Function
 

@@ -272,7 +272,7 @@ Err:
 			grdPresetMemory.Rows(i).Cells(j).Value = grdPresetMemory.Rows(stCopyRow).Cells(j).Value
 		Next
 		'Update
-		gCrossPoint(i) = gCrossPoint(stCopyRow)
+		gCrossPoint(i).Copy(gCrossPoint(stCopyRow))
 
 		CrossPointTable.SetNameDisplayFlag(IIf(grdPresetMemory.Rows(i).Cells(1).Value = "○", True, False), i + 1)
 		CrossPointTable.SetNameUp(grdPresetMemory.Rows(i).Cells(2).Value, i + 1)
@@ -345,7 +345,7 @@ Err:
 		Next
 
 		sBuf = mSendMessage(sSend, True, 3, True, True)
-		If InStr(sSend, sBuf) = 0 Then
+		If InStr(sBuf, sSend) = 0 Then
 			Call mClose()
 			Exit Function
 		End If
