@@ -300,4 +300,35 @@ Public Class ConnectTests
         End Try
     End Sub
 
+    ' A message the device sends on its own that arrives split over two polls is read whole on the second.
+    <Fact>
+    Public Sub UnsolicitedMessageSplitOverTwoPollsIsRead()
+        Dim l As New TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim firstRead As New Threading.ManualResetEventSlim()
+        Try
+            stConnectFlag = False
+            stIP(0) = 127 : stIP(1) = 0 : stIP(2) = 0 : stIP(3) = 1
+            stPort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+            Dim device = Threading.Tasks.Task.Run(Sub()
+                                                      Using c = l.AcceptTcpClient()
+                                                          Dim b = Text.Encoding.ASCII.GetBytes("@EXC,")
+                                                          c.GetStream().Write(b, 0, b.Length)
+                                                          firstRead.Wait(5000)
+                                                          b = Text.Encoding.ASCII.GetBytes("A" & vbCrLf)
+                                                          c.GetStream().Write(b, 0, b.Length)
+                                                          c.GetStream().ReadByte()
+                                                      End Using
+                                                  End Sub)
+            Assert.True(mOpen())
+            Assert.Equal("", mRecvMessageTCP())
+            firstRead.Set()
+            Assert.Equal("@EXC,A", mRecvMessageTCP())
+        Finally
+            firstRead.Set()
+            mClose()
+            l.Stop()
+        End Try
+    End Sub
+
 End Class

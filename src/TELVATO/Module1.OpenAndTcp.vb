@@ -563,6 +563,7 @@ Partial Module Module1
         Dim recvSize As Integer
         Dim RecvMessageTCP As String = ""
         Dim RecvData As String = ""
+        Static RecvRest As String = ""
         mRecvMessageTCP = ""
         Try
             '送信処理
@@ -576,8 +577,11 @@ Partial Module Module1
             '受信処理
             If stns.CanRead Then
 
-                recvSize = stns.Read(recv_data, 0, recv_data.Length) '受信
-                RecvData = RecvData & System.Text.Encoding.Default.GetString(recv_data, 0, recvSize)
+                ' An incomplete "@..." line and any text after a complete line are kept in RecvRest
+                ' for the next call, which reads only when that holds no complete line.
+                If InStr(RecvRest, "@") = 0 OrElse InStr(InStr(RecvRest, "@"), RecvRest, vbCrLf) = 0 Then recvSize = stns.Read(recv_data, 0, recv_data.Length) '受信
+                RecvData = RecvRest & System.Text.Encoding.Default.GetString(recv_data, 0, recvSize)
+                RecvRest = ""
 
                 If RecvData <> "" Then    ''プロンプト「," 」を受信した時
                     ''コマンドが複数の時、一番最後まで受信している事を確認
@@ -585,9 +589,11 @@ Partial Module Module1
                     If InStr(RecvData, "@") <> 0 AndAlso _
                                 InStr(InStr(RecvData, "@"), RecvData, vbCrLf) <> 0 Then
                         ''エコーバックが先頭にあるため後半のみ抽出
+                        RecvRest = Mid(RecvData, InStr(InStr(RecvData, "@"), RecvData, vbCrLf) + 2)
                         RecvData = Mid(RecvData, InStr(RecvData, "@"), InStr(InStr(RecvData, "@"), RecvData, vbCrLf) - InStr(RecvData, "@"))
                         RecvMessageTCP = RecvData
-
+                    ElseIf InStr(RecvData, "@") <> 0 Then
+                        RecvRest = Mid(RecvData, InStr(RecvData, "@"))
                     End If
 
                 End If

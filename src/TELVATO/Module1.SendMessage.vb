@@ -84,6 +84,7 @@ Partial Module Module1
         Dim stHenkanMoto As System.Text.Encoding
         Dim stHenkanSaki As System.Text.Encoding
         Dim wPos As Integer
+        Static wRecvRest As String = ""
         mRecvMessageRS = ""
         If stComPort = 0 Then Exit Function
         stHenkanMoto = System.Text.Encoding.GetEncoding("shift-jis")
@@ -95,21 +96,26 @@ Partial Module Module1
             wMsg = ""
             If frmMainPanel.SerialPort1.IsOpen = False Then frmMainPanel.SerialPort1.Open()
             ' This only takes bytes already buffered and never waits. Without a complete
-            ' "@...CRLF" frame it returns "", and those bytes are not kept.
-            If frmMainPanel.SerialPort1.BytesToRead <> 0 Then
+            ' "@...CRLF" frame it returns "". An incomplete "@..." frame and any text after a
+            ' complete frame are kept in wRecvRest for the next call.
+            If frmMainPanel.SerialPort1.BytesToRead <> 0 OrElse wRecvRest <> "" Then
                 Dim rBuffer(frmMainPanel.SerialPort1.BytesToRead - 1) As Byte
-                frmMainPanel.SerialPort1.Read(rBuffer, 0, rBuffer.Length)
+                If rBuffer.Length <> 0 Then frmMainPanel.SerialPort1.Read(rBuffer, 0, rBuffer.Length)
                 Dim wRecvFromByte() As Byte
                 wRecvFromByte = System.Text.Encoding.Convert(stHenkanMoto, stHenkanSaki, rBuffer)
-                wMsg += stHenkanSaki.GetString(wRecvFromByte)
+                wMsg = wRecvRest + stHenkanSaki.GetString(wRecvFromByte)
+                wRecvRest = ""
                 If wMsg <> "" Then
                     wPos = InStr(wMsg, "@")
                     If wPos > 0 Then
                         Dim wPos2 As Integer
                         wPos2 = InStr(Mid(wMsg, wPos), vbCrLf)
                         If wPos2 <> 0 Then
+                            wRecvRest = Mid(wMsg, wPos + wPos2 + 1)
                             wMsg = Mid(wMsg, wPos, wPos2 - 1)
                             mRecvMessageRS = wMsg
+                        Else
+                            wRecvRest = Mid(wMsg, wPos)
                         End If
                     End If
                 End If

@@ -693,6 +693,7 @@ Recv_OK:
         Dim rsize As Integer
         Dim byt(1024) As Byte
         Dim sTmp As String
+        Static sRecvRest As String = ""
 
         mRecvMessageTCP = ""
 
@@ -708,13 +709,18 @@ Recv_OK:
             ' ストリームの取得 
 
             If stns.CanRead = True Then
-                ' Only one Read is made, so a reply split across reads is not joined and "" is
-                ' returned. The Read blocks up to the ReadTimeout last set on the stream.
-                rsize = stns.Read(byt, 0, byt.Length)
-                sTmp = sTmp & System.Text.Encoding.Default.GetString(byt, 0, rsize)
+                ' At most one Read is made, and it blocks up to the ReadTimeout last set on the
+                ' stream. An incomplete "@..." line and any text after a complete line are kept in
+                ' sRecvRest for the next call, which reads only when that holds no complete line.
+                If InStr(sRecvRest, "@") = 0 OrElse InStr(InStr(sRecvRest, "@"), sRecvRest, vbCrLf) = 0 Then rsize = stns.Read(byt, 0, byt.Length)
+                sTmp = sRecvRest & System.Text.Encoding.Default.GetString(byt, 0, rsize)
+                sRecvRest = ""
                 If sTmp = "" Then GoTo Recv_OK
 
-                If InStr(sTmp, "@") = 0 OrElse InStr(InStr(sTmp, "@"), sTmp, vbCrLf) = 0 Then GoTo Recv_OK
+                If InStr(sTmp, "@") = 0 Then GoTo Recv_OK
+                sRecvRest = Mid(sTmp, InStr(sTmp, "@"))
+                If InStr(InStr(sTmp, "@"), sTmp, vbCrLf) = 0 Then GoTo Recv_OK
+                sRecvRest = Mid(sTmp, InStr(InStr(sTmp, "@"), sTmp, vbCrLf) + 2)
                 sTmp = Mid(sTmp, InStr(sTmp, "@"), InStr(InStr(sTmp, "@"), sTmp, vbCrLf) - InStr(sTmp, "@"))
                 mRecvMessageTCP = sTmp
             Else
