@@ -93,7 +93,7 @@ Err:
 		Me.Close()
 	End Sub
 
-	Private Sub grdPresetMemory_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles grdPresetMemory.CellContentDoubleClick
+	Private Sub grdPresetMemory_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
 		btnEdit.PerformClick()
 	End Sub
 
