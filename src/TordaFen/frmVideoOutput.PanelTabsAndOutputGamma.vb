@@ -5,14 +5,15 @@ Partial Public Class frmVideoOutput
 #Region "function InitTabOutputTiming()"
     ''' <summary>
     ''' Builds one timing tab per output, numbered from 1. Mode 1 counts windows; any other mode
-    ''' counts outputs. The old pages are cleared first, so calling this again does not stack
-    ''' duplicate tabs.
+    ''' counts outputs. The old pages and their reload actions are cleared first, so calling this
+    ''' again does not stack duplicate tabs or leave the old panels' reloads in the list.
     ''' </summary>
     Private Sub InitTabOutputTimingInIXMETOR6203()
         'NOTE:
         'Function này chỉ dùng cho IXMETOR6203.
 
         tabOutputTiming1.TabPages.Clear()
+        PanelOutputTimingReLoadActions = Nothing
 
         If gVideoFunction.ModeSelect = 1 Then
             ' Only the counts listed below produce tabs. Any other value leaves the control with
@@ -112,8 +113,8 @@ Partial Public Class frmVideoOutput
     End Function
 
     ''' <summary>
-    ''' The list is created on first use and then only appended to. Each entry is bound to that
-    ''' specific panel instance.
+    ''' The list is created on first use after Init clears it, and then only appended to. Each entry
+    ''' is bound to that specific panel instance.
     ''' </summary>
     Private Sub RegistPanelOutputTimingActionToList(panelOutputTimingItem As PanelOutputTimingCanTestPatternScroll)
         If PanelOutputTimingReLoadActions Is Nothing Then
@@ -274,6 +275,7 @@ Partial Public Class frmVideoOutput
     ''' </summary>
     Private Sub InitTabImageEffectInIXMETOR6203()
         TabImageEffect.TabPages.Clear()
+        PanelImageEffectReLoadActions = Nothing
 
         For mIdx = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
 
@@ -354,11 +356,13 @@ Partial Public Class frmVideoOutput
     End Sub
 
     ''' <summary>
-    ''' Clearing first keeps repeated calls from stacking duplicate tabs.
+    ''' Clearing the pages and their reload actions first keeps repeated calls from stacking
+    ''' duplicate tabs or reloading the old panels.
     ''' </summary>
     Private Sub InitTabOutputSettingInIXMETOR6203()
 
         TabOutputSetting.TabPages.Clear()
+        PanelOutputSettingReLoadActions = Nothing
 
         For mIdx = 0 To CInt(IIf(gVideoFunction.ModeSelect = 1, stWindowMax, stOutputMax)) - 1
 
@@ -408,7 +412,7 @@ Partial Public Class frmVideoOutput
     End Function
 
     ''' <summary>
-    ''' The list is created on first use and appended in panel-creation order.
+    ''' The list is created on first use after Init clears it and appended in panel-creation order.
     ''' </summary>
     Private Sub RegistPanelOutputSettingActionToList(panelOutputSettingItem As PanelOutputSetting2)
         If PanelOutputSettingReLoadActions Is Nothing Then
